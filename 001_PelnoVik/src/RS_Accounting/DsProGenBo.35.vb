@@ -1,0 +1,565 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Xml.Serialization
+
+Namespace RS_Accounting
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class spGetPortHoldingMatchDataTable
+            Inherits Global.System.Data.TypedTableBase(Of spGetPortHoldingMatchRow)
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qProductTypeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqProductType
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MatchStatusColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMatchStatus
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             Global.System.ComponentModel.Browsable(false)>  _
+            Public ReadOnly Property Count() As Integer
+                Get
+                    ' This property is hidden from designers through Browsable(false), and it
+                    ' reflects the live row count.
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Default ReadOnly Property Item(ByVal index As Integer) As spGetPortHoldingMatchRow
+                Get
+                    ' This throws if index is outside the current row range. The cast relies on
+                    ' NewRowFromBuilder always producing typed rows.
+                    Return CType(Me.Rows(index),spGetPortHoldingMatchRow)
+                End Get
+            End Property
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event spGetPortHoldingMatchRowChanging As spGetPortHoldingMatchRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event spGetPortHoldingMatchRowChanged As spGetPortHoldingMatchRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event spGetPortHoldingMatchRowDeleting As spGetPortHoldingMatchRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event spGetPortHoldingMatchRowDeleted As spGetPortHoldingMatchRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddspGetPortHoldingMatchRow(ByVal row As spGetPortHoldingMatchRow)
+                ' The row must be detached and created by this table, for example through
+                ' NewspGetPortHoldingMatchRow.
+                Me.Rows.Add(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddspGetPortHoldingMatchRow(ByVal qFundCode As String, ByVal qStockCode As String, ByVal AdjUFV As Decimal, ByVal CurUFV As Decimal, ByVal ExtUFV As Decimal, ByVal DiffCheck As Decimal, ByVal ExtFundCode As String, ByVal ExtStockCode As String, ByVal FundName As String, ByVal StockName As String, ByVal SecDesc As String, ByVal StockCurrency As String, ByVal qProductType As String, ByVal MatchStatus As String) As spGetPortHoldingMatchRow
+                ' The row is built detached, filled, and only then added, so it enters the table
+                ' in a single step.
+                Dim rowspGetPortHoldingMatchRow As spGetPortHoldingMatchRow = CType(Me.NewRow,spGetPortHoldingMatchRow)
+                ' Values are assigned by position through ItemArray. Their order must match the
+                ' order in which InitClass adds the columns, or values land in the wrong columns
+                ' or fail type conversion.
+                Dim columnValuesArray() As Object = New Object() {qFundCode, qStockCode, AdjUFV, CurUFV, ExtUFV, DiffCheck, ExtFundCode, ExtStockCode, FundName, StockName, SecDesc, StockCurrency, qProductType, MatchStatus}
+                rowspGetPortHoldingMatchRow.ItemArray = columnValuesArray
+                Me.Rows.Add(rowspGetPortHoldingMatchRow)
+                Return rowspGetPortHoldingMatchRow
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                ' The base Clone creates the copy through CreateInstance and copies the schema
+                ' into it. The cached column fields of the copy are then looked up again by name,
+                ' so the typed accessors point at the clone's own columns.
+                Dim cln As spGetPortHoldingMatchDataTable = CType(MyBase.Clone,spGetPortHoldingMatchDataTable)
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                ' The base class uses this to create copies during Clone, so the copy has the
+                ' typed class rather than a plain DataTable.
+                Return New spGetPortHoldingMatchDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns are looked up by name. If a name is missing from the collection, the
+                ' field stays Nothing, and any typed accessor using it fails. Renaming a column
+                ' here without renaming it in InitClass breaks this binding.
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnqStockCode = MyBase.Columns("qStockCode")
+                Me.columnAdjUFV = MyBase.Columns("AdjUFV")
+                Me.columnCurUFV = MyBase.Columns("CurUFV")
+                Me.columnExtUFV = MyBase.Columns("ExtUFV")
+                Me.columnDiffCheck = MyBase.Columns("DiffCheck")
+                Me.columnExtFundCode = MyBase.Columns("ExtFundCode")
+                Me.columnExtStockCode = MyBase.Columns("ExtStockCode")
+                Me.columnFundName = MyBase.Columns("FundName")
+                Me.columnStockName = MyBase.Columns("StockName")
+                Me.columnSecDesc = MyBase.Columns("SecDesc")
+                Me.columnStockCurrency = MyBase.Columns("StockCurrency")
+                Me.columnqProductType = MyBase.Columns("qProductType")
+                Me.columnMatchStatus = MyBase.Columns("MatchStatus")
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' Column names, types and order here define the table layout.
+                ' AddspGetPortHoldingMatchRow depends on this order, and InitVars depends on these
+                ' names.
+                Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFundCode)
+                Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqStockCode)
+                Me.columnAdjUFV = New Global.System.Data.DataColumn("AdjUFV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAdjUFV)
+                Me.columnCurUFV = New Global.System.Data.DataColumn("CurUFV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCurUFV)
+                Me.columnExtUFV = New Global.System.Data.DataColumn("ExtUFV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExtUFV)
+                Me.columnDiffCheck = New Global.System.Data.DataColumn("DiffCheck", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDiffCheck)
+                Me.columnExtFundCode = New Global.System.Data.DataColumn("ExtFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExtFundCode)
+                Me.columnExtStockCode = New Global.System.Data.DataColumn("ExtStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExtStockCode)
+                Me.columnFundName = New Global.System.Data.DataColumn("FundName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFundName)
+                Me.columnStockName = New Global.System.Data.DataColumn("StockName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockName)
+                Me.columnSecDesc = New Global.System.Data.DataColumn("SecDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSecDesc)
+                Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockCurrency)
+                Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqProductType)
+                Me.columnMatchStatus = New Global.System.Data.DataColumn("MatchStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMatchStatus)
+                ' Every column except FundName is marked read-only. Values are meant to be
+                ' supplied when the row is built, and only FundName remains editable.
+                Me.columnqFundCode.ReadOnly = true
+                ' A string longer than a column's MaxLength is rejected when it is assigned. For
+                ' example, StockCurrency accepts at most 3 characters and MatchStatus at most 2.
+                Me.columnqFundCode.MaxLength = 15
+                Me.columnqStockCode.ReadOnly = true
+                Me.columnqStockCode.MaxLength = 50
+                Me.columnAdjUFV.ReadOnly = true
+                Me.columnCurUFV.ReadOnly = true
+                Me.columnExtUFV.ReadOnly = true
+                Me.columnDiffCheck.ReadOnly = true
+                Me.columnExtFundCode.ReadOnly = true
+                Me.columnExtFundCode.MaxLength = 50
+                Me.columnExtStockCode.ReadOnly = true
+                Me.columnExtStockCode.MaxLength = 50
+                ' FundName is the only column without ReadOnly, with a limit of 350 characters.
+                Me.columnFundName.MaxLength = 350
+                Me.columnStockName.ReadOnly = true
+                Me.columnStockName.MaxLength = 200
+                Me.columnSecDesc.ReadOnly = true
+                Me.columnSecDesc.MaxLength = 500
+                Me.columnStockCurrency.ReadOnly = true
+                ' StockCurrency and qProductType are each limited to 3 characters.
+                Me.columnStockCurrency.MaxLength = 3
+                Me.columnqProductType.ReadOnly = true
+                Me.columnqProductType.MaxLength = 3
+                Me.columnMatchStatus.ReadOnly = true
+                ' MatchStatus holds at most 2 characters.
+                Me.columnMatchStatus.MaxLength = 2
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewspGetPortHoldingMatchRow() As spGetPortHoldingMatchRow
+                Return CType(Me.NewRow,spGetPortHoldingMatchRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                ' Rows are always created as spGetPortHoldingMatchRow. This is what makes the
+                ' CType casts in Item, NewspGetPortHoldingMatchRow and the event handlers succeed.
+                Return New spGetPortHoldingMatchRow(builder)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                ' The reported row type must agree with NewRowFromBuilder, or rows produced by the
+                ' base class would not be the typed row class.
+                Return GetType(spGetPortHoldingMatchRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base handler runs first, so untyped RowChanged subscribers are notified
+                ' before the typed event.
+                MyBase.OnRowChanged(e)
+                ' The typed event is raised only when it has subscribers. This avoids allocating
+                ' event arguments for nobody.
+                If (Not (Me.spGetPortHoldingMatchRowChangedEvent) Is Nothing) Then
+                    RaiseEvent spGetPortHoldingMatchRowChanged(Me, New spGetPortHoldingMatchRowChangeEvent(CType(e.Row,spGetPortHoldingMatchRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base handler runs first, so the untyped RowChanging event fires before the
+                ' typed one.
+                MyBase.OnRowChanging(e)
+                If (Not (Me.spGetPortHoldingMatchRowChangingEvent) Is Nothing) Then
+                    RaiseEvent spGetPortHoldingMatchRowChanging(Me, New spGetPortHoldingMatchRowChangeEvent(CType(e.Row,spGetPortHoldingMatchRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base handler runs first, so the untyped RowDeleted event fires before the
+                ' typed one.
+                MyBase.OnRowDeleted(e)
+                If (Not (Me.spGetPortHoldingMatchRowDeletedEvent) Is Nothing) Then
+                    RaiseEvent spGetPortHoldingMatchRowDeleted(Me, New spGetPortHoldingMatchRowChangeEvent(CType(e.Row,spGetPortHoldingMatchRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base handler runs first, so the untyped RowDeleting event fires before the
+                ' typed one.
+                MyBase.OnRowDeleting(e)
+                If (Not (Me.spGetPortHoldingMatchRowDeletingEvent) Is Nothing) Then
+                    RaiseEvent spGetPortHoldingMatchRowDeleting(Me, New spGetPortHoldingMatchRowChangeEvent(CType(e.Row,spGetPortHoldingMatchRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemovespGetPortHoldingMatchRow(ByVal row As spGetPortHoldingMatchRow)
+                ' The row is removed from the collection, not marked as deleted, so it is not
+                ' reported as a deletion when changes are read later.
+                Me.Rows.Remove(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                ' A DsProGenBo instance is created here only to read its namespace and
+                ' serializable schema.
+                Dim ds As DsProGenBo = New DsProGenBo()
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' Any element from the XML Schema namespace may appear zero or more times, with
+                ' lax validation. This leaves room for an inline schema.
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' A diffgram element is required at least once, because the table travels as a
+                ' DataSet diffgram rather than as plain elements.
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                ' The fixed namespace attribute lets the receiving side match this type to the
+                ' dataset schema's namespace.
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                ' This fixed name tells the receiving side which typed table class to build.
+                attribute2.FixedValue = "spGetPortHoldingMatchDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' The dataset schema is added to the set only if no schema with identical
+                ' serialized bytes is already registered under the same target namespace. This
+                ' keeps several typed tables from adding the same dataset schema more than once.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        ' The candidate dataset schema is written once to s1. Each registered
+                        ' schema is then written into s2 so the two can be compared byte for byte.
+                        dsSchema.Write(s1)
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' s2 is reused for every candidate, so it is truncated first.
+                            ' Otherwise the bytes of an earlier schema would stay in front of the
+                            ' current one.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Streams of different lengths cannot be equal, so only same-length
+                            ' candidates are compared in full.
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' This loop stops at the first differing byte or at the end of s1.
+                                ' ReadByte advances both streams, so both positions must start at
+                                ' zero.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                ' s1 is at its end only when every byte matched. In that case the
+                                ' schema is already in the set and the type is returned without
+                                ' adding it again.
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' Both streams are closed on every exit path, including the early return
+                        ' from inside the loop.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' This is reached when the namespace is absent or no registered schema matched.
+                ' The set then gains the dataset schema that the table type refers to.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class LorvoVexManualJournalTrnDataTable
+            Inherits Global.System.Data.TypedTableBase(Of LorvoVexManualJournalTrnRow)
+            
+            Private columnGLKey As Global.System.Data.DataColumn
+            
+            Private columnJournalID As Global.System.Data.DataColumn
+            
+            Private columnGLCode As Global.System.Data.DataColumn
+            
+            Private columnqFundCode As Global.System.Data.DataColumn
+            
+            Private columnqCurrencyCode As Global.System.Data.DataColumn
+            
+            Private columnAccDate As Global.System.Data.DataColumn
+            
+            Private columnDescription As Global.System.Data.DataColumn
+            
+            Private columnAmount As Global.System.Data.DataColumn
+            
+            Private columnTrialBalanceRef As Global.System.Data.DataColumn
+            
+            Private columnUnitPricingFlag As Global.System.Data.DataColumn
+            
+            Private columnApprovalStatus As Global.System.Data.DataColumn
+            
+            Private columnAppDtTime As Global.System.Data.DataColumn
+            
+            Private columnAppOrRejBy As Global.System.Data.DataColumn
+            
+            Private columnAutoPostFlag As Global.System.Data.DataColumn
+            
+            Private columnBCC As Global.System.Data.DataColumn
+            
+            Private columnKeyInDate As Global.System.Data.DataColumn
+            
+            Private columnKeyInBy As Global.System.Data.DataColumn
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                MyBase.New
+                ' The table name identifies this table inside the dataset and in its XML form.
+                Me.TableName = "LorvoVexManualJournalTrn"
+                ' The columns are added between BeginInit and EndInit so the table finishes
+                ' initialization only once every column exists.
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                ' The copy only overrides CaseSensitive, Locale and Namespace when the source
+                ' table differs from its dataset. Otherwise the setting is still inherited from
+                ' the owning dataset. The source table must belong to a DataSet, because
+                ' table.DataSet is read without a check.
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Locales are compared by their string names rather than by reference.
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                ' Prefix and MinimumCapacity are always copied, whatever the dataset's values are.
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                ' When the table is deserialized, the columns come from the stream rather than
+                ' from InitClass. InitVars then binds the cached column fields to them by name.
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property GLKeyColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnGLKey
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property JournalIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnJournalID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property GLCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnGLCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqFundCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qCurrencyCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqCurrencyCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AccDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAccDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property DescriptionColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnDescription
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AmountColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAmount
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TrialBalanceRefColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTrialBalanceRef
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property UnitPricingFlagColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnUnitPricingFlag
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ApprovalStatusColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnApprovalStatus
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AppDtTimeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAppDtTime
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AppOrRejByColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAppOrRejBy
+                End Get
+            End Property
+            
+        End Class
+        
+    End Class
+    
+End Namespace

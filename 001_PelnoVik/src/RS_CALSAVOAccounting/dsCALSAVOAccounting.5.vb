@@ -1,0 +1,429 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RS_CALSAVOAccounting
+
+Partial Public Class dsCALSAVOAccounting
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pBoAAAGLChartCalsavoSelectRecCntBlockCntDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pBoAAAGLChartCalsavoSelectRecCntBlockCntRow)
+        
+        ''' <summary>
+        ''' Builds the XML schema type for the record-count table: any elements from the XML Schema
+        ''' namespace, one diffgram, and two fixed attributes. It also makes sure the dataset schema
+        ''' is present in xs.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As dsCALSAVOAccounting = New dsCALSAVOAccounting()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            ' MinOccurs 0 with Decimal.MaxValue as MaxOccurs lets zero or any number of schema
+            ' elements appear.
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            ' MaxOccurs is left at its default of 1, so exactly one diffgram element is expected.
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            ' This literal does not follow the class name, so renaming the class leaves it
+            ' unchanged.
+            attribute2.FixedValue = "pBoAAAGLChartCalsavoSelectRecCntBlockCntDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' The byte comparison only runs when xs already holds a schema for this target
+            ' namespace. Otherwise dsSchema is added directly below.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' s2 is reused for every candidate schema, so it is emptied first.
+                        ' Otherwise bytes from the previous candidate would stay in it and the
+                        ' lengths would never match.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Comparing lengths first skips the byte loop for any candidate that
+                        ' cannot be identical. Schemas that differ only in formatting count as
+                        ' different.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' Both streams have the same length, so s2 cannot run out before s1.
+                            ' The loop stops at the first pair of unequal bytes or at the end of
+                            ' s1.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' Reaching the end of s1 is treated as a match. The method then
+                            ' returns without adding dsSchema to xs a second time.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    ' The Finally block closes both streams on every path, including the early
+                    ' Return inside the loop.
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' This is reached when the namespace is absent or no existing schema matched byte for
+            ' byte.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class BoAAAGLMapLibraryCalsavoDataTable
+        Inherits Global.System.Data.TypedTableBase(Of BoAAAGLMapLibraryCalsavoRow)
+        
+        Private columnqGLMapLib As Global.System.Data.DataColumn
+        
+        Private columnqPrefix As Global.System.Data.DataColumn
+        
+        Private columnGLMapLibDesc As Global.System.Data.DataColumn
+        
+        Private columnGLPurpose As Global.System.Data.DataColumn
+        
+        Private columnGLType As Global.System.Data.DataColumn
+        
+        Private columnControlCode As Global.System.Data.DataColumn
+        
+        Private columnCashFlag As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "BoAAAGLMapLibraryCalsavo"
+            ' InitClass runs between BeginInit and EndInit, so the columns and the key constraint
+            ' are applied as one setup step.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            ' Only settings that differ from the table's DataSet are copied, so the rest keep
+            ' inheriting from the DataSet. table.DataSet is read directly, so table must belong to
+            ' a DataSet.
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            ' No columns are created here, so the column fields stay Nothing until InitVars is
+            ' called.
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            ' Deserialization restores the columns from info, and InitVars then points the typed
+            ' fields at them by name.
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qGLMapLibColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqGLMapLib
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qPrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GLMapLibDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGLMapLibDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GLPurposeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGLPurpose
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GLTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGLType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ControlCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnControlCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CashFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCashFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                ' Rows.Count also counts rows marked Deleted until AcceptChanges is called.
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BoAAAGLMapLibraryCalsavoRow
+            Get
+                ' An index outside 0 to Count - 1 throws rather than returning Nothing.
+                Return CType(Me.Rows(index),BoAAAGLMapLibraryCalsavoRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event BoAAAGLMapLibraryCalsavoRowChanging As BoAAAGLMapLibraryCalsavoRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event BoAAAGLMapLibraryCalsavoRowChanged As BoAAAGLMapLibraryCalsavoRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event BoAAAGLMapLibraryCalsavoRowDeleting As BoAAAGLMapLibraryCalsavoRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event BoAAAGLMapLibraryCalsavoRowDeleted As BoAAAGLMapLibraryCalsavoRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddBoAAAGLMapLibraryCalsavoRow(ByVal row As BoAAAGLMapLibraryCalsavoRow)
+            ' The row must come from NewBoAAAGLMapLibraryCalsavoRow on this table. A row that belongs
+            ' to another table is rejected.
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddBoAAAGLMapLibraryCalsavoRow(ByVal qGLMapLib As String, ByVal qPrefix As String, ByVal GLMapLibDesc As String, ByVal GLPurpose As String, ByVal GLType As String, ByVal ControlCode As String, ByVal CashFlag As Short) As BoAAAGLMapLibraryCalsavoRow
+            Dim rowBoAAAGLMapLibraryCalsavoRow As BoAAAGLMapLibraryCalsavoRow = CType(Me.NewRow,BoAAAGLMapLibraryCalsavoRow)
+            ' ItemArray assigns by position, so this order must match the order in which InitClass
+            ' adds the columns. Putting CashFlag anywhere but last would store values in the wrong
+            ' columns.
+            Dim columnValuesArray() As Object = New Object() {qGLMapLib, qPrefix, GLMapLibDesc, GLPurpose, GLType, ControlCode, CashFlag}
+            rowBoAAAGLMapLibraryCalsavoRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowBoAAAGLMapLibraryCalsavoRow)
+            Return rowBoAAAGLMapLibraryCalsavoRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByqPrefixqGLMapLib(ByVal qPrefix As String, ByVal qGLMapLib As String) As BoAAAGLMapLibraryCalsavoRow
+            ' The values are passed in key order, prefix first and code second, as declared in
+            ' Constraint1. Find returns Nothing when no row has that pair.
+            Return CType(Me.Rows.Find(New Object() {qPrefix, qGLMapLib}),BoAAAGLMapLibraryCalsavoRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' InitVars makes the typed column accessors of cln refer to cln's own columns rather
+            ' than this table's.
+            Dim cln As BoAAAGLMapLibraryCalsavoDataTable = CType(MyBase.Clone,BoAAAGLMapLibraryCalsavoDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New BoAAAGLMapLibraryCalsavoDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            ' A name that is missing from Columns leaves its field Nothing, so these names must
+            ' match the ones used in InitClass.
+            Me.columnqGLMapLib = MyBase.Columns("qGLMapLib")
+            Me.columnqPrefix = MyBase.Columns("qPrefix")
+            Me.columnGLMapLibDesc = MyBase.Columns("GLMapLibDesc")
+            Me.columnGLPurpose = MyBase.Columns("GLPurpose")
+            Me.columnGLType = MyBase.Columns("GLType")
+            Me.columnControlCode = MyBase.Columns("ControlCode")
+            Me.columnCashFlag = MyBase.Columns("CashFlag")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnqGLMapLib = New Global.System.Data.DataColumn("qGLMapLib", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqGLMapLib)
+            Me.columnqPrefix = New Global.System.Data.DataColumn("qPrefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqPrefix)
+            Me.columnGLMapLibDesc = New Global.System.Data.DataColumn("GLMapLibDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGLMapLibDesc)
+            Me.columnGLPurpose = New Global.System.Data.DataColumn("GLPurpose", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGLPurpose)
+            Me.columnGLType = New Global.System.Data.DataColumn("GLType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGLType)
+            Me.columnControlCode = New Global.System.Data.DataColumn("ControlCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnControlCode)
+            Me.columnCashFlag = New Global.System.Data.DataColumn("CashFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCashFlag)
+            ' The final True makes the pair (qPrefix, qGLMapLib) the primary key. Adding a second
+            ' row with the same pair throws ConstraintException. FindByqPrefixqGLMapLib relies on
+            ' this key and its column order.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqPrefix, Me.columnqGLMapLib}, true))
+            ' Every column except ControlCode rejects DBNull. Adding a row that leaves one of them
+            ' empty throws NoNullAllowedException.
+            Me.columnqGLMapLib.AllowDBNull = false
+            ' These MaxLength limits apply to string values, and a longer value is rejected when
+            ' it is assigned. For example, a 7-character qGLMapLib fails against the limit of 6.
+            Me.columnqGLMapLib.MaxLength = 6
+            Me.columnqPrefix.AllowDBNull = false
+            Me.columnqPrefix.MaxLength = 20
+            Me.columnGLMapLibDesc.AllowDBNull = false
+            Me.columnGLMapLibDesc.MaxLength = 100
+            Me.columnGLPurpose.AllowDBNull = false
+            Me.columnGLPurpose.MaxLength = 20
+            Me.columnGLType.AllowDBNull = false
+            Me.columnGLType.MaxLength = 5
+            ' ControlCode is the only nullable column. It is still limited to 6 characters.
+            Me.columnControlCode.MaxLength = 6
+            ' CashFlag is stored as Short and cannot be DBNull.
+            Me.columnCashFlag.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewBoAAAGLMapLibraryCalsavoRow() As BoAAAGLMapLibraryCalsavoRow
+            Return CType(Me.NewRow,BoAAAGLMapLibraryCalsavoRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' This makes NewRow produce BoAAAGLMapLibraryCalsavoRow instances, which the CType casts
+            ' in this class depend on.
+            Return New BoAAAGLMapLibraryCalsavoRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(BoAAAGLMapLibraryCalsavoRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base call runs first, so plain DataTable RowChanged handlers see the change
+            ' before the typed event does.
+            MyBase.OnRowChanged(e)
+            ' The event arguments are only built when a handler is attached.
+            If (Not (Me.BoAAAGLMapLibraryCalsavoRowChangedEvent) Is Nothing) Then
+                RaiseEvent BoAAAGLMapLibraryCalsavoRowChanged(Me, New BoAAAGLMapLibraryCalsavoRowChangeEvent(CType(e.Row,BoAAAGLMapLibraryCalsavoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.BoAAAGLMapLibraryCalsavoRowChangingEvent) Is Nothing) Then
+                RaiseEvent BoAAAGLMapLibraryCalsavoRowChanging(Me, New BoAAAGLMapLibraryCalsavoRowChangeEvent(CType(e.Row,BoAAAGLMapLibraryCalsavoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.BoAAAGLMapLibraryCalsavoRowDeletedEvent) Is Nothing) Then
+                RaiseEvent BoAAAGLMapLibraryCalsavoRowDeleted(Me, New BoAAAGLMapLibraryCalsavoRowChangeEvent(CType(e.Row,BoAAAGLMapLibraryCalsavoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.BoAAAGLMapLibraryCalsavoRowDeletingEvent) Is Nothing) Then
+                RaiseEvent BoAAAGLMapLibraryCalsavoRowDeleting(Me, New BoAAAGLMapLibraryCalsavoRowChangeEvent(CType(e.Row,BoAAAGLMapLibraryCalsavoRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveBoAAAGLMapLibraryCalsavoRow(ByVal row As BoAAAGLMapLibraryCalsavoRow)
+            ' Rows.Remove takes the row out entirely instead of marking it Deleted, so no pending
+            ' deletion remains for change tracking.
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

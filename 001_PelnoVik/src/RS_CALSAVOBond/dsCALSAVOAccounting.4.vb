@@ -1,0 +1,383 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Runtime.Serialization
+Imports System.Xml.Serialization
+
+Namespace RS_CALSAVOBond
+    
+    Partial Public Class dsCALSAVOAccounting
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class aaDORDAVIOFinGroupingCalsavoDataTable
+            Inherits Global.System.Data.TypedTableBase(Of aaDORDAVIOFinGroupingCalsavoRow)
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddaaDORDAVIOFinGroupingCalsavoRow(ByVal row As aaDORDAVIOFinGroupingCalsavoRow)
+                Me.Rows.Add(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddaaDORDAVIOFinGroupingCalsavoRow(ByVal qRptGrpID As String, ByVal RptGrpDesc As String, ByVal KeyInDate As Date, ByVal KeyInBy As String, ByVal IslamDesc As String) As aaDORDAVIOFinGroupingCalsavoRow
+                Dim rowaaDORDAVIOFinGroupingCalsavoRow As aaDORDAVIOFinGroupingCalsavoRow = CType(Me.NewRow,aaDORDAVIOFinGroupingCalsavoRow)
+                ' Values are positional and must follow the column order set in InitClass: code,
+                ' description, date, entered-by, Islamic description. Reordering the columns
+                ' silently shifts these values.
+                Dim columnValuesArray() As Object = New Object() {qRptGrpID, RptGrpDesc, KeyInDate, KeyInBy, IslamDesc}
+                rowaaDORDAVIOFinGroupingCalsavoRow.ItemArray = columnValuesArray
+                ' Constraints are checked here, not when ItemArray is set, so a duplicate code or
+                ' a null value fails at the add.
+                Me.Rows.Add(rowaaDORDAVIOFinGroupingCalsavoRow)
+                Return rowaaDORDAVIOFinGroupingCalsavoRow
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByqRptGrpID(ByVal qRptGrpID As String) As aaDORDAVIOFinGroupingCalsavoRow
+                ' Returns Nothing when no row has this code rather than throwing.
+                Return CType(Me.Rows.Find(New Object() {qRptGrpID}),aaDORDAVIOFinGroupingCalsavoRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                ' The base clone copies the structure but not these typed fields. InitVars rebinds
+                ' them to the copy's own columns, so the accessors on the clone do not refer to
+                ' columns of the source table.
+                Dim cln As aaDORDAVIOFinGroupingCalsavoDataTable = CType(MyBase.Clone,aaDORDAVIOFinGroupingCalsavoDataTable)
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                Return New aaDORDAVIOFinGroupingCalsavoDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns are looked up by name. If a name is absent, for example after loading a
+                ' differing schema, the field becomes Nothing instead of failing here.
+                Me.columnqRptGrpID = MyBase.Columns("qRptGrpID")
+                Me.columnRptGrpDesc = MyBase.Columns("RptGrpDesc")
+                Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+                Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+                Me.columnIslamDesc = MyBase.Columns("IslamDesc")
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                Me.columnqRptGrpID = New Global.System.Data.DataColumn("qRptGrpID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqRptGrpID)
+                Me.columnRptGrpDesc = New Global.System.Data.DataColumn("RptGrpDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRptGrpDesc)
+                ' KeyInDate is typed Date, so assigning a non-date value fails at assignment.
+                Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInDate)
+                Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInBy)
+                Me.columnIslamDesc = New Global.System.Data.DataColumn("IslamDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnIslamDesc)
+                ' The last argument makes qRptGrpID the primary key. FindByqRptGrpID depends on
+                ' that, because Rows.Find needs a primary key. Adding a second row with an
+                ' existing code throws ConstraintException.
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqRptGrpID}, true))
+                Me.columnqRptGrpID.AllowDBNull = false
+                Me.columnqRptGrpID.Unique = true
+                ' A qRptGrpID longer than 10 characters is rejected when it is assigned.
+                ' RptGrpDesc and IslamDesc allow 50 characters and KeyInBy allows 20.
+                Me.columnqRptGrpID.MaxLength = 10
+                ' Every column is non-nullable, so adding a row that leaves any of them null
+                ' throws NoNullAllowedException.
+                Me.columnRptGrpDesc.AllowDBNull = false
+                Me.columnRptGrpDesc.MaxLength = 50
+                Me.columnKeyInDate.AllowDBNull = false
+                Me.columnKeyInBy.AllowDBNull = false
+                Me.columnKeyInBy.MaxLength = 20
+                Me.columnIslamDesc.AllowDBNull = false
+                Me.columnIslamDesc.MaxLength = 50
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewaaDORDAVIOFinGroupingCalsavoRow() As aaDORDAVIOFinGroupingCalsavoRow
+                Return CType(Me.NewRow,aaDORDAVIOFinGroupingCalsavoRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                Return New aaDORDAVIOFinGroupingCalsavoRow(builder)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                Return GetType(aaDORDAVIOFinGroupingCalsavoRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base handler runs first, so untyped RowChanged subscribers see the change
+                ' before the typed event is raised.
+                MyBase.OnRowChanged(e)
+                ' The typed event is raised only when it has subscribers, which avoids building
+                ' event arguments nobody reads.
+                If (Not (Me.aaDORDAVIOFinGroupingCalsavoRowChangedEvent) Is Nothing) Then
+                    ' The cast always succeeds because NewRowFromBuilder creates only
+                    ' aaDORDAVIOFinGroupingCalsavoRow instances for this table.
+                    RaiseEvent aaDORDAVIOFinGroupingCalsavoRowChanged(Me, New aaDORDAVIOFinGroupingCalsavoRowChangeEvent(CType(e.Row,aaDORDAVIOFinGroupingCalsavoRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowChanging(e)
+                If (Not (Me.aaDORDAVIOFinGroupingCalsavoRowChangingEvent) Is Nothing) Then
+                    RaiseEvent aaDORDAVIOFinGroupingCalsavoRowChanging(Me, New aaDORDAVIOFinGroupingCalsavoRowChangeEvent(CType(e.Row,aaDORDAVIOFinGroupingCalsavoRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleted(e)
+                If (Not (Me.aaDORDAVIOFinGroupingCalsavoRowDeletedEvent) Is Nothing) Then
+                    RaiseEvent aaDORDAVIOFinGroupingCalsavoRowDeleted(Me, New aaDORDAVIOFinGroupingCalsavoRowChangeEvent(CType(e.Row,aaDORDAVIOFinGroupingCalsavoRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleting(e)
+                If (Not (Me.aaDORDAVIOFinGroupingCalsavoRowDeletingEvent) Is Nothing) Then
+                    RaiseEvent aaDORDAVIOFinGroupingCalsavoRowDeleting(Me, New aaDORDAVIOFinGroupingCalsavoRowChangeEvent(CType(e.Row,aaDORDAVIOFinGroupingCalsavoRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemoveaaDORDAVIOFinGroupingCalsavoRow(ByVal row As aaDORDAVIOFinGroupingCalsavoRow)
+                ' Removes the row from the collection outright instead of marking it Deleted, so
+                ' no pending deletion is left to send back.
+                Me.Rows.Remove(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                Dim ds As dsCALSAVOAccounting = New dsCALSAVOAccounting()
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' Allows zero or more schema elements before the data. Decimal.MaxValue is how
+                ' MaxOccurs expresses "unbounded".
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' Exactly one diffgram element is required. The table travels in DataSet diffgram
+                ' form, which carries row states as well as values.
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                ' The fixed namespace and tableTypeName attributes let a reader of the schema map
+                ' the XML back to this typed table.
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                attribute2.FixedValue = "aaDORDAVIOFinGroupingCalsavoDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' Only when the set already holds a schema for this target namespace is a byte
+                ' comparison needed. Otherwise the schema is simply added below.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        dsSchema.Write(s1)
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' s2 is reused for each candidate schema, so it is truncated first.
+                            ' Leftover bytes from a longer earlier schema would otherwise corrupt
+                            ' the comparison.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Schemas of different serialized length cannot be identical, so those
+                            ' candidates are skipped without reading them.
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' Empty body on purpose: each test of the condition reads one byte
+                                ' from each stream, so the loop stops at the first byte that
+                                ' differs or at the end of s1.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                ' Reaching the end of s1 means every byte matched. An identical
+                                ' schema is already in the set, so the type is returned without
+                                ' adding a duplicate.
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' Reached when no identical schema was found. A different schema with the same
+                ' target namespace is added alongside it rather than replacing it.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class aaDORDAVIOPaymentModeCalsavoDataTable
+            Inherits Global.System.Data.TypedTableBase(Of aaDORDAVIOPaymentModeCalsavoRow)
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                MyBase.New
+                Me.TableName = "aaDORDAVIOPaymentModeCalsavo"
+                ' BeginInit and EndInit bracket the column and constraint setup so the table is
+                ' treated as initialising until all of it is in place.
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            ''' <summary>
+            ''' Copies only table-level settings, with no columns or rows. The source table must
+            ''' belong to a DataSet, because each comparison reads table.DataSet.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                ' A setting is copied only where the table differs from its DataSet. Otherwise
+                ' this table keeps following its own DataSet's value.
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Locales are compared by their culture name strings.
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                ' On deserialization the columns come from the serialized data rather than
+                ' InitClass, so only the field references need rebinding.
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qPaymentModeIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqPaymentModeID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PaymentModeDescColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPaymentModeDesc
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property KeyInDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnKeyInDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnKeyInBy
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             Global.System.ComponentModel.Browsable(false)>  _
+            Public ReadOnly Property Count() As Integer
+                Get
+                    ' Counts every row in the collection, including rows marked Deleted that have
+                    ' not yet been accepted.
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Default ReadOnly Property Item(ByVal index As Integer) As aaDORDAVIOPaymentModeCalsavoRow
+                Get
+                    ' An index outside 0 to Count - 1 throws. A row marked Deleted is still
+                    ' returned here.
+                    Return CType(Me.Rows(index),aaDORDAVIOPaymentModeCalsavoRow)
+                End Get
+            End Property
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event aaDORDAVIOPaymentModeCalsavoRowChanging As aaDORDAVIOPaymentModeCalsavoRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event aaDORDAVIOPaymentModeCalsavoRowChanged As aaDORDAVIOPaymentModeCalsavoRowChangeEventHandler
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,7 @@
+Namespace RS_CALSAVOCommon
+Partial Class dsCALSAVOCommon
+End Class
+
+Namespace dsCALSAVOCommonTableAdapters
+End Namespace
+End Namespace

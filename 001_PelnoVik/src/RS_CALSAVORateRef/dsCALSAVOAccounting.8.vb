@@ -1,0 +1,517 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RS_CALSAVORateRef
+Partial Public Class dsCALSAVOAccounting
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pBoAAAGLChartCalsavoSelectForMJDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pBoAAAGLChartCalsavoSelectForMJRow)
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event pBoAAAGLChartCalsavoSelectForMJRowDeleting As pBoAAAGLChartCalsavoSelectForMJRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event pBoAAAGLChartCalsavoSelectForMJRowDeleted As pBoAAAGLChartCalsavoSelectForMJRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddpBoAAAGLChartCalsavoSelectForMJRow(ByVal row As pBoAAAGLChartCalsavoSelectForMJRow)
+            ' The row must have been created by this table's NewRow, because a row belonging to
+            ' another table is rejected.
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddpBoAAAGLChartCalsavoSelectForMJRow(ByVal qGLCode As String, ByVal Description As String) As pBoAAAGLChartCalsavoSelectForMJRow
+            ' Both columns disallow nulls, so the add fails unless both arguments carry values.
+            Dim rowpBoAAAGLChartCalsavoSelectForMJRow As pBoAAAGLChartCalsavoSelectForMJRow = CType(Me.NewRow,pBoAAAGLChartCalsavoSelectForMJRow)
+            ' The values must follow the column order set up in InitClass, with the code first and
+            ' the description second. Swapping them would store each value in the wrong column.
+            Dim columnValuesArray() As Object = New Object() {qGLCode, Description}
+            rowpBoAAAGLChartCalsavoSelectForMJRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowpBoAAAGLChartCalsavoSelectForMJRow)
+            Return rowpBoAAAGLChartCalsavoSelectForMJRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByqGLCode(ByVal qGLCode As String) As pBoAAAGLChartCalsavoSelectForMJRow
+            ' Looks up by primary key and returns Nothing when no row has this code.
+            Return CType(Me.Rows.Find(New Object() {qGLCode}),pBoAAAGLChartCalsavoSelectForMJRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' The base clone copies the structure. InitVars then points the typed column fields at
+            ' the clone's own columns rather than leaving them unset.
+            Dim cln As pBoAAAGLChartCalsavoSelectForMJDataTable = CType(MyBase.Clone,pBoAAAGLChartCalsavoSelectForMJDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            ' The base Clone and Copy use this method, which is why the casts to the typed table
+            ' succeed.
+            Return New pBoAAAGLChartCalsavoSelectForMJDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            ' The columns are looked up by name, so these names must stay identical to the ones
+            ' used in InitClass, or the fields become Nothing.
+            Me.columnqGLCode = MyBase.Columns("qGLCode")
+            Me.columnDescription = MyBase.Columns("Description")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnqGLCode = New Global.System.Data.DataColumn("qGLCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqGLCode)
+            Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescription)
+            ' The final argument makes qGLCode the primary key. FindByqGLCode depends on this, and
+            ' adding a second row with an existing code throws a ConstraintException.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqGLCode}, true))
+            Me.columnqGLCode.AllowDBNull = false
+            Me.columnqGLCode.Unique = true
+            ' Account codes are at most 6 characters, and a longer value is rejected when
+            ' assigned.
+            Me.columnqGLCode.MaxLength = 6
+            Me.columnDescription.AllowDBNull = false
+            ' Descriptions are limited to 500 characters and, like the code, may not be null.
+            Me.columnDescription.MaxLength = 500
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewpBoAAAGLChartCalsavoSelectForMJRow() As pBoAAAGLChartCalsavoSelectForMJRow
+            ' The row stays detached until it is added, so it is not part of Rows and is not
+            ' counted yet.
+            Return CType(Me.NewRow,pBoAAAGLChartCalsavoSelectForMJRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' Makes NewRow produce the typed row, and the CType calls in the Add and New row
+            ' methods depend on that.
+            Return New pBoAAAGLChartCalsavoSelectForMJRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(pBoAAAGLChartCalsavoSelectForMJRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base handler runs first, then the typed event fires with the row already cast.
+            MyBase.OnRowChanged(e)
+            RaiseEvent pBoAAAGLChartCalsavoSelectForMJRowChanged(Me, New pBoAAAGLChartCalsavoSelectForMJRowChangeEvent(CType(e.Row,pBoAAAGLChartCalsavoSelectForMJRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' Raised before the change is committed, whereas the Changed event is raised after it.
+            MyBase.OnRowChanging(e)
+            RaiseEvent pBoAAAGLChartCalsavoSelectForMJRowChanging(Me, New pBoAAAGLChartCalsavoSelectForMJRowChangeEvent(CType(e.Row,pBoAAAGLChartCalsavoSelectForMJRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent pBoAAAGLChartCalsavoSelectForMJRowDeleted(Me, New pBoAAAGLChartCalsavoSelectForMJRowChangeEvent(CType(e.Row,pBoAAAGLChartCalsavoSelectForMJRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' Raised before the row is marked deleted, whereas the Deleted event follows once it
+            ' has been marked.
+            MyBase.OnRowDeleting(e)
+            RaiseEvent pBoAAAGLChartCalsavoSelectForMJRowDeleting(Me, New pBoAAAGLChartCalsavoSelectForMJRowChangeEvent(CType(e.Row,pBoAAAGLChartCalsavoSelectForMJRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemovepBoAAAGLChartCalsavoSelectForMJRow(ByVal row As pBoAAAGLChartCalsavoSelectForMJRow)
+            ' Remove takes the row out of the collection at once instead of marking it deleted, so
+            ' no pending delete remains for the row.
+            Me.Rows.Remove(row)
+        End Sub
+        
+        ''' <summary>
+        ''' Describes the table to XML serialization. The result has two wildcards: XSD content that
+        ''' may appear any number of times, followed by diffgram content that must appear at least
+        ''' once. It also has fixed attributes that carry the data set namespace and this table's
+        ''' type name.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            ' This instance is used only to read the namespace and the serializable schema.
+            Dim ds As dsCALSAVOAccounting = New dsCALSAVOAccounting()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            ' For XmlSchemaAny, Decimal.MaxValue is how an unbounded maxOccurs is expressed.
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "pBoAAAGLChartCalsavoSelectForMJDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' The data set schema is added to the set only when no matching schema is already
+            ' registered under its target namespace, so repeated calls for several tables do not
+            ' add the same schema twice.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' s2 is reused for each candidate schema, so it is truncated before every
+                        ' write. Otherwise bytes from the previous candidate would remain and the
+                        ' lengths would not line up.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Schemas of different serialized length cannot match, so the byte scan
+                        ' runs only when the lengths are equal.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' Compares the two serialized schemas byte by byte and stops at the
+                            ' end of s1 or at the first byte that differs.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' A match means the schema is already present. The type is returned
+                            ' without adding anything.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    ' The streams are closed on every exit path, including the early return from
+                    ' inside the loop.
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' Reached when the namespace is absent from the set or no registered schema matched.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class spRptDEWithDistDataTable
+        Inherits Global.System.Data.TypedTableBase(Of spRptDEWithDistRow)
+        
+        Private columnqValDate As Global.System.Data.DataColumn
+        
+        Private columnqFundCode As Global.System.Data.DataColumn
+        
+        Private columnDE As Global.System.Data.DataColumn
+        
+        Private columnUDI As Global.System.Data.DataColumn
+        
+        Private columnYTDDE As Global.System.Data.DataColumn
+        
+        Private columnFee As Global.System.Data.DataColumn
+        
+        Private columnJournalFee As Global.System.Data.DataColumn
+        
+        Private columnDistAmt As Global.System.Data.DataColumn
+        
+        Private columnFundPrefix As Global.System.Data.DataColumn
+        
+        Private columnFundDesc As Global.System.Data.DataColumn
+        
+        Private columnTotalUnits As Global.System.Data.DataColumn
+        
+        Private columnUnitsCreated As Global.System.Data.DataColumn
+        
+        Private columnUnitsRedeem As Global.System.Data.DataColumn
+        
+        Private columnUnitsReinvest As Global.System.Data.DataColumn
+        
+        Private columnUnitsBonus As Global.System.Data.DataColumn
+        
+        Private columnMngFee As Global.System.Data.DataColumn
+        
+        Private columnTrusteeFee As Global.System.Data.DataColumn
+        
+        Private columnExDistFeeAdj As Global.System.Data.DataColumn
+        
+        Private columnRFee As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "spRptDEWithDist"
+            ' BeginInit and EndInit bracket the column and constraint setup so that it is
+            ' finalised only once InitClass has completed.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        ''' <summary>
+        ''' The source table must belong to a data set, because its DataSet property is read
+        ''' unconditionally.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            ' CaseSensitive, Locale and Namespace are copied only when the source overrides its
+            ' data set. Settings that match the data set are left alone so they keep following it.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by their string names rather than by reference.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            ' After the base class restores the columns from the serialized stream, InitVars binds
+            ' the typed fields to them.
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qValDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqValDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqFundCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UDIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUDI
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property YTDDEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnYTDDE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property JournalFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJournalFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DistAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDistAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FundPrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFundPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FundDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFundDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TotalUnitsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotalUnits
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UnitsCreatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnitsCreated
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UnitsRedeemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnitsRedeem
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UnitsReinvestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnitsReinvest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UnitsBonusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnitsBonus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MngFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMngFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TrusteeFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrusteeFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ExDistFeeAdjColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExDistFeeAdj
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                ' This counts every row in the collection, including rows marked deleted but not
+                ' yet accepted.
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As spRptDEWithDistRow
+            Get
+                ' An index outside 0 to Count - 1 throws from the Rows collection.
+                Return CType(Me.Rows(index),spRptDEWithDistRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event spRptDEWithDistRowChanging As spRptDEWithDistRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event spRptDEWithDistRowChanged As spRptDEWithDistRowChangeEventHandler
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,632 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.Xml.Serialization
+
+Namespace RS_CALSAVORateRef
+    Partial Public Class dsCALSAVOGeneral
+        Inherits Global.System.Data.DataSet
+        
+        ''' <summary>
+        ''' Content visibility with Browsable False hides the table from the property grid, but the
+        ''' designer still serializes its contents rather than a reference.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property aaDORDAVIOFileUploadOptionCalsavo() As aaDORDAVIOFileUploadOptionCalsavoDataTable
+            Get
+                ' Nothing when the table was not present in the last deserialized XML. Check
+                ' before use after a schema-carrying read.
+                Return Me.tableaaDORDAVIOFileUploadOptionCalsavo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property aaDORDAVIOFileUploadHst() As aaDORDAVIOFileUploadHstDataTable
+            Get
+                ' Nothing if the upload history table was missing from the incoming XML.
+                Return Me.tableaaDORDAVIOFileUploadHst
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property _EmailNotification() As _EmailNotificationDataTable
+            Get
+                ' Nothing when the notification table was absent from the stream. Its relation to
+                ' the attachments table is looked up only by name in InitVars.
+                Return Me.table_EmailNotification
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property aaDORDAVIOMngExtMapCashCPPdf() As aaDORDAVIOMngExtMapCashCPPdfDataTable
+            Get
+                ' Nothing when absent after a read, like the other typed table properties.
+                Return Me.tableaaDORDAVIOMngExtMapCashCPPdf
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property _EmailNotificationAttachments() As _EmailNotificationAttachmentsDataTable
+            Get
+                ' The attachments table takes part in the relation rebound at the end of InitVars.
+                ' When this table is Nothing, that relation field may be Nothing as well.
+                Return Me.table_EmailNotificationAttachments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property pConvertNoToLetter() As pConvertNoToLetterDataTable
+            Get
+                ' Nothing when absent from the incoming XML.
+                Return Me.tablepConvertNoToLetter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property _EmailSetting() As _EmailSettingDataTable
+            Get
+                ' Nothing when absent from the incoming XML.
+                Return Me.table_EmailSetting
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property aaDORDAVIORepWizCalsavo() As aaDORDAVIORepWizCalsavoDataTable
+            Get
+                ' Nothing when absent from the incoming XML.
+                Return Me.tableaaDORDAVIORepWizCalsavo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property aaDORDAVIOBlockedBackDatedLog() As aaDORDAVIOBlockedBackDatedLogDataTable
+            Get
+                ' Nothing when absent from the incoming XML.
+                Return Me.tableaaDORDAVIOBlockedBackDatedLog
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property spGetCRExportDistinctValue() As spGetCRExportDistinctValueDataTable
+            Get
+                ' Nothing when absent from the incoming XML.
+                Return Me.tablespGetCRExportDistinctValue
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Browsable and Visible here let the mode be set in the designer, unlike the table
+        ''' properties.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.BrowsableAttribute(true),  _
+         Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+        Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+            Get
+                ' Clone reads this value, so a clone serializes in the same mode as its source.
+                Return Me._schemaSerializationMode
+            End Get
+            Set
+                ' Only stores the value. Nothing here checks it against the data already loaded.
+                Me._schemaSerializationMode = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+        Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+            Get
+                ' Shadows only re-declares the base collection to attach the Hidden designer
+                ' attribute. It still returns the same collection as the base class.
+                Return MyBase.Tables
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+        Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+            Get
+                ' Same re-declaration as Tables, to hide the relation collection from designer
+                ' serialization.
+                Return MyBase.Relations
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub InitializeDerivedDataSet()
+            ' InitClass builds the tables and relations between BeginInit and EndInit, so the
+            ' schema is completed as one batch before it is used.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataSet
+            ' The base clone copies the schema but not the typed fields. InitVars points them at
+            ' the clone's own tables, otherwise its typed properties would reach this instance's
+            ' tables or Nothing.
+            Dim cln As dsCALSAVOGeneral = CType(MyBase.Clone,dsCALSAVOGeneral)
+            cln.InitVars
+            ' Copied explicitly, so the clone serializes with the same schema mode as this
+            ' instance.
+            cln.SchemaSerializationMode = Me.SchemaSerializationMode
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function ShouldSerializeTables() As Boolean
+            ' Returning False keeps the designer from writing the Tables collection out. The
+            ' tables are recreated by InitClass, not from designer code.
+            Return false
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function ShouldSerializeRelations() As Boolean
+            ' Same as for tables. Relations come from InitClass, so the designer does not
+            ' serialize them.
+            Return false
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+            ' Two read paths. When the XML carries its own schema, that schema is rebuilt table by
+            ' table from the stream. Otherwise the rows are read into the tables this class
+            ' already holds.
+            If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+                ' Reset empties the data set so the typed tables added below cannot clash by name
+                ' with tables already present. After this line every typed field still points at a
+                ' discarded table until InitVars runs.
+                Me.Reset
+                ' A plain DataSet reads the stream first, so the embedded schema and rows load
+                ' without the typed column definitions getting in the way.
+                Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+                ds.ReadXml(reader)
+                ' Each table is wrapped only if the incoming XML defined it. A table absent from
+                ' the stream stays absent here, and its typed property returns Nothing afterwards.
+                If (Not (ds.Tables("aaDORDAVIOEmailAddCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOEmailAddCalsavoDataTable(ds.Tables("aaDORDAVIOEmailAddCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOGrpValidationCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOGrpValidationCalsavoDataTable(ds.Tables("aaDORDAVIOGrpValidationCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOSendTrusteeRepCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOSendTrusteeRepCalsavoDataTable(ds.Tables("aaDORDAVIOSendTrusteeRepCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOTrusteeEmailCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOTrusteeEmailCalsavoDataTable(ds.Tables("aaDORDAVIOTrusteeEmailCalsavo")))
+                End If
+                If (Not (ds.Tables("GeneralLookUp")) Is Nothing) Then
+                    MyBase.Tables.Add(New GeneralLookUpDataTable(ds.Tables("GeneralLookUp")))
+                End If
+                If (Not (ds.Tables("paaDORDAVIORepWizLookUp")) Is Nothing) Then
+                    MyBase.Tables.Add(New paaDORDAVIORepWizLookUpDataTable(ds.Tables("paaDORDAVIORepWizLookUp")))
+                End If
+                If (Not (ds.Tables("paaDORDAVIORepWizCALSAVOSelectUngroupReportID")) Is Nothing) Then
+                    MyBase.Tables.Add(New paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable(ds.Tables("paaDORDAVIORepWizCALSAVOSelectUngroupReportID")))
+                End If
+                If (Not (ds.Tables("_ReportWizardTree")) Is Nothing) Then
+                    MyBase.Tables.Add(New _ReportWizardTreeDataTable(ds.Tables("_ReportWizardTree")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIORptTypeCALSAVO")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIORptTypeCALSAVODataTable(ds.Tables("aaDORDAVIORptTypeCALSAVO")))
+                End If
+                If (Not (ds.Tables("paaDORDAVIORptTypeSelectByAssociateByRptType")) Is Nothing) Then
+                    MyBase.Tables.Add(New paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable(ds.Tables("paaDORDAVIORptTypeSelectByAssociateByRptType")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIORptWizardTemplateSave")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIORptWizardTemplateSaveDataTable(ds.Tables("aaDORDAVIORptWizardTemplateSave")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIORptDataDependencyList")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIORptDataDependencyListDataTable(ds.Tables("aaDORDAVIORptDataDependencyList")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOPriceChangeLimitCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOPriceChangeLimitCalsavoDataTable(ds.Tables("aaDORDAVIOPriceChangeLimitCalsavo")))
+                End If
+                If (Not (ds.Tables("_CollateParam")) Is Nothing) Then
+                    MyBase.Tables.Add(New _CollateParamDataTable(ds.Tables("_CollateParam")))
+                End If
+                If (Not (ds.Tables("_CollateParamSetting")) Is Nothing) Then
+                    MyBase.Tables.Add(New _CollateParamSettingDataTable(ds.Tables("_CollateParamSetting")))
+                End If
+                If (Not (ds.Tables("sp_CollateParamInsertUpdate")) Is Nothing) Then
+                    MyBase.Tables.Add(New sp_CollateParamInsertUpdateDataTable(ds.Tables("sp_CollateParamInsertUpdate")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOSqlEnqCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOSqlEnqCalsavoDataTable(ds.Tables("aaDORDAVIOSqlEnqCalsavo")))
+                End If
+                If (Not (ds.Tables("_RptMailList")) Is Nothing) Then
+                    MyBase.Tables.Add(New _RptMailListDataTable(ds.Tables("_RptMailList")))
+                End If
+                If (Not (ds.Tables("_RptWidgetUser")) Is Nothing) Then
+                    MyBase.Tables.Add(New _RptWidgetUserDataTable(ds.Tables("_RptWidgetUser")))
+                End If
+                If (Not (ds.Tables("_RptWidget")) Is Nothing) Then
+                    MyBase.Tables.Add(New _RptWidgetDataTable(ds.Tables("_RptWidget")))
+                End If
+                If (Not (ds.Tables("_Budget")) Is Nothing) Then
+                    ' A table wrapped here but missing from InitVars would never be reachable
+                    ' through a typed field. Each name in this list must also appear there.
+                    MyBase.Tables.Add(New _BudgetDataTable(ds.Tables("_Budget")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOAuditLog")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOAuditLogDataTable(ds.Tables("aaDORDAVIOAuditLog")))
+                End If
+                If (Not (ds.Tables("FoDORDAVIOQuotationTrn")) Is Nothing) Then
+                    MyBase.Tables.Add(New FoDORDAVIOQuotationTrnDataTable(ds.Tables("FoDORDAVIOQuotationTrn")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOMngCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOMngCalsavoDataTable(ds.Tables("aaDORDAVIOMngCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOGeneralStaticCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOGeneralStaticCalsavoDataTable(ds.Tables("aaDORDAVIOGeneralStaticCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOGeneralStaticHst")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOGeneralStaticHstDataTable(ds.Tables("aaDORDAVIOGeneralStaticHst")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOEnquiryCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOEnquiryCalsavoDataTable(ds.Tables("aaDORDAVIOEnquiryCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOEventLog")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOEventLogDataTable(ds.Tables("aaDORDAVIOEventLog")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOFileUploadOptionCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOFileUploadOptionCalsavoDataTable(ds.Tables("aaDORDAVIOFileUploadOptionCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOFileUploadHst")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOFileUploadHstDataTable(ds.Tables("aaDORDAVIOFileUploadHst")))
+                End If
+                If (Not (ds.Tables("_EmailNotification")) Is Nothing) Then
+                    MyBase.Tables.Add(New _EmailNotificationDataTable(ds.Tables("_EmailNotification")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOMngExtMapCashCPPdf")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOMngExtMapCashCPPdfDataTable(ds.Tables("aaDORDAVIOMngExtMapCashCPPdf")))
+                End If
+                If (Not (ds.Tables("_EmailNotificationAttachments")) Is Nothing) Then
+                    MyBase.Tables.Add(New _EmailNotificationAttachmentsDataTable(ds.Tables("_EmailNotificationAttachments")))
+                End If
+                If (Not (ds.Tables("pConvertNoToLetter")) Is Nothing) Then
+                    MyBase.Tables.Add(New pConvertNoToLetterDataTable(ds.Tables("pConvertNoToLetter")))
+                End If
+                If (Not (ds.Tables("_EmailSetting")) Is Nothing) Then
+                    MyBase.Tables.Add(New _EmailSettingDataTable(ds.Tables("_EmailSetting")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIORepWizCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIORepWizCalsavoDataTable(ds.Tables("aaDORDAVIORepWizCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOBlockedBackDatedLog")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOBlockedBackDatedLogDataTable(ds.Tables("aaDORDAVIOBlockedBackDatedLog")))
+                End If
+                If (Not (ds.Tables("spGetCRExportDistinctValue")) Is Nothing) Then
+                    ' The tables are added in this order, before the merge. Merge then fills them
+                    ' by matching table names, so each wrapper must keep the source table's name.
+                    MyBase.Tables.Add(New spGetCRExportDistinctValueDataTable(ds.Tables("spGetCRExportDistinctValue")))
+                End If
+                ' The data-set-level settings are copied from the loaded copy before the merge, so
+                ' the merge runs under the incoming case sensitivity, locale and constraint
+                ' setting.
+                Me.DataSetName = ds.DataSetName
+                Me.Prefix = ds.Prefix
+                Me.Namespace = ds.Namespace
+                Me.Locale = ds.Locale
+                Me.CaseSensitive = ds.CaseSensitive
+                ' If the incoming XML turned constraints off, they stay off on this instance after
+                ' the read.
+                Me.EnforceConstraints = ds.EnforceConstraints
+                ' Passing false for preserveChanges lets incoming values overwrite rows.
+                ' MissingSchemaAction.Add keeps any table or column in the stream that this class
+                ' does not know, as an untyped table or column rather than an error.
+                Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+                ' Must run last. It rebinds the typed fields to the tables just added. Without it
+                ' the typed properties would still return the tables discarded by Reset.
+                Me.InitVars
+            Else
+                ' Without an embedded schema, the rows go into the existing typed tables, and the
+                ' fields are rebound afterwards in case the read added tables.
+                Me.ReadXml(reader)
+                Me.InitVars
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+            ' The schema is written to memory and read back to produce the XmlSchema object that
+            ' XML serialization asks for.
+            Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+            ' Rewinding is required. After the write the position sits at the end, and
+            ' XmlSchema.Read would find no content.
+            stream.Position = 0
+            Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Overloads Sub InitVars()
+            ' The parameterless form always rebinds the tables' column fields as well, which Clone
+            ' and both read paths rely on.
+            Me.InitVars(true)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+            ' Lookup by name gives Nothing when the table is absent, and the field becomes Nothing
+            ' too. A table of that name that is not of the typed class makes CType throw.
+            Me.tableaaDORDAVIOEmailAddCalsavo = CType(MyBase.Tables("aaDORDAVIOEmailAddCalsavo"),aaDORDAVIOEmailAddCalsavoDataTable)
+            ' With initTable False only the data set's fields are rebound. With True each present
+            ' table also rebinds its own column fields.
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOEmailAddCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOEmailAddCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOGrpValidationCalsavo = CType(MyBase.Tables("aaDORDAVIOGrpValidationCalsavo"),aaDORDAVIOGrpValidationCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOGrpValidationCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOGrpValidationCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOSendTrusteeRepCalsavo = CType(MyBase.Tables("aaDORDAVIOSendTrusteeRepCalsavo"),aaDORDAVIOSendTrusteeRepCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOSendTrusteeRepCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOSendTrusteeRepCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOTrusteeEmailCalsavo = CType(MyBase.Tables("aaDORDAVIOTrusteeEmailCalsavo"),aaDORDAVIOTrusteeEmailCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOTrusteeEmailCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOTrusteeEmailCalsavo.InitVars
+                End If
+            End If
+            Me.tableGeneralLookUp = CType(MyBase.Tables("GeneralLookUp"),GeneralLookUpDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableGeneralLookUp) Is Nothing) Then
+                    Me.tableGeneralLookUp.InitVars
+                End If
+            End If
+            Me.tablepaaDORDAVIORepWizLookUp = CType(MyBase.Tables("paaDORDAVIORepWizLookUp"),paaDORDAVIORepWizLookUpDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablepaaDORDAVIORepWizLookUp) Is Nothing) Then
+                    Me.tablepaaDORDAVIORepWizLookUp.InitVars
+                End If
+            End If
+            Me.tablepaaDORDAVIORepWizCALSAVOSelectUngroupReportID = CType(MyBase.Tables("paaDORDAVIORepWizCALSAVOSelectUngroupReportID"),paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablepaaDORDAVIORepWizCALSAVOSelectUngroupReportID) Is Nothing) Then
+                    Me.tablepaaDORDAVIORepWizCALSAVOSelectUngroupReportID.InitVars
+                End If
+            End If
+            Me.table_ReportWizardTree = CType(MyBase.Tables("_ReportWizardTree"),_ReportWizardTreeDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_ReportWizardTree) Is Nothing) Then
+                    Me.table_ReportWizardTree.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIORptTypeCALSAVO = CType(MyBase.Tables("aaDORDAVIORptTypeCALSAVO"),aaDORDAVIORptTypeCALSAVODataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIORptTypeCALSAVO) Is Nothing) Then
+                    Me.tableaaDORDAVIORptTypeCALSAVO.InitVars
+                End If
+            End If
+            Me.tablepaaDORDAVIORptTypeSelectByAssociateByRptType = CType(MyBase.Tables("paaDORDAVIORptTypeSelectByAssociateByRptType"),paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablepaaDORDAVIORptTypeSelectByAssociateByRptType) Is Nothing) Then
+                    Me.tablepaaDORDAVIORptTypeSelectByAssociateByRptType.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIORptWizardTemplateSave = CType(MyBase.Tables("aaDORDAVIORptWizardTemplateSave"),aaDORDAVIORptWizardTemplateSaveDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIORptWizardTemplateSave) Is Nothing) Then
+                    Me.tableaaDORDAVIORptWizardTemplateSave.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIORptDataDependencyList = CType(MyBase.Tables("aaDORDAVIORptDataDependencyList"),aaDORDAVIORptDataDependencyListDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIORptDataDependencyList) Is Nothing) Then
+                    Me.tableaaDORDAVIORptDataDependencyList.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOPriceChangeLimitCalsavo = CType(MyBase.Tables("aaDORDAVIOPriceChangeLimitCalsavo"),aaDORDAVIOPriceChangeLimitCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOPriceChangeLimitCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOPriceChangeLimitCalsavo.InitVars
+                End If
+            End If
+            Me.table_CollateParam = CType(MyBase.Tables("_CollateParam"),_CollateParamDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_CollateParam) Is Nothing) Then
+                    Me.table_CollateParam.InitVars
+                End If
+            End If
+            Me.table_CollateParamSetting = CType(MyBase.Tables("_CollateParamSetting"),_CollateParamSettingDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_CollateParamSetting) Is Nothing) Then
+                    Me.table_CollateParamSetting.InitVars
+                End If
+            End If
+            Me.tablesp_CollateParamInsertUpdate = CType(MyBase.Tables("sp_CollateParamInsertUpdate"),sp_CollateParamInsertUpdateDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablesp_CollateParamInsertUpdate) Is Nothing) Then
+                    Me.tablesp_CollateParamInsertUpdate.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOSqlEnqCalsavo = CType(MyBase.Tables("aaDORDAVIOSqlEnqCalsavo"),aaDORDAVIOSqlEnqCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOSqlEnqCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOSqlEnqCalsavo.InitVars
+                End If
+            End If
+            Me.table_RptMailList = CType(MyBase.Tables("_RptMailList"),_RptMailListDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_RptMailList) Is Nothing) Then
+                    Me.table_RptMailList.InitVars
+                End If
+            End If
+            Me.table_RptWidgetUser = CType(MyBase.Tables("_RptWidgetUser"),_RptWidgetUserDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_RptWidgetUser) Is Nothing) Then
+                    Me.table_RptWidgetUser.InitVars
+                End If
+            End If
+            Me.table_RptWidget = CType(MyBase.Tables("_RptWidget"),_RptWidgetDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_RptWidget) Is Nothing) Then
+                    Me.table_RptWidget.InitVars
+                End If
+            End If
+            Me.table_Budget = CType(MyBase.Tables("_Budget"),_BudgetDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_Budget) Is Nothing) Then
+                    Me.table_Budget.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOAuditLog = CType(MyBase.Tables("aaDORDAVIOAuditLog"),aaDORDAVIOAuditLogDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOAuditLog) Is Nothing) Then
+                    Me.tableaaDORDAVIOAuditLog.InitVars
+                End If
+            End If
+            Me.tableFoDORDAVIOQuotationTrn = CType(MyBase.Tables("FoDORDAVIOQuotationTrn"),FoDORDAVIOQuotationTrnDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableFoDORDAVIOQuotationTrn) Is Nothing) Then
+                    Me.tableFoDORDAVIOQuotationTrn.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOMngCalsavo = CType(MyBase.Tables("aaDORDAVIOMngCalsavo"),aaDORDAVIOMngCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOMngCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOMngCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOGeneralStaticCalsavo = CType(MyBase.Tables("aaDORDAVIOGeneralStaticCalsavo"),aaDORDAVIOGeneralStaticCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOGeneralStaticCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOGeneralStaticCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOGeneralStaticHst = CType(MyBase.Tables("aaDORDAVIOGeneralStaticHst"),aaDORDAVIOGeneralStaticHstDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOGeneralStaticHst) Is Nothing) Then
+                    Me.tableaaDORDAVIOGeneralStaticHst.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOEnquiryCalsavo = CType(MyBase.Tables("aaDORDAVIOEnquiryCalsavo"),aaDORDAVIOEnquiryCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOEnquiryCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOEnquiryCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOEventLog = CType(MyBase.Tables("aaDORDAVIOEventLog"),aaDORDAVIOEventLogDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOEventLog) Is Nothing) Then
+                    Me.tableaaDORDAVIOEventLog.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOFileUploadOptionCalsavo = CType(MyBase.Tables("aaDORDAVIOFileUploadOptionCalsavo"),aaDORDAVIOFileUploadOptionCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOFileUploadOptionCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOFileUploadOptionCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOFileUploadHst = CType(MyBase.Tables("aaDORDAVIOFileUploadHst"),aaDORDAVIOFileUploadHstDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOFileUploadHst) Is Nothing) Then
+                    Me.tableaaDORDAVIOFileUploadHst.InitVars
+                End If
+            End If
+            Me.table_EmailNotification = CType(MyBase.Tables("_EmailNotification"),_EmailNotificationDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_EmailNotification) Is Nothing) Then
+                    Me.table_EmailNotification.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOMngExtMapCashCPPdf = CType(MyBase.Tables("aaDORDAVIOMngExtMapCashCPPdf"),aaDORDAVIOMngExtMapCashCPPdfDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOMngExtMapCashCPPdf) Is Nothing) Then
+                    Me.tableaaDORDAVIOMngExtMapCashCPPdf.InitVars
+                End If
+            End If
+            Me.table_EmailNotificationAttachments = CType(MyBase.Tables("_EmailNotificationAttachments"),_EmailNotificationAttachmentsDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_EmailNotificationAttachments) Is Nothing) Then
+                    Me.table_EmailNotificationAttachments.InitVars
+                End If
+            End If
+            Me.tablepConvertNoToLetter = CType(MyBase.Tables("pConvertNoToLetter"),pConvertNoToLetterDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablepConvertNoToLetter) Is Nothing) Then
+                    Me.tablepConvertNoToLetter.InitVars
+                End If
+            End If
+            Me.table_EmailSetting = CType(MyBase.Tables("_EmailSetting"),_EmailSettingDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_EmailSetting) Is Nothing) Then
+                    Me.table_EmailSetting.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIORepWizCalsavo = CType(MyBase.Tables("aaDORDAVIORepWizCalsavo"),aaDORDAVIORepWizCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIORepWizCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIORepWizCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOBlockedBackDatedLog = CType(MyBase.Tables("aaDORDAVIOBlockedBackDatedLog"),aaDORDAVIOBlockedBackDatedLogDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOBlockedBackDatedLog) Is Nothing) Then
+                    Me.tableaaDORDAVIOBlockedBackDatedLog.InitVars
+                End If
+            End If
+            Me.tablespGetCRExportDistinctValue = CType(MyBase.Tables("spGetCRExportDistinctValue"),spGetCRExportDistinctValueDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablespGetCRExportDistinctValue) Is Nothing) Then
+                    Me.tablespGetCRExportDistinctValue.InitVars
+                End If
+            End If
+            ' Rebound on every call, whatever initTable is. It is Nothing when no relation of that
+            ' name exists in the collection.
+            Me.relationfk_EmailNotificationAttachments_Id = Me.Relations("fk_EmailNotificationAttachments_Id")
+        End Sub
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,423 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+Namespace RS_CALSAVOTran
+    
+    Partial Public Class DsProUTFFo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class BoUTFProcessGrpCalsavoDataTable
+            Inherits Global.System.Data.TypedTableBase(Of BoUTFProcessGrpCalsavoRow)
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event BoUTFProcessGrpCalsavoRowChanged As BoUTFProcessGrpCalsavoRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event BoUTFProcessGrpCalsavoRowDeleting As BoUTFProcessGrpCalsavoRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event BoUTFProcessGrpCalsavoRowDeleted As BoUTFProcessGrpCalsavoRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddBoUTFProcessGrpCalsavoRow(ByVal row As BoUTFProcessGrpCalsavoRow)
+                ' The row must come from NewBoUTFProcessGrpCalsavoRow on this table and must not
+                ' already be in a table. Otherwise Rows.Add throws.
+                Me.Rows.Add(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddBoUTFProcessGrpCalsavoRow(ByVal qUTFProcessGrpID As String, ByVal Description As String, ByVal CurSeq As Integer, ByVal qCycle As Short, ByVal ProcessDate As Date, ByVal LstProcessDate As Date, ByVal ProcessFlag As Boolean, ByVal KeyInDate As Date, ByVal KeyInBy As String) As BoUTFProcessGrpCalsavoRow
+                Dim rowBoUTFProcessGrpCalsavoRow As BoUTFProcessGrpCalsavoRow = CType(Me.NewRow,BoUTFProcessGrpCalsavoRow)
+                ' The values go in by position, so this order must match the order in which
+                ' InitClass adds the columns. Reordering either one shifts values into the wrong
+                ' columns or fails on the type: CurSeq is Integer and qCycle is Short.
+                Dim columnValuesArray() As Object = New Object() {qUTFProcessGrpID, Description, CurSeq, qCycle, ProcessDate, LstProcessDate, ProcessFlag, KeyInDate, KeyInBy}
+                rowBoUTFProcessGrpCalsavoRow.ItemArray = columnValuesArray
+                Me.Rows.Add(rowBoUTFProcessGrpCalsavoRow)
+                Return rowBoUTFProcessGrpCalsavoRow
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByqUTFProcessGrpID(ByVal qUTFProcessGrpID As String) As BoUTFProcessGrpCalsavoRow
+                ' Find returns Nothing when no row has this ID. The lookup is always by the
+                ' primary key set in InitClass.
+                Return CType(Me.Rows.Find(New Object() {qUTFProcessGrpID}),BoUTFProcessGrpCalsavoRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                ' The base clone copies the columns but leaves this instance's column fields
+                ' unset. InitVars rebinds them to the cloned columns.
+                Dim cln As BoUTFProcessGrpCalsavoDataTable = CType(MyBase.Clone,BoUTFProcessGrpCalsavoDataTable)
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                ' Clone and Copy create the new table through this method, so the copy is of this
+                ' typed class.
+                Return New BoUTFProcessGrpCalsavoDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns are looked up by name. A name missing from the schema leaves its field
+                ' as Nothing, and the typed column accessors then return Nothing.
+                Me.columnqUTFProcessGrpID = MyBase.Columns("qUTFProcessGrpID")
+                Me.columnDescription = MyBase.Columns("Description")
+                Me.columnCurSeq = MyBase.Columns("CurSeq")
+                Me.columnqCycle = MyBase.Columns("qCycle")
+                Me.columnProcessDate = MyBase.Columns("ProcessDate")
+                Me.columnLstProcessDate = MyBase.Columns("LstProcessDate")
+                Me.columnProcessFlag = MyBase.Columns("ProcessFlag")
+                Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+                Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' MappingType.Element writes each column as a child element in XML, not as an
+                ' attribute.
+                Me.columnqUTFProcessGrpID = New Global.System.Data.DataColumn("qUTFProcessGrpID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqUTFProcessGrpID)
+                Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDescription)
+                Me.columnCurSeq = New Global.System.Data.DataColumn("CurSeq", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCurSeq)
+                Me.columnqCycle = New Global.System.Data.DataColumn("qCycle", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCycle)
+                Me.columnProcessDate = New Global.System.Data.DataColumn("ProcessDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnProcessDate)
+                Me.columnLstProcessDate = New Global.System.Data.DataColumn("LstProcessDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLstProcessDate)
+                Me.columnProcessFlag = New Global.System.Data.DataColumn("ProcessFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnProcessFlag)
+                Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInDate)
+                Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInBy)
+                ' The final True makes this constraint the table's primary key.
+                ' FindByqUTFProcessGrpID depends on it, and adding a second row with the same
+                ' qUTFProcessGrpID throws a ConstraintException.
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqUTFProcessGrpID}, true))
+                Me.columnqUTFProcessGrpID.AllowDBNull = false
+                Me.columnqUTFProcessGrpID.Unique = true
+                ' String limits are 15 for the ID, 500 for Description and 50 for KeyInBy.
+                ' Assigning a longer value throws rather than truncating.
+                Me.columnqUTFProcessGrpID.MaxLength = 15
+                Me.columnDescription.AllowDBNull = false
+                Me.columnDescription.MaxLength = 500
+                ' Every column rejects DBNull, so each value must be set before the row is added.
+                Me.columnCurSeq.AllowDBNull = false
+                Me.columnqCycle.AllowDBNull = false
+                Me.columnProcessDate.AllowDBNull = false
+                Me.columnLstProcessDate.AllowDBNull = false
+                Me.columnProcessFlag.AllowDBNull = false
+                Me.columnKeyInDate.AllowDBNull = false
+                Me.columnKeyInBy.AllowDBNull = false
+                Me.columnKeyInBy.MaxLength = 50
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewBoUTFProcessGrpCalsavoRow() As BoUTFProcessGrpCalsavoRow
+                Return CType(Me.NewRow,BoUTFProcessGrpCalsavoRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                ' NewRow builds rows through this method. The CTypes in AddBoUTFProcessGrpCalsavoRow
+                ' and NewBoUTFProcessGrpCalsavoRow rely on it returning the typed row.
+                Return New BoUTFProcessGrpCalsavoRow(builder)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                Return GetType(BoUTFProcessGrpCalsavoRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base handlers run first, then the typed event with the same row and action.
+                MyBase.OnRowChanged(e)
+                RaiseEvent BoUTFProcessGrpCalsavoRowChanged(Me, New BoUTFProcessGrpCalsavoRowChangeEvent(CType(e.Row,BoUTFProcessGrpCalsavoRow), e.Action))
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowChanging(e)
+                RaiseEvent BoUTFProcessGrpCalsavoRowChanging(Me, New BoUTFProcessGrpCalsavoRowChangeEvent(CType(e.Row,BoUTFProcessGrpCalsavoRow), e.Action))
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleted(e)
+                RaiseEvent BoUTFProcessGrpCalsavoRowDeleted(Me, New BoUTFProcessGrpCalsavoRowChangeEvent(CType(e.Row,BoUTFProcessGrpCalsavoRow), e.Action))
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The Deleting event is raised before the row is removed, so handlers can still
+                ' read its values.
+                MyBase.OnRowDeleting(e)
+                RaiseEvent BoUTFProcessGrpCalsavoRowDeleting(Me, New BoUTFProcessGrpCalsavoRowChangeEvent(CType(e.Row,BoUTFProcessGrpCalsavoRow), e.Action))
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemoveBoUTFProcessGrpCalsavoRow(ByVal row As BoUTFProcessGrpCalsavoRow)
+                ' Rows.Remove takes the row out at once instead of marking it Deleted. No deleted
+                ' row stays behind for a later update to act on.
+                Me.Rows.Remove(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                ' A fresh DsProUTFFo is built only to read its Namespace and its serializable
+                ' schema.
+                Dim ds As DsProUTFFo = New DsProUTFFo()
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The first wildcard lets zero or more elements from the XML Schema namespace
+                ' appear. Decimal.MaxValue stands for an unbounded MaxOccurs.
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The second wildcard requires exactly one element from the DataSet diffgram
+                ' namespace, which carries the row data.
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                ' The fixed attribute values tie the XML type to this DataSet's namespace and to
+                ' this table class, so a reader can map the payload back to this type.
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                attribute2.FixedValue = "BoUTFProcessGrpCalsavoDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' When xs already holds schemas under the same target namespace, each is written
+                ' out and compared with dsSchema, so that an equal schema is not added to the set
+                ' a second time.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        dsSchema.Write(s1)
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' The buffer is emptied before each candidate is written into it.
+                            ' Without this, the bytes of earlier schemas would remain and the
+                            ' lengths would never match.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Schemas of different serialized length are passed over without a
+                            ' byte comparison.
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' The loop compares bytes from the start and stops at the first
+                                ' differing pair or at the end of s1.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                ' Reaching the end of s1 is taken as a match. The schema already
+                                ' in xs is kept, and the type is returned without adding dsSchema.
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' This runs on every exit, including the early return inside the loop, so
+                        ' both streams are closed each time.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' This is reached when xs has nothing under this namespace or no candidate
+                ' matched.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class aaUTFTransactionLimitCalsavoDataTable
+            Inherits Global.System.Data.TypedTableBase(Of aaUTFTransactionLimitCalsavoRow)
+            
+            Private columnType As Global.System.Data.DataColumn
+            
+            Private columnFieldName As Global.System.Data.DataColumn
+            
+            Private columnFieldValue As Global.System.Data.DataColumn
+            
+            Private columnCurrency As Global.System.Data.DataColumn
+            
+            Private columnMinAmt As Global.System.Data.DataColumn
+            
+            Private columnMaxAmt As Global.System.Data.DataColumn
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                MyBase.New
+                Me.TableName = "aaUTFTransactionLimitCalsavo"
+                ' BeginInit and EndInit bracket the column and constraint setup so it is applied
+                ' as one initialization.
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                ' Settings are copied only where the source table differs from its DataSet.
+                ' Otherwise this table inherits the DataSet's values. The source table must belong
+                ' to a DataSet, or reading table.DataSet here fails.
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Locales are compared by their string form, so two CultureInfo objects for the
+                ' same culture count as equal.
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                ' The base constructor restores the columns from the serialized data. Only
+                ' InitVars runs here, because calling InitClass would add every column a second
+                ' time.
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TypeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnType
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property FieldNameColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnFieldName
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property FieldValueColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnFieldValue
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CurrencyColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCurrency
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MinAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMinAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MaxAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMaxAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             Global.System.ComponentModel.Browsable(false)>  _
+            Public ReadOnly Property Count() As Integer
+                Get
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Default ReadOnly Property Item(ByVal index As Integer) As aaUTFTransactionLimitCalsavoRow
+                Get
+                    ' An index outside 0 to Count - 1 throws.
+                    Return CType(Me.Rows(index),aaUTFTransactionLimitCalsavoRow)
+                End Get
+            End Property
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event aaUTFTransactionLimitCalsavoRowChanging As aaUTFTransactionLimitCalsavoRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event aaUTFTransactionLimitCalsavoRowChanged As aaUTFTransactionLimitCalsavoRowChangeEventHandler
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,13 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace RS_CashService
+    
+    Partial Public Class CashServiceClient
+        Inherits System.ServiceModel.ClientBase(Of PelnoVik.RS_CashService.ICashService)
+        Implements PelnoVik.RS_CashService.ICashService
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,575 @@
+Imports System.Runtime.Serialization
+Imports System.Xml
+
+
+Namespace RS_CashService
+Partial Public Class DsProGenBo
+    Inherits DataSet
+    
+    Partial Public Class LorvoVexAttributionWrkDataTable
+        Inherits TypedTableBase(Of LorvoVexAttributionWrkRow)
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            ' Columns get their ordinals in the order they are added. BizDate is 0 and qFundCode
+            ' is 1. The thirteen Decimal amounts FundVal to FXGains are 2 to 14. WeightCash and
+            ' WeightBond are 15 and 16, and Weight0 to Weight30 are 17 to 47. ReturnCash and
+            ' ReturnBond are 48 and 49, and Return0 to Return30 are 50 to 80, giving 81 columns.
+            ' Inserting or reordering a column shifts every later ordinal and the ItemArray
+            ' layout.
+            Me.columnBizDate = New DataColumn("BizDate", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBizDate)
+            Me.columnqFundCode = New DataColumn("qFundCode", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFundCode)
+            ' Amounts use Decimal, which avoids binary rounding. The weight and return columns
+            ' from WeightCash onward use Double and can carry binary rounding differences.
+            Me.columnFundVal = New DataColumn("FundVal", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFundVal)
+            Me.columnEquityVal = New DataColumn("EquityVal", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEquityVal)
+            Me.columnCashVal = New DataColumn("CashVal", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCashVal)
+            Me.columnBondVal = New DataColumn("BondVal", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBondVal)
+            Me.columnLiquid = New DataColumn("Liquid", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLiquid)
+            Me.columnFundPL = New DataColumn("FundPL", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFundPL)
+            Me.columnFundReturn = New DataColumn("FundReturn", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFundReturn)
+            Me.columnMgrFee = New DataColumn("MgrFee", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMgrFee)
+            Me.columnOtherExp = New DataColumn("OtherExp", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOtherExp)
+            Me.columnNetRtn = New DataColumn("NetRtn", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNetRtn)
+            Me.columnForeignInv = New DataColumn("ForeignInv", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnForeignInv)
+            Me.columnForeignPL = New DataColumn("ForeignPL", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnForeignPL)
+            Me.columnFXGains = New DataColumn("FXGains", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFXGains)
+            Me.columnWeightCash = New DataColumn("WeightCash", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeightCash)
+            Me.columnWeightBond = New DataColumn("WeightBond", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeightBond)
+            Me.columnWeight0 = New DataColumn("Weight0", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight0)
+            Me.columnWeight1 = New DataColumn("Weight1", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight1)
+            Me.columnWeight2 = New DataColumn("Weight2", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight2)
+            Me.columnWeight3 = New DataColumn("Weight3", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight3)
+            Me.columnWeight4 = New DataColumn("Weight4", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight4)
+            Me.columnWeight5 = New DataColumn("Weight5", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight5)
+            Me.columnWeight6 = New DataColumn("Weight6", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight6)
+            Me.columnWeight7 = New DataColumn("Weight7", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight7)
+            Me.columnWeight8 = New DataColumn("Weight8", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight8)
+            Me.columnWeight9 = New DataColumn("Weight9", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight9)
+            Me.columnWeight10 = New DataColumn("Weight10", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight10)
+            Me.columnWeight11 = New DataColumn("Weight11", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight11)
+            Me.columnWeight12 = New DataColumn("Weight12", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight12)
+            Me.columnWeight13 = New DataColumn("Weight13", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight13)
+            Me.columnWeight14 = New DataColumn("Weight14", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight14)
+            Me.columnWeight15 = New DataColumn("Weight15", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight15)
+            Me.columnWeight16 = New DataColumn("Weight16", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight16)
+            Me.columnWeight17 = New DataColumn("Weight17", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight17)
+            Me.columnWeight18 = New DataColumn("Weight18", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight18)
+            Me.columnWeight19 = New DataColumn("Weight19", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight19)
+            Me.columnWeight20 = New DataColumn("Weight20", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight20)
+            Me.columnWeight21 = New DataColumn("Weight21", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight21)
+            Me.columnWeight22 = New DataColumn("Weight22", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight22)
+            Me.columnWeight23 = New DataColumn("Weight23", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight23)
+            Me.columnWeight24 = New DataColumn("Weight24", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight24)
+            Me.columnWeight25 = New DataColumn("Weight25", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight25)
+            Me.columnWeight26 = New DataColumn("Weight26", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight26)
+            Me.columnWeight27 = New DataColumn("Weight27", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight27)
+            Me.columnWeight28 = New DataColumn("Weight28", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight28)
+            Me.columnWeight29 = New DataColumn("Weight29", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight29)
+            Me.columnWeight30 = New DataColumn("Weight30", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWeight30)
+            Me.columnReturnCash = New DataColumn("ReturnCash", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturnCash)
+            Me.columnReturnBond = New DataColumn("ReturnBond", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturnBond)
+            Me.columnReturn0 = New DataColumn("Return0", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn0)
+            Me.columnReturn1 = New DataColumn("Return1", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn1)
+            Me.columnReturn2 = New DataColumn("Return2", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn2)
+            Me.columnReturn3 = New DataColumn("Return3", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn3)
+            Me.columnReturn4 = New DataColumn("Return4", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn4)
+            Me.columnReturn5 = New DataColumn("Return5", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn5)
+            Me.columnReturn6 = New DataColumn("Return6", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn6)
+            Me.columnReturn7 = New DataColumn("Return7", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn7)
+            Me.columnReturn8 = New DataColumn("Return8", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn8)
+            Me.columnReturn9 = New DataColumn("Return9", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn9)
+            Me.columnReturn10 = New DataColumn("Return10", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn10)
+            Me.columnReturn11 = New DataColumn("Return11", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn11)
+            Me.columnReturn12 = New DataColumn("Return12", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn12)
+            Me.columnReturn13 = New DataColumn("Return13", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn13)
+            Me.columnReturn14 = New DataColumn("Return14", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn14)
+            Me.columnReturn15 = New DataColumn("Return15", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn15)
+            Me.columnReturn16 = New DataColumn("Return16", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn16)
+            Me.columnReturn17 = New DataColumn("Return17", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn17)
+            Me.columnReturn18 = New DataColumn("Return18", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn18)
+            Me.columnReturn19 = New DataColumn("Return19", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn19)
+            Me.columnReturn20 = New DataColumn("Return20", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn20)
+            Me.columnReturn21 = New DataColumn("Return21", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn21)
+            Me.columnReturn22 = New DataColumn("Return22", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn22)
+            Me.columnReturn23 = New DataColumn("Return23", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn23)
+            Me.columnReturn24 = New DataColumn("Return24", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn24)
+            Me.columnReturn25 = New DataColumn("Return25", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn25)
+            Me.columnReturn26 = New DataColumn("Return26", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn26)
+            Me.columnReturn27 = New DataColumn("Return27", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn27)
+            Me.columnReturn28 = New DataColumn("Return28", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn28)
+            Me.columnReturn29 = New DataColumn("Return29", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn29)
+            Me.columnReturn30 = New DataColumn("Return30", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReturn30)
+            ' BizDate and qFundCode together form the primary key (the last argument is True), so
+            ' one fund can have only one row per business date. Adding a second row for the same
+            ' fund on the same date raises a ConstraintException while constraints are enforced.
+            Me.Constraints.Add(New UniqueConstraint("Constraint1", New DataColumn() {Me.columnBizDate, Me.columnqFundCode}, true))
+            ' No DefaultValue is set on any column, so a new row starts with DBNull everywhere.
+            ' Because every column below disallows nulls, all 81 values must be assigned before
+            ' the row is added, or a NoNullAllowedException is thrown.
+            Me.columnBizDate.AllowDBNull = false
+            Me.columnqFundCode.AllowDBNull = false
+            ' Assigning a fund code longer than 19 characters throws an ArgumentException. The
+            ' value is never truncated.
+            Me.columnqFundCode.MaxLength = 19
+            Me.columnFundVal.AllowDBNull = false
+            Me.columnEquityVal.AllowDBNull = false
+            Me.columnCashVal.AllowDBNull = false
+            Me.columnBondVal.AllowDBNull = false
+            Me.columnLiquid.AllowDBNull = false
+            Me.columnFundPL.AllowDBNull = false
+            Me.columnFundReturn.AllowDBNull = false
+            Me.columnMgrFee.AllowDBNull = false
+            Me.columnOtherExp.AllowDBNull = false
+            Me.columnNetRtn.AllowDBNull = false
+            Me.columnForeignInv.AllowDBNull = false
+            Me.columnForeignPL.AllowDBNull = false
+            Me.columnFXGains.AllowDBNull = false
+            Me.columnWeightCash.AllowDBNull = false
+            Me.columnWeightBond.AllowDBNull = false
+            Me.columnWeight0.AllowDBNull = false
+            Me.columnWeight1.AllowDBNull = false
+            Me.columnWeight2.AllowDBNull = false
+            Me.columnWeight3.AllowDBNull = false
+            Me.columnWeight4.AllowDBNull = false
+            Me.columnWeight5.AllowDBNull = false
+            Me.columnWeight6.AllowDBNull = false
+            Me.columnWeight7.AllowDBNull = false
+            Me.columnWeight8.AllowDBNull = false
+            Me.columnWeight9.AllowDBNull = false
+            Me.columnWeight10.AllowDBNull = false
+            Me.columnWeight11.AllowDBNull = false
+            Me.columnWeight12.AllowDBNull = false
+            Me.columnWeight13.AllowDBNull = false
+            Me.columnWeight14.AllowDBNull = false
+            Me.columnWeight15.AllowDBNull = false
+            Me.columnWeight16.AllowDBNull = false
+            Me.columnWeight17.AllowDBNull = false
+            Me.columnWeight18.AllowDBNull = false
+            Me.columnWeight19.AllowDBNull = false
+            Me.columnWeight20.AllowDBNull = false
+            Me.columnWeight21.AllowDBNull = false
+            Me.columnWeight22.AllowDBNull = false
+            Me.columnWeight23.AllowDBNull = false
+            Me.columnWeight24.AllowDBNull = false
+            Me.columnWeight25.AllowDBNull = false
+            Me.columnWeight26.AllowDBNull = false
+            Me.columnWeight27.AllowDBNull = false
+            Me.columnWeight28.AllowDBNull = false
+            Me.columnWeight29.AllowDBNull = false
+            Me.columnWeight30.AllowDBNull = false
+            Me.columnReturnCash.AllowDBNull = false
+            Me.columnReturnBond.AllowDBNull = false
+            Me.columnReturn0.AllowDBNull = false
+            Me.columnReturn1.AllowDBNull = false
+            Me.columnReturn2.AllowDBNull = false
+            Me.columnReturn3.AllowDBNull = false
+            Me.columnReturn4.AllowDBNull = false
+            Me.columnReturn5.AllowDBNull = false
+            Me.columnReturn6.AllowDBNull = false
+            Me.columnReturn7.AllowDBNull = false
+            Me.columnReturn8.AllowDBNull = false
+            Me.columnReturn9.AllowDBNull = false
+            Me.columnReturn10.AllowDBNull = false
+            Me.columnReturn11.AllowDBNull = false
+            Me.columnReturn12.AllowDBNull = false
+            Me.columnReturn13.AllowDBNull = false
+            Me.columnReturn14.AllowDBNull = false
+            Me.columnReturn15.AllowDBNull = false
+            Me.columnReturn16.AllowDBNull = false
+            Me.columnReturn17.AllowDBNull = false
+            Me.columnReturn18.AllowDBNull = false
+            Me.columnReturn19.AllowDBNull = false
+            Me.columnReturn20.AllowDBNull = false
+            Me.columnReturn21.AllowDBNull = false
+            Me.columnReturn22.AllowDBNull = false
+            Me.columnReturn23.AllowDBNull = false
+            Me.columnReturn24.AllowDBNull = false
+            Me.columnReturn25.AllowDBNull = false
+            Me.columnReturn26.AllowDBNull = false
+            Me.columnReturn27.AllowDBNull = false
+            Me.columnReturn28.AllowDBNull = false
+            Me.columnReturn29.AllowDBNull = false
+            Me.columnReturn30.AllowDBNull = false
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function NewLorvoVexAttributionWrkRow() As LorvoVexAttributionWrkRow
+            ' The row returned here is detached. It is not in Rows, and the key and null rules are
+            ' not checked until it is added to the table.
+            Return CType(Me.NewRow,LorvoVexAttributionWrkRow)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
+            ' This override makes NewRow build a LorvoVexAttributionWrkRow. Without it, the cast in
+            ' NewLorvoVexAttributionWrkRow would fail.
+            Return New LorvoVexAttributionWrkRow(builder)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function GetRowType() As System.Type
+            ' The base table uses this type when it creates typed row arrays, so it must match the
+            ' type built in NewRowFromBuilder.
+            Return GetType(LorvoVexAttributionWrkRow)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As DataRowChangeEventArgs)
+            ' The base handler runs first. The typed event is raised only when a handler is
+            ' attached, which avoids building an event argument object for nobody.
+            MyBase.OnRowChanged(e)
+            If (Not (Me.LorvoVexAttributionWrkRowChangedEvent) Is Nothing) Then
+                RaiseEvent LorvoVexAttributionWrkRowChanged(Me, New LorvoVexAttributionWrkRowChangeEvent(CType(e.Row,LorvoVexAttributionWrkRow), e.Action))
+            End If
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As DataRowChangeEventArgs)
+            ' This event is raised before the change is applied, while the Changed event is raised
+            ' after it.
+            MyBase.OnRowChanging(e)
+            If (Not (Me.LorvoVexAttributionWrkRowChangingEvent) Is Nothing) Then
+                RaiseEvent LorvoVexAttributionWrkRowChanging(Me, New LorvoVexAttributionWrkRowChangeEvent(CType(e.Row,LorvoVexAttributionWrkRow), e.Action))
+            End If
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As DataRowChangeEventArgs)
+            ' By the time this event is raised, the row is in the Deleted state. Its current
+            ' values can no longer be read, only its Original version.
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.LorvoVexAttributionWrkRowDeletedEvent) Is Nothing) Then
+                RaiseEvent LorvoVexAttributionWrkRowDeleted(Me, New LorvoVexAttributionWrkRowChangeEvent(CType(e.Row,LorvoVexAttributionWrkRow), e.Action))
+            End If
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.LorvoVexAttributionWrkRowDeletingEvent) Is Nothing) Then
+                RaiseEvent LorvoVexAttributionWrkRowDeleting(Me, New LorvoVexAttributionWrkRowChangeEvent(CType(e.Row,LorvoVexAttributionWrkRow), e.Action))
+            End If
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub RemoveLorvoVexAttributionWrkRow(ByVal row As LorvoVexAttributionWrkRow)
+            ' Rows.Remove takes the row out of the table entirely instead of marking it Deleted.
+            ' An adapter update therefore sees no deletion for it, unlike calling Delete on the
+            ' row.
+            Me.Rows.Remove(row)
+        End Sub
+        
+        ''' <summary>
+        ''' This method builds the XML schema type that describes the table. The sequence allows any
+        ''' number of XML Schema elements followed by one required diffgram element, and the
+        ''' attributes tie the type to the data set namespace and this table type name.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As System.Xml.Schema.XmlSchemaSet) As System.Xml.Schema.XmlSchemaComplexType
+            Dim type As System.Xml.Schema.XmlSchemaComplexType = New System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As System.Xml.Schema.XmlSchemaSequence = New System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DsProGenBo = New DsProGenBo()
+            Dim any1 As System.Xml.Schema.XmlSchemaAny = New System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            ' The minimum of zero and the maximum of Decimal.MaxValue let the XML Schema part
+            ' occur any number of times, including not at all.
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As System.Xml.Schema.XmlSchemaAny = New System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            ' A MinOccurs of 1 makes the diffgram element required. No MaxOccurs is set on it.
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As System.Xml.Schema.XmlSchemaAttribute = New System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            ' The namespace attribute is fixed to the namespace of a new DsProGenBo, so it always
+            ' reflects the data set definition rather than any particular instance.
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As System.Xml.Schema.XmlSchemaAttribute = New System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            ' The table type name is given as a literal. It must be changed together with the
+            ' class name, or the fixed attribute will name a type that no longer exists.
+            attribute2.FixedValue = "LorvoVexAttributionWrkDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' The data set schema is added to the shared schema set only when no identical schema
+            ' is already registered under its target namespace. An identical schema is detected by
+            ' writing both schemas to memory and comparing them byte for byte.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As System.IO.MemoryStream = New System.IO.MemoryStream()
+                Dim s2 As System.IO.MemoryStream = New System.IO.MemoryStream()
+                Try 
+                    Dim schema As System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,System.Xml.Schema.XmlSchema)
+                        ' s2 is reused for every candidate, so it is truncated first. Without the
+                        ' truncation, the bytes of the previous schema would stay ahead of the new
+                        ' ones and no length check could match.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' A length mismatch rules a candidate out without reading any bytes. Only
+                        ' schemas of equal length are compared byte by byte.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' The loop stops at the first differing byte or at the end of s1.
+                            ' Because ReadByte has already advanced past the mismatch, a
+                            ' difference at byte 900 of 1,200 leaves Position at 901, so the test
+                            ' below fails and the next candidate is tried.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' Only a full pass with no differing byte reaches the end of s1. The
+                            ' early return then skips the Add below, so the schema set does not
+                            ' get the same schema a second time. The Finally block still closes
+                            ' both streams on this path.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' This line is reached when the namespace is absent from the set or when no registered
+            ' schema under it is byte-identical.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <System.Serializable(),  _
+     System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class pGetTotFVByFundDataTable
+        Inherits TypedTableBase(Of pGetTotFVByFundRow)
+        
+        ''' <summary>
+        ''' These three fields are the only columns of this table.
+        ''' </summary>
+        Private columnqFundCode As DataColumn
+        
+        Private columnTotFaceValue As DataColumn
+        
+        Private columnTotCostFC As DataColumn
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            ' The table name has to stay as "pGetTotFVByFund". It is the name the table is known
+            ' by inside the data set and in its XML.
+            Me.TableName = "pGetTotFVByFund"
+            ' InitClass runs between BeginInit and EndInit, so the table finishes initializing as
+            ' one unit.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As DataTable)
+            ' This constructor copies only table settings, not columns or rows. CaseSensitive,
+            ' Locale and Namespace are copied only where they differ from the source's data set,
+            ' so unchanged settings keep following the data set that owns this table.
+            MyBase.New
+            Me.TableName = table.TableName
+            ' table.DataSet is dereferenced here, so the source table must belong to a DataSet.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by their names, so two CultureInfo objects for the same culture
+            ' count as equal.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
+            ' The base constructor restores the table contents from info. The column fields are
+            ' not set by it, so InitVars runs afterward; otherwise the column properties below
+            ' would return Nothing.
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qFundCodeColumn() As DataColumn
+            Get
+                Return Me.columnqFundCode
+            End Get
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property TotFaceValueColumn() As DataColumn
+            Get
+                Return Me.columnTotFaceValue
+            End Get
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property TotCostFCColumn() As DataColumn
+            Get
+                Return Me.columnTotCostFC
+            End Get
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                ' Rows.Count includes rows in the Deleted state that have not yet been accepted,
+                ' so Count can be higher than the number of live rows.
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pGetTotFVByFundRow
+            Get
+                ' The index must be from 0 to Count - 1. Any other value throws an
+                ' IndexOutOfRangeException.
+                Return CType(Me.Rows(index),pGetTotFVByFundRow)
+            End Get
+        End Property
+        
+        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pGetTotFVByFundRowChanging As pGetTotFVByFundRowChangeEventHandler
+        
+        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pGetTotFVByFundRowChanged As pGetTotFVByFundRowChangeEventHandler
+        
+        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pGetTotFVByFundRowDeleting As pGetTotFVByFundRowChangeEventHandler
+        
+        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pGetTotFVByFundRowDeleted As pGetTotFVByFundRowChangeEventHandler
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,504 @@
+Namespace RS_Common
+Partial Public Class DsProGenFo
+    Inherits Global.System.Data.DataSet
+
+    Partial Public Class FoCTMPositionTrnDataTable
+        Inherits Global.System.Data.TypedTableBase(Of FoCTMPositionTrnRow)
+
+        Private columnqCTMID As Global.System.Data.DataColumn
+
+        Private columnqBlockID As Global.System.Data.DataColumn
+
+        Private columnqAllocationID As Global.System.Data.DataColumn
+
+        Private columnBrokerBIC As Global.System.Data.DataColumn
+
+        Private columnClientBIC As Global.System.Data.DataColumn
+
+        Private columnqProductType As Global.System.Data.DataColumn
+
+        Private columnqTrnCode As Global.System.Data.DataColumn
+
+        Private columnTradeDate As Global.System.Data.DataColumn
+
+        Private columnqStockCode As Global.System.Data.DataColumn
+
+        Private columnDealPrice As Global.System.Data.DataColumn
+
+        Private columnSettleDate As Global.System.Data.DataColumn
+
+        Private columnSettCurrency As Global.System.Data.DataColumn
+
+        Private columnBlock_Quantity As Global.System.Data.DataColumn
+
+        Private columnBlock_GrossProceed As Global.System.Data.DataColumn
+
+        Private columnBlock_Commission As Global.System.Data.DataColumn
+
+        Private columnqFundCode As Global.System.Data.DataColumn
+
+        Private columnAllocationQuantity As Global.System.Data.DataColumn
+
+        Private columnAllocationGrossProceed As Global.System.Data.DataColumn
+
+        Private columnAllocationNetProceed As Global.System.Data.DataColumn
+
+        Private columnAllocationCommission As Global.System.Data.DataColumn
+
+        Private columnClearingFee As Global.System.Data.DataColumn
+
+        Private columnStampDuty As Global.System.Data.DataColumn
+
+        Private columnGST As Global.System.Data.DataColumn
+
+        Private columnAccInt As Global.System.Data.DataColumn
+
+        Private columnOtherFee As Global.System.Data.DataColumn
+
+        Private columnMatchStatus As Global.System.Data.DataColumn
+
+        Private columnSource As Global.System.Data.DataColumn
+
+        Private columnRemarks As Global.System.Data.DataColumn
+
+        Private columnBrokerRefNo As Global.System.Data.DataColumn
+
+        Private columnCycle As Global.System.Data.DataColumn
+
+        Private columnValidated As Global.System.Data.DataColumn
+
+        Private columnValidatedDate As Global.System.Data.DataColumn
+
+        Private columnValidatedBy As Global.System.Data.DataColumn
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property Block_QuantityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBlock_Quantity
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property Block_GrossProceedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBlock_GrossProceed
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property Block_CommissionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBlock_Commission
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqFundCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property AllocationQuantityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAllocationQuantity
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property AllocationGrossProceedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAllocationGrossProceed
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property AllocationNetProceedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAllocationNetProceed
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property AllocationCommissionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAllocationCommission
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property ClearingFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClearingFee
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property StampDutyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStampDuty
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property GSTColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGST
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property AccIntColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccInt
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property OtherFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOtherFee
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property MatchStatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMatchStatus
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property SourceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSource
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property RemarksColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRemarks
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property BrokerRefNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBrokerRefNo
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property CycleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCycle
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property ValidatedColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValidated
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property ValidatedDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValidatedDate
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property ValidatedByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValidatedBy
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),
+         Global.System.ComponentModel.Browsable(False)>
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Default ReadOnly Property Item(index As Integer) As FoCTMPositionTrnRow
+            Get
+                Return CType(Me.Rows(index), FoCTMPositionTrnRow)
+            End Get
+        End Property
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Event FoCTMPositionTrnRowChanging As FoCTMPositionTrnRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Event FoCTMPositionTrnRowChanged As FoCTMPositionTrnRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Event FoCTMPositionTrnRowDeleting As FoCTMPositionTrnRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Event FoCTMPositionTrnRowDeleted As FoCTMPositionTrnRowChangeEventHandler
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Overloads Sub AddFoCTMPositionTrnRow(row As FoCTMPositionTrnRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Overloads Function AddFoCTMPositionTrnRow(qCTMID As String, qBlockID As String, qAllocationID As String, BrokerBIC As String, ClientBIC As String, qProductType As String, qTrnCode As String, TradeDate As Date, qStockCode As String, DealPrice As Double, SettleDate As Date, SettCurrency As String, Block_Quantity As Decimal, Block_GrossProceed As Decimal, Block_Commission As Decimal, qFundCode As String, AllocationQuantity As Decimal, AllocationGrossProceed As Decimal, AllocationNetProceed As Decimal, AllocationCommission As Decimal, ClearingFee As Decimal, StampDuty As Decimal, GST As Decimal, AccInt As Decimal, OtherFee As Decimal, MatchStatus As String, Source As String, Remarks As String, BrokerRefNo As String, Cycle As Integer, Validated As Boolean, ValidatedDate As Date, ValidatedBy As String) As FoCTMPositionTrnRow
+            Dim rowFoCTMPositionTrnRow As FoCTMPositionTrnRow = CType(Me.NewRow(), FoCTMPositionTrnRow)
+            Dim columnValuesArray() As Object = New Object() {qCTMID, qBlockID, qAllocationID, BrokerBIC, ClientBIC, qProductType, qTrnCode, TradeDate, qStockCode, DealPrice, SettleDate, SettCurrency, Block_Quantity, Block_GrossProceed, Block_Commission, qFundCode, AllocationQuantity, AllocationGrossProceed, AllocationNetProceed, AllocationCommission, ClearingFee, StampDuty, GST, AccInt, OtherFee, MatchStatus, Source, Remarks, BrokerRefNo, Cycle, Validated, ValidatedDate, ValidatedBy}
+            rowFoCTMPositionTrnRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowFoCTMPositionTrnRow)
+            Return rowFoCTMPositionTrnRow
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Function FindByqCTMID(qCTMID As String) As FoCTMPositionTrnRow
+            Return CType(Me.Rows.Find(New Object() {qCTMID}), FoCTMPositionTrnRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As FoCTMPositionTrnDataTable = CType(MyBase.Clone(), FoCTMPositionTrnDataTable)
+            cln.InitVars()
+            Return cln
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New FoCTMPositionTrnDataTable()
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Friend Sub InitVars()
+            Me.columnqCTMID = MyBase.Columns("qCTMID")
+            Me.columnqBlockID = MyBase.Columns("qBlockID")
+            Me.columnqAllocationID = MyBase.Columns("qAllocationID")
+            Me.columnBrokerBIC = MyBase.Columns("BrokerBIC")
+            Me.columnClientBIC = MyBase.Columns("ClientBIC")
+            Me.columnqProductType = MyBase.Columns("qProductType")
+            Me.columnqTrnCode = MyBase.Columns("qTrnCode")
+            Me.columnTradeDate = MyBase.Columns("TradeDate")
+            Me.columnqStockCode = MyBase.Columns("qStockCode")
+            Me.columnDealPrice = MyBase.Columns("DealPrice")
+            Me.columnSettleDate = MyBase.Columns("SettleDate")
+            Me.columnSettCurrency = MyBase.Columns("SettCurrency")
+            Me.columnBlock_Quantity = MyBase.Columns("Block_Quantity")
+            Me.columnBlock_GrossProceed = MyBase.Columns("Block_GrossProceed")
+            Me.columnBlock_Commission = MyBase.Columns("Block_Commission")
+            Me.columnqFundCode = MyBase.Columns("qFundCode")
+            Me.columnAllocationQuantity = MyBase.Columns("AllocationQuantity")
+            Me.columnAllocationGrossProceed = MyBase.Columns("AllocationGrossProceed")
+            Me.columnAllocationNetProceed = MyBase.Columns("AllocationNetProceed")
+            Me.columnAllocationCommission = MyBase.Columns("AllocationCommission")
+            Me.columnClearingFee = MyBase.Columns("ClearingFee")
+            Me.columnStampDuty = MyBase.Columns("StampDuty")
+            Me.columnGST = MyBase.Columns("GST")
+            Me.columnAccInt = MyBase.Columns("AccInt")
+            Me.columnOtherFee = MyBase.Columns("OtherFee")
+            Me.columnMatchStatus = MyBase.Columns("MatchStatus")
+            Me.columnSource = MyBase.Columns("Source")
+            Me.columnRemarks = MyBase.Columns("Remarks")
+            Me.columnBrokerRefNo = MyBase.Columns("BrokerRefNo")
+            Me.columnCycle = MyBase.Columns("Cycle")
+            Me.columnValidated = MyBase.Columns("Validated")
+            Me.columnValidatedDate = MyBase.Columns("ValidatedDate")
+            Me.columnValidatedBy = MyBase.Columns("ValidatedBy")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Private Sub InitClass()
+            Me.columnqCTMID = New Global.System.Data.DataColumn("qCTMID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCTMID)
+            Me.columnqBlockID = New Global.System.Data.DataColumn("qBlockID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqBlockID)
+            Me.columnqAllocationID = New Global.System.Data.DataColumn("qAllocationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqAllocationID)
+            Me.columnBrokerBIC = New Global.System.Data.DataColumn("BrokerBIC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBrokerBIC)
+            Me.columnClientBIC = New Global.System.Data.DataColumn("ClientBIC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClientBIC)
+            Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqProductType)
+            Me.columnqTrnCode = New Global.System.Data.DataColumn("qTrnCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqTrnCode)
+            Me.columnTradeDate = New Global.System.Data.DataColumn("TradeDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTradeDate)
+            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode)
+            Me.columnDealPrice = New Global.System.Data.DataColumn("DealPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDealPrice)
+            Me.columnSettleDate = New Global.System.Data.DataColumn("SettleDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSettleDate)
+            Me.columnSettCurrency = New Global.System.Data.DataColumn("SettCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSettCurrency)
+            Me.columnBlock_Quantity = New Global.System.Data.DataColumn("Block_Quantity", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBlock_Quantity)
+            Me.columnBlock_GrossProceed = New Global.System.Data.DataColumn("Block_GrossProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBlock_GrossProceed)
+            Me.columnBlock_Commission = New Global.System.Data.DataColumn("Block_Commission", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBlock_Commission)
+            Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFundCode)
+            Me.columnAllocationQuantity = New Global.System.Data.DataColumn("AllocationQuantity", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAllocationQuantity)
+            Me.columnAllocationGrossProceed = New Global.System.Data.DataColumn("AllocationGrossProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAllocationGrossProceed)
+            Me.columnAllocationNetProceed = New Global.System.Data.DataColumn("AllocationNetProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAllocationNetProceed)
+            Me.columnAllocationCommission = New Global.System.Data.DataColumn("AllocationCommission", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAllocationCommission)
+            Me.columnClearingFee = New Global.System.Data.DataColumn("ClearingFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnClearingFee)
+            Me.columnStampDuty = New Global.System.Data.DataColumn("StampDuty", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStampDuty)
+            Me.columnGST = New Global.System.Data.DataColumn("GST", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGST)
+            Me.columnAccInt = New Global.System.Data.DataColumn("AccInt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccInt)
+            Me.columnOtherFee = New Global.System.Data.DataColumn("OtherFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOtherFee)
+            Me.columnMatchStatus = New Global.System.Data.DataColumn("MatchStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMatchStatus)
+            Me.columnSource = New Global.System.Data.DataColumn("Source", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSource)
+            Me.columnRemarks = New Global.System.Data.DataColumn("Remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRemarks)
+            Me.columnBrokerRefNo = New Global.System.Data.DataColumn("BrokerRefNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBrokerRefNo)
+            Me.columnCycle = New Global.System.Data.DataColumn("Cycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCycle)
+            Me.columnValidated = New Global.System.Data.DataColumn("Validated", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValidated)
+            Me.columnValidatedDate = New Global.System.Data.DataColumn("ValidatedDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValidatedDate)
+            Me.columnValidatedBy = New Global.System.Data.DataColumn("ValidatedBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValidatedBy)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqCTMID}, True))
+            Me.columnqCTMID.AllowDBNull = False
+            Me.columnqCTMID.Unique = True
+            Me.columnqCTMID.MaxLength = 19
+            Me.columnqBlockID.AllowDBNull = False
+            Me.columnqBlockID.MaxLength = 19
+            Me.columnqAllocationID.AllowDBNull = False
+            Me.columnqAllocationID.MaxLength = 19
+            Me.columnBrokerBIC.AllowDBNull = False
+            Me.columnBrokerBIC.MaxLength = 50
+            Me.columnClientBIC.AllowDBNull = False
+            Me.columnClientBIC.MaxLength = 50
+            Me.columnqProductType.AllowDBNull = False
+            Me.columnqProductType.MaxLength = 3
+            Me.columnqTrnCode.AllowDBNull = False
+            Me.columnqTrnCode.MaxLength = 2
+            Me.columnTradeDate.AllowDBNull = False
+            Me.columnqStockCode.AllowDBNull = False
+            Me.columnqStockCode.MaxLength = 50
+            Me.columnDealPrice.AllowDBNull = False
+            Me.columnSettleDate.AllowDBNull = False
+            Me.columnSettCurrency.AllowDBNull = False
+            Me.columnSettCurrency.MaxLength = 3
+            Me.columnBlock_Quantity.AllowDBNull = False
+            Me.columnBlock_GrossProceed.AllowDBNull = False
+            Me.columnBlock_Commission.AllowDBNull = False
+            Me.columnqFundCode.AllowDBNull = False
+            Me.columnqFundCode.MaxLength = 15
+            Me.columnAllocationQuantity.AllowDBNull = False
+            Me.columnAllocationGrossProceed.AllowDBNull = False
+            Me.columnAllocationNetProceed.AllowDBNull = False
+            Me.columnAllocationCommission.AllowDBNull = False
+            Me.columnClearingFee.AllowDBNull = False
+            Me.columnStampDuty.AllowDBNull = False
+            Me.columnGST.AllowDBNull = False
+            Me.columnAccInt.AllowDBNull = False
+            Me.columnOtherFee.AllowDBNull = False
+            Me.columnMatchStatus.AllowDBNull = False
+            Me.columnMatchStatus.MaxLength = 25
+            Me.columnSource.AllowDBNull = False
+            Me.columnSource.MaxLength = 3
+            Me.columnRemarks.AllowDBNull = False
+            Me.columnRemarks.MaxLength = 2147483647
+            Me.columnBrokerRefNo.AllowDBNull = False
+            Me.columnBrokerRefNo.MaxLength = 50
+            Me.columnCycle.AllowDBNull = False
+            Me.columnValidated.AllowDBNull = False
+            Me.columnValidatedDate.AllowDBNull = False
+            Me.columnValidatedBy.AllowDBNull = False
+            Me.columnValidatedBy.MaxLength = 50
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Function NewFoCTMPositionTrnRow() As FoCTMPositionTrnRow
+            Return CType(Me.NewRow(), FoCTMPositionTrnRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Function NewRowFromBuilder(builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New FoCTMPositionTrnRow(builder)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(FoCTMPositionTrnRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Sub OnRowChanged(e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.FoCTMPositionTrnRowChangedEvent) Is Nothing) Then
+                RaiseEvent FoCTMPositionTrnRowChanged(Me, New FoCTMPositionTrnRowChangeEvent(CType(e.Row, FoCTMPositionTrnRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Sub OnRowChanging(e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.FoCTMPositionTrnRowChangingEvent) Is Nothing) Then
+                RaiseEvent FoCTMPositionTrnRowChanging(Me, New FoCTMPositionTrnRowChangeEvent(CType(e.Row, FoCTMPositionTrnRow), e.Action))
+            End If
+        End Sub
+    End Class
+
+End Class
+End Namespace

@@ -1,0 +1,590 @@
+Namespace RS_Common
+Partial Public Class dsCALSAVOGeneral
+    Inherits DataSet
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property aaDORDAVIOFileUploadHst() As aaDORDAVIOFileUploadHstDataTable
+        Get
+            ' The cached field is set by InitVars. It is Nothing when the set holds no table of
+            ' this name, for example after reading XML that lacks it.
+            Return Me.tableaaDORDAVIOFileUploadHst
+        End Get
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property _EmailNotification() As _EmailNotificationDataTable
+        Get
+            ' The cached field is set by InitVars and is Nothing when the set holds no table of
+            ' this name.
+            Return Me.table_EmailNotification
+        End Get
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property aaDORDAVIOMngExtMapCashCPPdf() As aaDORDAVIOMngExtMapCashCPPdfDataTable
+        Get
+            ' The cached field is set by InitVars and is Nothing when the set holds no table of
+            ' this name.
+            Return Me.tableaaDORDAVIOMngExtMapCashCPPdf
+        End Get
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property _EmailNotificationAttachments() As _EmailNotificationAttachmentsDataTable
+        Get
+            ' The cached field is set by InitVars and is Nothing when the set holds no table of
+            ' this name. Its rows take part in relationfk_EmailNotificationAttachments_Id when
+            ' that relation exists.
+            Return Me.table_EmailNotificationAttachments
+        End Get
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property pConvertNoToLetter() As pConvertNoToLetterDataTable
+        Get
+            ' The cached field is set by InitVars and is Nothing when the set holds no table of
+            ' this name.
+            Return Me.tablepConvertNoToLetter
+        End Get
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property _EmailSetting() As _EmailSettingDataTable
+        Get
+            ' The cached field is set by InitVars and is Nothing when the set holds no table of
+            ' this name.
+            Return Me.table_EmailSetting
+        End Get
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property aaDORDAVIORepWizCalsavo() As aaDORDAVIORepWizCalsavoDataTable
+        Get
+            ' The cached field is set by InitVars and is Nothing when the set holds no table of
+            ' this name.
+            Return Me.tableaaDORDAVIORepWizCalsavo
+        End Get
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.Browsable(false),  _
+     System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property aaDORDAVIOBlockedBackDatedLog() As aaDORDAVIOBlockedBackDatedLogDataTable
+        Get
+            ' The cached field is set by InitVars and is Nothing when the set holds no table of
+            ' this name.
+            Return Me.tableaaDORDAVIOBlockedBackDatedLog
+        End Get
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.BrowsableAttribute(true),  _
+     System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As SchemaSerializationMode
+        Get
+            ' The mode is kept in this class's own field. ReadXmlSerializable and Clone rely on it
+            ' through DetermineSchemaSerializationMode and the explicit copy.
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            ' Only the field changes here. Existing tables are not touched; the new value takes
+            ' effect the next time XML is read or written.
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As DataTableCollection
+        Get
+            ' This shadows the base member only to hide it from designer serialization. It returns
+            ' the same collection, so changes made through it apply to this set.
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     System.ComponentModel.DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As DataRelationCollection
+        Get
+            ' This shadows the base member to hide it from designer serialization and returns the
+            ' base collection unchanged.
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        ' InitClass runs between BeginInit and EndInit, so the schema it builds is set up in init
+        ' mode and completed as one unit at EndInit.
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Overrides Function Clone() As DataSet
+        ' The base Clone copies the schema into a new dsCALSAVOGeneral, but that instance's typed
+        ' fields are not yet bound to its own tables. InitVars binds them; without it the typed
+        ' properties of the clone would not point at its tables.
+        Dim cln As dsCALSAVOGeneral = CType(MyBase.Clone,dsCALSAVOGeneral)
+        cln.InitVars
+        ' The serialization mode lives in a field of this class, so it is copied explicitly. This
+        ' makes the clone write and read XML the same way as the source.
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        ' Returning False keeps the designer from writing out the whole Tables collection. Each
+        ' table is serialized through its own typed property, which is marked Content.
+        Return false
+    End Function
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        ' Relations are likewise left out of designer serialization; the schema built for this
+        ' class supplies them.
+        Return false
+    End Function
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As System.Xml.XmlReader)
+        ' With an embedded schema, the incoming XML defines the shape. The set is emptied and the
+        ' XML is first read into a plain DataSet, so its tables can be inspected by name before
+        ' anything is added here.
+        If (Me.DetermineSchemaSerializationMode(reader) = System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            ' This temporary set is discarded after Merge and is never exposed to callers.
+            Dim ds As DataSet = New DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("aaDORDAVIOEmailAddCalsavo")) Is Nothing) Then
+                ' Each typed table is built from the schema of the matching plain table. A name
+                ' missing from the XML is skipped, so that table is absent and its property
+                ' returns Nothing after InitVars. All checks below follow this same rule.
+                MyBase.Tables.Add(New aaDORDAVIOEmailAddCalsavoDataTable(ds.Tables("aaDORDAVIOEmailAddCalsavo")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOGrpValidationCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOGrpValidationCalsavoDataTable(ds.Tables("aaDORDAVIOGrpValidationCalsavo")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOSendTrusteeRepCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOSendTrusteeRepCalsavoDataTable(ds.Tables("aaDORDAVIOSendTrusteeRepCalsavo")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOTrusteeEmailCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOTrusteeEmailCalsavoDataTable(ds.Tables("aaDORDAVIOTrusteeEmailCalsavo")))
+            End If
+            If (Not (ds.Tables("GeneralLookUp")) Is Nothing) Then
+                MyBase.Tables.Add(New GeneralLookUpDataTable(ds.Tables("GeneralLookUp")))
+            End If
+            If (Not (ds.Tables("paaDORDAVIORepWizLookUp")) Is Nothing) Then
+                MyBase.Tables.Add(New paaDORDAVIORepWizLookUpDataTable(ds.Tables("paaDORDAVIORepWizLookUp")))
+            End If
+            If (Not (ds.Tables("paaDORDAVIORepWizCALSAVOSelectUngroupReportID")) Is Nothing) Then
+                MyBase.Tables.Add(New paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable(ds.Tables("paaDORDAVIORepWizCALSAVOSelectUngroupReportID")))
+            End If
+            If (Not (ds.Tables("_ReportWizardTree")) Is Nothing) Then
+                MyBase.Tables.Add(New _ReportWizardTreeDataTable(ds.Tables("_ReportWizardTree")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIORptTypeCALSAVO")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIORptTypeCALSAVODataTable(ds.Tables("aaDORDAVIORptTypeCALSAVO")))
+            End If
+            If (Not (ds.Tables("paaDORDAVIORptTypeSelectByAssociateByRptType")) Is Nothing) Then
+                MyBase.Tables.Add(New paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable(ds.Tables("paaDORDAVIORptTypeSelectByAssociateByRptType")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIORptWizardTemplateSave")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIORptWizardTemplateSaveDataTable(ds.Tables("aaDORDAVIORptWizardTemplateSave")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIORptDataDependencyList")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIORptDataDependencyListDataTable(ds.Tables("aaDORDAVIORptDataDependencyList")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOPriceChangeLimitCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOPriceChangeLimitCalsavoDataTable(ds.Tables("aaDORDAVIOPriceChangeLimitCalsavo")))
+            End If
+            If (Not (ds.Tables("_CollateParam")) Is Nothing) Then
+                MyBase.Tables.Add(New _CollateParamDataTable(ds.Tables("_CollateParam")))
+            End If
+            If (Not (ds.Tables("_CollateParamSetting")) Is Nothing) Then
+                MyBase.Tables.Add(New _CollateParamSettingDataTable(ds.Tables("_CollateParamSetting")))
+            End If
+            If (Not (ds.Tables("sp_CollateParamInsertUpdate")) Is Nothing) Then
+                MyBase.Tables.Add(New sp_CollateParamInsertUpdateDataTable(ds.Tables("sp_CollateParamInsertUpdate")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOSqlEnqCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOSqlEnqCalsavoDataTable(ds.Tables("aaDORDAVIOSqlEnqCalsavo")))
+            End If
+            If (Not (ds.Tables("_RptMailList")) Is Nothing) Then
+                MyBase.Tables.Add(New _RptMailListDataTable(ds.Tables("_RptMailList")))
+            End If
+            If (Not (ds.Tables("_RptWidgetUser")) Is Nothing) Then
+                MyBase.Tables.Add(New _RptWidgetUserDataTable(ds.Tables("_RptWidgetUser")))
+            End If
+            If (Not (ds.Tables("_RptWidget")) Is Nothing) Then
+                MyBase.Tables.Add(New _RptWidgetDataTable(ds.Tables("_RptWidget")))
+            End If
+            If (Not (ds.Tables("_Budget")) Is Nothing) Then
+                MyBase.Tables.Add(New _BudgetDataTable(ds.Tables("_Budget")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOAuditLog")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOAuditLogDataTable(ds.Tables("aaDORDAVIOAuditLog")))
+            End If
+            If (Not (ds.Tables("FoDORDAVIOQuotationTrn")) Is Nothing) Then
+                MyBase.Tables.Add(New FoDORDAVIOQuotationTrnDataTable(ds.Tables("FoDORDAVIOQuotationTrn")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOMngCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOMngCalsavoDataTable(ds.Tables("aaDORDAVIOMngCalsavo")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOGeneralStaticCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOGeneralStaticCalsavoDataTable(ds.Tables("aaDORDAVIOGeneralStaticCalsavo")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOGeneralStaticHst")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOGeneralStaticHstDataTable(ds.Tables("aaDORDAVIOGeneralStaticHst")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOEnquiryCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOEnquiryCalsavoDataTable(ds.Tables("aaDORDAVIOEnquiryCalsavo")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOEventLog")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOEventLogDataTable(ds.Tables("aaDORDAVIOEventLog")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOFileUploadOptionCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOFileUploadOptionCalsavoDataTable(ds.Tables("aaDORDAVIOFileUploadOptionCalsavo")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOFileUploadHst")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOFileUploadHstDataTable(ds.Tables("aaDORDAVIOFileUploadHst")))
+            End If
+            If (Not (ds.Tables("_EmailNotification")) Is Nothing) Then
+                MyBase.Tables.Add(New _EmailNotificationDataTable(ds.Tables("_EmailNotification")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOMngExtMapCashCPPdf")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOMngExtMapCashCPPdfDataTable(ds.Tables("aaDORDAVIOMngExtMapCashCPPdf")))
+            End If
+            If (Not (ds.Tables("_EmailNotificationAttachments")) Is Nothing) Then
+                MyBase.Tables.Add(New _EmailNotificationAttachmentsDataTable(ds.Tables("_EmailNotificationAttachments")))
+            End If
+            If (Not (ds.Tables("pConvertNoToLetter")) Is Nothing) Then
+                MyBase.Tables.Add(New pConvertNoToLetterDataTable(ds.Tables("pConvertNoToLetter")))
+            End If
+            If (Not (ds.Tables("_EmailSetting")) Is Nothing) Then
+                MyBase.Tables.Add(New _EmailSettingDataTable(ds.Tables("_EmailSetting")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIORepWizCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIORepWizCalsavoDataTable(ds.Tables("aaDORDAVIORepWizCalsavo")))
+            End If
+            If (Not (ds.Tables("aaDORDAVIOBlockedBackDatedLog")) Is Nothing) Then
+                MyBase.Tables.Add(New aaDORDAVIOBlockedBackDatedLogDataTable(ds.Tables("aaDORDAVIOBlockedBackDatedLog")))
+            End If
+            ' These settings are copied before Merge so that it compares rows and checks
+            ' constraints the same way the source set did.
+            Me.DataSetName = ds.DataSetName
+            ' Prefix and Namespace come from the XML so that later writes use the same qualified
+            ' names that were read.
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            ' Merge must run after the typed tables are added. Rows then land in the typed tables
+            ' whose names match. Any incoming table not named in the checks above is added as a
+            ' plain DataTable (MissingSchemaAction.Add), and its typed field stays Nothing.
+            ' Passing false means incoming values overwrite rows here rather than keeping local
+            ' changes.
+            Me.Merge(ds, false, System.Data.MissingSchemaAction.Add)
+            ' The cached table fields and the relation field still point at whatever existed
+            ' before Reset, so they are rebound from the rebuilt collections.
+            Me.InitVars
+        Else
+            ' Without an embedded schema, the XML is read into the schema this set already has,
+            ' then the cached fields are refreshed.
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As System.Xml.Schema.XmlSchema
+        Dim stream As System.IO.MemoryStream = New System.IO.MemoryStream()
+        ' Passing Nothing as the encoding makes XmlTextWriter write UTF-8 without an encoding
+        ' attribute in the declaration.
+        Me.WriteXmlSchema(New System.Xml.XmlTextWriter(stream, Nothing))
+        ' The schema was just written to the stream, so the position is at its end. Rewinding to 0
+        ' lets XmlSchema.Read parse what was written instead of finding nothing.
+        stream.Position = 0
+        Return System.Xml.Schema.XmlSchema.Read(New System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        ' The parameterless form always refreshes the tables' column fields too. Clone and
+        ' ReadXmlSerializable use this form.
+        Me.InitVars(true)
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        ' Each field is re-read from Tables by name. If the table is absent the field becomes
+        ' Nothing. If a table with that name exists but is not of the typed class, CType throws
+        ' InvalidCastException.
+        Me.tableaaDORDAVIOEmailAddCalsavo = CType(MyBase.Tables("aaDORDAVIOEmailAddCalsavo"),aaDORDAVIOEmailAddCalsavoDataTable)
+        ' With initTable False, only the table references are refreshed and each table's own
+        ' column fields are left as they were.
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOEmailAddCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIOEmailAddCalsavo.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOGrpValidationCalsavo = CType(MyBase.Tables("aaDORDAVIOGrpValidationCalsavo"),aaDORDAVIOGrpValidationCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOGrpValidationCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIOGrpValidationCalsavo.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOSendTrusteeRepCalsavo = CType(MyBase.Tables("aaDORDAVIOSendTrusteeRepCalsavo"),aaDORDAVIOSendTrusteeRepCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOSendTrusteeRepCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIOSendTrusteeRepCalsavo.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOTrusteeEmailCalsavo = CType(MyBase.Tables("aaDORDAVIOTrusteeEmailCalsavo"),aaDORDAVIOTrusteeEmailCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOTrusteeEmailCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIOTrusteeEmailCalsavo.InitVars
+            End If
+        End If
+        Me.tableGeneralLookUp = CType(MyBase.Tables("GeneralLookUp"),GeneralLookUpDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableGeneralLookUp) Is Nothing) Then
+                Me.tableGeneralLookUp.InitVars
+            End If
+        End If
+        Me.tablepaaDORDAVIORepWizLookUp = CType(MyBase.Tables("paaDORDAVIORepWizLookUp"),paaDORDAVIORepWizLookUpDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablepaaDORDAVIORepWizLookUp) Is Nothing) Then
+                Me.tablepaaDORDAVIORepWizLookUp.InitVars
+            End If
+        End If
+        Me.tablepaaDORDAVIORepWizCALSAVOSelectUngroupReportID = CType(MyBase.Tables("paaDORDAVIORepWizCALSAVOSelectUngroupReportID"),paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablepaaDORDAVIORepWizCALSAVOSelectUngroupReportID) Is Nothing) Then
+                Me.tablepaaDORDAVIORepWizCALSAVOSelectUngroupReportID.InitVars
+            End If
+        End If
+        Me.table_ReportWizardTree = CType(MyBase.Tables("_ReportWizardTree"),_ReportWizardTreeDataTable)
+        If (initTable = true) Then
+            If (Not (Me.table_ReportWizardTree) Is Nothing) Then
+                Me.table_ReportWizardTree.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIORptTypeCALSAVO = CType(MyBase.Tables("aaDORDAVIORptTypeCALSAVO"),aaDORDAVIORptTypeCALSAVODataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIORptTypeCALSAVO) Is Nothing) Then
+                Me.tableaaDORDAVIORptTypeCALSAVO.InitVars
+            End If
+        End If
+        Me.tablepaaDORDAVIORptTypeSelectByAssociateByRptType = CType(MyBase.Tables("paaDORDAVIORptTypeSelectByAssociateByRptType"),paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablepaaDORDAVIORptTypeSelectByAssociateByRptType) Is Nothing) Then
+                Me.tablepaaDORDAVIORptTypeSelectByAssociateByRptType.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIORptWizardTemplateSave = CType(MyBase.Tables("aaDORDAVIORptWizardTemplateSave"),aaDORDAVIORptWizardTemplateSaveDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIORptWizardTemplateSave) Is Nothing) Then
+                Me.tableaaDORDAVIORptWizardTemplateSave.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIORptDataDependencyList = CType(MyBase.Tables("aaDORDAVIORptDataDependencyList"),aaDORDAVIORptDataDependencyListDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIORptDataDependencyList) Is Nothing) Then
+                Me.tableaaDORDAVIORptDataDependencyList.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOPriceChangeLimitCalsavo = CType(MyBase.Tables("aaDORDAVIOPriceChangeLimitCalsavo"),aaDORDAVIOPriceChangeLimitCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOPriceChangeLimitCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIOPriceChangeLimitCalsavo.InitVars
+            End If
+        End If
+        Me.table_CollateParam = CType(MyBase.Tables("_CollateParam"),_CollateParamDataTable)
+        If (initTable = true) Then
+            If (Not (Me.table_CollateParam) Is Nothing) Then
+                Me.table_CollateParam.InitVars
+            End If
+        End If
+        Me.table_CollateParamSetting = CType(MyBase.Tables("_CollateParamSetting"),_CollateParamSettingDataTable)
+        If (initTable = true) Then
+            If (Not (Me.table_CollateParamSetting) Is Nothing) Then
+                Me.table_CollateParamSetting.InitVars
+            End If
+        End If
+        Me.tablesp_CollateParamInsertUpdate = CType(MyBase.Tables("sp_CollateParamInsertUpdate"),sp_CollateParamInsertUpdateDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablesp_CollateParamInsertUpdate) Is Nothing) Then
+                Me.tablesp_CollateParamInsertUpdate.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOSqlEnqCalsavo = CType(MyBase.Tables("aaDORDAVIOSqlEnqCalsavo"),aaDORDAVIOSqlEnqCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOSqlEnqCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIOSqlEnqCalsavo.InitVars
+            End If
+        End If
+        Me.table_RptMailList = CType(MyBase.Tables("_RptMailList"),_RptMailListDataTable)
+        If (initTable = true) Then
+            If (Not (Me.table_RptMailList) Is Nothing) Then
+                Me.table_RptMailList.InitVars
+            End If
+        End If
+        Me.table_RptWidgetUser = CType(MyBase.Tables("_RptWidgetUser"),_RptWidgetUserDataTable)
+        If (initTable = true) Then
+            If (Not (Me.table_RptWidgetUser) Is Nothing) Then
+                Me.table_RptWidgetUser.InitVars
+            End If
+        End If
+        Me.table_RptWidget = CType(MyBase.Tables("_RptWidget"),_RptWidgetDataTable)
+        If (initTable = true) Then
+            If (Not (Me.table_RptWidget) Is Nothing) Then
+                Me.table_RptWidget.InitVars
+            End If
+        End If
+        Me.table_Budget = CType(MyBase.Tables("_Budget"),_BudgetDataTable)
+        If (initTable = true) Then
+            If (Not (Me.table_Budget) Is Nothing) Then
+                Me.table_Budget.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOAuditLog = CType(MyBase.Tables("aaDORDAVIOAuditLog"),aaDORDAVIOAuditLogDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOAuditLog) Is Nothing) Then
+                Me.tableaaDORDAVIOAuditLog.InitVars
+            End If
+        End If
+        Me.tableFoDORDAVIOQuotationTrn = CType(MyBase.Tables("FoDORDAVIOQuotationTrn"),FoDORDAVIOQuotationTrnDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoDORDAVIOQuotationTrn) Is Nothing) Then
+                Me.tableFoDORDAVIOQuotationTrn.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOMngCalsavo = CType(MyBase.Tables("aaDORDAVIOMngCalsavo"),aaDORDAVIOMngCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOMngCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIOMngCalsavo.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOGeneralStaticCalsavo = CType(MyBase.Tables("aaDORDAVIOGeneralStaticCalsavo"),aaDORDAVIOGeneralStaticCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOGeneralStaticCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIOGeneralStaticCalsavo.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOGeneralStaticHst = CType(MyBase.Tables("aaDORDAVIOGeneralStaticHst"),aaDORDAVIOGeneralStaticHstDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOGeneralStaticHst) Is Nothing) Then
+                Me.tableaaDORDAVIOGeneralStaticHst.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOEnquiryCalsavo = CType(MyBase.Tables("aaDORDAVIOEnquiryCalsavo"),aaDORDAVIOEnquiryCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOEnquiryCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIOEnquiryCalsavo.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOEventLog = CType(MyBase.Tables("aaDORDAVIOEventLog"),aaDORDAVIOEventLogDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOEventLog) Is Nothing) Then
+                Me.tableaaDORDAVIOEventLog.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOFileUploadOptionCalsavo = CType(MyBase.Tables("aaDORDAVIOFileUploadOptionCalsavo"),aaDORDAVIOFileUploadOptionCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOFileUploadOptionCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIOFileUploadOptionCalsavo.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOFileUploadHst = CType(MyBase.Tables("aaDORDAVIOFileUploadHst"),aaDORDAVIOFileUploadHstDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOFileUploadHst) Is Nothing) Then
+                Me.tableaaDORDAVIOFileUploadHst.InitVars
+            End If
+        End If
+        Me.table_EmailNotification = CType(MyBase.Tables("_EmailNotification"),_EmailNotificationDataTable)
+        If (initTable = true) Then
+            If (Not (Me.table_EmailNotification) Is Nothing) Then
+                Me.table_EmailNotification.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOMngExtMapCashCPPdf = CType(MyBase.Tables("aaDORDAVIOMngExtMapCashCPPdf"),aaDORDAVIOMngExtMapCashCPPdfDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOMngExtMapCashCPPdf) Is Nothing) Then
+                Me.tableaaDORDAVIOMngExtMapCashCPPdf.InitVars
+            End If
+        End If
+        Me.table_EmailNotificationAttachments = CType(MyBase.Tables("_EmailNotificationAttachments"),_EmailNotificationAttachmentsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.table_EmailNotificationAttachments) Is Nothing) Then
+                Me.table_EmailNotificationAttachments.InitVars
+            End If
+        End If
+        Me.tablepConvertNoToLetter = CType(MyBase.Tables("pConvertNoToLetter"),pConvertNoToLetterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablepConvertNoToLetter) Is Nothing) Then
+                Me.tablepConvertNoToLetter.InitVars
+            End If
+        End If
+        Me.table_EmailSetting = CType(MyBase.Tables("_EmailSetting"),_EmailSettingDataTable)
+        If (initTable = true) Then
+            If (Not (Me.table_EmailSetting) Is Nothing) Then
+                Me.table_EmailSetting.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIORepWizCalsavo = CType(MyBase.Tables("aaDORDAVIORepWizCalsavo"),aaDORDAVIORepWizCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIORepWizCalsavo) Is Nothing) Then
+                Me.tableaaDORDAVIORepWizCalsavo.InitVars
+            End If
+        End If
+        Me.tableaaDORDAVIOBlockedBackDatedLog = CType(MyBase.Tables("aaDORDAVIOBlockedBackDatedLog"),aaDORDAVIOBlockedBackDatedLogDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableaaDORDAVIOBlockedBackDatedLog) Is Nothing) Then
+                Me.tableaaDORDAVIOBlockedBackDatedLog.InitVars
+            End If
+        End If
+        ' This is looked up last, after every table field is set. It is Nothing when the set holds
+        ' no relation by that name.
+        Me.relationfk_EmailNotificationAttachments_Id = Me.Relations("fk_EmailNotificationAttachments_Id")
+    End Sub
+    
+End Class
+End Namespace

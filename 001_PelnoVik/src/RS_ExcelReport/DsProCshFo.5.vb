@@ -1,0 +1,464 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RS_ExcelReport
+Partial Public Class DsProCshFo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class _FoCshBankDetailDataTable
+        Inherits Global.System.Data.TypedTableBase(Of _FoCshBankDetailRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DsProCshFo = New DsProCshFo()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "_FoCshBankDetailDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' Skips adding a duplicate when an identical schema for this namespace is already in
+            ' the set.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' s2 is reused for every candidate schema, so it is truncated first.
+                        ' Otherwise a shorter schema would leave trailing bytes from the previous
+                        ' one.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' A schema whose serialized length differs from ours cannot be the same
+                        ' one, so it is skipped without a byte comparison.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' Compares the two serialized schemas byte by byte and stops at the
+                            ' first pair of bytes that differ. Reaching the end of s1 is taken as
+                            ' a match, and the already registered schema is reused.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Public Class sp_GenCashProjectionSummaryTodaySettFlagDataTable
+        Inherits Global.System.Data.TypedTableBase(Of sp_GenCashProjectionSummaryTodaySettFlagRow)
+        
+        Private columnFundName As Global.System.Data.DataColumn
+        
+        Private columnqCurrencyCode As Global.System.Data.DataColumn
+        
+        Private columnqFundCode As Global.System.Data.DataColumn
+        
+        Private columnSetDate As Global.System.Data.DataColumn
+        
+        Private columnTotalSum As Global.System.Data.DataColumn
+        
+        Private columnCategory As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "sp_GenCashProjectionSummaryTodaySettFlag"
+            ' BeginInit and EndInit wrap InitClass so that the columns and their constraints are
+            ' set up as a single initialization.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            ' Reads table.DataSet, so the source table must belong to a DataSet. Case sensitivity,
+            ' locale and namespace are copied only where the source overrides its DataSet's value,
+            ' so the new table otherwise inherits them.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by culture name rather than by reference.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            ' The base constructor rebuilds the columns from the serialized data but does not set
+            ' the typed fields. InitVars has to run afterwards, or every column accessor returns
+            ' Nothing.
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FundNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFundName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qCurrencyCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqCurrencyCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqFundCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SetDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSetDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TotalSumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotalSum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCategory
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                ' Hidden from designer property grids by Browsable(false). It returns the same
+                ' value as Rows.Count.
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_GenCashProjectionSummaryTodaySettFlagRow
+            Get
+                ' Throws IndexOutOfRangeException for an index outside 0 to Count - 1.
+                Return CType(Me.Rows(index),sp_GenCashProjectionSummaryTodaySettFlagRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event sp_GenCashProjectionSummaryTodaySettFlagRowChanging As sp_GenCashProjectionSummaryTodaySettFlagRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event sp_GenCashProjectionSummaryTodaySettFlagRowChanged As sp_GenCashProjectionSummaryTodaySettFlagRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event sp_GenCashProjectionSummaryTodaySettFlagRowDeleting As sp_GenCashProjectionSummaryTodaySettFlagRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event sp_GenCashProjectionSummaryTodaySettFlagRowDeleted As sp_GenCashProjectionSummaryTodaySettFlagRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub Addsp_GenCashProjectionSummaryTodaySettFlagRow(ByVal row As sp_GenCashProjectionSummaryTodaySettFlagRow)
+            ' The row must have been created by this table, for example through
+            ' Newsp_GenCashProjectionSummaryTodaySettFlagRow. A row that belongs to another table
+            ' throws.
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function Addsp_GenCashProjectionSummaryTodaySettFlagRow(ByVal FundName As String, ByVal qCurrencyCode As String, ByVal qFundCode As String, ByVal SetDate As Date, ByVal TotalSum As Decimal, ByVal Category As String) As sp_GenCashProjectionSummaryTodaySettFlagRow
+            Dim rowsp_GenCashProjectionSummaryTodaySettFlagRow As sp_GenCashProjectionSummaryTodaySettFlagRow = CType(Me.NewRow,sp_GenCashProjectionSummaryTodaySettFlagRow)
+            ' Values are assigned by position, so this order must match the column order that
+            ' InitClass adds. SetDate and TotalSum are value types here, which means this overload
+            ' cannot store DBNull in them.
+            Dim columnValuesArray() As Object = New Object() {FundName, qCurrencyCode, qFundCode, SetDate, TotalSum, Category}
+            rowsp_GenCashProjectionSummaryTodaySettFlagRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowsp_GenCashProjectionSummaryTodaySettFlagRow)
+            Return rowsp_GenCashProjectionSummaryTodaySettFlagRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' Base Clone returns a new table with its own columns. InitVars binds the typed column
+            ' fields to those columns by name, so the accessors on the copy do not point at this
+            ' table's columns.
+            Dim cln As sp_GenCashProjectionSummaryTodaySettFlagDataTable = CType(MyBase.Clone,sp_GenCashProjectionSummaryTodaySettFlagDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            ' Used by the base class when it copies the table, so the copy is of the typed class.
+            Return New sp_GenCashProjectionSummaryTodaySettFlagDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            ' Looks each column up by name. The DataColumnCollection indexer returns Nothing for a
+            ' missing name, so a renamed column leaves its field Nothing and does not fail here.
+            Me.columnFundName = MyBase.Columns("FundName")
+            Me.columnqCurrencyCode = MyBase.Columns("qCurrencyCode")
+            Me.columnqFundCode = MyBase.Columns("qFundCode")
+            Me.columnSetDate = MyBase.Columns("SetDate")
+            Me.columnTotalSum = MyBase.Columns("TotalSum")
+            Me.columnCategory = MyBase.Columns("Category")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnFundName = New Global.System.Data.DataColumn("FundName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFundName)
+            Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCurrencyCode)
+            Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFundCode)
+            ' SetDate is typed as Date and TotalSum as Decimal. Values of other types are
+            ' converted on assignment and throw when they cannot be converted.
+            Me.columnSetDate = New Global.System.Data.DataColumn("SetDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSetDate)
+            Me.columnTotalSum = New Global.System.Data.DataColumn("TotalSum", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotalSum)
+            Me.columnCategory = New Global.System.Data.DataColumn("Category", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCategory)
+            ' MaxLength applies to the string columns. For example, a qCurrencyCode value of 4
+            ' characters throws when it is assigned, because the limit is 3.
+            Me.columnFundName.MaxLength = 350
+            Me.columnqCurrencyCode.MaxLength = 3
+            Me.columnqFundCode.MaxLength = 15
+            ' Category is marked read-only, so assigning it on a row that is already in the table
+            ' throws ReadOnlyException.
+            Me.columnCategory.ReadOnly = true
+            Me.columnCategory.MaxLength = 40
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Newsp_GenCashProjectionSummaryTodaySettFlagRow() As sp_GenCashProjectionSummaryTodaySettFlagRow
+            Return CType(Me.NewRow,sp_GenCashProjectionSummaryTodaySettFlagRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' Lets NewRow and data loading produce the typed row class instead of a plain DataRow.
+            Return New sp_GenCashProjectionSummaryTodaySettFlagRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(sp_GenCashProjectionSummaryTodaySettFlagRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base handler runs first, so the DataTable's own RowChanged event fires before
+            ' the typed one. The typed event is raised only when a handler is attached.
+            MyBase.OnRowChanged(e)
+            If (Not (Me.sp_GenCashProjectionSummaryTodaySettFlagRowChangedEvent) Is Nothing) Then
+                RaiseEvent sp_GenCashProjectionSummaryTodaySettFlagRowChanged(Me, New sp_GenCashProjectionSummaryTodaySettFlagRowChangeEvent(CType(e.Row,sp_GenCashProjectionSummaryTodaySettFlagRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' Handlers run before the change is committed. An exception thrown from one of them
+            ' stops the change.
+            MyBase.OnRowChanging(e)
+            If (Not (Me.sp_GenCashProjectionSummaryTodaySettFlagRowChangingEvent) Is Nothing) Then
+                RaiseEvent sp_GenCashProjectionSummaryTodaySettFlagRowChanging(Me, New sp_GenCashProjectionSummaryTodaySettFlagRowChangeEvent(CType(e.Row,sp_GenCashProjectionSummaryTodaySettFlagRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' By this point the row is marked deleted. Reading its current values from a handler
+            ' throws DeletedRowInaccessibleException.
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.sp_GenCashProjectionSummaryTodaySettFlagRowDeletedEvent) Is Nothing) Then
+                RaiseEvent sp_GenCashProjectionSummaryTodaySettFlagRowDeleted(Me, New sp_GenCashProjectionSummaryTodaySettFlagRowChangeEvent(CType(e.Row,sp_GenCashProjectionSummaryTodaySettFlagRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' Called before the row is removed, while its values can still be read.
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.sp_GenCashProjectionSummaryTodaySettFlagRowDeletingEvent) Is Nothing) Then
+                RaiseEvent sp_GenCashProjectionSummaryTodaySettFlagRowDeleting(Me, New sp_GenCashProjectionSummaryTodaySettFlagRowChangeEvent(CType(e.Row,sp_GenCashProjectionSummaryTodaySettFlagRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Removesp_GenCashProjectionSummaryTodaySettFlagRow(ByVal row As sp_GenCashProjectionSummaryTodaySettFlagRow)
+            ' Removes the row from the collection outright rather than marking it deleted, so no
+            ' deleted row is left for change tracking.
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DsProCshFo = New DsProCshFo()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            ' The diffgram element has MinOccurs 1 and the default MaxOccurs of 1, so the table's
+            ' data must appear exactly once in that format. The XML Schema element before it may
+            ' occur any number of times, zero included.
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            ' These fixed attributes carry the DataSet namespace and the table type name. A reader
+            ' uses them to map the payload back to this typed table, so renaming the class changes
+            ' the wire contract.
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "sp_GenCashProjectionSummaryTodaySettFlagDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' The set may already hold a schema with this target namespace, for example when
+            ' several tables of the same DataSet are exported. An identical copy is reused instead
+            ' of being added a second time.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    ' Runs on the early Return as well, so both buffers are closed whichever path
+                    ' leaves the loop.
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' Reached when the set has no schema for the namespace, or when no schema under that
+            ' namespace matched ours byte for byte.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+End Class
+End Namespace

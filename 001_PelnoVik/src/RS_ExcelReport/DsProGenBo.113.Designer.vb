@@ -1,0 +1,639 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RS_ExcelReport
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pLorvoVexPositionMstHstSelectBndSPMatRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepLorvoVexPositionMstHstSelectBndSPMat As pLorvoVexPositionMstHstSelectBndSPMatDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepLorvoVexPositionMstHstSelectBndSPMat = CType(Me.Table,pLorvoVexPositionMstHstSelectBndSPMatDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterFlag() As Integer
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qMasterFlagColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qMasterFlagColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HistoryDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.HistoryDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.HistoryDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterID() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qMasterIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qMasterIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qProductType() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qProductTypeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qProductTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PurchaseDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.PurchaseDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.PurchaseDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.MarketValueDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.MarketValueDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MaturityDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.MaturityDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.MaturityDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qStockCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qStockCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qStockCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParcelID() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.ParcelIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.ParcelIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnitFaceValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.UnitFaceValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.UnitFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CostSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CostSCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CostFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CostFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DevCostFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DevCostFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DevCostFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Status() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.StatusColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.StatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BookValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.BookValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.BookValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BookValue1Int() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.BookValue1IntColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.BookValue1IntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.MarketValueSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.MarketValueSCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.MarketValueFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.MarketValueFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property RefMarketValueFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.RefMarketValueFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.RefMarketValueFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property LastMarketValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.LastMarketValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.LastMarketValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExchgRate() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.ExchgRateColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.ExchgRateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnrealisedGainsStock() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.UnrealisedGainsStockColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.UnrealisedGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRGainsStock() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DRGainsStockColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DRGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRGainsStock() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CRGainsStockColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CRGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnrealisedGainsExchg() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.UnrealisedGainsExchgColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.UnrealisedGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRGainsExchg() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DRGainsExchgColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DRGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRGainsExchg() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CRGainsExchgColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CRGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TIncome() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.TIncomeColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.TIncomeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TRealisedGain() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.TRealisedGainColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.TRealisedGainColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TRealisedGainFX() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.TRealisedGainFXColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.TRealisedGainFXColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TUnrealisedGainsStock() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.TUnrealisedGainsStockColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.TUnrealisedGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TUnrealisedGainsExchg() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.TUnrealisedGainsExchgColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.TUnrealisedGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ValGains() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.ValGainsColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.ValGainsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CheckValReturn() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CheckValReturnColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CheckValReturnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Ratio() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.RatioColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.RatioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PriceCurr() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.PriceCurrColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.PriceCurrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PurchaseYTM() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.PurchaseYTMColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.PurchaseYTMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ValueYTM() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.ValueYTMColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.ValueYTMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AccruedInterest() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.AccruedInterestColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.AccruedInterestColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRAccruedInt() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DRAccruedIntColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DRAccruedIntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRAccruedInt() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CRAccruedIntColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CRAccruedIntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AmortAccreation() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.AmortAccreationColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.AmortAccreationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRAmortAccre() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DRAmortAccreColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DRAmortAccreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRAmortAccre() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CRAmortAccreColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CRAmortAccreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Diminution() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DiminutionColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DiminutionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRDiminution() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DRDiminutionColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.DRDiminutionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRDiminution() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CRDiminutionColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CRDiminutionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qBankAccNo() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qBankAccNoColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qBankAccNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qIntSector() As Short
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qIntSectorColumn),Short)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qIntSectorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qRank() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qRankColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.qRankColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Board() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.BoardColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.BoardColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CloseCycle() As Integer
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CloseCycleColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.CloseCycleColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property LCD() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.LCDColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.LCDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property NCD() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.NCDColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.NCDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BndCalc_c() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.BndCalc_cColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectBndSPMat.BndCalc_cColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

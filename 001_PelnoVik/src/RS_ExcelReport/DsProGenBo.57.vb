@@ -1,0 +1,497 @@
+Imports System
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Xml.Serialization
+
+Namespace RS_ExcelReport
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class v_LorvoVexPositionTrnDataTable
+            Inherits Global.System.Data.TypedTableBase(Of v_LorvoVexPositionTrnRow)
+            
+            ''' <summary>
+            ''' Builds the full schema in one pass: every column, its .NET type, whether it may hold
+            ''' DBNull, and the longest string it accepts. Rows created before this runs would have
+            ''' no columns, so it must finish before any row is made or loaded. Columns not given
+            ''' AllowDBNull = false further down accept DBNull.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' Columns are added in this exact order, and each one's ordinal is its position in
+                ' the sequence. qEventTrxID is ordinal 0, qTrnCode is 1, qProductType is 2, and so
+                ' on. Code that reads or fills ItemArray by position depends on this order, so
+                ' inserting a column anywhere but the end shifts every later index.
+                Me.columnqEventTrxID = New Global.System.Data.DataColumn("qEventTrxID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                ' The column must be added to the table's collection before the constraint and
+                ' limits below can refer to it. The field keeps a direct reference for the typed
+                ' accessors, so lookups need no name search.
+                MyBase.Columns.Add(Me.columnqEventTrxID)
+                Me.columnqTrnCode = New Global.System.Data.DataColumn("qTrnCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqTrnCode)
+                Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqProductType)
+                Me.columnSettleID = New Global.System.Data.DataColumn("SettleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettleID)
+                Me.columnSettleGroup = New Global.System.Data.DataColumn("SettleGroup", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettleGroup)
+                Me.columnMasterBuyID = New Global.System.Data.DataColumn("MasterBuyID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMasterBuyID)
+                ' Short columns hold -32768 to 32767. Assigning a larger number, such as 40000,
+                ' fails the conversion and is not stored.
+                Me.columnqTranMethod = New Global.System.Data.DataColumn("qTranMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqTranMethod)
+                Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFundCode)
+                Me.columnqCDSAcc = New Global.System.Data.DataColumn("qCDSAcc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCDSAcc)
+                ' Date columns store a DateTime. The five dates from TradeDate to AccDate are all
+                ' made non-null below, so every row needs a real date in each.
+                Me.columnTradeDate = New Global.System.Data.DataColumn("TradeDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTradeDate)
+                Me.columnValueDate = New Global.System.Data.DataColumn("ValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValueDate)
+                Me.columnPayDate = New Global.System.Data.DataColumn("PayDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPayDate)
+                Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityDate)
+                Me.columnAccDate = New Global.System.Data.DataColumn("AccDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccDate)
+                Me.columnqAssetAccType = New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqAssetAccType)
+                Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCPCode)
+                ' TranPrice, fTranRefPrice, ExchgRateSF and TranYTM are Double, unlike the money
+                ' columns that follow, which are Decimal. Double is binary floating point, so 0.1
+                ' + 0.2 gives 0.30000000000000004. Comparing these values for exact equality, or
+                ' mixing them with Decimal amounts, needs explicit rounding.
+                Me.columnTranPrice = New Global.System.Data.DataColumn("TranPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranPrice)
+                Me.columnfTranRefPrice = New Global.System.Data.DataColumn("fTranRefPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfTranRefPrice)
+                Me.columnSettCurrency = New Global.System.Data.DataColumn("SettCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettCurrency)
+                Me.columnPaymentEntity = New Global.System.Data.DataColumn("PaymentEntity", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPaymentEntity)
+                Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqStockCode)
+                Me.columnContractNote = New Global.System.Data.DataColumn("ContractNote", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnContractNote)
+                Me.columnExchgRateSF = New Global.System.Data.DataColumn("ExchgRateSF", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExchgRateSF)
+                Me.columnTranYTM = New Global.System.Data.DataColumn("TranYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranYTM)
+                ' From here on, face values, costs, proceeds, fees and tax amounts are Decimal.
+                ' Decimal keeps base-10 fractions exact, so 0.1 + 0.2 equals 0.3.
+                Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnitFaceValue)
+                Me.columnCummFV = New Global.System.Data.DataColumn("CummFV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCummFV)
+                Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostSC)
+                Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostFC)
+                Me.columnCummCost = New Global.System.Data.DataColumn("CummCost", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCummCost)
+                Me.columnSCGrossProceed = New Global.System.Data.DataColumn("SCGrossProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSCGrossProceed)
+                Me.columnSCNetProceed = New Global.System.Data.DataColumn("SCNetProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSCNetProceed)
+                ' AccSCNetProceed is a String column, not a number. It carries the same
+                ' 20-character limit as the other Acc columns, set below.
+                Me.columnAccSCNetProceed = New Global.System.Data.DataColumn("AccSCNetProceed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccSCNetProceed)
+                Me.columnTranProceed = New Global.System.Data.DataColumn("TranProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranProceed)
+                ' Each Tran amount column is followed by an Acc column of type String. Every Acc
+                ' column is limited to 20 characters further down.
+                Me.columnAccProceed = New Global.System.Data.DataColumn("AccProceed", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccProceed)
+                Me.columnTranBuyCapital = New Global.System.Data.DataColumn("TranBuyCapital", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranBuyCapital)
+                Me.columnAccCapital = New Global.System.Data.DataColumn("AccCapital", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccCapital)
+                Me.columnTranIncome = New Global.System.Data.DataColumn("TranIncome", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranIncome)
+                Me.columnAccTI = New Global.System.Data.DataColumn("AccTI", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccTI)
+                Me.columnTranGains = New Global.System.Data.DataColumn("TranGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranGains)
+                Me.columnAccGain = New Global.System.Data.DataColumn("AccGain", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccGain)
+                Me.columnTranAmortAccre = New Global.System.Data.DataColumn("TranAmortAccre", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranAmortAccre)
+                Me.columnAccAmortAccre = New Global.System.Data.DataColumn("AccAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccAmortAccre)
+                Me.columnTranExpenses = New Global.System.Data.DataColumn("TranExpenses", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranExpenses)
+                Me.columnAccExpenses = New Global.System.Data.DataColumn("AccExpenses", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccExpenses)
+                Me.columnTranFXGnL = New Global.System.Data.DataColumn("TranFXGnL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranFXGnL)
+                Me.columnAccFXGnL = New Global.System.Data.DataColumn("AccFXGnL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccFXGnL)
+                Me.columnMarriedDeal = New Global.System.Data.DataColumn("MarriedDeal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarriedDeal)
+                Me.columnBrokerageFee = New Global.System.Data.DataColumn("BrokerageFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBrokerageFee)
+                Me.columnClearingFee = New Global.System.Data.DataColumn("ClearingFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnClearingFee)
+                Me.columnStampDuty = New Global.System.Data.DataColumn("StampDuty", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStampDuty)
+                Me.columnCustodianFeeCC = New Global.System.Data.DataColumn("CustodianFeeCC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCustodianFeeCC)
+                Me.columnCustodianFeeFC = New Global.System.Data.DataColumn("CustodianFeeFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCustodianFeeFC)
+                Me.columnCustodianCode = New Global.System.Data.DataColumn("CustodianCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCustodianCode)
+                Me.columnCustDebitGL = New Global.System.Data.DataColumn("CustDebitGL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCustDebitGL)
+                Me.columnCustCreditGL = New Global.System.Data.DataColumn("CustCreditGL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCustCreditGL)
+                Me.columnCustSettleID = New Global.System.Data.DataColumn("CustSettleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCustSettleID)
+                Me.columnCustCurrency = New Global.System.Data.DataColumn("CustCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCustCurrency)
+                ' SettFlag, ReversalFlag, PlaceFlag, UTFlag, CrossTrade and ListedFlag are Short,
+                ' not Boolean. Any value from -32768 to 32767 is accepted; the schema does not
+                ' limit them to 0 and 1.
+                Me.columnSettFlag = New Global.System.Data.DataColumn("SettFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettFlag)
+                Me.columnReversalFlag = New Global.System.Data.DataColumn("ReversalFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReversalFlag)
+                Me.columnTrialBalanceRef = New Global.System.Data.DataColumn("TrialBalanceRef", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTrialBalanceRef)
+                Me.columnCapProcDate = New Global.System.Data.DataColumn("CapProcDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCapProcDate)
+                Me.columnProcessDate = New Global.System.Data.DataColumn("ProcessDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnProcessDate)
+                Me.columnDealerKeyInDate = New Global.System.Data.DataColumn("DealerKeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDealerKeyInDate)
+                Me.columnDealerKeyInBy = New Global.System.Data.DataColumn("DealerKeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDealerKeyInBy)
+                Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInDate)
+                Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInBy)
+                Me.columnFundName = New Global.System.Data.DataColumn("FundName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFundName)
+                Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockCurrency)
+                Me.columnStockName = New Global.System.Data.DataColumn("StockName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockName)
+                Me.columnPlaceFlag = New Global.System.Data.DataColumn("PlaceFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPlaceFlag)
+                Me.columnUTFlag = New Global.System.Data.DataColumn("UTFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUTFlag)
+                Me.columnFundCurrency = New Global.System.Data.DataColumn("FundCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFundCurrency)
+                Me.columnSettleTrnAccDt = New Global.System.Data.DataColumn("SettleTrnAccDt", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettleTrnAccDt)
+                Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDescription)
+                Me.columnCPName = New Global.System.Data.DataColumn("CPName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCPName)
+                Me.columnqCountry = New Global.System.Data.DataColumn("qCountry", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCountry)
+                Me.columnqAssetClass = New Global.System.Data.DataColumn("qAssetClass", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqAssetClass)
+                Me.columnqManagerCode = New Global.System.Data.DataColumn("qManagerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqManagerCode)
+                Me.columnPurchaseDate = New Global.System.Data.DataColumn("PurchaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseDate)
+                ' qKLSESector is never made non-null below, so it may hold DBNull. The same is
+                ' true of PlaceFlag, UTFlag, ListedFlag and StockCycle. Reading any of them
+                ' through a typed property while it is DBNull throws, so check for null first.
+                Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqKLSESector)
+                Me.columnCshTypeDesc = New Global.System.Data.DataColumn("CshTypeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCshTypeDesc)
+                Me.columnRevDate = New Global.System.Data.DataColumn("RevDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRevDate)
+                Me.columnqIssuerCode = New Global.System.Data.DataColumn("qIssuerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqIssuerCode)
+                Me.columnCrossTrade = New Global.System.Data.DataColumn("CrossTrade", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCrossTrade)
+                Me.columnListedFlag = New Global.System.Data.DataColumn("ListedFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnListedFlag)
+                ' StockCycle is the only Integer column. It is one of the nullable ones.
+                Me.columnStockCycle = New Global.System.Data.DataColumn("StockCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockCycle)
+                Me.columnTranSCControl = New Global.System.Data.DataColumn("TranSCControl", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranSCControl)
+                Me.columnAccSCControl = New Global.System.Data.DataColumn("AccSCControl", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccSCControl)
+                Me.columnqBankAccNo = New Global.System.Data.DataColumn("qBankAccNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqBankAccNo)
+                Me.columnTranPreAcq = New Global.System.Data.DataColumn("TranPreAcq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranPreAcq)
+                Me.columnAccPreAcq = New Global.System.Data.DataColumn("AccPreAcq", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccPreAcq)
+                Me.columnVAT = New Global.System.Data.DataColumn("VAT", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnVAT)
+                Me.columnGSTRevCharge = New Global.System.Data.DataColumn("GSTRevCharge", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnGSTRevCharge)
+                Me.columnKLSESectorName = New Global.System.Data.DataColumn("KLSESectorName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKLSESectorName)
+                Me.columnInternalSectorName = New Global.System.Data.DataColumn("InternalSectorName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnInternalSectorName)
+                ' The final True makes this constraint the table's primary key on qEventTrxID.
+                ' Adding or loading a second row with the same qEventTrxID throws a
+                ' ConstraintException while constraints are enforced. Rows.Find works only because
+                ' this primary key exists.
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqEventTrxID}, true))
+                ' These three lines repeat what the primary key already implies: a non-null,
+                ' unique identifier. The length limit means a 20-character ID is rejected, while
+                ' one of exactly 19 characters is accepted.
+                Me.columnqEventTrxID.AllowDBNull = false
+                Me.columnqEventTrxID.Unique = true
+                Me.columnqEventTrxID.MaxLength = 19
+                ' From here to KeyInBy, every column is non-null. A row that leaves any of them
+                ' unset is refused when it is added to the table while constraints are enforced.
+                ' There are no default values, so a new row starts with DBNull in each of these
+                ' columns.
+                Me.columnqTrnCode.AllowDBNull = false
+                ' MaxLength applies only to String columns. Assigning a longer string throws
+                ' rather than truncating, so "ABC" fails here, where the limit is 2.
+                Me.columnqTrnCode.MaxLength = 2
+                Me.columnqProductType.AllowDBNull = false
+                Me.columnqProductType.MaxLength = 3
+                Me.columnSettleID.AllowDBNull = false
+                Me.columnSettleID.MaxLength = 19
+                Me.columnSettleGroup.AllowDBNull = false
+                Me.columnSettleGroup.MaxLength = 50
+                Me.columnMasterBuyID.AllowDBNull = false
+                Me.columnMasterBuyID.MaxLength = 26
+                Me.columnqTranMethod.AllowDBNull = false
+                Me.columnqFundCode.AllowDBNull = false
+                Me.columnqFundCode.MaxLength = 15
+                Me.columnqCDSAcc.AllowDBNull = false
+                Me.columnqCDSAcc.MaxLength = 19
+                Me.columnTradeDate.AllowDBNull = false
+                Me.columnValueDate.AllowDBNull = false
+                Me.columnPayDate.AllowDBNull = false
+                Me.columnMaturityDate.AllowDBNull = false
+                Me.columnAccDate.AllowDBNull = false
+                Me.columnqAssetAccType.AllowDBNull = false
+                Me.columnqAssetAccType.MaxLength = 3
+                Me.columnqCPCode.AllowDBNull = false
+                Me.columnqCPCode.MaxLength = 20
+                Me.columnTranPrice.AllowDBNull = false
+                Me.columnfTranRefPrice.AllowDBNull = false
+                ' SettCurrency, StockCurrency, FundCurrency and CustCurrency all allow at most 3
+                ' characters. A 4-character value is rejected.
+                Me.columnSettCurrency.AllowDBNull = false
+                Me.columnSettCurrency.MaxLength = 3
+                Me.columnPaymentEntity.AllowDBNull = false
+                Me.columnPaymentEntity.MaxLength = 20
+                Me.columnqStockCode.AllowDBNull = false
+                Me.columnqStockCode.MaxLength = 50
+                Me.columnContractNote.AllowDBNull = false
+                Me.columnContractNote.MaxLength = 20
+                Me.columnExchgRateSF.AllowDBNull = false
+                Me.columnTranYTM.AllowDBNull = false
+                Me.columnUnitFaceValue.AllowDBNull = false
+                Me.columnCummFV.AllowDBNull = false
+                Me.columnCostSC.AllowDBNull = false
+                Me.columnCostFC.AllowDBNull = false
+                Me.columnCummCost.AllowDBNull = false
+                Me.columnSCGrossProceed.AllowDBNull = false
+                Me.columnSCNetProceed.AllowDBNull = false
+                Me.columnAccSCNetProceed.AllowDBNull = false
+                Me.columnAccSCNetProceed.MaxLength = 20
+                Me.columnTranProceed.AllowDBNull = false
+                Me.columnAccProceed.AllowDBNull = false
+                Me.columnAccProceed.MaxLength = 20
+                Me.columnTranBuyCapital.AllowDBNull = false
+                Me.columnAccCapital.AllowDBNull = false
+                Me.columnAccCapital.MaxLength = 20
+                Me.columnTranIncome.AllowDBNull = false
+                Me.columnAccTI.AllowDBNull = false
+                Me.columnAccTI.MaxLength = 20
+                Me.columnTranGains.AllowDBNull = false
+                Me.columnAccGain.AllowDBNull = false
+                Me.columnAccGain.MaxLength = 20
+                Me.columnTranAmortAccre.AllowDBNull = false
+                Me.columnAccAmortAccre.AllowDBNull = false
+                Me.columnAccAmortAccre.MaxLength = 20
+                Me.columnTranExpenses.AllowDBNull = false
+                Me.columnAccExpenses.AllowDBNull = false
+                Me.columnAccExpenses.MaxLength = 20
+                Me.columnTranFXGnL.AllowDBNull = false
+                Me.columnAccFXGnL.AllowDBNull = false
+                Me.columnAccFXGnL.MaxLength = 20
+                Me.columnMarriedDeal.AllowDBNull = false
+                Me.columnMarriedDeal.MaxLength = 3
+                Me.columnBrokerageFee.AllowDBNull = false
+                Me.columnClearingFee.AllowDBNull = false
+                Me.columnStampDuty.AllowDBNull = false
+                Me.columnCustodianFeeCC.AllowDBNull = false
+                Me.columnCustodianFeeFC.AllowDBNull = false
+                Me.columnCustodianCode.AllowDBNull = false
+                Me.columnCustodianCode.MaxLength = 20
+                Me.columnCustDebitGL.AllowDBNull = false
+                Me.columnCustDebitGL.MaxLength = 20
+                Me.columnCustCreditGL.AllowDBNull = false
+                Me.columnCustCreditGL.MaxLength = 20
+                Me.columnCustSettleID.AllowDBNull = false
+                Me.columnCustSettleID.MaxLength = 19
+                Me.columnCustCurrency.AllowDBNull = false
+                Me.columnCustCurrency.MaxLength = 3
+                Me.columnSettFlag.AllowDBNull = false
+                Me.columnReversalFlag.AllowDBNull = false
+                Me.columnTrialBalanceRef.AllowDBNull = false
+                Me.columnTrialBalanceRef.MaxLength = 6
+                Me.columnCapProcDate.AllowDBNull = false
+                Me.columnProcessDate.AllowDBNull = false
+                Me.columnDealerKeyInDate.AllowDBNull = false
+                Me.columnDealerKeyInBy.AllowDBNull = false
+                Me.columnDealerKeyInBy.MaxLength = 20
+                Me.columnKeyInDate.AllowDBNull = false
+                Me.columnKeyInBy.AllowDBNull = false
+                Me.columnKeyInBy.MaxLength = 20
+                ' FundName and the descriptive columns after it get a length limit but no
+                ' AllowDBNull = false. Of these, only PurchaseDate and RevDate are required. This
+                ' lets such values be missing from incoming rows.
+                Me.columnFundName.MaxLength = 350
+                Me.columnStockCurrency.MaxLength = 3
+                Me.columnStockName.MaxLength = 50
+                Me.columnFundCurrency.MaxLength = 3
+                Me.columnDescription.MaxLength = 70
+                Me.columnCPName.MaxLength = 150
+                Me.columnqCountry.MaxLength = 2
+                Me.columnqAssetClass.MaxLength = 10
+                Me.columnqManagerCode.MaxLength = 15
+                ' PurchaseDate is required, even though it sits among optional columns.
+                Me.columnPurchaseDate.AllowDBNull = false
+                Me.columnCshTypeDesc.MaxLength = 50
+                ' RevDate is required as well, so a row needs a date here even when it was not
+                ' reversed.
+                Me.columnRevDate.AllowDBNull = false
+                Me.columnqIssuerCode.MaxLength = 20
+                Me.columnCrossTrade.AllowDBNull = false
+                Me.columnTranSCControl.AllowDBNull = false
+                ' AccSCControl and qBankAccNo are required, and each allows at most 20 characters.
+                Me.columnAccSCControl.AllowDBNull = false
+                Me.columnAccSCControl.MaxLength = 20
+                Me.columnqBankAccNo.AllowDBNull = false
+                Me.columnqBankAccNo.MaxLength = 20
+                Me.columnTranPreAcq.AllowDBNull = false
+                Me.columnAccPreAcq.AllowDBNull = false
+                Me.columnAccPreAcq.MaxLength = 20
+                Me.columnVAT.AllowDBNull = false
+                Me.columnGSTRevCharge.AllowDBNull = false
+                Me.columnKLSESectorName.MaxLength = 150
+                Me.columnInternalSectorName.MaxLength = 150
+            End Sub
+            
+            ''' <summary>
+            ''' Returns a new row that has the table's schema but is not yet in Rows. It must be
+            ''' passed to Rows.Add before it counts, and the required-column and primary-key checks
+            ''' run at that point.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function Newv_LorvoVexPositionTrnRow() As v_LorvoVexPositionTrnRow
+                ' NewRow builds the row through NewRowFromBuilder below. The cast holds only as
+                ' long as that method returns this row type; otherwise it throws
+                ' InvalidCastException.
+                Return CType(Me.NewRow,v_LorvoVexPositionTrnRow)
+            End Function
+            
+            ''' <summary>
+            ''' The base table calls this whenever it creates a row, including rows loaded from
+            ''' data. That is what makes every row in the table the typed row class.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                Return New v_LorvoVexPositionTrnRow(builder)
+            End Function
+            
+            ''' <summary>
+            ''' Must name the same class that NewRowFromBuilder creates, or the base table's row
+            ''' handling will not match the rows it holds.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                Return GetType(v_LorvoVexPositionTrnRow)
+            End Function
+            
+            ''' <summary>
+            ''' The base handler runs first, so plain RowChanged subscribers hear about a change
+            ''' before typed subscribers do.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowChanged(e)
+                ' Checks whether anyone has subscribed before building the event arguments, so no
+                ' wrapper object is created when nobody listens. The row is cast to the typed
+                ' class so handlers can read columns without casting.
+                If (Not (Me.v_LorvoVexPositionTrnRowChangedEvent) Is Nothing) Then
+                    RaiseEvent v_LorvoVexPositionTrnRowChanged(Me, New v_LorvoVexPositionTrnRowChangeEvent(CType(e.Row,v_LorvoVexPositionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            ''' <summary>
+            ''' Raised before a change is committed, while the row still shows the values being
+            ''' proposed.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowChanging(e)
+                If (Not (Me.v_LorvoVexPositionTrnRowChangingEvent) Is Nothing) Then
+                    RaiseEvent v_LorvoVexPositionTrnRowChanging(Me, New v_LorvoVexPositionTrnRowChangeEvent(CType(e.Row,v_LorvoVexPositionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            ''' <summary>
+            ''' By the time this runs, the row is in the Deleted state. Reading its current column
+            ''' values throws DeletedRowInaccessibleException, so handlers must read
+            ''' DataRowVersion.Original instead.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleted(e)
+                If (Not (Me.v_LorvoVexPositionTrnRowDeletedEvent) Is Nothing) Then
+                    RaiseEvent v_LorvoVexPositionTrnRowDeleted(Me, New v_LorvoVexPositionTrnRowChangeEvent(CType(e.Row,v_LorvoVexPositionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            ''' <summary>
+            ''' Raised before the row is marked deleted, so its current values can still be read
+            ''' here.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleting(e)
+                If (Not (Me.v_LorvoVexPositionTrnRowDeletingEvent) Is Nothing) Then
+                    RaiseEvent v_LorvoVexPositionTrnRowDeleting(Me, New v_LorvoVexPositionTrnRowChangeEvent(CType(e.Row,v_LorvoVexPositionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            ''' <summary>
+            ''' Rows.Remove takes the row out of the table completely, instead of marking it
+            ''' Deleted. A later update will therefore not see a deletion to send. The row must
+            ''' belong to this table, or the call throws. The deleting and deleted events above
+            ''' still fire.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub Removev_LorvoVexPositionTrnRow(ByVal row As v_LorvoVexPositionTrnRow)
+                Me.Rows.Remove(row)
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,543 @@
+Imports System.Xml.Serialization
+
+Namespace RS_ExcelReport
+Partial Public Class DsProGenBo
+    Inherits DataSet
+    
+    Partial Public Class pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable
+        Inherits TypedTableBase(Of pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        
+        ''' <summary>
+        ''' This method builds, fills and adds a row in one call, with one parameter for each column
+        ''' in column order. Any exception from the constraints escapes from here, and the row is
+        ''' not added.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow( _
+                    ByVal qMasterFlag As Integer,  _
+                    ByVal HistoryDate As Date,  _
+                    ByVal qMasterID As String,  _
+                    ByVal qProductType As String,  _
+                    ByVal PurchaseDate As Date,  _
+                    ByVal MarketValueDate As Date,  _
+                    ByVal MaturityDate As Date,  _
+                    ByVal qFundCode As String,  _
+                    ByVal qStockCode As String,  _
+                    ByVal ParcelID As String,  _
+                    ByVal UnitFaceValue As Decimal,  _
+                    ByVal CostSC As Decimal,  _
+                    ByVal CostFC As Decimal,  _
+                    ByVal DevCostFC As Decimal,  _
+                    ByVal Status As String,  _
+                    ByVal BookValue As Decimal,  _
+                    ByVal BookValue1Int As Decimal,  _
+                    ByVal MarketValueSC As Decimal,  _
+                    ByVal MarketValueFC As Decimal,  _
+                    ByVal RefMarketValueFC As Decimal,  _
+                    ByVal LastMarketValue As Decimal,  _
+                    ByVal ExchgRate As Double,  _
+                    ByVal UnrealisedGainsStock As Decimal,  _
+                    ByVal DRGainsStock As String,  _
+                    ByVal CRGainsStock As String,  _
+                    ByVal UnrealisedGainsExchg As Decimal,  _
+                    ByVal DRGainsExchg As String,  _
+                    ByVal CRGainsExchg As String,  _
+                    ByVal ValGains As Decimal,  _
+                    ByVal CheckValReturn As Double,  _
+                    ByVal Ratio As Double,  _
+                    ByVal PriceCurr As Double,  _
+                    ByVal PurchaseYTM As Double,  _
+                    ByVal ValueYTM As Double,  _
+                    ByVal AccruedInterest As Decimal,  _
+                    ByVal DRAccruedInt As String,  _
+                    ByVal CRAccruedInt As String,  _
+                    ByVal AmortAccreation As Decimal,  _
+                    ByVal DRAmortAccre As String,  _
+                    ByVal CRAmortAccre As String,  _
+                    ByVal Diminution As Decimal,  _
+                    ByVal DRDiminution As String,  _
+                    ByVal CRDiminution As String,  _
+                    ByVal qBankAccNo As String,  _
+                    ByVal qIntSector As Short,  _
+                    ByVal qRank As Double,  _
+                    ByVal Board As String,  _
+                    ByVal CloseCycle As Integer,  _
+                    ByVal LCD As Date,  _
+                    ByVal NCD As Date,  _
+                    ByVal BndCalc_c As Double,  _
+                    ByVal ExFaceValue As Decimal,  _
+                    ByVal ExPreAcq As Decimal,  _
+                    ByVal ExPreAcqSC As Decimal,  _
+                    ByVal PreAcqSC As Decimal,  _
+                    ByVal TestValue As Decimal,  _
+                    ByVal vaHedgeTagKey As String,  _
+                    ByVal iMultiEvtFlag As Integer,  _
+                    ByVal fPriceMultiple As Double,  _
+                    ByVal fRefPrice As Double,  _
+                    ByVal iDelta As Short,  _
+                    ByVal ValFlag As Integer,  _
+                    ByVal Duration As Double,  _
+                    ByVal MaturityProfit As Decimal,  _
+                    ByVal StockCurrency As String,  _
+                    ByVal qCPCode As String,  _
+                    ByVal qCurrencyPair As String,  _
+                    ByVal qDerType As String,  _
+                    ByVal FixingPrice As Double,  _
+                    ByVal iCalcMethod As Short,  _
+                    ByVal ValCode As String,  _
+                    ByVal ReferenceNo As String,  _
+                    ByVal qVoucherID As String) As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+            ' NewRow goes through NewRowFromBuilder, which always creates the typed row class, so
+            ' this cast cannot fail. The row is detached until it is added below.
+            Dim rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow = CType(Me.NewRow,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+            ' Values are matched to columns by position, not by name, so this array must follow
+            ' the column order built in InitClass exactly. Many neighbouring columns share a type,
+            ' such as the DR and CR ledger code pairs, the Decimal amounts and the Double rates.
+            ' Swapping two of them compiles and loads without error but puts values in the wrong
+            ' column. The array holds 73 values, one per column.
+            Dim columnValuesArray() As Object = New Object() {qMasterFlag, HistoryDate, qMasterID, qProductType, PurchaseDate, MarketValueDate, MaturityDate, qFundCode, qStockCode, ParcelID, UnitFaceValue, CostSC, CostFC, DevCostFC, Status, BookValue, BookValue1Int, MarketValueSC, MarketValueFC, RefMarketValueFC, LastMarketValue, ExchgRate, UnrealisedGainsStock, DRGainsStock, CRGainsStock, UnrealisedGainsExchg, DRGainsExchg, CRGainsExchg, ValGains, CheckValReturn, Ratio, PriceCurr, PurchaseYTM, ValueYTM, AccruedInterest, DRAccruedInt, CRAccruedInt, AmortAccreation, DRAmortAccre, CRAmortAccre, Diminution, DRDiminution, CRDiminution, qBankAccNo, qIntSector, qRank, Board, CloseCycle, LCD, NCD, BndCalc_c, ExFaceValue, ExPreAcq, ExPreAcqSC, PreAcqSC, TestValue, vaHedgeTagKey, iMultiEvtFlag, fPriceMultiple, fRefPrice, iDelta, ValFlag, Duration, MaturityProfit, StockCurrency, qCPCode, qCurrencyPair, qDerType, FixingPrice, iCalcMethod, ValCode, ReferenceNo, qVoucherID}
+            ' A Nothing string in the array leaves its column at its default, DBNull. Most string
+            ' columns here disallow DBNull, so such a row is rejected when it is added. Value-type
+            ' parameters cannot be Nothing, so every numeric and date column always receives a
+            ' value through this method.
+            rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow.ItemArray = columnValuesArray
+            ' Rows.Add is where the constraints are checked: the unique key, AllowDBNull and
+            ' MaxLength. If it throws, the row stays detached and the table is unchanged. On
+            ' success it raises RowChanged, which reaches OnRowChanged below.
+            Me.Rows.Add(rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+            Return rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByqMasterFlagHistoryDateqMasterID(ByVal qMasterFlag As Integer, ByVal HistoryDate As Date, ByVal qMasterID As String) As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+            ' The key values must be given in constraint order: qMasterFlag, HistoryDate,
+            ' qMasterID. HistoryDate is compared including its time part, so a date carrying a
+            ' time of day does not match a midnight value. The result is Nothing when no row has
+            ' this key.
+            Return CType(Me.Rows.Find(New Object() {qMasterFlag, HistoryDate, qMasterID}),pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As DataTable
+            ' The base Clone copies the schema through CreateInstance, so the clone is already
+            ' this typed class.
+            Dim cln As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable = CType(MyBase.Clone,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable)
+            ' The column fields are read again by name from the clone's own Columns collection.
+            ' This way the clone's typed accessors use the clone's columns rather than those of
+            ' this table.
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As DataTable
+            ' Clone uses this to create the copy, so copies of the table keep the typed class and
+            ' its typed members.
+            Return New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable()
+        End Function
+        
+        ''' <summary>
+        ''' Each field is looked up by column name, so these names must match the ones created in
+        ''' InitClass. A name that is not found leaves its field as Nothing.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnqMasterFlag = MyBase.Columns("qMasterFlag")
+            Me.columnHistoryDate = MyBase.Columns("HistoryDate")
+            Me.columnqMasterID = MyBase.Columns("qMasterID")
+            Me.columnqProductType = MyBase.Columns("qProductType")
+            Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+            Me.columnMarketValueDate = MyBase.Columns("MarketValueDate")
+            Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+            Me.columnqFundCode = MyBase.Columns("qFundCode")
+            Me.columnqStockCode = MyBase.Columns("qStockCode")
+            Me.columnParcelID = MyBase.Columns("ParcelID")
+            Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+            Me.columnCostSC = MyBase.Columns("CostSC")
+            Me.columnCostFC = MyBase.Columns("CostFC")
+            Me.columnDevCostFC = MyBase.Columns("DevCostFC")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnBookValue = MyBase.Columns("BookValue")
+            Me.columnBookValue1Int = MyBase.Columns("BookValue1Int")
+            Me.columnMarketValueSC = MyBase.Columns("MarketValueSC")
+            Me.columnMarketValueFC = MyBase.Columns("MarketValueFC")
+            Me.columnRefMarketValueFC = MyBase.Columns("RefMarketValueFC")
+            Me.columnLastMarketValue = MyBase.Columns("LastMarketValue")
+            Me.columnExchgRate = MyBase.Columns("ExchgRate")
+            Me.columnUnrealisedGainsStock = MyBase.Columns("UnrealisedGainsStock")
+            Me.columnDRGainsStock = MyBase.Columns("DRGainsStock")
+            Me.columnCRGainsStock = MyBase.Columns("CRGainsStock")
+            Me.columnUnrealisedGainsExchg = MyBase.Columns("UnrealisedGainsExchg")
+            Me.columnDRGainsExchg = MyBase.Columns("DRGainsExchg")
+            Me.columnCRGainsExchg = MyBase.Columns("CRGainsExchg")
+            Me.columnValGains = MyBase.Columns("ValGains")
+            Me.columnCheckValReturn = MyBase.Columns("CheckValReturn")
+            Me.columnRatio = MyBase.Columns("Ratio")
+            Me.columnPriceCurr = MyBase.Columns("PriceCurr")
+            Me.columnPurchaseYTM = MyBase.Columns("PurchaseYTM")
+            Me.columnValueYTM = MyBase.Columns("ValueYTM")
+            Me.columnAccruedInterest = MyBase.Columns("AccruedInterest")
+            Me.columnDRAccruedInt = MyBase.Columns("DRAccruedInt")
+            Me.columnCRAccruedInt = MyBase.Columns("CRAccruedInt")
+            Me.columnAmortAccreation = MyBase.Columns("AmortAccreation")
+            Me.columnDRAmortAccre = MyBase.Columns("DRAmortAccre")
+            Me.columnCRAmortAccre = MyBase.Columns("CRAmortAccre")
+            Me.columnDiminution = MyBase.Columns("Diminution")
+            Me.columnDRDiminution = MyBase.Columns("DRDiminution")
+            Me.columnCRDiminution = MyBase.Columns("CRDiminution")
+            Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+            Me.columnqIntSector = MyBase.Columns("qIntSector")
+            Me.columnqRank = MyBase.Columns("qRank")
+            Me.columnBoard = MyBase.Columns("Board")
+            Me.columnCloseCycle = MyBase.Columns("CloseCycle")
+            Me.columnLCD = MyBase.Columns("LCD")
+            Me.columnNCD = MyBase.Columns("NCD")
+            Me.columnBndCalc_c = MyBase.Columns("BndCalc_c")
+            Me.columnExFaceValue = MyBase.Columns("ExFaceValue")
+            Me.columnExPreAcq = MyBase.Columns("ExPreAcq")
+            Me.columnExPreAcqSC = MyBase.Columns("ExPreAcqSC")
+            Me.columnPreAcqSC = MyBase.Columns("PreAcqSC")
+            Me.columnTestValue = MyBase.Columns("TestValue")
+            Me.columnvaHedgeTagKey = MyBase.Columns("vaHedgeTagKey")
+            Me.columniMultiEvtFlag = MyBase.Columns("iMultiEvtFlag")
+            Me.columnfPriceMultiple = MyBase.Columns("fPriceMultiple")
+            Me.columnfRefPrice = MyBase.Columns("fRefPrice")
+            Me.columniDelta = MyBase.Columns("iDelta")
+            Me.columnValFlag = MyBase.Columns("ValFlag")
+            Me.columnDuration = MyBase.Columns("Duration")
+            Me.columnMaturityProfit = MyBase.Columns("MaturityProfit")
+            Me.columnStockCurrency = MyBase.Columns("StockCurrency")
+            Me.columnqCPCode = MyBase.Columns("qCPCode")
+            Me.columnqCurrencyPair = MyBase.Columns("qCurrencyPair")
+            Me.columnqDerType = MyBase.Columns("qDerType")
+            Me.columnFixingPrice = MyBase.Columns("FixingPrice")
+            Me.columniCalcMethod = MyBase.Columns("iCalcMethod")
+            Me.columnValCode = MyBase.Columns("ValCode")
+            Me.columnReferenceNo = MyBase.Columns("ReferenceNo")
+            Me.columnqVoucherID = MyBase.Columns("qVoucherID")
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            ' The order of Columns.Add calls fixes each column's position. That position is what
+            ' ItemArray and the value array in the Add method depend on. Inserting or moving a
+            ' column here means changing that array to match.
+            Me.columnqMasterFlag = New DataColumn("qMasterFlag", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqMasterFlag)
+            Me.columnHistoryDate = New DataColumn("HistoryDate", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHistoryDate)
+            Me.columnqMasterID = New DataColumn("qMasterID", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqMasterID)
+            Me.columnqProductType = New DataColumn("qProductType", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqProductType)
+            Me.columnPurchaseDate = New DataColumn("PurchaseDate", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseDate)
+            Me.columnMarketValueDate = New DataColumn("MarketValueDate", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueDate)
+            Me.columnMaturityDate = New DataColumn("MaturityDate", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaturityDate)
+            Me.columnqFundCode = New DataColumn("qFundCode", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFundCode)
+            Me.columnqStockCode = New DataColumn("qStockCode", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode)
+            Me.columnParcelID = New DataColumn("ParcelID", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParcelID)
+            Me.columnUnitFaceValue = New DataColumn("UnitFaceValue", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitFaceValue)
+            Me.columnCostSC = New DataColumn("CostSC", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCostSC)
+            Me.columnCostFC = New DataColumn("CostFC", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCostFC)
+            Me.columnDevCostFC = New DataColumn("DevCostFC", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDevCostFC)
+            Me.columnStatus = New DataColumn("Status", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.columnBookValue = New DataColumn("BookValue", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBookValue)
+            Me.columnBookValue1Int = New DataColumn("BookValue1Int", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBookValue1Int)
+            Me.columnMarketValueSC = New DataColumn("MarketValueSC", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueSC)
+            Me.columnMarketValueFC = New DataColumn("MarketValueFC", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueFC)
+            Me.columnRefMarketValueFC = New DataColumn("RefMarketValueFC", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefMarketValueFC)
+            Me.columnLastMarketValue = New DataColumn("LastMarketValue", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastMarketValue)
+            Me.columnExchgRate = New DataColumn("ExchgRate", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExchgRate)
+            Me.columnUnrealisedGainsStock = New DataColumn("UnrealisedGainsStock", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnrealisedGainsStock)
+            Me.columnDRGainsStock = New DataColumn("DRGainsStock", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRGainsStock)
+            Me.columnCRGainsStock = New DataColumn("CRGainsStock", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRGainsStock)
+            Me.columnUnrealisedGainsExchg = New DataColumn("UnrealisedGainsExchg", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnrealisedGainsExchg)
+            Me.columnDRGainsExchg = New DataColumn("DRGainsExchg", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRGainsExchg)
+            Me.columnCRGainsExchg = New DataColumn("CRGainsExchg", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRGainsExchg)
+            Me.columnValGains = New DataColumn("ValGains", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValGains)
+            Me.columnCheckValReturn = New DataColumn("CheckValReturn", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCheckValReturn)
+            Me.columnRatio = New DataColumn("Ratio", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRatio)
+            Me.columnPriceCurr = New DataColumn("PriceCurr", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPriceCurr)
+            Me.columnPurchaseYTM = New DataColumn("PurchaseYTM", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseYTM)
+            Me.columnValueYTM = New DataColumn("ValueYTM", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValueYTM)
+            Me.columnAccruedInterest = New DataColumn("AccruedInterest", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccruedInterest)
+            Me.columnDRAccruedInt = New DataColumn("DRAccruedInt", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRAccruedInt)
+            Me.columnCRAccruedInt = New DataColumn("CRAccruedInt", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRAccruedInt)
+            Me.columnAmortAccreation = New DataColumn("AmortAccreation", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmortAccreation)
+            Me.columnDRAmortAccre = New DataColumn("DRAmortAccre", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRAmortAccre)
+            Me.columnCRAmortAccre = New DataColumn("CRAmortAccre", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRAmortAccre)
+            Me.columnDiminution = New DataColumn("Diminution", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiminution)
+            Me.columnDRDiminution = New DataColumn("DRDiminution", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRDiminution)
+            Me.columnCRDiminution = New DataColumn("CRDiminution", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRDiminution)
+            Me.columnqBankAccNo = New DataColumn("qBankAccNo", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqBankAccNo)
+            Me.columnqIntSector = New DataColumn("qIntSector", GetType(Short), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqIntSector)
+            Me.columnqRank = New DataColumn("qRank", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqRank)
+            Me.columnBoard = New DataColumn("Board", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBoard)
+            Me.columnCloseCycle = New DataColumn("CloseCycle", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCloseCycle)
+            Me.columnLCD = New DataColumn("LCD", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLCD)
+            Me.columnNCD = New DataColumn("NCD", GetType(Date), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNCD)
+            Me.columnBndCalc_c = New DataColumn("BndCalc_c", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBndCalc_c)
+            Me.columnExFaceValue = New DataColumn("ExFaceValue", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExFaceValue)
+            Me.columnExPreAcq = New DataColumn("ExPreAcq", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExPreAcq)
+            Me.columnExPreAcqSC = New DataColumn("ExPreAcqSC", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExPreAcqSC)
+            Me.columnPreAcqSC = New DataColumn("PreAcqSC", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreAcqSC)
+            Me.columnTestValue = New DataColumn("TestValue", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTestValue)
+            Me.columnvaHedgeTagKey = New DataColumn("vaHedgeTagKey", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvaHedgeTagKey)
+            Me.columniMultiEvtFlag = New DataColumn("iMultiEvtFlag", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniMultiEvtFlag)
+            Me.columnfPriceMultiple = New DataColumn("fPriceMultiple", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfPriceMultiple)
+            Me.columnfRefPrice = New DataColumn("fRefPrice", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfRefPrice)
+            Me.columniDelta = New DataColumn("iDelta", GetType(Short), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniDelta)
+            Me.columnValFlag = New DataColumn("ValFlag", GetType(Integer), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValFlag)
+            Me.columnDuration = New DataColumn("Duration", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDuration)
+            Me.columnMaturityProfit = New DataColumn("MaturityProfit", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaturityProfit)
+            Me.columnStockCurrency = New DataColumn("StockCurrency", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockCurrency)
+            Me.columnqCPCode = New DataColumn("qCPCode", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCPCode)
+            Me.columnqCurrencyPair = New DataColumn("qCurrencyPair", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCurrencyPair)
+            Me.columnqDerType = New DataColumn("qDerType", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqDerType)
+            Me.columnFixingPrice = New DataColumn("FixingPrice", GetType(Double), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFixingPrice)
+            Me.columniCalcMethod = New DataColumn("iCalcMethod", GetType(Short), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniCalcMethod)
+            Me.columnValCode = New DataColumn("ValCode", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValCode)
+            Me.columnReferenceNo = New DataColumn("ReferenceNo", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReferenceNo)
+            Me.columnqVoucherID = New DataColumn("qVoucherID", GetType(String), Nothing, System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqVoucherID)
+            ' The final True makes this three-part key the table's primary key, which Rows.Find
+            ' relies on. Adding a second row with the same qMasterFlag, HistoryDate and qMasterID
+            ' throws a ConstraintException. A row whose qMasterID differs only in content, such as
+            ' an extra trailing space, counts as a different key.
+            Me.Constraints.Add(New UniqueConstraint("Constraint1", New DataColumn() {Me.columnqMasterFlag, Me.columnHistoryDate, Me.columnqMasterID}, true))
+            ' Every column set to AllowDBNull False rejects a row holding DBNull in it when the
+            ' row is added.
+            Me.columnqMasterFlag.AllowDBNull = false
+            Me.columnHistoryDate.AllowDBNull = false
+            Me.columnqMasterID.AllowDBNull = false
+            ' A string longer than MaxLength is refused when it is assigned to the column. For
+            ' example, a 27-character qMasterID fails here, while 26 characters is accepted.
+            Me.columnqMasterID.MaxLength = 26
+            Me.columnqProductType.AllowDBNull = false
+            Me.columnqProductType.MaxLength = 3
+            Me.columnPurchaseDate.AllowDBNull = false
+            Me.columnMarketValueDate.AllowDBNull = false
+            Me.columnMaturityDate.AllowDBNull = false
+            Me.columnqFundCode.AllowDBNull = false
+            Me.columnqFundCode.MaxLength = 15
+            Me.columnqStockCode.AllowDBNull = false
+            Me.columnqStockCode.MaxLength = 50
+            Me.columnParcelID.AllowDBNull = false
+            Me.columnParcelID.MaxLength = 50
+            Me.columnUnitFaceValue.AllowDBNull = false
+            Me.columnCostSC.AllowDBNull = false
+            Me.columnCostFC.AllowDBNull = false
+            Me.columnDevCostFC.AllowDBNull = false
+            Me.columnStatus.AllowDBNull = false
+            ' Status holds at most one character, so a multi-letter status code is refused.
+            Me.columnStatus.MaxLength = 1
+            Me.columnBookValue.AllowDBNull = false
+            Me.columnBookValue1Int.AllowDBNull = false
+            Me.columnMarketValueSC.AllowDBNull = false
+            Me.columnMarketValueFC.AllowDBNull = false
+            Me.columnRefMarketValueFC.AllowDBNull = false
+            Me.columnLastMarketValue.AllowDBNull = false
+            Me.columnExchgRate.AllowDBNull = false
+            Me.columnUnrealisedGainsStock.AllowDBNull = false
+            Me.columnDRGainsStock.AllowDBNull = false
+            Me.columnDRGainsStock.MaxLength = 20
+            Me.columnCRGainsStock.AllowDBNull = false
+            Me.columnCRGainsStock.MaxLength = 20
+            Me.columnUnrealisedGainsExchg.AllowDBNull = false
+            Me.columnDRGainsExchg.AllowDBNull = false
+            Me.columnDRGainsExchg.MaxLength = 20
+            Me.columnCRGainsExchg.AllowDBNull = false
+            Me.columnCRGainsExchg.MaxLength = 20
+            Me.columnValGains.AllowDBNull = false
+            Me.columnCheckValReturn.AllowDBNull = false
+            Me.columnRatio.AllowDBNull = false
+            Me.columnPriceCurr.AllowDBNull = false
+            Me.columnPurchaseYTM.AllowDBNull = false
+            Me.columnValueYTM.AllowDBNull = false
+            Me.columnDRAccruedInt.AllowDBNull = false
+            Me.columnDRAccruedInt.MaxLength = 20
+            Me.columnCRAccruedInt.AllowDBNull = false
+            Me.columnCRAccruedInt.MaxLength = 20
+            Me.columnDRAmortAccre.AllowDBNull = false
+            Me.columnDRAmortAccre.MaxLength = 20
+            Me.columnCRAmortAccre.AllowDBNull = false
+            Me.columnCRAmortAccre.MaxLength = 20
+            Me.columnDiminution.AllowDBNull = false
+            Me.columnDRDiminution.AllowDBNull = false
+            Me.columnDRDiminution.MaxLength = 20
+            Me.columnCRDiminution.AllowDBNull = false
+            Me.columnCRDiminution.MaxLength = 20
+            Me.columnqBankAccNo.AllowDBNull = false
+            ' qBankAccNo is limited to 20 characters, the same length as the DR and CR ledger code
+            ' columns above.
+            Me.columnqBankAccNo.MaxLength = 20
+            Me.columnqIntSector.AllowDBNull = false
+            Me.columnqRank.AllowDBNull = false
+            Me.columnBoard.AllowDBNull = false
+            ' Board is limited to two characters.
+            Me.columnBoard.MaxLength = 2
+            Me.columnCloseCycle.AllowDBNull = false
+            Me.columnLCD.AllowDBNull = false
+            Me.columnNCD.AllowDBNull = false
+            Me.columnBndCalc_c.AllowDBNull = false
+            Me.columnExFaceValue.AllowDBNull = false
+            Me.columnExPreAcq.AllowDBNull = false
+            Me.columnExPreAcqSC.AllowDBNull = false
+            Me.columnPreAcqSC.AllowDBNull = false
+            Me.columnTestValue.AllowDBNull = false
+            Me.columnvaHedgeTagKey.AllowDBNull = false
+            ' vaHedgeTagKey disallows DBNull, so a position with no hedge tag needs an actual
+            ' string value, not Nothing.
+            Me.columnvaHedgeTagKey.MaxLength = 30
+            Me.columniMultiEvtFlag.AllowDBNull = false
+            Me.columnfPriceMultiple.AllowDBNull = false
+            Me.columnfRefPrice.AllowDBNull = false
+            Me.columniDelta.AllowDBNull = false
+            Me.columnValFlag.AllowDBNull = false
+            Me.columnDuration.AllowDBNull = false
+            Me.columnMaturityProfit.AllowDBNull = false
+            ' From StockCurrency onward, AllowDBNull is left at its default of True, so these
+            ' columns may hold DBNull. AccruedInterest and AmortAccreation are also absent from
+            ' the AllowDBNull list above and accept DBNull too. Callers reading these through
+            ' typed accessors should check for null first.
+            Me.columnStockCurrency.MaxLength = 3
+            Me.columnqCPCode.MaxLength = 20
+            ' Once a row is in the table, assigning to a ReadOnly column throws. This applies to
+            ' qCurrencyPair, FixingPrice, ValCode, ReferenceNo and qVoucherID, so their values
+            ' have to be present when the row is built or loaded.
+            Me.columnqCurrencyPair.ReadOnly = true
+            ' qCurrencyPair holds at most 7 characters.
+            Me.columnqCurrencyPair.MaxLength = 7
+            Me.columnqDerType.MaxLength = 3
+            Me.columnFixingPrice.ReadOnly = true
+            Me.columnValCode.ReadOnly = true
+            Me.columnValCode.MaxLength = 50
+            Me.columnReferenceNo.ReadOnly = true
+            Me.columnReferenceNo.MaxLength = 20
+            Me.columnqVoucherID.ReadOnly = true
+            ' qVoucherID holds at most 40 characters.
+            Me.columnqVoucherID.MaxLength = 40
+        End Sub
+        
+        ''' <summary>
+        ''' The returned row is detached. It does not appear in Rows, and is not checked against the
+        ''' key or null rules, until it is passed to Rows.Add.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow() As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+            ' The cast holds for the same reason as in the Add method. NewRowFromBuilder only
+            ' creates the typed row class.
+            Return CType(Me.NewRow,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        End Function
+        
+        ''' <summary>
+        ''' Overriding this makes every row the table creates an instance of the typed row class.
+        ''' That includes rows from NewRow and rows created while loading.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
+            Return New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow(builder)
+        End Function
+        
+        ''' <summary>
+        ''' This reports the typed row class to the base DataTable, so row arrays it creates hold
+        ''' typed rows.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As System.Type
+            Return GetType(pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As DataRowChangeEventArgs)
+            ' The base call runs first, so handlers on the plain DataTable RowChanged event see
+            ' the change before handlers on the typed event.
+            MyBase.OnRowChanged(e)
+            ' e.Row always comes from this table, and the table only creates the typed row class,
+            ' so the cast holds. e.Action passes through unchanged, so handlers can tell an add
+            ' from a change or a delete.
+            RaiseEvent pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRowChanged(Me, New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow), e.Action))
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,556 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Data
+
+Namespace RS_GarleNo
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable
+            Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+            
+            ''' <summary>
+            ''' Builds, fills and adds one row in a single call. The parameters follow the column
+            ''' order from InitClass exactly. If any null, length or uniqueness rule below is
+            ''' broken, the call throws instead of returning, and the table is left without the row.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow( _
+                        ByVal qMasterFlag As Integer,  _
+                        ByVal HistoryDate As Date,  _
+                        ByVal qMasterID As String,  _
+                        ByVal qProductType As String,  _
+                        ByVal PurchaseDate As Date,  _
+                        ByVal MarketValueDate As Date,  _
+                        ByVal MaturityDate As Date,  _
+                        ByVal qFundCode As String,  _
+                        ByVal qStockCode As String,  _
+                        ByVal ParcelID As String,  _
+                        ByVal UnitFaceValue As Decimal,  _
+                        ByVal CostSC As Decimal,  _
+                        ByVal CostFC As Decimal,  _
+                        ByVal DevCostFC As Decimal,  _
+                        ByVal Status As String,  _
+                        ByVal BookValue As Decimal,  _
+                        ByVal BookValue1Int As Decimal,  _
+                        ByVal MarketValueSC As Decimal,  _
+                        ByVal MarketValueFC As Decimal,  _
+                        ByVal RefMarketValueFC As Decimal,  _
+                        ByVal LastMarketValue As Decimal,  _
+                        ByVal ExchgRate As Double,  _
+                        ByVal UnrealisedGainsStock As Decimal,  _
+                        ByVal DRGainsStock As String,  _
+                        ByVal CRGainsStock As String,  _
+                        ByVal UnrealisedGainsExchg As Decimal,  _
+                        ByVal DRGainsExchg As String,  _
+                        ByVal CRGainsExchg As String,  _
+                        ByVal ValGains As Decimal,  _
+                        ByVal CheckValReturn As Double,  _
+                        ByVal Ratio As Double,  _
+                        ByVal PriceCurr As Double,  _
+                        ByVal PurchaseYTM As Double,  _
+                        ByVal ValueYTM As Double,  _
+                        ByVal AccruedInterest As Decimal,  _
+                        ByVal DRAccruedInt As String,  _
+                        ByVal CRAccruedInt As String,  _
+                        ByVal AmortAccreation As Decimal,  _
+                        ByVal DRAmortAccre As String,  _
+                        ByVal CRAmortAccre As String,  _
+                        ByVal Diminution As Decimal,  _
+                        ByVal DRDiminution As String,  _
+                        ByVal CRDiminution As String,  _
+                        ByVal qBankAccNo As String,  _
+                        ByVal qIntSector As Short,  _
+                        ByVal qRank As Double,  _
+                        ByVal Board As String,  _
+                        ByVal CloseCycle As Integer,  _
+                        ByVal LCD As Date,  _
+                        ByVal NCD As Date,  _
+                        ByVal BndCalc_c As Double,  _
+                        ByVal ExFaceValue As Decimal,  _
+                        ByVal ExPreAcq As Decimal,  _
+                        ByVal ExPreAcqSC As Decimal,  _
+                        ByVal PreAcqSC As Decimal,  _
+                        ByVal TestValue As Decimal,  _
+                        ByVal vaHedgeTagKey As String,  _
+                        ByVal iMultiEvtFlag As Integer,  _
+                        ByVal fPriceMultiple As Double,  _
+                        ByVal fRefPrice As Double,  _
+                        ByVal iDelta As Short,  _
+                        ByVal ValFlag As Integer,  _
+                        ByVal Duration As Double,  _
+                        ByVal MaturityProfit As Decimal,  _
+                        ByVal StockCurrency As String,  _
+                        ByVal qCPCode As String,  _
+                        ByVal qCurrencyPair As String,  _
+                        ByVal qDerType As String,  _
+                        ByVal FixingPrice As Double,  _
+                        ByVal iCalcMethod As Short,  _
+                        ByVal ValCode As String,  _
+                        ByVal ReferenceNo As String,  _
+                        ByVal qVoucherID As String) As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+                ' NewRow creates rows through NewRowFromBuilder, so this cast holds as long as
+                ' that override returns this row class.
+                Dim rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow = CType(Me.NewRow,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+                ' The array is positional: element n goes into the nth column added in InitClass,
+                ' 73 columns in all. If a column is added, removed or moved there, this list and
+                ' the parameter list must change the same way. Otherwise values land in the wrong
+                ' column or fail conversion to that column's type. A Nothing string element counts
+                ' as "no value given", so that column keeps its default of DBNull.
+                Dim columnValuesArray() As Object = New Object() {qMasterFlag, HistoryDate, qMasterID, qProductType, PurchaseDate, MarketValueDate, MaturityDate, qFundCode, qStockCode, ParcelID, UnitFaceValue, CostSC, CostFC, DevCostFC, Status, BookValue, BookValue1Int, MarketValueSC, MarketValueFC, RefMarketValueFC, LastMarketValue, ExchgRate, UnrealisedGainsStock, DRGainsStock, CRGainsStock, UnrealisedGainsExchg, DRGainsExchg, CRGainsExchg, ValGains, CheckValReturn, Ratio, PriceCurr, PurchaseYTM, ValueYTM, AccruedInterest, DRAccruedInt, CRAccruedInt, AmortAccreation, DRAmortAccre, CRAmortAccre, Diminution, DRDiminution, CRDiminution, qBankAccNo, qIntSector, qRank, Board, CloseCycle, LCD, NCD, BndCalc_c, ExFaceValue, ExPreAcq, ExPreAcqSC, PreAcqSC, TestValue, vaHedgeTagKey, iMultiEvtFlag, fPriceMultiple, fRefPrice, iDelta, ValFlag, Duration, MaturityProfit, StockCurrency, qCPCode, qCurrencyPair, qDerType, FixingPrice, iCalcMethod, ValCode, ReferenceNo, qVoucherID}
+                ' Values are set while the row is still detached. That is why the read-only
+                ' columns qCurrencyPair, FixingPrice, ValCode, ReferenceNo and qVoucherID can be
+                ' filled here; once the row belongs to the table, they refuse new values. A string
+                ' longer than its column's MaxLength raises an exception rather than being cut
+                ' short.
+                rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow.ItemArray = columnValuesArray
+                ' The table's constraints are checked when the row joins the table. A second row
+                ' with the same qMasterFlag, HistoryDate and qMasterID throws ConstraintException.
+                ' A non-nullable column still holding DBNull, for example from a Nothing string,
+                ' throws NoNullAllowedException. In either case the row is not added and nothing
+                ' is returned.
+                Me.Rows.Add(rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+                Return rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+            End Function
+            
+            ''' <summary>
+            ''' Fetches one row by its full three-part primary key. A caller holding only part of
+            ''' the key cannot use this and has to filter the rows instead.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByqMasterFlagHistoryDateqMasterID(ByVal qMasterFlag As Integer, ByVal HistoryDate As Date, ByVal qMasterID As String) As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+                ' Key values must be given in key order: flag, date, then ID. No match returns
+                ' Nothing rather than throwing. HistoryDate is compared as a whole Date value, so
+                ' a time of day that differs from the stored one misses the row.
+                Return CType(Me.Rows.Find(New Object() {qMasterFlag, HistoryDate, qMasterID}),pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                Dim cln As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable = CType(MyBase.Clone,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable)
+                ' The base Clone creates the new table through CreateInstance and copies the
+                ' schema but not the rows. This call makes the clone's column fields refer to the
+                ' clone's own columns, so typed access on the clone never reaches this table.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            ''' <summary>
+            ''' The base Clone and Copy both go through this method, so they return this typed table
+            ''' rather than a plain DataTable, and the cast in Clone succeeds.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                Return New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable()
+            End Function
+            
+            ''' <summary>
+            ''' Points every column field at the column of the same name in this instance's own
+            ''' Columns collection. A name that is not found leaves its field Nothing, so a column
+            ''' rename has to be made here and in InitClass together.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                Me.columnqMasterFlag = MyBase.Columns("qMasterFlag")
+                Me.columnHistoryDate = MyBase.Columns("HistoryDate")
+                Me.columnqMasterID = MyBase.Columns("qMasterID")
+                Me.columnqProductType = MyBase.Columns("qProductType")
+                Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+                Me.columnMarketValueDate = MyBase.Columns("MarketValueDate")
+                Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnqStockCode = MyBase.Columns("qStockCode")
+                Me.columnParcelID = MyBase.Columns("ParcelID")
+                Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+                Me.columnCostSC = MyBase.Columns("CostSC")
+                Me.columnCostFC = MyBase.Columns("CostFC")
+                Me.columnDevCostFC = MyBase.Columns("DevCostFC")
+                Me.columnStatus = MyBase.Columns("Status")
+                Me.columnBookValue = MyBase.Columns("BookValue")
+                Me.columnBookValue1Int = MyBase.Columns("BookValue1Int")
+                Me.columnMarketValueSC = MyBase.Columns("MarketValueSC")
+                Me.columnMarketValueFC = MyBase.Columns("MarketValueFC")
+                Me.columnRefMarketValueFC = MyBase.Columns("RefMarketValueFC")
+                Me.columnLastMarketValue = MyBase.Columns("LastMarketValue")
+                Me.columnExchgRate = MyBase.Columns("ExchgRate")
+                Me.columnUnrealisedGainsStock = MyBase.Columns("UnrealisedGainsStock")
+                Me.columnDRGainsStock = MyBase.Columns("DRGainsStock")
+                Me.columnCRGainsStock = MyBase.Columns("CRGainsStock")
+                Me.columnUnrealisedGainsExchg = MyBase.Columns("UnrealisedGainsExchg")
+                Me.columnDRGainsExchg = MyBase.Columns("DRGainsExchg")
+                Me.columnCRGainsExchg = MyBase.Columns("CRGainsExchg")
+                Me.columnValGains = MyBase.Columns("ValGains")
+                Me.columnCheckValReturn = MyBase.Columns("CheckValReturn")
+                Me.columnRatio = MyBase.Columns("Ratio")
+                Me.columnPriceCurr = MyBase.Columns("PriceCurr")
+                Me.columnPurchaseYTM = MyBase.Columns("PurchaseYTM")
+                Me.columnValueYTM = MyBase.Columns("ValueYTM")
+                Me.columnAccruedInterest = MyBase.Columns("AccruedInterest")
+                Me.columnDRAccruedInt = MyBase.Columns("DRAccruedInt")
+                Me.columnCRAccruedInt = MyBase.Columns("CRAccruedInt")
+                Me.columnAmortAccreation = MyBase.Columns("AmortAccreation")
+                Me.columnDRAmortAccre = MyBase.Columns("DRAmortAccre")
+                Me.columnCRAmortAccre = MyBase.Columns("CRAmortAccre")
+                Me.columnDiminution = MyBase.Columns("Diminution")
+                Me.columnDRDiminution = MyBase.Columns("DRDiminution")
+                Me.columnCRDiminution = MyBase.Columns("CRDiminution")
+                Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+                Me.columnqIntSector = MyBase.Columns("qIntSector")
+                Me.columnqRank = MyBase.Columns("qRank")
+                Me.columnBoard = MyBase.Columns("Board")
+                Me.columnCloseCycle = MyBase.Columns("CloseCycle")
+                Me.columnLCD = MyBase.Columns("LCD")
+                Me.columnNCD = MyBase.Columns("NCD")
+                Me.columnBndCalc_c = MyBase.Columns("BndCalc_c")
+                Me.columnExFaceValue = MyBase.Columns("ExFaceValue")
+                Me.columnExPreAcq = MyBase.Columns("ExPreAcq")
+                Me.columnExPreAcqSC = MyBase.Columns("ExPreAcqSC")
+                Me.columnPreAcqSC = MyBase.Columns("PreAcqSC")
+                Me.columnTestValue = MyBase.Columns("TestValue")
+                Me.columnvaHedgeTagKey = MyBase.Columns("vaHedgeTagKey")
+                Me.columniMultiEvtFlag = MyBase.Columns("iMultiEvtFlag")
+                Me.columnfPriceMultiple = MyBase.Columns("fPriceMultiple")
+                Me.columnfRefPrice = MyBase.Columns("fRefPrice")
+                Me.columniDelta = MyBase.Columns("iDelta")
+                Me.columnValFlag = MyBase.Columns("ValFlag")
+                Me.columnDuration = MyBase.Columns("Duration")
+                Me.columnMaturityProfit = MyBase.Columns("MaturityProfit")
+                Me.columnStockCurrency = MyBase.Columns("StockCurrency")
+                Me.columnqCPCode = MyBase.Columns("qCPCode")
+                Me.columnqCurrencyPair = MyBase.Columns("qCurrencyPair")
+                Me.columnqDerType = MyBase.Columns("qDerType")
+                Me.columnFixingPrice = MyBase.Columns("FixingPrice")
+                Me.columniCalcMethod = MyBase.Columns("iCalcMethod")
+                Me.columnValCode = MyBase.Columns("ValCode")
+                Me.columnReferenceNo = MyBase.Columns("ReferenceNo")
+                Me.columnqVoucherID = MyBase.Columns("qVoucherID")
+            End Sub
+            
+            ''' <summary>
+            ''' Builds the schema for a newly created table. Each column name here must match the
+            ''' name InitVars looks up, or the typed column field for it ends up Nothing.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' Columns are created in the order that the
+                ' AddpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow parameters and value array
+                ' follow. Costs, book, market, gains and diminution are Decimal. ExchgRate, Ratio,
+                ' the YTM columns and the prices are Double, which cannot hold most decimal
+                ' fractions exactly, so mixing the two types in arithmetic needs explicit
+                ' conversion under these rules.
+                Me.columnqMasterFlag = New Global.System.Data.DataColumn("qMasterFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqMasterFlag)
+                Me.columnHistoryDate = New Global.System.Data.DataColumn("HistoryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnHistoryDate)
+                Me.columnqMasterID = New Global.System.Data.DataColumn("qMasterID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqMasterID)
+                Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqProductType)
+                Me.columnPurchaseDate = New Global.System.Data.DataColumn("PurchaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseDate)
+                Me.columnMarketValueDate = New Global.System.Data.DataColumn("MarketValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueDate)
+                Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityDate)
+                Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFundCode)
+                Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqStockCode)
+                Me.columnParcelID = New Global.System.Data.DataColumn("ParcelID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnParcelID)
+                Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnitFaceValue)
+                Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostSC)
+                Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostFC)
+                Me.columnDevCostFC = New Global.System.Data.DataColumn("DevCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDevCostFC)
+                Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStatus)
+                Me.columnBookValue = New Global.System.Data.DataColumn("BookValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBookValue)
+                Me.columnBookValue1Int = New Global.System.Data.DataColumn("BookValue1Int", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBookValue1Int)
+                Me.columnMarketValueSC = New Global.System.Data.DataColumn("MarketValueSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueSC)
+                Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueFC)
+                Me.columnRefMarketValueFC = New Global.System.Data.DataColumn("RefMarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRefMarketValueFC)
+                Me.columnLastMarketValue = New Global.System.Data.DataColumn("LastMarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLastMarketValue)
+                Me.columnExchgRate = New Global.System.Data.DataColumn("ExchgRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExchgRate)
+                Me.columnUnrealisedGainsStock = New Global.System.Data.DataColumn("UnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnrealisedGainsStock)
+                Me.columnDRGainsStock = New Global.System.Data.DataColumn("DRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRGainsStock)
+                Me.columnCRGainsStock = New Global.System.Data.DataColumn("CRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRGainsStock)
+                Me.columnUnrealisedGainsExchg = New Global.System.Data.DataColumn("UnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnrealisedGainsExchg)
+                Me.columnDRGainsExchg = New Global.System.Data.DataColumn("DRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRGainsExchg)
+                Me.columnCRGainsExchg = New Global.System.Data.DataColumn("CRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRGainsExchg)
+                Me.columnValGains = New Global.System.Data.DataColumn("ValGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValGains)
+                Me.columnCheckValReturn = New Global.System.Data.DataColumn("CheckValReturn", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCheckValReturn)
+                Me.columnRatio = New Global.System.Data.DataColumn("Ratio", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRatio)
+                Me.columnPriceCurr = New Global.System.Data.DataColumn("PriceCurr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPriceCurr)
+                Me.columnPurchaseYTM = New Global.System.Data.DataColumn("PurchaseYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseYTM)
+                Me.columnValueYTM = New Global.System.Data.DataColumn("ValueYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValueYTM)
+                Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccruedInterest)
+                Me.columnDRAccruedInt = New Global.System.Data.DataColumn("DRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRAccruedInt)
+                Me.columnCRAccruedInt = New Global.System.Data.DataColumn("CRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRAccruedInt)
+                Me.columnAmortAccreation = New Global.System.Data.DataColumn("AmortAccreation", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAmortAccreation)
+                Me.columnDRAmortAccre = New Global.System.Data.DataColumn("DRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRAmortAccre)
+                Me.columnCRAmortAccre = New Global.System.Data.DataColumn("CRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRAmortAccre)
+                Me.columnDiminution = New Global.System.Data.DataColumn("Diminution", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDiminution)
+                Me.columnDRDiminution = New Global.System.Data.DataColumn("DRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRDiminution)
+                Me.columnCRDiminution = New Global.System.Data.DataColumn("CRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRDiminution)
+                Me.columnqBankAccNo = New Global.System.Data.DataColumn("qBankAccNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqBankAccNo)
+                Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqIntSector)
+                Me.columnqRank = New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqRank)
+                Me.columnBoard = New Global.System.Data.DataColumn("Board", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBoard)
+                Me.columnCloseCycle = New Global.System.Data.DataColumn("CloseCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCloseCycle)
+                Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLCD)
+                Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNCD)
+                Me.columnBndCalc_c = New Global.System.Data.DataColumn("BndCalc_c", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBndCalc_c)
+                Me.columnExFaceValue = New Global.System.Data.DataColumn("ExFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExFaceValue)
+                Me.columnExPreAcq = New Global.System.Data.DataColumn("ExPreAcq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExPreAcq)
+                Me.columnExPreAcqSC = New Global.System.Data.DataColumn("ExPreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExPreAcqSC)
+                Me.columnPreAcqSC = New Global.System.Data.DataColumn("PreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPreAcqSC)
+                Me.columnTestValue = New Global.System.Data.DataColumn("TestValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTestValue)
+                Me.columnvaHedgeTagKey = New Global.System.Data.DataColumn("vaHedgeTagKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnvaHedgeTagKey)
+                Me.columniMultiEvtFlag = New Global.System.Data.DataColumn("iMultiEvtFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniMultiEvtFlag)
+                Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfPriceMultiple)
+                Me.columnfRefPrice = New Global.System.Data.DataColumn("fRefPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfRefPrice)
+                Me.columniDelta = New Global.System.Data.DataColumn("iDelta", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniDelta)
+                Me.columnValFlag = New Global.System.Data.DataColumn("ValFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValFlag)
+                Me.columnDuration = New Global.System.Data.DataColumn("Duration", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDuration)
+                Me.columnMaturityProfit = New Global.System.Data.DataColumn("MaturityProfit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityProfit)
+                Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockCurrency)
+                Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCPCode)
+                Me.columnqCurrencyPair = New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCurrencyPair)
+                Me.columnqDerType = New Global.System.Data.DataColumn("qDerType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqDerType)
+                Me.columnFixingPrice = New Global.System.Data.DataColumn("FixingPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFixingPrice)
+                Me.columniCalcMethod = New Global.System.Data.DataColumn("iCalcMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniCalcMethod)
+                Me.columnValCode = New Global.System.Data.DataColumn("ValCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValCode)
+                Me.columnReferenceNo = New Global.System.Data.DataColumn("ReferenceNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReferenceNo)
+                Me.columnqVoucherID = New Global.System.Data.DataColumn("qVoucherID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqVoucherID)
+                ' The final True makes these three columns the primary key as well as a unique
+                ' set, and FindByqMasterFlagHistoryDateqMasterID searches on that key. Changing
+                ' the columns or their order here changes both the duplicate check on Rows.Add and
+                ' the order that lookup expects.
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqMasterFlag, Me.columnHistoryDate, Me.columnqMasterID}, true))
+                ' Non-nullable columns start here. AccruedInterest, AmortAccreation and every
+                ' column from StockCurrency onward get no AllowDBNull line, so they are the only
+                ' columns that may hold DBNull.
+                Me.columnqMasterFlag.AllowDBNull = false
+                Me.columnHistoryDate.AllowDBNull = false
+                Me.columnqMasterID.AllowDBNull = false
+                ' MaxLength applies only to String columns. For example, Status holds at most 1
+                ' character and Board at most 2, and longer values are rejected rather than
+                ' shortened.
+                Me.columnqMasterID.MaxLength = 100
+                Me.columnqProductType.AllowDBNull = false
+                Me.columnqProductType.MaxLength = 3
+                Me.columnPurchaseDate.AllowDBNull = false
+                Me.columnMarketValueDate.AllowDBNull = false
+                Me.columnMaturityDate.AllowDBNull = false
+                Me.columnqFundCode.AllowDBNull = false
+                Me.columnqFundCode.MaxLength = 15
+                Me.columnqStockCode.AllowDBNull = false
+                Me.columnqStockCode.MaxLength = 50
+                Me.columnParcelID.AllowDBNull = false
+                Me.columnParcelID.MaxLength = 50
+                Me.columnUnitFaceValue.AllowDBNull = false
+                Me.columnCostSC.AllowDBNull = false
+                Me.columnCostFC.AllowDBNull = false
+                Me.columnDevCostFC.AllowDBNull = false
+                Me.columnStatus.AllowDBNull = false
+                Me.columnStatus.MaxLength = 1
+                Me.columnBookValue.AllowDBNull = false
+                Me.columnBookValue1Int.AllowDBNull = false
+                Me.columnMarketValueSC.AllowDBNull = false
+                Me.columnMarketValueFC.AllowDBNull = false
+                Me.columnRefMarketValueFC.AllowDBNull = false
+                Me.columnLastMarketValue.AllowDBNull = false
+                Me.columnExchgRate.AllowDBNull = false
+                Me.columnUnrealisedGainsStock.AllowDBNull = false
+                Me.columnDRGainsStock.AllowDBNull = false
+                Me.columnDRGainsStock.MaxLength = 30
+                Me.columnCRGainsStock.AllowDBNull = false
+                Me.columnCRGainsStock.MaxLength = 30
+                Me.columnUnrealisedGainsExchg.AllowDBNull = false
+                Me.columnDRGainsExchg.AllowDBNull = false
+                Me.columnDRGainsExchg.MaxLength = 30
+                Me.columnCRGainsExchg.AllowDBNull = false
+                Me.columnCRGainsExchg.MaxLength = 30
+                Me.columnValGains.AllowDBNull = false
+                Me.columnCheckValReturn.AllowDBNull = false
+                Me.columnRatio.AllowDBNull = false
+                Me.columnPriceCurr.AllowDBNull = false
+                Me.columnPurchaseYTM.AllowDBNull = false
+                Me.columnValueYTM.AllowDBNull = false
+                Me.columnDRAccruedInt.AllowDBNull = false
+                Me.columnDRAccruedInt.MaxLength = 30
+                Me.columnCRAccruedInt.AllowDBNull = false
+                Me.columnCRAccruedInt.MaxLength = 30
+                Me.columnDRAmortAccre.AllowDBNull = false
+                Me.columnDRAmortAccre.MaxLength = 30
+                Me.columnCRAmortAccre.AllowDBNull = false
+                Me.columnCRAmortAccre.MaxLength = 30
+                Me.columnDiminution.AllowDBNull = false
+                Me.columnDRDiminution.AllowDBNull = false
+                Me.columnDRDiminution.MaxLength = 30
+                Me.columnCRDiminution.AllowDBNull = false
+                Me.columnCRDiminution.MaxLength = 30
+                Me.columnqBankAccNo.AllowDBNull = false
+                Me.columnqBankAccNo.MaxLength = 20
+                Me.columnqIntSector.AllowDBNull = false
+                Me.columnqRank.AllowDBNull = false
+                Me.columnBoard.AllowDBNull = false
+                Me.columnBoard.MaxLength = 2
+                Me.columnCloseCycle.AllowDBNull = false
+                Me.columnLCD.AllowDBNull = false
+                Me.columnNCD.AllowDBNull = false
+                Me.columnBndCalc_c.AllowDBNull = false
+                Me.columnExFaceValue.AllowDBNull = false
+                Me.columnExPreAcq.AllowDBNull = false
+                Me.columnExPreAcqSC.AllowDBNull = false
+                Me.columnPreAcqSC.AllowDBNull = false
+                Me.columnTestValue.AllowDBNull = false
+                Me.columnvaHedgeTagKey.AllowDBNull = false
+                Me.columnvaHedgeTagKey.MaxLength = 30
+                Me.columniMultiEvtFlag.AllowDBNull = false
+                Me.columnfPriceMultiple.AllowDBNull = false
+                Me.columnfRefPrice.AllowDBNull = false
+                Me.columniDelta.AllowDBNull = false
+                Me.columnValFlag.AllowDBNull = false
+                Me.columnDuration.AllowDBNull = false
+                Me.columnMaturityProfit.AllowDBNull = false
+                Me.columnStockCurrency.MaxLength = 3
+                Me.columnqCPCode.MaxLength = 20
+                ' These five columns are read-only. Values can be supplied when a row is built
+                ' with AddpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow, but assigning to them
+                ' on a row already in the table throws ReadOnlyException.
+                Me.columnqCurrencyPair.ReadOnly = true
+                Me.columnqCurrencyPair.MaxLength = 7
+                Me.columnqDerType.MaxLength = 3
+                Me.columnFixingPrice.ReadOnly = true
+                Me.columnValCode.ReadOnly = true
+                Me.columnValCode.MaxLength = 50
+                Me.columnReferenceNo.ReadOnly = true
+                Me.columnReferenceNo.MaxLength = 20
+                Me.columnqVoucherID.ReadOnly = true
+                Me.columnqVoucherID.MaxLength = 40
+            End Sub
+            
+            ''' <summary>
+            ''' Returns a detached row holding default values. It is not part of the table until
+            ''' passed to Rows.Add, and the null and uniqueness checks apply only at that point.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow() As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+                Return CType(Me.NewRow,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+            End Function
+            
+            ''' <summary>
+            ''' NewRow calls this, so every row this table creates is of the typed row class, and
+            ''' the casts elsewhere in this class depend on it.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                Return New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow(builder)
+            End Function
+            
+            ''' <summary>
+            ''' Tells the base table which row class to use when it builds row arrays, such as the
+            ''' result of Select, so those arrays can be cast to the typed row class.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                Return GetType(pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+            End Function
+            
+            ''' <summary>
+            ''' Forwards a row change to subscribers of the typed event, passing the row already
+            ''' cast to the typed row class along with the change action.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base call comes first, so handlers of the plain RowChanged event run before
+                ' handlers of the typed event.
+                MyBase.OnRowChanged(e)
+                ' Checking the backing event field skips building the event arguments when nothing
+                ' is subscribed.
+                If (Not (Me.pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRowChangedEvent) Is Nothing) Then
+                    RaiseEvent pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRowChanged(Me, New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow), e.Action))
+                End If
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,575 @@
+Imports System
+Imports System.ComponentModel
+Imports System.Diagnostics
+Imports System.Xml.Serialization
+
+Namespace RS_GarleNo
+    
+    Partial Public Class dsCALSAVOGeneral
+        Inherits Global.System.Data.DataSet
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property aaDORDAVIOFileUploadHst() As aaDORDAVIOFileUploadHstDataTable
+            Get
+                ' This returns Nothing when the last read with an inline schema had no table of
+                ' this name. Callers that load data from the server should check for that.
+                Return Me.tableaaDORDAVIOFileUploadHst
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property _EmailNotification() As _EmailNotificationDataTable
+            Get
+                ' After a read with an inline schema, this can be Nothing if the payload had no
+                ' table of this name.
+                Return Me.table_EmailNotification
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property _EmailSetting() As _EmailSettingDataTable
+            Get
+                ' After a read with an inline schema, this can be Nothing if the payload had no
+                ' table of this name.
+                Return Me.table_EmailSetting
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property aaDORDAVIOMngExtMapCashCPPdf() As aaDORDAVIOMngExtMapCashCPPdfDataTable
+            Get
+                ' After a read with an inline schema, this can be Nothing if the payload had no
+                ' table of this name.
+                Return Me.tableaaDORDAVIOMngExtMapCashCPPdf
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property _EmailNotificationAttachments() As _EmailNotificationAttachmentsDataTable
+            Get
+                ' The relation bound at the end of InitVars is looked up by name only. A payload
+                ' that includes this table without that relation leaves the relation field as
+                ' Nothing.
+                Return Me.table_EmailNotificationAttachments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false),  _
+         Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+        Public ReadOnly Property pConvertNoToLetter() As pConvertNoToLetterDataTable
+            Get
+                ' After a read with an inline schema, this can be Nothing if the payload had no
+                ' table of this name.
+                Return Me.tablepConvertNoToLetter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.BrowsableAttribute(true),  _
+         Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+        Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+            Get
+                ' On write, this value decides whether the schema is sent along with the data. On
+                ' read, the mode comes from the XML itself.
+                Return Me._schemaSerializationMode
+            End Get
+            Set
+                ' A change takes effect at the next serialization. Data already held is not
+                ' affected.
+                Me._schemaSerializationMode = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+        Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+            Get
+                Return MyBase.Tables
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+        Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+            Get
+                Return MyBase.Relations
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub InitializeDerivedDataSet()
+            ' BeginInit and EndInit bracket InitClass so that the tables, columns and relations
+            ' are set up as one batch before the instance is used.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataSet
+            ' The base Clone copies the structure but no rows, so the clone starts empty.
+            Dim cln As dsCALSAVOGeneral = CType(MyBase.Clone,dsCALSAVOGeneral)
+            ' The typed fields of the clone are not yet set. Until InitVars runs, its typed table
+            ' properties return Nothing.
+            cln.InitVars
+            ' The mode is held in a field of this class, so it is carried over explicitly.
+            ' Otherwise the clone would fall back to the default and could serialize differently
+            ' from the original.
+            cln.SchemaSerializationMode = Me.SchemaSerializationMode
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function ShouldSerializeTables() As Boolean
+            ' Returning False keeps the designer from persisting the Tables collection itself. The
+            ' typed table properties, which are marked Content, are persisted instead.
+            Return false
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function ShouldSerializeRelations() As Boolean
+            ' For the same reason, the Relations collection is not persisted as a whole.
+            Return false
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+            ' The incoming XML decides the path here, not the SchemaSerializationMode property.
+            ' With an inline schema, the tables are rebuilt from that schema, so a table missing
+            ' from the payload is absent afterwards and its typed property returns Nothing.
+            If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+                ' Reset empties the collection first. Without it, adding a table whose name is
+                ' already present would raise a DuplicateNameException.
+                Me.Reset
+                Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+                ' A plain DataSet reads the schema and the data together, so nothing here depends
+                ' on the schema defined in InitClass.
+                ds.ReadXml(reader)
+                ' The same pattern repeats for each known table name. A table is wrapped only when
+                ' the payload contains it. Tables with other names are not wrapped and arrive
+                ' through the merge as plain DataTables.
+                If (Not (ds.Tables("aaDORDAVIOEmailAddCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOEmailAddCalsavoDataTable(ds.Tables("aaDORDAVIOEmailAddCalsavo")))
+                End If
+                ' The order of these checks sets the order of the tables in the collection, which
+                ' is also the order in which they are written out.
+                If (Not (ds.Tables("aaDORDAVIOGrpValidationCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOGrpValidationCalsavoDataTable(ds.Tables("aaDORDAVIOGrpValidationCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOSendTrusteeRepCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOSendTrusteeRepCalsavoDataTable(ds.Tables("aaDORDAVIOSendTrusteeRepCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOTrusteeEmailCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOTrusteeEmailCalsavoDataTable(ds.Tables("aaDORDAVIOTrusteeEmailCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIORepWizCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIORepWizCalsavoDataTable(ds.Tables("aaDORDAVIORepWizCalsavo")))
+                End If
+                If (Not (ds.Tables("GeneralLookUp")) Is Nothing) Then
+                    MyBase.Tables.Add(New GeneralLookUpDataTable(ds.Tables("GeneralLookUp")))
+                End If
+                If (Not (ds.Tables("paaDORDAVIORepWizLookUp")) Is Nothing) Then
+                    MyBase.Tables.Add(New paaDORDAVIORepWizLookUpDataTable(ds.Tables("paaDORDAVIORepWizLookUp")))
+                End If
+                If (Not (ds.Tables("paaDORDAVIORepWizCALSAVOSelectUngroupReportID")) Is Nothing) Then
+                    MyBase.Tables.Add(New paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable(ds.Tables("paaDORDAVIORepWizCALSAVOSelectUngroupReportID")))
+                End If
+                If (Not (ds.Tables("_ReportWizardTree")) Is Nothing) Then
+                    MyBase.Tables.Add(New _ReportWizardTreeDataTable(ds.Tables("_ReportWizardTree")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIORptTypeCALSAVO")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIORptTypeCALSAVODataTable(ds.Tables("aaDORDAVIORptTypeCALSAVO")))
+                End If
+                If (Not (ds.Tables("paaDORDAVIORptTypeSelectByAssociateByRptType")) Is Nothing) Then
+                    MyBase.Tables.Add(New paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable(ds.Tables("paaDORDAVIORptTypeSelectByAssociateByRptType")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIORptWizardTemplateSave")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIORptWizardTemplateSaveDataTable(ds.Tables("aaDORDAVIORptWizardTemplateSave")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIORptDataDependencyList")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIORptDataDependencyListDataTable(ds.Tables("aaDORDAVIORptDataDependencyList")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOPriceChangeLimitCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOPriceChangeLimitCalsavoDataTable(ds.Tables("aaDORDAVIOPriceChangeLimitCalsavo")))
+                End If
+                If (Not (ds.Tables("_CollateParam")) Is Nothing) Then
+                    MyBase.Tables.Add(New _CollateParamDataTable(ds.Tables("_CollateParam")))
+                End If
+                If (Not (ds.Tables("_CollateParamSetting")) Is Nothing) Then
+                    MyBase.Tables.Add(New _CollateParamSettingDataTable(ds.Tables("_CollateParamSetting")))
+                End If
+                If (Not (ds.Tables("sp_CollateParamInsertUpdate")) Is Nothing) Then
+                    MyBase.Tables.Add(New sp_CollateParamInsertUpdateDataTable(ds.Tables("sp_CollateParamInsertUpdate")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOSqlEnqCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOSqlEnqCalsavoDataTable(ds.Tables("aaDORDAVIOSqlEnqCalsavo")))
+                End If
+                If (Not (ds.Tables("_RptMailList")) Is Nothing) Then
+                    MyBase.Tables.Add(New _RptMailListDataTable(ds.Tables("_RptMailList")))
+                End If
+                If (Not (ds.Tables("_RptWidgetUser")) Is Nothing) Then
+                    MyBase.Tables.Add(New _RptWidgetUserDataTable(ds.Tables("_RptWidgetUser")))
+                End If
+                If (Not (ds.Tables("_RptWidget")) Is Nothing) Then
+                    MyBase.Tables.Add(New _RptWidgetDataTable(ds.Tables("_RptWidget")))
+                End If
+                If (Not (ds.Tables("_Budget")) Is Nothing) Then
+                    MyBase.Tables.Add(New _BudgetDataTable(ds.Tables("_Budget")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOAuditLog")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOAuditLogDataTable(ds.Tables("aaDORDAVIOAuditLog")))
+                End If
+                If (Not (ds.Tables("FoDORDAVIOQuotationTrn")) Is Nothing) Then
+                    MyBase.Tables.Add(New FoDORDAVIOQuotationTrnDataTable(ds.Tables("FoDORDAVIOQuotationTrn")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOMngCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOMngCalsavoDataTable(ds.Tables("aaDORDAVIOMngCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOGeneralStaticCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOGeneralStaticCalsavoDataTable(ds.Tables("aaDORDAVIOGeneralStaticCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOGeneralStaticHst")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOGeneralStaticHstDataTable(ds.Tables("aaDORDAVIOGeneralStaticHst")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOEnquiryCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOEnquiryCalsavoDataTable(ds.Tables("aaDORDAVIOEnquiryCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOEventLog")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOEventLogDataTable(ds.Tables("aaDORDAVIOEventLog")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOFileUploadOptionCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOFileUploadOptionCalsavoDataTable(ds.Tables("aaDORDAVIOFileUploadOptionCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOFileUploadHst")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOFileUploadHstDataTable(ds.Tables("aaDORDAVIOFileUploadHst")))
+                End If
+                If (Not (ds.Tables("_EmailNotification")) Is Nothing) Then
+                    MyBase.Tables.Add(New _EmailNotificationDataTable(ds.Tables("_EmailNotification")))
+                End If
+                If (Not (ds.Tables("_EmailSetting")) Is Nothing) Then
+                    MyBase.Tables.Add(New _EmailSettingDataTable(ds.Tables("_EmailSetting")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOMngExtMapCashCPPdf")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOMngExtMapCashCPPdfDataTable(ds.Tables("aaDORDAVIOMngExtMapCashCPPdf")))
+                End If
+                If (Not (ds.Tables("_EmailNotificationAttachments")) Is Nothing) Then
+                    MyBase.Tables.Add(New _EmailNotificationAttachmentsDataTable(ds.Tables("_EmailNotificationAttachments")))
+                End If
+                If (Not (ds.Tables("pConvertNoToLetter")) Is Nothing) Then
+                    MyBase.Tables.Add(New pConvertNoToLetterDataTable(ds.Tables("pConvertNoToLetter")))
+                End If
+                ' These settings are copied from the payload before Merge so that the rows are
+                ' loaded under the sender's name, namespace, locale, case sensitivity and
+                ' constraint setting.
+                Me.DataSetName = ds.DataSetName
+                Me.Prefix = ds.Prefix
+                Me.Namespace = ds.Namespace
+                ' The locale affects string comparison and sorting in the tables, so it is taken
+                ' from the payload rather than kept from before.
+                Me.Locale = ds.Locale
+                ' CaseSensitive is set before the merge, so row matching on keys during the merge
+                ' follows the sender's setting.
+                Me.CaseSensitive = ds.CaseSensitive
+                ' When this is False, the merged rows are not checked against keys or constraints,
+                ' and duplicates can remain in the tables.
+                Me.EnforceConstraints = ds.EnforceConstraints
+                ' The typed tables are added before the merge so incoming rows land in them. If a
+                ' table were missing, MissingSchemaAction.Add would create a plain DataTable under
+                ' that name instead, and the CType in InitVars would then throw. Add also brings
+                ' in any extra columns or tables from the payload. Because preserveChanges is
+                ' False, incoming values overwrite current ones.
+                Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+                ' The typed fields still point at the tables removed by Reset. InitVars rebinds
+                ' them to the new instances, and without it every typed property would return
+                ' stale tables or Nothing.
+                Me.InitVars
+            Else
+                ' Without an inline schema, the XML is read into the tables that already exist
+                ' here. Elements that match no table or column are ignored, according to the usual
+                ' ReadXml rules.
+                Me.ReadXml(reader)
+                ' ReadXml can add tables or columns inferred from the document, so the fields are
+                ' rebound afterwards.
+                Me.InitVars
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+            Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            ' The schema reflects the tables present at this moment. After a read that carried an
+            ' inline schema, it describes the payload's tables rather than the ones set up in
+            ' InitClass.
+            Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+            ' WriteXmlSchema leaves the stream positioned at its end. Without rewinding,
+            ' XmlSchema.Read would find no content to read.
+            stream.Position = 0
+            Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Overloads Sub InitVars()
+            ' The default also refreshes the column fields inside each table. This is required
+            ' after a table instance has been replaced.
+            Me.InitVars(true)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+            ' The lookup by name yields Nothing when no such table exists, and the guard below
+            ' then skips it. A table under this name that is not of the typed class makes the
+            ' CType throw an InvalidCastException.
+            Me.tableaaDORDAVIOEmailAddCalsavo = CType(MyBase.Tables("aaDORDAVIOEmailAddCalsavo"),aaDORDAVIOEmailAddCalsavoDataTable)
+            ' With initTable False, only the table fields are rebound. The column fields inside
+            ' each table keep their previous bindings.
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOEmailAddCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOEmailAddCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOGrpValidationCalsavo = CType(MyBase.Tables("aaDORDAVIOGrpValidationCalsavo"),aaDORDAVIOGrpValidationCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOGrpValidationCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOGrpValidationCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOSendTrusteeRepCalsavo = CType(MyBase.Tables("aaDORDAVIOSendTrusteeRepCalsavo"),aaDORDAVIOSendTrusteeRepCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOSendTrusteeRepCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOSendTrusteeRepCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOTrusteeEmailCalsavo = CType(MyBase.Tables("aaDORDAVIOTrusteeEmailCalsavo"),aaDORDAVIOTrusteeEmailCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOTrusteeEmailCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOTrusteeEmailCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIORepWizCalsavo = CType(MyBase.Tables("aaDORDAVIORepWizCalsavo"),aaDORDAVIORepWizCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIORepWizCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIORepWizCalsavo.InitVars
+                End If
+            End If
+            Me.tableGeneralLookUp = CType(MyBase.Tables("GeneralLookUp"),GeneralLookUpDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableGeneralLookUp) Is Nothing) Then
+                    Me.tableGeneralLookUp.InitVars
+                End If
+            End If
+            Me.tablepaaDORDAVIORepWizLookUp = CType(MyBase.Tables("paaDORDAVIORepWizLookUp"),paaDORDAVIORepWizLookUpDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablepaaDORDAVIORepWizLookUp) Is Nothing) Then
+                    Me.tablepaaDORDAVIORepWizLookUp.InitVars
+                End If
+            End If
+            Me.tablepaaDORDAVIORepWizCALSAVOSelectUngroupReportID = CType(MyBase.Tables("paaDORDAVIORepWizCALSAVOSelectUngroupReportID"),paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablepaaDORDAVIORepWizCALSAVOSelectUngroupReportID) Is Nothing) Then
+                    Me.tablepaaDORDAVIORepWizCALSAVOSelectUngroupReportID.InitVars
+                End If
+            End If
+            Me.table_ReportWizardTree = CType(MyBase.Tables("_ReportWizardTree"),_ReportWizardTreeDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_ReportWizardTree) Is Nothing) Then
+                    Me.table_ReportWizardTree.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIORptTypeCALSAVO = CType(MyBase.Tables("aaDORDAVIORptTypeCALSAVO"),aaDORDAVIORptTypeCALSAVODataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIORptTypeCALSAVO) Is Nothing) Then
+                    Me.tableaaDORDAVIORptTypeCALSAVO.InitVars
+                End If
+            End If
+            Me.tablepaaDORDAVIORptTypeSelectByAssociateByRptType = CType(MyBase.Tables("paaDORDAVIORptTypeSelectByAssociateByRptType"),paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablepaaDORDAVIORptTypeSelectByAssociateByRptType) Is Nothing) Then
+                    Me.tablepaaDORDAVIORptTypeSelectByAssociateByRptType.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIORptWizardTemplateSave = CType(MyBase.Tables("aaDORDAVIORptWizardTemplateSave"),aaDORDAVIORptWizardTemplateSaveDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIORptWizardTemplateSave) Is Nothing) Then
+                    Me.tableaaDORDAVIORptWizardTemplateSave.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIORptDataDependencyList = CType(MyBase.Tables("aaDORDAVIORptDataDependencyList"),aaDORDAVIORptDataDependencyListDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIORptDataDependencyList) Is Nothing) Then
+                    Me.tableaaDORDAVIORptDataDependencyList.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOPriceChangeLimitCalsavo = CType(MyBase.Tables("aaDORDAVIOPriceChangeLimitCalsavo"),aaDORDAVIOPriceChangeLimitCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOPriceChangeLimitCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOPriceChangeLimitCalsavo.InitVars
+                End If
+            End If
+            Me.table_CollateParam = CType(MyBase.Tables("_CollateParam"),_CollateParamDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_CollateParam) Is Nothing) Then
+                    Me.table_CollateParam.InitVars
+                End If
+            End If
+            Me.table_CollateParamSetting = CType(MyBase.Tables("_CollateParamSetting"),_CollateParamSettingDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_CollateParamSetting) Is Nothing) Then
+                    Me.table_CollateParamSetting.InitVars
+                End If
+            End If
+            Me.tablesp_CollateParamInsertUpdate = CType(MyBase.Tables("sp_CollateParamInsertUpdate"),sp_CollateParamInsertUpdateDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablesp_CollateParamInsertUpdate) Is Nothing) Then
+                    Me.tablesp_CollateParamInsertUpdate.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOSqlEnqCalsavo = CType(MyBase.Tables("aaDORDAVIOSqlEnqCalsavo"),aaDORDAVIOSqlEnqCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOSqlEnqCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOSqlEnqCalsavo.InitVars
+                End If
+            End If
+            Me.table_RptMailList = CType(MyBase.Tables("_RptMailList"),_RptMailListDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_RptMailList) Is Nothing) Then
+                    Me.table_RptMailList.InitVars
+                End If
+            End If
+            Me.table_RptWidgetUser = CType(MyBase.Tables("_RptWidgetUser"),_RptWidgetUserDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_RptWidgetUser) Is Nothing) Then
+                    Me.table_RptWidgetUser.InitVars
+                End If
+            End If
+            Me.table_RptWidget = CType(MyBase.Tables("_RptWidget"),_RptWidgetDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_RptWidget) Is Nothing) Then
+                    Me.table_RptWidget.InitVars
+                End If
+            End If
+            Me.table_Budget = CType(MyBase.Tables("_Budget"),_BudgetDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_Budget) Is Nothing) Then
+                    Me.table_Budget.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOAuditLog = CType(MyBase.Tables("aaDORDAVIOAuditLog"),aaDORDAVIOAuditLogDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOAuditLog) Is Nothing) Then
+                    Me.tableaaDORDAVIOAuditLog.InitVars
+                End If
+            End If
+            Me.tableFoDORDAVIOQuotationTrn = CType(MyBase.Tables("FoDORDAVIOQuotationTrn"),FoDORDAVIOQuotationTrnDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableFoDORDAVIOQuotationTrn) Is Nothing) Then
+                    Me.tableFoDORDAVIOQuotationTrn.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOMngCalsavo = CType(MyBase.Tables("aaDORDAVIOMngCalsavo"),aaDORDAVIOMngCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOMngCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOMngCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOGeneralStaticCalsavo = CType(MyBase.Tables("aaDORDAVIOGeneralStaticCalsavo"),aaDORDAVIOGeneralStaticCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOGeneralStaticCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOGeneralStaticCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOGeneralStaticHst = CType(MyBase.Tables("aaDORDAVIOGeneralStaticHst"),aaDORDAVIOGeneralStaticHstDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOGeneralStaticHst) Is Nothing) Then
+                    Me.tableaaDORDAVIOGeneralStaticHst.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOEnquiryCalsavo = CType(MyBase.Tables("aaDORDAVIOEnquiryCalsavo"),aaDORDAVIOEnquiryCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOEnquiryCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOEnquiryCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOEventLog = CType(MyBase.Tables("aaDORDAVIOEventLog"),aaDORDAVIOEventLogDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOEventLog) Is Nothing) Then
+                    Me.tableaaDORDAVIOEventLog.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOFileUploadOptionCalsavo = CType(MyBase.Tables("aaDORDAVIOFileUploadOptionCalsavo"),aaDORDAVIOFileUploadOptionCalsavoDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOFileUploadOptionCalsavo) Is Nothing) Then
+                    Me.tableaaDORDAVIOFileUploadOptionCalsavo.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOFileUploadHst = CType(MyBase.Tables("aaDORDAVIOFileUploadHst"),aaDORDAVIOFileUploadHstDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOFileUploadHst) Is Nothing) Then
+                    Me.tableaaDORDAVIOFileUploadHst.InitVars
+                End If
+            End If
+            Me.table_EmailNotification = CType(MyBase.Tables("_EmailNotification"),_EmailNotificationDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_EmailNotification) Is Nothing) Then
+                    Me.table_EmailNotification.InitVars
+                End If
+            End If
+            Me.table_EmailSetting = CType(MyBase.Tables("_EmailSetting"),_EmailSettingDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_EmailSetting) Is Nothing) Then
+                    Me.table_EmailSetting.InitVars
+                End If
+            End If
+            Me.tableaaDORDAVIOMngExtMapCashCPPdf = CType(MyBase.Tables("aaDORDAVIOMngExtMapCashCPPdf"),aaDORDAVIOMngExtMapCashCPPdfDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tableaaDORDAVIOMngExtMapCashCPPdf) Is Nothing) Then
+                    Me.tableaaDORDAVIOMngExtMapCashCPPdf.InitVars
+                End If
+            End If
+            Me.table_EmailNotificationAttachments = CType(MyBase.Tables("_EmailNotificationAttachments"),_EmailNotificationAttachmentsDataTable)
+            If (initTable = true) Then
+                If (Not (Me.table_EmailNotificationAttachments) Is Nothing) Then
+                    Me.table_EmailNotificationAttachments.InitVars
+                End If
+            End If
+            Me.tablepConvertNoToLetter = CType(MyBase.Tables("pConvertNoToLetter"),pConvertNoToLetterDataTable)
+            If (initTable = true) Then
+                If (Not (Me.tablepConvertNoToLetter) Is Nothing) Then
+                    Me.tablepConvertNoToLetter.InitVars
+                End If
+            End If
+            ' The relation is looked up by name. If no relation by that name exists, the field is
+            ' left as Nothing.
+            Me.relationfk_EmailNotificationAttachments_Id = Me.Relations("fk_EmailNotificationAttachments_Id")
+        End Sub
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,539 @@
+Namespace RS_JALVIVIK
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class LorvoVexPositionMstHstDataTable
+        Inherits Global.System.Data.TypedTableBase(Of LorvoVexPositionMstHstRow)
+        
+        ''' <summary>
+        ''' The column objects returned by these properties belong to this table instance. Columns
+        ''' taken from one table must not be used to read rows of a cloned or different table.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DrAmortAccreFXColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDrAmortAccreFX
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CrAmortAccreFXColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCrAmortAccreFX
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DiminutionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDiminution
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DRDiminutionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDRDiminution
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CRDiminutionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCRDiminution
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ECLTestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnECLTest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ValMethodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValMethod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property WTHTaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnWTHTax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DrWTHTaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDrWTHTax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CrWTHTaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCrWTHTax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qBankAccNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqBankAccNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qIntSectorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqIntSector
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qRankColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqRank
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BoardColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBoard
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CloseCycleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCloseCycle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property NCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BndCalc_cColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBndCalc_c
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ExFaceValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExFaceValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ExPreAcqColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExPreAcq
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ExPreAcqSCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExPreAcqSC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PreAcqSCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPreAcqSC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TestValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTestValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property vaHedgeTagKeyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvaHedgeTagKey
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property iMultiEvtFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniMultiEvtFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property fPriceMultipleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfPriceMultiple
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property fRefPriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfRefPrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property iDeltaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniDelta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ValFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DurationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDuration
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MaturityProfitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMaturityProfit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qInvTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqInvType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BCCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBCC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CshMstAccruedValuationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCshMstAccruedValuation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PreAcqFCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPreAcqFC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GLPrefixColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGLPrefix
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qAgentCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqAgentCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property KeyInDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyInDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyInBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SubProductTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubProductType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CouponRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCouponRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                ' Rows.Count includes rows marked Deleted until AcceptChanges removes them. So
+                ' this count can be higher than the number of rows a caller can read.
+                ' Browsable(false) keeps it out of designer property grids only and has no effect
+                ' at run time.
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As LorvoVexPositionMstHstRow
+            Get
+                ' The index runs from 0 to Count - 1, and anything outside that throws
+                ' IndexOutOfRangeException. A row returned here may be in the Deleted state, and
+                ' reading its current values then throws DeletedRowInaccessibleException.
+                Return CType(Me.Rows(index),LorvoVexPositionMstHstRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddLorvoVexPositionMstHstRow(ByVal row As LorvoVexPositionMstHstRow)
+            ' The row must have come from this table's NewRow and must not be in any table yet. A
+            ' row that already belongs to this or another table throws ArgumentException. Key
+            ' uniqueness is checked here the same way as in the field-by-field overload.
+            Me.Rows.Add(row)
+        End Sub
+        
+        ''' <summary>
+        ''' Every argument is required, in the order the table's columns are declared. There is no
+        ''' way to leave a single field empty through this overload. To get DBNull in a column,
+        ''' create the row with NewRow, set only the wanted fields, and pass it to the other
+        ''' overload.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddLorvoVexPositionMstHstRow( _
+                    ByVal qMasterFlag As Integer,  _
+                    ByVal HistoryDate As Date,  _
+                    ByVal qMasterID As String,  _
+                    ByVal qProductType As String,  _
+                    ByVal PurchaseDate As Date,  _
+                    ByVal MarketValueDate As Date,  _
+                    ByVal MaturityDate As Date,  _
+                    ByVal qFundCode As String,  _
+                    ByVal qStockCode As String,  _
+                    ByVal ParcelID As String,  _
+                    ByVal UnitFaceValue As Decimal,  _
+                    ByVal CostSC As Decimal,  _
+                    ByVal CostFC As Decimal,  _
+                    ByVal DevCostFC As Decimal,  _
+                    ByVal Status As String,  _
+                    ByVal BookValue As Decimal,  _
+                    ByVal BookValue1Int As Decimal,  _
+                    ByVal MarketValueSC As Decimal,  _
+                    ByVal MarketValueFC As Decimal,  _
+                    ByVal RefMarketValueFC As Decimal,  _
+                    ByVal LastMarketValue As Decimal,  _
+                    ByVal ExchgRate As Double,  _
+                    ByVal UnrealisedGainsStock As Decimal,  _
+                    ByVal DRGainsStock As String,  _
+                    ByVal CRGainsStock As String,  _
+                    ByVal UnrealisedGainsExchg As Decimal,  _
+                    ByVal DRGainsExchg As String,  _
+                    ByVal CRGainsExchg As String,  _
+                    ByVal TIncome As Decimal,  _
+                    ByVal TRealisedGain As Decimal,  _
+                    ByVal TRealisedGainFX As Decimal,  _
+                    ByVal TUnrealisedGainsStock As Decimal,  _
+                    ByVal TUnrealisedGainsExchg As Decimal,  _
+                    ByVal ValGains As Decimal,  _
+                    ByVal CheckValReturn As Double,  _
+                    ByVal Ratio As Double,  _
+                    ByVal PriceCurr As Double,  _
+                    ByVal PurchaseYTM As Double,  _
+                    ByVal AmortYTM As Double,  _
+                    ByVal ValueYTM As Double,  _
+                    ByVal AccruedInterestSC As Decimal,  _
+                    ByVal AccruedInterest As Decimal,  _
+                    ByVal DRAccruedInt As String,  _
+                    ByVal CRAccruedInt As String,  _
+                    ByVal AccIntFx As Decimal,  _
+                    ByVal DrAccIntFx As String,  _
+                    ByVal CrAccIntFx As String,  _
+                    ByVal AmortAccreationSC As Decimal,  _
+                    ByVal AmortAccreation As Decimal,  _
+                    ByVal DRAmortAccre As String,  _
+                    ByVal CRAmortAccre As String,  _
+                    ByVal AmortAccreFX As Decimal,  _
+                    ByVal DrAmortAccreFX As String,  _
+                    ByVal CrAmortAccreFX As String,  _
+                    ByVal Diminution As Decimal,  _
+                    ByVal DRDiminution As String,  _
+                    ByVal CRDiminution As String,  _
+                    ByVal ECLTest As Integer,  _
+                    ByVal ValMethod As String,  _
+                    ByVal WTHTax As Decimal,  _
+                    ByVal DrWTHTax As String,  _
+                    ByVal CrWTHTax As String,  _
+                    ByVal qBankAccNo As String,  _
+                    ByVal qIntSector As Short,  _
+                    ByVal qRank As Double,  _
+                    ByVal Board As String,  _
+                    ByVal CloseCycle As Integer,  _
+                    ByVal LCD As Date,  _
+                    ByVal NCD As Date,  _
+                    ByVal BndCalc_c As Double,  _
+                    ByVal ExFaceValue As Decimal,  _
+                    ByVal ExPreAcq As Decimal,  _
+                    ByVal ExPreAcqSC As Decimal,  _
+                    ByVal PreAcqSC As Decimal,  _
+                    ByVal TestValue As Decimal,  _
+                    ByVal vaHedgeTagKey As String,  _
+                    ByVal iMultiEvtFlag As Integer,  _
+                    ByVal fPriceMultiple As Double,  _
+                    ByVal fRefPrice As Double,  _
+                    ByVal iDelta As Short,  _
+                    ByVal ValFlag As Integer,  _
+                    ByVal Duration As Double,  _
+                    ByVal MaturityProfit As Decimal,  _
+                    ByVal qInvType As String,  _
+                    ByVal BCC As String,  _
+                    ByVal CshMstAccruedValuation As Integer,  _
+                    ByVal PreAcqFC As Decimal,  _
+                    ByVal GLPrefix As String,  _
+                    ByVal qAgentCode As String,  _
+                    ByVal KeyInDate As Date,  _
+                    ByVal KeyInBy As String,  _
+                    ByVal SubProductType As String,  _
+                    ByVal CouponRate As Double) As LorvoVexPositionMstHstRow
+            ' NewRow gives a detached row carrying this table's schema and column defaults.
+            ' Nothing is visible in Rows until Rows.Add below. The cast depends on this table
+            ' creating LorvoVexPositionMstHstRow instances for its rows.
+            Dim rowLorvoVexPositionMstHstRow As LorvoVexPositionMstHstRow = CType(Me.NewRow,LorvoVexPositionMstHstRow)
+            ' Values are placed by position, not by name. Each entry goes to the column at the
+            ' same index in the table's column collection. If a column is added, removed or
+            ' reordered, every later value shifts into the wrong column. It may then fail to
+            ' convert or, worse, be stored silently under the wrong field. The array holds 93
+            ' values and must stay in step with the columns.
+            Dim columnValuesArray() As Object = New Object() {qMasterFlag, HistoryDate, qMasterID, qProductType, PurchaseDate, MarketValueDate, MaturityDate, qFundCode, qStockCode, ParcelID, UnitFaceValue, CostSC, CostFC, DevCostFC, Status, BookValue, BookValue1Int, MarketValueSC, MarketValueFC, RefMarketValueFC, LastMarketValue, ExchgRate, UnrealisedGainsStock, DRGainsStock, CRGainsStock, UnrealisedGainsExchg, DRGainsExchg, CRGainsExchg, TIncome, TRealisedGain, TRealisedGainFX, TUnrealisedGainsStock, TUnrealisedGainsExchg, ValGains, CheckValReturn, Ratio, PriceCurr, PurchaseYTM, AmortYTM, ValueYTM, AccruedInterestSC, AccruedInterest, DRAccruedInt, CRAccruedInt, AccIntFx, DrAccIntFx, CrAccIntFx, AmortAccreationSC, AmortAccreation, DRAmortAccre, CRAmortAccre, AmortAccreFX, DrAmortAccreFX, CrAmortAccreFX, Diminution, DRDiminution, CRDiminution, ECLTest, ValMethod, WTHTax, DrWTHTax, CrWTHTax, qBankAccNo, qIntSector, qRank, Board, CloseCycle, LCD, NCD, BndCalc_c, ExFaceValue, ExPreAcq, ExPreAcqSC, PreAcqSC, TestValue, vaHedgeTagKey, iMultiEvtFlag, fPriceMultiple, fRefPrice, iDelta, ValFlag, Duration, MaturityProfit, qInvType, BCC, CshMstAccruedValuation, PreAcqFC, GLPrefix, qAgentCode, KeyInDate, KeyInBy, SubProductType, CouponRate}
+            ' Each value is converted to its column's data type as it is assigned. A value that
+            ' cannot be converted throws ArgumentException, and the row is never added. An array
+            ' longer than the column collection also throws. All Date, Decimal, Double, Integer
+            ' and Short parameters are non-nullable, so this overload cannot store DBNull in them.
+            ' A caller that passes Nothing for LCD gets 1/1/0001, and Nothing for an amount gets
+            ' 0, not an empty value.
+            rowLorvoVexPositionMstHstRow.ItemArray = columnValuesArray
+            ' The row is detached until this call, and only here does it join the table and face
+            ' its constraints. A second row with the same qMasterFlag, HistoryDate and qMasterID
+            ' breaks the primary key that Find relies on. It throws ConstraintException while
+            ' constraints are enforced, leaving the table without the new row.
+            Me.Rows.Add(rowLorvoVexPositionMstHstRow)
+            Return rowLorvoVexPositionMstHstRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByqMasterFlagHistoryDateqMasterID(ByVal qMasterFlag As Integer, ByVal HistoryDate As Date, ByVal qMasterID As String) As LorvoVexPositionMstHstRow
+            ' The key values must be given in the primary key's column order: qMasterFlag, then
+            ' HistoryDate, then qMasterID. The result is Nothing when no row matches, so callers
+            ' must check before use. HistoryDate is compared with its time part. A lookup with
+            ' 14:30 on the right day will not find a row stored at midnight. qMasterID is matched
+            ' according to the table's CaseSensitive setting. Rows.Find throws
+            ' MissingPrimaryKeyException if the table has no primary key.
+            Return CType(Me.Rows.Find(New Object() {qMasterFlag, HistoryDate, qMasterID}),LorvoVexPositionMstHstRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' The base Clone copies the schema, columns, constraints and primary key but no rows.
+            ' It builds the new table through CreateInstance, so this cast holds only while
+            ' CreateInstance returns this typed table.
+            Dim cln As LorvoVexPositionMstHstDataTable = CType(MyBase.Clone,LorvoVexPositionMstHstDataTable)
+            ' The cloned table has its own DataColumn objects, but its column fields are not yet
+            ' bound to them. Without this call, properties such as CouponRateColumn on the clone
+            ' would not return the clone's columns. Code that uses them for lookups or expressions
+            ' would then fail or address the wrong table.
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            ' The base Clone and Copy call this to make the empty table they fill. Returning the
+            ' typed table keeps the result a LorvoVexPositionMstHstDataTable rather than a plain
+            ' DataTable.
+            Return New LorvoVexPositionMstHstDataTable()
+        End Function
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,599 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+Namespace RS_JALVIVIK
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class pvLorvoVexPositionMstHstGetDCIHoldingForMaturityDataTable
+            Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow)
+            
+            ''' <summary>
+            ''' Creates every column in a fixed order, then adds the key and the null and length
+            ''' rules. The order decides ItemArray positions and element order in the XML.
+            ''' Reordering the Add calls shifts every positional index.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' MappingType.Element writes each value as a child element in the XML. The service
+                ' payload must use the same element names, including the exact casing of names
+                ' such as qMasterFlag.
+                Me.columnqMasterFlag = New Global.System.Data.DataColumn("qMasterFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqMasterFlag)
+                Me.columnHistoryDate = New Global.System.Data.DataColumn("HistoryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnHistoryDate)
+                Me.columnqMasterID = New Global.System.Data.DataColumn("qMasterID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqMasterID)
+                Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqProductType)
+                Me.columnPurchaseDate = New Global.System.Data.DataColumn("PurchaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseDate)
+                Me.columnMarketValueDate = New Global.System.Data.DataColumn("MarketValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueDate)
+                Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityDate)
+                Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFundCode)
+                Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqStockCode)
+                Me.columnParcelID = New Global.System.Data.DataColumn("ParcelID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnParcelID)
+                ' Money amounts are Decimal, while rates, yields, prices and ratios such as
+                ' ExchgRate and PurchaseYTM are Double. Arithmetic that mixes the two needs an
+                ' explicit conversion and takes on Double rounding.
+                Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnitFaceValue)
+                Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostSC)
+                Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostFC)
+                Me.columnDevCostFC = New Global.System.Data.DataColumn("DevCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDevCostFC)
+                Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStatus)
+                Me.columnBookValue = New Global.System.Data.DataColumn("BookValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBookValue)
+                Me.columnBookValue1Int = New Global.System.Data.DataColumn("BookValue1Int", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBookValue1Int)
+                Me.columnMarketValueSC = New Global.System.Data.DataColumn("MarketValueSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueSC)
+                Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueFC)
+                Me.columnRefMarketValueFC = New Global.System.Data.DataColumn("RefMarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRefMarketValueFC)
+                Me.columnLastMarketValue = New Global.System.Data.DataColumn("LastMarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLastMarketValue)
+                Me.columnExchgRate = New Global.System.Data.DataColumn("ExchgRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExchgRate)
+                Me.columnUnrealisedGainsStock = New Global.System.Data.DataColumn("UnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnrealisedGainsStock)
+                Me.columnDRGainsStock = New Global.System.Data.DataColumn("DRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRGainsStock)
+                Me.columnCRGainsStock = New Global.System.Data.DataColumn("CRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRGainsStock)
+                Me.columnUnrealisedGainsExchg = New Global.System.Data.DataColumn("UnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnrealisedGainsExchg)
+                Me.columnDRGainsExchg = New Global.System.Data.DataColumn("DRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRGainsExchg)
+                Me.columnCRGainsExchg = New Global.System.Data.DataColumn("CRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRGainsExchg)
+                Me.columnValGains = New Global.System.Data.DataColumn("ValGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValGains)
+                Me.columnCheckValReturn = New Global.System.Data.DataColumn("CheckValReturn", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCheckValReturn)
+                Me.columnRatio = New Global.System.Data.DataColumn("Ratio", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRatio)
+                Me.columnPriceCurr = New Global.System.Data.DataColumn("PriceCurr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPriceCurr)
+                Me.columnPurchaseYTM = New Global.System.Data.DataColumn("PurchaseYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseYTM)
+                Me.columnValueYTM = New Global.System.Data.DataColumn("ValueYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValueYTM)
+                Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccruedInterest)
+                Me.columnDRAccruedInt = New Global.System.Data.DataColumn("DRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRAccruedInt)
+                Me.columnCRAccruedInt = New Global.System.Data.DataColumn("CRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRAccruedInt)
+                Me.columnAmortAccreation = New Global.System.Data.DataColumn("AmortAccreation", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAmortAccreation)
+                Me.columnDRAmortAccre = New Global.System.Data.DataColumn("DRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRAmortAccre)
+                Me.columnCRAmortAccre = New Global.System.Data.DataColumn("CRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRAmortAccre)
+                Me.columnDiminution = New Global.System.Data.DataColumn("Diminution", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDiminution)
+                Me.columnDRDiminution = New Global.System.Data.DataColumn("DRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRDiminution)
+                Me.columnCRDiminution = New Global.System.Data.DataColumn("CRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRDiminution)
+                Me.columnqBankAccNo = New Global.System.Data.DataColumn("qBankAccNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqBankAccNo)
+                Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqIntSector)
+                Me.columnqRank = New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqRank)
+                Me.columnBoard = New Global.System.Data.DataColumn("Board", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBoard)
+                Me.columnCloseCycle = New Global.System.Data.DataColumn("CloseCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCloseCycle)
+                Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLCD)
+                Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNCD)
+                Me.columnBndCalc_c = New Global.System.Data.DataColumn("BndCalc_c", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBndCalc_c)
+                Me.columnExFaceValue = New Global.System.Data.DataColumn("ExFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExFaceValue)
+                Me.columnExPreAcq = New Global.System.Data.DataColumn("ExPreAcq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExPreAcq)
+                Me.columnExPreAcqSC = New Global.System.Data.DataColumn("ExPreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExPreAcqSC)
+                Me.columnPreAcqSC = New Global.System.Data.DataColumn("PreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPreAcqSC)
+                Me.columnTestValue = New Global.System.Data.DataColumn("TestValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTestValue)
+                Me.columnvaHedgeTagKey = New Global.System.Data.DataColumn("vaHedgeTagKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnvaHedgeTagKey)
+                Me.columniMultiEvtFlag = New Global.System.Data.DataColumn("iMultiEvtFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniMultiEvtFlag)
+                Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfPriceMultiple)
+                Me.columnfRefPrice = New Global.System.Data.DataColumn("fRefPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfRefPrice)
+                Me.columniDelta = New Global.System.Data.DataColumn("iDelta", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniDelta)
+                Me.columnValFlag = New Global.System.Data.DataColumn("ValFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValFlag)
+                Me.columnDuration = New Global.System.Data.DataColumn("Duration", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDuration)
+                Me.columnMaturityProfit = New Global.System.Data.DataColumn("MaturityProfit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityProfit)
+                Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockCurrency)
+                Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCPCode)
+                Me.columnqCurrencyPair = New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCurrencyPair)
+                Me.columnqDerType = New Global.System.Data.DataColumn("qDerType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqDerType)
+                Me.columnUnderlyingAsset = New Global.System.Data.DataColumn("UnderlyingAsset", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnderlyingAsset)
+                Me.columnDayCountBasis = New Global.System.Data.DataColumn("DayCountBasis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDayCountBasis)
+                Me.columnValCode = New Global.System.Data.DataColumn("ValCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValCode)
+                Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCurrencyCode)
+                Me.columnqFloatCurrency = New Global.System.Data.DataColumn("qFloatCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFloatCurrency)
+                Me.columnCapValue = New Global.System.Data.DataColumn("CapValue", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCapValue)
+                Me.columnSecondPrincipal = New Global.System.Data.DataColumn("SecondPrincipal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSecondPrincipal)
+                ' The final True makes these three columns the table's primary key. A second row
+                ' with the same qMasterFlag, HistoryDate and qMasterID throws ConstraintException
+                ' while constraints are enforced. Rows.Find takes the three values in this order,
+                ' for example {1, HistoryDate, "ID"}. The constraint is added only after all three
+                ' columns are in the table.
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqMasterFlag, Me.columnHistoryDate, Me.columnqMasterID}, true))
+                ' From here to MaturityProfit every listed column rejects DBNull. A row coming
+                ' back from the service without one of these values cannot be added.
+                ' AccruedInterest and AmortAccreation are left nullable, so readers of those two
+                ' must check IsNull first.
+                Me.columnqMasterFlag.AllowDBNull = false
+                Me.columnHistoryDate.AllowDBNull = false
+                Me.columnqMasterID.AllowDBNull = false
+                ' MaxLength applies to string columns only. A longer value is rejected rather than
+                ' truncated, so these limits must stay in step with the service's schema.
+                Me.columnqMasterID.MaxLength = 100
+                Me.columnqProductType.AllowDBNull = false
+                Me.columnqProductType.MaxLength = 3
+                Me.columnPurchaseDate.AllowDBNull = false
+                Me.columnMarketValueDate.AllowDBNull = false
+                Me.columnMaturityDate.AllowDBNull = false
+                Me.columnqFundCode.AllowDBNull = false
+                Me.columnqFundCode.MaxLength = 15
+                Me.columnqStockCode.AllowDBNull = false
+                Me.columnqStockCode.MaxLength = 50
+                Me.columnParcelID.AllowDBNull = false
+                Me.columnParcelID.MaxLength = 50
+                Me.columnUnitFaceValue.AllowDBNull = false
+                Me.columnCostSC.AllowDBNull = false
+                Me.columnCostFC.AllowDBNull = false
+                Me.columnDevCostFC.AllowDBNull = false
+                Me.columnStatus.AllowDBNull = false
+                Me.columnStatus.MaxLength = 1
+                Me.columnBookValue.AllowDBNull = false
+                Me.columnBookValue1Int.AllowDBNull = false
+                Me.columnMarketValueSC.AllowDBNull = false
+                Me.columnMarketValueFC.AllowDBNull = false
+                Me.columnRefMarketValueFC.AllowDBNull = false
+                Me.columnLastMarketValue.AllowDBNull = false
+                Me.columnExchgRate.AllowDBNull = false
+                Me.columnUnrealisedGainsStock.AllowDBNull = false
+                Me.columnDRGainsStock.AllowDBNull = false
+                Me.columnDRGainsStock.MaxLength = 30
+                Me.columnCRGainsStock.AllowDBNull = false
+                Me.columnCRGainsStock.MaxLength = 30
+                Me.columnUnrealisedGainsExchg.AllowDBNull = false
+                Me.columnDRGainsExchg.AllowDBNull = false
+                Me.columnDRGainsExchg.MaxLength = 30
+                Me.columnCRGainsExchg.AllowDBNull = false
+                Me.columnCRGainsExchg.MaxLength = 30
+                Me.columnValGains.AllowDBNull = false
+                Me.columnCheckValReturn.AllowDBNull = false
+                Me.columnRatio.AllowDBNull = false
+                Me.columnPriceCurr.AllowDBNull = false
+                Me.columnPurchaseYTM.AllowDBNull = false
+                Me.columnValueYTM.AllowDBNull = false
+                Me.columnDRAccruedInt.AllowDBNull = false
+                Me.columnDRAccruedInt.MaxLength = 30
+                Me.columnCRAccruedInt.AllowDBNull = false
+                Me.columnCRAccruedInt.MaxLength = 30
+                Me.columnDRAmortAccre.AllowDBNull = false
+                Me.columnDRAmortAccre.MaxLength = 30
+                Me.columnCRAmortAccre.AllowDBNull = false
+                Me.columnCRAmortAccre.MaxLength = 30
+                Me.columnDiminution.AllowDBNull = false
+                Me.columnDRDiminution.AllowDBNull = false
+                Me.columnDRDiminution.MaxLength = 30
+                Me.columnCRDiminution.AllowDBNull = false
+                Me.columnCRDiminution.MaxLength = 30
+                Me.columnqBankAccNo.AllowDBNull = false
+                Me.columnqBankAccNo.MaxLength = 20
+                Me.columnqIntSector.AllowDBNull = false
+                Me.columnqRank.AllowDBNull = false
+                Me.columnBoard.AllowDBNull = false
+                Me.columnBoard.MaxLength = 2
+                Me.columnCloseCycle.AllowDBNull = false
+                Me.columnLCD.AllowDBNull = false
+                Me.columnNCD.AllowDBNull = false
+                Me.columnBndCalc_c.AllowDBNull = false
+                Me.columnExFaceValue.AllowDBNull = false
+                Me.columnExPreAcq.AllowDBNull = false
+                Me.columnExPreAcqSC.AllowDBNull = false
+                Me.columnPreAcqSC.AllowDBNull = false
+                Me.columnTestValue.AllowDBNull = false
+                Me.columnvaHedgeTagKey.AllowDBNull = false
+                Me.columnvaHedgeTagKey.MaxLength = 30
+                Me.columniMultiEvtFlag.AllowDBNull = false
+                Me.columnfPriceMultiple.AllowDBNull = false
+                Me.columnfRefPrice.AllowDBNull = false
+                Me.columniDelta.AllowDBNull = false
+                Me.columnValFlag.AllowDBNull = false
+                Me.columnDuration.AllowDBNull = false
+                Me.columnMaturityProfit.AllowDBNull = false
+                ' The columns from StockCurrency onward accept DBNull and are only capped in
+                ' length. CapValue and SecondPrincipal have no setting at all, so they are
+                ' nullable and unbounded.
+                Me.columnStockCurrency.MaxLength = 3
+                Me.columnqCPCode.MaxLength = 20
+                Me.columnqCurrencyPair.MaxLength = 7
+                Me.columnqDerType.MaxLength = 3
+                Me.columnUnderlyingAsset.MaxLength = 50
+                Me.columnValCode.MaxLength = 50
+                Me.columnqCurrencyCode.MaxLength = 3
+                Me.columnqFloatCurrency.MaxLength = 3
+            End Sub
+            
+            ''' <summary>
+            ''' The new row is detached. It takes the column defaults and must be added to Rows
+            ''' before the key, null and length rules are checked against it.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewpvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow() As pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow
+                ' The cast always succeeds because NewRow builds rows through NewRowFromBuilder
+                ' below.
+                Return CType(Me.NewRow,pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow)
+            End Function
+            
+            ''' <summary>
+            ''' Called by the base NewRow and by load or merge. Returning any other row type would
+            ''' make the typed casts in this class fail.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                Return New pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow(builder)
+            End Function
+            
+            ''' <summary>
+            ''' The base class uses this type when it creates row arrays, for example from Select,
+            ''' so it must match the typed row class.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                Return GetType(pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow)
+            End Function
+            
+            ''' <summary>
+            ''' The base handler runs first so the untyped RowChanged event is raised before the
+            ''' typed event. The typed event is raised only when a handler is attached.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowChanged(e)
+                If (Not (Me.pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangedEvent) Is Nothing) Then
+                    ' e.Row is cast to the typed row. Rows of this table are always created
+                    ' through NewRowFromBuilder, so the cast holds.
+                    RaiseEvent pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChanged(Me, New pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowChanging(e)
+                If (Not (Me.pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangingEvent) Is Nothing) Then
+                    RaiseEvent pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChanging(Me, New pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow), e.Action))
+                End If
+            End Sub
+            
+            ''' <summary>
+            ''' Raised after the delete. The row is then in Deleted state, and reading its current
+            ''' values throws DeletedRowInaccessibleException.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleted(e)
+                If (Not (Me.pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowDeletedEvent) Is Nothing) Then
+                    RaiseEvent pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowDeleted(Me, New pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow), e.Action))
+                End If
+            End Sub
+            
+            ''' <summary>
+            ''' Raised before the delete, while the row's values can still be read.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleting(e)
+                If (Not (Me.pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowDeletingEvent) Is Nothing) Then
+                    RaiseEvent pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowDeleting(Me, New pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow), e.Action))
+                End If
+            End Sub
+            
+            ''' <summary>
+            ''' Rows.Remove removes the row at once instead of marking it Deleted. No delete is
+            ''' recorded for it in the changes sent back.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemovepvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow(ByVal row As pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow)
+                Me.Rows.Remove(row)
+            End Sub
+            
+            ''' <summary>
+            ''' Supplies the XML schema type for this table when it is serialized as a web-service
+            ''' parameter or result. XmlSchemaProviderAttribute names this method on the table
+            ''' class.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                ' A fresh DsProGenBo supplies the namespace and full schema. The per-table type
+                ' refers to the DataSet schema rather than describing the columns itself.
+                Dim ds As DsProGenBo = New DsProGenBo()
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The first wildcard allows any number of XML Schema elements, from none upward.
+                ' Decimal.MaxValue is written as "unbounded".
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The second wildcard requires exactly one diffgram element. That element carries
+                ' the row data together with row states.
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                ' The fixed attributes let the receiver match the payload to this DataSet
+                ' namespace and to this exact table type name. Renaming the class without matching
+                ' the service breaks that match.
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                attribute2.FixedValue = "pvLorvoVexPositionMstHstGetDCIHoldingForMaturityDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' An XmlSchemaSet rejects or conflicts on a second copy of the same target
+                ' namespace when a client holds several tables from this DataSet. So before
+                ' adding, each schema already registered under that namespace is written out and
+                ' compared byte for byte with this one.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        dsSchema.Write(s1)
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' s2 is reused for every candidate schema. Truncating it first stops
+                            ' bytes from a longer earlier schema from being left at the end.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Schemas of different serialized length cannot match, so the byte
+                            ' comparison only runs when the lengths agree.
+                            If (s1.Length = s2.Length) Then
+                                ' Both streams sit at their end after writing. They must be
+                                ' rewound, or the first ReadByte returns -1 on both sides.
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' The loop body is empty on purpose. The condition does the work:
+                                ' each test reads one byte from both streams and moves both
+                                ' positions forward. It stops at the end of s1 or at the first
+                                ' byte that differs.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                ' Reaching the end of s1 is taken to mean this schema is already
+                                ' in the set. In that case the method returns without adding
+                                ' dsSchema a second time.
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' The streams are closed in Finally so they are released on both the early
+                        ' Return and an exception thrown while writing a schema.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' This is reached when the namespace is absent or when no registered schema
+                ' matched. Either way the DataSet schema is added once and the same complex type
+                ' is returned.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class sp_EodPriceCheckIRSDataTable
+            Inherits Global.System.Data.TypedTableBase(Of sp_EodPriceCheckIRSRow)
+            
+            ''' <summary>
+            ''' These fields are set by InitClass or InitVars. Until one of them runs, the Column
+            ''' properties return Nothing.
+            ''' </summary>
+            Private columnqStockCode As Global.System.Data.DataColumn
+            
+            Private columnEQTSource As Global.System.Data.DataColumn
+            
+            Private columnPassFlag As Global.System.Data.DataColumn
+            
+            Private columnMessage As Global.System.Data.DataColumn
+            
+            ''' <summary>
+            ''' BeginInit and EndInit bracket InitClass so that constraints and column settings are
+            ''' applied together once initialization ends, not one at a time while columns are still
+            ''' being added.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                MyBase.New
+                ' The table name must match the service's table name, or rows in the XML will not
+                ' be loaded into this table.
+                Me.TableName = "sp_EodPriceCheckIRS"
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            ''' <summary>
+            ''' Builds a typed shell from an existing untyped table by copying its name, prefix and
+            ''' capacity. InitClass is not called here, so no columns are created and the column
+            ''' fields stay Nothing. table.DataSet must be set, or the comparisons below throw
+            ''' NullReferenceException.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                ' CaseSensitive, Locale and Namespace are copied only when they differ from the
+                ' owning DataSet. Otherwise the table keeps following the DataSet's values instead
+                ' of pinning its own copy.
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Cultures are compared by their ToString names, so two culture objects with the
+                ' same name count as equal.
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                ' Prefix and MinimumCapacity are copied every time, unlike the three settings
+                ' above.
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            ''' <summary>
+            ''' Used when the table is deserialized from binary. The base constructor restores the
+            ''' columns, and InitVars then rebinds the column fields to them. Without that step
+            ''' every Column property would return Nothing.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            ''' <summary>
+            ''' Returns the DataColumn itself, not a value. It is used for lookups such as
+            ''' row(table.qStockCodeColumn) and for building constraints and relations.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qStockCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqStockCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property EQTSourceColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnEQTSource
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' These typed events carry the row already cast to sp_EodPriceCheckIRSRow. A handler
+            ''' attached here receives the same change that the base RowChanging event reports.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event sp_EodPriceCheckIRSRowChanging As sp_EodPriceCheckIRSRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event sp_EodPriceCheckIRSRowChanged As sp_EodPriceCheckIRSRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event sp_EodPriceCheckIRSRowDeleting As sp_EodPriceCheckIRSRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event sp_EodPriceCheckIRSRowDeleted As sp_EodPriceCheckIRSRowChangeEventHandler
+            
+        End Class
+        
+    End Class
+    
+End Namespace

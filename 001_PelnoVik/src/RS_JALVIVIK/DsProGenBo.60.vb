@@ -1,0 +1,534 @@
+Option Strict Off
+Option Explicit On
+Imports Microsoft.VisualBasic
+Imports System
+Imports System.Collections.Generic
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Runtime.Serialization
+Imports System.Xml
+
+Namespace RS_JALVIVIK
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class LorvoVexManualJournalTrnDataTable
+        Inherits Global.System.Data.TypedTableBase(Of LorvoVexManualJournalTrnRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AutoPostFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAutoPostFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BCCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBCC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property KeyInDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyInDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyInBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                ' Rows.Count includes rows marked Deleted until AcceptChanges removes them.
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As LorvoVexManualJournalTrnRow
+            Get
+                ' The cast holds because NewRowFromBuilder creates only typed rows. An index
+                ' outside the range 0 to Count - 1 throws.
+                Return CType(Me.Rows(index),LorvoVexManualJournalTrnRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event LorvoVexManualJournalTrnRowChanging As LorvoVexManualJournalTrnRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event LorvoVexManualJournalTrnRowChanged As LorvoVexManualJournalTrnRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event LorvoVexManualJournalTrnRowDeleting As LorvoVexManualJournalTrnRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event LorvoVexManualJournalTrnRowDeleted As LorvoVexManualJournalTrnRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddLorvoVexManualJournalTrnRow(ByVal row As LorvoVexManualJournalTrnRow)
+            ' The row must come from this table's NewRow and must not belong to a table yet.
+            ' Otherwise Rows.Add throws.
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddLorvoVexManualJournalTrnRow(ByVal GLKey As String, ByVal JournalID As String, ByVal GLCode As String, ByVal qFundCode As String, ByVal qCurrencyCode As String, ByVal AccDate As Date, ByVal Description As String, ByVal Amount As Decimal, ByVal TrialBalanceRef As String, ByVal UnitPricingFlag As Short, ByVal ApprovalStatus As String, ByVal AppDtTime As Date, ByVal AppOrRejBy As String, ByVal AutoPostFlag As Short, ByVal BCC As String, ByVal KeyInDate As Date, ByVal KeyInBy As String) As LorvoVexManualJournalTrnRow
+            Dim rowLorvoVexManualJournalTrnRow As LorvoVexManualJournalTrnRow = CType(Me.NewRow,LorvoVexManualJournalTrnRow)
+            ' ItemArray assigns by position, so this order must match the order of Columns.Add in
+            ' InitClass. Reordering either one puts values in the wrong columns or raises a
+            ' conversion error.
+            Dim columnValuesArray() As Object = New Object() {GLKey, JournalID, GLCode, qFundCode, qCurrencyCode, AccDate, Description, Amount, TrialBalanceRef, UnitPricingFlag, ApprovalStatus, AppDtTime, AppOrRejBy, AutoPostFlag, BCC, KeyInDate, KeyInBy}
+            rowLorvoVexManualJournalTrnRow.ItemArray = columnValuesArray
+            ' Constraints and AllowDBNull are checked here, when the row joins the table. The
+            ' Changing and Changed events also fire from this call.
+            Me.Rows.Add(rowLorvoVexManualJournalTrnRow)
+            Return rowLorvoVexManualJournalTrnRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByGLKey(ByVal GLKey As String) As LorvoVexManualJournalTrnRow
+            ' Returns Nothing when no row has this key.
+            Return CType(Me.Rows.Find(New Object() {GLKey}),LorvoVexManualJournalTrnRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' The base Clone creates the copy through CreateInstance and copies the columns. The
+            ' cached column fields stay Nothing until InitVars binds them by name.
+            Dim cln As LorvoVexManualJournalTrnDataTable = CType(MyBase.Clone,LorvoVexManualJournalTrnDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            ' Clone and Copy use this instance, so they yield the typed table and not a plain
+            ' DataTable.
+            Return New LorvoVexManualJournalTrnDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            ' Binds by column name. If a name is absent, the indexer returns Nothing and the
+            ' matching field stays Nothing.
+            Me.columnGLKey = MyBase.Columns("GLKey")
+            Me.columnJournalID = MyBase.Columns("JournalID")
+            Me.columnGLCode = MyBase.Columns("GLCode")
+            Me.columnqFundCode = MyBase.Columns("qFundCode")
+            Me.columnqCurrencyCode = MyBase.Columns("qCurrencyCode")
+            Me.columnAccDate = MyBase.Columns("AccDate")
+            Me.columnDescription = MyBase.Columns("Description")
+            Me.columnAmount = MyBase.Columns("Amount")
+            Me.columnTrialBalanceRef = MyBase.Columns("TrialBalanceRef")
+            Me.columnUnitPricingFlag = MyBase.Columns("UnitPricingFlag")
+            Me.columnApprovalStatus = MyBase.Columns("ApprovalStatus")
+            Me.columnAppDtTime = MyBase.Columns("AppDtTime")
+            Me.columnAppOrRejBy = MyBase.Columns("AppOrRejBy")
+            Me.columnAutoPostFlag = MyBase.Columns("AutoPostFlag")
+            Me.columnBCC = MyBase.Columns("BCC")
+            Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+            Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            ' Columns are added in a fixed order that defines their ordinals, and the positional
+            ' ItemArray in AddLorvoVexManualJournalTrnRow depends on it.
+            Me.columnGLKey = New Global.System.Data.DataColumn("GLKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGLKey)
+            Me.columnJournalID = New Global.System.Data.DataColumn("JournalID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJournalID)
+            Me.columnGLCode = New Global.System.Data.DataColumn("GLCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGLCode)
+            Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFundCode)
+            Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCurrencyCode)
+            Me.columnAccDate = New Global.System.Data.DataColumn("AccDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccDate)
+            Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescription)
+            Me.columnAmount = New Global.System.Data.DataColumn("Amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmount)
+            Me.columnTrialBalanceRef = New Global.System.Data.DataColumn("TrialBalanceRef", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTrialBalanceRef)
+            Me.columnUnitPricingFlag = New Global.System.Data.DataColumn("UnitPricingFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitPricingFlag)
+            Me.columnApprovalStatus = New Global.System.Data.DataColumn("ApprovalStatus", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnApprovalStatus)
+            Me.columnAppDtTime = New Global.System.Data.DataColumn("AppDtTime", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAppDtTime)
+            Me.columnAppOrRejBy = New Global.System.Data.DataColumn("AppOrRejBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAppOrRejBy)
+            Me.columnAutoPostFlag = New Global.System.Data.DataColumn("AutoPostFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAutoPostFlag)
+            Me.columnBCC = New Global.System.Data.DataColumn("BCC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBCC)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyInDate)
+            Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyInBy)
+            ' The final True makes GLKey the table's primary key. FindByGLKey depends on it,
+            ' because Rows.Find throws MissingPrimaryKeyException on a table without one. A second
+            ' row with an existing GLKey makes Rows.Add throw ConstraintException.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnGLKey}, true))
+            Me.columnGLKey.AllowDBNull = false
+            Me.columnGLKey.Unique = true
+            ' Setting a longer string on a column with MaxLength throws ArgumentException. GLKey
+            ' and JournalID take at most 19 characters.
+            Me.columnGLKey.MaxLength = 19
+            ' JournalID is the only column here that keeps the default AllowDBNull of True. Every
+            ' other column rejects DBNull.
+            Me.columnJournalID.MaxLength = 19
+            Me.columnGLCode.AllowDBNull = false
+            Me.columnGLCode.MaxLength = 30
+            Me.columnqFundCode.AllowDBNull = false
+            Me.columnqFundCode.MaxLength = 15
+            Me.columnqCurrencyCode.AllowDBNull = false
+            ' Currency codes longer than 3 characters are rejected.
+            Me.columnqCurrencyCode.MaxLength = 3
+            Me.columnAccDate.AllowDBNull = false
+            Me.columnDescription.AllowDBNull = false
+            ' Int32.MaxValue leaves Description with no practical length limit. BCC is set the
+            ' same way.
+            Me.columnDescription.MaxLength = 2147483647
+            Me.columnAmount.AllowDBNull = false
+            Me.columnTrialBalanceRef.AllowDBNull = false
+            Me.columnTrialBalanceRef.MaxLength = 20
+            Me.columnUnitPricingFlag.AllowDBNull = false
+            Me.columnApprovalStatus.AllowDBNull = false
+            ' ApprovalStatus takes at most 5 characters.
+            Me.columnApprovalStatus.MaxLength = 5
+            Me.columnAppDtTime.AllowDBNull = false
+            Me.columnAppOrRejBy.AllowDBNull = false
+            Me.columnAppOrRejBy.MaxLength = 30
+            Me.columnAutoPostFlag.AllowDBNull = false
+            Me.columnBCC.AllowDBNull = false
+            Me.columnBCC.MaxLength = 2147483647
+            Me.columnKeyInDate.AllowDBNull = false
+            Me.columnKeyInBy.AllowDBNull = false
+            Me.columnKeyInBy.MaxLength = 20
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewLorvoVexManualJournalTrnRow() As LorvoVexManualJournalTrnRow
+            Return CType(Me.NewRow,LorvoVexManualJournalTrnRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' Every row this table creates passes through here, which keeps the casts in the
+            ' indexer, Find and the events valid.
+            Return New LorvoVexManualJournalTrnRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(LorvoVexManualJournalTrnRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base call raises the untyped RowChanged event first. The typed event follows
+            ' only when it has subscribers, and then gets the same row and action.
+            MyBase.OnRowChanged(e)
+            If (Not (Me.LorvoVexManualJournalTrnRowChangedEvent) Is Nothing) Then
+                RaiseEvent LorvoVexManualJournalTrnRowChanged(Me, New LorvoVexManualJournalTrnRowChangeEvent(CType(e.Row,LorvoVexManualJournalTrnRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' An exception thrown by a RowChanging handler propagates to the code that made the
+            ' change, so the change is not applied.
+            MyBase.OnRowChanging(e)
+            If (Not (Me.LorvoVexManualJournalTrnRowChangingEvent) Is Nothing) Then
+                RaiseEvent LorvoVexManualJournalTrnRowChanging(Me, New LorvoVexManualJournalTrnRowChangeEvent(CType(e.Row,LorvoVexManualJournalTrnRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' By now the row is in the Deleted state, and reading its current values throws
+            ' DeletedRowInaccessibleException. Handlers have to read the Original version.
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.LorvoVexManualJournalTrnRowDeletedEvent) Is Nothing) Then
+                RaiseEvent LorvoVexManualJournalTrnRowDeleted(Me, New LorvoVexManualJournalTrnRowChangeEvent(CType(e.Row,LorvoVexManualJournalTrnRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The row is still readable here, before its state becomes Deleted.
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.LorvoVexManualJournalTrnRowDeletingEvent) Is Nothing) Then
+                RaiseEvent LorvoVexManualJournalTrnRowDeleting(Me, New LorvoVexManualJournalTrnRowChangeEvent(CType(e.Row,LorvoVexManualJournalTrnRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemoveLorvoVexManualJournalTrnRow(ByVal row As LorvoVexManualJournalTrnRow)
+            ' Remove deletes the row and accepts the change at once. No Deleted row is kept for an
+            ' adapter to send as a delete.
+            Me.Rows.Remove(row)
+        End Sub
+        
+        ''' <summary>
+        ''' Builds the XML schema type for this table and makes sure the set holds the dataset
+        ''' schema once. The type is a sequence of any number of XML Schema elements followed by at
+        ''' least one diffgram element. Two attributes are fixed to the dataset namespace and this
+        ''' table's type name.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DsProGenBo = New DsProGenBo()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            ' MinOccurs 0 with MaxOccurs Decimal.MaxValue is how XmlSchemaAny expresses zero to
+            ' unbounded.
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            ' Lax processing validates matched content only when a schema for it is known, and
+            ' accepts it otherwise.
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "LorvoVexManualJournalTrnDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' An XmlSchemaSet can hold several schemas under one target namespace. Each one is
+            ' written out and compared with this dataset's schema. An identical one ends the
+            ' search without adding a duplicate.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' Truncates the reused buffer before each candidate, so bytes left from a
+                        ' longer earlier schema cannot extend this one.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Equal length is a cheap first filter. For example, a 1200-byte dataset
+                        ' schema is only compared byte by byte against candidates that are also
+                        ' 1200 bytes.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' The position test comes first so AndAlso stops before ReadByte runs
+                            ' past the end. Each ReadByte advances both streams together.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' Only a match of every byte leaves s1 at its end. A mismatch at byte
+                            ' 37 of 1200 stops at position 37 and moves on to the next candidate.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' Reached when the namespace has no schemas yet or none is byte-identical to this one.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class LorvoVexSettlementTrnDataTable
+        Inherits Global.System.Data.TypedTableBase(Of LorvoVexSettlementTrnRow)
+        
+        ''' <summary>
+        ''' InitClass, which the parameterless constructor calls, sets these column fields. After
+        ''' deserialization, InitVars sets them.
+        ''' </summary>
+        Private columnqSettleID As Global.System.Data.DataColumn
+        
+        Private columnqSubSettleID As Global.System.Data.DataColumn
+        
+        Private columnSettleDate As Global.System.Data.DataColumn
+        
+        Private columnAccDate As Global.System.Data.DataColumn
+        
+        Private columnRevDate As Global.System.Data.DataColumn
+        
+        Private columnqEventTrxID As Global.System.Data.DataColumn
+        
+        Private columnRemarks As Global.System.Data.DataColumn
+        
+        Private columnqFundCode As Global.System.Data.DataColumn
+        
+        Private columnqCurrencyCode As Global.System.Data.DataColumn
+        
+        Private columnqCPCode As Global.System.Data.DataColumn
+        
+        Private columnqPaymentModeID As Global.System.Data.DataColumn
+        
+        Private columnSettleBankAcc As Global.System.Data.DataColumn
+        
+        Private columnBankedAmt As Global.System.Data.DataColumn
+        
+        Private columnBankGL As Global.System.Data.DataColumn
+        
+        Private columnSettleAmt As Global.System.Data.DataColumn
+        
+        Private columnSettleGL As Global.System.Data.DataColumn
+        
+        Private columnFXGainsAmt As Global.System.Data.DataColumn
+        
+        Private columnFXGainsGL As Global.System.Data.DataColumn
+        
+        Private columnFCSettAmt As Global.System.Data.DataColumn
+        
+        Private columnFCSettGL As Global.System.Data.DataColumn
+        
+        Private columnFCSettCostAmt As Global.System.Data.DataColumn
+        
+        Private columnFCSettCostGL As Global.System.Data.DataColumn
+        
+        Private columnPaymentRef As Global.System.Data.DataColumn
+        
+        Private columnVoucherNo As Global.System.Data.DataColumn
+        
+        Private columnTrialBalanceRef As Global.System.Data.DataColumn
+        
+        Private columnBCC As Global.System.Data.DataColumn
+        
+        Private columnReversalFlag As Global.System.Data.DataColumn
+        
+        Private columnRoundAdj As Global.System.Data.DataColumn
+        
+        Private columnKeyInDate As Global.System.Data.DataColumn
+        
+        Private columnKeyInBy As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            ' TableName is set before InitClass. BeginInit and EndInit bracket the column and
+            ' constraint setup so the table finishes initialising as a single step.
+            MyBase.New
+            Me.TableName = "LorvoVexSettlementTrn"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        ''' <summary>
+        ''' Copies table settings without columns and without calling InitVars, so the column fields
+        ''' stay Nothing here. table.DataSet must not be Nothing, or the comparisons below throw.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            ' CaseSensitive, Locale and Namespace are copied only when they differ from the owning
+            ' dataset's. Values the table inherits from its dataset stay inherited.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by their names through ToString.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            ' The base constructor restores the columns from the serialized data. InitVars then
+            ' only binds the fields, and InitClass is not called, so columns are not added twice.
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qSettleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqSettleID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qSubSettleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqSubSettleID
+            End Get
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,582 @@
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+Namespace RS_JALVIVIK
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class LorvoVexSettlementTrnDataTable
+            Inherits Global.System.Data.TypedTableBase(Of LorvoVexSettlementTrnRow)
+            
+            ''' <summary>
+            ''' This returns the bound column object for use in expressions, sorting or lookups by
+            ''' column. It does not return a row's value.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SettleDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSettleDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AccDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAccDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property RevDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnRevDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qEventTrxIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqEventTrxID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property RemarksColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnRemarks
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqFundCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qCurrencyCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqCurrencyCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qCPCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqCPCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qPaymentModeIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqPaymentModeID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SettleBankAccColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSettleBankAcc
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BankedAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBankedAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BankGLColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBankGL
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SettleAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSettleAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SettleGLColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSettleGL
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property FXGainsAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnFXGainsAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property FXGainsGLColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnFXGainsGL
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property FCSettAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnFCSettAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property FCSettGLColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnFCSettGL
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property FCSettCostAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnFCSettCostAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property FCSettCostGLColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnFCSettCostGL
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PaymentRefColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPaymentRef
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property VoucherNoColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnVoucherNo
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TrialBalanceRefColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTrialBalanceRef
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BCCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBCC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ReversalFlagColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnReversalFlag
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property RoundAdjColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnRoundAdj
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property KeyInDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnKeyInDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnKeyInBy
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' Browsable(false) keeps this count out of designer property grids. It is still
+            ''' available to code.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             Global.System.ComponentModel.Browsable(false)>  _
+            Public ReadOnly Property Count() As Integer
+                Get
+                    ' The row collection also holds rows marked as deleted until their changes are
+                    ' accepted. A table with 3 rows, one of them deleted, therefore still reports
+                    ' 3 here.
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Default ReadOnly Property Item(ByVal index As Integer) As LorvoVexSettlementTrnRow
+                Get
+                    ' The cast always succeeds for rows made by this table, because
+                    ' NewRowFromBuilder creates only typed rows. An index below 0 or at or above
+                    ' Count raises an exception instead of returning Nothing.
+                    Return CType(Me.Rows(index),LorvoVexSettlementTrnRow)
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' These events are declared per row action, with changing and deleting raised before
+            ''' the action and changed and deleted after it.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexSettlementTrnRowChanging As LorvoVexSettlementTrnRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexSettlementTrnRowChanged As LorvoVexSettlementTrnRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexSettlementTrnRowDeleting As LorvoVexSettlementTrnRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexSettlementTrnRowDeleted As LorvoVexSettlementTrnRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddLorvoVexSettlementTrnRow(ByVal row As LorvoVexSettlementTrnRow)
+                ' The row must already come from this table, for example from
+                ' NewLorvoVexSettlementTrnRow. The same key, null and length rules apply as in the
+                ' overload that takes values.
+                Me.Rows.Add(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddLorvoVexSettlementTrnRow( _
+                        ByVal qSettleID As String,  _
+                        ByVal qSubSettleID As String,  _
+                        ByVal SettleDate As Date,  _
+                        ByVal AccDate As Date,  _
+                        ByVal RevDate As Date,  _
+                        ByVal qEventTrxID As String,  _
+                        ByVal Remarks As String,  _
+                        ByVal qFundCode As String,  _
+                        ByVal qCurrencyCode As String,  _
+                        ByVal qCPCode As String,  _
+                        ByVal qPaymentModeID As String,  _
+                        ByVal SettleBankAcc As String,  _
+                        ByVal BankedAmt As Decimal,  _
+                        ByVal BankGL As String,  _
+                        ByVal SettleAmt As Decimal,  _
+                        ByVal SettleGL As String,  _
+                        ByVal FXGainsAmt As Decimal,  _
+                        ByVal FXGainsGL As String,  _
+                        ByVal FCSettAmt As Decimal,  _
+                        ByVal FCSettGL As String,  _
+                        ByVal FCSettCostAmt As Decimal,  _
+                        ByVal FCSettCostGL As String,  _
+                        ByVal PaymentRef As String,  _
+                        ByVal VoucherNo As String,  _
+                        ByVal TrialBalanceRef As String,  _
+                        ByVal BCC As String,  _
+                        ByVal ReversalFlag As Short,  _
+                        ByVal RoundAdj As Decimal,  _
+                        ByVal KeyInDate As Date,  _
+                        ByVal KeyInBy As String) As LorvoVexSettlementTrnRow
+                Dim rowLorvoVexSettlementTrnRow As LorvoVexSettlementTrnRow = CType(Me.NewRow,LorvoVexSettlementTrnRow)
+                ' The values must follow the same order in which InitClass adds the columns,
+                ' because ItemArray assigns by position and not by name. Reordering either list
+                ' silently puts a value into the wrong column; mismatched types such as a Date in
+                ' a Decimal slot fail here, before the row is added.
+                Dim columnValuesArray() As Object = New Object() {qSettleID, qSubSettleID, SettleDate, AccDate, RevDate, qEventTrxID, Remarks, qFundCode, qCurrencyCode, qCPCode, qPaymentModeID, SettleBankAcc, BankedAmt, BankGL, SettleAmt, SettleGL, FXGainsAmt, FXGainsGL, FCSettAmt, FCSettGL, FCSettCostAmt, FCSettCostGL, PaymentRef, VoucherNo, TrialBalanceRef, BCC, ReversalFlag, RoundAdj, KeyInDate, KeyInBy}
+                ' A string longer than its column's MaxLength is rejected here, for example a
+                ' currency code of 4 characters or a payment mode ID of 6. Any exception leaves
+                ' the row detached, so nothing is added to the table.
+                rowLorvoVexSettlementTrnRow.ItemArray = columnValuesArray
+                ' The unique key and the non-null rules are enforced when the row joins the table.
+                ' A second row with an existing qSettleID raises a ConstraintException, and the
+                ' row is not added.
+                Me.Rows.Add(rowLorvoVexSettlementTrnRow)
+                Return rowLorvoVexSettlementTrnRow
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByqSettleID(ByVal qSettleID As String) As LorvoVexSettlementTrnRow
+                ' This returns Nothing when no row has this qSettleID, so callers must test for it
+                ' before reading fields. Only the key column is compared; qSubSettleID plays no
+                ' part in the lookup.
+                Return CType(Me.Rows.Find(New Object() {qSettleID}),LorvoVexSettlementTrnRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                Dim cln As LorvoVexSettlementTrnDataTable = CType(MyBase.Clone,LorvoVexSettlementTrnDataTable)
+                ' The base Clone copies the schema into the table built by CreateInstance. This
+                ' call rebinds every typed column field to the clone's own columns by name.
+                ' Without it, the clone's column properties would not point into its own column
+                ' collection.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                ' Base operations such as Clone use this to get an instance of this table rather
+                ' than a plain DataTable, so the typed accessors keep working on copies.
+                Return New LorvoVexSettlementTrnDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns are looked up by name, so these names must match InitClass exactly. A
+                ' name the collection does not hold leaves the field Nothing, and its Column
+                ' property then returns Nothing instead of failing.
+                Me.columnqSettleID = MyBase.Columns("qSettleID")
+                ' qSubSettleID is required but is not part of the key. Two rows may share a
+                ' sub-settlement ID as long as their qSettleID values differ.
+                Me.columnqSubSettleID = MyBase.Columns("qSubSettleID")
+                Me.columnSettleDate = MyBase.Columns("SettleDate")
+                Me.columnAccDate = MyBase.Columns("AccDate")
+                Me.columnRevDate = MyBase.Columns("RevDate")
+                Me.columnqEventTrxID = MyBase.Columns("qEventTrxID")
+                Me.columnRemarks = MyBase.Columns("Remarks")
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnqCurrencyCode = MyBase.Columns("qCurrencyCode")
+                Me.columnqCPCode = MyBase.Columns("qCPCode")
+                Me.columnqPaymentModeID = MyBase.Columns("qPaymentModeID")
+                Me.columnSettleBankAcc = MyBase.Columns("SettleBankAcc")
+                Me.columnBankedAmt = MyBase.Columns("BankedAmt")
+                Me.columnBankGL = MyBase.Columns("BankGL")
+                Me.columnSettleAmt = MyBase.Columns("SettleAmt")
+                Me.columnSettleGL = MyBase.Columns("SettleGL")
+                Me.columnFXGainsAmt = MyBase.Columns("FXGainsAmt")
+                Me.columnFXGainsGL = MyBase.Columns("FXGainsGL")
+                Me.columnFCSettAmt = MyBase.Columns("FCSettAmt")
+                Me.columnFCSettGL = MyBase.Columns("FCSettGL")
+                Me.columnFCSettCostAmt = MyBase.Columns("FCSettCostAmt")
+                Me.columnFCSettCostGL = MyBase.Columns("FCSettCostGL")
+                Me.columnPaymentRef = MyBase.Columns("PaymentRef")
+                Me.columnVoucherNo = MyBase.Columns("VoucherNo")
+                Me.columnTrialBalanceRef = MyBase.Columns("TrialBalanceRef")
+                Me.columnBCC = MyBase.Columns("BCC")
+                Me.columnReversalFlag = MyBase.Columns("ReversalFlag")
+                Me.columnRoundAdj = MyBase.Columns("RoundAdj")
+                Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+                Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' The order of the Columns.Add calls below fixes each column's position.
+                ' AddLorvoVexSettlementTrnRow and any ItemArray use depend on that order, so new
+                ' columns belong at the end.
+                Me.columnqSettleID = New Global.System.Data.DataColumn("qSettleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqSettleID)
+                Me.columnqSubSettleID = New Global.System.Data.DataColumn("qSubSettleID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqSubSettleID)
+                ' The three dates are Date values with a time part. Comparing them as days needs
+                ' the Date portion only.
+                Me.columnSettleDate = New Global.System.Data.DataColumn("SettleDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettleDate)
+                Me.columnAccDate = New Global.System.Data.DataColumn("AccDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccDate)
+                Me.columnRevDate = New Global.System.Data.DataColumn("RevDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRevDate)
+                Me.columnqEventTrxID = New Global.System.Data.DataColumn("qEventTrxID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqEventTrxID)
+                Me.columnRemarks = New Global.System.Data.DataColumn("Remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRemarks)
+                Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFundCode)
+                Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCurrencyCode)
+                Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCPCode)
+                Me.columnqPaymentModeID = New Global.System.Data.DataColumn("qPaymentModeID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqPaymentModeID)
+                Me.columnSettleBankAcc = New Global.System.Data.DataColumn("SettleBankAcc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettleBankAcc)
+                ' The amount columns use Decimal, so sums of amounts do not pick up binary
+                ' rounding errors. RoundAdj shares this type.
+                Me.columnBankedAmt = New Global.System.Data.DataColumn("BankedAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBankedAmt)
+                Me.columnBankGL = New Global.System.Data.DataColumn("BankGL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBankGL)
+                Me.columnSettleAmt = New Global.System.Data.DataColumn("SettleAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettleAmt)
+                Me.columnSettleGL = New Global.System.Data.DataColumn("SettleGL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettleGL)
+                Me.columnFXGainsAmt = New Global.System.Data.DataColumn("FXGainsAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFXGainsAmt)
+                Me.columnFXGainsGL = New Global.System.Data.DataColumn("FXGainsGL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFXGainsGL)
+                Me.columnFCSettAmt = New Global.System.Data.DataColumn("FCSettAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFCSettAmt)
+                Me.columnFCSettGL = New Global.System.Data.DataColumn("FCSettGL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFCSettGL)
+                Me.columnFCSettCostAmt = New Global.System.Data.DataColumn("FCSettCostAmt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFCSettCostAmt)
+                Me.columnFCSettCostGL = New Global.System.Data.DataColumn("FCSettCostGL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFCSettCostGL)
+                Me.columnPaymentRef = New Global.System.Data.DataColumn("PaymentRef", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPaymentRef)
+                Me.columnVoucherNo = New Global.System.Data.DataColumn("VoucherNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnVoucherNo)
+                Me.columnTrialBalanceRef = New Global.System.Data.DataColumn("TrialBalanceRef", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTrialBalanceRef)
+                Me.columnBCC = New Global.System.Data.DataColumn("BCC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBCC)
+                ' The reversal flag is stored as a 16-bit Short, not a Boolean. Callers pass a
+                ' number, and any Short value is accepted by the table.
+                Me.columnReversalFlag = New Global.System.Data.DataColumn("ReversalFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReversalFlag)
+                Me.columnRoundAdj = New Global.System.Data.DataColumn("RoundAdj", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRoundAdj)
+                Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInDate)
+                Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInBy)
+                ' Passing true makes qSettleID the table's primary key as well as unique.
+                ' FindByqSettleID relies on this, because Rows.Find needs a primary key. Removing
+                ' the flag or the constraint turns every lookup into an exception.
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqSettleID}, true))
+                ' Every column in this table is declared non-nullable. A row is accepted only when
+                ' all of its fields carry a value, including Remarks and BCC.
+                Me.columnqSettleID.AllowDBNull = false
+                ' This repeats the uniqueness already given by Constraint1 and adds no second
+                ' rule. Each qSettleID still appears in at most one row.
+                Me.columnqSettleID.Unique = true
+                ' The lengths below cap string values in characters. A value one character over
+                ' the limit is rejected when it is assigned rather than being cut short.
+                Me.columnqSettleID.MaxLength = 19
+                Me.columnqSubSettleID.AllowDBNull = false
+                Me.columnqSubSettleID.MaxLength = 50
+                Me.columnSettleDate.AllowDBNull = false
+                Me.columnAccDate.AllowDBNull = false
+                Me.columnRevDate.AllowDBNull = false
+                Me.columnqEventTrxID.AllowDBNull = false
+                Me.columnqEventTrxID.MaxLength = 19
+                Me.columnRemarks.AllowDBNull = false
+                ' 2147483647 is Integer.MaxValue, so Remarks has no practical length limit here.
+                ' It still may not be null.
+                Me.columnRemarks.MaxLength = 2147483647
+                Me.columnqFundCode.AllowDBNull = false
+                Me.columnqFundCode.MaxLength = 15
+                Me.columnqCurrencyCode.AllowDBNull = false
+                ' The currency code holds at most 3 characters.
+                Me.columnqCurrencyCode.MaxLength = 3
+                Me.columnqCPCode.AllowDBNull = false
+                Me.columnqCPCode.MaxLength = 20
+                Me.columnqPaymentModeID.AllowDBNull = false
+                Me.columnqPaymentModeID.MaxLength = 5
+                Me.columnSettleBankAcc.AllowDBNull = false
+                Me.columnSettleBankAcc.MaxLength = 20
+                Me.columnBankedAmt.AllowDBNull = false
+                Me.columnBankGL.AllowDBNull = false
+                Me.columnBankGL.MaxLength = 30
+                Me.columnSettleAmt.AllowDBNull = false
+                Me.columnSettleGL.AllowDBNull = false
+                Me.columnSettleGL.MaxLength = 30
+                Me.columnFXGainsAmt.AllowDBNull = false
+                Me.columnFXGainsGL.AllowDBNull = false
+                Me.columnFXGainsGL.MaxLength = 30
+                Me.columnFCSettAmt.AllowDBNull = false
+                Me.columnFCSettGL.AllowDBNull = false
+                Me.columnFCSettGL.MaxLength = 30
+                Me.columnFCSettCostAmt.AllowDBNull = false
+                Me.columnFCSettCostGL.AllowDBNull = false
+                Me.columnFCSettCostGL.MaxLength = 30
+                Me.columnPaymentRef.AllowDBNull = false
+                Me.columnPaymentRef.MaxLength = 20
+                Me.columnVoucherNo.AllowDBNull = false
+                Me.columnVoucherNo.MaxLength = 20
+                Me.columnTrialBalanceRef.AllowDBNull = false
+                ' The trial balance reference holds at most 6 characters, the shortest limit apart
+                ' from the currency code.
+                Me.columnTrialBalanceRef.MaxLength = 6
+                Me.columnBCC.AllowDBNull = false
+                ' BCC has the same effectively unbounded length as Remarks. Only the null rule
+                ' constrains it.
+                Me.columnBCC.MaxLength = 2147483647
+                Me.columnReversalFlag.AllowDBNull = false
+                Me.columnRoundAdj.AllowDBNull = false
+                Me.columnKeyInDate.AllowDBNull = false
+                Me.columnKeyInBy.AllowDBNull = false
+                Me.columnKeyInBy.MaxLength = 20
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewLorvoVexSettlementTrnRow() As LorvoVexSettlementTrnRow
+                ' The new row is detached. It is not counted, found or saved until it is passed to
+                ' AddLorvoVexSettlementTrnRow. Every column is non-nullable, so each field must be
+                ' set before the add, or the add fails.
+                Return CType(Me.NewRow,LorvoVexSettlementTrnRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                ' Every row the table creates, including rows from NewRow and from loading data,
+                ' is built here as the typed row. This is what makes the CType casts in this class
+                ' valid.
+                Return New LorvoVexSettlementTrnRow(builder)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                ' This reports the typed row class as the table's row type, consistent with the
+                ' rows built by NewRowFromBuilder.
+                Return GetType(LorvoVexSettlementTrnRow)
+            End Function
+            
+        End Class
+        
+    End Class
+    
+End Namespace

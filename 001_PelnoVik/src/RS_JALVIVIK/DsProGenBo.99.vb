@@ -1,0 +1,539 @@
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+Namespace RS_JALVIVIK
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class LorvoVexPositionTrnDataTable
+            Inherits Global.System.Data.TypedTableBase(Of LorvoVexPositionTrnRow)
+            
+            ''' <summary>
+            ''' These attributes mark the member as tool-generated code. With Just My Code on,
+            ''' DebuggerNonUserCode makes the debugger step over these getters, so stepping into a
+            ''' column lookup goes straight to the caller.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TranFXGnLColumn() As Global.System.Data.DataColumn
+                Get
+                    ' Returns the table's own DataColumn object, not a copy. Setting AllowDBNull,
+                    ' DefaultValue or MaxLength on it changes the schema for every row in the
+                    ' table. Indexing a row with this column object avoids the name search that a
+                    ' string index does.
+                    Return Me.columnTranFXGnL
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AccFXGnLColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAccFXGnL
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MarriedDealColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMarriedDeal
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BrokerageFeeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBrokerageFee
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ClearingFeeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnClearingFee
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property StampDutyColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnStampDuty
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property OtherFeeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnOtherFee
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property VATColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnVAT
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property VATFColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnVATF
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SalesTaxColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSalesTax
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TransactionLevyColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTransactionLevy
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property GSTRevChargeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnGSTRevCharge
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CustodianFeeCCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCustodianFeeCC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CustodianFeeFCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCustodianFeeFC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CustodianCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCustodianCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CustDebitGLColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCustDebitGL
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CustCreditGLColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCustCreditGL
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CustSettleIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCustSettleID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CustCurrencyColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCustCurrency
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SettFlagColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSettFlag
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ReversalFlagColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnReversalFlag
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TrialBalanceRefColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTrialBalanceRef
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qMasterIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqMasterID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qEvtDeclareIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqEvtDeclareID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PurchaseDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPurchaseDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CapProcDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCapProcDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ProcessDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnProcessDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CrossTradeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCrossTrade
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ContraTradeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnContraTrade
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property LCDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnLCD
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property NCDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnNCD
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ParcelIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnParcelID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SellParcelIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSellParcelID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CshRollOverFlagColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCshRollOverFlag
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ShortSellStatusColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnShortSellStatus
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qInvTypeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqInvType
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BCCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBCC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CshTrnAccruedValuationColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCshTrnAccruedValuation
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ParcelAveFlagColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnParcelAveFlag
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ZeroRatePriceOKColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnZeroRatePriceOK
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ValMethodColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnValMethod
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property RecalcTranColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnRecalcTran
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property UPFrCharRateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnUPFrCharRate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property UPFrCharAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnUPFrCharAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CpgUpFrAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCpgUpFrAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BaseCommRateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBaseCommRate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BaseCommAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBaseCommAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CpgCommAmtColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCpgCommAmt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ServiceFeeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnServiceFee
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ReleaseControlColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnReleaseControl
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property HWMColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnHWM
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qAgentCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqAgentCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property DealerKeyInDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnDealerKeyInDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property DealerKeyInByColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnDealerKeyInBy
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property KeyInDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnKeyInDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnKeyInBy
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TotalCommColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTotalComm
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SubProductTypeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSubProductType
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             Global.System.ComponentModel.Browsable(false)>  _
+            Public ReadOnly Property Count() As Integer
+                Get
+                    ' Rows.Count includes rows marked Deleted, which stay in the collection until
+                    ' AcceptChanges. Example: with 10 rows loaded and 3 of them deleted, Count
+                    ' still returns 10 until the changes are accepted, so it can be larger than
+                    ' the number of live rows.
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' This is a position lookup, not a key lookup. Index 0 is the first row in Rows. If
+            ''' row 2 of 5 is removed, the row that was at index 3 moves to index 2, so a saved
+            ''' index can point at a different row after any removal. The row returned may be in the
+            ''' Deleted state, and reading its current values then throws
+            ''' DeletedRowInaccessibleException.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Default Public ReadOnly Property Item(ByVal index As Integer) As LorvoVexPositionTrnRow
+                Get
+                    ' Rows(index) throws IndexOutOfRangeException when index is negative or not
+                    ' below Rows.Count, so check it against Count first. The CType succeeds only
+                    ' when the stored row is a LorvoVexPositionTrnRow; any other row type raises
+                    ' InvalidCastException rather than returning Nothing.
+                    Return CType(Me.Rows(index),LorvoVexPositionTrnRow)
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' Overloads lets this Sub share its name with other signatures. It takes a row that is
+            ''' already built, so the caller fills the row's values before this call. Once the row
+            ''' is added, later edits to it raise change events and are checked against the table's
+            ''' constraints.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddLorvoVexPositionTrnRow(ByVal row As LorvoVexPositionTrnRow)
+                ' Rows.Add throws ArgumentNullException for Nothing. It throws ArgumentException
+                ' when the row already belongs to this table or was created by another table, so
+                ' the row must come from this table and not yet be added. Add also checks
+                ' constraints: a null in a column that disallows nulls, or a duplicate unique
+                ' value, throws and the row is not added. On success the base DataTable raises
+                ' RowChanging and RowChanged with DataRowAction.Add.
+                Me.Rows.Add(row)
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,425 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Xml.Serialization
+
+Namespace RS_LimitEngine
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class SELDALIX_GetCNDNJournalEntriesDataTable
+            Inherits Global.System.Data.TypedTableBase(Of SELDALIX_GetCNDNJournalEntriesRow)
+
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                ' This instance is created only to read its Namespace and its serializable schema;
+                ' no rows are ever put into it.
+                Dim ds As DsProGenBo = New DsProGenBo()
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The first wildcard lets zero or more elements from the XML Schema namespace
+                ' appear, so an inline schema may come before the data. Decimal.MaxValue stands
+                ' for an unbounded count, and Lax validates only elements whose schema is known.
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The second wildcard requires exactly one diffgram element. MaxOccurs keeps its
+                ' default of one, so a payload with no diffgram, or with two, does not match this
+                ' type.
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                ' Fixed attribute values tie the type to this dataset's namespace and to this
+                ' table's type name, so a reader can tell which typed table the element stands
+                ' for.
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                attribute2.FixedValue = "SELDALIX_GetCNDNJournalEntriesDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                ' The dataset schema is written into the set only when no schema with equal bytes
+                ' is already stored under its target namespace. Calling this once per table would
+                ' otherwise add the same dataset schema many times.
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        dsSchema.Write(s1)
+                        ' Every schema already in the set under the same target namespace is
+                        ' checked against the dataset schema's serialized bytes.
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' s2 is cleared for each candidate so that bytes from an earlier,
+                            ' longer schema do not stay at its tail.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Only schemas whose serialized lengths are equal go on to the byte
+                            ' comparison; any other length is skipped at once.
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' This reads both streams in step and stops at the first differing
+                                ' byte or when s1 reaches its end. The loop body is empty because
+                                ' the condition does all the work.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                ' A read that reaches the end of s1 counts as a match. The type is
+                                ' then returned without adding the dataset schema again.
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' Both streams are closed on every path, including the early Return and
+                        ' any exception thrown while a schema is written.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' This is reached when the set has nothing under the target namespace, or when no
+                ' stored schema matched. The type is returned in both cases.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class SELDALIX_GetCNDNJournalEntries_BankInterestDataTable
+            Inherits Global.System.Data.TypedTableBase(Of SELDALIX_GetCNDNJournalEntries_BankInterestRow)
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                ' BeginInit and EndInit wrap the setup so the table finishes initializing as a
+                ' whole once EndInit runs.
+                MyBase.New
+                Me.TableName = "SELDALIX_GetCNDNJournalEntries_BankInterest"
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                ' CaseSensitive, Locale and Namespace are set only when the source table overrides
+                ' its dataset's value. Otherwise this table keeps following whatever its own
+                ' dataset sets.
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Locales are compared by their culture name string, not by reference.
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                ' Prefix and MinimumCapacity are copied every time, with no comparison against the
+                ' dataset.
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                ' The base constructor restores the columns from serialized data, and InitVars
+                ' then binds the typed column fields to them. Without that step every typed column
+                ' property would return Nothing.
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property OP_PK_IDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnOP_PK_ID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property UW_order_noColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnUW_order_no
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property client_codeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnclient_code
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BFECodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBFECode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property branchColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnbranch
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property fund_idColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnfund_id
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property fund_currencyColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnfund_currency
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property navColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnnav
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property net_amountColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnnet_amount
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property m_net_amountColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnm_net_amount
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property unitColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnunit
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property currencyColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columncurrency
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property currency_rateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columncurrency_rate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property m_currency_rateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnm_currency_rate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property remarkColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnremark
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property typeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columntype
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property workflow_codeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnworkflow_code
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ref_noColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnref_no
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ip_addressColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnip_address
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             Global.System.ComponentModel.Browsable(false)>  _
+            Public ReadOnly Property Count() As Integer
+                Get
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Default ReadOnly Property Item(ByVal index As Integer) As SELDALIX_GetCNDNJournalEntries_BankInterestRow
+                Get
+                    ' An index outside 0 to Count - 1 throws from the Rows collection. A row of
+                    ' another type in Rows makes the cast throw.
+                    Return CType(Me.Rows(index),SELDALIX_GetCNDNJournalEntries_BankInterestRow)
+                End Get
+            End Property
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event SELDALIX_GetCNDNJournalEntries_BankInterestRowChanging As SELDALIX_GetCNDNJournalEntries_BankInterestRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event SELDALIX_GetCNDNJournalEntries_BankInterestRowChanged As SELDALIX_GetCNDNJournalEntries_BankInterestRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event SELDALIX_GetCNDNJournalEntries_BankInterestRowDeleting As SELDALIX_GetCNDNJournalEntries_BankInterestRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event SELDALIX_GetCNDNJournalEntries_BankInterestRowDeleted As SELDALIX_GetCNDNJournalEntries_BankInterestRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddSELDALIX_GetCNDNJournalEntries_BankInterestRow(ByVal row As SELDALIX_GetCNDNJournalEntries_BankInterestRow)
+                Me.Rows.Add(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddSELDALIX_GetCNDNJournalEntries_BankInterestRow(ByVal OP_PK_ID As String, ByVal UW_order_no As String, ByVal client_code As String, ByVal BFECode As String, ByVal branch As String, ByVal fund_id As String, ByVal fund_currency As String, ByVal nav As Decimal, ByVal net_amount As Decimal, ByVal m_net_amount As Decimal, ByVal unit As Decimal, ByVal currency As String, ByVal currency_rate As Decimal, ByVal m_currency_rate As Decimal, ByVal remark As String, ByVal type As String, ByVal workflow_code As String, ByVal ref_no As String, ByVal ip_address As String) As SELDALIX_GetCNDNJournalEntries_BankInterestRow
+                Dim rowSELDALIX_GetCNDNJournalEntries_BankInterestRow As SELDALIX_GetCNDNJournalEntries_BankInterestRow = CType(Me.NewRow,SELDALIX_GetCNDNJournalEntries_BankInterestRow)
+                Dim columnValuesArray() As Object = New Object() {OP_PK_ID, UW_order_no, client_code, BFECode, branch, fund_id, fund_currency, nav, net_amount, m_net_amount, unit, currency, currency_rate, m_currency_rate, remark, type, workflow_code, ref_no, ip_address}
+                rowSELDALIX_GetCNDNJournalEntries_BankInterestRow.ItemArray = columnValuesArray
+                ' The row is added to the table before it is returned. Any constraint the table
+                ' holds, such as a duplicate key, makes Add throw, and the row is then not added.
+                Me.Rows.Add(rowSELDALIX_GetCNDNJournalEntries_BankInterestRow)
+                Return rowSELDALIX_GetCNDNJournalEntries_BankInterestRow
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByOP_PK_ID(ByVal OP_PK_ID As String) As SELDALIX_GetCNDNJournalEntries_BankInterestRow
+                Return CType(Me.Rows.Find(New Object() {OP_PK_ID}),SELDALIX_GetCNDNJournalEntries_BankInterestRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                ' MyBase.Clone builds the copy through CreateInstance, so the cast to this type
+                ' holds. The copy keeps the structure but none of the rows.
+                Dim cln As SELDALIX_GetCNDNJournalEntries_BankInterestDataTable = CType(MyBase.Clone,SELDALIX_GetCNDNJournalEntries_BankInterestDataTable)
+                ' Rebinds the column fields to the columns the clone actually holds, so its typed
+                ' properties do not return Nothing or columns of another table.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                ' The base DataTable calls this whenever it needs a new table of the same type,
+                ' for example during Clone. Returning the typed class keeps those copies typed.
+                Return New SELDALIX_GetCNDNJournalEntries_BankInterestDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns are looked up by their exact names. A name not present in the table
+                ' leaves its field as Nothing.
+                Me.columnOP_PK_ID = MyBase.Columns("OP_PK_ID")
+                Me.columnUW_order_no = MyBase.Columns("UW_order_no")
+                Me.columnclient_code = MyBase.Columns("client_code")
+                Me.columnBFECode = MyBase.Columns("BFECode")
+                Me.columnbranch = MyBase.Columns("branch")
+                Me.columnfund_id = MyBase.Columns("fund_id")
+                Me.columnfund_currency = MyBase.Columns("fund_currency")
+                Me.columnnav = MyBase.Columns("nav")
+                Me.columnnet_amount = MyBase.Columns("net_amount")
+                Me.columnm_net_amount = MyBase.Columns("m_net_amount")
+                Me.columnunit = MyBase.Columns("unit")
+                Me.columncurrency = MyBase.Columns("currency")
+                Me.columncurrency_rate = MyBase.Columns("currency_rate")
+                Me.columnm_currency_rate = MyBase.Columns("m_currency_rate")
+                Me.columnremark = MyBase.Columns("remark")
+                Me.columntype = MyBase.Columns("type")
+                Me.columnworkflow_code = MyBase.Columns("workflow_code")
+                Me.columnref_no = MyBase.Columns("ref_no")
+                Me.columnip_address = MyBase.Columns("ip_address")
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

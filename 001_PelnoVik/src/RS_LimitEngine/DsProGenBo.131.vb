@@ -1,0 +1,684 @@
+Namespace RS_LimitEngine
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqCPCodeNull() As Boolean
+            ' Returns True when the cell holds DBNull. Test this before reading a nullable field
+            ' through a typed getter, because casting DBNull to a value type throws.
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.qCPCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqCPCodeNull()
+            ' A value is cleared by writing DBNull, which is the marker IsNull checks. The write
+            ' goes through the row indexer, so column change events fire and an unchanged row
+            ' becomes Modified. If the column disallows nulls, the DataRow throws instead of
+            ' storing DBNull.
+            Me(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.qCPCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqCurrencyPairNull() As Boolean
+            ' qCurrencyPair is tested the same way as qCPCode. A DBNull cell and an empty string
+            ' are different states, and only DBNull makes this return True.
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.qCurrencyPairColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqCurrencyPairNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.qCurrencyPairColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqDerTypeNull() As Boolean
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.qDerTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqDerTypeNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.qDerTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsUnderlyingAssetNull() As Boolean
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.UnderlyingAssetColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetUnderlyingAssetNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.UnderlyingAssetColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsDayCountBasisNull() As Boolean
+            ' DayCountBasis can be absent on a row. Any code that uses it in a calculation has to
+            ' check this first and decide what to do with a missing basis.
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.DayCountBasisColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetDayCountBasisNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.DayCountBasisColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsValCodeNull() As Boolean
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.ValCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetValCodeNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.ValCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqCurrencyCodeNull() As Boolean
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.qCurrencyCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqCurrencyCodeNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.qCurrencyCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqFloatCurrencyNull() As Boolean
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.qFloatCurrencyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqFloatCurrencyNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.qFloatCurrencyColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCapValueNull() As Boolean
+            ' CapValue is nullable. A missing cap and a cap of 0 are different states, and only
+            ' this check tells them apart.
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.CapValueColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCapValueNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.CapValueColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsSecondPrincipalNull() As Boolean
+            ' SecondPrincipal follows the same rule: DBNull means no value was supplied, which is
+            ' not the same as a principal of 0.
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.SecondPrincipalColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetSecondPrincipalNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetDCIHoldingForMaturity.SecondPrincipalColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class sp_EodPriceCheckIRSRow
+        Inherits Global.System.Data.DataRow
+        
+        ''' <summary>
+        ''' Row for the sp_EodPriceCheckIRS results. qStockCode has no null guard, while EQTSource,
+        ''' PassFlag and Message each come with Is and Set null helpers.
+        ''' </summary>
+        Private tablesp_EodPriceCheckIRS As sp_EodPriceCheckIRSDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            ' The base constructor takes the builder that the table supplies. Rows are therefore
+            ' made by the table, through NewRow or a load, and the Friend scope stops callers
+            ' outside this assembly from building one directly.
+            MyBase.New(rb)
+            ' The table is cast once here and kept, so each accessor reaches its column objects
+            ' without casting again. If the row belongs to another table type, this cast throws
+            ' InvalidCastException and the row is never built.
+            Me.tablesp_EodPriceCheckIRS = CType(Me.Table,sp_EodPriceCheckIRSDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qStockCode() As String
+            Get
+                ' There is no Try block here. A DBNull cell surfaces as a plain
+                ' InvalidCastException, not StrongTypingException, so a handler that only catches
+                ' StrongTypingException will miss it.
+                Return CType(Me(Me.tablesp_EodPriceCheckIRS.qStockCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablesp_EodPriceCheckIRS.qStockCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property EQTSource() As Short
+            Get
+                ' The guard turns a failed cast on a DBNull cell into StrongTypingException. Call
+                ' IsEQTSourceNull first to avoid the exception altogether.
+                Try 
+                    Return CType(Me(Me.tablesp_EodPriceCheckIRS.EQTSourceColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    ' The original InvalidCastException is kept as the inner exception, so the
+                    ' low-level cause stays available when the error is logged.
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EQTSource' in table 'sp_EodPriceCheckIRS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                ' This setter only accepts a Short, so a value cannot be cleared by assignment.
+                ' Use SetEQTSourceNull to store DBNull.
+                Me(Me.tablesp_EodPriceCheckIRS.EQTSourceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PassFlag() As Integer
+            Get
+                Try 
+                    ' A null PassFlag and a stored 0 are different states. The getter cannot
+                    ' return anything for null, so IsPassFlagNull is the only way to tell that no
+                    ' flag was recorded.
+                    Return CType(Me(Me.tablesp_EodPriceCheckIRS.PassFlagColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PassFlag' in table 'sp_EodPriceCheckIRS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_EodPriceCheckIRS.PassFlagColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Message() As String
+            Get
+                Try 
+                    ' An empty string is a valid Message. Only DBNull makes this getter throw, and
+                    ' IsMessageNull detects that case.
+                    Return CType(Me(Me.tablesp_EodPriceCheckIRS.MessageColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Message' in table 'sp_EodPriceCheckIRS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                ' Assigning Nothing through this setter does not call SetMessageNull. Use
+                ' SetMessageNull when the intent is to store DBNull.
+                Me(Me.tablesp_EodPriceCheckIRS.MessageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsEQTSourceNull() As Boolean
+            Return Me.IsNull(Me.tablesp_EodPriceCheckIRS.EQTSourceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetEQTSourceNull()
+            Me(Me.tablesp_EodPriceCheckIRS.EQTSourceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPassFlagNull() As Boolean
+            Return Me.IsNull(Me.tablesp_EodPriceCheckIRS.PassFlagColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetPassFlagNull()
+            Me(Me.tablesp_EodPriceCheckIRS.PassFlagColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsMessageNull() As Boolean
+            Return Me.IsNull(Me.tablesp_EodPriceCheckIRS.MessageColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetMessageNull()
+            Me(Me.tablesp_EodPriceCheckIRS.MessageColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class sp_EodZeroPriceCheckPDTRow
+        Inherits Global.System.Data.DataRow
+        
+        ''' <summary>
+        ''' Row for the sp_EodZeroPriceCheckPDT results. It holds only the nullable TestMessage
+        ''' column.
+        ''' </summary>
+        Private tablesp_EodZeroPriceCheckPDT As sp_EodZeroPriceCheckPDTDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            ' The typed table is cached for the accessors below. A row attached to any other table
+            ' type fails here with InvalidCastException.
+            Me.tablesp_EodZeroPriceCheckPDT = CType(Me.Table,sp_EodZeroPriceCheckPDTDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TestMessage() As String
+            Get
+                Try 
+                    ' The same guard applies: a DBNull TestMessage raises StrongTypingException.
+                    ' Check IsTestMessageNull before reading if an empty result is expected.
+                    Return CType(Me(Me.tablesp_EodZeroPriceCheckPDT.TestMessageColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TestMessage' in table 'sp_EodZeroPriceCheckPDT' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_EodZeroPriceCheckPDT.TestMessageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTestMessageNull() As Boolean
+            Return Me.IsNull(Me.tablesp_EodZeroPriceCheckPDT.TestMessageColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTestMessageNull()
+            ' DBNull is written through the indexer, so the row records the change and
+            ' IsTestMessageNull returns True afterwards.
+            Me(Me.tablesp_EodZeroPriceCheckPDT.TestMessageColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class LorvoVexMasterExtHstRow
+        Inherits Global.System.Data.DataRow
+        
+        ''' <summary>
+        ''' Row for LorvoVexMasterExtHst. None of its getters catch cast errors and there are no null
+        ''' helpers, so every column is read as though it always holds a value. A DBNull cell makes
+        ''' the getter throw InvalidCastException.
+        ''' </summary>
+        Private tableLorvoVexMasterExtHst As LorvoVexMasterExtHstDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            ' Caching the typed table here is what lets every property reach its column directly.
+            ' The cast fails if the row was built for a different table.
+            Me.tableLorvoVexMasterExtHst = CType(Me.Table,LorvoVexMasterExtHstDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterFlag() As Integer
+            Get
+                Return CType(Me(Me.tableLorvoVexMasterExtHst.qMasterFlagColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableLorvoVexMasterExtHst.qMasterFlagColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HistoryDate() As Date
+            Get
+                ' HistoryDate is converted to Date with no null handling. A row loaded with a
+                ' missing date throws on read rather than returning a default date.
+                Return CType(Me(Me.tableLorvoVexMasterExtHst.HistoryDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tableLorvoVexMasterExtHst.HistoryDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterID() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexMasterExtHst.qMasterIDColumn),String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexMasterExtHst.qMasterIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qLoanAccCode() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexMasterExtHst.qLoanAccCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexMasterExtHst.qLoanAccCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IntEarned() As Decimal
+            Get
+                ' The interest and payment amounts are held as Decimal, so values such as 0.1 keep
+                ' their exact base-10 form and sums of these fields do not pick up binary
+                ' rounding. A DBNull amount throws on read instead of being taken as 0.
+                Return CType(Me(Me.tableLorvoVexMasterExtHst.IntEarnedColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableLorvoVexMasterExtHst.IntEarnedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IntPaid() As Decimal
+            Get
+                Return CType(Me(Me.tableLorvoVexMasterExtHst.IntPaidColumn),Decimal)
+            End Get
+            Set
+                ' Each amount setter writes through the indexer, so column change events fire and
+                ' the row becomes Modified. Totals that other code derives from these fields are
+                ' not recalculated by this row.
+                Me(Me.tableLorvoVexMasterExtHst.IntPaidColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property IntCapitalise() As Decimal
+            Get
+                Return CType(Me(Me.tableLorvoVexMasterExtHst.IntCapitaliseColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableLorvoVexMasterExtHst.IntCapitaliseColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PenaltyIntPaid() As Decimal
+            Get
+                Return CType(Me(Me.tableLorvoVexMasterExtHst.PenaltyIntPaidColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableLorvoVexMasterExtHst.PenaltyIntPaidColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExpensePaid() As Decimal
+            Get
+                Return CType(Me(Me.tableLorvoVexMasterExtHst.ExpensePaidColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableLorvoVexMasterExtHst.ExpensePaidColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class pvLorvoVexPositionMstExtHstRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            ' The typed table reference is set once here and used by every property. A mismatched
+            ' table type stops construction with InvalidCastException.
+            Me.tablepvLorvoVexPositionMstExtHst = CType(Me.Table,pvLorvoVexPositionMstExtHstDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterFlag() As Integer
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.qMasterFlagColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.qMasterFlagColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HistoryDate() As Date
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.HistoryDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.HistoryDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterID() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.qMasterIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.qMasterIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qProductType() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.qProductTypeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.qProductTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PurchaseDate() As Date
+            Get
+                ' PurchaseDate, MarketValueDate and MaturityDate are each read as a non-nullable
+                ' Date. A missing date in a loaded row throws on access, so a position with no
+                ' maturity cannot be represented through these getters.
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.PurchaseDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.PurchaseDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueDate() As Date
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.MarketValueDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.MarketValueDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MaturityDate() As Date
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.MaturityDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.MaturityDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qStockCode() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.qStockCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.qStockCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParcelID() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.ParcelIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.ParcelIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnitFaceValue() As Decimal
+            Get
+                ' UnitFaceValue and the cost and value amounts below are Decimal and have no null
+                ' fallback. A DBNull cell throws on read rather than yielding 0.
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.UnitFaceValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.UnitFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.CostSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.CostSCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.CostFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.CostFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DevCostFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.DevCostFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.DevCostFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Status() As String
+            Get
+                ' Status is returned as String with no null guard. A DBNull status throws
+                ' InvalidCastException, while an empty string reads normally.
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.StatusColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.StatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BookValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.BookValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.BookValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BookValue1Int() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.BookValue1IntColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.BookValue1IntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstExtHst.MarketValueSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstExtHst.MarketValueSCColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,422 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Xml.Serialization
+Imports System.ServiceModel
+
+Namespace RS_LimitEngine
+    
+    Partial Public Class DsProGenBo
+        Inherits DataSet
+        
+        Partial Public Class pvLorvoVexPositionMstHstGetDerHoldingSelectDataTable
+            Inherits TypedTableBase(Of pvLorvoVexPositionMstHstGetDerHoldingSelectRow)
+            
+            ''' <summary>
+            ''' Deleting and Deleted share one handler type, so a single method can handle both
+            ''' events.
+            ''' </summary>
+            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowDeleting As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
+            
+            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowDeleted As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
+            
+            ''' <summary>
+            ''' Adds a row built elsewhere. The row must have come from this table's NewRow and must
+            ''' not already be attached. A row from another table's NewRow, or one already added
+            ''' here, makes Rows.Add throw.
+            ''' </summary>
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddpvLorvoVexPositionMstHstGetDerHoldingSelectRow(ByVal row As pvLorvoVexPositionMstHstGetDerHoldingSelectRow)
+                ' This overload does not check the row's contents. Any DBNull left in a column is
+                ' stored as is, which makes it the way to record a null date or amount. The
+                ' field-value overload cannot do that.
+                Me.Rows.Add(row)
+            End Sub
+            
+            ''' <summary>
+            ''' Builds and attaches a row from one value per column, in column order. Every
+            ''' parameter is required. Date, Decimal, Double, Integer, Short and Boolean parameters
+            ''' are value types, so they can never carry DBNull. Passing Nothing to a Date parameter
+            ''' stores the type's minimum value, not a null. A String parameter passed as Nothing is
+            ''' stored as Nothing in the array, and ItemArray then leaves that column at its default
+            ''' value. To store true nulls in value-type columns, fill a row from NewRow and use the
+            ''' row-taking overload.
+            ''' </summary>
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddpvLorvoVexPositionMstHstGetDerHoldingSelectRow( _
+                        ByVal qMasterFlag As Integer,  _
+                        ByVal HistoryDate As Date,  _
+                        ByVal qMasterID As String,  _
+                        ByVal qProductType As String,  _
+                        ByVal PurchaseDate As Date,  _
+                        ByVal MarketValueDate As Date,  _
+                        ByVal MaturityDate As Date,  _
+                        ByVal qFundCode As String,  _
+                        ByVal qStockCode As String,  _
+                        ByVal ParcelID As String,  _
+                        ByVal UnitFaceValue As Decimal,  _
+                        ByVal CostSC As Decimal,  _
+                        ByVal CostFC As Decimal,  _
+                        ByVal DevCostFC As Decimal,  _
+                        ByVal Status As String,  _
+                        ByVal BookValue As Decimal,  _
+                        ByVal BookValue1Int As Decimal,  _
+                        ByVal MarketValueSC As Decimal,  _
+                        ByVal MarketValueFC As Decimal,  _
+                        ByVal RefMarketValueFC As Decimal,  _
+                        ByVal LastMarketValue As Decimal,  _
+                        ByVal ExchgRate As Double,  _
+                        ByVal UnrealisedGainsStock As Decimal,  _
+                        ByVal DRGainsStock As String,  _
+                        ByVal CRGainsStock As String,  _
+                        ByVal UnrealisedGainsExchg As Decimal,  _
+                        ByVal DRGainsExchg As String,  _
+                        ByVal CRGainsExchg As String,  _
+                        ByVal TIncome As Decimal,  _
+                        ByVal TRealisedGain As Decimal,  _
+                        ByVal TRealisedGainFX As Decimal,  _
+                        ByVal TUnrealisedGainsStock As Decimal,  _
+                        ByVal TUnrealisedGainsExchg As Decimal,  _
+                        ByVal ValGains As Decimal,  _
+                        ByVal CheckValReturn As Double,  _
+                        ByVal Ratio As Double,  _
+                        ByVal PriceCurr As Double,  _
+                        ByVal PurchaseYTM As Double,  _
+                        ByVal ValueYTM As Double,  _
+                        ByVal AccruedInterest As Decimal,  _
+                        ByVal DRAccruedInt As String,  _
+                        ByVal CRAccruedInt As String,  _
+                        ByVal AmortAccreation As Decimal,  _
+                        ByVal DRAmortAccre As String,  _
+                        ByVal CRAmortAccre As String,  _
+                        ByVal Diminution As Decimal,  _
+                        ByVal DRDiminution As String,  _
+                        ByVal CRDiminution As String,  _
+                        ByVal qBankAccNo As String,  _
+                        ByVal qIntSector As Short,  _
+                        ByVal qRank As Double,  _
+                        ByVal Board As String,  _
+                        ByVal CloseCycle As Integer,  _
+                        ByVal LCD As Date,  _
+                        ByVal NCD As Date,  _
+                        ByVal BndCalc_c As Double,  _
+                        ByVal ExFaceValue As Decimal,  _
+                        ByVal ExPreAcq As Decimal,  _
+                        ByVal ExPreAcqSC As Decimal,  _
+                        ByVal PreAcqSC As Decimal,  _
+                        ByVal TestValue As Decimal,  _
+                        ByVal vaHedgeTagKey As String,  _
+                        ByVal iMultiEvtFlag As Integer,  _
+                        ByVal fPriceMultiple As Double,  _
+                        ByVal fRefPrice As Double,  _
+                        ByVal iDelta As Short,  _
+                        ByVal ValFlag As Integer,  _
+                        ByVal Duration As Double,  _
+                        ByVal MaturityProfit As Decimal,  _
+                        ByVal qInvType As String,  _
+                        ByVal BCC As String,  _
+                        ByVal KeyInDate As Date,  _
+                        ByVal KeyInBy As String,  _
+                        ByVal qStockCode1 As String,  _
+                        ByVal qEqtLink As String,  _
+                        ByVal qBndLink As String,  _
+                        ByVal qCshLink As String,  _
+                        ByVal qDerLink As String,  _
+                        ByVal ISINCode As String,  _
+                        ByVal qAssetClass As String,  _
+                        ByVal ComplianceAssetClass As String,  _
+                        ByVal StockName As String,  _
+                        ByVal Description As String,  _
+                        ByVal qProductType1 As String,  _
+                        ByVal IssuedSize As Double,  _
+                        ByVal qIssuerCode As String,  _
+                        ByVal qKLSESector As Short,  _
+                        ByVal qIntSector1 As Short,  _
+                        ByVal qAssetAccType As String,  _
+                        ByVal StockCurrency As String,  _
+                        ByVal qCountryID As String,  _
+                        ByVal Inactive As Short,  _
+                        ByVal StockCycle As Integer,  _
+                        ByVal LowCostMV As Integer,  _
+                        ByVal ListedFlag As Short,  _
+                        ByVal IslamicFlag As Short,  _
+                        ByVal KeyInDate1 As Date,  _
+                        ByVal KeyInBy1 As String,  _
+                        ByVal RebatableFlag As Boolean,  _
+                        ByVal RebateFeeRate As Decimal,  _
+                        ByVal IDSource As Integer,  _
+                        ByVal qDerLink1 As String,  _
+                        ByVal qStockCode2 As String,  _
+                        ByVal qDerType As String,  _
+                        ByVal qCPCode As String,  _
+                        ByVal Exchange As String,  _
+                        ByVal MaturityDate1 As Date,  _
+                        ByVal fPriceMultiple1 As Double,  _
+                        ByVal iContractMultiple As Integer,  _
+                        ByVal mnSpotMthDep As Decimal,  _
+                        ByVal mnBackMthDep As Decimal,  _
+                        ByVal mnSpreadDep As Decimal,  _
+                        ByVal mnClearingFee As Decimal,  _
+                        ByVal iMaxContractLimit As Integer,  _
+                        ByVal vaOptType_PutCall As String,  _
+                        ByVal vaOptType_AE As String,  _
+                        ByVal fStrikePrice As Double,  _
+                        ByVal vaLinkedAsset As String,  _
+                        ByVal fIntRate As Double,  _
+                        ByVal dtLCD As Date,  _
+                        ByVal dtNCD As Date,  _
+                        ByVal qCurrencyCode As String,  _
+                        ByVal vaFloatIndex As String,  _
+                        ByVal iFrecuency As Integer,  _
+                        ByVal Basis As Integer,  _
+                        ByVal qFloatCurrency As String,  _
+                        ByVal iCalcMethod As Short,  _
+                        ByVal qCurrencyPair As String,  _
+                        ByVal AmortYTM As Double,  _
+                        ByVal AccruedInterestSC As Decimal,  _
+                        ByVal AccIntFx As Decimal,  _
+                        ByVal DrAccIntFx As String,  _
+                        ByVal CrAccIntFx As String,  _
+                        ByVal AmortAccreationSC As Decimal,  _
+                        ByVal AmortAccreFX As Decimal,  _
+                        ByVal DrAmortAccreFX As String,  _
+                        ByVal CrAmortAccreFX As String,  _
+                        ByVal ECLTest As Integer,  _
+                        ByVal ValMethod As String,  _
+                        ByVal WTHTax As Decimal,  _
+                        ByVal DrWTHTax As String,  _
+                        ByVal CrWTHTax As String,  _
+                        ByVal CshMstAccruedValuation As Integer,  _
+                        ByVal PreAcqFC As Decimal,  _
+                        ByVal GLPrefix As String,  _
+                        ByVal qAgentCode As String,  _
+                        ByVal qUTFLink As String,  _
+                        ByVal ValMethod1 As String) As pvLorvoVexPositionMstHstGetDerHoldingSelectRow
+                ' NewRow gives a detached row with this table's columns and their default values.
+                ' It is not part of Rows until it is added below.
+                Dim rowpvLorvoVexPositionMstHstGetDerHoldingSelectRow As pvLorvoVexPositionMstHstGetDerHoldingSelectRow = CType(Me.NewRow,pvLorvoVexPositionMstHstGetDerHoldingSelectRow)
+                ' ItemArray assigns values by position, not by name, so this list must follow the
+                ' table's column order exactly. There are 148 columns: position 0 is qMasterFlag,
+                ' position 1 is HistoryDate, and position 147 is ValMethod1. Swapping two entries
+                ' of the same type, such as CostSC and CostFC, raises no error and silently stores
+                ' each value in the other column. A longer array makes ItemArray throw. A shorter
+                ' one leaves the trailing columns at their defaults. Each boxed value must convert
+                ' to its column's data type, or the assignment throws.
+                Dim columnValuesArray() As Object = New Object() {qMasterFlag, HistoryDate, qMasterID, qProductType, PurchaseDate, MarketValueDate, MaturityDate, qFundCode, qStockCode, ParcelID, UnitFaceValue, CostSC, CostFC, DevCostFC, Status, BookValue, BookValue1Int, MarketValueSC, MarketValueFC, RefMarketValueFC, LastMarketValue, ExchgRate, UnrealisedGainsStock, DRGainsStock, CRGainsStock, UnrealisedGainsExchg, DRGainsExchg, CRGainsExchg, TIncome, TRealisedGain, TRealisedGainFX, TUnrealisedGainsStock, TUnrealisedGainsExchg, ValGains, CheckValReturn, Ratio, PriceCurr, PurchaseYTM, ValueYTM, AccruedInterest, DRAccruedInt, CRAccruedInt, AmortAccreation, DRAmortAccre, CRAmortAccre, Diminution, DRDiminution, CRDiminution, qBankAccNo, qIntSector, qRank, Board, CloseCycle, LCD, NCD, BndCalc_c, ExFaceValue, ExPreAcq, ExPreAcqSC, PreAcqSC, TestValue, vaHedgeTagKey, iMultiEvtFlag, fPriceMultiple, fRefPrice, iDelta, ValFlag, Duration, MaturityProfit, qInvType, BCC, KeyInDate, KeyInBy, qStockCode1, qEqtLink, qBndLink, qCshLink, qDerLink, ISINCode, qAssetClass, ComplianceAssetClass, StockName, Description, qProductType1, IssuedSize, qIssuerCode, qKLSESector, qIntSector1, qAssetAccType, StockCurrency, qCountryID, Inactive, StockCycle, LowCostMV, ListedFlag, IslamicFlag, KeyInDate1, KeyInBy1, RebatableFlag, RebateFeeRate, IDSource, qDerLink1, qStockCode2, qDerType, qCPCode, Exchange, MaturityDate1, fPriceMultiple1, iContractMultiple, mnSpotMthDep, mnBackMthDep, mnSpreadDep, mnClearingFee, iMaxContractLimit, vaOptType_PutCall, vaOptType_AE, fStrikePrice, vaLinkedAsset, fIntRate, dtLCD, dtNCD, qCurrencyCode, vaFloatIndex, iFrecuency, Basis, qFloatCurrency, iCalcMethod, qCurrencyPair, AmortYTM, AccruedInterestSC, AccIntFx, DrAccIntFx, CrAccIntFx, AmortAccreationSC, AmortAccreFX, DrAmortAccreFX, CrAmortAccreFX, ECLTest, ValMethod, WTHTax, DrWTHTax, CrWTHTax, CshMstAccruedValuation, PreAcqFC, GLPrefix, qAgentCode, qUTFLink, ValMethod1}
+                ' The row is still detached while it is filled. If a conversion fails here, the
+                ' exception escapes before Rows.Add, so the table is left unchanged.
+                rowpvLorvoVexPositionMstHstGetDerHoldingSelectRow.ItemArray = columnValuesArray
+                ' The row is attached only at this point, and its RowState becomes Added. If the
+                ' table carries a unique or primary key constraint, a duplicate key throws here
+                ' and the row is not added.
+                Me.Rows.Add(rowpvLorvoVexPositionMstHstGetDerHoldingSelectRow)
+                ' The returned row is already in the table. Adding it again through the row-taking
+                ' overload throws.
+                Return rowpvLorvoVexPositionMstHstGetDerHoldingSelectRow
+            End Function
+            
+            ''' <summary>
+            ''' Returns an empty table with the same columns, typed as this class. The clone's
+            ''' column fields are already bound, so it can be used straight away.
+            ''' </summary>
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As DataTable
+                ' The base Clone copies the schema only, not the rows, so the clone starts empty.
+                ' The cast works only because CreateInstance returns this typed class. A plain
+                ' DataTable would make the cast throw.
+                Dim cln As pvLorvoVexPositionMstHstGetDerHoldingSelectDataTable = CType(MyBase.Clone,pvLorvoVexPositionMstHstGetDerHoldingSelectDataTable)
+                ' MyBase.Clone builds the new table through CreateInstance and then copies the
+                ' column schema into it. The typed column fields of that new instance are still
+                ' Nothing at that point. InitVars binds them to the copied columns. Without this
+                ' call, every typed column accessor on the clone would return Nothing, even though
+                ' the columns exist.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            ''' <summary>
+            ''' Base DataTable methods that make new instances, such as Clone, call this factory. It
+            ''' must return this exact type, or Clone's cast fails.
+            ''' </summary>
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As DataTable
+                Return New pvLorvoVexPositionMstHstGetDerHoldingSelectDataTable()
+            End Function
+            
+            ''' <summary>
+            ''' Caches each DataColumn in its field by looking it up by name. Unlike the positional
+            ''' ItemArray in the field-value Add overload, the order of these lines does not matter,
+            ''' but every name must match the schema exactly. Call it again whenever the Columns
+            ''' collection is rebuilt, or the fields will keep pointing at stale or missing columns.
+            ''' It is Friend, so code outside this assembly cannot call it.
+            ''' </summary>
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns(name) returns Nothing for an unknown name instead of throwing. A
+                ' misspelled or removed column therefore leaves its field as Nothing, and nothing
+                ' fails until that field is used.
+                Me.columnqMasterFlag = MyBase.Columns("qMasterFlag")
+                Me.columnHistoryDate = MyBase.Columns("HistoryDate")
+                Me.columnqMasterID = MyBase.Columns("qMasterID")
+                Me.columnqProductType = MyBase.Columns("qProductType")
+                Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+                Me.columnMarketValueDate = MyBase.Columns("MarketValueDate")
+                Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnqStockCode = MyBase.Columns("qStockCode")
+                Me.columnParcelID = MyBase.Columns("ParcelID")
+                Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+                Me.columnCostSC = MyBase.Columns("CostSC")
+                Me.columnCostFC = MyBase.Columns("CostFC")
+                Me.columnDevCostFC = MyBase.Columns("DevCostFC")
+                Me.columnStatus = MyBase.Columns("Status")
+                Me.columnBookValue = MyBase.Columns("BookValue")
+                Me.columnBookValue1Int = MyBase.Columns("BookValue1Int")
+                Me.columnMarketValueSC = MyBase.Columns("MarketValueSC")
+                Me.columnMarketValueFC = MyBase.Columns("MarketValueFC")
+                Me.columnRefMarketValueFC = MyBase.Columns("RefMarketValueFC")
+                Me.columnLastMarketValue = MyBase.Columns("LastMarketValue")
+                Me.columnExchgRate = MyBase.Columns("ExchgRate")
+                Me.columnUnrealisedGainsStock = MyBase.Columns("UnrealisedGainsStock")
+                Me.columnDRGainsStock = MyBase.Columns("DRGainsStock")
+                Me.columnCRGainsStock = MyBase.Columns("CRGainsStock")
+                Me.columnUnrealisedGainsExchg = MyBase.Columns("UnrealisedGainsExchg")
+                Me.columnDRGainsExchg = MyBase.Columns("DRGainsExchg")
+                Me.columnCRGainsExchg = MyBase.Columns("CRGainsExchg")
+                Me.columnTIncome = MyBase.Columns("TIncome")
+                Me.columnTRealisedGain = MyBase.Columns("TRealisedGain")
+                Me.columnTRealisedGainFX = MyBase.Columns("TRealisedGainFX")
+                Me.columnTUnrealisedGainsStock = MyBase.Columns("TUnrealisedGainsStock")
+                Me.columnTUnrealisedGainsExchg = MyBase.Columns("TUnrealisedGainsExchg")
+                Me.columnValGains = MyBase.Columns("ValGains")
+                Me.columnCheckValReturn = MyBase.Columns("CheckValReturn")
+                Me.columnRatio = MyBase.Columns("Ratio")
+                Me.columnPriceCurr = MyBase.Columns("PriceCurr")
+                Me.columnPurchaseYTM = MyBase.Columns("PurchaseYTM")
+                Me.columnValueYTM = MyBase.Columns("ValueYTM")
+                Me.columnAccruedInterest = MyBase.Columns("AccruedInterest")
+                Me.columnDRAccruedInt = MyBase.Columns("DRAccruedInt")
+                Me.columnCRAccruedInt = MyBase.Columns("CRAccruedInt")
+                Me.columnAmortAccreation = MyBase.Columns("AmortAccreation")
+                Me.columnDRAmortAccre = MyBase.Columns("DRAmortAccre")
+                Me.columnCRAmortAccre = MyBase.Columns("CRAmortAccre")
+                Me.columnDiminution = MyBase.Columns("Diminution")
+                Me.columnDRDiminution = MyBase.Columns("DRDiminution")
+                Me.columnCRDiminution = MyBase.Columns("CRDiminution")
+                Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+                Me.columnqIntSector = MyBase.Columns("qIntSector")
+                Me.columnqRank = MyBase.Columns("qRank")
+                Me.columnBoard = MyBase.Columns("Board")
+                Me.columnCloseCycle = MyBase.Columns("CloseCycle")
+                Me.columnLCD = MyBase.Columns("LCD")
+                Me.columnNCD = MyBase.Columns("NCD")
+                Me.columnBndCalc_c = MyBase.Columns("BndCalc_c")
+                Me.columnExFaceValue = MyBase.Columns("ExFaceValue")
+                Me.columnExPreAcq = MyBase.Columns("ExPreAcq")
+                Me.columnExPreAcqSC = MyBase.Columns("ExPreAcqSC")
+                Me.columnPreAcqSC = MyBase.Columns("PreAcqSC")
+                Me.columnTestValue = MyBase.Columns("TestValue")
+                Me.columnvaHedgeTagKey = MyBase.Columns("vaHedgeTagKey")
+                Me.columniMultiEvtFlag = MyBase.Columns("iMultiEvtFlag")
+                Me.columnfPriceMultiple = MyBase.Columns("fPriceMultiple")
+                Me.columnfRefPrice = MyBase.Columns("fRefPrice")
+                Me.columniDelta = MyBase.Columns("iDelta")
+                Me.columnValFlag = MyBase.Columns("ValFlag")
+                Me.columnDuration = MyBase.Columns("Duration")
+                Me.columnMaturityProfit = MyBase.Columns("MaturityProfit")
+                Me.columnqInvType = MyBase.Columns("qInvType")
+                Me.columnBCC = MyBase.Columns("BCC")
+                Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+                Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+                Me.columnqStockCode1 = MyBase.Columns("qStockCode1")
+                Me.columnqEqtLink = MyBase.Columns("qEqtLink")
+                Me.columnqBndLink = MyBase.Columns("qBndLink")
+                Me.columnqCshLink = MyBase.Columns("qCshLink")
+                Me.columnqDerLink = MyBase.Columns("qDerLink")
+                Me.columnISINCode = MyBase.Columns("ISINCode")
+                Me.columnqAssetClass = MyBase.Columns("qAssetClass")
+                Me.columnComplianceAssetClass = MyBase.Columns("ComplianceAssetClass")
+                Me.columnStockName = MyBase.Columns("StockName")
+                Me.columnDescription = MyBase.Columns("Description")
+                Me.columnqProductType1 = MyBase.Columns("qProductType1")
+                Me.columnIssuedSize = MyBase.Columns("IssuedSize")
+                Me.columnqIssuerCode = MyBase.Columns("qIssuerCode")
+                Me.columnqKLSESector = MyBase.Columns("qKLSESector")
+                Me.columnqIntSector1 = MyBase.Columns("qIntSector1")
+                Me.columnqAssetAccType = MyBase.Columns("qAssetAccType")
+                Me.columnStockCurrency = MyBase.Columns("StockCurrency")
+                Me.columnqCountryID = MyBase.Columns("qCountryID")
+                Me.columnInactive = MyBase.Columns("Inactive")
+                Me.columnStockCycle = MyBase.Columns("StockCycle")
+                Me.columnLowCostMV = MyBase.Columns("LowCostMV")
+                Me.columnListedFlag = MyBase.Columns("ListedFlag")
+                Me.columnIslamicFlag = MyBase.Columns("IslamicFlag")
+                Me.columnKeyInDate1 = MyBase.Columns("KeyInDate1")
+                Me.columnKeyInBy1 = MyBase.Columns("KeyInBy1")
+                Me.columnRebatableFlag = MyBase.Columns("RebatableFlag")
+                Me.columnRebateFeeRate = MyBase.Columns("RebateFeeRate")
+                Me.columnIDSource = MyBase.Columns("IDSource")
+                Me.columnqDerLink1 = MyBase.Columns("qDerLink1")
+                Me.columnqStockCode2 = MyBase.Columns("qStockCode2")
+                Me.columnqDerType = MyBase.Columns("qDerType")
+                Me.columnqCPCode = MyBase.Columns("qCPCode")
+                Me.columnExchange = MyBase.Columns("Exchange")
+                Me.columnMaturityDate1 = MyBase.Columns("MaturityDate1")
+                Me.columnfPriceMultiple1 = MyBase.Columns("fPriceMultiple1")
+                Me.columniContractMultiple = MyBase.Columns("iContractMultiple")
+                Me.columnmnSpotMthDep = MyBase.Columns("mnSpotMthDep")
+                Me.columnmnBackMthDep = MyBase.Columns("mnBackMthDep")
+                Me.columnmnSpreadDep = MyBase.Columns("mnSpreadDep")
+                Me.columnmnClearingFee = MyBase.Columns("mnClearingFee")
+                Me.columniMaxContractLimit = MyBase.Columns("iMaxContractLimit")
+                Me.columnvaOptType_PutCall = MyBase.Columns("vaOptType_PutCall")
+                Me.columnvaOptType_AE = MyBase.Columns("vaOptType_AE")
+                Me.columnfStrikePrice = MyBase.Columns("fStrikePrice")
+                Me.columnvaLinkedAsset = MyBase.Columns("vaLinkedAsset")
+                Me.columnfIntRate = MyBase.Columns("fIntRate")
+                Me.columndtLCD = MyBase.Columns("dtLCD")
+                Me.columndtNCD = MyBase.Columns("dtNCD")
+                Me.columnqCurrencyCode = MyBase.Columns("qCurrencyCode")
+                Me.columnvaFloatIndex = MyBase.Columns("vaFloatIndex")
+                Me.columniFrecuency = MyBase.Columns("iFrecuency")
+                Me.columnBasis = MyBase.Columns("Basis")
+                Me.columnqFloatCurrency = MyBase.Columns("qFloatCurrency")
+                Me.columniCalcMethod = MyBase.Columns("iCalcMethod")
+                Me.columnqCurrencyPair = MyBase.Columns("qCurrencyPair")
+                Me.columnAmortYTM = MyBase.Columns("AmortYTM")
+                Me.columnAccruedInterestSC = MyBase.Columns("AccruedInterestSC")
+                Me.columnAccIntFx = MyBase.Columns("AccIntFx")
+                Me.columnDrAccIntFx = MyBase.Columns("DrAccIntFx")
+                Me.columnCrAccIntFx = MyBase.Columns("CrAccIntFx")
+                Me.columnAmortAccreationSC = MyBase.Columns("AmortAccreationSC")
+                Me.columnAmortAccreFX = MyBase.Columns("AmortAccreFX")
+                Me.columnDrAmortAccreFX = MyBase.Columns("DrAmortAccreFX")
+                Me.columnCrAmortAccreFX = MyBase.Columns("CrAmortAccreFX")
+                Me.columnECLTest = MyBase.Columns("ECLTest")
+                Me.columnValMethod = MyBase.Columns("ValMethod")
+                Me.columnWTHTax = MyBase.Columns("WTHTax")
+                Me.columnDrWTHTax = MyBase.Columns("DrWTHTax")
+                Me.columnCrWTHTax = MyBase.Columns("CrWTHTax")
+                Me.columnCshMstAccruedValuation = MyBase.Columns("CshMstAccruedValuation")
+                Me.columnPreAcqFC = MyBase.Columns("PreAcqFC")
+                Me.columnGLPrefix = MyBase.Columns("GLPrefix")
+                Me.columnqAgentCode = MyBase.Columns("qAgentCode")
+                Me.columnqUTFLink = MyBase.Columns("qUTFLink")
+                Me.columnValMethod1 = MyBase.Columns("ValMethod1")
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

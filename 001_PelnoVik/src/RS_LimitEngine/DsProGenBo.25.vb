@@ -1,0 +1,555 @@
+Namespace RS_LimitEngine
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class pvLorvoVexPositionMstHstGetDerHoldingSelectDataTable
+            Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetDerHoldingSelectRow)
+            
+            ''' <summary>
+            ''' Builds the whole schema in two passes: first every column is created and added, then
+            ''' the null and length rules are set. The table holds no rows while this runs. That
+            ''' matters for MaxLength, because setting it later on a column that already holds a
+            ''' longer string throws. The rules can be set in any order among themselves, but all of
+            ''' them must be in place before the first row is added.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' Each Add fixes the column's ordinal, so this order is the position order that
+                ' ItemArray and LoadDataRow use. Inserting, removing or moving an Add shifts every
+                ' later column. The name string is the element name in the DataSet's XML form, and
+                ' MappingType.Element writes it as a child element rather than an attribute, so
+                ' renaming it changes the serialized shape the service exchanges. The Nothing
+                ' argument means no expression, so every column here stores values rather than
+                ' computing them.
+                Me.columnqMasterFlag = New Global.System.Data.DataColumn("qMasterFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqMasterFlag)
+                ' DateTimeMode is left at its default, UnspecifiedLocal. In that mode, serialized
+                ' dates carry the writer's local offset and are shifted to local time when read in
+                ' another time zone. A date-only value written at midnight can therefore land on
+                ' the previous day when read in a zone further west.
+                Me.columnHistoryDate = New Global.System.Data.DataColumn("HistoryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnHistoryDate)
+                ' Required, and limited to 100 characters by the rules further down. That is the
+                ' widest limit on any key-like text column in this table.
+                Me.columnqMasterID = New Global.System.Data.DataColumn("qMasterID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqMasterID)
+                Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqProductType)
+                Me.columnPurchaseDate = New Global.System.Data.DataColumn("PurchaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseDate)
+                Me.columnMarketValueDate = New Global.System.Data.DataColumn("MarketValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueDate)
+                Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityDate)
+                Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFundCode)
+                Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqStockCode)
+                Me.columnParcelID = New Global.System.Data.DataColumn("ParcelID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnParcelID)
+                ' The money columns use Decimal, which keeps base-10 fractions exact, so 0.10 plus
+                ' 0.20 is exactly 0.30. Keep new amount columns on Decimal so sums over holdings
+                ' do not drift.
+                Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnitFaceValue)
+                Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostSC)
+                Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostFC)
+                Me.columnDevCostFC = New Global.System.Data.DataColumn("DevCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDevCostFC)
+                Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStatus)
+                Me.columnBookValue = New Global.System.Data.DataColumn("BookValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBookValue)
+                Me.columnBookValue1Int = New Global.System.Data.DataColumn("BookValue1Int", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBookValue1Int)
+                Me.columnMarketValueSC = New Global.System.Data.DataColumn("MarketValueSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueSC)
+                Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueFC)
+                Me.columnRefMarketValueFC = New Global.System.Data.DataColumn("RefMarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRefMarketValueFC)
+                Me.columnLastMarketValue = New Global.System.Data.DataColumn("LastMarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLastMarketValue)
+                ' ExchgRate is a Double, unlike the Decimal amounts around it. A Double cannot
+                ' hold most decimal fractions exactly; 0.1 is stored as a nearby binary value.
+                ' Combining this rate with a Decimal amount needs a conversion, and the product
+                ' can differ from the same sum done entirely in Decimal in the last places.
+                Me.columnExchgRate = New Global.System.Data.DataColumn("ExchgRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExchgRate)
+                Me.columnUnrealisedGainsStock = New Global.System.Data.DataColumn("UnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnrealisedGainsStock)
+                ' Each DR column is paired with a CR column of the same type. Every such pair
+                ' below is limited to 30 characters, so a new pair should follow the same width to
+                ' stay consistent.
+                Me.columnDRGainsStock = New Global.System.Data.DataColumn("DRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRGainsStock)
+                Me.columnCRGainsStock = New Global.System.Data.DataColumn("CRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRGainsStock)
+                Me.columnUnrealisedGainsExchg = New Global.System.Data.DataColumn("UnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnrealisedGainsExchg)
+                Me.columnDRGainsExchg = New Global.System.Data.DataColumn("DRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRGainsExchg)
+                Me.columnCRGainsExchg = New Global.System.Data.DataColumn("CRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRGainsExchg)
+                Me.columnTIncome = New Global.System.Data.DataColumn("TIncome", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTIncome)
+                Me.columnTRealisedGain = New Global.System.Data.DataColumn("TRealisedGain", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTRealisedGain)
+                Me.columnTRealisedGainFX = New Global.System.Data.DataColumn("TRealisedGainFX", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTRealisedGainFX)
+                Me.columnTUnrealisedGainsStock = New Global.System.Data.DataColumn("TUnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTUnrealisedGainsStock)
+                Me.columnTUnrealisedGainsExchg = New Global.System.Data.DataColumn("TUnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTUnrealisedGainsExchg)
+                Me.columnValGains = New Global.System.Data.DataColumn("ValGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValGains)
+                Me.columnCheckValReturn = New Global.System.Data.DataColumn("CheckValReturn", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCheckValReturn)
+                Me.columnRatio = New Global.System.Data.DataColumn("Ratio", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRatio)
+                Me.columnPriceCurr = New Global.System.Data.DataColumn("PriceCurr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPriceCurr)
+                Me.columnPurchaseYTM = New Global.System.Data.DataColumn("PurchaseYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseYTM)
+                Me.columnValueYTM = New Global.System.Data.DataColumn("ValueYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValueYTM)
+                Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccruedInterest)
+                Me.columnDRAccruedInt = New Global.System.Data.DataColumn("DRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRAccruedInt)
+                Me.columnCRAccruedInt = New Global.System.Data.DataColumn("CRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRAccruedInt)
+                Me.columnAmortAccreation = New Global.System.Data.DataColumn("AmortAccreation", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAmortAccreation)
+                Me.columnDRAmortAccre = New Global.System.Data.DataColumn("DRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRAmortAccre)
+                Me.columnCRAmortAccre = New Global.System.Data.DataColumn("CRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRAmortAccre)
+                Me.columnDiminution = New Global.System.Data.DataColumn("Diminution", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDiminution)
+                Me.columnDRDiminution = New Global.System.Data.DataColumn("DRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRDiminution)
+                Me.columnCRDiminution = New Global.System.Data.DataColumn("CRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRDiminution)
+                Me.columnqBankAccNo = New Global.System.Data.DataColumn("qBankAccNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqBankAccNo)
+                ' Short holds only -32,768 to 32,767. A value such as 40,000 cannot be stored in
+                ' this column and is rejected on assignment. The same range applies to
+                ' qKLSESector, qIntSector1, Inactive, ListedFlag, IslamicFlag, iDelta and
+                ' iCalcMethod.
+                Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqIntSector)
+                Me.columnqRank = New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqRank)
+                Me.columnBoard = New Global.System.Data.DataColumn("Board", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBoard)
+                Me.columnCloseCycle = New Global.System.Data.DataColumn("CloseCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCloseCycle)
+                ' LCD and NCD are required further down. The similarly named dtLCD and dtNCD added
+                ' later are nullable, so the two pairs do not share one null rule.
+                Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLCD)
+                Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNCD)
+                Me.columnBndCalc_c = New Global.System.Data.DataColumn("BndCalc_c", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBndCalc_c)
+                Me.columnExFaceValue = New Global.System.Data.DataColumn("ExFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExFaceValue)
+                Me.columnExPreAcq = New Global.System.Data.DataColumn("ExPreAcq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExPreAcq)
+                Me.columnExPreAcqSC = New Global.System.Data.DataColumn("ExPreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExPreAcqSC)
+                Me.columnPreAcqSC = New Global.System.Data.DataColumn("PreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPreAcqSC)
+                Me.columnTestValue = New Global.System.Data.DataColumn("TestValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTestValue)
+                Me.columnvaHedgeTagKey = New Global.System.Data.DataColumn("vaHedgeTagKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnvaHedgeTagKey)
+                Me.columniMultiEvtFlag = New Global.System.Data.DataColumn("iMultiEvtFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniMultiEvtFlag)
+                Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfPriceMultiple)
+                Me.columnfRefPrice = New Global.System.Data.DataColumn("fRefPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfRefPrice)
+                Me.columniDelta = New Global.System.Data.DataColumn("iDelta", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniDelta)
+                Me.columnValFlag = New Global.System.Data.DataColumn("ValFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValFlag)
+                Me.columnDuration = New Global.System.Data.DataColumn("Duration", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDuration)
+                Me.columnMaturityProfit = New Global.System.Data.DataColumn("MaturityProfit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityProfit)
+                Me.columnqInvType = New Global.System.Data.DataColumn("qInvType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqInvType)
+                Me.columnBCC = New Global.System.Data.DataColumn("BCC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBCC)
+                Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInDate)
+                Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInBy)
+                ' Column names must be unique within a table; adding a second column named
+                ' qStockCode would throw DuplicateNameException. The numbered variants here and in
+                ' KeyInDate1, KeyInBy1, qDerLink1, qStockCode2, qProductType1, qIntSector1,
+                ' MaturityDate1, fPriceMultiple1 and ValMethod1 are separate columns with their
+                ' own values and rules.
+                Me.columnqStockCode1 = New Global.System.Data.DataColumn("qStockCode1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqStockCode1)
+                Me.columnqEqtLink = New Global.System.Data.DataColumn("qEqtLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqEqtLink)
+                Me.columnqBndLink = New Global.System.Data.DataColumn("qBndLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqBndLink)
+                Me.columnqCshLink = New Global.System.Data.DataColumn("qCshLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCshLink)
+                Me.columnqDerLink = New Global.System.Data.DataColumn("qDerLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqDerLink)
+                Me.columnISINCode = New Global.System.Data.DataColumn("ISINCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnISINCode)
+                Me.columnqAssetClass = New Global.System.Data.DataColumn("qAssetClass", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqAssetClass)
+                Me.columnComplianceAssetClass = New Global.System.Data.DataColumn("ComplianceAssetClass", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnComplianceAssetClass)
+                Me.columnStockName = New Global.System.Data.DataColumn("StockName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockName)
+                Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDescription)
+                Me.columnqProductType1 = New Global.System.Data.DataColumn("qProductType1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqProductType1)
+                ' No AllowDBNull rule is set for IssuedSize, so it accepts DBNull. The same is
+                ' true for most columns from here through qCurrencyPair, including the numeric,
+                ' date and Boolean ones. Code reading these columns has to test for DBNull before
+                ' using the value.
+                Me.columnIssuedSize = New Global.System.Data.DataColumn("IssuedSize", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnIssuedSize)
+                Me.columnqIssuerCode = New Global.System.Data.DataColumn("qIssuerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqIssuerCode)
+                Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqKLSESector)
+                Me.columnqIntSector1 = New Global.System.Data.DataColumn("qIntSector1", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqIntSector1)
+                Me.columnqAssetAccType = New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqAssetAccType)
+                Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockCurrency)
+                Me.columnqCountryID = New Global.System.Data.DataColumn("qCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCountryID)
+                Me.columnInactive = New Global.System.Data.DataColumn("Inactive", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnInactive)
+                Me.columnStockCycle = New Global.System.Data.DataColumn("StockCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockCycle)
+                Me.columnLowCostMV = New Global.System.Data.DataColumn("LowCostMV", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLowCostMV)
+                Me.columnListedFlag = New Global.System.Data.DataColumn("ListedFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnListedFlag)
+                Me.columnIslamicFlag = New Global.System.Data.DataColumn("IslamicFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnIslamicFlag)
+                ' Unlike KeyInDate, which is required, KeyInDate1 is left nullable.
+                Me.columnKeyInDate1 = New Global.System.Data.DataColumn("KeyInDate1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInDate1)
+                Me.columnKeyInBy1 = New Global.System.Data.DataColumn("KeyInBy1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInBy1)
+                ' Because no null rule is set, this Boolean column has three states: True, False
+                ' and DBNull.
+                Me.columnRebatableFlag = New Global.System.Data.DataColumn("RebatableFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRebatableFlag)
+                Me.columnRebateFeeRate = New Global.System.Data.DataColumn("RebateFeeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRebateFeeRate)
+                Me.columnIDSource = New Global.System.Data.DataColumn("IDSource", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnIDSource)
+                Me.columnqDerLink1 = New Global.System.Data.DataColumn("qDerLink1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqDerLink1)
+                Me.columnqStockCode2 = New Global.System.Data.DataColumn("qStockCode2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqStockCode2)
+                Me.columnqDerType = New Global.System.Data.DataColumn("qDerType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqDerType)
+                Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCPCode)
+                Me.columnExchange = New Global.System.Data.DataColumn("Exchange", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExchange)
+                ' MaturityDate is required, but MaturityDate1 is left nullable.
+                Me.columnMaturityDate1 = New Global.System.Data.DataColumn("MaturityDate1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityDate1)
+                Me.columnfPriceMultiple1 = New Global.System.Data.DataColumn("fPriceMultiple1", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfPriceMultiple1)
+                Me.columniContractMultiple = New Global.System.Data.DataColumn("iContractMultiple", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniContractMultiple)
+                ' These Decimal amounts are nullable, unlike the Decimal amounts earlier in the
+                ' table, so a missing value shows up as DBNull rather than zero.
+                Me.columnmnSpotMthDep = New Global.System.Data.DataColumn("mnSpotMthDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnmnSpotMthDep)
+                Me.columnmnBackMthDep = New Global.System.Data.DataColumn("mnBackMthDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnmnBackMthDep)
+                Me.columnmnSpreadDep = New Global.System.Data.DataColumn("mnSpreadDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnmnSpreadDep)
+                Me.columnmnClearingFee = New Global.System.Data.DataColumn("mnClearingFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnmnClearingFee)
+                Me.columniMaxContractLimit = New Global.System.Data.DataColumn("iMaxContractLimit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniMaxContractLimit)
+                Me.columnvaOptType_PutCall = New Global.System.Data.DataColumn("vaOptType_PutCall", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnvaOptType_PutCall)
+                Me.columnvaOptType_AE = New Global.System.Data.DataColumn("vaOptType_AE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnvaOptType_AE)
+                Me.columnfStrikePrice = New Global.System.Data.DataColumn("fStrikePrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfStrikePrice)
+                Me.columnvaLinkedAsset = New Global.System.Data.DataColumn("vaLinkedAsset", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnvaLinkedAsset)
+                Me.columnfIntRate = New Global.System.Data.DataColumn("fIntRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfIntRate)
+                Me.columndtLCD = New Global.System.Data.DataColumn("dtLCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columndtLCD)
+                Me.columndtNCD = New Global.System.Data.DataColumn("dtNCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columndtNCD)
+                Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCurrencyCode)
+                Me.columnvaFloatIndex = New Global.System.Data.DataColumn("vaFloatIndex", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnvaFloatIndex)
+                Me.columniFrecuency = New Global.System.Data.DataColumn("iFrecuency", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniFrecuency)
+                Me.columnBasis = New Global.System.Data.DataColumn("Basis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBasis)
+                Me.columnqFloatCurrency = New Global.System.Data.DataColumn("qFloatCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFloatCurrency)
+                Me.columniCalcMethod = New Global.System.Data.DataColumn("iCalcMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniCalcMethod)
+                Me.columnqCurrencyPair = New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCurrencyPair)
+                Me.columnAmortYTM = New Global.System.Data.DataColumn("AmortYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAmortYTM)
+                Me.columnAccruedInterestSC = New Global.System.Data.DataColumn("AccruedInterestSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccruedInterestSC)
+                Me.columnAccIntFx = New Global.System.Data.DataColumn("AccIntFx", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccIntFx)
+                Me.columnDrAccIntFx = New Global.System.Data.DataColumn("DrAccIntFx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDrAccIntFx)
+                Me.columnCrAccIntFx = New Global.System.Data.DataColumn("CrAccIntFx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCrAccIntFx)
+                Me.columnAmortAccreationSC = New Global.System.Data.DataColumn("AmortAccreationSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAmortAccreationSC)
+                Me.columnAmortAccreFX = New Global.System.Data.DataColumn("AmortAccreFX", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAmortAccreFX)
+                Me.columnDrAmortAccreFX = New Global.System.Data.DataColumn("DrAmortAccreFX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDrAmortAccreFX)
+                Me.columnCrAmortAccreFX = New Global.System.Data.DataColumn("CrAmortAccreFX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCrAmortAccreFX)
+                Me.columnECLTest = New Global.System.Data.DataColumn("ECLTest", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnECLTest)
+                Me.columnValMethod = New Global.System.Data.DataColumn("ValMethod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValMethod)
+                Me.columnWTHTax = New Global.System.Data.DataColumn("WTHTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWTHTax)
+                Me.columnDrWTHTax = New Global.System.Data.DataColumn("DrWTHTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDrWTHTax)
+                Me.columnCrWTHTax = New Global.System.Data.DataColumn("CrWTHTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCrWTHTax)
+                Me.columnCshMstAccruedValuation = New Global.System.Data.DataColumn("CshMstAccruedValuation", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCshMstAccruedValuation)
+                Me.columnPreAcqFC = New Global.System.Data.DataColumn("PreAcqFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPreAcqFC)
+                Me.columnGLPrefix = New Global.System.Data.DataColumn("GLPrefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnGLPrefix)
+                Me.columnqAgentCode = New Global.System.Data.DataColumn("qAgentCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqAgentCode)
+                Me.columnqUTFLink = New Global.System.Data.DataColumn("qUTFLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqUTFLink)
+                Me.columnValMethod1 = New Global.System.Data.DataColumn("ValMethod1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValMethod1)
+                ' While the DataSet enforces constraints, a required column holding DBNull causes
+                ' a row to be rejected with NoNullAllowedException. No DefaultValue is set on any
+                ' column, so a row made by NewRow starts with DBNull everywhere. Every required
+                ' column must therefore be assigned before the row is added. An empty string is
+                ' not DBNull and passes this rule.
+                Me.columnqMasterFlag.AllowDBNull = false
+                Me.columnHistoryDate.AllowDBNull = false
+                Me.columnqMasterID.AllowDBNull = false
+                ' MaxLength counts characters and applies only to String columns; assigning it to
+                ' a column of another type throws. Here a 100-character qMasterID is accepted,
+                ' while one of 101 characters is rejected with ArgumentException.
+                Me.columnqMasterID.MaxLength = 100
+                Me.columnqProductType.AllowDBNull = false
+                ' Three characters at most, the same limit given to qProductType1 further down.
+                Me.columnqProductType.MaxLength = 3
+                Me.columnPurchaseDate.AllowDBNull = false
+                Me.columnMarketValueDate.AllowDBNull = false
+                Me.columnMaturityDate.AllowDBNull = false
+                Me.columnqFundCode.AllowDBNull = false
+                ' Fifteen characters at most, the same width as qAgentCode.
+                Me.columnqFundCode.MaxLength = 15
+                Me.columnqStockCode.AllowDBNull = false
+                ' Fifty characters at most, the width shared by every stock-code and link column
+                ' in this table.
+                Me.columnqStockCode.MaxLength = 50
+                Me.columnParcelID.AllowDBNull = false
+                Me.columnParcelID.MaxLength = 50
+                Me.columnUnitFaceValue.AllowDBNull = false
+                Me.columnCostSC.AllowDBNull = false
+                Me.columnCostFC.AllowDBNull = false
+                Me.columnDevCostFC.AllowDBNull = false
+                ' Required, but an empty string still passes, since the null rule rejects only
+                ' DBNull. At most one character, so a two-character value is rejected.
+                Me.columnStatus.AllowDBNull = false
+                Me.columnStatus.MaxLength = 1
+                Me.columnBookValue.AllowDBNull = false
+                Me.columnBookValue1Int.AllowDBNull = false
+                Me.columnMarketValueSC.AllowDBNull = false
+                Me.columnMarketValueFC.AllowDBNull = false
+                Me.columnRefMarketValueFC.AllowDBNull = false
+                Me.columnLastMarketValue.AllowDBNull = false
+                Me.columnExchgRate.AllowDBNull = false
+                Me.columnUnrealisedGainsStock.AllowDBNull = false
+                ' Both columns of each DR and CR pair are required and limited to 30 characters. A
+                ' row needs all of them filled, even when the matching amount is zero.
+                Me.columnDRGainsStock.AllowDBNull = false
+                Me.columnDRGainsStock.MaxLength = 30
+                Me.columnCRGainsStock.AllowDBNull = false
+                Me.columnCRGainsStock.MaxLength = 30
+                Me.columnUnrealisedGainsExchg.AllowDBNull = false
+                Me.columnDRGainsExchg.AllowDBNull = false
+                Me.columnDRGainsExchg.MaxLength = 30
+                Me.columnCRGainsExchg.AllowDBNull = false
+                Me.columnCRGainsExchg.MaxLength = 30
+                Me.columnTIncome.AllowDBNull = false
+                Me.columnTRealisedGain.AllowDBNull = false
+                Me.columnTRealisedGainFX.AllowDBNull = false
+                Me.columnTUnrealisedGainsStock.AllowDBNull = false
+                Me.columnTUnrealisedGainsExchg.AllowDBNull = false
+                Me.columnValGains.AllowDBNull = false
+                Me.columnCheckValReturn.AllowDBNull = false
+                Me.columnRatio.AllowDBNull = false
+                Me.columnPriceCurr.AllowDBNull = false
+                Me.columnPurchaseYTM.AllowDBNull = false
+                Me.columnValueYTM.AllowDBNull = false
+                Me.columnAccruedInterest.AllowDBNull = false
+                Me.columnDRAccruedInt.AllowDBNull = false
+                Me.columnDRAccruedInt.MaxLength = 30
+                Me.columnCRAccruedInt.AllowDBNull = false
+                Me.columnCRAccruedInt.MaxLength = 30
+                Me.columnAmortAccreation.AllowDBNull = false
+                Me.columnDRAmortAccre.AllowDBNull = false
+                Me.columnDRAmortAccre.MaxLength = 30
+                Me.columnCRAmortAccre.AllowDBNull = false
+                Me.columnCRAmortAccre.MaxLength = 30
+                Me.columnDiminution.AllowDBNull = false
+                Me.columnDRDiminution.AllowDBNull = false
+                Me.columnDRDiminution.MaxLength = 30
+                Me.columnCRDiminution.AllowDBNull = false
+                Me.columnCRDiminution.MaxLength = 30
+                ' Twenty characters at most, and required.
+                Me.columnqBankAccNo.AllowDBNull = false
+                Me.columnqBankAccNo.MaxLength = 20
+                Me.columnqIntSector.AllowDBNull = false
+                Me.columnqRank.AllowDBNull = false
+                Me.columnBoard.AllowDBNull = false
+                ' At most two characters.
+                Me.columnBoard.MaxLength = 2
+                Me.columnCloseCycle.AllowDBNull = false
+                Me.columnLCD.AllowDBNull = false
+                Me.columnNCD.AllowDBNull = false
+                Me.columnBndCalc_c.AllowDBNull = false
+                Me.columnExFaceValue.AllowDBNull = false
+                Me.columnExPreAcq.AllowDBNull = false
+                Me.columnExPreAcqSC.AllowDBNull = false
+                Me.columnPreAcqSC.AllowDBNull = false
+                Me.columnTestValue.AllowDBNull = false
+                Me.columnvaHedgeTagKey.AllowDBNull = false
+                Me.columnvaHedgeTagKey.MaxLength = 30
+                Me.columniMultiEvtFlag.AllowDBNull = false
+                Me.columnfPriceMultiple.AllowDBNull = false
+                Me.columnfRefPrice.AllowDBNull = false
+                Me.columniDelta.AllowDBNull = false
+                Me.columnValFlag.AllowDBNull = false
+                Me.columnDuration.AllowDBNull = false
+                Me.columnMaturityProfit.AllowDBNull = false
+                Me.columnqInvType.AllowDBNull = false
+                ' At most ten characters, the same width as qAssetClass and ComplianceAssetClass.
+                Me.columnqInvType.MaxLength = 10
+                Me.columnBCC.AllowDBNull = false
+                ' 2147483647 is Int32.MaxValue, so this leaves BCC with no practical length limit.
+                ' The default of -1 also means unlimited, so the two settings behave alike.
+                Me.columnBCC.MaxLength = 2147483647
+                Me.columnKeyInDate.AllowDBNull = false
+                Me.columnKeyInBy.AllowDBNull = false
+                Me.columnKeyInBy.MaxLength = 20
+                ' From here through qCurrencyPair only a length rule is set, so these text columns
+                ' accept DBNull. Strings longer than each limit are still rejected.
+                Me.columnqStockCode1.MaxLength = 50
+                Me.columnqEqtLink.MaxLength = 50
+                Me.columnqBndLink.MaxLength = 50
+                Me.columnqCshLink.MaxLength = 50
+                Me.columnqDerLink.MaxLength = 50
+                Me.columnISINCode.MaxLength = 50
+                Me.columnqAssetClass.MaxLength = 10
+                Me.columnComplianceAssetClass.MaxLength = 10
+                ' StockName allows up to 200 characters and Description up to 500. These are the
+                ' widest bounded text columns in the table.
+                Me.columnStockName.MaxLength = 200
+                Me.columnDescription.MaxLength = 500
+                Me.columnqProductType1.MaxLength = 3
+                Me.columnqIssuerCode.MaxLength = 20
+                Me.columnqAssetAccType.MaxLength = 3
+                ' Three characters at most, the same width as qCurrencyCode and qFloatCurrency.
+                Me.columnStockCurrency.MaxLength = 3
+                ' At most two characters.
+                Me.columnqCountryID.MaxLength = 2
+                Me.columnKeyInBy1.MaxLength = 20
+                Me.columnqDerLink1.MaxLength = 50
+                Me.columnqStockCode2.MaxLength = 50
+                Me.columnqDerType.MaxLength = 3
+                Me.columnqCPCode.MaxLength = 20
+                ' At most four characters.
+                Me.columnExchange.MaxLength = 4
+                Me.columnvaOptType_PutCall.MaxLength = 3
+                ' At most one character. The matching vaOptType_PutCall allows three.
+                Me.columnvaOptType_AE.MaxLength = 1
+                Me.columnvaLinkedAsset.MaxLength = 20
+                Me.columnqCurrencyCode.MaxLength = 3
+                Me.columnvaFloatIndex.MaxLength = 10
+                Me.columnqFloatCurrency.MaxLength = 3
+                ' At most seven characters; an eight-character value is rejected.
+                Me.columnqCurrencyPair.MaxLength = 7
+                ' Required rules resume for the columns added after the nullable group. These
+                ' lines can follow the length rules above because nothing is checked until rows
+                ' are added.
+                Me.columnAmortYTM.AllowDBNull = false
+                Me.columnAccruedInterestSC.AllowDBNull = false
+                Me.columnAccIntFx.AllowDBNull = false
+                Me.columnDrAccIntFx.AllowDBNull = false
+                Me.columnDrAccIntFx.MaxLength = 30
+                Me.columnCrAccIntFx.AllowDBNull = false
+                Me.columnCrAccIntFx.MaxLength = 30
+                Me.columnAmortAccreationSC.AllowDBNull = false
+                Me.columnAmortAccreFX.AllowDBNull = false
+                Me.columnDrAmortAccreFX.AllowDBNull = false
+                Me.columnDrAmortAccreFX.MaxLength = 30
+                Me.columnCrAmortAccreFX.AllowDBNull = false
+                Me.columnCrAmortAccreFX.MaxLength = 30
+                Me.columnECLTest.AllowDBNull = false
+                ' ValMethod is required and limited to three characters. ValMethod1, set at the
+                ' end, has the same limit but accepts DBNull.
+                Me.columnValMethod.AllowDBNull = false
+                Me.columnValMethod.MaxLength = 3
+                Me.columnWTHTax.AllowDBNull = false
+                Me.columnDrWTHTax.AllowDBNull = false
+                Me.columnDrWTHTax.MaxLength = 30
+                Me.columnCrWTHTax.AllowDBNull = false
+                Me.columnCrWTHTax.MaxLength = 30
+                Me.columnCshMstAccruedValuation.AllowDBNull = false
+                Me.columnPreAcqFC.AllowDBNull = false
+                Me.columnGLPrefix.AllowDBNull = false
+                ' At most 25 characters, and required.
+                Me.columnGLPrefix.MaxLength = 25
+                Me.columnqAgentCode.AllowDBNull = false
+                Me.columnqAgentCode.MaxLength = 15
+                ' qUTFLink and ValMethod1 get only a length limit, so they stay nullable while the
+                ' columns around them are required.
+                Me.columnqUTFLink.MaxLength = 50
+                Me.columnValMethod1.MaxLength = 3
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

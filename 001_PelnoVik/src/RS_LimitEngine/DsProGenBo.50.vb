@@ -1,0 +1,558 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Runtime.Serialization
+Imports System.Xml
+Imports System.Xml.Serialization
+
+Namespace RS_LimitEngine
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class pvLorvoVexPositionMstHstGetDCIHoldingForMaturityDataTable
+            Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow)
+            
+            ''' <summary>
+            ''' Creates the columns and their rules. The order of the Add calls fixes each column's
+            ''' ordinal, which is also the order of ItemArray and of the elements in serialised XML.
+            ''' Reordering, inserting or removing a column shifts every later index.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' qMasterFlag, HistoryDate and qMasterID form the key declared further down.
+                Me.columnqMasterFlag = New Global.System.Data.DataColumn("qMasterFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqMasterFlag)
+                Me.columnHistoryDate = New Global.System.Data.DataColumn("HistoryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnHistoryDate)
+                Me.columnqMasterID = New Global.System.Data.DataColumn("qMasterID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqMasterID)
+                Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqProductType)
+                Me.columnPurchaseDate = New Global.System.Data.DataColumn("PurchaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseDate)
+                Me.columnMarketValueDate = New Global.System.Data.DataColumn("MarketValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueDate)
+                Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityDate)
+                Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFundCode)
+                Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqStockCode)
+                Me.columnParcelID = New Global.System.Data.DataColumn("ParcelID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnParcelID)
+                Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnitFaceValue)
+                Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostSC)
+                Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostFC)
+                Me.columnDevCostFC = New Global.System.Data.DataColumn("DevCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDevCostFC)
+                Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStatus)
+                Me.columnBookValue = New Global.System.Data.DataColumn("BookValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBookValue)
+                Me.columnBookValue1Int = New Global.System.Data.DataColumn("BookValue1Int", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBookValue1Int)
+                Me.columnMarketValueSC = New Global.System.Data.DataColumn("MarketValueSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueSC)
+                Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueFC)
+                Me.columnRefMarketValueFC = New Global.System.Data.DataColumn("RefMarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRefMarketValueFC)
+                Me.columnLastMarketValue = New Global.System.Data.DataColumn("LastMarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLastMarketValue)
+                ' ExchgRate is Double while the money columns are Decimal. Any arithmetic
+                ' combining them needs an explicit conversion.
+                Me.columnExchgRate = New Global.System.Data.DataColumn("ExchgRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExchgRate)
+                Me.columnUnrealisedGainsStock = New Global.System.Data.DataColumn("UnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnrealisedGainsStock)
+                Me.columnDRGainsStock = New Global.System.Data.DataColumn("DRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRGainsStock)
+                Me.columnCRGainsStock = New Global.System.Data.DataColumn("CRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRGainsStock)
+                Me.columnUnrealisedGainsExchg = New Global.System.Data.DataColumn("UnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnrealisedGainsExchg)
+                Me.columnDRGainsExchg = New Global.System.Data.DataColumn("DRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRGainsExchg)
+                Me.columnCRGainsExchg = New Global.System.Data.DataColumn("CRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRGainsExchg)
+                Me.columnValGains = New Global.System.Data.DataColumn("ValGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValGains)
+                Me.columnCheckValReturn = New Global.System.Data.DataColumn("CheckValReturn", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCheckValReturn)
+                Me.columnRatio = New Global.System.Data.DataColumn("Ratio", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRatio)
+                Me.columnPriceCurr = New Global.System.Data.DataColumn("PriceCurr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPriceCurr)
+                Me.columnPurchaseYTM = New Global.System.Data.DataColumn("PurchaseYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseYTM)
+                Me.columnValueYTM = New Global.System.Data.DataColumn("ValueYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValueYTM)
+                ' AccruedInterest gets no AllowDBNull rule below, so it may hold DBNull even
+                ' though the debit and credit entries next to it may not.
+                Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccruedInterest)
+                Me.columnDRAccruedInt = New Global.System.Data.DataColumn("DRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRAccruedInt)
+                Me.columnCRAccruedInt = New Global.System.Data.DataColumn("CRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRAccruedInt)
+                ' AmortAccreation, like AccruedInterest, may be DBNull, unlike its debit and
+                ' credit entries.
+                Me.columnAmortAccreation = New Global.System.Data.DataColumn("AmortAccreation", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAmortAccreation)
+                Me.columnDRAmortAccre = New Global.System.Data.DataColumn("DRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRAmortAccre)
+                Me.columnCRAmortAccre = New Global.System.Data.DataColumn("CRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRAmortAccre)
+                Me.columnDiminution = New Global.System.Data.DataColumn("Diminution", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDiminution)
+                Me.columnDRDiminution = New Global.System.Data.DataColumn("DRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDRDiminution)
+                Me.columnCRDiminution = New Global.System.Data.DataColumn("CRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCRDiminution)
+                Me.columnqBankAccNo = New Global.System.Data.DataColumn("qBankAccNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqBankAccNo)
+                ' qIntSector is Short, so values outside -32768 to 32767 cannot be stored.
+                Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqIntSector)
+                Me.columnqRank = New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqRank)
+                Me.columnBoard = New Global.System.Data.DataColumn("Board", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBoard)
+                Me.columnCloseCycle = New Global.System.Data.DataColumn("CloseCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCloseCycle)
+                Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLCD)
+                Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNCD)
+                Me.columnBndCalc_c = New Global.System.Data.DataColumn("BndCalc_c", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBndCalc_c)
+                Me.columnExFaceValue = New Global.System.Data.DataColumn("ExFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExFaceValue)
+                Me.columnExPreAcq = New Global.System.Data.DataColumn("ExPreAcq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExPreAcq)
+                Me.columnExPreAcqSC = New Global.System.Data.DataColumn("ExPreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExPreAcqSC)
+                Me.columnPreAcqSC = New Global.System.Data.DataColumn("PreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPreAcqSC)
+                Me.columnTestValue = New Global.System.Data.DataColumn("TestValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTestValue)
+                Me.columnvaHedgeTagKey = New Global.System.Data.DataColumn("vaHedgeTagKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnvaHedgeTagKey)
+                Me.columniMultiEvtFlag = New Global.System.Data.DataColumn("iMultiEvtFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniMultiEvtFlag)
+                Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfPriceMultiple)
+                Me.columnfRefPrice = New Global.System.Data.DataColumn("fRefPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnfRefPrice)
+                ' iDelta is also Short, with the same -32768 to 32767 range.
+                Me.columniDelta = New Global.System.Data.DataColumn("iDelta", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columniDelta)
+                Me.columnValFlag = New Global.System.Data.DataColumn("ValFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValFlag)
+                Me.columnDuration = New Global.System.Data.DataColumn("Duration", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDuration)
+                Me.columnMaturityProfit = New Global.System.Data.DataColumn("MaturityProfit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityProfit)
+                Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockCurrency)
+                Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCPCode)
+                Me.columnqCurrencyPair = New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCurrencyPair)
+                Me.columnqDerType = New Global.System.Data.DataColumn("qDerType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqDerType)
+                Me.columnUnderlyingAsset = New Global.System.Data.DataColumn("UnderlyingAsset", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnderlyingAsset)
+                Me.columnDayCountBasis = New Global.System.Data.DataColumn("DayCountBasis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDayCountBasis)
+                Me.columnValCode = New Global.System.Data.DataColumn("ValCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValCode)
+                Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCurrencyCode)
+                Me.columnqFloatCurrency = New Global.System.Data.DataColumn("qFloatCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFloatCurrency)
+                Me.columnCapValue = New Global.System.Data.DataColumn("CapValue", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCapValue)
+                Me.columnSecondPrincipal = New Global.System.Data.DataColumn("SecondPrincipal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSecondPrincipal)
+                ' Composite primary key: no two rows may share the same qMasterFlag, HistoryDate
+                ' and qMasterID. Adding a duplicate triple throws ConstraintException while the
+                ' DataSet enforces constraints, and the key columns are also made non-null below.
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqMasterFlag, Me.columnHistoryDate, Me.columnqMasterID}, true))
+                ' From here through MaturityProfit, a row with DBNull in any of these columns is
+                ' rejected with NoNullAllowedException when it is added or its edit ends.
+                Me.columnqMasterFlag.AllowDBNull = false
+                Me.columnHistoryDate.AllowDBNull = false
+                Me.columnqMasterID.AllowDBNull = false
+                ' MaxLength rejects longer strings with an exception; they are not cut short. For
+                ' example, a 101-character qMasterID fails.
+                Me.columnqMasterID.MaxLength = 100
+                Me.columnqProductType.AllowDBNull = false
+                Me.columnqProductType.MaxLength = 3
+                Me.columnPurchaseDate.AllowDBNull = false
+                Me.columnMarketValueDate.AllowDBNull = false
+                Me.columnMaturityDate.AllowDBNull = false
+                Me.columnqFundCode.AllowDBNull = false
+                Me.columnqFundCode.MaxLength = 15
+                Me.columnqStockCode.AllowDBNull = false
+                Me.columnqStockCode.MaxLength = 50
+                Me.columnParcelID.AllowDBNull = false
+                Me.columnParcelID.MaxLength = 50
+                Me.columnUnitFaceValue.AllowDBNull = false
+                Me.columnCostSC.AllowDBNull = false
+                Me.columnCostFC.AllowDBNull = false
+                Me.columnDevCostFC.AllowDBNull = false
+                Me.columnStatus.AllowDBNull = false
+                ' Status holds at most one character.
+                Me.columnStatus.MaxLength = 1
+                Me.columnBookValue.AllowDBNull = false
+                Me.columnBookValue1Int.AllowDBNull = false
+                Me.columnMarketValueSC.AllowDBNull = false
+                Me.columnMarketValueFC.AllowDBNull = false
+                Me.columnRefMarketValueFC.AllowDBNull = false
+                Me.columnLastMarketValue.AllowDBNull = false
+                Me.columnExchgRate.AllowDBNull = false
+                Me.columnUnrealisedGainsStock.AllowDBNull = false
+                Me.columnDRGainsStock.AllowDBNull = false
+                Me.columnDRGainsStock.MaxLength = 30
+                Me.columnCRGainsStock.AllowDBNull = false
+                Me.columnCRGainsStock.MaxLength = 30
+                Me.columnUnrealisedGainsExchg.AllowDBNull = false
+                Me.columnDRGainsExchg.AllowDBNull = false
+                Me.columnDRGainsExchg.MaxLength = 30
+                Me.columnCRGainsExchg.AllowDBNull = false
+                Me.columnCRGainsExchg.MaxLength = 30
+                Me.columnValGains.AllowDBNull = false
+                Me.columnCheckValReturn.AllowDBNull = false
+                Me.columnRatio.AllowDBNull = false
+                Me.columnPriceCurr.AllowDBNull = false
+                Me.columnPurchaseYTM.AllowDBNull = false
+                Me.columnValueYTM.AllowDBNull = false
+                Me.columnDRAccruedInt.AllowDBNull = false
+                Me.columnDRAccruedInt.MaxLength = 30
+                Me.columnCRAccruedInt.AllowDBNull = false
+                Me.columnCRAccruedInt.MaxLength = 30
+                Me.columnDRAmortAccre.AllowDBNull = false
+                Me.columnDRAmortAccre.MaxLength = 30
+                Me.columnCRAmortAccre.AllowDBNull = false
+                Me.columnCRAmortAccre.MaxLength = 30
+                Me.columnDiminution.AllowDBNull = false
+                Me.columnDRDiminution.AllowDBNull = false
+                Me.columnDRDiminution.MaxLength = 30
+                Me.columnCRDiminution.AllowDBNull = false
+                Me.columnCRDiminution.MaxLength = 30
+                Me.columnqBankAccNo.AllowDBNull = false
+                Me.columnqBankAccNo.MaxLength = 20
+                Me.columnqIntSector.AllowDBNull = false
+                Me.columnqRank.AllowDBNull = false
+                Me.columnBoard.AllowDBNull = false
+                ' Board holds at most two characters.
+                Me.columnBoard.MaxLength = 2
+                Me.columnCloseCycle.AllowDBNull = false
+                Me.columnLCD.AllowDBNull = false
+                Me.columnNCD.AllowDBNull = false
+                Me.columnBndCalc_c.AllowDBNull = false
+                Me.columnExFaceValue.AllowDBNull = false
+                Me.columnExPreAcq.AllowDBNull = false
+                Me.columnExPreAcqSC.AllowDBNull = false
+                Me.columnPreAcqSC.AllowDBNull = false
+                Me.columnTestValue.AllowDBNull = false
+                Me.columnvaHedgeTagKey.AllowDBNull = false
+                Me.columnvaHedgeTagKey.MaxLength = 30
+                Me.columniMultiEvtFlag.AllowDBNull = false
+                Me.columnfPriceMultiple.AllowDBNull = false
+                Me.columnfRefPrice.AllowDBNull = false
+                Me.columniDelta.AllowDBNull = false
+                Me.columnValFlag.AllowDBNull = false
+                Me.columnDuration.AllowDBNull = false
+                Me.columnMaturityProfit.AllowDBNull = false
+                ' The columns from StockCurrency onward, and CapValue and SecondPrincipal, carry
+                ' no AllowDBNull rule and may be DBNull. Only the string lengths are limited here.
+                Me.columnStockCurrency.MaxLength = 3
+                Me.columnqCPCode.MaxLength = 20
+                Me.columnqCurrencyPair.MaxLength = 7
+                Me.columnqDerType.MaxLength = 3
+                Me.columnUnderlyingAsset.MaxLength = 50
+                Me.columnValCode.MaxLength = 50
+                Me.columnqCurrencyCode.MaxLength = 3
+                Me.columnqFloatCurrency.MaxLength = 3
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewpvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow() As pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow
+                ' The new row is detached: it has the table's columns but is not in Rows until it
+                ' is added. It cannot be added while any non-null column above is still empty.
+                Return CType(Me.NewRow,pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                ' Called by the base NewRow, so every row this table creates is of the typed row
+                ' class. This is what makes the cast in the method above succeed.
+                Return New pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow(builder)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                ' Tells the base table which row class it holds, for example when arrays of rows
+                ' are created.
+                Return GetType(pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base handler runs first. The typed event is raised only when a handler is
+                ' attached, so no event arguments are created otherwise.
+                MyBase.OnRowChanged(e)
+                If (Not (Me.pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangedEvent) Is Nothing) Then
+                    RaiseEvent pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChanged(Me, New pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' Runs before the change is applied. A handler that throws aborts the change.
+                MyBase.OnRowChanging(e)
+                If (Not (Me.pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangingEvent) Is Nothing) Then
+                    RaiseEvent pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChanging(Me, New pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The row passed on here is already deleted. Reading its current values throws
+                ' DeletedRowInaccessibleException; only the Original version can be read.
+                MyBase.OnRowDeleted(e)
+                If (Not (Me.pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowDeletedEvent) Is Nothing) Then
+                    RaiseEvent pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowDeleted(Me, New pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleting(e)
+                If (Not (Me.pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowDeletingEvent) Is Nothing) Then
+                    RaiseEvent pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowDeleting(Me, New pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemovepvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow(ByVal row As pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRow)
+                ' Rows.Remove takes the row out at once instead of marking it Deleted. No deletion
+                ' is left for change tracking or a diffgram to report.
+                Me.Rows.Remove(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                ' Builds the XML schema type used when this table is serialised on its own. It
+                ' allows any number of XML Schema elements, followed by one diffgram element.
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                Dim ds As DsProGenBo = New DsProGenBo()
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                ' MinOccurs 0 with MaxOccurs Decimal.MaxValue means zero or more inline schema
+                ' elements, i.e. unbounded.
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                ' The diffgram element is required exactly once, because MaxOccurs keeps its
+                ' default of 1.
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                ' Fixed to the DataSet's namespace, so a reader can map the XML back to this typed
+                ' DataSet.
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                ' Fixed to the type name. Renaming the class without changing this string breaks
+                ' the mapping from XML back to this table type.
+                attribute2.FixedValue = "pvLorvoVexPositionMstHstGetDCIHoldingForMaturityDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' A schema with this target namespace may already be in the set from another typed
+                ' table of the same DataSet. The serialised forms are compared to avoid adding an
+                ' identical schema twice.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        dsSchema.Write(s1)
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' s2 is reused for each candidate schema, so it is truncated before
+                            ' every write. Otherwise output from the previous candidate would
+                            ' remain in front of the new one.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Comparing lengths first skips the byte loop for any candidate whose
+                            ' serialised size differs.
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                ' Both streams advance one byte per pass, and the Position check
+                                ' comes before each read. Because the lengths were already equal,
+                                ' s2 cannot run out before s1.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                ' Reaching the end of s1 counts as a match. The table type is then
+                                ' returned without adding the dataset schema again.
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' The Finally block runs on the early Return as well, so both streams are
+                        ' closed on every path.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' Reached when the namespace is absent or no candidate matched. The dataset schema
+                ' is added so the "namespace" attribute below can be resolved.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <System.Serializable(),  _
+         System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class sp_EodPriceCheckIRSDataTable
+            Inherits Global.System.Data.TypedTableBase(Of sp_EodPriceCheckIRSRow)
+            
+            ''' <summary>
+            ''' Column fields for the price check table. They are assigned during initialisation,
+            ''' and until then the column properties return Nothing.
+            ''' </summary>
+            Private columnqStockCode As Global.System.Data.DataColumn
+            
+            Private columnEQTSource As Global.System.Data.DataColumn
+            
+            Private columnPassFlag As Global.System.Data.DataColumn
+            
+            Private columnMessage As Global.System.Data.DataColumn
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                MyBase.New
+                ' The table name is fixed. Tables are found by this name in the DataSet and in
+                ' XML, so a different name stops them matching.
+                Me.TableName = "sp_EodPriceCheckIRS"
+                ' BeginInit and EndInit bracket column setup, so pending column and constraint
+                ' work is completed only once all columns exist.
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                ' CaseSensitive, Locale and Namespace are copied only when they differ from the
+                ' DataSet's values. A table that matches the DataSet keeps following the DataSet's
+                ' settings.
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Locales are compared by their names, not by object identity.
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                ' The base constructor restores the columns from the serialised data. InitClass is
+                ' therefore not called here, because it would add columns with names that already
+                ' exist.
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qStockCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqStockCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property EQTSourceColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnEQTSource
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' Typed counterparts of the DataTable row events. Handlers receive the row as
+            ''' sp_EodPriceCheckIRSRow.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event sp_EodPriceCheckIRSRowChanging As sp_EodPriceCheckIRSRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event sp_EodPriceCheckIRSRowChanged As sp_EodPriceCheckIRSRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event sp_EodPriceCheckIRSRowDeleting As sp_EodPriceCheckIRSRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event sp_EodPriceCheckIRSRowDeleted As sp_EodPriceCheckIRSRowChangeEventHandler
+            
+        End Class
+        
+    End Class
+    
+End Namespace

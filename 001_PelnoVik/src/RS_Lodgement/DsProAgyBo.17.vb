@@ -1,0 +1,5 @@
+Namespace RS_Lodgement
+Partial Public Class DsProAgyBo
+
+End Class
+End Namespace

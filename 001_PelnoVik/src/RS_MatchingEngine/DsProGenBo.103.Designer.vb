@@ -1,0 +1,705 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RS_MatchingEngine
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class LorvoVexAttributionWrkRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableLorvoVexAttributionWrk As LorvoVexAttributionWrkDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight18() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight18Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight18Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight19() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight19Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight19Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight20() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight20Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight20Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight21() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight21Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight21Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight22() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight22Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight22Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight23() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight23Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight23Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight24() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight24Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight24Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight25() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight25Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight25Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight26() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight26Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight26Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight27() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight27Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight27Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight28() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight28Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight28Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight29() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight29Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight29Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Weight30() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Weight30Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Weight30Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ReturnCash() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.ReturnCashColumn),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.ReturnCashColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ReturnBond() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.ReturnBondColumn),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.ReturnBondColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return0() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return0Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return0Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return1() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return1Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return1Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return2() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return2Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return2Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return3() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return3Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return3Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return4() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return4Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return4Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return5() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return5Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return5Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return6() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return6Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return6Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return7() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return7Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return7Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return8() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return8Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return8Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return9() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return9Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return9Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return10() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return10Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return10Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return11() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return11Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return11Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return12() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return12Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return12Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return13() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return13Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return13Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return14() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return14Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return14Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return15() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return15Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return15Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return16() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return16Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return16Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return17() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return17Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return17Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return18() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return18Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return18Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return19() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return19Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return19Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return20() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return20Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return20Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return21() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return21Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return21Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return22() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return22Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return22Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return23() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return23Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return23Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return24() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return24Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return24Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return25() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return25Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return25Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return26() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return26Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return26Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return27() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return27Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return27Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return28() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return28Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return28Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return29() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return29Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return29Column) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Return30() As Double
+            Get
+                Return CType(Me(Me.tableLorvoVexAttributionWrk.Return30Column),Double)
+            End Get
+            Set
+                Me(Me.tableLorvoVexAttributionWrk.Return30Column) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class pGetTotFVByFundRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepGetTotFVByFund As pGetTotFVByFundDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepGetTotFVByFund = CType(Me.Table,pGetTotFVByFundDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepGetTotFVByFund.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepGetTotFVByFund.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TotFaceValue() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablepGetTotFVByFund.TotFaceValueColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TotFaceValue' in table 'pGetTotFVByFund' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepGetTotFVByFund.TotFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TotCostFC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablepGetTotFVByFund.TotCostFCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TotCostFC' in table 'pGetTotFVByFund' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepGetTotFVByFund.TotCostFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTotFaceValueNull() As Boolean
+            Return Me.IsNull(Me.tablepGetTotFVByFund.TotFaceValueColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTotFaceValueNull()
+            Me(Me.tablepGetTotFVByFund.TotFaceValueColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTotCostFCNull() As Boolean
+            Return Me.IsNull(Me.tablepGetTotFVByFund.TotCostFCColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTotCostFCNull()
+            Me(Me.tablepGetTotFVByFund.TotCostFCColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class pGetTotFVByFundByDateRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepGetTotFVByFundByDate As pGetTotFVByFundByDateDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepGetTotFVByFundByDate = CType(Me.Table,pGetTotFVByFundByDateDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HistoryDate() As Date
+            Get
+                Return CType(Me(Me.tablepGetTotFVByFundByDate.HistoryDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepGetTotFVByFundByDate.HistoryDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepGetTotFVByFundByDate.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepGetTotFVByFundByDate.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TotFaceValue() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablepGetTotFVByFundByDate.TotFaceValueColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TotFaceValue' in table 'pGetTotFVByFundByDate' is DBNu"& _ 
+                            "ll.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepGetTotFVByFundByDate.TotFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TotCostFC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablepGetTotFVByFundByDate.TotCostFCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TotCostFC' in table 'pGetTotFVByFundByDate' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepGetTotFVByFundByDate.TotCostFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTotFaceValueNull() As Boolean
+            Return Me.IsNull(Me.tablepGetTotFVByFundByDate.TotFaceValueColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTotFaceValueNull()
+            Me(Me.tablepGetTotFVByFundByDate.TotFaceValueColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTotCostFCNull() As Boolean
+            Return Me.IsNull(Me.tablepGetTotFVByFundByDate.TotCostFCColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTotCostFCNull()
+            Me(Me.tablepGetTotFVByFundByDate.TotCostFCColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class LorvoVexDailyTrialBalanceMstTBCheckRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableLorvoVexDailyTrialBalanceMstTBCheck As LorvoVexDailyTrialBalanceMstTBCheckDataTable
+        
+    End Class
+    
+End Class
+End Namespace

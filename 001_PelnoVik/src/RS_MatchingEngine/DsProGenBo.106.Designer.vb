@@ -1,0 +1,618 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RS_MatchingEngine
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pv_LorvoVexDailyTBMstEndOfYearRolloverRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepv_LorvoVexDailyTBMstEndOfYearRollover As pv_LorvoVexDailyTBMstEndOfYearRolloverDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqCurrencyCodeNull()
+            Me(Me.tablepv_LorvoVexDailyTBMstEndOfYearRollover.qCurrencyCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTBTypeNull() As Boolean
+            Return Me.IsNull(Me.tablepv_LorvoVexDailyTBMstEndOfYearRollover.TBTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTBTypeNull()
+            Me(Me.tablepv_LorvoVexDailyTBMstEndOfYearRollover.TBTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqRptGrpIDNull() As Boolean
+            Return Me.IsNull(Me.tablepv_LorvoVexDailyTBMstEndOfYearRollover.qRptGrpIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqRptGrpIDNull()
+            Me(Me.tablepv_LorvoVexDailyTBMstEndOfYearRollover.qRptGrpIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsDebitAmountNull() As Boolean
+            Return Me.IsNull(Me.tablepv_LorvoVexDailyTBMstEndOfYearRollover.DebitAmountColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetDebitAmountNull()
+            Me(Me.tablepv_LorvoVexDailyTBMstEndOfYearRollover.DebitAmountColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCreditAmountNull() As Boolean
+            Return Me.IsNull(Me.tablepv_LorvoVexDailyTBMstEndOfYearRollover.CreditAmountColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCreditAmountNull()
+            Me(Me.tablepv_LorvoVexDailyTBMstEndOfYearRollover.CreditAmountColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class BoAAACPExpoHstRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableBoAAACPExpoHst As BoAAACPExpoHstDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableBoAAACPExpoHst = CType(Me.Table,BoAAACPExpoHstDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ArchieveDate() As Date
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoHst.ArchieveDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoHst.ArchieveDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoHst.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoHst.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qCPCode() As String
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoHst.qCPCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoHst.qCPCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TranType() As String
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoHst.TranTypeColumn),String)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoHst.TranTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qProductType() As String
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoHst.qProductTypeColumn),String)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoHst.qProductTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CummAmount() As Decimal
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoHst.CummAmountColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoHst.CummAmountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CummBrokerage() As Decimal
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoHst.CummBrokerageColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoHst.CummBrokerageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInBy() As String
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoHst.KeyInByColumn),String)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoHst.KeyInByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInDate() As Date
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoHst.KeyInDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoHst.KeyInDateColumn) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class BoAAACPExpoMstRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tableBoAAACPExpoMst As BoAAACPExpoMstDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableBoAAACPExpoMst = CType(Me.Table,BoAAACPExpoMstDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoMst.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoMst.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qCPCode() As String
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoMst.qCPCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoMst.qCPCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qProductType() As String
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoMst.qProductTypeColumn),String)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoMst.qProductTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CummAmount() As Decimal
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoMst.CummAmountColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoMst.CummAmountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CummBrokerage() As Decimal
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoMst.CummBrokerageColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoMst.CummBrokerageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInBy() As String
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoMst.KeyInByColumn),String)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoMst.KeyInByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInDate() As Date
+            Get
+                Return CType(Me(Me.tableBoAAACPExpoMst.KeyInDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tableBoAAACPExpoMst.KeyInDateColumn) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class sp_GenAccountMovementRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablesp_GenAccountMovement As sp_GenAccountMovementDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablesp_GenAccountMovement = CType(Me.Table,sp_GenAccountMovementDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TrnDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_GenAccountMovement.TrnDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TrnDate' in table 'sp_GenAccountMovement' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_GenAccountMovement.TrnDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TranID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_GenAccountMovement.TranIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TranID' in table 'sp_GenAccountMovement' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_GenAccountMovement.TranIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property FundCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_GenAccountMovement.FundCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FundCode' in table 'sp_GenAccountMovement' is DBNull."& _ 
+                            "", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_GenAccountMovement.FundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property GLCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_GenAccountMovement.GLCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GLCode' in table 'sp_GenAccountMovement' is DBNull.", e) _
+                            
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_GenAccountMovement.GLCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AmountDR() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_GenAccountMovement.AmountDRColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AmountDR' in table 'sp_GenAccountMovement' is DBNull.", e) _
+                            
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_GenAccountMovement.AmountDRColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AmountCR() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_GenAccountMovement.AmountCRColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AmountCR' in table 'sp_GenAccountMovement' is DBNull.", e) _
+                            
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_GenAccountMovement.AmountCRColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Amount() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_GenAccountMovement.AmountColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Amount' in table 'sp_GenAccountMovement' is DBNull.", e) _
+                            
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_GenAccountMovement.AmountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TranDesc() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_GenAccountMovement.TranDescColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TranDesc' in table 'sp_GenAccountMovement' is DBNull.", e) _
+                            
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_GenAccountMovement.TranDescColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInBy() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_GenAccountMovement.KeyInByColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KeyInBy' in table 'sp_GenAccountMovement' is DBNull.", e) _
+                            
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_GenAccountMovement.KeyInByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_GenAccountMovement.KeyInDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KeyInDate' in table 'sp_GenAccountMovement' is DBNull.", e) _
+                            
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_GenAccountMovement.KeyInDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTrnDateNull() As Boolean
+            Return Me.IsNull(Me.tablesp_GenAccountMovement.TrnDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTrnDateNull()
+            Me(Me.tablesp_GenAccountMovement.TrnDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTranIDNull() As Boolean
+            Return Me.IsNull(Me.tablesp_GenAccountMovement.TranIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTranIDNull()
+            Me(Me.tablesp_GenAccountMovement.TranIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsFundCodeNull() As Boolean
+            Return Me.IsNull(Me.tablesp_GenAccountMovement.FundCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetFundCodeNull()
+            Me(Me.tablesp_GenAccountMovement.FundCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsGLCodeNull() As Boolean
+            Return Me.IsNull(Me.tablesp_GenAccountMovement.GLCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetGLCodeNull()
+            Me(Me.tablesp_GenAccountMovement.GLCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAmountDRNull() As Boolean
+            Return Me.IsNull(Me.tablesp_GenAccountMovement.AmountDRColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAmountDRNull()
+            Me(Me.tablesp_GenAccountMovement.AmountDRColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAmountCRNull() As Boolean
+            Return Me.IsNull(Me.tablesp_GenAccountMovement.AmountCRColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAmountCRNull()
+            Me(Me.tablesp_GenAccountMovement.AmountCRColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAmountNull() As Boolean
+            Return Me.IsNull(Me.tablesp_GenAccountMovement.AmountColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAmountNull()
+            Me(Me.tablesp_GenAccountMovement.AmountColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTranDescNull() As Boolean
+            Return Me.IsNull(Me.tablesp_GenAccountMovement.TranDescColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTranDescNull()
+            Me(Me.tablesp_GenAccountMovement.TranDescColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsKeyInByNull() As Boolean
+            Return Me.IsNull(Me.tablesp_GenAccountMovement.KeyInByColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetKeyInByNull()
+            Me(Me.tablesp_GenAccountMovement.KeyInByColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsKeyInDateNull() As Boolean
+            Return Me.IsNull(Me.tablesp_GenAccountMovement.KeyInDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetKeyInDateNull()
+            Me(Me.tablesp_GenAccountMovement.KeyInDateColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class sp_AccMovementDtlRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablesp_AccMovementDtl As sp_AccMovementDtlDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablesp_AccMovementDtl = CType(Me.Table,sp_AccMovementDtlDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property GLCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_AccMovementDtl.GLCodeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GLCode' in table 'sp_AccMovementDtl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_AccMovementDtl.GLCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInBy() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_AccMovementDtl.KeyInByColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'KeyInBy' in table 'sp_AccMovementDtl' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_AccMovementDtl.KeyInByColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,689 @@
+Option Strict Off
+Option Explicit On
+
+
+Namespace RS_MatchingEngine
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealRow
+            Inherits Global.System.Data.DataRow
+            
+            ''' <summary>
+            ''' With Just My Code enabled, DebuggerNonUserCode makes the debugger treat these
+            ''' accessors as non-user code and step over them. The same attribute sits on every
+            ''' member below.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property PaymentEntityLoc() As String
+                Get
+                    Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectByMaturityDateCashProposeDeal.PaymentEntityLocColumn),String)
+                End Get
+                Set
+                    ' Writing through the row indexer raises the table's ColumnChanging and
+                    ' ColumnChanged events. If the row is already in the table and Unchanged, its
+                    ' RowState becomes Modified. The value is converted to the column's data type,
+                    ' and a value that cannot be converted is rejected with an exception.
+                    Me(Me.tablepLorvoVexPositionMstHstSelectByMaturityDateCashProposeDeal.PaymentEntityLocColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property FoCshProposeAccruedValuation() As Integer
+                Get
+                    ' The result is an Integer, so the stored value must fit Int32 (-2,147,483,648
+                    ' to 2,147,483,647). Under Option Strict Off, CType uses the Visual Basic
+                    ' conversion rules, not a plain unboxing cast.
+                    Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectByMaturityDateCashProposeDeal.FoCshProposeAccruedValuationColumn),Integer)
+                End Get
+                Set
+                    Me(Me.tablepLorvoVexPositionMstHstSelectByMaturityDateCashProposeDeal.FoCshProposeAccruedValuationColumn) = value
+                End Set
+            End Property
+        End Class
+        
+        '''<summary>
+        '''Represents strongly named DataRow class.
+        '''</summary>
+        Public Class spFOAAATrnProcessRow
+            Inherits Global.System.Data.DataRow
+            
+            ''' <summary>
+            ''' Row for one result of spFOAAATrnProcess. Only qTempTrnID is read without a guard.
+            ''' The other five columns each have a getter that reports DBNull as
+            ''' StrongTypingException, plus Is...Null and Set...Null helpers, so callers test
+            ''' Is...Null before reading them.
+            ''' </summary>
+            Private tablespFOAAATrnProcess As spFOAAATrnProcessDataTable
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+                ' The base constructor ties the row to its table, so Me.Table has no value until
+                ' this call returns. The cast on the next line depends on that.
+                MyBase.New(rb)
+                ' This cast throws InvalidCastException unless the builder came from an
+                ' spFOAAATrnProcessDataTable. The constructor is Friend and takes a
+                ' DataRowBuilder, so rows are created through the table's row-creation path, not
+                ' directly by callers.
+                Me.tablespFOAAATrnProcess = CType(Me.Table,spFOAAATrnProcessDataTable)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qTempTrnID() As String
+                Get
+                    ' There is no Try here. A DBNull in qTempTrnID throws a bare
+                    ' InvalidCastException, and the row has no IsqTempTrnIDNull to check
+                    ' beforehand.
+                    Return CType(Me(Me.tablespFOAAATrnProcess.qTempTrnIDColumn),String)
+                End Get
+                Set
+                    Me(Me.tablespFOAAATrnProcess.qTempTrnIDColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qUploadID() As String
+                Get
+                    ' Reading a DBNull makes CType throw InvalidCastException. The catch rethrows
+                    ' it as StrongTypingException naming the column and table, with the original
+                    ' as the inner exception. Other exceptions, such as reading a deleted row, are
+                    ' not caught and pass through unchanged.
+                    Try 
+                        Return CType(Me(Me.tablespFOAAATrnProcess.qUploadIDColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'qUploadID' in table 'spFOAAATrnProcess' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tablespFOAAATrnProcess.qUploadIDColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property Msg() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tablespFOAAATrnProcess.MsgColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'Msg' in table 'spFOAAATrnProcess' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tablespFOAAATrnProcess.MsgColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property ErrMsg() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tablespFOAAATrnProcess.ErrMsgColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'ErrMsg' in table 'spFOAAATrnProcess' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tablespFOAAATrnProcess.ErrMsgColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property PassFlag() As Integer
+                Get
+                    Try 
+                        ' Integer has no null value, so this getter cannot return "no flag" and
+                        ' throws instead. IsPassFlagNull is the only way to detect that state
+                        ' without an exception.
+                        Return CType(Me(Me.tablespFOAAATrnProcess.PassFlagColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'PassFlag' in table 'spFOAAATrnProcess' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    ' The parameter is an Integer and cannot carry null. SetPassFlagNull is the
+                    ' only way to put the column back to DBNull.
+                    Me(Me.tablespFOAAATrnProcess.PassFlagColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qMasterID() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tablespFOAAATrnProcess.qMasterIDColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'qMasterID' in table 'spFOAAATrnProcess' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tablespFOAAATrnProcess.qMasterIDColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function IsqUploadIDNull() As Boolean
+                ' IsNull looks at the default version of the value: the proposed value during
+                ' BeginEdit, otherwise the current one. It therefore returns True right after
+                ' SetqUploadIDNull, even before AcceptChanges.
+                Return Me.IsNull(Me.tablespFOAAATrnProcess.qUploadIDColumn)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub SetqUploadIDNull()
+                ' Convert.DBNull is the same object as DBNull.Value. After this call, the
+                ' qUploadID getter throws StrongTypingException until a value is written again.
+                Me(Me.tablespFOAAATrnProcess.qUploadIDColumn) = Global.System.Convert.DBNull
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function IsMsgNull() As Boolean
+                Return Me.IsNull(Me.tablespFOAAATrnProcess.MsgColumn)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub SetMsgNull()
+                ' After this call, the Msg getter throws StrongTypingException until a string is
+                ' written back.
+                Me(Me.tablespFOAAATrnProcess.MsgColumn) = Global.System.Convert.DBNull
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function IsErrMsgNull() As Boolean
+                Return Me.IsNull(Me.tablespFOAAATrnProcess.ErrMsgColumn)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub SetErrMsgNull()
+                Me(Me.tablespFOAAATrnProcess.ErrMsgColumn) = Global.System.Convert.DBNull
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function IsPassFlagNull() As Boolean
+                Return Me.IsNull(Me.tablespFOAAATrnProcess.PassFlagColumn)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub SetPassFlagNull()
+                ' Once PassFlag is cleared, any code that reads it without first calling
+                ' IsPassFlagNull will throw.
+                Me(Me.tablespFOAAATrnProcess.PassFlagColumn) = Global.System.Convert.DBNull
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function IsqMasterIDNull() As Boolean
+                Return Me.IsNull(Me.tablespFOAAATrnProcess.qMasterIDColumn)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub SetqMasterIDNull()
+                Me(Me.tablespFOAAATrnProcess.qMasterIDColumn) = Global.System.Convert.DBNull
+            End Sub
+        End Class
+        
+        '''<summary>
+        '''Represents strongly named DataRow class.
+        '''</summary>
+        Partial Public Class pvLorvoVexPositionTrnGetFWDTrnListRow
+            Inherits Global.System.Data.DataRow
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+                ' The base constructor must run first, because Me.Table is assigned there.
+                MyBase.New(rb)
+                ' This throws InvalidCastException unless the row was built by a
+                ' pvLorvoVexPositionTrnGetFWDTrnListDataTable.
+                Me.tablepvLorvoVexPositionTrnGetFWDTrnList = CType(Me.Table,pvLorvoVexPositionTrnGetFWDTrnListDataTable)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qEventTrxID() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qEventTrxIDColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qEventTrxIDColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qTrnCode() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qTrnCodeColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qTrnCodeColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qProductType() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qProductTypeColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qProductTypeColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property Remarks() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.RemarksColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.RemarksColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property SettleID() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.SettleIDColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.SettleIDColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property SettleGroup() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.SettleGroupColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.SettleGroupColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qVoucherID() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qVoucherIDColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qVoucherIDColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property MasterBuyID() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.MasterBuyIDColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.MasterBuyIDColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qTranMethod() As Short
+                Get
+                    ' Short holds only -32,768 to 32,767. The column conversion rejects a written
+                    ' value outside that range.
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qTranMethodColumn),Short)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qTranMethodColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qFundCode() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qFundCodeColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qFundCodeColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qCDSAcc() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qCDSAccColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qCDSAccColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property TradeDate() As Date
+                Get
+                    ' Each date is read and written on its own. Nothing in this row relates
+                    ' TradeDate, ValueDate, PayDate, MaturityDate, AccDate or RevDate to one
+                    ' another.
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.TradeDateColumn),Date)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.TradeDateColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property ValueDate() As Date
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.ValueDateColumn),Date)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.ValueDateColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property PayDate() As Date
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.PayDateColumn),Date)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.PayDateColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property MaturityDate() As Date
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.MaturityDateColumn),Date)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.MaturityDateColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property AccDate() As Date
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.AccDateColumn),Date)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.AccDateColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property RevDate() As Date
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.RevDateColumn),Date)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.RevDateColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qAssetAccType() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qAssetAccTypeColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qAssetAccTypeColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qCPCode() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qCPCodeColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qCPCodeColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property TranPrice() As Double
+                Get
+                    ' Prices, yields and the exchange rate are Double, while amounts and units are
+                    ' Decimal. In Visual Basic, a Decimal combined with a Double yields a Double,
+                    ' so Decimal exactness is lost. For example, Double 0.1 * 3 gives
+                    ' 0.30000000000000004, while 0.1D * 3 gives exactly 0.3.
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.TranPriceColumn),Double)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.TranPriceColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property fTranRefPrice() As Double
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.fTranRefPriceColumn),Double)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.fTranRefPriceColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property WSPrice() As Double
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.WSPriceColumn),Double)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.WSPriceColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property WSYTM() As Double
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.WSYTMColumn),Double)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.WSYTMColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property WSProfit() As Decimal
+                Get
+                    ' Decimal keeps base-10 amounts exact up to 28 to 29 significant digits. The
+                    ' conversion here returns the stored amount without binary rounding.
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.WSProfitColumn),Decimal)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.WSProfitColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property WSSettledValue() As Decimal
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.WSSettledValueColumn),Decimal)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.WSSettledValueColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property SettCurrency() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.SettCurrencyColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.SettCurrencyColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qBankAccNo() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qBankAccNoColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qBankAccNoColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property PaymentEntity() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.PaymentEntityColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.PaymentEntityColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property qStockCode() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qStockCodeColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.qStockCodeColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property ContractNote() As String
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.ContractNoteColumn),String)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.ContractNoteColumn) = value
+                End Set
+            End Property
+            
+            ''' <summary>
+            ''' This rate is a Double. Multiplying a Decimal amount such as WSSettledValue by it
+            ''' gives a Double unless the rate is converted with CDec first. For example, CDec(1.5)
+            ''' * 200.10D is exactly 300.150.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property ExchgRateSF() As Double
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.ExchgRateSFColumn),Double)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.ExchgRateSFColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property TranYTM() As Double
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.TranYTMColumn),Double)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.TranYTMColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property SellYTM() As Double
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.SellYTMColumn),Double)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.SellYTMColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property AmortYTM() As Double
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.AmortYTMColumn),Double)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.AmortYTMColumn) = value
+                End Set
+            End Property
+            
+            ''' <summary>
+            ''' Face value and units are Decimal. For example, UnitFaceValue 1000 times
+            ''' BaseMasterUnits 2.5 gives exactly 2500 when both stay Decimal.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property UnitFaceValue() As Decimal
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.UnitFaceValueColumn),Decimal)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.UnitFaceValueColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property CummFV() As Decimal
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.CummFVColumn),Decimal)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.CummFVColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property BaseMasterUnits() As Decimal
+                Get
+                    Return CType(Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.BaseMasterUnitsColumn),Decimal)
+                End Get
+                Set
+                    Me(Me.tablepvLorvoVexPositionTrnGetFWDTrnList.BaseMasterUnitsColumn) = value
+                End Set
+            End Property
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,485 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RS_MatchingEngine
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class sp_CYSATIX_DailyPositionDataTable
+        Inherits Global.System.Data.TypedTableBase(Of sp_CYSATIX_DailyPositionRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            ' A fresh dataset is built only to read its namespace and schema. It holds no rows.
+            Dim ds As DsProGenBo = New DsProGenBo()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            ' Decimal.MaxValue is how XmlSchemaAny expresses an unbounded MaxOccurs. With
+            ' MinOccurs 0, any number of schema elements may appear, including none.
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            ' MaxOccurs keeps its default of 1, so exactly one diffgram element is required.
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            ' The fixed value follows the dataset's Namespace, so changing that namespace changes
+            ' the published schema.
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "sp_CYSATIX_DailyPositionDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    ' The dataset schema is written once and compared against each schema already
+                    ' in the set for the same target namespace.
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' s2 is reused for every candidate, so it is emptied first. Otherwise
+                        ' bytes from the previous schema would stay past the new write and change
+                        ' its length.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Comparing lengths first skips the byte loop for schemas that cannot
+                        ' match. For example, 1200 bytes against 1180 bytes moves straight to the
+                        ' next candidate.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' Stops at the first byte that differs. Equal lengths were checked
+                            ' first, so s2 never runs out before s1 and ReadByte on s2 never
+                            ' returns -1 here.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' Only when the loop has consumed all of s1 is the set taken to
+                            ' already hold this schema. The type is then returned without adding
+                            ' the schema a second time.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    ' Runs on the early return as well, so both streams are closed whichever way
+                    ' the method leaves.
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' Reached when the set has no schema under this target namespace, or none of those
+            ' schemas matched byte for byte. A differing schema under the same namespace does not
+            ' stop this add.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class sp_RENNOTIA_DailyTransactionDataTable
+        Inherits Global.System.Data.TypedTableBase(Of sp_RENNOTIA_DailyTransactionRow)
+        
+        ''' <summary>
+        ''' Each field is bound in InitVars to the column of the matching name and is exposed
+        ''' through a read-only property.
+        ''' </summary>
+        Private columnType As Global.System.Data.DataColumn
+        
+        Private _columnCustody_A_C As Global.System.Data.DataColumn
+        
+        Private columnRefNo As Global.System.Data.DataColumn
+        
+        Private columnISIN As Global.System.Data.DataColumn
+        
+        Private columnNo_of_Shares As Global.System.Data.DataColumn
+        
+        Private columnTrade_Date As Global.System.Data.DataColumn
+        
+        Private columnSett_Date As Global.System.Data.DataColumn
+        
+        Private columnPRICE As Global.System.Data.DataColumn
+        
+        Private columnNet_Sett_Amount As Global.System.Data.DataColumn
+        
+        Private columnNon_Billable As Global.System.Data.DataColumn
+        
+        Private columnGlobal_Agent As Global.System.Data.DataColumn
+        
+        Private _columnBuyer___Seller As Global.System.Data.DataColumn
+        
+        Private columnClearing_Broker As Global.System.Data.DataColumn
+        
+        Private columnPSET As Global.System.Data.DataColumn
+        
+        Private columnSTAMPDUTY As Global.System.Data.DataColumn
+        
+        Private columnBROKERAGE As Global.System.Data.DataColumn
+        
+        Private columnGST_BROKERAGE As Global.System.Data.DataColumn
+        
+        Private columnCLEARING_FEE As Global.System.Data.DataColumn
+        
+        Private columnGST_CLEARING_FEES As Global.System.Data.DataColumn
+        
+        Private columnINTEREST_AMT_ACCRUED As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            ' This name is the element name used when the table is written to or read from XML.
+            Me.TableName = "sp_RENNOTIA_DailyTransaction"
+            ' InitClass runs between BeginInit and EndInit so the column setup is treated as one
+            ' initialization.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            ' Settings are copied only where they differ from the dataset's. Where they are equal
+            ' the table goes on inheriting the dataset value rather than pinning its own. table
+            ' must belong to a DataSet, or these reads fail on Nothing.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by their culture name string.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            ' Prefix and MinimumCapacity are copied unconditionally.
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            ' The base constructor rebuilds the columns from the serialized data. InitVars must
+            ' follow, or every column property returns Nothing.
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property _Custody_A_CColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnCustody_A_C
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RefNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRefNo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ISINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnISIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property No_of_SharesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNo_of_Shares
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Trade_DateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrade_Date
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Sett_DateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSett_Date
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PRICEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPRICE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Net_Sett_AmountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNet_Sett_Amount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Non_BillableColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNon_Billable
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Global_AgentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGlobal_Agent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property _Buyer___SellerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me._columnBuyer___Seller
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property Clearing_BrokerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClearing_Broker
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PSETColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPSET
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property STAMPDUTYColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSTAMPDUTY
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BROKERAGEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBROKERAGE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GST_BROKERAGEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGST_BROKERAGE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CLEARING_FEEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCLEARING_FEE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GST_CLEARING_FEESColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGST_CLEARING_FEES
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property INTEREST_AMT_ACCRUEDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnINTEREST_AMT_ACCRUED
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                ' Hidden from designer property grids by the Browsable attribute, and always equal
+                ' to Rows.Count.
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_RENNOTIA_DailyTransactionRow
+            Get
+                ' An index outside 0 to Count - 1 throws, as Rows does.
+                Return CType(Me.Rows(index),sp_RENNOTIA_DailyTransactionRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event sp_RENNOTIA_DailyTransactionRowChanging As sp_RENNOTIA_DailyTransactionRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event sp_RENNOTIA_DailyTransactionRowChanged As sp_RENNOTIA_DailyTransactionRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event sp_RENNOTIA_DailyTransactionRowDeleting As sp_RENNOTIA_DailyTransactionRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event sp_RENNOTIA_DailyTransactionRowDeleted As sp_RENNOTIA_DailyTransactionRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub Addsp_RENNOTIA_DailyTransactionRow(ByVal row As sp_RENNOTIA_DailyTransactionRow)
+            ' The row must come from this table's NewRow and not already belong to a table, or
+            ' Rows.Add throws.
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function Addsp_RENNOTIA_DailyTransactionRow( _
+                    ByVal Type As String,  _
+                    ByVal _Custody_A_C As String,  _
+                    ByVal RefNo As String,  _
+                    ByVal ISIN As String,  _
+                    ByVal No_of_Shares As Decimal,  _
+                    ByVal Trade_Date As String,  _
+                    ByVal Sett_Date As String,  _
+                    ByVal PRICE As Double,  _
+                    ByVal Net_Sett_Amount As Decimal,  _
+                    ByVal Non_Billable As String,  _
+                    ByVal Global_Agent As String,  _
+                    ByVal _Buyer___Seller As String,  _
+                    ByVal Clearing_Broker As String,  _
+                    ByVal PSET As String,  _
+                    ByVal STAMPDUTY As Decimal,  _
+                    ByVal BROKERAGE As Decimal,  _
+                    ByVal GST_BROKERAGE As Integer,  _
+                    ByVal CLEARING_FEE As Decimal,  _
+                    ByVal GST_CLEARING_FEES As Integer,  _
+                    ByVal INTEREST_AMT_ACCRUED As Integer) As sp_RENNOTIA_DailyTransactionRow
+            Dim rowsp_RENNOTIA_DailyTransactionRow As sp_RENNOTIA_DailyTransactionRow = CType(Me.NewRow,sp_RENNOTIA_DailyTransactionRow)
+            ' ItemArray assigns by position, so this order must match the column order in the
+            ' table: 20 values for 20 columns. A value that cannot be converted to its column's
+            ' type makes the assignment throw.
+            Dim columnValuesArray() As Object = New Object() {Type, _Custody_A_C, RefNo, ISIN, No_of_Shares, Trade_Date, Sett_Date, PRICE, Net_Sett_Amount, Non_Billable, Global_Agent, _Buyer___Seller, Clearing_Broker, PSET, STAMPDUTY, BROKERAGE, GST_BROKERAGE, CLEARING_FEE, GST_CLEARING_FEES, INTEREST_AMT_ACCRUED}
+            rowsp_RENNOTIA_DailyTransactionRow.ItemArray = columnValuesArray
+            ' The row is added only after all values are set. A failure in the assignment above
+            ' therefore leaves the table unchanged.
+            Me.Rows.Add(rowsp_RENNOTIA_DailyTransactionRow)
+            Return rowsp_RENNOTIA_DailyTransactionRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' The base Clone builds the copy through CreateInstance, so the cast holds as long as
+            ' CreateInstance returns this type.
+            Dim cln As sp_RENNOTIA_DailyTransactionDataTable = CType(MyBase.Clone,sp_RENNOTIA_DailyTransactionDataTable)
+            ' Rebinds the column fields to the columns the clone actually holds.
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            ' Must return this typed table so that Clone and other base operations produce an
+            ' instance of it.
+            Return New sp_RENNOTIA_DailyTransactionDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            ' Columns are looked up by their exact names, including spaces and "/". A name that
+            ' finds no column leaves its field Nothing, and the matching property then returns
+            ' Nothing.
+            Me.columnType = MyBase.Columns("Type")
+            Me._columnCustody_A_C = MyBase.Columns("Custody A/C")
+            Me.columnRefNo = MyBase.Columns("RefNo")
+            Me.columnISIN = MyBase.Columns("ISIN")
+            Me.columnNo_of_Shares = MyBase.Columns("No of Shares")
+            Me.columnTrade_Date = MyBase.Columns("Trade Date")
+            Me.columnSett_Date = MyBase.Columns("Sett Date")
+            Me.columnPRICE = MyBase.Columns("PRICE")
+            Me.columnNet_Sett_Amount = MyBase.Columns("Net Sett Amount")
+            Me.columnNon_Billable = MyBase.Columns("Non Billable")
+            Me.columnGlobal_Agent = MyBase.Columns("Global Agent")
+            Me._columnBuyer___Seller = MyBase.Columns("Buyer / Seller")
+            Me.columnClearing_Broker = MyBase.Columns("Clearing Broker")
+            Me.columnPSET = MyBase.Columns("PSET")
+            Me.columnSTAMPDUTY = MyBase.Columns("STAMPDUTY")
+            Me.columnBROKERAGE = MyBase.Columns("BROKERAGE")
+            Me.columnGST_BROKERAGE = MyBase.Columns("GST BROKERAGE")
+            Me.columnCLEARING_FEE = MyBase.Columns("CLEARING FEE")
+            Me.columnGST_CLEARING_FEES = MyBase.Columns("GST CLEARING FEES")
+            Me.columnINTEREST_AMT_ACCRUED = MyBase.Columns("INTEREST_AMT_ACCRUED")
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

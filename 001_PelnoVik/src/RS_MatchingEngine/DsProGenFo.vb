@@ -1,0 +1,585 @@
+Namespace RS_MatchingEngine
+Partial Public Class DsProGenFo
+    Inherits Global.System.Data.DataSet
+    
+    ''' <summary>
+    ''' Relations is redeclared only to hide it from designer serialization. It returns the base
+    ''' collection unchanged, and InitClass adds no relations, so it is empty unless code adds some.
+    ''' </summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        ' InitClass adds every table between BeginInit and EndInit, so column expressions and
+        ' constraints are resolved once, after all tables exist. This runs when the base class
+        ' rebuilds the typed tables itself instead of reading them from a serialized schema.
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        ' The base Clone returns an instance of this same class with the schema copied but no
+        ' typed fields set. InitVars must run next, or every typed table property on the copy
+        ' stays Nothing.
+        Dim cln As DsProGenFo = CType(MyBase.Clone,DsProGenFo)
+        cln.InitVars
+        ' The serialization mode is copied explicitly so the clone writes and reads its XML the
+        ' same way this instance does.
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    ''' <summary>
+    ''' Returning False keeps designer serialization from writing the Tables collection. The tables
+    ''' are reached through their typed properties instead.
+    ''' </summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    ''' <summary>
+    ''' No relations are persisted by designer serialization, which matches InitClass defining none.
+    ''' </summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        ' When the incoming XML carries its own schema, the tables are rebuilt from that schema.
+        ' Otherwise the tables already created by InitClass are kept and only filled.
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            ' Reset drops all current tables and relations. The typed fields still point at the
+            ' old tables until InitVars runs at the end of this branch.
+            Me.Reset
+            ' A plain DataSet reads the XML first, so the schema in the stream decides which
+            ' tables and columns exist before any typed table is built.
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
+            ds.ReadXml(reader)
+            ' Only tables present in the stream are wrapped in their typed class. A table missing
+            ' from the XML is not created, and its typed property reads Nothing afterwards.
+            If (Not (ds.Tables("FoDORDAVIOInstructionTrnHst")) Is Nothing) Then
+                ' Each typed table is added before the Merge below, so the merged rows land in the
+                ' typed tables rather than in new plain tables of the same name.
+                MyBase.Tables.Add(New FoDORDAVIOInstructionTrnHstDataTable(ds.Tables("FoDORDAVIOInstructionTrnHst")))
+            End If
+            If (Not (ds.Tables("FoDORDAVIOInstructionTrn")) Is Nothing) Then
+                MyBase.Tables.Add(New FoDORDAVIOInstructionTrnDataTable(ds.Tables("FoDORDAVIOInstructionTrn")))
+            End If
+            If (Not (ds.Tables("FoCTMMapStockPdf")) Is Nothing) Then
+                MyBase.Tables.Add(New FoCTMMapStockPdfDataTable(ds.Tables("FoCTMMapStockPdf")))
+            End If
+            If (Not (ds.Tables("LorvoVexPositionMstHst_Overview")) Is Nothing) Then
+                MyBase.Tables.Add(New LorvoVexPositionMstHst_OverviewDataTable(ds.Tables("LorvoVexPositionMstHst_Overview")))
+            End If
+            If (Not (ds.Tables("pLorvoVexNavTwrrHstProductMarketValueChartData")) Is Nothing) Then
+                MyBase.Tables.Add(New pLorvoVexNavTwrrHstProductMarketValueChartDataDataTable(ds.Tables("pLorvoVexNavTwrrHstProductMarketValueChartData")))
+            End If
+            If (Not (ds.Tables("FoDORDAVIOUploadFieldCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New FoDORDAVIOUploadFieldCalsavoDataTable(ds.Tables("FoDORDAVIOUploadFieldCalsavo")))
+            End If
+            If (Not (ds.Tables("FoDORDAVIOUploadSourceIDCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New FoDORDAVIOUploadSourceIDCalsavoDataTable(ds.Tables("FoDORDAVIOUploadSourceIDCalsavo")))
+            End If
+            If (Not (ds.Tables("FoDORDAVIOUploadMapCalsavo")) Is Nothing) Then
+                MyBase.Tables.Add(New FoDORDAVIOUploadMapCalsavoDataTable(ds.Tables("FoDORDAVIOUploadMapCalsavo")))
+            End If
+            If (Not (ds.Tables("FoIntBloombergAIMTrn")) Is Nothing) Then
+                MyBase.Tables.Add(New FoIntBloombergAIMTrnDataTable(ds.Tables("FoIntBloombergAIMTrn")))
+            End If
+            If (Not (ds.Tables("FoCTMPositionTrn")) Is Nothing) Then
+                MyBase.Tables.Add(New FoCTMPositionTrnDataTable(ds.Tables("FoCTMPositionTrn")))
+            End If
+            If (Not (ds.Tables("CTMMatchedTradeRpt")) Is Nothing) Then
+                MyBase.Tables.Add(New CTMMatchedTradeRptDataTable(ds.Tables("CTMMatchedTradeRpt")))
+            End If
+            If (Not (ds.Tables("FoDORDAVIOTransactionTrn")) Is Nothing) Then
+                MyBase.Tables.Add(New FoDORDAVIOTransactionTrnDataTable(ds.Tables("FoDORDAVIOTransactionTrn")))
+            End If
+            If (Not (ds.Tables("FoDORDAVIOTransactionTrnHst")) Is Nothing) Then
+                MyBase.Tables.Add(New FoDORDAVIOTransactionTrnHstDataTable(ds.Tables("FoDORDAVIOTransactionTrnHst")))
+            End If
+            If (Not (ds.Tables("FoCTMMapFundPdf")) Is Nothing) Then
+                MyBase.Tables.Add(New FoCTMMapFundPdfDataTable(ds.Tables("FoCTMMapFundPdf")))
+            End If
+            If (Not (ds.Tables("sp_MIDENOCustodianUploadProcess")) Is Nothing) Then
+                MyBase.Tables.Add(New sp_MIDENOCustodianUploadProcessDataTable(ds.Tables("sp_MIDENOCustodianUploadProcess")))
+            End If
+            If (Not (ds.Tables("ModelPortfolioOverview")) Is Nothing) Then
+                MyBase.Tables.Add(New ModelPortfolioOverviewDataTable(ds.Tables("ModelPortfolioOverview")))
+            End If
+            If (Not (ds.Tables("ModelPortfolioFundList")) Is Nothing) Then
+                MyBase.Tables.Add(New ModelPortfolioFundListDataTable(ds.Tables("ModelPortfolioFundList")))
+            End If
+            If (Not (ds.Tables("ModelPortfolioFundDetails")) Is Nothing) Then
+                MyBase.Tables.Add(New ModelPortfolioFundDetailsDataTable(ds.Tables("ModelPortfolioFundDetails")))
+            End If
+            If (Not (ds.Tables("SELDALIX_MstClntPrd2")) Is Nothing) Then
+                MyBase.Tables.Add(New SELDALIX_MstClntPrd2DataTable(ds.Tables("SELDALIX_MstClntPrd2")))
+            End If
+            If (Not (ds.Tables("FENNODEX_AIMS_CorpAction")) Is Nothing) Then
+                MyBase.Tables.Add(New FENNODEX_AIMS_CorpActionDataTable(ds.Tables("FENNODEX_AIMS_CorpAction")))
+            End If
+            If (Not (ds.Tables("SELDALIX_MstJointAcct")) Is Nothing) Then
+                MyBase.Tables.Add(New SELDALIX_MstJointAcctDataTable(ds.Tables("SELDALIX_MstJointAcct")))
+            End If
+            If (Not (ds.Tables("SELDALIX_MstClient2")) Is Nothing) Then
+                MyBase.Tables.Add(New SELDALIX_MstClient2DataTable(ds.Tables("SELDALIX_MstClient2")))
+            End If
+            If (Not (ds.Tables("SELDALIX_MstClntFBank")) Is Nothing) Then
+                MyBase.Tables.Add(New SELDALIX_MstClntFBankDataTable(ds.Tables("SELDALIX_MstClntFBank")))
+            End If
+            If (Not (ds.Tables("SELDALIX_TrnTrust")) Is Nothing) Then
+                MyBase.Tables.Add(New SELDALIX_TrnTrustDataTable(ds.Tables("SELDALIX_TrnTrust")))
+            End If
+            If (Not (ds.Tables("SELDALIX_MstClient")) Is Nothing) Then
+                MyBase.Tables.Add(New SELDALIX_MstClientDataTable(ds.Tables("SELDALIX_MstClient")))
+            End If
+            If (Not (ds.Tables("TmpFENNODEX_AIMS_TradeImport_Sec")) Is Nothing) Then
+                MyBase.Tables.Add(New TmpFENNODEX_AIMS_TradeImport_SecDataTable(ds.Tables("TmpFENNODEX_AIMS_TradeImport_Sec")))
+            End If
+            If (Not (ds.Tables("SELDALIX_SyncAmlataggingToFundGrpAssign")) Is Nothing) Then
+                MyBase.Tables.Add(New SELDALIX_SyncAmlataggingToFundGrpAssignDataTable(ds.Tables("SELDALIX_SyncAmlataggingToFundGrpAssign")))
+            End If
+            If (Not (ds.Tables("TmpFENNODEX_AIMS_TradeImport")) Is Nothing) Then
+                MyBase.Tables.Add(New TmpFENNODEX_AIMS_TradeImportDataTable(ds.Tables("TmpFENNODEX_AIMS_TradeImport")))
+            End If
+            If (Not (ds.Tables("SELDALIX_MstClient_GetSI")) Is Nothing) Then
+                MyBase.Tables.Add(New SELDALIX_MstClient_GetSIDataTable(ds.Tables("SELDALIX_MstClient_GetSI")))
+            End If
+            If (Not (ds.Tables("SELDALIX_GetForceSellTransaction")) Is Nothing) Then
+                MyBase.Tables.Add(New SELDALIX_GetForceSellTransactionDataTable(ds.Tables("SELDALIX_GetForceSellTransaction")))
+            End If
+            ' The name, prefix, namespace, locale and case sensitivity are taken from the stream
+            ' before merging. Row comparisons and constraint checks during the merge then follow
+            ' the sender's settings.
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            ' If the sender had constraints off, they stay off after the read. The merged rows are
+            ' not checked against keys or uniqueness.
+            Me.EnforceConstraints = ds.EnforceConstraints
+            ' preserveChanges is false and the tables were just emptied, so this loads the rows as
+            ' read. MissingSchemaAction.Add also keeps any extra tables or columns in the stream
+            ' that this class does not declare.
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            ' This branch keeps the schema from InitClass, so the XML must match these table and
+            ' column names. Unmatched content is handled by ReadXml's default rules, not added as
+            ' new tables.
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        ' The schema is written to memory and parsed back, so callers get the same schema this
+        ' DataSet would write, as an XmlSchema object.
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+        ' A Nothing encoding lets the writer use its default, and the reader below detects the
+        ' encoding from the bytes.
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        ' The stream must be rewound after writing. Otherwise XmlSchema.Read starts at the end and
+        ' finds no content.
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        ' Rebinding also resets each table's column fields, which is what callers need after any
+        ' read, clone or reset.
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        ' Tables are looked up by name, so these strings must match the names used in InitClass
+        ' and ReadXmlSerializable. An absent table gives Nothing. A table of that name that is not
+        ' the typed class makes CType throw InvalidCastException.
+        Me.tableFoDORDAVIOInstructionTrnHst = CType(MyBase.Tables("FoDORDAVIOInstructionTrnHst"),FoDORDAVIOInstructionTrnHstDataTable)
+        ' With initTable False, only the DataSet-level fields are rebound and each table's cached
+        ' column references are left as they were.
+        If (initTable = true) Then
+            ' After a schema-including read, a table may be absent, so the null check keeps
+            ' InitVars from failing on the tables the stream did not contain.
+            If (Not (Me.tableFoDORDAVIOInstructionTrnHst) Is Nothing) Then
+                Me.tableFoDORDAVIOInstructionTrnHst.InitVars
+            End If
+        End If
+        Me.tableFoDORDAVIOInstructionTrn = CType(MyBase.Tables("FoDORDAVIOInstructionTrn"),FoDORDAVIOInstructionTrnDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoDORDAVIOInstructionTrn) Is Nothing) Then
+                Me.tableFoDORDAVIOInstructionTrn.InitVars
+            End If
+        End If
+        Me.tableFoCTMMapStockPdf = CType(MyBase.Tables("FoCTMMapStockPdf"),FoCTMMapStockPdfDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoCTMMapStockPdf) Is Nothing) Then
+                Me.tableFoCTMMapStockPdf.InitVars
+            End If
+        End If
+        Me.tableLorvoVexPositionMstHst_Overview = CType(MyBase.Tables("LorvoVexPositionMstHst_Overview"),LorvoVexPositionMstHst_OverviewDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableLorvoVexPositionMstHst_Overview) Is Nothing) Then
+                Me.tableLorvoVexPositionMstHst_Overview.InitVars
+            End If
+        End If
+        Me.tablepLorvoVexNavTwrrHstProductMarketValueChartData = CType(MyBase.Tables("pLorvoVexNavTwrrHstProductMarketValueChartData"),pLorvoVexNavTwrrHstProductMarketValueChartDataDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablepLorvoVexNavTwrrHstProductMarketValueChartData) Is Nothing) Then
+                Me.tablepLorvoVexNavTwrrHstProductMarketValueChartData.InitVars
+            End If
+        End If
+        Me.tableFoDORDAVIOUploadFieldCalsavo = CType(MyBase.Tables("FoDORDAVIOUploadFieldCalsavo"),FoDORDAVIOUploadFieldCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoDORDAVIOUploadFieldCalsavo) Is Nothing) Then
+                Me.tableFoDORDAVIOUploadFieldCalsavo.InitVars
+            End If
+        End If
+        Me.tableFoDORDAVIOUploadSourceIDCalsavo = CType(MyBase.Tables("FoDORDAVIOUploadSourceIDCalsavo"),FoDORDAVIOUploadSourceIDCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoDORDAVIOUploadSourceIDCalsavo) Is Nothing) Then
+                Me.tableFoDORDAVIOUploadSourceIDCalsavo.InitVars
+            End If
+        End If
+        Me.tableFoDORDAVIOUploadMapCalsavo = CType(MyBase.Tables("FoDORDAVIOUploadMapCalsavo"),FoDORDAVIOUploadMapCalsavoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoDORDAVIOUploadMapCalsavo) Is Nothing) Then
+                Me.tableFoDORDAVIOUploadMapCalsavo.InitVars
+            End If
+        End If
+        Me.tableFoIntBloombergAIMTrn = CType(MyBase.Tables("FoIntBloombergAIMTrn"),FoIntBloombergAIMTrnDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoIntBloombergAIMTrn) Is Nothing) Then
+                Me.tableFoIntBloombergAIMTrn.InitVars
+            End If
+        End If
+        Me.tableFoCTMPositionTrn = CType(MyBase.Tables("FoCTMPositionTrn"),FoCTMPositionTrnDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoCTMPositionTrn) Is Nothing) Then
+                Me.tableFoCTMPositionTrn.InitVars
+            End If
+        End If
+        Me.tableCTMMatchedTradeRpt = CType(MyBase.Tables("CTMMatchedTradeRpt"),CTMMatchedTradeRptDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCTMMatchedTradeRpt) Is Nothing) Then
+                Me.tableCTMMatchedTradeRpt.InitVars
+            End If
+        End If
+        Me.tableFoDORDAVIOTransactionTrn = CType(MyBase.Tables("FoDORDAVIOTransactionTrn"),FoDORDAVIOTransactionTrnDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoDORDAVIOTransactionTrn) Is Nothing) Then
+                Me.tableFoDORDAVIOTransactionTrn.InitVars
+            End If
+        End If
+        Me.tableFoDORDAVIOTransactionTrnHst = CType(MyBase.Tables("FoDORDAVIOTransactionTrnHst"),FoDORDAVIOTransactionTrnHstDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoDORDAVIOTransactionTrnHst) Is Nothing) Then
+                Me.tableFoDORDAVIOTransactionTrnHst.InitVars
+            End If
+        End If
+        Me.tableFoCTMMapFundPdf = CType(MyBase.Tables("FoCTMMapFundPdf"),FoCTMMapFundPdfDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFoCTMMapFundPdf) Is Nothing) Then
+                Me.tableFoCTMMapFundPdf.InitVars
+            End If
+        End If
+        Me.tablesp_MIDENOCustodianUploadProcess = CType(MyBase.Tables("sp_MIDENOCustodianUploadProcess"),sp_MIDENOCustodianUploadProcessDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablesp_MIDENOCustodianUploadProcess) Is Nothing) Then
+                Me.tablesp_MIDENOCustodianUploadProcess.InitVars
+            End If
+        End If
+        Me.tableModelPortfolioOverview = CType(MyBase.Tables("ModelPortfolioOverview"),ModelPortfolioOverviewDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableModelPortfolioOverview) Is Nothing) Then
+                Me.tableModelPortfolioOverview.InitVars
+            End If
+        End If
+        Me.tableModelPortfolioFundList = CType(MyBase.Tables("ModelPortfolioFundList"),ModelPortfolioFundListDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableModelPortfolioFundList) Is Nothing) Then
+                Me.tableModelPortfolioFundList.InitVars
+            End If
+        End If
+        Me.tableModelPortfolioFundDetails = CType(MyBase.Tables("ModelPortfolioFundDetails"),ModelPortfolioFundDetailsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableModelPortfolioFundDetails) Is Nothing) Then
+                Me.tableModelPortfolioFundDetails.InitVars
+            End If
+        End If
+        Me.tableSELDALIX_MstClntPrd2 = CType(MyBase.Tables("SELDALIX_MstClntPrd2"),SELDALIX_MstClntPrd2DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSELDALIX_MstClntPrd2) Is Nothing) Then
+                Me.tableSELDALIX_MstClntPrd2.InitVars
+            End If
+        End If
+        Me.tableFENNODEX_AIMS_CorpAction = CType(MyBase.Tables("FENNODEX_AIMS_CorpAction"),FENNODEX_AIMS_CorpActionDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFENNODEX_AIMS_CorpAction) Is Nothing) Then
+                Me.tableFENNODEX_AIMS_CorpAction.InitVars
+            End If
+        End If
+        Me.tableSELDALIX_MstJointAcct = CType(MyBase.Tables("SELDALIX_MstJointAcct"),SELDALIX_MstJointAcctDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSELDALIX_MstJointAcct) Is Nothing) Then
+                Me.tableSELDALIX_MstJointAcct.InitVars
+            End If
+        End If
+        Me.tableSELDALIX_MstClient2 = CType(MyBase.Tables("SELDALIX_MstClient2"),SELDALIX_MstClient2DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSELDALIX_MstClient2) Is Nothing) Then
+                Me.tableSELDALIX_MstClient2.InitVars
+            End If
+        End If
+        Me.tableSELDALIX_MstClntFBank = CType(MyBase.Tables("SELDALIX_MstClntFBank"),SELDALIX_MstClntFBankDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSELDALIX_MstClntFBank) Is Nothing) Then
+                Me.tableSELDALIX_MstClntFBank.InitVars
+            End If
+        End If
+        Me.tableSELDALIX_TrnTrust = CType(MyBase.Tables("SELDALIX_TrnTrust"),SELDALIX_TrnTrustDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSELDALIX_TrnTrust) Is Nothing) Then
+                Me.tableSELDALIX_TrnTrust.InitVars
+            End If
+        End If
+        Me.tableSELDALIX_MstClient = CType(MyBase.Tables("SELDALIX_MstClient"),SELDALIX_MstClientDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSELDALIX_MstClient) Is Nothing) Then
+                Me.tableSELDALIX_MstClient.InitVars
+            End If
+        End If
+        Me.tableTmpFENNODEX_AIMS_TradeImport_Sec = CType(MyBase.Tables("TmpFENNODEX_AIMS_TradeImport_Sec"),TmpFENNODEX_AIMS_TradeImport_SecDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTmpFENNODEX_AIMS_TradeImport_Sec) Is Nothing) Then
+                Me.tableTmpFENNODEX_AIMS_TradeImport_Sec.InitVars
+            End If
+        End If
+        Me.tableSELDALIX_SyncAmlataggingToFundGrpAssign = CType(MyBase.Tables("SELDALIX_SyncAmlataggingToFundGrpAssign"),SELDALIX_SyncAmlataggingToFundGrpAssignDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSELDALIX_SyncAmlataggingToFundGrpAssign) Is Nothing) Then
+                Me.tableSELDALIX_SyncAmlataggingToFundGrpAssign.InitVars
+            End If
+        End If
+        Me.tableTmpFENNODEX_AIMS_TradeImport = CType(MyBase.Tables("TmpFENNODEX_AIMS_TradeImport"),TmpFENNODEX_AIMS_TradeImportDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTmpFENNODEX_AIMS_TradeImport) Is Nothing) Then
+                Me.tableTmpFENNODEX_AIMS_TradeImport.InitVars
+            End If
+        End If
+        Me.tableSELDALIX_MstClient_GetSI = CType(MyBase.Tables("SELDALIX_MstClient_GetSI"),SELDALIX_MstClient_GetSIDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSELDALIX_MstClient_GetSI) Is Nothing) Then
+                Me.tableSELDALIX_MstClient_GetSI.InitVars
+            End If
+        End If
+        Me.tableSELDALIX_GetForceSellTransaction = CType(MyBase.Tables("SELDALIX_GetForceSellTransaction"),SELDALIX_GetForceSellTransactionDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSELDALIX_GetForceSellTransaction) Is Nothing) Then
+                Me.tableSELDALIX_GetForceSellTransaction.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Sub InitClass()
+        ' The DataSet name and namespace become the root element and target namespace of the
+        ' written XML and schema. A reader expecting the old values will not match elements
+        ' written under new ones.
+        Me.DataSetName = "DsProGenFo"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DsProGenFo.xsd"
+        ' With constraints enforced, every row added to a table is checked against that table's
+        ' keys and unique constraints, and a violation throws at the add.
+        Me.EnforceConstraints = true
+        ' IncludeSchema makes this DataSet's own serialized output carry its schema, so reading it
+        ' back takes the rebuild branch of ReadXmlSerializable.
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        ' The order of these adds fixes the index of each table in Tables and the order the tables
+        ' appear in written XML. Code that reads Tables by index depends on it.
+        Me.tableFoDORDAVIOInstructionTrnHst = New FoDORDAVIOInstructionTrnHstDataTable
+        ' Each typed field is set before its table is added, so the field and the collection hold
+        ' the same instance from the start.
+        MyBase.Tables.Add(Me.tableFoDORDAVIOInstructionTrnHst)
+        Me.tableFoDORDAVIOInstructionTrn = New FoDORDAVIOInstructionTrnDataTable
+        MyBase.Tables.Add(Me.tableFoDORDAVIOInstructionTrn)
+        Me.tableFoCTMMapStockPdf = New FoCTMMapStockPdfDataTable
+        MyBase.Tables.Add(Me.tableFoCTMMapStockPdf)
+        Me.tableLorvoVexPositionMstHst_Overview = New LorvoVexPositionMstHst_OverviewDataTable
+        MyBase.Tables.Add(Me.tableLorvoVexPositionMstHst_Overview)
+        Me.tablepLorvoVexNavTwrrHstProductMarketValueChartData = New pLorvoVexNavTwrrHstProductMarketValueChartDataDataTable
+        MyBase.Tables.Add(Me.tablepLorvoVexNavTwrrHstProductMarketValueChartData)
+        Me.tableFoDORDAVIOUploadFieldCalsavo = New FoDORDAVIOUploadFieldCalsavoDataTable
+        MyBase.Tables.Add(Me.tableFoDORDAVIOUploadFieldCalsavo)
+        Me.tableFoDORDAVIOUploadSourceIDCalsavo = New FoDORDAVIOUploadSourceIDCalsavoDataTable
+        MyBase.Tables.Add(Me.tableFoDORDAVIOUploadSourceIDCalsavo)
+        Me.tableFoDORDAVIOUploadMapCalsavo = New FoDORDAVIOUploadMapCalsavoDataTable
+        MyBase.Tables.Add(Me.tableFoDORDAVIOUploadMapCalsavo)
+        Me.tableFoIntBloombergAIMTrn = New FoIntBloombergAIMTrnDataTable
+        MyBase.Tables.Add(Me.tableFoIntBloombergAIMTrn)
+        Me.tableFoCTMPositionTrn = New FoCTMPositionTrnDataTable
+        MyBase.Tables.Add(Me.tableFoCTMPositionTrn)
+        Me.tableCTMMatchedTradeRpt = New CTMMatchedTradeRptDataTable
+        MyBase.Tables.Add(Me.tableCTMMatchedTradeRpt)
+        Me.tableFoDORDAVIOTransactionTrn = New FoDORDAVIOTransactionTrnDataTable
+        MyBase.Tables.Add(Me.tableFoDORDAVIOTransactionTrn)
+        Me.tableFoDORDAVIOTransactionTrnHst = New FoDORDAVIOTransactionTrnHstDataTable
+        MyBase.Tables.Add(Me.tableFoDORDAVIOTransactionTrnHst)
+        Me.tableFoCTMMapFundPdf = New FoCTMMapFundPdfDataTable
+        MyBase.Tables.Add(Me.tableFoCTMMapFundPdf)
+        Me.tablesp_MIDENOCustodianUploadProcess = New sp_MIDENOCustodianUploadProcessDataTable
+        MyBase.Tables.Add(Me.tablesp_MIDENOCustodianUploadProcess)
+        Me.tableModelPortfolioOverview = New ModelPortfolioOverviewDataTable
+        MyBase.Tables.Add(Me.tableModelPortfolioOverview)
+        Me.tableModelPortfolioFundList = New ModelPortfolioFundListDataTable
+        MyBase.Tables.Add(Me.tableModelPortfolioFundList)
+        Me.tableModelPortfolioFundDetails = New ModelPortfolioFundDetailsDataTable
+        MyBase.Tables.Add(Me.tableModelPortfolioFundDetails)
+        Me.tableSELDALIX_MstClntPrd2 = New SELDALIX_MstClntPrd2DataTable
+        MyBase.Tables.Add(Me.tableSELDALIX_MstClntPrd2)
+        Me.tableFENNODEX_AIMS_CorpAction = New FENNODEX_AIMS_CorpActionDataTable
+        MyBase.Tables.Add(Me.tableFENNODEX_AIMS_CorpAction)
+        Me.tableSELDALIX_MstJointAcct = New SELDALIX_MstJointAcctDataTable
+        MyBase.Tables.Add(Me.tableSELDALIX_MstJointAcct)
+        Me.tableSELDALIX_MstClient2 = New SELDALIX_MstClient2DataTable
+        MyBase.Tables.Add(Me.tableSELDALIX_MstClient2)
+        Me.tableSELDALIX_MstClntFBank = New SELDALIX_MstClntFBankDataTable
+        MyBase.Tables.Add(Me.tableSELDALIX_MstClntFBank)
+        Me.tableSELDALIX_TrnTrust = New SELDALIX_TrnTrustDataTable
+        MyBase.Tables.Add(Me.tableSELDALIX_TrnTrust)
+        Me.tableSELDALIX_MstClient = New SELDALIX_MstClientDataTable
+        MyBase.Tables.Add(Me.tableSELDALIX_MstClient)
+        Me.tableTmpFENNODEX_AIMS_TradeImport_Sec = New TmpFENNODEX_AIMS_TradeImport_SecDataTable
+        MyBase.Tables.Add(Me.tableTmpFENNODEX_AIMS_TradeImport_Sec)
+        Me.tableSELDALIX_SyncAmlataggingToFundGrpAssign = New SELDALIX_SyncAmlataggingToFundGrpAssignDataTable
+        MyBase.Tables.Add(Me.tableSELDALIX_SyncAmlataggingToFundGrpAssign)
+        Me.tableTmpFENNODEX_AIMS_TradeImport = New TmpFENNODEX_AIMS_TradeImportDataTable
+        MyBase.Tables.Add(Me.tableTmpFENNODEX_AIMS_TradeImport)
+        Me.tableSELDALIX_MstClient_GetSI = New SELDALIX_MstClient_GetSIDataTable
+        MyBase.Tables.Add(Me.tableSELDALIX_MstClient_GetSI)
+        Me.tableSELDALIX_GetForceSellTransaction = New SELDALIX_GetForceSellTransactionDataTable
+        MyBase.Tables.Add(Me.tableSELDALIX_GetForceSellTransaction)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoDORDAVIOInstructionTrnHst() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoDORDAVIOInstructionTrn() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoCTMMapStockPdf() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeLorvoVexPositionMstHst_Overview() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializepLorvoVexNavTwrrHstProductMarketValueChartData() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoDORDAVIOUploadFieldCalsavo() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoDORDAVIOUploadSourceIDCalsavo() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoDORDAVIOUploadMapCalsavo() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoIntBloombergAIMTrn() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoCTMPositionTrn() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeCTMMatchedTradeRpt() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoDORDAVIOTransactionTrn() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoDORDAVIOTransactionTrnHst() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializeFoCTMMapFundPdf() As Boolean
+        Return false
+    End Function
+    
+    ''' <summary>
+    ''' Same rule as above. Without the matching name, the designer would try to persist this table
+    ''' property.
+    ''' </summary>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Private Function ShouldSerializesp_MIDENOCustodianUploadProcess() As Boolean
+        Return false
+    End Function
+    
+End Class
+End Namespace

@@ -1,0 +1,457 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.Runtime.Serialization
+
+Namespace RS_MelbeVel
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pGetLimitPercentageDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pGetLimitPercentageRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            ' Deserialization rebuilds the columns in the base class. The typed column fields are
+            ' rebound to them here, because InitClass is not run on this path.
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ABFCorpEventColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnABFCorpEvent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LimitPercentageColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLimitPercentage
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LimitTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLimitType
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Hidden from designer property grids, since it only repeats Rows.Count.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pGetLimitPercentageRow
+            Get
+                ' The index must lie within 0 to Count minus 1. The cast holds because
+                ' NewRowFromBuilder always creates the typed row class.
+                Return CType(Me.Rows(index),pGetLimitPercentageRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddpGetLimitPercentageRow(ByVal row As pGetLimitPercentageRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddpGetLimitPercentageRow(ByVal ABFCorpEvent As String, ByVal LimitPercentage As Double, ByVal LimitType As String) As pGetLimitPercentageRow
+            Dim rowpGetLimitPercentageRow As pGetLimitPercentageRow = CType(Me.NewRow,pGetLimitPercentageRow)
+            ' Values are assigned by position, so this array must follow the column order set in
+            ' InitClass: ABFCorpEvent, LimitPercentage, LimitType.
+            Dim columnValuesArray() As Object = New Object() {ABFCorpEvent, LimitPercentage, LimitType}
+            rowpGetLimitPercentageRow.ItemArray = columnValuesArray
+            ' Nulls, over-long strings and duplicate keys are rejected here or at the ItemArray
+            ' assignment. In every such case the row is not added to the table.
+            Me.Rows.Add(rowpGetLimitPercentageRow)
+            Return rowpGetLimitPercentageRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByABFCorpEventLimitType(ByVal ABFCorpEvent As String, ByVal LimitType As String) As pGetLimitPercentageRow
+            ' Key values must be given in the primary key's column order: corporate event first,
+            ' then limit type. Nothing is returned when no row has that pair.
+            Return CType(Me.Rows.Find(New Object() {ABFCorpEvent, LimitType}),pGetLimitPercentageRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' The base clone copies the columns, but the typed fields must point at the clone's
+            ' own columns, not the source table's. They are therefore looked up again by name.
+            Dim cln As pGetLimitPercentageDataTable = CType(MyBase.Clone,pGetLimitPercentageDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New pGetLimitPercentageDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            ' Columns are found by name, so these names must match those given in InitClass. A
+            ' mismatch leaves the field Nothing and the typed accessors then fail.
+            Me.columnABFCorpEvent = MyBase.Columns("ABFCorpEvent")
+            Me.columnLimitPercentage = MyBase.Columns("LimitPercentage")
+            Me.columnLimitType = MyBase.Columns("LimitType")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            ' Column types fix what the service may send: strings for the two keys and a Double
+            ' for the percentage.
+            Me.columnABFCorpEvent = New Global.System.Data.DataColumn("ABFCorpEvent", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnABFCorpEvent)
+            Me.columnLimitPercentage = New Global.System.Data.DataColumn("LimitPercentage", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLimitPercentage)
+            Me.columnLimitType = New Global.System.Data.DataColumn("LimitType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLimitType)
+            ' The final True makes (ABFCorpEvent, LimitType) the primary key. Rows.Find in
+            ' FindByABFCorpEventLimitType depends on it, and adding a second row with the same
+            ' pair throws a ConstraintException.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnABFCorpEvent, Me.columnLimitType}, true))
+            ' All three columns reject DBNull, so every limit row must carry a corporate event, a
+            ' percentage and a limit type.
+            Me.columnABFCorpEvent.AllowDBNull = false
+            ' Limits of 5 and 10 characters apply to ABFCorpEvent and LimitType. Assigning a
+            ' longer string throws instead of truncating.
+            Me.columnABFCorpEvent.MaxLength = 5
+            Me.columnLimitPercentage.AllowDBNull = false
+            Me.columnLimitType.AllowDBNull = false
+            Me.columnLimitType.MaxLength = 10
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewpGetLimitPercentageRow() As pGetLimitPercentageRow
+            Return CType(Me.NewRow,pGetLimitPercentageRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' Every row this table creates is a typed row, which the casts in Item, Find and the
+            ' row events rely on.
+            Return New pGetLimitPercentageRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(pGetLimitPercentageRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base handler runs first. The typed event is raised only when a handler is
+            ' attached, with the row cast to the typed row class.
+            MyBase.OnRowChanged(e)
+            If (Not (Me.pGetLimitPercentageRowChangedEvent) Is Nothing) Then
+                RaiseEvent pGetLimitPercentageRowChanged(Me, New pGetLimitPercentageRowChangeEvent(CType(e.Row,pGetLimitPercentageRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base handler runs before the typed event. An exception thrown by a Changing
+            ' handler cancels the change.
+            MyBase.OnRowChanging(e)
+            If (Not (Me.pGetLimitPercentageRowChangingEvent) Is Nothing) Then
+                RaiseEvent pGetLimitPercentageRowChanging(Me, New pGetLimitPercentageRowChangeEvent(CType(e.Row,pGetLimitPercentageRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.pGetLimitPercentageRowDeletedEvent) Is Nothing) Then
+                RaiseEvent pGetLimitPercentageRowDeleted(Me, New pGetLimitPercentageRowChangeEvent(CType(e.Row,pGetLimitPercentageRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.pGetLimitPercentageRowDeletingEvent) Is Nothing) Then
+                RaiseEvent pGetLimitPercentageRowDeleting(Me, New pGetLimitPercentageRowChangeEvent(CType(e.Row,pGetLimitPercentageRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemovepGetLimitPercentageRow(ByVal row As pGetLimitPercentageRow)
+            ' Removing detaches the row at once instead of marking it deleted. The row is not kept
+            ' as a pending deletion in later change tracking.
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DsProGenBo = New DsProGenBo()
+            ' The table's XML type accepts any number of XSD schema elements, including none. Lax
+            ' processing means they are validated only where a definition is known.
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            ' Exactly one diffgram element is required after the schema. The rows travel as a
+            ' diffgram, which keeps their original and current versions.
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            ' Both attributes have fixed values, so a reader can tell which data set namespace and
+            ' typed table class the XML belongs to.
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "pGetLimitPercentageDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' Adding a schema whose target namespace the set already holds would register it
+            ' twice. So each registered schema for that namespace is serialized and compared byte
+            ' for byte with this data set's schema. An identical one already present ends the
+            ' method without adding.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' The same stream is reused for every candidate schema, so it is truncated
+                        ' first. Otherwise each write would append to the previous candidate's
+                        ' bytes and the lengths could never match.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Equal byte counts are checked first as a cheap filter. A candidate of a
+                        ' different length cannot be identical, and the loop moves on without
+                        ' reading bytes.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' The loop stops at the first differing byte. For two 2048-byte
+                            ' schemas that differ only at byte 100, s1 stops short of 2048 and the
+                            ' candidate is rejected.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' Position equal to length means every byte matched, so an identical
+                            ' schema is already registered and the set must not be changed.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' This runs both when no schema for the namespace exists and when none of the existing
+            ' ones matched byte for byte.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class pLorvoVexDailyTrialBalanceMstGenerateTBDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pLorvoVexDailyTrialBalanceMstGenerateTBRow)
+        
+        ''' <summary>
+        ''' Column fields are filled by InitClass or InitVars and stay Nothing until one of them has
+        ''' run.
+        ''' </summary>
+        Private columnTBDate As Global.System.Data.DataColumn
+        
+        Private columnGLCode As Global.System.Data.DataColumn
+        
+        Private columnqFundCode As Global.System.Data.DataColumn
+        
+        Private columnqCurrencyCode As Global.System.Data.DataColumn
+        
+        Private columnShortGL As Global.System.Data.DataColumn
+        
+        Private columnDebitAmt As Global.System.Data.DataColumn
+        
+        Private columnCreditAmt As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            ' Rows are matched to this table by name when data is read, so it must stay equal to
+            ' the name used in the incoming XML.
+            Me.TableName = "pLorvoVexDailyTrialBalanceMstGenerateTB"
+            ' InitClass adds columns and settings between BeginInit and EndInit, so they are
+            ' applied together when initialization ends.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            ' Case sensitivity, locale and namespace are copied only when they differ from the
+            ' data set's values, so a table that inherited them keeps inheriting. The source table
+            ' must belong to a data set, since its DataSet property is read here.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            ' Columns and rows are not copied here. Only naming and sizing settings are taken from
+            ' the source table.
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            ' Deserialization rebuilds the columns in the base class, and InitVars rebinds the
+            ' typed column fields to them afterwards.
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TBDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTBDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GLCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGLCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqFundCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qCurrencyCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqCurrencyCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShortGLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShortGL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DebitAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDebitAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CreditAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCreditAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pLorvoVexDailyTrialBalanceMstGenerateTBRow
+            Get
+                Return CType(Me.Rows(index),pLorvoVexDailyTrialBalanceMstGenerateTBRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event pLorvoVexDailyTrialBalanceMstGenerateTBRowChanging As pLorvoVexDailyTrialBalanceMstGenerateTBRowChangeEventHandler
+        
+    End Class
+    
+End Class
+End Namespace

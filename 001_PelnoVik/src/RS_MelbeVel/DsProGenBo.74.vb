@@ -1,0 +1,354 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Data
+
+Namespace RS_MelbeVel
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable
+            Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow)
+            
+            ''' <summary>
+            ''' Handlers receive the typed row, so they can read the position columns without
+            ''' casting.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowChanged As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowChangeEventHandler
+            
+            ''' <summary>
+            ''' This is raised before a row is removed. The row's current values can still be read
+            ''' here, which they cannot once the deletion is accepted.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowDeleting As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowChangeEventHandler
+            
+            ''' <summary>
+            ''' This is raised after a row is marked deleted. Reading the row's current values from
+            ''' this handler throws DeletedRowInaccessibleException. Only the original version is
+            ''' available.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowDeleted As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow(ByVal row As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow)
+                ' The row must come from this table's NewRow and must not already belong to a
+                ' table. Adding a row that is already in a table throws ArgumentException. Adding
+                ' a row with a duplicate primary key throws ConstraintException.
+                Me.Rows.Add(row)
+            End Sub
+            
+            ''' <summary>
+            ''' This builds and adds a row in one call from one argument per column, 107 in all, and
+            ''' returns the added row. The dates, numbers, flags and Coupon are value types, so this
+            ''' overload can never leave those columns null. An omitted Date arrives as Date's
+            ''' default, midnight on 1 January of year 1, and an omitted number arrives as zero. To
+            ''' leave such a column null, create the row with NewRow, set only the columns needed,
+            ''' and add it with the other overload.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow( _
+                        ByVal qEventTrxID As String,  _
+                        ByVal qTrnCode As String,  _
+                        ByVal qProductType As String,  _
+                        ByVal Remarks As String,  _
+                        ByVal SettleID As String,  _
+                        ByVal SettleGroup As String,  _
+                        ByVal qVoucherID As String,  _
+                        ByVal MasterBuyID As String,  _
+                        ByVal qTranMethod As Short,  _
+                        ByVal qFundCode As String,  _
+                        ByVal qCDSAcc As String,  _
+                        ByVal TradeDate As Date,  _
+                        ByVal ValueDate As Date,  _
+                        ByVal PayDate As Date,  _
+                        ByVal MaturityDate As Date,  _
+                        ByVal AccDate As Date,  _
+                        ByVal RevDate As Date,  _
+                        ByVal qAssetAccType As String,  _
+                        ByVal qCPCode As String,  _
+                        ByVal TranPrice As Double,  _
+                        ByVal fTranRefPrice As Double,  _
+                        ByVal WSPrice As Double,  _
+                        ByVal WSYTM As Double,  _
+                        ByVal WSProfit As Decimal,  _
+                        ByVal WSSettledValue As Decimal,  _
+                        ByVal SettCurrency As String,  _
+                        ByVal qBankAccNo As String,  _
+                        ByVal PaymentEntity As String,  _
+                        ByVal qStockCode As String,  _
+                        ByVal ContractNote As String,  _
+                        ByVal ExchgRateSF As Double,  _
+                        ByVal TranYTM As Double,  _
+                        ByVal SellYTM As Double,  _
+                        ByVal AmortYTM As Double,  _
+                        ByVal UnitFaceValue As Decimal,  _
+                        ByVal CummFV As Decimal,  _
+                        ByVal BaseMasterUnits As Decimal,  _
+                        ByVal ExFaceValue As Decimal,  _
+                        ByVal CostSC As Decimal,  _
+                        ByVal CostFC As Decimal,  _
+                        ByVal CummCost As Decimal,  _
+                        ByVal SCGrossProceed As Decimal,  _
+                        ByVal TranSCControl As Decimal,  _
+                        ByVal AccSCControl As String,  _
+                        ByVal SCNetProceed As Decimal,  _
+                        ByVal AccSCNetProceed As String,  _
+                        ByVal TranProceed As Decimal,  _
+                        ByVal AccProceed As String,  _
+                        ByVal TranBuyCapital As Decimal,  _
+                        ByVal AccCapital As String,  _
+                        ByVal TranIncome As Decimal,  _
+                        ByVal AccTI As String,  _
+                        ByVal TranGains As Decimal,  _
+                        ByVal AccGain As String,  _
+                        ByVal TranAmortAccre As Decimal,  _
+                        ByVal AccAmortAccre As String,  _
+                        ByVal TranPreAcq As Decimal,  _
+                        ByVal AccPreAcq As String,  _
+                        ByVal TranExpenses As Decimal,  _
+                        ByVal AccExpenses As String,  _
+                        ByVal TranFXGnL As Decimal,  _
+                        ByVal AccFXGnL As String,  _
+                        ByVal MarriedDeal As String,  _
+                        ByVal BrokerageFee As Decimal,  _
+                        ByVal ClearingFee As Decimal,  _
+                        ByVal StampDuty As Decimal,  _
+                        ByVal OtherFee As Decimal,  _
+                        ByVal VAT As Decimal,  _
+                        ByVal VATF As Decimal,  _
+                        ByVal SalesTax As Decimal,  _
+                        ByVal TransactionLevy As Decimal,  _
+                        ByVal GSTRevCharge As Decimal,  _
+                        ByVal CustodianFeeCC As Decimal,  _
+                        ByVal CustodianFeeFC As Decimal,  _
+                        ByVal CustodianCode As String,  _
+                        ByVal CustDebitGL As String,  _
+                        ByVal CustCreditGL As String,  _
+                        ByVal CustSettleID As String,  _
+                        ByVal CustCurrency As String,  _
+                        ByVal SettFlag As Short,  _
+                        ByVal ReversalFlag As Short,  _
+                        ByVal TrialBalanceRef As String,  _
+                        ByVal qMasterID As String,  _
+                        ByVal qEvtDeclareID As String,  _
+                        ByVal PurchaseDate As Date,  _
+                        ByVal CapProcDate As Date,  _
+                        ByVal ProcessDate As Date,  _
+                        ByVal CrossTrade As Short,  _
+                        ByVal ContraTrade As Short,  _
+                        ByVal LCD As Date,  _
+                        ByVal NCD As Date,  _
+                        ByVal ParcelID As String,  _
+                        ByVal SellParcelID As String,  _
+                        ByVal CshRollOverFlag As Integer,  _
+                        ByVal ShortSellStatus As Integer,  _
+                        ByVal qInvType As String,  _
+                        ByVal BCC As String,  _
+                        ByVal CshTrnAccruedValuation As Integer,  _
+                        ByVal ParcelAveFlag As String,  _
+                        ByVal ZeroRatePriceOK As String,  _
+                        ByVal ValMethod As String,  _
+                        ByVal DealerKeyInDate As Date,  _
+                        ByVal DealerKeyInBy As String,  _
+                        ByVal KeyInDate As Date,  _
+                        ByVal KeyInBy As String,  _
+                        ByVal MstTrnID As String,  _
+                        ByVal Coupon As Double) As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow
+                ' NewRow gives a row with the table's schema and default values that is still
+                ' detached. Changes to it are not visible in Rows until the Add below succeeds.
+                Dim rowpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow = CType(Me.NewRow,pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow)
+                ' The values must stay in exactly the table's column order, because ItemArray
+                ' assigns by position, not by name. If a parameter or a column is added, removed
+                ' or moved, later values shift into the wrong columns. When the types still
+                ' convert, nothing fails and the data is silently misplaced. Otherwise the
+                ' assignment below throws.
+                Dim columnValuesArray() As Object = New Object() {qEventTrxID, qTrnCode, qProductType, Remarks, SettleID, SettleGroup, qVoucherID, MasterBuyID, qTranMethod, qFundCode, qCDSAcc, TradeDate, ValueDate, PayDate, MaturityDate, AccDate, RevDate, qAssetAccType, qCPCode, TranPrice, fTranRefPrice, WSPrice, WSYTM, WSProfit, WSSettledValue, SettCurrency, qBankAccNo, PaymentEntity, qStockCode, ContractNote, ExchgRateSF, TranYTM, SellYTM, AmortYTM, UnitFaceValue, CummFV, BaseMasterUnits, ExFaceValue, CostSC, CostFC, CummCost, SCGrossProceed, TranSCControl, AccSCControl, SCNetProceed, AccSCNetProceed, TranProceed, AccProceed, TranBuyCapital, AccCapital, TranIncome, AccTI, TranGains, AccGain, TranAmortAccre, AccAmortAccre, TranPreAcq, AccPreAcq, TranExpenses, AccExpenses, TranFXGnL, AccFXGnL, MarriedDeal, BrokerageFee, ClearingFee, StampDuty, OtherFee, VAT, VATF, SalesTax, TransactionLevy, GSTRevCharge, CustodianFeeCC, CustodianFeeFC, CustodianCode, CustDebitGL, CustCreditGL, CustSettleID, CustCurrency, SettFlag, ReversalFlag, TrialBalanceRef, qMasterID, qEvtDeclareID, PurchaseDate, CapProcDate, ProcessDate, CrossTrade, ContraTrade, LCD, NCD, ParcelID, SellParcelID, CshRollOverFlag, ShortSellStatus, qInvType, BCC, CshTrnAccruedValuation, ParcelAveFlag, ZeroRatePriceOK, ValMethod, DealerKeyInDate, DealerKeyInBy, KeyInDate, KeyInBy, MstTrnID, Coupon}
+                ' Setting ItemArray checks each value against its column, including type
+                ' conversion and any column constraints, before the row joins the table. If any
+                ' value is rejected, the exception leaves the row detached, so nothing is added
+                ' and Rows.Add is never reached.
+                rowpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow.ItemArray = columnValuesArray
+                ' Adding the row raises the table's row-changing and row-changed events with the
+                ' Add action. If qEventTrxID is the primary key, as FindByqEventTrxID expects, a
+                ' second row with an existing qEventTrxID throws ConstraintException and is not
+                ' added.
+                Me.Rows.Add(rowpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow)
+                Return rowpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow
+            End Function
+            
+            ''' <summary>
+            ''' This is the only lookup the table offers directly. Searching by fund, stock, trade
+            ''' date, product type, transaction mode or parcel needs Select or a DataView over those
+            ''' columns, which scans instead of using the key.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByqEventTrxID(ByVal qEventTrxID As String) As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow
+                ' Rows.Find only works when the table has a primary key. Passing a single value
+                ' means that key must be exactly the qEventTrxID column. If there is no primary
+                ' key, Find throws MissingPrimaryKeyException. If no row matches, the result is
+                ' Nothing, so callers must check for Nothing before using the row.
+                Return CType(Me.Rows.Find(New Object() {qEventTrxID}),pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow)
+            End Function
+            
+            ''' <summary>
+            ''' This returns a schema-only copy with the same typed class and column references. No
+            ''' rows are copied, so the cloned table starts empty.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                ' MyBase.Clone copies the schema and constraints but no rows, and it builds the
+                ' copy through CreateInstance. The copy's cached column fields are still Nothing
+                ' at this point because it has not run InitVars.
+                Dim cln As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable = CType(MyBase.Clone,pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable)
+                ' Without this call the cloned table would have all its columns, but every cached
+                ' column reference in it would be Nothing. Any typed access through those fields
+                ' would then fail with a NullReferenceException.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                ' DataTable.Clone and Copy call this factory to create the new table. Returning
+                ' this typed class, not a plain DataTable, is what lets the CType in Clone succeed
+                ' and keeps a cloned table typed.
+                Return New pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable()
+            End Function
+            
+            ''' <summary>
+            ''' InitVars refreshes all cached column fields from the current Columns collection. It
+            ''' is Friend so the containing dataset can call it again after it reloads or replaces
+            ''' this table's schema. It is cheap and has no side effects beyond resetting the
+            ''' fields, so calling it twice is harmless.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns("name") returns Nothing when no column has that name. A renamed or
+                ' missing column therefore does not fail here. The field just stays Nothing and
+                ' the error appears later, wherever that field is used. Each string here must
+                ' match the schema's column name exactly.
+                Me.columnqEventTrxID = MyBase.Columns("qEventTrxID")
+                Me.columnqTrnCode = MyBase.Columns("qTrnCode")
+                Me.columnqProductType = MyBase.Columns("qProductType")
+                Me.columnRemarks = MyBase.Columns("Remarks")
+                Me.columnSettleID = MyBase.Columns("SettleID")
+                Me.columnSettleGroup = MyBase.Columns("SettleGroup")
+                Me.columnqVoucherID = MyBase.Columns("qVoucherID")
+                Me.columnMasterBuyID = MyBase.Columns("MasterBuyID")
+                Me.columnqTranMethod = MyBase.Columns("qTranMethod")
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnqCDSAcc = MyBase.Columns("qCDSAcc")
+                Me.columnTradeDate = MyBase.Columns("TradeDate")
+                Me.columnValueDate = MyBase.Columns("ValueDate")
+                Me.columnPayDate = MyBase.Columns("PayDate")
+                Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+                Me.columnAccDate = MyBase.Columns("AccDate")
+                Me.columnRevDate = MyBase.Columns("RevDate")
+                Me.columnqAssetAccType = MyBase.Columns("qAssetAccType")
+                Me.columnqCPCode = MyBase.Columns("qCPCode")
+                Me.columnTranPrice = MyBase.Columns("TranPrice")
+                Me.columnfTranRefPrice = MyBase.Columns("fTranRefPrice")
+                Me.columnWSPrice = MyBase.Columns("WSPrice")
+                Me.columnWSYTM = MyBase.Columns("WSYTM")
+                Me.columnWSProfit = MyBase.Columns("WSProfit")
+                Me.columnWSSettledValue = MyBase.Columns("WSSettledValue")
+                Me.columnSettCurrency = MyBase.Columns("SettCurrency")
+                Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+                Me.columnPaymentEntity = MyBase.Columns("PaymentEntity")
+                Me.columnqStockCode = MyBase.Columns("qStockCode")
+                Me.columnContractNote = MyBase.Columns("ContractNote")
+                Me.columnExchgRateSF = MyBase.Columns("ExchgRateSF")
+                Me.columnTranYTM = MyBase.Columns("TranYTM")
+                Me.columnSellYTM = MyBase.Columns("SellYTM")
+                Me.columnAmortYTM = MyBase.Columns("AmortYTM")
+                Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+                Me.columnCummFV = MyBase.Columns("CummFV")
+                Me.columnBaseMasterUnits = MyBase.Columns("BaseMasterUnits")
+                Me.columnExFaceValue = MyBase.Columns("ExFaceValue")
+                Me.columnCostSC = MyBase.Columns("CostSC")
+                Me.columnCostFC = MyBase.Columns("CostFC")
+                Me.columnCummCost = MyBase.Columns("CummCost")
+                Me.columnSCGrossProceed = MyBase.Columns("SCGrossProceed")
+                Me.columnTranSCControl = MyBase.Columns("TranSCControl")
+                Me.columnAccSCControl = MyBase.Columns("AccSCControl")
+                Me.columnSCNetProceed = MyBase.Columns("SCNetProceed")
+                Me.columnAccSCNetProceed = MyBase.Columns("AccSCNetProceed")
+                Me.columnTranProceed = MyBase.Columns("TranProceed")
+                Me.columnAccProceed = MyBase.Columns("AccProceed")
+                Me.columnTranBuyCapital = MyBase.Columns("TranBuyCapital")
+                Me.columnAccCapital = MyBase.Columns("AccCapital")
+                Me.columnTranIncome = MyBase.Columns("TranIncome")
+                Me.columnAccTI = MyBase.Columns("AccTI")
+                Me.columnTranGains = MyBase.Columns("TranGains")
+                Me.columnAccGain = MyBase.Columns("AccGain")
+                Me.columnTranAmortAccre = MyBase.Columns("TranAmortAccre")
+                Me.columnAccAmortAccre = MyBase.Columns("AccAmortAccre")
+                Me.columnTranPreAcq = MyBase.Columns("TranPreAcq")
+                Me.columnAccPreAcq = MyBase.Columns("AccPreAcq")
+                Me.columnTranExpenses = MyBase.Columns("TranExpenses")
+                Me.columnAccExpenses = MyBase.Columns("AccExpenses")
+                Me.columnTranFXGnL = MyBase.Columns("TranFXGnL")
+                Me.columnAccFXGnL = MyBase.Columns("AccFXGnL")
+                Me.columnMarriedDeal = MyBase.Columns("MarriedDeal")
+                Me.columnBrokerageFee = MyBase.Columns("BrokerageFee")
+                Me.columnClearingFee = MyBase.Columns("ClearingFee")
+                Me.columnStampDuty = MyBase.Columns("StampDuty")
+                Me.columnOtherFee = MyBase.Columns("OtherFee")
+                Me.columnVAT = MyBase.Columns("VAT")
+                Me.columnVATF = MyBase.Columns("VATF")
+                Me.columnSalesTax = MyBase.Columns("SalesTax")
+                Me.columnTransactionLevy = MyBase.Columns("TransactionLevy")
+                Me.columnGSTRevCharge = MyBase.Columns("GSTRevCharge")
+                Me.columnCustodianFeeCC = MyBase.Columns("CustodianFeeCC")
+                Me.columnCustodianFeeFC = MyBase.Columns("CustodianFeeFC")
+                Me.columnCustodianCode = MyBase.Columns("CustodianCode")
+                Me.columnCustDebitGL = MyBase.Columns("CustDebitGL")
+                Me.columnCustCreditGL = MyBase.Columns("CustCreditGL")
+                Me.columnCustSettleID = MyBase.Columns("CustSettleID")
+                Me.columnCustCurrency = MyBase.Columns("CustCurrency")
+                Me.columnSettFlag = MyBase.Columns("SettFlag")
+                Me.columnReversalFlag = MyBase.Columns("ReversalFlag")
+                Me.columnTrialBalanceRef = MyBase.Columns("TrialBalanceRef")
+                Me.columnqMasterID = MyBase.Columns("qMasterID")
+                Me.columnqEvtDeclareID = MyBase.Columns("qEvtDeclareID")
+                Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+                Me.columnCapProcDate = MyBase.Columns("CapProcDate")
+                Me.columnProcessDate = MyBase.Columns("ProcessDate")
+                Me.columnCrossTrade = MyBase.Columns("CrossTrade")
+                Me.columnContraTrade = MyBase.Columns("ContraTrade")
+                Me.columnLCD = MyBase.Columns("LCD")
+                Me.columnNCD = MyBase.Columns("NCD")
+                Me.columnParcelID = MyBase.Columns("ParcelID")
+                Me.columnSellParcelID = MyBase.Columns("SellParcelID")
+                Me.columnCshRollOverFlag = MyBase.Columns("CshRollOverFlag")
+                Me.columnShortSellStatus = MyBase.Columns("ShortSellStatus")
+                Me.columnqInvType = MyBase.Columns("qInvType")
+                Me.columnBCC = MyBase.Columns("BCC")
+                Me.columnCshTrnAccruedValuation = MyBase.Columns("CshTrnAccruedValuation")
+                Me.columnParcelAveFlag = MyBase.Columns("ParcelAveFlag")
+                Me.columnZeroRatePriceOK = MyBase.Columns("ZeroRatePriceOK")
+                Me.columnValMethod = MyBase.Columns("ValMethod")
+                Me.columnDealerKeyInDate = MyBase.Columns("DealerKeyInDate")
+                Me.columnDealerKeyInBy = MyBase.Columns("DealerKeyInBy")
+                Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+                Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+                Me.columnMstTrnID = MyBase.Columns("MstTrnID")
+                Me.columnCoupon = MyBase.Columns("Coupon")
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,482 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+Namespace RS_MelbeVel
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class LorvoVexNavTwrrHstDataTable
+            Inherits Global.System.Data.TypedTableBase(Of LorvoVexNavTwrrHstRow)
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnKeyInBy
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             Global.System.ComponentModel.Browsable(false)>  _
+            Public ReadOnly Property Count() As Integer
+                Get
+                    ' Rows.Count also counts rows that are marked Deleted but not yet accepted.
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Default ReadOnly Property Item(ByVal index As Integer) As LorvoVexNavTwrrHstRow
+                Get
+                    ' An index outside 0 to Count - 1 throws.
+                    Return CType(Me.Rows(index),LorvoVexNavTwrrHstRow)
+                End Get
+            End Property
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexNavTwrrHstRowChanging As LorvoVexNavTwrrHstRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexNavTwrrHstRowChanged As LorvoVexNavTwrrHstRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexNavTwrrHstRowDeleting As LorvoVexNavTwrrHstRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexNavTwrrHstRowDeleted As LorvoVexNavTwrrHstRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddLorvoVexNavTwrrHstRow(ByVal row As LorvoVexNavTwrrHstRow)
+                ' The row must have been created by this table and not yet added. A row that
+                ' repeats an existing fund code and value date is rejected by the key constraint.
+                Me.Rows.Add(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddLorvoVexNavTwrrHstRow( _
+                        ByVal qFundCode As String,  _
+                        ByVal ValueDate As Date,  _
+                        ByVal LastValueDate As Date,  _
+                        ByVal NAV As Decimal,  _
+                        ByVal Cost As Decimal,  _
+                        ByVal AccMV As Decimal,  _
+                        ByVal Capital As Decimal,  _
+                        ByVal IncomeWDL As Decimal,  _
+                        ByVal LVNAV As Decimal,  _
+                        ByVal LVCapital As Decimal,  _
+                        ByVal TWRR As Double,  _
+                        ByVal NetTWRR As Double,  _
+                        ByVal TWRRPrice As Double,  _
+                        ByVal Expenses As Decimal,  _
+                        ByVal ImpExp As Decimal,  _
+                        ByVal EAV As Decimal,  _
+                        ByVal EVG As Decimal,  _
+                        ByVal EAVLst As Decimal,  _
+                        ByVal EAVTWRRPrice As Double,  _
+                        ByVal BAV As Decimal,  _
+                        ByVal BVG As Decimal,  _
+                        ByVal BAVLst As Decimal,  _
+                        ByVal BAVTWRRPrice As Double,  _
+                        ByVal CAV As Decimal,  _
+                        ByVal CVG As Decimal,  _
+                        ByVal CAVLst As Decimal,  _
+                        ByVal CAVTWRRPrice As Double,  _
+                        ByVal DAV As Decimal,  _
+                        ByVal DVG As Decimal,  _
+                        ByVal DAVLst As Decimal,  _
+                        ByVal DAVTWRRPrice As Double,  _
+                        ByVal NetTWRRPrice As Double,  _
+                        ByVal KeyInDate As Date,  _
+                        ByVal KeyInBy As String) As LorvoVexNavTwrrHstRow
+                Dim rowLorvoVexNavTwrrHstRow As LorvoVexNavTwrrHstRow = CType(Me.NewRow,LorvoVexNavTwrrHstRow)
+                ' Values are placed by position, so this order must match the order in which
+                ' InitClass adds the columns. A reordered column would receive the wrong value, or
+                ' fail on a type mismatch such as Double versus Decimal.
+                Dim columnValuesArray() As Object = New Object() {qFundCode, ValueDate, LastValueDate, NAV, Cost, AccMV, Capital, IncomeWDL, LVNAV, LVCapital, TWRR, NetTWRR, TWRRPrice, Expenses, ImpExp, EAV, EVG, EAVLst, EAVTWRRPrice, BAV, BVG, BAVLst, BAVTWRRPrice, CAV, CVG, CAVLst, CAVTWRRPrice, DAV, DVG, DAVLst, DAVTWRRPrice, NetTWRRPrice, KeyInDate, KeyInBy}
+                ' ItemArray is set while the row is still detached. Rows.Add then checks the
+                ' not-null, length and key rules. If any check fails, an exception is thrown and
+                ' the row is not added.
+                rowLorvoVexNavTwrrHstRow.ItemArray = columnValuesArray
+                ' Adding the row raises the RowChanging and RowChanged events before the row is
+                ' returned.
+                Me.Rows.Add(rowLorvoVexNavTwrrHstRow)
+                Return rowLorvoVexNavTwrrHstRow
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByqFundCodeValueDate(ByVal qFundCode As String, ByVal ValueDate As Date) As LorvoVexNavTwrrHstRow
+                ' Key values must be given in primary-key order, fund code first and then value
+                ' date. Returns Nothing when no row matches.
+                Return CType(Me.Rows.Find(New Object() {qFundCode, ValueDate}),LorvoVexNavTwrrHstRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                Dim cln As LorvoVexNavTwrrHstDataTable = CType(MyBase.Clone,LorvoVexNavTwrrHstDataTable)
+                ' MyBase.Clone copies the schema into a new table. InitVars then points the typed
+                ' column fields at the clone's own columns, so its accessors do not refer to
+                ' columns of this table.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                Return New LorvoVexNavTwrrHstDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns are looked up by name, and an unknown name yields Nothing. Every name
+                ' here must match a name used in InitClass.
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnValueDate = MyBase.Columns("ValueDate")
+                Me.columnLastValueDate = MyBase.Columns("LastValueDate")
+                Me.columnNAV = MyBase.Columns("NAV")
+                Me.columnCost = MyBase.Columns("Cost")
+                Me.columnAccMV = MyBase.Columns("AccMV")
+                Me.columnCapital = MyBase.Columns("Capital")
+                Me.columnIncomeWDL = MyBase.Columns("IncomeWDL")
+                Me.columnLVNAV = MyBase.Columns("LVNAV")
+                Me.columnLVCapital = MyBase.Columns("LVCapital")
+                Me.columnTWRR = MyBase.Columns("TWRR")
+                Me.columnNetTWRR = MyBase.Columns("NetTWRR")
+                Me.columnTWRRPrice = MyBase.Columns("TWRRPrice")
+                Me.columnExpenses = MyBase.Columns("Expenses")
+                Me.columnImpExp = MyBase.Columns("ImpExp")
+                Me.columnEAV = MyBase.Columns("EAV")
+                Me.columnEVG = MyBase.Columns("EVG")
+                Me.columnEAVLst = MyBase.Columns("EAVLst")
+                Me.columnEAVTWRRPrice = MyBase.Columns("EAVTWRRPrice")
+                Me.columnBAV = MyBase.Columns("BAV")
+                Me.columnBVG = MyBase.Columns("BVG")
+                Me.columnBAVLst = MyBase.Columns("BAVLst")
+                Me.columnBAVTWRRPrice = MyBase.Columns("BAVTWRRPrice")
+                Me.columnCAV = MyBase.Columns("CAV")
+                Me.columnCVG = MyBase.Columns("CVG")
+                Me.columnCAVLst = MyBase.Columns("CAVLst")
+                Me.columnCAVTWRRPrice = MyBase.Columns("CAVTWRRPrice")
+                Me.columnDAV = MyBase.Columns("DAV")
+                Me.columnDVG = MyBase.Columns("DVG")
+                Me.columnDAVLst = MyBase.Columns("DAVLst")
+                Me.columnDAVTWRRPrice = MyBase.Columns("DAVTWRRPrice")
+                Me.columnNetTWRRPrice = MyBase.Columns("NetTWRRPrice")
+                Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+                Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' Column order here fixes each column's position in ItemArray.
+                ' AddLorvoVexNavTwrrHstRow depends on that order.
+                Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFundCode)
+                Me.columnValueDate = New Global.System.Data.DataColumn("ValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValueDate)
+                Me.columnLastValueDate = New Global.System.Data.DataColumn("LastValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLastValueDate)
+                Me.columnNAV = New Global.System.Data.DataColumn("NAV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNAV)
+                Me.columnCost = New Global.System.Data.DataColumn("Cost", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCost)
+                Me.columnAccMV = New Global.System.Data.DataColumn("AccMV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccMV)
+                Me.columnCapital = New Global.System.Data.DataColumn("Capital", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCapital)
+                Me.columnIncomeWDL = New Global.System.Data.DataColumn("IncomeWDL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnIncomeWDL)
+                Me.columnLVNAV = New Global.System.Data.DataColumn("LVNAV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLVNAV)
+                Me.columnLVCapital = New Global.System.Data.DataColumn("LVCapital", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLVCapital)
+                ' The return and price columns (TWRR, NetTWRR and the TWRRPrice columns) are
+                ' Double, while amounts and asset values are Decimal. Values passed in must
+                ' convert to these types.
+                Me.columnTWRR = New Global.System.Data.DataColumn("TWRR", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTWRR)
+                Me.columnNetTWRR = New Global.System.Data.DataColumn("NetTWRR", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNetTWRR)
+                Me.columnTWRRPrice = New Global.System.Data.DataColumn("TWRRPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTWRRPrice)
+                Me.columnExpenses = New Global.System.Data.DataColumn("Expenses", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExpenses)
+                Me.columnImpExp = New Global.System.Data.DataColumn("ImpExp", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnImpExp)
+                Me.columnEAV = New Global.System.Data.DataColumn("EAV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnEAV)
+                Me.columnEVG = New Global.System.Data.DataColumn("EVG", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnEVG)
+                Me.columnEAVLst = New Global.System.Data.DataColumn("EAVLst", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnEAVLst)
+                Me.columnEAVTWRRPrice = New Global.System.Data.DataColumn("EAVTWRRPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnEAVTWRRPrice)
+                Me.columnBAV = New Global.System.Data.DataColumn("BAV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBAV)
+                Me.columnBVG = New Global.System.Data.DataColumn("BVG", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBVG)
+                Me.columnBAVLst = New Global.System.Data.DataColumn("BAVLst", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBAVLst)
+                Me.columnBAVTWRRPrice = New Global.System.Data.DataColumn("BAVTWRRPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBAVTWRRPrice)
+                Me.columnCAV = New Global.System.Data.DataColumn("CAV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCAV)
+                Me.columnCVG = New Global.System.Data.DataColumn("CVG", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCVG)
+                Me.columnCAVLst = New Global.System.Data.DataColumn("CAVLst", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCAVLst)
+                Me.columnCAVTWRRPrice = New Global.System.Data.DataColumn("CAVTWRRPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCAVTWRRPrice)
+                Me.columnDAV = New Global.System.Data.DataColumn("DAV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDAV)
+                Me.columnDVG = New Global.System.Data.DataColumn("DVG", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDVG)
+                Me.columnDAVLst = New Global.System.Data.DataColumn("DAVLst", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDAVLst)
+                Me.columnDAVTWRRPrice = New Global.System.Data.DataColumn("DAVTWRRPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnDAVTWRRPrice)
+                Me.columnNetTWRRPrice = New Global.System.Data.DataColumn("NetTWRRPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNetTWRRPrice)
+                Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInDate)
+                Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnKeyInBy)
+                ' The final True makes this unique constraint on (qFundCode, ValueDate) the
+                ' table's primary key. Adding or editing a row so that it repeats an existing pair
+                ' throws a ConstraintException. FindByqFundCodeValueDate depends on this key.
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqFundCode, Me.columnValueDate}, true))
+                ' Every column rejects DBNull. A row from NewLorvoVexNavTwrrHstRow must have all 34
+                ' values set before it is added, or Rows.Add throws.
+                Me.columnqFundCode.AllowDBNull = false
+                ' A fund code longer than 15 characters is rejected when it is assigned.
+                Me.columnqFundCode.MaxLength = 15
+                Me.columnValueDate.AllowDBNull = false
+                Me.columnLastValueDate.AllowDBNull = false
+                Me.columnNAV.AllowDBNull = false
+                Me.columnCost.AllowDBNull = false
+                Me.columnAccMV.AllowDBNull = false
+                Me.columnCapital.AllowDBNull = false
+                Me.columnIncomeWDL.AllowDBNull = false
+                Me.columnLVNAV.AllowDBNull = false
+                Me.columnLVCapital.AllowDBNull = false
+                Me.columnTWRR.AllowDBNull = false
+                Me.columnNetTWRR.AllowDBNull = false
+                Me.columnTWRRPrice.AllowDBNull = false
+                Me.columnExpenses.AllowDBNull = false
+                Me.columnImpExp.AllowDBNull = false
+                Me.columnEAV.AllowDBNull = false
+                Me.columnEVG.AllowDBNull = false
+                Me.columnEAVLst.AllowDBNull = false
+                Me.columnEAVTWRRPrice.AllowDBNull = false
+                Me.columnBAV.AllowDBNull = false
+                Me.columnBVG.AllowDBNull = false
+                Me.columnBAVLst.AllowDBNull = false
+                Me.columnBAVTWRRPrice.AllowDBNull = false
+                Me.columnCAV.AllowDBNull = false
+                Me.columnCVG.AllowDBNull = false
+                Me.columnCAVLst.AllowDBNull = false
+                Me.columnCAVTWRRPrice.AllowDBNull = false
+                Me.columnDAV.AllowDBNull = false
+                Me.columnDVG.AllowDBNull = false
+                Me.columnDAVLst.AllowDBNull = false
+                Me.columnDAVTWRRPrice.AllowDBNull = false
+                Me.columnNetTWRRPrice.AllowDBNull = false
+                Me.columnKeyInDate.AllowDBNull = false
+                Me.columnKeyInBy.AllowDBNull = false
+                ' A KeyInBy value longer than 20 characters is rejected when it is assigned.
+                Me.columnKeyInBy.MaxLength = 20
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewLorvoVexNavTwrrHstRow() As LorvoVexNavTwrrHstRow
+                ' The new row is detached and carries no values. It must be filled and then passed
+                ' to AddLorvoVexNavTwrrHstRow before it belongs to the table.
+                Return CType(Me.NewRow,LorvoVexNavTwrrHstRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                ' Makes NewRow produce the typed row, which the casts in Item,
+                ' NewLorvoVexNavTwrrHstRow and AddLorvoVexNavTwrrHstRow rely on.
+                Return New LorvoVexNavTwrrHstRow(builder)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                Return GetType(LorvoVexNavTwrrHstRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowChanged(e)
+                ' The base handler runs first, so the untyped RowChanged event fires before the
+                ' typed one. The typed event is raised only when a handler is attached.
+                If (Not (Me.LorvoVexNavTwrrHstRowChangedEvent) Is Nothing) Then
+                    RaiseEvent LorvoVexNavTwrrHstRowChanged(Me, New LorvoVexNavTwrrHstRowChangeEvent(CType(e.Row,LorvoVexNavTwrrHstRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowChanging(e)
+                ' The same order applies here: the untyped RowChanging event fires first, then the
+                ' typed event if it has a handler.
+                If (Not (Me.LorvoVexNavTwrrHstRowChangingEvent) Is Nothing) Then
+                    RaiseEvent LorvoVexNavTwrrHstRowChanging(Me, New LorvoVexNavTwrrHstRowChangeEvent(CType(e.Row,LorvoVexNavTwrrHstRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleted(e)
+                ' The typed Deleted event follows the base table's own RowDeleted event.
+                If (Not (Me.LorvoVexNavTwrrHstRowDeletedEvent) Is Nothing) Then
+                    RaiseEvent LorvoVexNavTwrrHstRowDeleted(Me, New LorvoVexNavTwrrHstRowChangeEvent(CType(e.Row,LorvoVexNavTwrrHstRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleting(e)
+                ' The typed Deleting event follows the base table's own RowDeleting event.
+                If (Not (Me.LorvoVexNavTwrrHstRowDeletingEvent) Is Nothing) Then
+                    RaiseEvent LorvoVexNavTwrrHstRowDeleting(Me, New LorvoVexNavTwrrHstRowChangeEvent(CType(e.Row,LorvoVexNavTwrrHstRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemoveLorvoVexNavTwrrHstRow(ByVal row As LorvoVexNavTwrrHstRow)
+                ' Remove drops the row from the collection instead of marking it Deleted. No
+                ' pending deletion is left for a later update to send.
+                Me.Rows.Remove(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                ' A fresh dataset is built only to read its Namespace and serializable schema. No
+                ' rows are involved.
+                Dim ds As DsProGenBo = New DsProGenBo()
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The first wildcard allows zero or more elements from the XML Schema namespace,
+                ' which lets an inline schema come before the data. Decimal.MaxValue stands for an
+                ' unbounded upper count.
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The second wildcard requires exactly one element in the diffgram namespace,
+                ' which carries the row data and row states. Lax processing validates content only
+                ' where a schema for it is known.
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                ' These fixed attributes tie the generated schema type to the dataset's namespace
+                ' and to this table's type name.
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                attribute2.FixedValue = "LorvoVexNavTwrrHstDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' Only when xs already holds a schema for this target namespace are the existing
+                ' schemas compared with dsSchema. Otherwise dsSchema is added directly below.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        dsSchema.Write(s1)
+                        ' A schema set can hold several schemas under one target namespace, so
+                        ' every one of them is tried in turn.
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' Clears s2 before each candidate is written. Without this, bytes from
+                            ' the previous schema would stay in the stream, the length test would
+                            ' fail, and the comparison would read stale data.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Schemas of different serialized length are skipped without a byte
+                            ' comparison.
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' Compares the two serialized schemas one byte at a time. Both
+                                ' ReadByte calls advance together, so the loop stops at the first
+                                ' unequal pair or at the end of s1. Because the lengths were
+                                ' checked as equal, s2 cannot run out first.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                ' Reaching the end of s1 ends the search: the schema already in xs
+                                ' is reused, and dsSchema is not added a second time.
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' The Finally block closes both streams on every exit, including the early
+                        ' Return from inside the loop.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' Reached when no schema in xs serialized identically to dsSchema, including when
+                ' xs had none for that namespace.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class spUpdateTrnDefLCDNCDMatDateDataTable
+            Inherits Global.System.Data.TypedTableBase(Of spUpdateTrnDefLCDNCDMatDateRow)
+            
+        End Class
+        
+    End Class
+    
+End Namespace

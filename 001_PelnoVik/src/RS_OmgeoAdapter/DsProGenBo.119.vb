@@ -1,0 +1,421 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Data
+
+Namespace RS_OmgeoAdapter
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class sp_SELDALIXGenerateTrnClientAvailableHoldingDataTable
+        Inherits Global.System.Data.TypedTableBase(Of sp_SELDALIXGenerateTrnClientAvailableHoldingRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property payment_mode_codeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnpayment_mode_code
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property portfolio_codeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnportfolio_code
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property unitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnunit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property average_navColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnaverage_nav
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property m_average_navColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_average_nav
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property total_inv_unitColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntotal_inv_unit
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property total_inv_amountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntotal_inv_amount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property m_total_inv_amountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnm_total_inv_amount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property fund_sub_accColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfund_sub_acc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property created_byColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncreated_by
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property created_atColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncreated_at
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property created_ipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncreated_ip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property updated_byColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnupdated_by
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property updated_atColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnupdated_at
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property updated_ipColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnupdated_ip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property parcel_idColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnparcel_id
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                ' Rows.Count includes rows marked Deleted until changes are accepted, so the count
+                ' can exceed the number of live rows.
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_SELDALIXGenerateTrnClientAvailableHoldingRow
+            Get
+                ' The cast succeeds because NewRowFromBuilder creates only this row type. An index
+                ' outside zero to Count minus one raises IndexOutOfRangeException.
+                Return CType(Me.Rows(index),sp_SELDALIXGenerateTrnClientAvailableHoldingRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub Addsp_SELDALIXGenerateTrnClientAvailableHoldingRow(ByVal row As sp_SELDALIXGenerateTrnClientAvailableHoldingRow)
+            ' The row must come from this table's NewRow and must not already be in a table.
+            ' Otherwise Rows.Add throws and nothing is added.
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function Addsp_SELDALIXGenerateTrnClientAvailableHoldingRow( _
+                    ByVal client_code As String,  _
+                    ByVal branch As String,  _
+                    ByVal fund_id As String,  _
+                    ByVal dividend_instruction As String,  _
+                    ByVal payment_mode_code As String,  _
+                    ByVal portfolio_code As String,  _
+                    ByVal unit As Decimal,  _
+                    ByVal average_nav As Decimal,  _
+                    ByVal m_average_nav As Decimal,  _
+                    ByVal total_inv_unit As Decimal,  _
+                    ByVal total_inv_amount As Decimal,  _
+                    ByVal m_total_inv_amount As Decimal,  _
+                    ByVal fund_sub_acc As String,  _
+                    ByVal created_by As String,  _
+                    ByVal created_at As Date,  _
+                    ByVal created_ip As String,  _
+                    ByVal updated_by As String,  _
+                    ByVal updated_at As String,  _
+                    ByVal updated_ip As String,  _
+                    ByVal parcel_id As String) As sp_SELDALIXGenerateTrnClientAvailableHoldingRow
+            ' NewRow builds the row through NewRowFromBuilder, so this cast always holds.
+            Dim rowsp_SELDALIXGenerateTrnClientAvailableHoldingRow As sp_SELDALIXGenerateTrnClientAvailableHoldingRow = CType(Me.NewRow,sp_SELDALIXGenerateTrnClientAvailableHoldingRow)
+            ' The array is assigned by position, so its order must match the order columns are
+            ' added in InitClass: client_code is index 0, unit index 6, created_at index 14 and
+            ' parcel_id index 19. Swapping two parameters of the same type fails silently, and
+            ' swapping a Decimal with a String raises a conversion error.
+            Dim columnValuesArray() As Object = New Object() {client_code, branch, fund_id, dividend_instruction, payment_mode_code, portfolio_code, unit, average_nav, m_average_nav, total_inv_unit, total_inv_amount, m_total_inv_amount, fund_sub_acc, created_by, created_at, created_ip, updated_by, updated_at, updated_ip, parcel_id}
+            ' The values are set while the row is still detached. ReadOnly columns such as
+            ' average_nav, created_by and updated_at accept values only before the row joins the
+            ' table, so this must stay ahead of Rows.Add. A Nothing element means no value was
+            ' given, and the column keeps its default.
+            rowsp_SELDALIXGenerateTrnClientAvailableHoldingRow.ItemArray = columnValuesArray
+            ' Adding the row enforces the column rules. A Nothing client_code, fund_id or
+            ' parcel_id raises NoNullAllowedException here, because those columns disallow DBNull.
+            ' If this throws, the row is not in the table and is not returned.
+            Me.Rows.Add(rowsp_SELDALIXGenerateTrnClientAvailableHoldingRow)
+            Return rowsp_SELDALIXGenerateTrnClientAvailableHoldingRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As sp_SELDALIXGenerateTrnClientAvailableHoldingDataTable = CType(MyBase.Clone,sp_SELDALIXGenerateTrnClientAvailableHoldingDataTable)
+            ' The base Clone copies the schema into a new instance from CreateInstance, but the
+            ' typed fields still need binding. InitVars points them at the clone's own columns, by
+            ' name. The clone holds no rows.
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            ' Clone and Copy in the base class call this, so it must return this typed class for
+            ' their results to cast back.
+            Return New sp_SELDALIXGenerateTrnClientAvailableHoldingDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            ' Columns are looked up by name, so every string here must match the names used in
+            ' InitClass. A name that does not match yields Nothing, and the matching Column
+            ' property then returns Nothing.
+            Me.columnclient_code = MyBase.Columns("client_code")
+            Me.columnbranch = MyBase.Columns("branch")
+            Me.columnfund_id = MyBase.Columns("fund_id")
+            Me.columndividend_instruction = MyBase.Columns("dividend_instruction")
+            Me.columnpayment_mode_code = MyBase.Columns("payment_mode_code")
+            Me.columnportfolio_code = MyBase.Columns("portfolio_code")
+            Me.columnunit = MyBase.Columns("unit")
+            Me.columnaverage_nav = MyBase.Columns("average_nav")
+            Me.columnm_average_nav = MyBase.Columns("m_average_nav")
+            Me.columntotal_inv_unit = MyBase.Columns("total_inv_unit")
+            Me.columntotal_inv_amount = MyBase.Columns("total_inv_amount")
+            Me.columnm_total_inv_amount = MyBase.Columns("m_total_inv_amount")
+            Me.columnfund_sub_acc = MyBase.Columns("fund_sub_acc")
+            Me.columncreated_by = MyBase.Columns("created_by")
+            Me.columncreated_at = MyBase.Columns("created_at")
+            Me.columncreated_ip = MyBase.Columns("created_ip")
+            Me.columnupdated_by = MyBase.Columns("updated_by")
+            Me.columnupdated_at = MyBase.Columns("updated_at")
+            Me.columnupdated_ip = MyBase.Columns("updated_ip")
+            Me.columnparcel_id = MyBase.Columns("parcel_id")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            ' The order of the Columns.Add calls fixes each column's ordinal, so it also fixes the
+            ' positions ItemArray uses in Addsp_SELDALIXGenerateTrnClientAvailableHoldingRow.
+            ' Reordering these calls requires reordering that array to match.
+            Me.columnclient_code = New Global.System.Data.DataColumn("client_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnclient_code)
+            Me.columnbranch = New Global.System.Data.DataColumn("branch", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnbranch)
+            Me.columnfund_id = New Global.System.Data.DataColumn("fund_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfund_id)
+            Me.columndividend_instruction = New Global.System.Data.DataColumn("dividend_instruction", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndividend_instruction)
+            Me.columnpayment_mode_code = New Global.System.Data.DataColumn("payment_mode_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnpayment_mode_code)
+            Me.columnportfolio_code = New Global.System.Data.DataColumn("portfolio_code", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnportfolio_code)
+            Me.columnunit = New Global.System.Data.DataColumn("unit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnunit)
+            Me.columnaverage_nav = New Global.System.Data.DataColumn("average_nav", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnaverage_nav)
+            Me.columnm_average_nav = New Global.System.Data.DataColumn("m_average_nav", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_average_nav)
+            Me.columntotal_inv_unit = New Global.System.Data.DataColumn("total_inv_unit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntotal_inv_unit)
+            Me.columntotal_inv_amount = New Global.System.Data.DataColumn("total_inv_amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntotal_inv_amount)
+            Me.columnm_total_inv_amount = New Global.System.Data.DataColumn("m_total_inv_amount", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnm_total_inv_amount)
+            Me.columnfund_sub_acc = New Global.System.Data.DataColumn("fund_sub_acc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfund_sub_acc)
+            Me.columncreated_by = New Global.System.Data.DataColumn("created_by", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncreated_by)
+            Me.columncreated_at = New Global.System.Data.DataColumn("created_at", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncreated_at)
+            Me.columncreated_ip = New Global.System.Data.DataColumn("created_ip", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncreated_ip)
+            Me.columnupdated_by = New Global.System.Data.DataColumn("updated_by", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnupdated_by)
+            Me.columnupdated_at = New Global.System.Data.DataColumn("updated_at", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnupdated_at)
+            Me.columnupdated_ip = New Global.System.Data.DataColumn("updated_ip", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnupdated_ip)
+            Me.columnparcel_id = New Global.System.Data.DataColumn("parcel_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnparcel_id)
+            ' These limits are checked when a value is assigned. A string longer than MaxLength is
+            ' rejected, so a 16-character client_code fails against the limit of 15. Non-nullable
+            ' columns are checked when the row is added.
+            Me.columnclient_code.AllowDBNull = false
+            Me.columnclient_code.MaxLength = 15
+            Me.columnbranch.MaxLength = 50
+            Me.columnfund_id.AllowDBNull = false
+            Me.columnfund_id.MaxLength = 50
+            ' ReadOnly columns can be set only before a row is added to the table. After Rows.Add,
+            ' any assignment to them raises ReadOnlyException, including through ItemArray.
+            Me.columndividend_instruction.ReadOnly = true
+            Me.columndividend_instruction.MaxLength = 1
+            Me.columnpayment_mode_code.ReadOnly = true
+            Me.columnpayment_mode_code.MaxLength = 10
+            Me.columnportfolio_code.ReadOnly = true
+            Me.columnportfolio_code.MaxLength = 1
+            Me.columnunit.AllowDBNull = false
+            Me.columnaverage_nav.ReadOnly = true
+            Me.columnm_average_nav.ReadOnly = true
+            Me.columntotal_inv_unit.AllowDBNull = false
+            Me.columntotal_inv_amount.AllowDBNull = false
+            Me.columnm_total_inv_amount.AllowDBNull = false
+            Me.columnfund_sub_acc.ReadOnly = true
+            Me.columnfund_sub_acc.MaxLength = 1
+            Me.columncreated_by.ReadOnly = true
+            ' The MaxLength values below limit stored strings by character count. created_by and
+            ' created_ip accept at most 2 characters, while updated_by, updated_at and updated_ip
+            ' accept at most 1.
+            Me.columncreated_by.MaxLength = 2
+            Me.columncreated_at.ReadOnly = true
+            Me.columncreated_ip.ReadOnly = true
+            Me.columncreated_ip.MaxLength = 2
+            Me.columnupdated_by.ReadOnly = true
+            Me.columnupdated_by.MaxLength = 1
+            Me.columnupdated_at.ReadOnly = true
+            ' updated_at is a String column with a one-character limit, unlike created_at, which
+            ' is a Date column. Code that writes a formatted date into updated_at is rejected by
+            ' this limit.
+            Me.columnupdated_at.MaxLength = 1
+            Me.columnupdated_ip.ReadOnly = true
+            Me.columnupdated_ip.MaxLength = 1
+            Me.columnparcel_id.AllowDBNull = false
+            Me.columnparcel_id.MaxLength = 100
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Newsp_SELDALIXGenerateTrnClientAvailableHoldingRow() As sp_SELDALIXGenerateTrnClientAvailableHoldingRow
+            ' The returned row is detached and is not counted until it is passed to
+            ' Addsp_SELDALIXGenerateTrnClientAvailableHoldingRow. Detached rows can still take
+            ' ReadOnly column values.
+            Return CType(Me.NewRow,sp_SELDALIXGenerateTrnClientAvailableHoldingRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' Overriding this makes NewRow, Clone and loading return the typed row class, which
+            ' the casts elsewhere in this table rely on.
+            Return New sp_SELDALIXGenerateTrnClientAvailableHoldingRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            ' The reported row type must match the class built in NewRowFromBuilder, or row arrays
+            ' created by the base table will not cast.
+            Return GetType(sp_SELDALIXGenerateTrnClientAvailableHoldingRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            ' The base handler runs first, so handlers of the base RowChanged event see the change
+            ' before this typed event is raised.
+            RaiseEvent sp_SELDALIXGenerateTrnClientAvailableHoldingRowChanged(Me, New sp_SELDALIXGenerateTrnClientAvailableHoldingRowChangeEvent(CType(e.Row,sp_SELDALIXGenerateTrnClientAvailableHoldingRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            ' A Changing handler that throws stops the pending change, and the exception reaches
+            ' the code that made the edit.
+            RaiseEvent sp_SELDALIXGenerateTrnClientAvailableHoldingRowChanging(Me, New sp_SELDALIXGenerateTrnClientAvailableHoldingRowChangeEvent(CType(e.Row,sp_SELDALIXGenerateTrnClientAvailableHoldingRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent sp_SELDALIXGenerateTrnClientAvailableHoldingRowDeleted(Me, New sp_SELDALIXGenerateTrnClientAvailableHoldingRowChangeEvent(CType(e.Row,sp_SELDALIXGenerateTrnClientAvailableHoldingRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            ' The row is still readable here. After the Deleted event, an added row is gone and
+            ' other rows are in the Deleted state.
+            RaiseEvent sp_SELDALIXGenerateTrnClientAvailableHoldingRowDeleting(Me, New sp_SELDALIXGenerateTrnClientAvailableHoldingRowChangeEvent(CType(e.Row,sp_SELDALIXGenerateTrnClientAvailableHoldingRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Removesp_SELDALIXGenerateTrnClientAvailableHoldingRow(ByVal row As sp_SELDALIXGenerateTrnClientAvailableHoldingRow)
+            ' Remove takes the row out of the table at once rather than marking it Deleted. Change
+            ' tracking therefore keeps no record of it, unlike calling Delete on the row.
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,713 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Data
+
+
+Namespace RS_OmgeoAdapter
+Partial Public Class DsProGenBo
+    Inherits DataSet
+    
+    Partial Public Class LorvoVexSettlementTrnRow
+        Inherits DataRow
+        
+        ''' <summary>
+        ''' Every getter in these rows casts the cell with CType and has no null branch, so a cell
+        ''' holding DBNull raises InvalidCastException instead of returning Nothing or zero. Check
+        ''' Me.IsNull with the same column before reading any property that may be empty. The
+        ''' debugger steps over these accessors, so the exception shows at the caller's line.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                ' The indexer returns the proposed value while an edit is open and the current
+                ' value otherwise. Reading a row that has been deleted throws
+                ' DeletedRowInaccessibleException.
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.qFundCodeColumn), String)
+            End Get
+            Set
+                ' Writing through the row indexer converts the value to the column's type, raises
+                ' the table's ColumnChanging and ColumnChanged events and checks the column's
+                ' constraints. Outside BeginEdit the change applies at once. Inside an edit it
+                ' stays proposed until EndEdit, and CancelEdit drops it.
+                Me(Me.tableLorvoVexSettlementTrn.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qCurrencyCode() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.qCurrencyCodeColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.qCurrencyCodeColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qCPCode() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.qCPCodeColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.qCPCodeColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qPaymentModeID() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.qPaymentModeIDColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.qPaymentModeIDColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SettleBankAcc() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.SettleBankAccColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.SettleBankAccColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Each amount in this row has a sibling ledger column: BankedAmt with BankGL, SettleAmt
+        ''' with SettleGL, FXGainsAmt with FXGainsGL, FCSettAmt with FCSettGL and FCSettCostAmt with
+        ''' FCSettCostGL. Keep each pair together when adding, renaming or filling columns.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BankedAmt() As Decimal
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.BankedAmtColumn), Decimal)
+            End Get
+            Set
+                ' A Double passed to any Decimal property is narrowed at the assignment without a
+                ' compile error. The value is rounded to 15 significant digits, so 1/3 is stored
+                ' as 0.333333333333333. A Double beyond the Decimal range, or NaN or Infinity,
+                ' throws OverflowException at that point.
+                Me(Me.tableLorvoVexSettlementTrn.BankedAmtColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BankGL() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.BankGLColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.BankGLColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SettleAmt() As Decimal
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.SettleAmtColumn), Decimal)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.SettleAmtColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SettleGL() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.SettleGLColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.SettleGLColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property FXGainsAmt() As Decimal
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.FXGainsAmtColumn), Decimal)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.FXGainsAmtColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property FXGainsGL() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.FXGainsGLColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.FXGainsGLColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property FCSettAmt() As Decimal
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.FCSettAmtColumn), Decimal)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.FCSettAmtColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property FCSettGL() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.FCSettGLColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.FCSettGLColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property FCSettCostAmt() As Decimal
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.FCSettCostAmtColumn), Decimal)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.FCSettCostAmtColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property FCSettCostGL() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.FCSettCostGLColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.FCSettCostGLColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PaymentRef() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.PaymentRefColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.PaymentRefColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property VoucherNo() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.VoucherNoColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.VoucherNoColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TrialBalanceRef() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.TrialBalanceRefColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.TrialBalanceRefColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BCC() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.BCCColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.BCCColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' The property is Short, so an Integer passed in is narrowed at the call. Anything outside
+        ''' -32768 to 32767, such as 40000, throws OverflowException before the row is touched.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ReversalFlag() As Short
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.ReversalFlagColumn), Short)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.ReversalFlagColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property RoundAdj() As Decimal
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.RoundAdjColumn), Decimal)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.RoundAdjColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Date is a value type, so assigning Nothing here stores Date.MinValue rather than an
+        ''' empty cell. To leave the column empty, assign DBNull.Value through the row's indexer
+        ''' instead.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInDate() As Date
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.KeyInDateColumn), Date)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.KeyInDateColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInBy() As String
+            Get
+                Return CType(Me(Me.tableLorvoVexSettlementTrn.KeyInByColumn), String)
+            End Get
+            Set
+                Me(Me.tableLorvoVexSettlementTrn.KeyInByColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class pLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetailRow
+        Inherits DataRow
+        
+        ''' <summary>
+        ''' This field plays the same role as in the settlement row: all accessors of this row go
+        ''' through it, and the constructor below sets it from the row's table.
+        ''' </summary>
+        Private tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail As pLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetailDataTable
+        
+        ''' <summary>
+        ''' The constructor is Friend and takes a DataRowBuilder, which only a DataTable can supply.
+        ''' Rows of this type therefore come from their table, not from New in calling code.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As DataRowBuilder)
+            ' The base constructor must run first, because it attaches the row to its table and
+            ' the next line reads Me.Table.
+            MyBase.New(rb)
+            ' The typed table is cached once, so every accessor reaches its column objects without
+            ' a cast on each call. If the row's table were of another type, this cast would throw
+            ' InvalidCastException and no row would be built.
+            Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail = CType(Me.Table,pLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetailDataTable)
+        End Sub
+        
+        ''' <summary>
+        ''' Date getters here throw InvalidCastException on an empty cell, like every other getter.
+        ''' Test IsNull before reading HistoryDate, PurchaseDate, MarketValueDate or MaturityDate on
+        ''' a row that may lack them.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HistoryDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.HistoryDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.HistoryDateColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterID() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.qMasterIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.qMasterIDColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qProductType() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.qProductTypeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.qProductTypeColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PurchaseDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.PurchaseDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.PurchaseDateColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.MarketValueDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.MarketValueDateColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MaturityDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.MaturityDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.MaturityDateColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qStockCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.qStockCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.qStockCodeColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParcelID() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.ParcelIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.ParcelIDColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnitFaceValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.UnitFaceValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.UnitFaceValueColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Costs and market values come in SC and FC pairs held as separate Decimal columns. The
+        ''' row does not derive one from the other, so each must be set on its own.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.CostSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.CostSCColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.CostFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.CostFCColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Status() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.StatusColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.StatusColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BookValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.BookValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.BookValueColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BookValue1Int() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.BookValue1IntColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.BookValue1IntColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.MarketValueSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.MarketValueSCColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.MarketValueFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.MarketValueFCColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property RefMarketValueFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.RefMarketValueFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.RefMarketValueFCColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property LastMarketValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.LastMarketValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.LastMarketValueColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Exchange rates, ratios, prices and yields are Double, while amounts are Decimal. With
+        ''' Option Strict Off, an expression such as CostFC * ExchgRate compiles silently and yields
+        ''' a Double. Storing that result back into a Decimal property keeps only 15 significant
+        ''' digits, so 12345678901234.56 comes back as 12345678901234.6.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExchgRate() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.ExchgRateColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.ExchgRateColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Unrealised gains on stock and on exchange each come as one Decimal amount with two
+        ''' String columns: DRGainsStock and CRGainsStock here, DRGainsExchg and CRGainsExchg below.
+        ''' Only the amount is numeric, so arithmetic applies to it alone.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnrealisedGainsStock() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.UnrealisedGainsStockColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.UnrealisedGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRGainsStock() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.DRGainsStockColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.DRGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRGainsStock() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.CRGainsStockColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.CRGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnrealisedGainsExchg() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.UnrealisedGainsExchgColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.UnrealisedGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRGainsExchg() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.DRGainsExchgColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.DRGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRGainsExchg() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.CRGainsExchgColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.CRGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ValGains() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.ValGainsColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.ValGainsColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' A Double column accepts NaN and Infinity, which no Decimal can hold. Test CheckValReturn
+        ''' and Ratio with Double.IsNaN and Double.IsInfinity before converting them with CDec, or
+        ''' the conversion throws OverflowException.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CheckValReturn() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.CheckValReturnColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.CheckValReturnColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Ratio() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.RatioColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.RatioColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PriceCurr() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.PriceCurrColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.PriceCurrColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Yields are Double like ExchgRate, so two values that print the same can still differ in
+        ''' their last bits. Compare them within a tolerance rather than with =.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PurchaseYTM() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.PurchaseYTMColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.PurchaseYTMColumn) = value
+            End Set
+        End Property
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ValueYTM() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.ValueYTMColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetail.ValueYTMColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

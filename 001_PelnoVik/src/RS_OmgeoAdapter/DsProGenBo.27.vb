@@ -1,0 +1,556 @@
+Namespace RS_OmgeoAdapter
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pvLorvoVexPositionMstHstGetDerHoldingSelectDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetDerHoldingSelectRow)
+        
+        ''' <summary>
+        ''' InitClass creates every column, adds them in a fixed order, and only then applies the
+        ''' null and length rules. Add order sets each column's ordinal, so ItemArray and
+        ''' index-based access follow the order of these lines, and moving one line shifts every
+        ''' later ordinal. Each column is built with no expression (the Nothing argument), so values
+        ''' are stored as given and never computed from other columns. DebuggerNonUserCode lets the
+        ''' debugger step over this method when only user code is debugged.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            ' The quoted string is the column name and, with MappingType.Element, the name of the
+            ' child element written for this column inside each row element of the DataSet XML.
+            ' That string, not the field name, has to match the XML exchanged with the service; a
+            ' renamed string no longer matches incoming elements. qMasterFlag gets ordinal 0
+            ' because it is added first.
+            Me.columnqMasterFlag = New Global.System.Data.DataColumn("qMasterFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqMasterFlag)
+            ' Date columns keep DataColumn.DateTimeMode at its default, UnspecifiedLocal. In
+            ' DataSet XML, values are written with the writer's local offset and read back in the
+            ' reader's local time. HistoryDate is required, so every row needs a real Date value
+            ' here.
+            Me.columnHistoryDate = New Global.System.Data.DataColumn("HistoryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHistoryDate)
+            Me.columnqMasterID = New Global.System.Data.DataColumn("qMasterID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqMasterID)
+            Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqProductType)
+            Me.columnPurchaseDate = New Global.System.Data.DataColumn("PurchaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseDate)
+            Me.columnMarketValueDate = New Global.System.Data.DataColumn("MarketValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueDate)
+            Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaturityDate)
+            Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFundCode)
+            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode)
+            Me.columnParcelID = New Global.System.Data.DataColumn("ParcelID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParcelID)
+            ' Amount columns such as UnitFaceValue and CostSC are Decimal, which holds up to 28–29
+            ' significant base-10 digits exactly. For example, 0.1D + 0.2D equals 0.3D exactly,
+            ' which the same sum in Double does not.
+            Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitFaceValue)
+            Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCostSC)
+            Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCostFC)
+            Me.columnDevCostFC = New Global.System.Data.DataColumn("DevCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDevCostFC)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.columnBookValue = New Global.System.Data.DataColumn("BookValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBookValue)
+            Me.columnBookValue1Int = New Global.System.Data.DataColumn("BookValue1Int", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBookValue1Int)
+            Me.columnMarketValueSC = New Global.System.Data.DataColumn("MarketValueSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueSC)
+            Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueFC)
+            Me.columnRefMarketValueFC = New Global.System.Data.DataColumn("RefMarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefMarketValueFC)
+            Me.columnLastMarketValue = New Global.System.Data.DataColumn("LastMarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastMarketValue)
+            ' ExchgRate is Double, while amounts such as CostFC, MarketValueSC and MarketValueFC
+            ' are Decimal. In VB a Decimal multiplied by a Double gives a Double, so 1000.10D *
+            ' ExchgRate is a binary floating-point result. Storing it back into a Decimal column
+            ' needs CDec under Option Strict, and it can carry the rounding of Double.
+            Me.columnExchgRate = New Global.System.Data.DataColumn("ExchgRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExchgRate)
+            Me.columnUnrealisedGainsStock = New Global.System.Data.DataColumn("UnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnrealisedGainsStock)
+            Me.columnDRGainsStock = New Global.System.Data.DataColumn("DRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRGainsStock)
+            Me.columnCRGainsStock = New Global.System.Data.DataColumn("CRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRGainsStock)
+            Me.columnUnrealisedGainsExchg = New Global.System.Data.DataColumn("UnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnrealisedGainsExchg)
+            Me.columnDRGainsExchg = New Global.System.Data.DataColumn("DRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRGainsExchg)
+            Me.columnCRGainsExchg = New Global.System.Data.DataColumn("CRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRGainsExchg)
+            Me.columnTIncome = New Global.System.Data.DataColumn("TIncome", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTIncome)
+            Me.columnTRealisedGain = New Global.System.Data.DataColumn("TRealisedGain", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTRealisedGain)
+            Me.columnTRealisedGainFX = New Global.System.Data.DataColumn("TRealisedGainFX", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTRealisedGainFX)
+            Me.columnTUnrealisedGainsStock = New Global.System.Data.DataColumn("TUnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTUnrealisedGainsStock)
+            Me.columnTUnrealisedGainsExchg = New Global.System.Data.DataColumn("TUnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTUnrealisedGainsExchg)
+            Me.columnValGains = New Global.System.Data.DataColumn("ValGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValGains)
+            ' CheckValReturn, Ratio, PriceCurr, PurchaseYTM and ValueYTM are required Double
+            ' columns. AllowDBNull = false refuses only DBNull, so Double.NaN and the infinities
+            ' are still accepted as values.
+            Me.columnCheckValReturn = New Global.System.Data.DataColumn("CheckValReturn", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCheckValReturn)
+            Me.columnRatio = New Global.System.Data.DataColumn("Ratio", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRatio)
+            Me.columnPriceCurr = New Global.System.Data.DataColumn("PriceCurr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPriceCurr)
+            Me.columnPurchaseYTM = New Global.System.Data.DataColumn("PurchaseYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseYTM)
+            Me.columnValueYTM = New Global.System.Data.DataColumn("ValueYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValueYTM)
+            Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccruedInterest)
+            Me.columnDRAccruedInt = New Global.System.Data.DataColumn("DRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRAccruedInt)
+            Me.columnCRAccruedInt = New Global.System.Data.DataColumn("CRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRAccruedInt)
+            Me.columnAmortAccreation = New Global.System.Data.DataColumn("AmortAccreation", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmortAccreation)
+            Me.columnDRAmortAccre = New Global.System.Data.DataColumn("DRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRAmortAccre)
+            Me.columnCRAmortAccre = New Global.System.Data.DataColumn("CRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRAmortAccre)
+            Me.columnDiminution = New Global.System.Data.DataColumn("Diminution", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiminution)
+            Me.columnDRDiminution = New Global.System.Data.DataColumn("DRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRDiminution)
+            Me.columnCRDiminution = New Global.System.Data.DataColumn("CRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRDiminution)
+            Me.columnqBankAccNo = New Global.System.Data.DataColumn("qBankAccNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqBankAccNo)
+            ' qIntSector is a required Short. qKLSESector and qIntSector1 are also Short but
+            ' accept DBNull.
+            Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqIntSector)
+            Me.columnqRank = New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqRank)
+            Me.columnBoard = New Global.System.Data.DataColumn("Board", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBoard)
+            ' CloseCycle is a required Integer. StockCycle is an Integer that accepts DBNull.
+            Me.columnCloseCycle = New Global.System.Data.DataColumn("CloseCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCloseCycle)
+            ' LCD and NCD are required Dates. dtLCD and dtNCD later in the table are separate Date
+            ' columns that accept DBNull.
+            Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLCD)
+            Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNCD)
+            Me.columnBndCalc_c = New Global.System.Data.DataColumn("BndCalc_c", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBndCalc_c)
+            Me.columnExFaceValue = New Global.System.Data.DataColumn("ExFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExFaceValue)
+            Me.columnExPreAcq = New Global.System.Data.DataColumn("ExPreAcq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExPreAcq)
+            Me.columnExPreAcqSC = New Global.System.Data.DataColumn("ExPreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExPreAcqSC)
+            Me.columnPreAcqSC = New Global.System.Data.DataColumn("PreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreAcqSC)
+            Me.columnTestValue = New Global.System.Data.DataColumn("TestValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTestValue)
+            Me.columnvaHedgeTagKey = New Global.System.Data.DataColumn("vaHedgeTagKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvaHedgeTagKey)
+            Me.columniMultiEvtFlag = New Global.System.Data.DataColumn("iMultiEvtFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniMultiEvtFlag)
+            Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfPriceMultiple)
+            Me.columnfRefPrice = New Global.System.Data.DataColumn("fRefPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfRefPrice)
+            ' iDelta is Short, so it holds values only from -32768 to 32767. Assigning 40000
+            ' overflows rather than being stored.
+            Me.columniDelta = New Global.System.Data.DataColumn("iDelta", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniDelta)
+            Me.columnValFlag = New Global.System.Data.DataColumn("ValFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValFlag)
+            Me.columnDuration = New Global.System.Data.DataColumn("Duration", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDuration)
+            Me.columnMaturityProfit = New Global.System.Data.DataColumn("MaturityProfit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaturityProfit)
+            Me.columnqInvType = New Global.System.Data.DataColumn("qInvType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqInvType)
+            Me.columnBCC = New Global.System.Data.DataColumn("BCC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBCC)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyInDate)
+            Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyInBy)
+            ' A DataTable rejects a second column with the same name (names are compared
+            ' case-insensitively) by throwing DuplicateNameException. That is why qStockCode,
+            ' qStockCode1 and qStockCode2 are three separate columns, each with its own type and
+            ' rules.
+            Me.columnqStockCode1 = New Global.System.Data.DataColumn("qStockCode1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode1)
+            Me.columnqEqtLink = New Global.System.Data.DataColumn("qEqtLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqEqtLink)
+            Me.columnqBndLink = New Global.System.Data.DataColumn("qBndLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqBndLink)
+            Me.columnqCshLink = New Global.System.Data.DataColumn("qCshLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCshLink)
+            Me.columnqDerLink = New Global.System.Data.DataColumn("qDerLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqDerLink)
+            Me.columnISINCode = New Global.System.Data.DataColumn("ISINCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISINCode)
+            Me.columnqAssetClass = New Global.System.Data.DataColumn("qAssetClass", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqAssetClass)
+            Me.columnComplianceAssetClass = New Global.System.Data.DataColumn("ComplianceAssetClass", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComplianceAssetClass)
+            Me.columnStockName = New Global.System.Data.DataColumn("StockName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockName)
+            Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescription)
+            ' qProductType1 has the same three-character limit as qProductType, but it accepts
+            ' DBNull where qProductType is required.
+            Me.columnqProductType1 = New Global.System.Data.DataColumn("qProductType1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqProductType1)
+            Me.columnIssuedSize = New Global.System.Data.DataColumn("IssuedSize", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIssuedSize)
+            Me.columnqIssuerCode = New Global.System.Data.DataColumn("qIssuerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqIssuerCode)
+            Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqKLSESector)
+            Me.columnqIntSector1 = New Global.System.Data.DataColumn("qIntSector1", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqIntSector1)
+            Me.columnqAssetAccType = New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqAssetAccType)
+            Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockCurrency)
+            Me.columnqCountryID = New Global.System.Data.DataColumn("qCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCountryID)
+            ' Inactive is Short, range -32768 to 32767, and it accepts DBNull because no
+            ' AllowDBNull line sets it.
+            Me.columnInactive = New Global.System.Data.DataColumn("Inactive", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInactive)
+            Me.columnStockCycle = New Global.System.Data.DataColumn("StockCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockCycle)
+            Me.columnLowCostMV = New Global.System.Data.DataColumn("LowCostMV", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLowCostMV)
+            Me.columnListedFlag = New Global.System.Data.DataColumn("ListedFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnListedFlag)
+            Me.columnIslamicFlag = New Global.System.Data.DataColumn("IslamicFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIslamicFlag)
+            ' KeyInDate1 and KeyInBy1 accept DBNull. KeyInDate and KeyInBy are required, and
+            ' KeyInBy is limited to 20 characters.
+            Me.columnKeyInDate1 = New Global.System.Data.DataColumn("KeyInDate1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyInDate1)
+            Me.columnKeyInBy1 = New Global.System.Data.DataColumn("KeyInBy1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyInBy1)
+            ' RebatableFlag is the only Boolean column. ListedFlag, IslamicFlag and Inactive are
+            ' Short, and qMasterFlag, iMultiEvtFlag and ValFlag are Integer, so those can hold any
+            ' number in their type's range, not just two states.
+            Me.columnRebatableFlag = New Global.System.Data.DataColumn("RebatableFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRebatableFlag)
+            ' RebateFeeRate is Decimal and accepts DBNull, while fIntRate is Double. Arithmetic
+            ' between the two needs an explicit conversion back to Decimal under Option Strict.
+            Me.columnRebateFeeRate = New Global.System.Data.DataColumn("RebateFeeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRebateFeeRate)
+            Me.columnIDSource = New Global.System.Data.DataColumn("IDSource", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIDSource)
+            Me.columnqDerLink1 = New Global.System.Data.DataColumn("qDerLink1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqDerLink1)
+            Me.columnqStockCode2 = New Global.System.Data.DataColumn("qStockCode2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode2)
+            Me.columnqDerType = New Global.System.Data.DataColumn("qDerType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqDerType)
+            Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCPCode)
+            Me.columnExchange = New Global.System.Data.DataColumn("Exchange", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExchange)
+            ' MaturityDate1 accepts DBNull, while MaturityDate is required.
+            Me.columnMaturityDate1 = New Global.System.Data.DataColumn("MaturityDate1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaturityDate1)
+            ' fPriceMultiple1 accepts DBNull, while fPriceMultiple is required, even though both
+            ' are Double.
+            Me.columnfPriceMultiple1 = New Global.System.Data.DataColumn("fPriceMultiple1", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfPriceMultiple1)
+            ' iContractMultiple and iMaxContractLimit are Integer columns that accept DBNull. They
+            ' cannot hold fractions, unlike fPriceMultiple, which is Double.
+            Me.columniContractMultiple = New Global.System.Data.DataColumn("iContractMultiple", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniContractMultiple)
+            ' mnSpotMthDep, mnBackMthDep, mnSpreadDep and mnClearingFee are Decimal columns that
+            ' accept DBNull.
+            Me.columnmnSpotMthDep = New Global.System.Data.DataColumn("mnSpotMthDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmnSpotMthDep)
+            Me.columnmnBackMthDep = New Global.System.Data.DataColumn("mnBackMthDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmnBackMthDep)
+            Me.columnmnSpreadDep = New Global.System.Data.DataColumn("mnSpreadDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmnSpreadDep)
+            Me.columnmnClearingFee = New Global.System.Data.DataColumn("mnClearingFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnmnClearingFee)
+            Me.columniMaxContractLimit = New Global.System.Data.DataColumn("iMaxContractLimit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniMaxContractLimit)
+            Me.columnvaOptType_PutCall = New Global.System.Data.DataColumn("vaOptType_PutCall", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvaOptType_PutCall)
+            Me.columnvaOptType_AE = New Global.System.Data.DataColumn("vaOptType_AE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvaOptType_AE)
+            Me.columnfStrikePrice = New Global.System.Data.DataColumn("fStrikePrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfStrikePrice)
+            Me.columnvaLinkedAsset = New Global.System.Data.DataColumn("vaLinkedAsset", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvaLinkedAsset)
+            Me.columnfIntRate = New Global.System.Data.DataColumn("fIntRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfIntRate)
+            Me.columndtLCD = New Global.System.Data.DataColumn("dtLCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndtLCD)
+            Me.columndtNCD = New Global.System.Data.DataColumn("dtNCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndtNCD)
+            Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCurrencyCode)
+            Me.columnvaFloatIndex = New Global.System.Data.DataColumn("vaFloatIndex", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvaFloatIndex)
+            Me.columniFrecuency = New Global.System.Data.DataColumn("iFrecuency", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniFrecuency)
+            Me.columnBasis = New Global.System.Data.DataColumn("Basis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBasis)
+            Me.columnqFloatCurrency = New Global.System.Data.DataColumn("qFloatCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFloatCurrency)
+            Me.columniCalcMethod = New Global.System.Data.DataColumn("iCalcMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniCalcMethod)
+            Me.columnqCurrencyPair = New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCurrencyPair)
+            Me.columnAmortYTM = New Global.System.Data.DataColumn("AmortYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmortYTM)
+            Me.columnAccruedInterestSC = New Global.System.Data.DataColumn("AccruedInterestSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccruedInterestSC)
+            Me.columnAccIntFx = New Global.System.Data.DataColumn("AccIntFx", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccIntFx)
+            Me.columnDrAccIntFx = New Global.System.Data.DataColumn("DrAccIntFx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDrAccIntFx)
+            Me.columnCrAccIntFx = New Global.System.Data.DataColumn("CrAccIntFx", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCrAccIntFx)
+            Me.columnAmortAccreationSC = New Global.System.Data.DataColumn("AmortAccreationSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmortAccreationSC)
+            Me.columnAmortAccreFX = New Global.System.Data.DataColumn("AmortAccreFX", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmortAccreFX)
+            Me.columnDrAmortAccreFX = New Global.System.Data.DataColumn("DrAmortAccreFX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDrAmortAccreFX)
+            Me.columnCrAmortAccreFX = New Global.System.Data.DataColumn("CrAmortAccreFX", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCrAmortAccreFX)
+            Me.columnECLTest = New Global.System.Data.DataColumn("ECLTest", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnECLTest)
+            Me.columnValMethod = New Global.System.Data.DataColumn("ValMethod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValMethod)
+            Me.columnWTHTax = New Global.System.Data.DataColumn("WTHTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWTHTax)
+            Me.columnDrWTHTax = New Global.System.Data.DataColumn("DrWTHTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDrWTHTax)
+            Me.columnCrWTHTax = New Global.System.Data.DataColumn("CrWTHTax", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCrWTHTax)
+            Me.columnCshMstAccruedValuation = New Global.System.Data.DataColumn("CshMstAccruedValuation", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCshMstAccruedValuation)
+            Me.columnPreAcqFC = New Global.System.Data.DataColumn("PreAcqFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreAcqFC)
+            Me.columnGLPrefix = New Global.System.Data.DataColumn("GLPrefix", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGLPrefix)
+            Me.columnqAgentCode = New Global.System.Data.DataColumn("qAgentCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqAgentCode)
+            Me.columnqUTFLink = New Global.System.Data.DataColumn("qUTFLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqUTFLink)
+            ' ValMethod1 shares ValMethod's three-character limit, but ValMethod is required and
+            ' ValMethod1 accepts DBNull.
+            Me.columnValMethod1 = New Global.System.Data.DataColumn("ValMethod1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValMethod1)
+            ' From here the constraints are applied. AllowDBNull = false makes the table refuse
+            ' DBNull in that column with a NoNullAllowedException. Any column that gets no
+            ' AllowDBNull line here keeps the default of True and accepts DBNull. An empty string,
+            ' a zero or a default Date is not DBNull, so all of them still pass this rule.
+            Me.columnqMasterFlag.AllowDBNull = false
+            Me.columnHistoryDate.AllowDBNull = false
+            Me.columnqMasterID.AllowDBNull = false
+            ' MaxLength applies to string values. A longer string is rejected with an
+            ' ArgumentException, not truncated: qMasterID takes at most 100 characters, so a
+            ' 101-character ID fails. An empty string is within every limit set here.
+            Me.columnqMasterID.MaxLength = 100
+            Me.columnqProductType.AllowDBNull = false
+            Me.columnqProductType.MaxLength = 3
+            Me.columnPurchaseDate.AllowDBNull = false
+            Me.columnMarketValueDate.AllowDBNull = false
+            Me.columnMaturityDate.AllowDBNull = false
+            ' qFundCode allows 15 characters and qAgentCode allows 15 as well. Both are required.
+            Me.columnqFundCode.AllowDBNull = false
+            Me.columnqFundCode.MaxLength = 15
+            Me.columnqStockCode.AllowDBNull = false
+            Me.columnqStockCode.MaxLength = 50
+            Me.columnParcelID.AllowDBNull = false
+            Me.columnParcelID.MaxLength = 50
+            Me.columnUnitFaceValue.AllowDBNull = false
+            Me.columnCostSC.AllowDBNull = false
+            Me.columnCostFC.AllowDBNull = false
+            Me.columnDevCostFC.AllowDBNull = false
+            ' Status holds at most one character. A two-character value is rejected, while an
+            ' empty string is still accepted.
+            Me.columnStatus.AllowDBNull = false
+            Me.columnStatus.MaxLength = 1
+            Me.columnBookValue.AllowDBNull = false
+            Me.columnBookValue1Int.AllowDBNull = false
+            Me.columnMarketValueSC.AllowDBNull = false
+            Me.columnMarketValueFC.AllowDBNull = false
+            Me.columnRefMarketValueFC.AllowDBNull = false
+            Me.columnLastMarketValue.AllowDBNull = false
+            Me.columnExchgRate.AllowDBNull = false
+            Me.columnUnrealisedGainsStock.AllowDBNull = false
+            ' Each DR/CR pair, such as DRGainsStock with CRGainsStock, is required on both sides
+            ' and limited to 30 characters on each. The same holds for the GainsExchg, AccruedInt,
+            ' AmortAccre, Diminution, AccIntFx, AmortAccreFX and WTHTax pairs.
+            Me.columnDRGainsStock.AllowDBNull = false
+            Me.columnDRGainsStock.MaxLength = 30
+            Me.columnCRGainsStock.AllowDBNull = false
+            Me.columnCRGainsStock.MaxLength = 30
+            Me.columnUnrealisedGainsExchg.AllowDBNull = false
+            Me.columnDRGainsExchg.AllowDBNull = false
+            Me.columnDRGainsExchg.MaxLength = 30
+            Me.columnCRGainsExchg.AllowDBNull = false
+            Me.columnCRGainsExchg.MaxLength = 30
+            Me.columnTIncome.AllowDBNull = false
+            Me.columnTRealisedGain.AllowDBNull = false
+            Me.columnTRealisedGainFX.AllowDBNull = false
+            Me.columnTUnrealisedGainsStock.AllowDBNull = false
+            Me.columnTUnrealisedGainsExchg.AllowDBNull = false
+            Me.columnValGains.AllowDBNull = false
+            Me.columnCheckValReturn.AllowDBNull = false
+            Me.columnRatio.AllowDBNull = false
+            Me.columnPriceCurr.AllowDBNull = false
+            Me.columnPurchaseYTM.AllowDBNull = false
+            Me.columnValueYTM.AllowDBNull = false
+            Me.columnAccruedInterest.AllowDBNull = false
+            Me.columnDRAccruedInt.AllowDBNull = false
+            Me.columnDRAccruedInt.MaxLength = 30
+            Me.columnCRAccruedInt.AllowDBNull = false
+            Me.columnCRAccruedInt.MaxLength = 30
+            Me.columnAmortAccreation.AllowDBNull = false
+            Me.columnDRAmortAccre.AllowDBNull = false
+            Me.columnDRAmortAccre.MaxLength = 30
+            Me.columnCRAmortAccre.AllowDBNull = false
+            Me.columnCRAmortAccre.MaxLength = 30
+            Me.columnDiminution.AllowDBNull = false
+            Me.columnDRDiminution.AllowDBNull = false
+            Me.columnDRDiminution.MaxLength = 30
+            Me.columnCRDiminution.AllowDBNull = false
+            Me.columnCRDiminution.MaxLength = 30
+            ' qBankAccNo is required and limited to 20 characters.
+            Me.columnqBankAccNo.AllowDBNull = false
+            Me.columnqBankAccNo.MaxLength = 20
+            Me.columnqIntSector.AllowDBNull = false
+            Me.columnqRank.AllowDBNull = false
+            Me.columnBoard.AllowDBNull = false
+            ' Board is required and holds at most two characters.
+            Me.columnBoard.MaxLength = 2
+            Me.columnCloseCycle.AllowDBNull = false
+            Me.columnLCD.AllowDBNull = false
+            Me.columnNCD.AllowDBNull = false
+            Me.columnBndCalc_c.AllowDBNull = false
+            Me.columnExFaceValue.AllowDBNull = false
+            Me.columnExPreAcq.AllowDBNull = false
+            Me.columnExPreAcqSC.AllowDBNull = false
+            Me.columnPreAcqSC.AllowDBNull = false
+            Me.columnTestValue.AllowDBNull = false
+            ' vaHedgeTagKey is required and limited to 30 characters, the same limit as the DR/CR
+            ' columns.
+            Me.columnvaHedgeTagKey.AllowDBNull = false
+            Me.columnvaHedgeTagKey.MaxLength = 30
+            Me.columniMultiEvtFlag.AllowDBNull = false
+            Me.columnfPriceMultiple.AllowDBNull = false
+            Me.columnfRefPrice.AllowDBNull = false
+            Me.columniDelta.AllowDBNull = false
+            Me.columnValFlag.AllowDBNull = false
+            Me.columnDuration.AllowDBNull = false
+            Me.columnMaturityProfit.AllowDBNull = false
+            Me.columnqInvType.AllowDBNull = false
+            Me.columnqInvType.MaxLength = 10
+            Me.columnBCC.AllowDBNull = false
+            ' 2147483647 is Integer.MaxValue, so in practice no length limit applies to BCC,
+            ' unlike every other string column here. BCC is still required.
+            Me.columnBCC.MaxLength = 2147483647
+            Me.columnKeyInDate.AllowDBNull = false
+            Me.columnKeyInBy.AllowDBNull = false
+            Me.columnKeyInBy.MaxLength = 20
+            ' From here to qCurrencyPair, string columns get length limits but no AllowDBNull
+            ' line, so they accept DBNull. For example, qStockCode1 allows null while qStockCode
+            ' is required, though both allow 50 characters.
+            Me.columnqStockCode1.MaxLength = 50
+            Me.columnqEqtLink.MaxLength = 50
+            Me.columnqBndLink.MaxLength = 50
+            Me.columnqCshLink.MaxLength = 50
+            Me.columnqDerLink.MaxLength = 50
+            ' An ISIN is 12 characters, well inside the 50 allowed here. The column accepts
+            ' DBNull.
+            Me.columnISINCode.MaxLength = 50
+            Me.columnqAssetClass.MaxLength = 10
+            Me.columnComplianceAssetClass.MaxLength = 10
+            Me.columnStockName.MaxLength = 50
+            Me.columnDescription.MaxLength = 70
+            Me.columnqProductType1.MaxLength = 3
+            Me.columnqIssuerCode.MaxLength = 20
+            Me.columnqAssetAccType.MaxLength = 3
+            ' StockCurrency, qCurrencyCode and qFloatCurrency all allow three characters and all
+            ' accept DBNull.
+            Me.columnStockCurrency.MaxLength = 3
+            ' qCountryID allows two characters, the length of an ISO 3166 alpha-2 code. A
+            ' three-letter code would be rejected.
+            Me.columnqCountryID.MaxLength = 2
+            Me.columnKeyInBy1.MaxLength = 20
+            Me.columnqDerLink1.MaxLength = 50
+            Me.columnqStockCode2.MaxLength = 50
+            Me.columnqDerType.MaxLength = 3
+            Me.columnqCPCode.MaxLength = 20
+            ' Exchange allows four characters and accepts DBNull.
+            Me.columnExchange.MaxLength = 4
+            Me.columnvaOptType_PutCall.MaxLength = 3
+            ' vaOptType_AE holds one character, while vaOptType_PutCall allows three. Both accept
+            ' DBNull.
+            Me.columnvaOptType_AE.MaxLength = 1
+            Me.columnvaLinkedAsset.MaxLength = 20
+            Me.columnqCurrencyCode.MaxLength = 3
+            Me.columnvaFloatIndex.MaxLength = 10
+            Me.columnqFloatCurrency.MaxLength = 3
+            ' qCurrencyPair allows seven characters, for example two three-letter codes with one
+            ' separator character. A longer value is rejected.
+            Me.columnqCurrencyPair.MaxLength = 7
+            Me.columnAmortYTM.AllowDBNull = false
+            Me.columnAccruedInterestSC.AllowDBNull = false
+            Me.columnAccIntFx.AllowDBNull = false
+            Me.columnDrAccIntFx.AllowDBNull = false
+            Me.columnDrAccIntFx.MaxLength = 30
+            Me.columnCrAccIntFx.AllowDBNull = false
+            Me.columnCrAccIntFx.MaxLength = 30
+            Me.columnAmortAccreationSC.AllowDBNull = false
+            Me.columnAmortAccreFX.AllowDBNull = false
+            Me.columnDrAmortAccreFX.AllowDBNull = false
+            Me.columnDrAmortAccreFX.MaxLength = 30
+            Me.columnCrAmortAccreFX.AllowDBNull = false
+            Me.columnCrAmortAccreFX.MaxLength = 30
+            Me.columnECLTest.AllowDBNull = false
+            Me.columnValMethod.AllowDBNull = false
+            Me.columnValMethod.MaxLength = 3
+            Me.columnWTHTax.AllowDBNull = false
+            Me.columnDrWTHTax.AllowDBNull = false
+            Me.columnDrWTHTax.MaxLength = 30
+            Me.columnCrWTHTax.AllowDBNull = false
+            Me.columnCrWTHTax.MaxLength = 30
+            Me.columnCshMstAccruedValuation.AllowDBNull = false
+            Me.columnPreAcqFC.AllowDBNull = false
+            ' GLPrefix is required and limited to 25 characters.
+            Me.columnGLPrefix.AllowDBNull = false
+            Me.columnGLPrefix.MaxLength = 25
+            Me.columnqAgentCode.AllowDBNull = false
+            Me.columnqAgentCode.MaxLength = 15
+            Me.columnqUTFLink.MaxLength = 50
+            Me.columnValMethod1.MaxLength = 3
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,156 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+Imports System.Data
+
+Namespace RS_OmgeoAdapter
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class pLorvoVexSettTranDataTable
+            Inherits Global.System.Data.TypedTableBase(Of pLorvoVexSettTranRow)
+            
+            ''' <summary>
+            ''' Binds each cached column field to the column of the same name already in the table's
+            ''' Columns collection. It creates no columns and sets no types, so the fields are only
+            ''' usable once those columns exist. Calling it again re-points every field at whatever
+            ''' the collection holds at that moment. Each assignment stands alone, so the order of
+            ''' the lines has no effect. It is Friend, so any code in the same assembly can call it.
+            ''' The attributes mark it as output of the typed DataSet generator. The debugger steps
+            ''' over it, and hand edits here are replaced when the generator writes the file again.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' DataColumnCollection's string indexer returns Nothing for a name it cannot find
+                ' instead of throwing. A misspelt or renamed column therefore passes silently here
+                ' and only fails later, as a NullReferenceException, wherever that field is used.
+                ' Keep every literal identical to the schema column name, and add a line here
+                ' whenever a column and its field are added.
+                Me.columnqSettleID = MyBase.Columns("qSettleID")
+                Me.columnqSubSettleID = MyBase.Columns("qSubSettleID")
+                Me.columnSettleDate = MyBase.Columns("SettleDate")
+                Me.columnAccDate = MyBase.Columns("AccDate")
+                Me.columnRevDate = MyBase.Columns("RevDate")
+                Me.columnqEventTrxID = MyBase.Columns("qEventTrxID")
+                Me.columnRemarks = MyBase.Columns("Remarks")
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnqCurrencyCode = MyBase.Columns("qCurrencyCode")
+                Me.columnqCPCode = MyBase.Columns("qCPCode")
+                Me.columnqPaymentModeID = MyBase.Columns("qPaymentModeID")
+                Me.columnSettleBankAcc = MyBase.Columns("SettleBankAcc")
+                Me.columnBankedAmt = MyBase.Columns("BankedAmt")
+                Me.columnBankGL = MyBase.Columns("BankGL")
+                Me.columnSettleAmt = MyBase.Columns("SettleAmt")
+                Me.columnSettleGL = MyBase.Columns("SettleGL")
+                Me.columnFXGainsAmt = MyBase.Columns("FXGainsAmt")
+                Me.columnFXGainsGL = MyBase.Columns("FXGainsGL")
+                Me.columnFCSettAmt = MyBase.Columns("FCSettAmt")
+                Me.columnFCSettGL = MyBase.Columns("FCSettGL")
+                Me.columnFCSettCostAmt = MyBase.Columns("FCSettCostAmt")
+                Me.columnFCSettCostGL = MyBase.Columns("FCSettCostGL")
+                Me.columnPaymentRef = MyBase.Columns("PaymentRef")
+                Me.columnVoucherNo = MyBase.Columns("VoucherNo")
+                Me.columnTrialBalanceRef = MyBase.Columns("TrialBalanceRef")
+                Me.columnReversalFlag = MyBase.Columns("ReversalFlag")
+                Me.columnRoundAdj = MyBase.Columns("RoundAdj")
+                Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+                Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+                Me.columnqTrnCode = MyBase.Columns("qTrnCode")
+                Me.columnqProductType = MyBase.Columns("qProductType")
+                ' SettleID is a separate column from qSettleID, qSubSettleID and CustSettleID. All
+                ' four exist, so binding this field to one of the others' names would raise no
+                ' error and would silently read the wrong data.
+                Me.columnSettleID = MyBase.Columns("SettleID")
+                Me.columnSettleGroup = MyBase.Columns("SettleGroup")
+                Me.columnqVoucherID = MyBase.Columns("qVoucherID")
+                Me.columnMasterBuyID = MyBase.Columns("MasterBuyID")
+                Me.columnqTranMethod = MyBase.Columns("qTranMethod")
+                Me.columnqCDSAcc = MyBase.Columns("qCDSAcc")
+                Me.columnTradeDate = MyBase.Columns("TradeDate")
+                Me.columnValueDate = MyBase.Columns("ValueDate")
+                Me.columnPayDate = MyBase.Columns("PayDate")
+                Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+                Me.columnqAssetAccType = MyBase.Columns("qAssetAccType")
+                Me.columnTranPrice = MyBase.Columns("TranPrice")
+                ' The lowercase leading f is part of the schema name and must be kept exactly as
+                ' it stands for the lookup to succeed.
+                Me.columnfTranRefPrice = MyBase.Columns("fTranRefPrice")
+                Me.columnWSPrice = MyBase.Columns("WSPrice")
+                Me.columnWSYTM = MyBase.Columns("WSYTM")
+                Me.columnWSProfit = MyBase.Columns("WSProfit")
+                Me.columnWSSettledValue = MyBase.Columns("WSSettledValue")
+                Me.columnSettCurrency = MyBase.Columns("SettCurrency")
+                Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+                Me.columnPaymentEntity = MyBase.Columns("PaymentEntity")
+                Me.columnqStockCode = MyBase.Columns("qStockCode")
+                Me.columnContractNote = MyBase.Columns("ContractNote")
+                Me.columnExchgRateSF = MyBase.Columns("ExchgRateSF")
+                Me.columnTranYTM = MyBase.Columns("TranYTM")
+                Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+                Me.columnCummFV = MyBase.Columns("CummFV")
+                Me.columnCostSC = MyBase.Columns("CostSC")
+                Me.columnCostFC = MyBase.Columns("CostFC")
+                Me.columnCummCost = MyBase.Columns("CummCost")
+                Me.columnSCGrossProceed = MyBase.Columns("SCGrossProceed")
+                Me.columnTranSCControl = MyBase.Columns("TranSCControl")
+                Me.columnAccSCControl = MyBase.Columns("AccSCControl")
+                Me.columnSCNetProceed = MyBase.Columns("SCNetProceed")
+                Me.columnAccSCNetProceed = MyBase.Columns("AccSCNetProceed")
+                Me.columnTranProceed = MyBase.Columns("TranProceed")
+                Me.columnAccProceed = MyBase.Columns("AccProceed")
+                Me.columnTranBuyCapital = MyBase.Columns("TranBuyCapital")
+                Me.columnAccCapital = MyBase.Columns("AccCapital")
+                Me.columnTranIncome = MyBase.Columns("TranIncome")
+                Me.columnAccTI = MyBase.Columns("AccTI")
+                Me.columnTranGains = MyBase.Columns("TranGains")
+                ' Names are matched literally, not by pattern. AccGain is singular although
+                ' TranGains two lines above is plural, so a name built by analogy with its
+                ' neighbour would not be found.
+                Me.columnAccGain = MyBase.Columns("AccGain")
+                Me.columnTranAmortAccre = MyBase.Columns("TranAmortAccre")
+                Me.columnAccAmortAccre = MyBase.Columns("AccAmortAccre")
+                Me.columnTranPreAcq = MyBase.Columns("TranPreAcq")
+                Me.columnAccPreAcq = MyBase.Columns("AccPreAcq")
+                Me.columnTranExpenses = MyBase.Columns("TranExpenses")
+                Me.columnAccExpenses = MyBase.Columns("AccExpenses")
+                Me.columnTranFXGnL = MyBase.Columns("TranFXGnL")
+                Me.columnAccFXGnL = MyBase.Columns("AccFXGnL")
+                Me.columnMarriedDeal = MyBase.Columns("MarriedDeal")
+                Me.columnBrokerageFee = MyBase.Columns("BrokerageFee")
+                Me.columnClearingFee = MyBase.Columns("ClearingFee")
+                Me.columnStampDuty = MyBase.Columns("StampDuty")
+                Me.columnOtherFee = MyBase.Columns("OtherFee")
+                Me.columnVAT = MyBase.Columns("VAT")
+                Me.columnGSTRevCharge = MyBase.Columns("GSTRevCharge")
+                Me.columnCustodianFeeCC = MyBase.Columns("CustodianFeeCC")
+                Me.columnCustodianFeeFC = MyBase.Columns("CustodianFeeFC")
+                Me.columnCustodianCode = MyBase.Columns("CustodianCode")
+                Me.columnCustDebitGL = MyBase.Columns("CustDebitGL")
+                Me.columnCustCreditGL = MyBase.Columns("CustCreditGL")
+                Me.columnCustSettleID = MyBase.Columns("CustSettleID")
+                Me.columnCustCurrency = MyBase.Columns("CustCurrency")
+                Me.columnSettFlag = MyBase.Columns("SettFlag")
+                Me.columnqMasterID = MyBase.Columns("qMasterID")
+                Me.columnqEvtDeclareID = MyBase.Columns("qEvtDeclareID")
+                Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+                Me.columnCapProcDate = MyBase.Columns("CapProcDate")
+                Me.columnProcessDate = MyBase.Columns("ProcessDate")
+                Me.columnCrossTrade = MyBase.Columns("CrossTrade")
+                Me.columnContraTrade = MyBase.Columns("ContraTrade")
+                Me.columnLCD = MyBase.Columns("LCD")
+                Me.columnNCD = MyBase.Columns("NCD")
+                Me.columnParcelID = MyBase.Columns("ParcelID")
+                Me.columnCshRollOverFlag = MyBase.Columns("CshRollOverFlag")
+                Me.columnShortSellStatus = MyBase.Columns("ShortSellStatus")
+                Me.columnDealerKeyInDate = MyBase.Columns("DealerKeyInDate")
+                Me.columnDealerKeyInBy = MyBase.Columns("DealerKeyInBy")
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,531 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.ComponentModel
+Imports System.Xml.Serialization
+
+Namespace RS_OmgeoAdapter
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        
+        ''' <summary>
+        ''' Adds one complete row and returns it. The parameters map one to one onto the columns and
+        ''' none is optional, so every column must be supplied, including the nullable and read-only
+        ''' ones.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow( _
+                    ByVal qMasterFlag As Integer,  _
+                    ByVal HistoryDate As Date,  _
+                    ByVal qMasterID As String,  _
+                    ByVal qProductType As String,  _
+                    ByVal PurchaseDate As Date,  _
+                    ByVal MarketValueDate As Date,  _
+                    ByVal MaturityDate As Date,  _
+                    ByVal qFundCode As String,  _
+                    ByVal qStockCode As String,  _
+                    ByVal ParcelID As String,  _
+                    ByVal UnitFaceValue As Decimal,  _
+                    ByVal CostSC As Decimal,  _
+                    ByVal CostFC As Decimal,  _
+                    ByVal DevCostFC As Decimal,  _
+                    ByVal Status As String,  _
+                    ByVal BookValue As Decimal,  _
+                    ByVal BookValue1Int As Decimal,  _
+                    ByVal MarketValueSC As Decimal,  _
+                    ByVal MarketValueFC As Decimal,  _
+                    ByVal RefMarketValueFC As Decimal,  _
+                    ByVal LastMarketValue As Decimal,  _
+                    ByVal ExchgRate As Double,  _
+                    ByVal UnrealisedGainsStock As Decimal,  _
+                    ByVal DRGainsStock As String,  _
+                    ByVal CRGainsStock As String,  _
+                    ByVal UnrealisedGainsExchg As Decimal,  _
+                    ByVal DRGainsExchg As String,  _
+                    ByVal CRGainsExchg As String,  _
+                    ByVal ValGains As Decimal,  _
+                    ByVal CheckValReturn As Double,  _
+                    ByVal Ratio As Double,  _
+                    ByVal PriceCurr As Double,  _
+                    ByVal PurchaseYTM As Double,  _
+                    ByVal ValueYTM As Double,  _
+                    ByVal AccruedInterest As Decimal,  _
+                    ByVal DRAccruedInt As String,  _
+                    ByVal CRAccruedInt As String,  _
+                    ByVal AmortAccreation As Decimal,  _
+                    ByVal DRAmortAccre As String,  _
+                    ByVal CRAmortAccre As String,  _
+                    ByVal Diminution As Decimal,  _
+                    ByVal DRDiminution As String,  _
+                    ByVal CRDiminution As String,  _
+                    ByVal qBankAccNo As String,  _
+                    ByVal qIntSector As Short,  _
+                    ByVal qRank As Double,  _
+                    ByVal Board As String,  _
+                    ByVal CloseCycle As Integer,  _
+                    ByVal LCD As Date,  _
+                    ByVal NCD As Date,  _
+                    ByVal BndCalc_c As Double,  _
+                    ByVal ExFaceValue As Decimal,  _
+                    ByVal ExPreAcq As Decimal,  _
+                    ByVal ExPreAcqSC As Decimal,  _
+                    ByVal PreAcqSC As Decimal,  _
+                    ByVal TestValue As Decimal,  _
+                    ByVal vaHedgeTagKey As String,  _
+                    ByVal iMultiEvtFlag As Integer,  _
+                    ByVal fPriceMultiple As Double,  _
+                    ByVal fRefPrice As Double,  _
+                    ByVal iDelta As Short,  _
+                    ByVal ValFlag As Integer,  _
+                    ByVal Duration As Double,  _
+                    ByVal MaturityProfit As Decimal,  _
+                    ByVal StockCurrency As String,  _
+                    ByVal qCPCode As String,  _
+                    ByVal qCurrencyPair As String,  _
+                    ByVal qDerType As String,  _
+                    ByVal FixingPrice As Double,  _
+                    ByVal iCalcMethod As Short,  _
+                    ByVal ValCode As String,  _
+                    ByVal ReferenceNo As String,  _
+                    ByVal qVoucherID As String) As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+            Dim rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow = CType(Me.NewRow,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+            ' The values must stay in the same order as the columns are added in InitClass,
+            ' because ItemArray assigns by position, not by name. The first value goes to
+            ' qMasterFlag, the second to HistoryDate, and so on through qVoucherID, 73 in all. A
+            ' parameter inserted here without moving its column in InitClass shifts every later
+            ' value one column along. The result is either a conversion error or a converted value
+            ' stored in the wrong column. A String argument passed as Nothing makes ItemArray use
+            ' the column default, which is DBNull, so it fails on Add for any column with
+            ' AllowDBNull false.
+            Dim columnValuesArray() As Object = New Object() {qMasterFlag, HistoryDate, qMasterID, qProductType, PurchaseDate, MarketValueDate, MaturityDate, qFundCode, qStockCode, ParcelID, UnitFaceValue, CostSC, CostFC, DevCostFC, Status, BookValue, BookValue1Int, MarketValueSC, MarketValueFC, RefMarketValueFC, LastMarketValue, ExchgRate, UnrealisedGainsStock, DRGainsStock, CRGainsStock, UnrealisedGainsExchg, DRGainsExchg, CRGainsExchg, ValGains, CheckValReturn, Ratio, PriceCurr, PurchaseYTM, ValueYTM, AccruedInterest, DRAccruedInt, CRAccruedInt, AmortAccreation, DRAmortAccre, CRAmortAccre, Diminution, DRDiminution, CRDiminution, qBankAccNo, qIntSector, qRank, Board, CloseCycle, LCD, NCD, BndCalc_c, ExFaceValue, ExPreAcq, ExPreAcqSC, PreAcqSC, TestValue, vaHedgeTagKey, iMultiEvtFlag, fPriceMultiple, fRefPrice, iDelta, ValFlag, Duration, MaturityProfit, StockCurrency, qCPCode, qCurrencyPair, qDerType, FixingPrice, iCalcMethod, ValCode, ReferenceNo, qVoucherID}
+            ' The values go onto the detached row before it joins the table, so Rows.Add checks
+            ' the null and key rules against a complete row. An array with more values than the
+            ' table has columns throws ArgumentException.
+            rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow.ItemArray = columnValuesArray
+            ' Rows.Add throws ConstraintException when another row already has the same
+            ' qMasterFlag, HistoryDate and qMasterID while constraints are enforced. It throws
+            ' NoNullAllowedException when a required column holds DBNull. On either failure the
+            ' row stays out of the table and nothing is returned.
+            Me.Rows.Add(rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+            Return rowpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function FindByqMasterFlagHistoryDateqMasterID(ByVal qMasterFlag As Integer, ByVal HistoryDate As Date, ByVal qMasterID As String) As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+            ' Key values must be given in key-column order, qMasterFlag, HistoryDate, qMasterID,
+            ' matching the constraint built in InitClass. HistoryDate must match exactly,
+            ' including any time part, since Date values compare by ticks. Returns Nothing when no
+            ' row matches.
+            Return CType(Me.Rows.Find(New Object() {qMasterFlag, HistoryDate, qMasterID}),pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' MyBase.Clone copies the schema and constraints but no rows. It builds the copy
+            ' through CreateInstance, which is why the cast to this type succeeds.
+            Dim cln As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable = CType(MyBase.Clone,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable)
+            ' InitVars rebinds the clone's typed column fields to the clone's own Columns. This
+            ' makes typed accessors on the copy read the copy's columns and not this table's.
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            ' Overriding CreateInstance makes base operations that build a new table of the same
+            ' kind, such as Clone and Copy, return this typed class. Without it the cast in Clone
+            ' would throw InvalidCastException.
+            Return New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable()
+        End Function
+        
+        ''' <summary>
+        ''' Binds each typed column field by name. Columns(name) returns Nothing for a name that is
+        ''' not present. A name here that differs from the one used in InitClass therefore leaves
+        ''' that field Nothing, with no error until the field is used.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnqMasterFlag = MyBase.Columns("qMasterFlag")
+            Me.columnHistoryDate = MyBase.Columns("HistoryDate")
+            Me.columnqMasterID = MyBase.Columns("qMasterID")
+            Me.columnqProductType = MyBase.Columns("qProductType")
+            Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+            Me.columnMarketValueDate = MyBase.Columns("MarketValueDate")
+            Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+            Me.columnqFundCode = MyBase.Columns("qFundCode")
+            Me.columnqStockCode = MyBase.Columns("qStockCode")
+            Me.columnParcelID = MyBase.Columns("ParcelID")
+            Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+            Me.columnCostSC = MyBase.Columns("CostSC")
+            Me.columnCostFC = MyBase.Columns("CostFC")
+            Me.columnDevCostFC = MyBase.Columns("DevCostFC")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnBookValue = MyBase.Columns("BookValue")
+            Me.columnBookValue1Int = MyBase.Columns("BookValue1Int")
+            Me.columnMarketValueSC = MyBase.Columns("MarketValueSC")
+            Me.columnMarketValueFC = MyBase.Columns("MarketValueFC")
+            Me.columnRefMarketValueFC = MyBase.Columns("RefMarketValueFC")
+            Me.columnLastMarketValue = MyBase.Columns("LastMarketValue")
+            Me.columnExchgRate = MyBase.Columns("ExchgRate")
+            Me.columnUnrealisedGainsStock = MyBase.Columns("UnrealisedGainsStock")
+            Me.columnDRGainsStock = MyBase.Columns("DRGainsStock")
+            Me.columnCRGainsStock = MyBase.Columns("CRGainsStock")
+            Me.columnUnrealisedGainsExchg = MyBase.Columns("UnrealisedGainsExchg")
+            Me.columnDRGainsExchg = MyBase.Columns("DRGainsExchg")
+            Me.columnCRGainsExchg = MyBase.Columns("CRGainsExchg")
+            Me.columnValGains = MyBase.Columns("ValGains")
+            Me.columnCheckValReturn = MyBase.Columns("CheckValReturn")
+            Me.columnRatio = MyBase.Columns("Ratio")
+            Me.columnPriceCurr = MyBase.Columns("PriceCurr")
+            Me.columnPurchaseYTM = MyBase.Columns("PurchaseYTM")
+            Me.columnValueYTM = MyBase.Columns("ValueYTM")
+            Me.columnAccruedInterest = MyBase.Columns("AccruedInterest")
+            Me.columnDRAccruedInt = MyBase.Columns("DRAccruedInt")
+            Me.columnCRAccruedInt = MyBase.Columns("CRAccruedInt")
+            Me.columnAmortAccreation = MyBase.Columns("AmortAccreation")
+            Me.columnDRAmortAccre = MyBase.Columns("DRAmortAccre")
+            Me.columnCRAmortAccre = MyBase.Columns("CRAmortAccre")
+            Me.columnDiminution = MyBase.Columns("Diminution")
+            Me.columnDRDiminution = MyBase.Columns("DRDiminution")
+            Me.columnCRDiminution = MyBase.Columns("CRDiminution")
+            Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+            Me.columnqIntSector = MyBase.Columns("qIntSector")
+            Me.columnqRank = MyBase.Columns("qRank")
+            Me.columnBoard = MyBase.Columns("Board")
+            Me.columnCloseCycle = MyBase.Columns("CloseCycle")
+            Me.columnLCD = MyBase.Columns("LCD")
+            Me.columnNCD = MyBase.Columns("NCD")
+            Me.columnBndCalc_c = MyBase.Columns("BndCalc_c")
+            Me.columnExFaceValue = MyBase.Columns("ExFaceValue")
+            Me.columnExPreAcq = MyBase.Columns("ExPreAcq")
+            Me.columnExPreAcqSC = MyBase.Columns("ExPreAcqSC")
+            Me.columnPreAcqSC = MyBase.Columns("PreAcqSC")
+            Me.columnTestValue = MyBase.Columns("TestValue")
+            Me.columnvaHedgeTagKey = MyBase.Columns("vaHedgeTagKey")
+            Me.columniMultiEvtFlag = MyBase.Columns("iMultiEvtFlag")
+            Me.columnfPriceMultiple = MyBase.Columns("fPriceMultiple")
+            Me.columnfRefPrice = MyBase.Columns("fRefPrice")
+            Me.columniDelta = MyBase.Columns("iDelta")
+            Me.columnValFlag = MyBase.Columns("ValFlag")
+            Me.columnDuration = MyBase.Columns("Duration")
+            Me.columnMaturityProfit = MyBase.Columns("MaturityProfit")
+            Me.columnStockCurrency = MyBase.Columns("StockCurrency")
+            Me.columnqCPCode = MyBase.Columns("qCPCode")
+            Me.columnqCurrencyPair = MyBase.Columns("qCurrencyPair")
+            Me.columnqDerType = MyBase.Columns("qDerType")
+            Me.columnFixingPrice = MyBase.Columns("FixingPrice")
+            Me.columniCalcMethod = MyBase.Columns("iCalcMethod")
+            Me.columnValCode = MyBase.Columns("ValCode")
+            Me.columnReferenceNo = MyBase.Columns("ReferenceNo")
+            Me.columnqVoucherID = MyBase.Columns("qVoucherID")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+            ' Defines the schema: 73 columns, whose order fixes the ItemArray positions used by
+            ' the Add method, then the composite key and the per-column rules. Columns whose
+            ' AllowDBNull is left at its default accept DBNull: AccruedInterest, AmortAccreation,
+            ' StockCurrency, qCPCode, qCurrencyPair, qDerType, FixingPrice, iCalcMethod, ValCode,
+            ' ReferenceNo and qVoucherID. Every other column must hold a value before its row is
+            ' added.
+            Me.columnqMasterFlag = New Global.System.Data.DataColumn("qMasterFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqMasterFlag)
+            Me.columnHistoryDate = New Global.System.Data.DataColumn("HistoryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHistoryDate)
+            Me.columnqMasterID = New Global.System.Data.DataColumn("qMasterID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqMasterID)
+            Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqProductType)
+            Me.columnPurchaseDate = New Global.System.Data.DataColumn("PurchaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseDate)
+            Me.columnMarketValueDate = New Global.System.Data.DataColumn("MarketValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueDate)
+            Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaturityDate)
+            Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFundCode)
+            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode)
+            Me.columnParcelID = New Global.System.Data.DataColumn("ParcelID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParcelID)
+            Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitFaceValue)
+            Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCostSC)
+            Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCostFC)
+            Me.columnDevCostFC = New Global.System.Data.DataColumn("DevCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDevCostFC)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.columnBookValue = New Global.System.Data.DataColumn("BookValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBookValue)
+            Me.columnBookValue1Int = New Global.System.Data.DataColumn("BookValue1Int", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBookValue1Int)
+            Me.columnMarketValueSC = New Global.System.Data.DataColumn("MarketValueSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueSC)
+            Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueFC)
+            Me.columnRefMarketValueFC = New Global.System.Data.DataColumn("RefMarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefMarketValueFC)
+            Me.columnLastMarketValue = New Global.System.Data.DataColumn("LastMarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastMarketValue)
+            Me.columnExchgRate = New Global.System.Data.DataColumn("ExchgRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExchgRate)
+            Me.columnUnrealisedGainsStock = New Global.System.Data.DataColumn("UnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnrealisedGainsStock)
+            Me.columnDRGainsStock = New Global.System.Data.DataColumn("DRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRGainsStock)
+            Me.columnCRGainsStock = New Global.System.Data.DataColumn("CRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRGainsStock)
+            Me.columnUnrealisedGainsExchg = New Global.System.Data.DataColumn("UnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnrealisedGainsExchg)
+            Me.columnDRGainsExchg = New Global.System.Data.DataColumn("DRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRGainsExchg)
+            Me.columnCRGainsExchg = New Global.System.Data.DataColumn("CRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRGainsExchg)
+            Me.columnValGains = New Global.System.Data.DataColumn("ValGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValGains)
+            Me.columnCheckValReturn = New Global.System.Data.DataColumn("CheckValReturn", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCheckValReturn)
+            Me.columnRatio = New Global.System.Data.DataColumn("Ratio", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRatio)
+            Me.columnPriceCurr = New Global.System.Data.DataColumn("PriceCurr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPriceCurr)
+            Me.columnPurchaseYTM = New Global.System.Data.DataColumn("PurchaseYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseYTM)
+            Me.columnValueYTM = New Global.System.Data.DataColumn("ValueYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValueYTM)
+            Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccruedInterest)
+            Me.columnDRAccruedInt = New Global.System.Data.DataColumn("DRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRAccruedInt)
+            Me.columnCRAccruedInt = New Global.System.Data.DataColumn("CRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRAccruedInt)
+            Me.columnAmortAccreation = New Global.System.Data.DataColumn("AmortAccreation", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmortAccreation)
+            Me.columnDRAmortAccre = New Global.System.Data.DataColumn("DRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRAmortAccre)
+            Me.columnCRAmortAccre = New Global.System.Data.DataColumn("CRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRAmortAccre)
+            Me.columnDiminution = New Global.System.Data.DataColumn("Diminution", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiminution)
+            Me.columnDRDiminution = New Global.System.Data.DataColumn("DRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRDiminution)
+            Me.columnCRDiminution = New Global.System.Data.DataColumn("CRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRDiminution)
+            Me.columnqBankAccNo = New Global.System.Data.DataColumn("qBankAccNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqBankAccNo)
+            Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqIntSector)
+            Me.columnqRank = New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqRank)
+            Me.columnBoard = New Global.System.Data.DataColumn("Board", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBoard)
+            Me.columnCloseCycle = New Global.System.Data.DataColumn("CloseCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCloseCycle)
+            Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLCD)
+            Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNCD)
+            Me.columnBndCalc_c = New Global.System.Data.DataColumn("BndCalc_c", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBndCalc_c)
+            Me.columnExFaceValue = New Global.System.Data.DataColumn("ExFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExFaceValue)
+            Me.columnExPreAcq = New Global.System.Data.DataColumn("ExPreAcq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExPreAcq)
+            Me.columnExPreAcqSC = New Global.System.Data.DataColumn("ExPreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExPreAcqSC)
+            Me.columnPreAcqSC = New Global.System.Data.DataColumn("PreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreAcqSC)
+            Me.columnTestValue = New Global.System.Data.DataColumn("TestValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTestValue)
+            Me.columnvaHedgeTagKey = New Global.System.Data.DataColumn("vaHedgeTagKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvaHedgeTagKey)
+            Me.columniMultiEvtFlag = New Global.System.Data.DataColumn("iMultiEvtFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniMultiEvtFlag)
+            Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfPriceMultiple)
+            Me.columnfRefPrice = New Global.System.Data.DataColumn("fRefPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfRefPrice)
+            Me.columniDelta = New Global.System.Data.DataColumn("iDelta", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniDelta)
+            Me.columnValFlag = New Global.System.Data.DataColumn("ValFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValFlag)
+            Me.columnDuration = New Global.System.Data.DataColumn("Duration", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDuration)
+            Me.columnMaturityProfit = New Global.System.Data.DataColumn("MaturityProfit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaturityProfit)
+            Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockCurrency)
+            Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCPCode)
+            Me.columnqCurrencyPair = New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCurrencyPair)
+            Me.columnqDerType = New Global.System.Data.DataColumn("qDerType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqDerType)
+            Me.columnFixingPrice = New Global.System.Data.DataColumn("FixingPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFixingPrice)
+            Me.columniCalcMethod = New Global.System.Data.DataColumn("iCalcMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniCalcMethod)
+            Me.columnValCode = New Global.System.Data.DataColumn("ValCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValCode)
+            Me.columnReferenceNo = New Global.System.Data.DataColumn("ReferenceNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReferenceNo)
+            Me.columnqVoucherID = New Global.System.Data.DataColumn("qVoucherID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqVoucherID)
+            ' The final True makes this unique constraint the table's primary key, which is what
+            ' lets Rows.Find work; without a key Find throws MissingPrimaryKeyException. The key
+            ' is composite, so two rows may share a qMasterID when qMasterFlag or HistoryDate
+            ' differs: (1, d, "X") and (2, d, "X") can coexist, but a second (1, d, "X") cannot.
+            ' String comparison of qMasterID follows the table's CaseSensitive setting.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqMasterFlag, Me.columnHistoryDate, Me.columnqMasterID}, true))
+            Me.columnqMasterFlag.AllowDBNull = false
+            Me.columnHistoryDate.AllowDBNull = false
+            Me.columnqMasterID.AllowDBNull = false
+            ' MaxLength applies to string columns, and a longer value is rejected with an
+            ' exception. Limits here range from 1 for Status to 100 for qMasterID and qVoucherID.
+            ' A four-character qProductType, for example, fails against its limit of 3.
+            Me.columnqMasterID.MaxLength = 100
+            Me.columnqProductType.AllowDBNull = false
+            Me.columnqProductType.MaxLength = 3
+            Me.columnPurchaseDate.AllowDBNull = false
+            Me.columnMarketValueDate.AllowDBNull = false
+            Me.columnMaturityDate.AllowDBNull = false
+            Me.columnqFundCode.AllowDBNull = false
+            Me.columnqFundCode.MaxLength = 15
+            Me.columnqStockCode.AllowDBNull = false
+            Me.columnqStockCode.MaxLength = 50
+            Me.columnParcelID.AllowDBNull = false
+            Me.columnParcelID.MaxLength = 50
+            Me.columnUnitFaceValue.AllowDBNull = false
+            Me.columnCostSC.AllowDBNull = false
+            Me.columnCostFC.AllowDBNull = false
+            Me.columnDevCostFC.AllowDBNull = false
+            Me.columnStatus.AllowDBNull = false
+            Me.columnStatus.MaxLength = 1
+            Me.columnBookValue.AllowDBNull = false
+            Me.columnBookValue1Int.AllowDBNull = false
+            Me.columnMarketValueSC.AllowDBNull = false
+            Me.columnMarketValueFC.AllowDBNull = false
+            Me.columnRefMarketValueFC.AllowDBNull = false
+            Me.columnLastMarketValue.AllowDBNull = false
+            Me.columnExchgRate.AllowDBNull = false
+            Me.columnUnrealisedGainsStock.AllowDBNull = false
+            Me.columnDRGainsStock.AllowDBNull = false
+            Me.columnDRGainsStock.MaxLength = 30
+            Me.columnCRGainsStock.AllowDBNull = false
+            Me.columnCRGainsStock.MaxLength = 30
+            Me.columnUnrealisedGainsExchg.AllowDBNull = false
+            Me.columnDRGainsExchg.AllowDBNull = false
+            Me.columnDRGainsExchg.MaxLength = 30
+            Me.columnCRGainsExchg.AllowDBNull = false
+            Me.columnCRGainsExchg.MaxLength = 30
+            Me.columnValGains.AllowDBNull = false
+            Me.columnCheckValReturn.AllowDBNull = false
+            Me.columnRatio.AllowDBNull = false
+            Me.columnPriceCurr.AllowDBNull = false
+            Me.columnPurchaseYTM.AllowDBNull = false
+            Me.columnValueYTM.AllowDBNull = false
+            Me.columnDRAccruedInt.AllowDBNull = false
+            Me.columnDRAccruedInt.MaxLength = 30
+            Me.columnCRAccruedInt.AllowDBNull = false
+            Me.columnCRAccruedInt.MaxLength = 30
+            Me.columnDRAmortAccre.AllowDBNull = false
+            Me.columnDRAmortAccre.MaxLength = 30
+            Me.columnCRAmortAccre.AllowDBNull = false
+            Me.columnCRAmortAccre.MaxLength = 30
+            Me.columnDiminution.AllowDBNull = false
+            Me.columnDRDiminution.AllowDBNull = false
+            Me.columnDRDiminution.MaxLength = 30
+            Me.columnCRDiminution.AllowDBNull = false
+            Me.columnCRDiminution.MaxLength = 30
+            Me.columnqBankAccNo.AllowDBNull = false
+            Me.columnqBankAccNo.MaxLength = 20
+            Me.columnqIntSector.AllowDBNull = false
+            Me.columnqRank.AllowDBNull = false
+            Me.columnBoard.AllowDBNull = false
+            Me.columnBoard.MaxLength = 2
+            Me.columnCloseCycle.AllowDBNull = false
+            Me.columnLCD.AllowDBNull = false
+            Me.columnNCD.AllowDBNull = false
+            Me.columnBndCalc_c.AllowDBNull = false
+            Me.columnExFaceValue.AllowDBNull = false
+            Me.columnExPreAcq.AllowDBNull = false
+            Me.columnExPreAcqSC.AllowDBNull = false
+            Me.columnPreAcqSC.AllowDBNull = false
+            Me.columnTestValue.AllowDBNull = false
+            Me.columnvaHedgeTagKey.AllowDBNull = false
+            Me.columnvaHedgeTagKey.MaxLength = 30
+            Me.columniMultiEvtFlag.AllowDBNull = false
+            Me.columnfPriceMultiple.AllowDBNull = false
+            Me.columnfRefPrice.AllowDBNull = false
+            Me.columniDelta.AllowDBNull = false
+            Me.columnValFlag.AllowDBNull = false
+            Me.columnDuration.AllowDBNull = false
+            Me.columnMaturityProfit.AllowDBNull = false
+            Me.columnStockCurrency.MaxLength = 3
+            Me.columnqCPCode.MaxLength = 20
+            ' A ReadOnly column takes its value while the row is first filled. Once the row is in
+            ' the table, assigning to it throws ReadOnlyException. The same applies to
+            ' FixingPrice, ValCode, ReferenceNo and qVoucherID below.
+            Me.columnqCurrencyPair.ReadOnly = true
+            Me.columnqCurrencyPair.MaxLength = 7
+            Me.columnqDerType.MaxLength = 3
+            Me.columnFixingPrice.ReadOnly = true
+            Me.columnValCode.ReadOnly = true
+            Me.columnValCode.MaxLength = 50
+            Me.columnReferenceNo.ReadOnly = true
+            Me.columnReferenceNo.MaxLength = 20
+            Me.columnqVoucherID.ReadOnly = true
+            Me.columnqVoucherID.MaxLength = 100
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow() As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+            ' The returned row is detached: it is not in Rows and cannot be found until Rows.Add.
+            ' Columns with no default hold DBNull, so every non-null column has to be filled
+            ' before the add to avoid NoNullAllowedException.
+            Return CType(Me.NewRow,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' Every row this table creates, through NewRow or while rows are loaded, is of the
+            ' typed class. The casts in the Add, New, Find and RowChanged code rely on this.
+            Return New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            ' The base uses this type when it builds arrays of rows, so those arrays can be cast
+            ' to the typed row class.
+            Return GetType(pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            ' MyBase.OnRowChanged runs first, so handlers on the general RowChanged event see the
+            ' change before handlers of the typed event. The cast of e.Row cannot fail because
+            ' NewRowFromBuilder creates only typed rows.
+            RaiseEvent pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRowChanged(Me, New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow), e.Action))
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,522 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RS_QUAMEFEN
+Partial Public Class DsProAgyBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class _AgentAttributeCodeCalsavoDataTable
+        Inherits Global.System.Data.TypedTableBase(Of _AgentAttributeCodeCalsavoRow)
+
+        Private columnAgentAttributeCode As Global.System.Data.DataColumn
+
+        Private columnAttributeCodeType As Global.System.Data.DataColumn
+
+        Private columnDescription As Global.System.Data.DataColumn
+
+        Private columnKeyInBy As Global.System.Data.DataColumn
+
+        Private columnKeyInDate As Global.System.Data.DataColumn
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Event _AgentAttributeCodeCalsavoRowChanged As _AgentAttributeCodeCalsavoRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Event _AgentAttributeCodeCalsavoRowDeleting As _AgentAttributeCodeCalsavoRowChangeEventHandler
+
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Event _AgentAttributeCodeCalsavoRowDeleted As _AgentAttributeCodeCalsavoRowChangeEventHandler
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Overloads Sub Add_AgentAttributeCodeCalsavoRow(ByVal row As _AgentAttributeCodeCalsavoRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Overloads Function Add_AgentAttributeCodeCalsavoRow(ByVal AgentAttributeCode As String, ByVal AttributeCodeType As String, ByVal Description As String, ByVal KeyInBy As String, ByVal KeyInDate As Date) As _AgentAttributeCodeCalsavoRow
+            Dim row_AgentAttributeCodeCalsavoRow As _AgentAttributeCodeCalsavoRow = CType(Me.NewRow, _AgentAttributeCodeCalsavoRow)
+
+            Dim columnValuesArray() As Object = New Object() {AgentAttributeCode, AttributeCodeType, Description, KeyInBy, KeyInDate}
+            row_AgentAttributeCodeCalsavoRow.ItemArray = columnValuesArray
+            Me.Rows.Add(row_AgentAttributeCodeCalsavoRow)
+            Return row_AgentAttributeCodeCalsavoRow
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Function FindByAgentAttributeCode(ByVal AgentAttributeCode As String) As _AgentAttributeCodeCalsavoRow
+            Return CType(Me.Rows.Find(New Object() {AgentAttributeCode}), _AgentAttributeCodeCalsavoRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As _AgentAttributeCodeCalsavoDataTable = CType(MyBase.Clone, _AgentAttributeCodeCalsavoDataTable)
+            cln.InitVars()
+            Return cln
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New _AgentAttributeCodeCalsavoDataTable()
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Friend Sub InitVars()
+            Me.columnAgentAttributeCode = MyBase.Columns("AgentAttributeCode")
+            Me.columnAttributeCodeType = MyBase.Columns("AttributeCodeType")
+            Me.columnDescription = MyBase.Columns("Description")
+            Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+            Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Private Sub InitClass()
+            Me.columnAgentAttributeCode = New Global.System.Data.DataColumn("AgentAttributeCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAgentAttributeCode)
+            Me.columnAttributeCodeType = New Global.System.Data.DataColumn("AttributeCodeType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAttributeCodeType)
+            Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescription)
+            Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyInBy)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyInDate)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAgentAttributeCode}, True))
+            Me.columnAgentAttributeCode.AllowDBNull = False
+            Me.columnAgentAttributeCode.Unique = True
+            Me.columnAgentAttributeCode.MaxLength = 15
+            Me.columnAttributeCodeType.AllowDBNull = False
+            Me.columnAttributeCodeType.MaxLength = 10
+            Me.columnDescription.AllowDBNull = False
+            Me.columnDescription.MaxLength = 500
+            Me.columnKeyInBy.AllowDBNull = False
+            Me.columnKeyInBy.MaxLength = 50
+            Me.columnKeyInDate.AllowDBNull = False
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Function New_AgentAttributeCodeCalsavoRow() As _AgentAttributeCodeCalsavoRow
+            Return CType(Me.NewRow, _AgentAttributeCodeCalsavoRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New _AgentAttributeCodeCalsavoRow(builder)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(_AgentAttributeCodeCalsavoRow)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me._AgentAttributeCodeCalsavoRowChangedEvent) Is Nothing) Then
+                RaiseEvent _AgentAttributeCodeCalsavoRowChanged(Me, New _AgentAttributeCodeCalsavoRowChangeEvent(CType(e.Row, _AgentAttributeCodeCalsavoRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me._AgentAttributeCodeCalsavoRowChangingEvent) Is Nothing) Then
+                RaiseEvent _AgentAttributeCodeCalsavoRowChanging(Me, New _AgentAttributeCodeCalsavoRowChangeEvent(CType(e.Row, _AgentAttributeCodeCalsavoRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me._AgentAttributeCodeCalsavoRowDeletedEvent) Is Nothing) Then
+                RaiseEvent _AgentAttributeCodeCalsavoRowDeleted(Me, New _AgentAttributeCodeCalsavoRowChangeEvent(CType(e.Row, _AgentAttributeCodeCalsavoRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me._AgentAttributeCodeCalsavoRowDeletingEvent) Is Nothing) Then
+                RaiseEvent _AgentAttributeCodeCalsavoRowDeleting(Me, New _AgentAttributeCodeCalsavoRowChangeEvent(CType(e.Row, _AgentAttributeCodeCalsavoRow), e.Action))
+            End If
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Sub Remove_AgentAttributeCodeCalsavoRow(ByVal row As _AgentAttributeCodeCalsavoRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DsProAgyBo = New DsProAgyBo()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "_AgentAttributeCodeCalsavoDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current, Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+
+                            Do While ((s1.Position <> s1.Length) _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+
+
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close()
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close()
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(), Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>
+    Partial Public Class spGetAgentListingDataTable
+        Inherits Global.System.Data.TypedTableBase(Of spGetAgentListingRow)
+
+        Private columnqAgentCode As Global.System.Data.DataColumn
+
+        Private columnAgentName As Global.System.Data.DataColumn
+
+        Private columnqAgentComCategory As Global.System.Data.DataColumn
+
+        Private columnqAgentType As Global.System.Data.DataColumn
+
+        Private columnqAgencyCode As Global.System.Data.DataColumn
+
+        Private columnAgencyName As Global.System.Data.DataColumn
+
+        Private columnStartDate As Global.System.Data.DataColumn
+
+        Private columnStatus As Global.System.Data.DataColumn
+
+        Private columnIncorporationNo As Global.System.Data.DataColumn
+
+        Private columnContactPerson As Global.System.Data.DataColumn
+
+        Private columnDesignation As Global.System.Data.DataColumn
+
+        Private columnICNumber As Global.System.Data.DataColumn
+
+        Private columnTel As Global.System.Data.DataColumn
+
+        Private columnMobile As Global.System.Data.DataColumn
+
+        Private columnEmail As Global.System.Data.DataColumn
+
+        Private columnSecContactPerson As Global.System.Data.DataColumn
+
+        Private columnSecDesignation As Global.System.Data.DataColumn
+
+        Private columnSecICNumber As Global.System.Data.DataColumn
+
+        Private columnSecMobile As Global.System.Data.DataColumn
+
+        Private columnSecEmail As Global.System.Data.DataColumn
+
+        Private columnAddress As Global.System.Data.DataColumn
+
+        Private columnMailAddress As Global.System.Data.DataColumn
+
+        Private columnRecruiter As Global.System.Data.DataColumn
+
+        Private columnUpline As Global.System.Data.DataColumn
+
+        Private columnRank As Global.System.Data.DataColumn
+
+        Private columnTrailerFlag As Global.System.Data.DataColumn
+
+        Private columnBankAccount1 As Global.System.Data.DataColumn
+
+        Private columnBankAccount2 As Global.System.Data.DataColumn
+
+        Private columnGSTRegNo As Global.System.Data.DataColumn
+
+        Private columnGSTRegDate As Global.System.Data.DataColumn
+
+        Private columnCrSettlementLag As Global.System.Data.DataColumn
+
+        Private columnSubAgentType As Global.System.Data.DataColumn
+
+        Private columnqCompanyID As Global.System.Data.DataColumn
+
+        Private columnKeyInBy As Global.System.Data.DataColumn
+
+        Private columnKeyInDate As Global.System.Data.DataColumn
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public Sub New()
+            MyBase.New()
+            Me.TableName = "spGetAgentListing"
+            Me.BeginInit()
+            Me.InitClass()
+            Me.EndInit()
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New()
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars()
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property qAgentCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqAgentCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property AgentNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAgentName
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property qAgentComCategoryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqAgentComCategory
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property qAgentTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqAgentType
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property qAgencyCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqAgencyCode
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property AgencyNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAgencyName
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property StartDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStartDate
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property IncorporationNoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIncorporationNo
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property ContactPersonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContactPerson
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property DesignationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDesignation
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property ICNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnICNumber
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property TelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTel
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property MobileColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMobile
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property EmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmail
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property SecContactPersonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecContactPerson
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property SecDesignationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecDesignation
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property SecICNumberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecICNumber
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property SecMobileColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecMobile
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property SecEmailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSecEmail
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property AddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAddress
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property MailAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMailAddress
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property RecruiterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRecruiter
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property UplineColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUpline
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property RankColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRank
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property TrailerFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrailerFlag
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property BankAccount1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankAccount1
+            End Get
+        End Property
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
+        Public ReadOnly Property BankAccount2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankAccount2
+            End Get
+        End Property
+
+    End Class
+
+End Class
+End Namespace

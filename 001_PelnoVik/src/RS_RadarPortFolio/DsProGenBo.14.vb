@@ -1,0 +1,544 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Data
+Imports System.Runtime.Serialization
+Imports System.Xml
+
+
+Namespace RS_RadarPortFolio
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pvLorvoVexPositionMstExtHstDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstExtHstRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            ' Columns are added in this order, which fixes their ordinal positions; code that
+            ' fills rows from object arrays depends on that order. The third argument is the
+            ' column expression, and Nothing makes it a stored column rather than a computed one.
+            Me.columnqMasterFlag = New Global.System.Data.DataColumn("qMasterFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqMasterFlag)
+            Me.columnHistoryDate = New Global.System.Data.DataColumn("HistoryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHistoryDate)
+            Me.columnqMasterID = New Global.System.Data.DataColumn("qMasterID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqMasterID)
+            Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqProductType)
+            Me.columnPurchaseDate = New Global.System.Data.DataColumn("PurchaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseDate)
+            Me.columnMarketValueDate = New Global.System.Data.DataColumn("MarketValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueDate)
+            Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaturityDate)
+            Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFundCode)
+            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode)
+            Me.columnParcelID = New Global.System.Data.DataColumn("ParcelID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnParcelID)
+            Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitFaceValue)
+            Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCostSC)
+            Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCostFC)
+            Me.columnDevCostFC = New Global.System.Data.DataColumn("DevCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDevCostFC)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStatus)
+            Me.columnBookValue = New Global.System.Data.DataColumn("BookValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBookValue)
+            Me.columnBookValue1Int = New Global.System.Data.DataColumn("BookValue1Int", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBookValue1Int)
+            Me.columnMarketValueSC = New Global.System.Data.DataColumn("MarketValueSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueSC)
+            Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketValueFC)
+            Me.columnRefMarketValueFC = New Global.System.Data.DataColumn("RefMarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRefMarketValueFC)
+            Me.columnLastMarketValue = New Global.System.Data.DataColumn("LastMarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLastMarketValue)
+            ' Rates, ratios, prices, yields and duration are Double, while money amounts are
+            ' Decimal. Arithmetic that mixes the two yields Double and loses Decimal's exact
+            ' scale.
+            Me.columnExchgRate = New Global.System.Data.DataColumn("ExchgRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExchgRate)
+            Me.columnUnrealisedGainsStock = New Global.System.Data.DataColumn("UnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnrealisedGainsStock)
+            Me.columnDRGainsStock = New Global.System.Data.DataColumn("DRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRGainsStock)
+            Me.columnCRGainsStock = New Global.System.Data.DataColumn("CRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRGainsStock)
+            Me.columnUnrealisedGainsExchg = New Global.System.Data.DataColumn("UnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnrealisedGainsExchg)
+            Me.columnDRGainsExchg = New Global.System.Data.DataColumn("DRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRGainsExchg)
+            Me.columnCRGainsExchg = New Global.System.Data.DataColumn("CRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRGainsExchg)
+            Me.columnTIncome = New Global.System.Data.DataColumn("TIncome", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTIncome)
+            Me.columnTRealisedGain = New Global.System.Data.DataColumn("TRealisedGain", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTRealisedGain)
+            Me.columnTRealisedGainFX = New Global.System.Data.DataColumn("TRealisedGainFX", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTRealisedGainFX)
+            Me.columnTUnrealisedGainsStock = New Global.System.Data.DataColumn("TUnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTUnrealisedGainsStock)
+            Me.columnTUnrealisedGainsExchg = New Global.System.Data.DataColumn("TUnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTUnrealisedGainsExchg)
+            Me.columnValGains = New Global.System.Data.DataColumn("ValGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValGains)
+            Me.columnCheckValReturn = New Global.System.Data.DataColumn("CheckValReturn", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCheckValReturn)
+            Me.columnRatio = New Global.System.Data.DataColumn("Ratio", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRatio)
+            Me.columnPriceCurr = New Global.System.Data.DataColumn("PriceCurr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPriceCurr)
+            Me.columnPurchaseYTM = New Global.System.Data.DataColumn("PurchaseYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseYTM)
+            Me.columnValueYTM = New Global.System.Data.DataColumn("ValueYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValueYTM)
+            Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAccruedInterest)
+            Me.columnDRAccruedInt = New Global.System.Data.DataColumn("DRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRAccruedInt)
+            Me.columnCRAccruedInt = New Global.System.Data.DataColumn("CRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRAccruedInt)
+            Me.columnAmortAccreation = New Global.System.Data.DataColumn("AmortAccreation", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmortAccreation)
+            Me.columnDRAmortAccre = New Global.System.Data.DataColumn("DRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRAmortAccre)
+            Me.columnCRAmortAccre = New Global.System.Data.DataColumn("CRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRAmortAccre)
+            Me.columnDiminution = New Global.System.Data.DataColumn("Diminution", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiminution)
+            Me.columnDRDiminution = New Global.System.Data.DataColumn("DRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDRDiminution)
+            Me.columnCRDiminution = New Global.System.Data.DataColumn("CRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCRDiminution)
+            Me.columnqBankAccNo = New Global.System.Data.DataColumn("qBankAccNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqBankAccNo)
+            ' qIntSector and iDelta are Short, so only values from -32768 to 32767 can be stored.
+            Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqIntSector)
+            Me.columnqRank = New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqRank)
+            Me.columnBoard = New Global.System.Data.DataColumn("Board", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBoard)
+            Me.columnCloseCycle = New Global.System.Data.DataColumn("CloseCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCloseCycle)
+            Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLCD)
+            Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNCD)
+            Me.columnBndCalc_c = New Global.System.Data.DataColumn("BndCalc_c", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBndCalc_c)
+            Me.columnExFaceValue = New Global.System.Data.DataColumn("ExFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExFaceValue)
+            Me.columnExPreAcq = New Global.System.Data.DataColumn("ExPreAcq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExPreAcq)
+            Me.columnExPreAcqSC = New Global.System.Data.DataColumn("ExPreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExPreAcqSC)
+            Me.columnPreAcqSC = New Global.System.Data.DataColumn("PreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreAcqSC)
+            Me.columnTestValue = New Global.System.Data.DataColumn("TestValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTestValue)
+            Me.columnvaHedgeTagKey = New Global.System.Data.DataColumn("vaHedgeTagKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvaHedgeTagKey)
+            Me.columniMultiEvtFlag = New Global.System.Data.DataColumn("iMultiEvtFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniMultiEvtFlag)
+            Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfPriceMultiple)
+            Me.columnfRefPrice = New Global.System.Data.DataColumn("fRefPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnfRefPrice)
+            Me.columniDelta = New Global.System.Data.DataColumn("iDelta", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columniDelta)
+            Me.columnValFlag = New Global.System.Data.DataColumn("ValFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValFlag)
+            Me.columnDuration = New Global.System.Data.DataColumn("Duration", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDuration)
+            Me.columnMaturityProfit = New Global.System.Data.DataColumn("MaturityProfit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaturityProfit)
+            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyInDate)
+            Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKeyInBy)
+            Me.columnqLoanAccCode = New Global.System.Data.DataColumn("qLoanAccCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqLoanAccCode)
+            Me.columnIntEarned = New Global.System.Data.DataColumn("IntEarned", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIntEarned)
+            Me.columnIntPaid = New Global.System.Data.DataColumn("IntPaid", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIntPaid)
+            Me.columnIntCapitalise = New Global.System.Data.DataColumn("IntCapitalise", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIntCapitalise)
+            Me.columnPenaltyIntPaid = New Global.System.Data.DataColumn("PenaltyIntPaid", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPenaltyIntPaid)
+            Me.columnExpensePaid = New Global.System.Data.DataColumn("ExpensePaid", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpensePaid)
+            ' Primary key over qMasterFlag, HistoryDate and qMasterID; the final True marks it as
+            ' primary. While constraints are enforced, adding a second row with the same three
+            ' values throws a ConstraintException. The three columns must already be in the table
+            ' when the constraint is created, so this line has to stay after the column additions.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqMasterFlag, Me.columnHistoryDate, Me.columnqMasterID}, true))
+            ' Every column in this table is non-nullable and none has a default value. A row added
+            ' without a value for each column therefore fails with a NoNullAllowedException.
+            Me.columnqMasterFlag.AllowDBNull = false
+            Me.columnHistoryDate.AllowDBNull = false
+            Me.columnqMasterID.AllowDBNull = false
+            ' MaxLength is checked when a value is assigned. A qMasterID longer than 100
+            ' characters raises an exception instead of being truncated, and the same holds for
+            ' each MaxLength below.
+            Me.columnqMasterID.MaxLength = 100
+            Me.columnqProductType.AllowDBNull = false
+            ' qProductType holds at most 3 characters, Status at most 1 and Board at most 2.
+            Me.columnqProductType.MaxLength = 3
+            Me.columnPurchaseDate.AllowDBNull = false
+            Me.columnMarketValueDate.AllowDBNull = false
+            Me.columnMaturityDate.AllowDBNull = false
+            Me.columnqFundCode.AllowDBNull = false
+            Me.columnqFundCode.MaxLength = 15
+            Me.columnqStockCode.AllowDBNull = false
+            Me.columnqStockCode.MaxLength = 50
+            Me.columnParcelID.AllowDBNull = false
+            Me.columnParcelID.MaxLength = 50
+            Me.columnUnitFaceValue.AllowDBNull = false
+            Me.columnCostSC.AllowDBNull = false
+            Me.columnCostFC.AllowDBNull = false
+            Me.columnDevCostFC.AllowDBNull = false
+            Me.columnStatus.AllowDBNull = false
+            Me.columnStatus.MaxLength = 1
+            Me.columnBookValue.AllowDBNull = false
+            Me.columnBookValue1Int.AllowDBNull = false
+            Me.columnMarketValueSC.AllowDBNull = false
+            Me.columnMarketValueFC.AllowDBNull = false
+            Me.columnRefMarketValueFC.AllowDBNull = false
+            Me.columnLastMarketValue.AllowDBNull = false
+            Me.columnExchgRate.AllowDBNull = false
+            Me.columnUnrealisedGainsStock.AllowDBNull = false
+            Me.columnDRGainsStock.AllowDBNull = false
+            ' The DR and CR string columns paired with each amount all share a limit of 30
+            ' characters.
+            Me.columnDRGainsStock.MaxLength = 30
+            Me.columnCRGainsStock.AllowDBNull = false
+            Me.columnCRGainsStock.MaxLength = 30
+            Me.columnUnrealisedGainsExchg.AllowDBNull = false
+            Me.columnDRGainsExchg.AllowDBNull = false
+            Me.columnDRGainsExchg.MaxLength = 30
+            Me.columnCRGainsExchg.AllowDBNull = false
+            Me.columnCRGainsExchg.MaxLength = 30
+            Me.columnTIncome.AllowDBNull = false
+            Me.columnTRealisedGain.AllowDBNull = false
+            Me.columnTRealisedGainFX.AllowDBNull = false
+            Me.columnTUnrealisedGainsStock.AllowDBNull = false
+            Me.columnTUnrealisedGainsExchg.AllowDBNull = false
+            Me.columnValGains.AllowDBNull = false
+            Me.columnCheckValReturn.AllowDBNull = false
+            Me.columnRatio.AllowDBNull = false
+            Me.columnPriceCurr.AllowDBNull = false
+            Me.columnPurchaseYTM.AllowDBNull = false
+            Me.columnValueYTM.AllowDBNull = false
+            Me.columnAccruedInterest.AllowDBNull = false
+            Me.columnDRAccruedInt.AllowDBNull = false
+            Me.columnDRAccruedInt.MaxLength = 30
+            Me.columnCRAccruedInt.AllowDBNull = false
+            Me.columnCRAccruedInt.MaxLength = 30
+            Me.columnAmortAccreation.AllowDBNull = false
+            Me.columnDRAmortAccre.AllowDBNull = false
+            Me.columnDRAmortAccre.MaxLength = 30
+            Me.columnCRAmortAccre.AllowDBNull = false
+            Me.columnCRAmortAccre.MaxLength = 30
+            Me.columnDiminution.AllowDBNull = false
+            Me.columnDRDiminution.AllowDBNull = false
+            Me.columnDRDiminution.MaxLength = 30
+            Me.columnCRDiminution.AllowDBNull = false
+            Me.columnCRDiminution.MaxLength = 30
+            Me.columnqBankAccNo.AllowDBNull = false
+            Me.columnqBankAccNo.MaxLength = 20
+            Me.columnqIntSector.AllowDBNull = false
+            Me.columnqRank.AllowDBNull = false
+            Me.columnBoard.AllowDBNull = false
+            Me.columnBoard.MaxLength = 2
+            Me.columnCloseCycle.AllowDBNull = false
+            Me.columnLCD.AllowDBNull = false
+            Me.columnNCD.AllowDBNull = false
+            Me.columnBndCalc_c.AllowDBNull = false
+            Me.columnExFaceValue.AllowDBNull = false
+            Me.columnExPreAcq.AllowDBNull = false
+            Me.columnExPreAcqSC.AllowDBNull = false
+            Me.columnPreAcqSC.AllowDBNull = false
+            Me.columnTestValue.AllowDBNull = false
+            Me.columnvaHedgeTagKey.AllowDBNull = false
+            Me.columnvaHedgeTagKey.MaxLength = 30
+            Me.columniMultiEvtFlag.AllowDBNull = false
+            Me.columnfPriceMultiple.AllowDBNull = false
+            Me.columnfRefPrice.AllowDBNull = false
+            Me.columniDelta.AllowDBNull = false
+            Me.columnValFlag.AllowDBNull = false
+            Me.columnDuration.AllowDBNull = false
+            Me.columnMaturityProfit.AllowDBNull = false
+            Me.columnKeyInDate.AllowDBNull = false
+            Me.columnKeyInBy.AllowDBNull = false
+            Me.columnKeyInBy.MaxLength = 20
+            Me.columnqLoanAccCode.AllowDBNull = false
+            Me.columnqLoanAccCode.MaxLength = 15
+            Me.columnIntEarned.AllowDBNull = false
+            Me.columnIntPaid.AllowDBNull = false
+            Me.columnIntCapitalise.AllowDBNull = false
+            Me.columnPenaltyIntPaid.AllowDBNull = false
+            Me.columnExpensePaid.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function NewpvLorvoVexPositionMstExtHstRow() As pvLorvoVexPositionMstExtHstRow
+            ' NewRow builds the row through NewRowFromBuilder, so this cast always succeeds. The
+            ' returned row stays detached until it is added to Rows.
+            Return CType(Me.NewRow,pvLorvoVexPositionMstExtHstRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' Every row this table creates is a pvLorvoVexPositionMstExtHstRow, and the casts in
+            ' NewRow and the typed events rely on that.
+            Return New pvLorvoVexPositionMstExtHstRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            ' Tells the base table which row type to use when it creates typed row arrays.
+            Return GetType(pvLorvoVexPositionMstExtHstRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base handler runs first, then the typed event is raised with the row cast to the
+            ' typed row class.
+            MyBase.OnRowChanged(e)
+            RaiseEvent pvLorvoVexPositionMstExtHstRowChanged(Me, New pvLorvoVexPositionMstExtHstRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstExtHstRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent pvLorvoVexPositionMstExtHstRowChanging(Me, New pvLorvoVexPositionMstExtHstRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstExtHstRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent pvLorvoVexPositionMstExtHstRowDeleted(Me, New pvLorvoVexPositionMstExtHstRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstExtHstRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent pvLorvoVexPositionMstExtHstRowDeleting(Me, New pvLorvoVexPositionMstExtHstRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstExtHstRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub RemovepvLorvoVexPositionMstExtHstRow(ByVal row As pvLorvoVexPositionMstExtHstRow)
+            ' Rows.Remove detaches the row outright instead of marking it Deleted. No deletion is
+            ' recorded for a later update or diffgram.
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            ' Builds the schema type that XmlSchemaProvider uses for this table. It also registers
+            ' the dataset schema in xs unless a matching one is found there.
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DsProGenBo = New DsProGenBo()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            ' Allows any number of elements from the XML Schema namespace, processed laxly, ahead
+            ' of the data. Decimal.MaxValue as MaxOccurs stands for unbounded.
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            ' Exactly one diffgram element must follow: MinOccurs is 1 and MaxOccurs keeps its
+            ' default of 1.
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            ' The two fixed attributes carry the dataset namespace and the table type name, so a
+            ' reader can bind the XML back to this table type.
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "pvLorvoVexPositionMstExtHstDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' A comparison is needed only when the set already holds a schema under this target
+            ' namespace. Otherwise the schema is added directly.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    ' The dataset schema is written once and then compared against each schema
+                    ' already registered under the same target namespace.
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' The same stream is reused for every candidate, so it is truncated before
+                        ' each write. Without this, bytes from a longer earlier schema would
+                        ' remain past the new end.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Lengths are compared first, so a schema of a different size never enters
+                        ' the byte loop. Both positions are rewound only for candidates of equal
+                        ' length.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' The loop stops at the first pair of unequal bytes or when s1 is used
+                            ' up. Each test reads one byte from both streams, so the two positions
+                            ' stay in step.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' Reaching the end of s1 counts as a match. The set is then treated as
+                            ' already holding this dataset schema, and the type is returned
+                            ' without adding it again.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    ' Both streams are closed even when writing or enumerating throws.
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' This is reached when no registered schema under the namespace matched, or when there
+            ' was none. The dataset schema is added to the set here.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class pvLorvoVexDailyTrialBalanceMstGetGSTDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexDailyTrialBalanceMstGetGSTRow)
+        
+        ''' <summary>
+        ''' Column references for the trial-balance table, one field per column.
+        ''' </summary>
+        Private columnTBDate As Global.System.Data.DataColumn
+        
+        Private columnGLCode As Global.System.Data.DataColumn
+        
+        Private columnqFundCode As Global.System.Data.DataColumn
+        
+        Private columnqCurrencyCode As Global.System.Data.DataColumn
+        
+        Private columnShortGL As Global.System.Data.DataColumn
+        
+        Private columnDebitAmt As Global.System.Data.DataColumn
+        
+        Private columnCreditAmt As Global.System.Data.DataColumn
+        
+        Private columnServAmt As Global.System.Data.DataColumn
+        
+        Private columnGSTAmt As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            ' TableName is set before InitClass runs. BeginInit and EndInit bracket InitClass so
+            ' the table is initialised as a single batch.
+            Me.TableName = "pvLorvoVexDailyTrialBalanceMstGetGST"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            ' Copies settings from an existing table. Only the settings that differ from the
+            ' owning dataset's are copied, so the others keep following the dataset.
+            MyBase.New
+            Me.TableName = table.TableName
+            ' table.DataSet must not be Nothing here; a table that belongs to no dataset causes a
+            ' NullReferenceException.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by name, so two culture objects for the same culture count as
+            ' equal.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            ' Prefix and MinimumCapacity are copied whether or not they differ.
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            ' The base constructor restores the table from the serialized data. InitVars then
+            ' points the column fields at the restored columns, because InitClass does not run on
+            ' this path.
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        ''' <summary>
+        ''' Typed events raised alongside the base DataTable row events, carrying the row as a
+        ''' pvLorvoVexDailyTrialBalanceMstGetGSTRow.
+        ''' </summary>
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pvLorvoVexDailyTrialBalanceMstGetGSTRowChanging As pvLorvoVexDailyTrialBalanceMstGetGSTRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pvLorvoVexDailyTrialBalanceMstGetGSTRowChanged As pvLorvoVexDailyTrialBalanceMstGetGSTRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pvLorvoVexDailyTrialBalanceMstGetGSTRowDeleting As pvLorvoVexDailyTrialBalanceMstGetGSTRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pvLorvoVexDailyTrialBalanceMstGetGSTRowDeleted As pvLorvoVexDailyTrialBalanceMstGetGSTRowChangeEventHandler
+        
+    End Class
+    
+End Class
+End Namespace

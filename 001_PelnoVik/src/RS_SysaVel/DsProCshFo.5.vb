@@ -1,0 +1,514 @@
+Namespace RS_SysaVel
+    
+    Partial Public Class DsProCshFo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class GetCshMstFundViewDataTable
+            Inherits Global.System.Data.TypedTableBase(Of GetCshMstFundViewRow)
+            
+            ''' <summary>
+            ''' These events pass the typed row and the DataRowAction, so handlers need no cast.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event GetCshMstFundViewRowChanging As GetCshMstFundViewRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event GetCshMstFundViewRowChanged As GetCshMstFundViewRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event GetCshMstFundViewRowDeleting As GetCshMstFundViewRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event GetCshMstFundViewRowDeleted As GetCshMstFundViewRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddGetCshMstFundViewRow(ByVal row As GetCshMstFundViewRow)
+                Me.Rows.Add(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddGetCshMstFundViewRow( _
+                        ByVal qStockCode As String,  _
+                        ByVal StockName As String,  _
+                        ByVal UnitFaceValue As Decimal,  _
+                        ByVal FreezeUnit As Decimal,  _
+                        ByVal MarketValueFC As Decimal,  _
+                        ByVal CostFC As Decimal,  _
+                        ByVal CostSC As Decimal,  _
+                        ByVal qKLSESector As Short,  _
+                        ByVal Price As Double,  _
+                        ByVal UnGnL As Decimal,  _
+                        ByVal TTrade As Integer,  _
+                        ByVal AccruedInterest As Decimal,  _
+                        ByVal qAssetClass As String,  _
+                        ByVal PurchaseDate As Date,  _
+                        ByVal PurchaseYTM As Double,  _
+                        ByVal MaturityDate As Date,  _
+                        ByVal qMasterID As String,  _
+                        ByVal qIntSector As Short,  _
+                        ByVal StockCurrency As String,  _
+                        ByVal SectorName As String) As GetCshMstFundViewRow
+                ' NewRow returns a GetCshMstFundViewRow because NewRowFromBuilder is overridden,
+                ' which is why this cast holds.
+                Dim rowGetCshMstFundViewRow As GetCshMstFundViewRow = CType(Me.NewRow,GetCshMstFundViewRow)
+                ' The array order must match the column order that InitClass uses when it adds
+                ' columns. ItemArray assigns by position, so swapping two entries silently writes
+                ' values into the wrong columns, or fails when the types do not convert.
+                Dim columnValuesArray() As Object = New Object() {qStockCode, StockName, UnitFaceValue, FreezeUnit, MarketValueFC, CostFC, CostSC, qKLSESector, Price, UnGnL, TTrade, AccruedInterest, qAssetClass, PurchaseDate, PurchaseYTM, MaturityDate, qMasterID, qIntSector, StockCurrency, SectorName}
+                ' The values are set on the detached row before Rows.Add, so the constraints below
+                ' are checked once, when the row joins the table.
+                rowGetCshMstFundViewRow.ItemArray = columnValuesArray
+                ' Rows.Add enforces the column rules. A Nothing qStockCode or qMasterID fails
+                ' AllowDBNull, and a string longer than its MaxLength is rejected. For example, a
+                ' four-character StockCurrency fails against MaxLength 3. Rows.Add also raises the
+                ' Changing and Changed events for the row.
+                Me.Rows.Add(rowGetCshMstFundViewRow)
+                Return rowGetCshMstFundViewRow
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                ' The base Clone builds the copy through CreateInstance. InitVars must then rebind
+                ' the cached column fields to the clone's columns, or the typed accessors on the
+                ' clone would keep referring to the wrong columns.
+                Dim cln As GetCshMstFundViewDataTable = CType(MyBase.Clone,GetCshMstFundViewDataTable)
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                ' This is used by the base Clone and Copy so that copies stay of this typed class
+                ' rather than a plain DataTable.
+                Return New GetCshMstFundViewDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns are found by name, and a name not present yields Nothing for that field.
+                ' This runs when columns come from somewhere other than InitClass, such as a clone
+                ' or deserialized data, so the cached fields point at this table's own columns.
+                Me.columnqStockCode = MyBase.Columns("qStockCode")
+                Me.columnStockName = MyBase.Columns("StockName")
+                Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+                Me.columnFreezeUnit = MyBase.Columns("FreezeUnit")
+                Me.columnMarketValueFC = MyBase.Columns("MarketValueFC")
+                Me.columnCostFC = MyBase.Columns("CostFC")
+                Me.columnCostSC = MyBase.Columns("CostSC")
+                Me.columnqKLSESector = MyBase.Columns("qKLSESector")
+                Me.columnPrice = MyBase.Columns("Price")
+                Me.columnUnGnL = MyBase.Columns("UnGnL")
+                Me.columnTTrade = MyBase.Columns("TTrade")
+                Me.columnAccruedInterest = MyBase.Columns("AccruedInterest")
+                Me.columnqAssetClass = MyBase.Columns("qAssetClass")
+                Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+                Me.columnPurchaseYTM = MyBase.Columns("PurchaseYTM")
+                Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+                Me.columnqMasterID = MyBase.Columns("qMasterID")
+                Me.columnqIntSector = MyBase.Columns("qIntSector")
+                Me.columnStockCurrency = MyBase.Columns("StockCurrency")
+                Me.columnSectorName = MyBase.Columns("SectorName")
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' Columns are added in a fixed order, and that order is the ItemArray order used
+                ' by the Add overload. Reordering these lines changes what every positional caller
+                ' writes.
+                Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqStockCode)
+                Me.columnStockName = New Global.System.Data.DataColumn("StockName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockName)
+                Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnitFaceValue)
+                Me.columnFreezeUnit = New Global.System.Data.DataColumn("FreezeUnit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFreezeUnit)
+                Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMarketValueFC)
+                Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostFC)
+                Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCostSC)
+                Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqKLSESector)
+                Me.columnPrice = New Global.System.Data.DataColumn("Price", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPrice)
+                Me.columnUnGnL = New Global.System.Data.DataColumn("UnGnL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnGnL)
+                Me.columnTTrade = New Global.System.Data.DataColumn("TTrade", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTTrade)
+                Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccruedInterest)
+                Me.columnqAssetClass = New Global.System.Data.DataColumn("qAssetClass", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqAssetClass)
+                Me.columnPurchaseDate = New Global.System.Data.DataColumn("PurchaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseDate)
+                Me.columnPurchaseYTM = New Global.System.Data.DataColumn("PurchaseYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPurchaseYTM)
+                Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityDate)
+                Me.columnqMasterID = New Global.System.Data.DataColumn("qMasterID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqMasterID)
+                Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqIntSector)
+                Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnStockCurrency)
+                Me.columnSectorName = New Global.System.Data.DataColumn("SectorName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSectorName)
+                ' The column settings below are the only per-column rules this table enforces. The
+                ' AllowDBNull false columns are qStockCode, Price, PurchaseDate, PurchaseYTM,
+                ' MaturityDate and qMasterID. The ReadOnly columns are the computed amounts: face
+                ' value, freeze units, market value, both costs, UnGnL, TTrade and accrued
+                ' interest.
+                Me.columnqStockCode.AllowDBNull = false
+                Me.columnqStockCode.MaxLength = 50
+                Me.columnStockName.MaxLength = 200
+                ' ReadOnly columns can still be filled on a new row through the Add overload, but
+                ' editing them on a row already in the table throws.
+                Me.columnUnitFaceValue.ReadOnly = true
+                Me.columnFreezeUnit.ReadOnly = true
+                Me.columnMarketValueFC.ReadOnly = true
+                Me.columnCostFC.ReadOnly = true
+                Me.columnCostSC.ReadOnly = true
+                Me.columnPrice.AllowDBNull = false
+                Me.columnUnGnL.ReadOnly = true
+                Me.columnTTrade.ReadOnly = true
+                Me.columnAccruedInterest.ReadOnly = true
+                Me.columnqAssetClass.MaxLength = 10
+                Me.columnPurchaseDate.AllowDBNull = false
+                Me.columnPurchaseYTM.AllowDBNull = false
+                Me.columnMaturityDate.AllowDBNull = false
+                Me.columnqMasterID.AllowDBNull = false
+                Me.columnqMasterID.MaxLength = 100
+                Me.columnStockCurrency.MaxLength = 3
+                Me.columnSectorName.MaxLength = 150
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewGetCshMstFundViewRow() As GetCshMstFundViewRow
+                Return CType(Me.NewRow,GetCshMstFundViewRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                ' This is the hook that makes every NewRow on this table produce the typed row
+                ' class.
+                Return New GetCshMstFundViewRow(builder)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                ' This tells the base table which row type to use when it creates typed row
+                ' arrays.
+                Return GetType(GetCshMstFundViewRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base handler runs first, then the typed event is raised only when a handler
+                ' is attached. This saves allocating the typed event arguments when nobody
+                ' listens.
+                MyBase.OnRowChanged(e)
+                If (Not (Me.GetCshMstFundViewRowChangedEvent) Is Nothing) Then
+                    RaiseEvent GetCshMstFundViewRowChanged(Me, New GetCshMstFundViewRowChangeEvent(CType(e.Row,GetCshMstFundViewRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' Changing fires before the new values are committed, so an exception thrown from
+                ' a handler aborts the change.
+                MyBase.OnRowChanging(e)
+                If (Not (Me.GetCshMstFundViewRowChangingEvent) Is Nothing) Then
+                    RaiseEvent GetCshMstFundViewRowChanging(Me, New GetCshMstFundViewRowChangeEvent(CType(e.Row,GetCshMstFundViewRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleted(e)
+                If (Not (Me.GetCshMstFundViewRowDeletedEvent) Is Nothing) Then
+                    RaiseEvent GetCshMstFundViewRowDeleted(Me, New GetCshMstFundViewRowChangeEvent(CType(e.Row,GetCshMstFundViewRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' Deleting fires while the row still holds its data, so a handler can read it or
+                ' throw to stop the delete.
+                MyBase.OnRowDeleting(e)
+                If (Not (Me.GetCshMstFundViewRowDeletingEvent) Is Nothing) Then
+                    RaiseEvent GetCshMstFundViewRowDeleting(Me, New GetCshMstFundViewRowChangeEvent(CType(e.Row,GetCshMstFundViewRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemoveGetCshMstFundViewRow(ByVal row As GetCshMstFundViewRow)
+                ' Rows.Remove takes the row out of the table completely. Unlike Delete, no row in
+                ' the Deleted state is left behind to report the removal later.
+                Me.Rows.Remove(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                ' A whole DsProCshFo is built here only to read its Namespace and its serializable
+                ' schema.
+                Dim ds As DsProCshFo = New DsProCshFo()
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The first wildcard allows zero or more elements from the XML Schema namespace,
+                ' which is where an inline schema can travel. Lax processing validates them only
+                ' when a definition is known.
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                ' Decimal.MaxValue is how XmlSchemaAny expresses an unbounded MaxOccurs.
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                ' The diffgram wildcard has MinOccurs 1, so the serialized table must carry at
+                ' least one diffgram element. That element is where the row data and row states
+                ' are written.
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                ' The fixed namespace and tableTypeName attributes tie the published type to this
+                ' DataSet namespace and table class, so a client generating code from the schema
+                ' can map it back to this typed table.
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                attribute2.FixedValue = "GetCshMstFundViewDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' An XmlSchemaSet rejects a second schema with the same target namespace, so any
+                ' schema already registered under that namespace is compared byte for byte with
+                ' this DataSet's schema before adding it.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        ' The DataSet schema is written once and compared with every candidate.
+                        ' Its position is reset to 0 before each comparison.
+                        dsSchema.Write(s1)
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' s2 is reused for every candidate schema. Truncating it first stops
+                            ' bytes left over from a longer earlier schema from affecting the
+                            ' length test.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Schemas of different serialized length cannot match, so the byte
+                            ' loop only runs when the lengths are equal.
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' Both streams are read in step until a byte differs or the end of
+                                ' s1 is reached. Reaching the end of s1 counts as a match, and the
+                                ' existing schema is reused instead of adding dsSchema again.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' Both streams are closed on every path, including the early Return inside
+                        ' the loop.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' This is reached when no schema is registered under the namespace, or when none
+                ' of the registered ones matched. Either way the set ends up holding this
+                ' DataSet's schema.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class FoCshPositionTrnDataTable
+            Inherits Global.System.Data.TypedTableBase(Of FoCshPositionTrnRow)
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                MyBase.New
+                Me.TableName = "FoCshPositionTrn"
+                ' BeginInit and EndInit bracket column creation, so column setup is treated as a
+                ' single initialization step.
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                ' This copies table-level settings from an existing table. The table must already
+                ' belong to a DataSet, because table.DataSet is read without a check.
+                Me.TableName = table.TableName
+                ' CaseSensitive, Locale and Namespace are copied only when the source table
+                ' overrides its DataSet's value. Otherwise they keep following the DataSet that
+                ' this table joins.
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Locales are compared by their string names, so two equal cultures held in
+                ' different objects do not count as an override.
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                ' The base constructor restores the columns from the serialized data. InitVars
+                ' then rebinds the cached fields by name, since InitClass does not run on this
+                ' path.
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            ''' <summary>
+            ''' Each of these properties returns the cached column field. It is Nothing until
+            ''' InitClass or InitVars has bound it.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qCshTrnIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqCshTrnID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SettleGroupColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSettleGroup
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qStockCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqStockCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qTrnCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqTrnCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qTranMethodColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqTranMethod
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqFundCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property RateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnRate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MaturityPrincipleColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMaturityPrinciple
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property FaceValueColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnFaceValue
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CostColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCost
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SettCurrencyColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSettCurrency
+                End Get
+            End Property
+            
+        End Class
+        
+    End Class
+    
+End Namespace

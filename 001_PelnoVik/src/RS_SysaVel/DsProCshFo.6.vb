@@ -1,0 +1,6 @@
+Namespace RS_SysaVel
+Partial Public Class DsProCshFo
+
+
+End Class
+End Namespace

@@ -1,0 +1,554 @@
+Namespace RS_SysaVel
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pLorvoVexSettTranRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CustDebitGL() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.CustDebitGLColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CustDebitGL' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.CustDebitGLColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CustCreditGL() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.CustCreditGLColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CustCreditGL' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.CustCreditGLColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CustSettleID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.CustSettleIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CustSettleID' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.CustSettleIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CustCurrency() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.CustCurrencyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CustCurrency' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.CustCurrencyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SettFlag() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.SettFlagColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SettFlag' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.SettFlagColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.qMasterIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'qMasterID' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.qMasterIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qEvtDeclareID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.qEvtDeclareIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'qEvtDeclareID' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.qEvtDeclareIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PurchaseDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.PurchaseDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PurchaseDate' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.PurchaseDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CapProcDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.CapProcDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CapProcDate' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.CapProcDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ProcessDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.ProcessDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ProcessDate' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.ProcessDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CrossTrade() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.CrossTradeColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CrossTrade' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.CrossTradeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ContraTrade() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.ContraTradeColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ContraTrade' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.ContraTradeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property LCD() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.LCDColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'LCD' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.LCDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property NCD() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.NCDColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NCD' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.NCDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParcelID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.ParcelIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ParcelID' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.ParcelIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CshRollOverFlag() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.CshRollOverFlagColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CshRollOverFlag' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.CshRollOverFlagColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ShortSellStatus() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.ShortSellStatusColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ShortSellStatus' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.ShortSellStatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DealerKeyInDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.DealerKeyInDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DealerKeyInDate' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.DealerKeyInDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DealerKeyInBy() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexSettTran.DealerKeyInByColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DealerKeyInBy' in table 'pLorvoVexSettTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexSettTran.DealerKeyInByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqTrnCodeNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.qTrnCodeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqTrnCodeNull()
+            Me(Me.tablepLorvoVexSettTran.qTrnCodeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqProductTypeNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.qProductTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqProductTypeNull()
+            Me(Me.tablepLorvoVexSettTran.qProductTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsSettleIDNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.SettleIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetSettleIDNull()
+            Me(Me.tablepLorvoVexSettTran.SettleIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsSettleGroupNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.SettleGroupColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetSettleGroupNull()
+            Me(Me.tablepLorvoVexSettTran.SettleGroupColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqVoucherIDNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.qVoucherIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqVoucherIDNull()
+            Me(Me.tablepLorvoVexSettTran.qVoucherIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsMasterBuyIDNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.MasterBuyIDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetMasterBuyIDNull()
+            Me(Me.tablepLorvoVexSettTran.MasterBuyIDColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqTranMethodNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.qTranMethodColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqTranMethodNull()
+            Me(Me.tablepLorvoVexSettTran.qTranMethodColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqCDSAccNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.qCDSAccColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqCDSAccNull()
+            Me(Me.tablepLorvoVexSettTran.qCDSAccColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTradeDateNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.TradeDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTradeDateNull()
+            Me(Me.tablepLorvoVexSettTran.TradeDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsValueDateNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.ValueDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetValueDateNull()
+            Me(Me.tablepLorvoVexSettTran.ValueDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPayDateNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.PayDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetPayDateNull()
+            Me(Me.tablepLorvoVexSettTran.PayDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsMaturityDateNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.MaturityDateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetMaturityDateNull()
+            Me(Me.tablepLorvoVexSettTran.MaturityDateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqAssetAccTypeNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.qAssetAccTypeColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqAssetAccTypeNull()
+            Me(Me.tablepLorvoVexSettTran.qAssetAccTypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTranPriceNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.TranPriceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTranPriceNull()
+            Me(Me.tablepLorvoVexSettTran.TranPriceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsfTranRefPriceNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.fTranRefPriceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetfTranRefPriceNull()
+            Me(Me.tablepLorvoVexSettTran.fTranRefPriceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsWSPriceNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.WSPriceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetWSPriceNull()
+            Me(Me.tablepLorvoVexSettTran.WSPriceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsWSYTMNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.WSYTMColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetWSYTMNull()
+            Me(Me.tablepLorvoVexSettTran.WSYTMColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsWSProfitNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.WSProfitColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetWSProfitNull()
+            Me(Me.tablepLorvoVexSettTran.WSProfitColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsWSSettledValueNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.WSSettledValueColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetWSSettledValueNull()
+            Me(Me.tablepLorvoVexSettTran.WSSettledValueColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsSettCurrencyNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.SettCurrencyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetSettCurrencyNull()
+            Me(Me.tablepLorvoVexSettTran.SettCurrencyColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsqBankAccNoNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.qBankAccNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetqBankAccNoNull()
+            Me(Me.tablepLorvoVexSettTran.qBankAccNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPaymentEntityNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexSettTran.PaymentEntityColumn)
+        End Function
+        
+    End Class
+    
+End Class
+End Namespace

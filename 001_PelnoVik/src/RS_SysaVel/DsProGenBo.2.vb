@@ -1,0 +1,582 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Data
+Imports System.Runtime.Serialization
+
+Namespace RS_SysaVel
+    Partial Public Class DsProGenBo
+        Inherits DataSet
+        
+        Partial Public Class LorvoVexAttributionWrkDataTable
+            Inherits TypedTableBase(Of LorvoVexAttributionWrkRow)
+
+            ''' <summary>
+            ''' InitClass builds the whole schema for this table. It adds 81 columns, sets the date
+            ''' and fund-code key, and makes every column non-null.
+            ''' </summary>
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' The order of the Add calls fixes each column's ordinal position and its element
+                ' order in XML. Code that reads columns by index relies on these positions, so
+                ' append new columns at the end rather than reordering the existing ones.
+                Me.columnBizDate = New DataColumn("BizDate", GetType(Date), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBizDate)
+                Me.columnqFundCode = New DataColumn("qFundCode", GetType(String), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFundCode)
+                Me.columnFundVal = New DataColumn("FundVal", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFundVal)
+                Me.columnEquityVal = New DataColumn("EquityVal", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnEquityVal)
+                Me.columnCashVal = New DataColumn("CashVal", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCashVal)
+                Me.columnBondVal = New DataColumn("BondVal", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBondVal)
+                Me.columnLiquid = New DataColumn("Liquid", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLiquid)
+                Me.columnFundPL = New DataColumn("FundPL", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFundPL)
+                Me.columnFundReturn = New DataColumn("FundReturn", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFundReturn)
+                Me.columnMgrFee = New DataColumn("MgrFee", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMgrFee)
+                Me.columnOtherExp = New DataColumn("OtherExp", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnOtherExp)
+                Me.columnNetRtn = New DataColumn("NetRtn", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNetRtn)
+                Me.columnForeignInv = New DataColumn("ForeignInv", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnForeignInv)
+                Me.columnForeignPL = New DataColumn("ForeignPL", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnForeignPL)
+                Me.columnFXGains = New DataColumn("FXGains", GetType(Decimal), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFXGains)
+                ' Weights and returns are Double, while the money columns above are Decimal. With
+                ' Option Strict Off, arithmetic that mixes them converts silently between the two
+                ' types, so results can carry binary rounding error.
+                Me.columnWeightCash = New DataColumn("WeightCash", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeightCash)
+                Me.columnWeightBond = New DataColumn("WeightBond", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeightBond)
+                ' There are 31 numbered weight columns, 0 to 30, after the cash and bond weights,
+                ' and the return columns below repeat the same numbering. Changing the bucket
+                ' count means changing both sets of columns and their non-null settings further
+                ' down.
+                Me.columnWeight0 = New DataColumn("Weight0", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight0)
+                Me.columnWeight1 = New DataColumn("Weight1", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight1)
+                Me.columnWeight2 = New DataColumn("Weight2", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight2)
+                Me.columnWeight3 = New DataColumn("Weight3", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight3)
+                Me.columnWeight4 = New DataColumn("Weight4", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight4)
+                Me.columnWeight5 = New DataColumn("Weight5", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight5)
+                Me.columnWeight6 = New DataColumn("Weight6", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight6)
+                Me.columnWeight7 = New DataColumn("Weight7", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight7)
+                Me.columnWeight8 = New DataColumn("Weight8", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight8)
+                Me.columnWeight9 = New DataColumn("Weight9", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight9)
+                Me.columnWeight10 = New DataColumn("Weight10", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight10)
+                Me.columnWeight11 = New DataColumn("Weight11", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight11)
+                Me.columnWeight12 = New DataColumn("Weight12", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight12)
+                Me.columnWeight13 = New DataColumn("Weight13", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight13)
+                Me.columnWeight14 = New DataColumn("Weight14", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight14)
+                Me.columnWeight15 = New DataColumn("Weight15", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight15)
+                Me.columnWeight16 = New DataColumn("Weight16", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight16)
+                Me.columnWeight17 = New DataColumn("Weight17", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight17)
+                Me.columnWeight18 = New DataColumn("Weight18", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight18)
+                Me.columnWeight19 = New DataColumn("Weight19", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight19)
+                Me.columnWeight20 = New DataColumn("Weight20", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight20)
+                Me.columnWeight21 = New DataColumn("Weight21", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight21)
+                Me.columnWeight22 = New DataColumn("Weight22", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight22)
+                Me.columnWeight23 = New DataColumn("Weight23", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight23)
+                Me.columnWeight24 = New DataColumn("Weight24", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight24)
+                Me.columnWeight25 = New DataColumn("Weight25", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight25)
+                Me.columnWeight26 = New DataColumn("Weight26", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight26)
+                Me.columnWeight27 = New DataColumn("Weight27", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight27)
+                Me.columnWeight28 = New DataColumn("Weight28", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight28)
+                Me.columnWeight29 = New DataColumn("Weight29", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight29)
+                Me.columnWeight30 = New DataColumn("Weight30", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnWeight30)
+                Me.columnReturnCash = New DataColumn("ReturnCash", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturnCash)
+                Me.columnReturnBond = New DataColumn("ReturnBond", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturnBond)
+                Me.columnReturn0 = New DataColumn("Return0", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn0)
+                Me.columnReturn1 = New DataColumn("Return1", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn1)
+                Me.columnReturn2 = New DataColumn("Return2", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn2)
+                Me.columnReturn3 = New DataColumn("Return3", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn3)
+                Me.columnReturn4 = New DataColumn("Return4", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn4)
+                Me.columnReturn5 = New DataColumn("Return5", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn5)
+                Me.columnReturn6 = New DataColumn("Return6", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn6)
+                Me.columnReturn7 = New DataColumn("Return7", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn7)
+                Me.columnReturn8 = New DataColumn("Return8", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn8)
+                Me.columnReturn9 = New DataColumn("Return9", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn9)
+                Me.columnReturn10 = New DataColumn("Return10", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn10)
+                Me.columnReturn11 = New DataColumn("Return11", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn11)
+                Me.columnReturn12 = New DataColumn("Return12", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn12)
+                Me.columnReturn13 = New DataColumn("Return13", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn13)
+                Me.columnReturn14 = New DataColumn("Return14", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn14)
+                Me.columnReturn15 = New DataColumn("Return15", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn15)
+                Me.columnReturn16 = New DataColumn("Return16", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn16)
+                Me.columnReturn17 = New DataColumn("Return17", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn17)
+                Me.columnReturn18 = New DataColumn("Return18", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn18)
+                Me.columnReturn19 = New DataColumn("Return19", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn19)
+                Me.columnReturn20 = New DataColumn("Return20", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn20)
+                Me.columnReturn21 = New DataColumn("Return21", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn21)
+                Me.columnReturn22 = New DataColumn("Return22", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn22)
+                Me.columnReturn23 = New DataColumn("Return23", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn23)
+                Me.columnReturn24 = New DataColumn("Return24", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn24)
+                Me.columnReturn25 = New DataColumn("Return25", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn25)
+                Me.columnReturn26 = New DataColumn("Return26", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn26)
+                Me.columnReturn27 = New DataColumn("Return27", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn27)
+                Me.columnReturn28 = New DataColumn("Return28", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn28)
+                Me.columnReturn29 = New DataColumn("Return29", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn29)
+                Me.columnReturn30 = New DataColumn("Return30", GetType(Double), Nothing, System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnReturn30)
+                ' BizDate and qFundCode together form this table's primary key, since the last
+                ' argument is true. Adding or editing a row so that its date and fund code match
+                ' another row throws a ConstraintException. Rows.Find on this table takes the two
+                ' values in this order: date first, then fund code.
+                Me.Constraints.Add(New UniqueConstraint("Constraint1", New DataColumn() {Me.columnBizDate, Me.columnqFundCode}, true))
+                ' Both key columns are required, and a row lacking either of them cannot be added.
+                Me.columnBizDate.AllowDBNull = false
+                Me.columnqFundCode.AllowDBNull = false
+                ' A qFundCode value longer than 19 characters is rejected with an
+                ' ArgumentException when assigned. It is not truncated to fit.
+                Me.columnqFundCode.MaxLength = 19
+                ' Every value column from here on is non-null and has no default. A row from
+                ' NewLorvoVexAttributionWrkRow starts with DBNull in each column, so all of them must
+                ' be set before the row is added to Rows. Otherwise the add throws a
+                ' NoNullAllowedException.
+                Me.columnFundVal.AllowDBNull = false
+                Me.columnEquityVal.AllowDBNull = false
+                Me.columnCashVal.AllowDBNull = false
+                Me.columnBondVal.AllowDBNull = false
+                Me.columnLiquid.AllowDBNull = false
+                Me.columnFundPL.AllowDBNull = false
+                Me.columnFundReturn.AllowDBNull = false
+                Me.columnMgrFee.AllowDBNull = false
+                Me.columnOtherExp.AllowDBNull = false
+                Me.columnNetRtn.AllowDBNull = false
+                Me.columnForeignInv.AllowDBNull = false
+                Me.columnForeignPL.AllowDBNull = false
+                Me.columnFXGains.AllowDBNull = false
+                Me.columnWeightCash.AllowDBNull = false
+                Me.columnWeightBond.AllowDBNull = false
+                Me.columnWeight0.AllowDBNull = false
+                Me.columnWeight1.AllowDBNull = false
+                Me.columnWeight2.AllowDBNull = false
+                Me.columnWeight3.AllowDBNull = false
+                Me.columnWeight4.AllowDBNull = false
+                Me.columnWeight5.AllowDBNull = false
+                Me.columnWeight6.AllowDBNull = false
+                Me.columnWeight7.AllowDBNull = false
+                Me.columnWeight8.AllowDBNull = false
+                Me.columnWeight9.AllowDBNull = false
+                Me.columnWeight10.AllowDBNull = false
+                Me.columnWeight11.AllowDBNull = false
+                Me.columnWeight12.AllowDBNull = false
+                Me.columnWeight13.AllowDBNull = false
+                Me.columnWeight14.AllowDBNull = false
+                Me.columnWeight15.AllowDBNull = false
+                Me.columnWeight16.AllowDBNull = false
+                Me.columnWeight17.AllowDBNull = false
+                Me.columnWeight18.AllowDBNull = false
+                Me.columnWeight19.AllowDBNull = false
+                Me.columnWeight20.AllowDBNull = false
+                Me.columnWeight21.AllowDBNull = false
+                Me.columnWeight22.AllowDBNull = false
+                Me.columnWeight23.AllowDBNull = false
+                Me.columnWeight24.AllowDBNull = false
+                Me.columnWeight25.AllowDBNull = false
+                Me.columnWeight26.AllowDBNull = false
+                Me.columnWeight27.AllowDBNull = false
+                Me.columnWeight28.AllowDBNull = false
+                Me.columnWeight29.AllowDBNull = false
+                Me.columnWeight30.AllowDBNull = false
+                Me.columnReturnCash.AllowDBNull = false
+                Me.columnReturnBond.AllowDBNull = false
+                Me.columnReturn0.AllowDBNull = false
+                Me.columnReturn1.AllowDBNull = false
+                Me.columnReturn2.AllowDBNull = false
+                Me.columnReturn3.AllowDBNull = false
+                Me.columnReturn4.AllowDBNull = false
+                Me.columnReturn5.AllowDBNull = false
+                Me.columnReturn6.AllowDBNull = false
+                Me.columnReturn7.AllowDBNull = false
+                Me.columnReturn8.AllowDBNull = false
+                Me.columnReturn9.AllowDBNull = false
+                Me.columnReturn10.AllowDBNull = false
+                Me.columnReturn11.AllowDBNull = false
+                Me.columnReturn12.AllowDBNull = false
+                Me.columnReturn13.AllowDBNull = false
+                Me.columnReturn14.AllowDBNull = false
+                Me.columnReturn15.AllowDBNull = false
+                Me.columnReturn16.AllowDBNull = false
+                Me.columnReturn17.AllowDBNull = false
+                Me.columnReturn18.AllowDBNull = false
+                Me.columnReturn19.AllowDBNull = false
+                Me.columnReturn20.AllowDBNull = false
+                Me.columnReturn21.AllowDBNull = false
+                Me.columnReturn22.AllowDBNull = false
+                Me.columnReturn23.AllowDBNull = false
+                Me.columnReturn24.AllowDBNull = false
+                Me.columnReturn25.AllowDBNull = false
+                Me.columnReturn26.AllowDBNull = false
+                Me.columnReturn27.AllowDBNull = false
+                Me.columnReturn28.AllowDBNull = false
+                Me.columnReturn29.AllowDBNull = false
+                Me.columnReturn30.AllowDBNull = false
+            End Sub
+            
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewLorvoVexAttributionWrkRow() As LorvoVexAttributionWrkRow
+                ' NewRow returns a detached row, and the row joins the table only when it is added
+                ' to Rows. The cast holds because NewRowFromBuilder below always builds the typed
+                ' row.
+                Return CType(Me.NewRow,LorvoVexAttributionWrkRow)
+            End Function
+            
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As DataRowBuilder) As DataRow
+                ' The table calls this for every row it creates, including rows made while loading
+                ' or merging data. That is why every row of this table is a LorvoVexAttributionWrkRow
+                ' and the casts in the event overrides cannot fail.
+                Return New LorvoVexAttributionWrkRow(builder)
+            End Function
+            
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As System.Type
+                ' The base table uses this type when it builds row arrays, such as the result of
+                ' Select.
+                Return GetType(LorvoVexAttributionWrkRow)
+            End Function
+            
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As DataRowChangeEventArgs)
+                ' The base method runs first, so subscribers to DataTable.RowChanged are notified
+                ' before subscribers to the typed event.
+                MyBase.OnRowChanged(e)
+                RaiseEvent LorvoVexAttributionWrkRowChanged(Me, New LorvoVexAttributionWrkRowChangeEvent(CType(e.Row,LorvoVexAttributionWrkRow), e.Action))
+            End Sub
+            
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As DataRowChangeEventArgs)
+                MyBase.OnRowChanging(e)
+                RaiseEvent LorvoVexAttributionWrkRowChanging(Me, New LorvoVexAttributionWrkRowChangeEvent(CType(e.Row,LorvoVexAttributionWrkRow), e.Action))
+            End Sub
+            
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As DataRowChangeEventArgs)
+                MyBase.OnRowDeleted(e)
+                ' When this event is raised the row state is already Deleted. Handlers can read
+                ' its values only through the Original version; reading the current version throws
+                ' a DeletedRowInaccessibleException.
+                RaiseEvent LorvoVexAttributionWrkRowDeleted(Me, New LorvoVexAttributionWrkRowChangeEvent(CType(e.Row,LorvoVexAttributionWrkRow), e.Action))
+            End Sub
+            
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As DataRowChangeEventArgs)
+                MyBase.OnRowDeleting(e)
+                RaiseEvent LorvoVexAttributionWrkRowDeleting(Me, New LorvoVexAttributionWrkRowChangeEvent(CType(e.Row,LorvoVexAttributionWrkRow), e.Action))
+            End Sub
+            
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemoveLorvoVexAttributionWrkRow(ByVal row As LorvoVexAttributionWrkRow)
+                ' Rows.Remove takes the row out at once instead of marking it Deleted. No deletion
+                ' is left for GetChanges or an update to find, so call the row's Delete method
+                ' when the removal must be recorded.
+                Me.Rows.Remove(row)
+            End Sub
+            
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As System.Xml.Schema.XmlSchemaSet) As System.Xml.Schema.XmlSchemaComplexType
+                Dim type As System.Xml.Schema.XmlSchemaComplexType = New System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As System.Xml.Schema.XmlSchemaSequence = New System.Xml.Schema.XmlSchemaSequence()
+                Dim ds As DsProGenBo = New DsProGenBo()
+                Dim any1 As System.Xml.Schema.XmlSchemaAny = New System.Xml.Schema.XmlSchemaAny()
+                ' The first wildcard admits any number of inline XML Schema elements, and the
+                ' second requires at least one diffgram element. Together they give the usual
+                ' DataSet shape of schema followed by diffgram data.
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                ' Decimal.MaxValue is how this schema API expresses an unbounded maxOccurs.
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As System.Xml.Schema.XmlSchemaAny = New System.Xml.Schema.XmlSchemaAny()
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As System.Xml.Schema.XmlSchemaAttribute = New System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                ' The fixed namespace ties the exported table type to the namespace of the data
+                ' set it belongs to.
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As System.Xml.Schema.XmlSchemaAttribute = New System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                ' This fixed value names the table type in the exported schema. It must match the
+                ' class name, or the schema would refer to a type that no longer exists.
+                attribute2.FixedValue = "LorvoVexAttributionWrkDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                Dim dsSchema As System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' The set may already hold this data set's schema, for example when another table
+                ' of the same data set was exported first. The byte comparison below then avoids
+                ' adding an identical copy, which would declare the same elements twice when the
+                ' set is compiled.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As System.IO.MemoryStream = New System.IO.MemoryStream()
+                    Dim s2 As System.IO.MemoryStream = New System.IO.MemoryStream()
+                    Try 
+                        Dim schema As System.Xml.Schema.XmlSchema = Nothing
+                        dsSchema.Write(s1)
+                        Dim schemas As System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,System.Xml.Schema.XmlSchema)
+                            ' s2 is reused for every candidate schema, so it is emptied first.
+                            ' Without this, earlier output would stay in front and the lengths
+                            ' would never match.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Schemas of different length cannot be equal, so only those of the
+                            ' same length are compared byte by byte.
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' The loop stops at the first differing byte or at the end of s1.
+                                ' The lengths already match, so reaching the end means both
+                                ' schemas serialize to the same bytes.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                If (s1.Position = s1.Length) Then
+                                    ' An identical schema is already in the set, so only the table
+                                    ' type is returned and the set is left as it was.
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' The Finally block also runs on the early Return above, so both streams
+                        ' are closed however the method exits.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' This is reached when the namespace is absent or when no stored schema matches
+                ' byte for byte. The schema is added in either case, so one namespace can end up
+                ' holding more than one schema.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <System.Serializable(),  _
+         System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class pGetTotFVByFundDataTable
+            Inherits TypedTableBase(Of pGetTotFVByFundRow)
+
+            Private columnqFundCode As DataColumn
+
+            Private columnTotFaceValue As DataColumn
+
+            Private columnTotCostFC As DataColumn
+
+            ''' <summary>
+            ''' BeginInit and EndInit wrap InitClass, so setting up the columns and constraints
+            ''' finishes as one initialization step.
+            ''' </summary>
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                MyBase.New
+                ' Data read into the data set is matched to tables by name, so this string must
+                ' stay equal to the table name used in the service's data.
+                Me.TableName = "pGetTotFVByFund"
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                ' Settings are copied only where the source table differs from its data set, so a
+                ' table that simply inherits them keeps following the data set. This reads
+                ' table.DataSet, so a table that belongs to no data set raises a
+                ' NullReferenceException here.
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Locales are compared by their names, so two different culture objects with the
+                ' same name count as equal and nothing is copied.
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                Me.Prefix = table.Prefix
+                ' The capacity is copied so the new table reserves the same number of rows up
+                ' front as the source table.
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+
+            ''' <summary>
+            ''' This constructor is used when a serialized table is rebuilt. The base constructor
+            ''' restores the columns from info, so InitClass is not called here because it would add
+            ''' every column a second time; InitVars runs instead.
+            ''' </summary>
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As SerializationInfo, ByVal context As StreamingContext)
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qFundCodeColumn() As DataColumn
+                Get
+                    Return Me.columnqFundCode
+                End Get
+            End Property
+
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+             Public ReadOnly Property TotFaceValueColumn() As DataColumn
+                Get
+                    Return Me.columnTotFaceValue
+                End Get
+            End Property
+
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+             Public ReadOnly Property TotCostFCColumn() As DataColumn
+                Get
+                    Return Me.columnTotCostFC
+                End Get
+            End Property
+
+            ''' <summary>
+            ''' Count is hidden from property browsers in designers and always equals Rows.Count.
+            ''' </summary>
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             System.ComponentModel.Browsable(false)>  _
+             Public ReadOnly Property Count() As Integer
+                Get
+                    Return Me.Rows.Count
+                End Get
+            End Property
+
+            <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+             Public Default ReadOnly Property Item(ByVal index As Integer) As pGetTotFVByFundRow
+                Get
+                    ' An index outside the range 0 to Count minus 1 throws from Rows, just as with
+                    ' an untyped table.
+                    Return CType(Me.Rows(index),pGetTotFVByFundRow)
+                End Get
+            End Property
+
+            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pGetTotFVByFundRowChanging As pGetTotFVByFundRowChangeEventHandler
+
+            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pGetTotFVByFundRowChanged As pGetTotFVByFundRowChangeEventHandler
+
+            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pGetTotFVByFundRowDeleting As pGetTotFVByFundRowChangeEventHandler
+
+            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pGetTotFVByFundRowDeleted As pGetTotFVByFundRowChangeEventHandler
+
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,351 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RS_SysaVel
+    
+    Partial Public Class DsProGenBo
+        Inherits DataSet
+        
+        Partial Public Class LorvoVexPositionTrnDataTable
+            Inherits TypedTableBase(Of LorvoVexPositionTrnRow)
+            
+            ''' <summary>
+            ''' Adds a row with every column supplied in one call. The Date, Short, Integer, Double
+            ''' and Decimal parameters cannot be Nothing, so a row built here always holds a
+            ''' concrete value in those columns, never DBNull. A Date left unset arrives as
+            ''' Date.MinValue rather than as an empty cell. If a row needs missing values, build it
+            ''' without this method.
+            ''' </summary>
+            <DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddLorvoVexPositionTrnRow( _
+                        ByVal qEventTrxID As String,  _
+                        ByVal qTrnCode As String,  _
+                        ByVal qProductType As String,  _
+                        ByVal Remarks As String,  _
+                        ByVal SettleID As String,  _
+                        ByVal SettleGroup As String,  _
+                        ByVal qVoucherID As String,  _
+                        ByVal MasterBuyID As String,  _
+                        ByVal qTranMethod As Short,  _
+                        ByVal qFundCode As String,  _
+                        ByVal qCDSAcc As String,  _
+                        ByVal TradeDate As Date,  _
+                        ByVal ValueDate As Date,  _
+                        ByVal PayDate As Date,  _
+                        ByVal MaturityDate As Date,  _
+                        ByVal AccDate As Date,  _
+                        ByVal RevDate As Date,  _
+                        ByVal qAssetAccType As String,  _
+                        ByVal qCPCode As String,  _
+                        ByVal TranPrice As Double,  _
+                        ByVal fTranRefPrice As Double,  _
+                        ByVal WSPrice As Double,  _
+                        ByVal WSYTM As Double,  _
+                        ByVal WSProfit As Decimal,  _
+                        ByVal WSSettledValue As Decimal,  _
+                        ByVal SettCurrency As String,  _
+                        ByVal qBankAccNo As String,  _
+                        ByVal PaymentEntity As String,  _
+                        ByVal qStockCode As String,  _
+                        ByVal ContractNote As String,  _
+                        ByVal ExchgRateSF As Double,  _
+                        ByVal TranYTM As Double,  _
+                        ByVal SellYTM As Double,  _
+                        ByVal AmortYTM As Double,  _
+                        ByVal UnitFaceValue As Decimal,  _
+                        ByVal CummFV As Decimal,  _
+                        ByVal BaseMasterUnits As Decimal,  _
+                        ByVal ExFaceValue As Decimal,  _
+                        ByVal CostSC As Decimal,  _
+                        ByVal CostFC As Decimal,  _
+                        ByVal CummCost As Decimal,  _
+                        ByVal SettMode As String,  _
+                        ByVal SCGrossProceed As Decimal,  _
+                        ByVal SCTranNetProceed As Decimal,  _
+                        ByVal SCNetInvAmt As Decimal,  _
+                        ByVal TranSCControl As Decimal,  _
+                        ByVal AccSCControl As String,  _
+                        ByVal SCNetProceed As Decimal,  _
+                        ByVal AccSCNetProceed As String,  _
+                        ByVal TranProceed As Decimal,  _
+                        ByVal AccProceed As String,  _
+                        ByVal TranBuyCapital As Decimal,  _
+                        ByVal AccCapital As String,  _
+                        ByVal TranIncome As Decimal,  _
+                        ByVal AccTI As String,  _
+                        ByVal TranGains As Decimal,  _
+                        ByVal AccGain As String,  _
+                        ByVal TranAmortAccre As Decimal,  _
+                        ByVal AccAmortAccre As String,  _
+                        ByVal TranPreAcq As Decimal,  _
+                        ByVal AccPreAcq As String,  _
+                        ByVal TranExpenses As Decimal,  _
+                        ByVal AccExpenses As String,  _
+                        ByVal TranFXGnL As Decimal,  _
+                        ByVal AccFXGnL As String,  _
+                        ByVal MarriedDeal As String,  _
+                        ByVal BrokerageFee As Decimal,  _
+                        ByVal ClearingFee As Decimal,  _
+                        ByVal StampDuty As Decimal,  _
+                        ByVal OtherFee As Decimal,  _
+                        ByVal VAT As Decimal,  _
+                        ByVal VATF As Decimal,  _
+                        ByVal SalesTax As Decimal,  _
+                        ByVal TransactionLevy As Decimal,  _
+                        ByVal GSTRevCharge As Decimal,  _
+                        ByVal CustodianFeeCC As Decimal,  _
+                        ByVal CustodianFeeFC As Decimal,  _
+                        ByVal CustodianCode As String,  _
+                        ByVal CustDebitGL As String,  _
+                        ByVal CustCreditGL As String,  _
+                        ByVal CustSettleID As String,  _
+                        ByVal CustCurrency As String,  _
+                        ByVal SettFlag As Short,  _
+                        ByVal ReversalFlag As Short,  _
+                        ByVal TrialBalanceRef As String,  _
+                        ByVal qMasterID As String,  _
+                        ByVal qEvtDeclareID As String,  _
+                        ByVal PurchaseDate As Date,  _
+                        ByVal CapProcDate As Date,  _
+                        ByVal ProcessDate As Date,  _
+                        ByVal CrossTrade As Short,  _
+                        ByVal ContraTrade As Short,  _
+                        ByVal LCD As Date,  _
+                        ByVal NCD As Date,  _
+                        ByVal ParcelID As String,  _
+                        ByVal SellParcelID As String,  _
+                        ByVal CshRollOverFlag As Integer,  _
+                        ByVal ShortSellStatus As Integer,  _
+                        ByVal qInvType As String,  _
+                        ByVal BCC As String,  _
+                        ByVal CshTrnAccruedValuation As Integer,  _
+                        ByVal ParcelAveFlag As String,  _
+                        ByVal ZeroRatePriceOK As String,  _
+                        ByVal ValMethod As String,  _
+                        ByVal RecalcTran As Short,  _
+                        ByVal UPFrCharRate As Double,  _
+                        ByVal UPFrCharAmt As Decimal,  _
+                        ByVal CpgUpFrAmt As Decimal,  _
+                        ByVal BaseCommRate As Double,  _
+                        ByVal BaseCommAmt As Decimal,  _
+                        ByVal CpgCommAmt As Decimal,  _
+                        ByVal ServiceFee As Decimal,  _
+                        ByVal ReleaseControl As String,  _
+                        ByVal HWM As Double,  _
+                        ByVal qAgentCode As String,  _
+                        ByVal DealerKeyInDate As Date,  _
+                        ByVal DealerKeyInBy As String,  _
+                        ByVal KeyInDate As Date,  _
+                        ByVal KeyInBy As String,  _
+                        ByVal TotalComm As Decimal,  _
+                        ByVal SubProductType As String) As LorvoVexPositionTrnRow
+                ' NewRow gives a detached row that already carries the table's column defaults.
+                ' Nothing is visible in Rows until the Add below succeeds.
+                Dim rowLorvoVexPositionTrnRow As LorvoVexPositionTrnRow = CType(Me.NewRow,LorvoVexPositionTrnRow)
+                ' The array is assigned to ItemArray by position, not by name. Its order must
+                ' match the table's column order exactly: index 0 goes to the first column
+                ' (qEventTrxID) and index 120 to the last (SubProductType), giving 121 values for
+                ' 121 columns. If a column is inserted or reordered without updating this list,
+                ' values land silently in the wrong columns whenever the types happen to convert.
+                Dim columnValuesArray() As Object = New Object() {qEventTrxID, qTrnCode, qProductType, Remarks, SettleID, SettleGroup, qVoucherID, MasterBuyID, qTranMethod, qFundCode, qCDSAcc, TradeDate, ValueDate, PayDate, MaturityDate, AccDate, RevDate, qAssetAccType, qCPCode, TranPrice, fTranRefPrice, WSPrice, WSYTM, WSProfit, WSSettledValue, SettCurrency, qBankAccNo, PaymentEntity, qStockCode, ContractNote, ExchgRateSF, TranYTM, SellYTM, AmortYTM, UnitFaceValue, CummFV, BaseMasterUnits, ExFaceValue, CostSC, CostFC, CummCost, SettMode, SCGrossProceed, SCTranNetProceed, SCNetInvAmt, TranSCControl, AccSCControl, SCNetProceed, AccSCNetProceed, TranProceed, AccProceed, TranBuyCapital, AccCapital, TranIncome, AccTI, TranGains, AccGain, TranAmortAccre, AccAmortAccre, TranPreAcq, AccPreAcq, TranExpenses, AccExpenses, TranFXGnL, AccFXGnL, MarriedDeal, BrokerageFee, ClearingFee, StampDuty, OtherFee, VAT, VATF, SalesTax, TransactionLevy, GSTRevCharge, CustodianFeeCC, CustodianFeeFC, CustodianCode, CustDebitGL, CustCreditGL, CustSettleID, CustCurrency, SettFlag, ReversalFlag, TrialBalanceRef, qMasterID, qEvtDeclareID, PurchaseDate, CapProcDate, ProcessDate, CrossTrade, ContraTrade, LCD, NCD, ParcelID, SellParcelID, CshRollOverFlag, ShortSellStatus, qInvType, BCC, CshTrnAccruedValuation, ParcelAveFlag, ZeroRatePriceOK, ValMethod, RecalcTran, UPFrCharRate, UPFrCharAmt, CpgUpFrAmt, BaseCommRate, BaseCommAmt, CpgCommAmt, ServiceFee, ReleaseControl, HWM, qAgentCode, DealerKeyInDate, DealerKeyInBy, KeyInDate, KeyInBy, TotalComm, SubProductType}
+                ' Setting ItemArray converts each value to its column's type and throws if the
+                ' array has more entries than the table has columns. The row is still detached at
+                ' this point, so a failure here leaves the table unchanged.
+                rowLorvoVexPositionTrnRow.ItemArray = columnValuesArray
+                ' The row joins the table only here, and table constraints are checked only here.
+                ' If the table has a unique key on qEventTrxID, a duplicate identifier throws at
+                ' this step and the row is not added.
+                Me.Rows.Add(rowLorvoVexPositionTrnRow)
+                ' The returned row is the one now held in Rows. Changes made through it affect the
+                ' table directly and are tracked as part of the added row.
+                Return rowLorvoVexPositionTrnRow
+            End Function
+            
+            ''' <summary>
+            ''' Looks up a single row by its event transaction identifier through the table's
+            ''' primary-key index. It returns Nothing for no match and never returns more than one
+            ''' row.
+            ''' </summary>
+            <DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByqEventTrxID(ByVal qEventTrxID As String) As LorvoVexPositionTrnRow
+                ' Rows.Find needs a primary key of exactly one column, because it is given a
+                ' one-element key array. Without one it throws MissingPrimaryKeyException instead
+                ' of returning. When no row has this identifier the result is Nothing, so callers
+                ' must check before using it.
+                Return CType(Me.Rows.Find(New Object() {qEventTrxID}),LorvoVexPositionTrnRow)
+            End Function
+            
+            ''' <summary>
+            ''' Returns an empty table with the same typed schema as this one. Rows must be copied
+            ''' separately.
+            ''' </summary>
+            <DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As DataTable
+                ' The base Clone copies the schema (columns and constraints) but no rows. It
+                ' builds the new table through CreateInstance, which is why this cast to the typed
+                ' table holds.
+                Dim cln As LorvoVexPositionTrnDataTable = CType(MyBase.Clone,LorvoVexPositionTrnDataTable)
+                ' The private column fields are not carried over by the base Clone. InitVars
+                ' points them at the clone's own columns. Without this, the clone's fields would
+                ' not refer to its own columns, and any typed access through them would fail or
+                ' touch the wrong table.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            ''' <summary>
+            ''' Factory used by the base DataTable machinery. It must return this exact type, or the
+            ''' cast in Clone fails.
+            ''' </summary>
+            <DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As DataTable
+                ' The base class calls this whenever it needs a new table of the same kind.
+                ' Returning the typed class is what lets Clone and similar base operations produce
+                ' a LorvoVexPositionTrnDataTable rather than a plain DataTable.
+                Return New LorvoVexPositionTrnDataTable()
+            End Function
+            
+            ''' <summary>
+            ''' Rebinds every cached column field to the column of the same name in this table's own
+            ''' Columns collection. It has to run whenever the columns belong to a new table
+            ''' instance, as Clone shows. It must run after the columns exist, because a lookup done
+            ''' earlier finds nothing.
+            ''' </summary>
+            <DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' The lookups go by column name. A name missing from the collection yields
+                ' Nothing, so a renamed or dropped column leaves its field Nothing with no error
+                ' here. The fault only shows later, when that field is used.
+                Me.columnqEventTrxID = MyBase.Columns("qEventTrxID")
+                Me.columnqTrnCode = MyBase.Columns("qTrnCode")
+                Me.columnqProductType = MyBase.Columns("qProductType")
+                Me.columnRemarks = MyBase.Columns("Remarks")
+                Me.columnSettleID = MyBase.Columns("SettleID")
+                Me.columnSettleGroup = MyBase.Columns("SettleGroup")
+                Me.columnqVoucherID = MyBase.Columns("qVoucherID")
+                Me.columnMasterBuyID = MyBase.Columns("MasterBuyID")
+                Me.columnqTranMethod = MyBase.Columns("qTranMethod")
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnqCDSAcc = MyBase.Columns("qCDSAcc")
+                Me.columnTradeDate = MyBase.Columns("TradeDate")
+                Me.columnValueDate = MyBase.Columns("ValueDate")
+                Me.columnPayDate = MyBase.Columns("PayDate")
+                Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+                Me.columnAccDate = MyBase.Columns("AccDate")
+                Me.columnRevDate = MyBase.Columns("RevDate")
+                Me.columnqAssetAccType = MyBase.Columns("qAssetAccType")
+                Me.columnqCPCode = MyBase.Columns("qCPCode")
+                Me.columnTranPrice = MyBase.Columns("TranPrice")
+                Me.columnfTranRefPrice = MyBase.Columns("fTranRefPrice")
+                Me.columnWSPrice = MyBase.Columns("WSPrice")
+                Me.columnWSYTM = MyBase.Columns("WSYTM")
+                Me.columnWSProfit = MyBase.Columns("WSProfit")
+                Me.columnWSSettledValue = MyBase.Columns("WSSettledValue")
+                Me.columnSettCurrency = MyBase.Columns("SettCurrency")
+                Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+                Me.columnPaymentEntity = MyBase.Columns("PaymentEntity")
+                Me.columnqStockCode = MyBase.Columns("qStockCode")
+                Me.columnContractNote = MyBase.Columns("ContractNote")
+                Me.columnExchgRateSF = MyBase.Columns("ExchgRateSF")
+                Me.columnTranYTM = MyBase.Columns("TranYTM")
+                Me.columnSellYTM = MyBase.Columns("SellYTM")
+                Me.columnAmortYTM = MyBase.Columns("AmortYTM")
+                Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+                Me.columnCummFV = MyBase.Columns("CummFV")
+                Me.columnBaseMasterUnits = MyBase.Columns("BaseMasterUnits")
+                Me.columnExFaceValue = MyBase.Columns("ExFaceValue")
+                Me.columnCostSC = MyBase.Columns("CostSC")
+                Me.columnCostFC = MyBase.Columns("CostFC")
+                Me.columnCummCost = MyBase.Columns("CummCost")
+                Me.columnSettMode = MyBase.Columns("SettMode")
+                Me.columnSCGrossProceed = MyBase.Columns("SCGrossProceed")
+                Me.columnSCTranNetProceed = MyBase.Columns("SCTranNetProceed")
+                Me.columnSCNetInvAmt = MyBase.Columns("SCNetInvAmt")
+                Me.columnTranSCControl = MyBase.Columns("TranSCControl")
+                Me.columnAccSCControl = MyBase.Columns("AccSCControl")
+                Me.columnSCNetProceed = MyBase.Columns("SCNetProceed")
+                Me.columnAccSCNetProceed = MyBase.Columns("AccSCNetProceed")
+                Me.columnTranProceed = MyBase.Columns("TranProceed")
+                Me.columnAccProceed = MyBase.Columns("AccProceed")
+                Me.columnTranBuyCapital = MyBase.Columns("TranBuyCapital")
+                Me.columnAccCapital = MyBase.Columns("AccCapital")
+                Me.columnTranIncome = MyBase.Columns("TranIncome")
+                Me.columnAccTI = MyBase.Columns("AccTI")
+                Me.columnTranGains = MyBase.Columns("TranGains")
+                Me.columnAccGain = MyBase.Columns("AccGain")
+                Me.columnTranAmortAccre = MyBase.Columns("TranAmortAccre")
+                Me.columnAccAmortAccre = MyBase.Columns("AccAmortAccre")
+                Me.columnTranPreAcq = MyBase.Columns("TranPreAcq")
+                Me.columnAccPreAcq = MyBase.Columns("AccPreAcq")
+                Me.columnTranExpenses = MyBase.Columns("TranExpenses")
+                Me.columnAccExpenses = MyBase.Columns("AccExpenses")
+                Me.columnTranFXGnL = MyBase.Columns("TranFXGnL")
+                Me.columnAccFXGnL = MyBase.Columns("AccFXGnL")
+                Me.columnMarriedDeal = MyBase.Columns("MarriedDeal")
+                Me.columnBrokerageFee = MyBase.Columns("BrokerageFee")
+                Me.columnClearingFee = MyBase.Columns("ClearingFee")
+                Me.columnStampDuty = MyBase.Columns("StampDuty")
+                Me.columnOtherFee = MyBase.Columns("OtherFee")
+                Me.columnVAT = MyBase.Columns("VAT")
+                Me.columnVATF = MyBase.Columns("VATF")
+                Me.columnSalesTax = MyBase.Columns("SalesTax")
+                Me.columnTransactionLevy = MyBase.Columns("TransactionLevy")
+                Me.columnGSTRevCharge = MyBase.Columns("GSTRevCharge")
+                Me.columnCustodianFeeCC = MyBase.Columns("CustodianFeeCC")
+                Me.columnCustodianFeeFC = MyBase.Columns("CustodianFeeFC")
+                Me.columnCustodianCode = MyBase.Columns("CustodianCode")
+                Me.columnCustDebitGL = MyBase.Columns("CustDebitGL")
+                Me.columnCustCreditGL = MyBase.Columns("CustCreditGL")
+                Me.columnCustSettleID = MyBase.Columns("CustSettleID")
+                Me.columnCustCurrency = MyBase.Columns("CustCurrency")
+                Me.columnSettFlag = MyBase.Columns("SettFlag")
+                Me.columnReversalFlag = MyBase.Columns("ReversalFlag")
+                Me.columnTrialBalanceRef = MyBase.Columns("TrialBalanceRef")
+                Me.columnqMasterID = MyBase.Columns("qMasterID")
+                Me.columnqEvtDeclareID = MyBase.Columns("qEvtDeclareID")
+                Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+                Me.columnCapProcDate = MyBase.Columns("CapProcDate")
+                Me.columnProcessDate = MyBase.Columns("ProcessDate")
+                Me.columnCrossTrade = MyBase.Columns("CrossTrade")
+                Me.columnContraTrade = MyBase.Columns("ContraTrade")
+                Me.columnLCD = MyBase.Columns("LCD")
+                Me.columnNCD = MyBase.Columns("NCD")
+                Me.columnParcelID = MyBase.Columns("ParcelID")
+                Me.columnSellParcelID = MyBase.Columns("SellParcelID")
+                Me.columnCshRollOverFlag = MyBase.Columns("CshRollOverFlag")
+                Me.columnShortSellStatus = MyBase.Columns("ShortSellStatus")
+                Me.columnqInvType = MyBase.Columns("qInvType")
+                Me.columnBCC = MyBase.Columns("BCC")
+                Me.columnCshTrnAccruedValuation = MyBase.Columns("CshTrnAccruedValuation")
+                Me.columnParcelAveFlag = MyBase.Columns("ParcelAveFlag")
+                Me.columnZeroRatePriceOK = MyBase.Columns("ZeroRatePriceOK")
+                Me.columnValMethod = MyBase.Columns("ValMethod")
+                Me.columnRecalcTran = MyBase.Columns("RecalcTran")
+                Me.columnUPFrCharRate = MyBase.Columns("UPFrCharRate")
+                Me.columnUPFrCharAmt = MyBase.Columns("UPFrCharAmt")
+                Me.columnCpgUpFrAmt = MyBase.Columns("CpgUpFrAmt")
+                Me.columnBaseCommRate = MyBase.Columns("BaseCommRate")
+                Me.columnBaseCommAmt = MyBase.Columns("BaseCommAmt")
+                Me.columnCpgCommAmt = MyBase.Columns("CpgCommAmt")
+                Me.columnServiceFee = MyBase.Columns("ServiceFee")
+                Me.columnReleaseControl = MyBase.Columns("ReleaseControl")
+                Me.columnHWM = MyBase.Columns("HWM")
+                Me.columnqAgentCode = MyBase.Columns("qAgentCode")
+                Me.columnDealerKeyInDate = MyBase.Columns("DealerKeyInDate")
+                Me.columnDealerKeyInBy = MyBase.Columns("DealerKeyInBy")
+                Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+                Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+                Me.columnTotalComm = MyBase.Columns("TotalComm")
+                Me.columnSubProductType = MyBase.Columns("SubProductType")
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,933 @@
+Imports System
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Runtime.Serialization
+Imports System.Xml.Serialization
+
+
+Namespace RS_SysaVel
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class LorvoVexPositionTrnDataTable
+            Inherits Global.System.Data.TypedTableBase(Of LorvoVexPositionTrnRow)
+            
+            ''' <summary>
+            ''' Creates a detached row that carries this table's columns and defaults. It is not in
+            ''' Rows until passed to Rows.Add, so no change events fire before then.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewLorvoVexPositionTrnRow() As LorvoVexPositionTrnRow
+                Return CType(Me.NewRow,LorvoVexPositionTrnRow)
+            End Function
+            
+            ''' <summary>
+            ''' The base table calls this for every row it creates, including rows loaded from XML
+            ''' or a diffgram. This is why each row in this table is a LorvoVexPositionTrnRow and the
+            ''' casts in the event overrides below hold.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                Return New LorvoVexPositionTrnRow(builder)
+            End Function
+            
+            ''' <summary>
+            ''' Lets the base table know the concrete row class, for example when it builds row
+            ''' arrays.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                Return GetType(LorvoVexPositionTrnRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base call comes first, so the untyped RowChanged listeners run before the
+                ' typed event below.
+                MyBase.OnRowChanged(e)
+                ' The Nothing check skips creating the typed event arguments when no handler is
+                ' attached. With a handler attached, it sees the same row and action as the
+                ' untyped event.
+                If (Not (Me.LorvoVexPositionTrnRowChangedEvent) Is Nothing) Then
+                    RaiseEvent LorvoVexPositionTrnRowChanged(Me, New LorvoVexPositionTrnRowChangeEvent(CType(e.Row,LorvoVexPositionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base runs first. If an untyped RowChanging listener throws, the typed event
+                ' below is never raised.
+                MyBase.OnRowChanging(e)
+                If (Not (Me.LorvoVexPositionTrnRowChangingEvent) Is Nothing) Then
+                    RaiseEvent LorvoVexPositionTrnRowChanging(Me, New LorvoVexPositionTrnRowChangeEvent(CType(e.Row,LorvoVexPositionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' By this point the row is in the Deleted state. Handlers get the same row object,
+                ' but only its original values can be read.
+                MyBase.OnRowDeleted(e)
+                If (Not (Me.LorvoVexPositionTrnRowDeletedEvent) Is Nothing) Then
+                    RaiseEvent LorvoVexPositionTrnRowDeleted(Me, New LorvoVexPositionTrnRowChangeEvent(CType(e.Row,LorvoVexPositionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base runs first, then the typed Deleting event, while the row still holds
+                ' its current values.
+                MyBase.OnRowDeleting(e)
+                If (Not (Me.LorvoVexPositionTrnRowDeletingEvent) Is Nothing) Then
+                    RaiseEvent LorvoVexPositionTrnRowDeleting(Me, New LorvoVexPositionTrnRowChangeEvent(CType(e.Row,LorvoVexPositionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            ''' <summary>
+            ''' Rows.Remove takes the row out of the table completely instead of marking it deleted.
+            ''' It then no longer appears in GetChanges or in a diffgram as a deletion. Call Delete
+            ''' on the row when the removal has to reach the service. A row that does not belong to
+            ''' this table makes Rows.Remove throw.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemoveLorvoVexPositionTrnRow(ByVal row As LorvoVexPositionTrnRow)
+                Me.Rows.Remove(row)
+            End Sub
+            
+            ''' <summary>
+            ''' Named in XmlSchemaProviderAttribute, so XmlSerializer and WCF call it to describe
+            ''' this table on the wire. It returns a complex type that holds an optional inline XSD
+            ''' followed by a required diffgram. It also adds the whole DataSet schema to xs unless
+            ''' xs already appears to hold it.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                ' A new DsProGenBo is created only to read its Namespace and its schema. No data
+                ' from it is used.
+                Dim ds As DsProGenBo = New DsProGenBo()
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The first wildcard admits elements in the XSD namespace, which is where an
+                ' inline schema sent ahead of the data goes.
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                ' minOccurs 0 makes the inline schema optional. Decimal.MaxValue as maxOccurs
+                ' serialises as "unbounded".
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                ' Lax validates the content only where a matching declaration is known and lets
+                ' other content through.
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                ' The second wildcard carries the rows in diffgram form, which keeps the original
+                ' and current values and the row state for each row.
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                ' minOccurs 1 with the default maxOccurs of 1 means exactly one diffgram must
+                ' follow the optional schema.
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                ' Two fixed-value attributes are added: namespace carries the DataSet's XML
+                ' namespace, and tableTypeName carries this table's class name. A client reading
+                ' the contract can use them to map the wire type back to this typed table.
+                ' Renaming the class changes the published contract.
+                attribute1.Name = "namespace"
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                attribute2.FixedValue = "LorvoVexPositionTrnDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                ' The DataSet schema is added to xs at most once per matching copy. Adding a
+                ' second copy to the set would declare the same global elements twice in one
+                ' target namespace.
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' Each schema already in xs under the same target namespace is serialised and
+                ' compared byte by byte with this DataSet's schema.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        ' s1 is written once and reused for every candidate in the loop below.
+                        dsSchema.Write(s1)
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' Truncating s2 clears the bytes left from the last candidate. Without
+                            ' it, a shorter schema would be measured and compared with trailing
+                            ' bytes from a longer one.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Comparing lengths first is a cheap filter. Candidates of a different
+                            ' size are skipped without reading a byte.
+                            If (s1.Length = s2.Length) Then
+                                ' Both streams are rewound because writing left them positioned at
+                                ' their end.
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' Each ReadByte advances both streams together. The scan stops at
+                                ' the end of s1 or when the bytes read differ.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                ' When the scan reaches the end of s1, the set is taken to hold
+                                ' this schema already. The method then returns without adding
+                                ' anything.
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' The streams are closed in Finally, so they are released on the early
+                        ' return as well as when Write throws.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' This line is reached when xs has no schema for the target namespace or no
+                ' candidate matched. Here the DataSet schema is added and the complex type is
+                ' returned.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class LorvoVexPositionMstHstDataTable
+            Inherits Global.System.Data.TypedTableBase(Of LorvoVexPositionMstHstRow)
+            
+            ''' <summary>
+            ''' Typed table for dated history rows of a position. Each column field is reached
+            ''' through its matching read-only Column property. The fields stay Nothing until the
+            ''' table's column setup has run, so the properties return Nothing on an instance whose
+            ''' setup has not completed.
+            ''' </summary>
+            Private columnqMasterFlag As Global.System.Data.DataColumn
+            
+            Private columnHistoryDate As Global.System.Data.DataColumn
+            
+            Private columnqMasterID As Global.System.Data.DataColumn
+            
+            Private columnqProductType As Global.System.Data.DataColumn
+            
+            Private columnPurchaseDate As Global.System.Data.DataColumn
+            
+            Private columnMarketValueDate As Global.System.Data.DataColumn
+            
+            Private columnMaturityDate As Global.System.Data.DataColumn
+            
+            Private columnqFundCode As Global.System.Data.DataColumn
+            
+            Private columnqStockCode As Global.System.Data.DataColumn
+            
+            Private columnParcelID As Global.System.Data.DataColumn
+            
+            Private columnUnitFaceValue As Global.System.Data.DataColumn
+            
+            Private columnCostSC As Global.System.Data.DataColumn
+            
+            Private columnCostFC As Global.System.Data.DataColumn
+            
+            Private columnDevCostFC As Global.System.Data.DataColumn
+            
+            Private columnStatus As Global.System.Data.DataColumn
+            
+            Private columnBookValue As Global.System.Data.DataColumn
+            
+            Private columnBookValue1Int As Global.System.Data.DataColumn
+            
+            Private columnMarketValueSC As Global.System.Data.DataColumn
+            
+            Private columnMarketValueFC As Global.System.Data.DataColumn
+            
+            Private columnRefMarketValueFC As Global.System.Data.DataColumn
+            
+            Private columnLastMarketValue As Global.System.Data.DataColumn
+            
+            Private columnExchgRate As Global.System.Data.DataColumn
+            
+            Private columnUnrealisedGainsStock As Global.System.Data.DataColumn
+            
+            Private columnDRGainsStock As Global.System.Data.DataColumn
+            
+            Private columnCRGainsStock As Global.System.Data.DataColumn
+            
+            Private columnUnrealisedGainsExchg As Global.System.Data.DataColumn
+            
+            Private columnDRGainsExchg As Global.System.Data.DataColumn
+            
+            Private columnCRGainsExchg As Global.System.Data.DataColumn
+            
+            Private columnTIncome As Global.System.Data.DataColumn
+            
+            Private columnTRealisedGain As Global.System.Data.DataColumn
+            
+            Private columnTRealisedGainFX As Global.System.Data.DataColumn
+            
+            Private columnTUnrealisedGainsStock As Global.System.Data.DataColumn
+            
+            Private columnTUnrealisedGainsExchg As Global.System.Data.DataColumn
+            
+            Private columnValGains As Global.System.Data.DataColumn
+            
+            Private columnCheckValReturn As Global.System.Data.DataColumn
+            
+            Private columnRatio As Global.System.Data.DataColumn
+            
+            Private columnPriceCurr As Global.System.Data.DataColumn
+            
+            Private columnPurchaseYTM As Global.System.Data.DataColumn
+            
+            Private columnAmortYTM As Global.System.Data.DataColumn
+            
+            Private columnValueYTM As Global.System.Data.DataColumn
+            
+            Private columnAccruedInterestSC As Global.System.Data.DataColumn
+            
+            Private columnAccruedInterest As Global.System.Data.DataColumn
+            
+            Private columnDRAccruedInt As Global.System.Data.DataColumn
+            
+            Private columnCRAccruedInt As Global.System.Data.DataColumn
+            
+            Private columnAccIntFx As Global.System.Data.DataColumn
+            
+            Private columnDrAccIntFx As Global.System.Data.DataColumn
+            
+            Private columnCrAccIntFx As Global.System.Data.DataColumn
+            
+            Private columnAmortAccreationSC As Global.System.Data.DataColumn
+            
+            Private columnAmortAccreation As Global.System.Data.DataColumn
+            
+            Private columnDRAmortAccre As Global.System.Data.DataColumn
+            
+            Private columnCRAmortAccre As Global.System.Data.DataColumn
+            
+            Private columnAmortAccreFX As Global.System.Data.DataColumn
+            
+            Private columnDrAmortAccreFX As Global.System.Data.DataColumn
+            
+            Private columnCrAmortAccreFX As Global.System.Data.DataColumn
+            
+            Private columnDiminution As Global.System.Data.DataColumn
+            
+            Private columnDRDiminution As Global.System.Data.DataColumn
+            
+            Private columnCRDiminution As Global.System.Data.DataColumn
+            
+            Private columnECLTest As Global.System.Data.DataColumn
+            
+            Private columnValMethod As Global.System.Data.DataColumn
+            
+            Private columnWTHTax As Global.System.Data.DataColumn
+            
+            Private columnDrWTHTax As Global.System.Data.DataColumn
+            
+            Private columnCrWTHTax As Global.System.Data.DataColumn
+            
+            Private columnqBankAccNo As Global.System.Data.DataColumn
+            
+            Private columnqIntSector As Global.System.Data.DataColumn
+            
+            Private columnqRank As Global.System.Data.DataColumn
+            
+            Private columnBoard As Global.System.Data.DataColumn
+            
+            Private columnCloseCycle As Global.System.Data.DataColumn
+            
+            Private columnLCD As Global.System.Data.DataColumn
+            
+            Private columnNCD As Global.System.Data.DataColumn
+            
+            Private columnBndCalc_c As Global.System.Data.DataColumn
+            
+            Private columnExFaceValue As Global.System.Data.DataColumn
+            
+            Private columnExPreAcq As Global.System.Data.DataColumn
+            
+            Private columnExPreAcqSC As Global.System.Data.DataColumn
+            
+            Private columnPreAcqSC As Global.System.Data.DataColumn
+            
+            Private columnTestValue As Global.System.Data.DataColumn
+            
+            Private columnvaHedgeTagKey As Global.System.Data.DataColumn
+            
+            Private columniMultiEvtFlag As Global.System.Data.DataColumn
+            
+            Private columnfPriceMultiple As Global.System.Data.DataColumn
+            
+            Private columnfRefPrice As Global.System.Data.DataColumn
+            
+            Private columniDelta As Global.System.Data.DataColumn
+            
+            Private columnValFlag As Global.System.Data.DataColumn
+            
+            Private columnDuration As Global.System.Data.DataColumn
+            
+            Private columnMaturityProfit As Global.System.Data.DataColumn
+            
+            Private columnqInvType As Global.System.Data.DataColumn
+            
+            Private columnBCC As Global.System.Data.DataColumn
+            
+            Private columnCshMstAccruedValuation As Global.System.Data.DataColumn
+            
+            Private columnPreAcqFC As Global.System.Data.DataColumn
+            
+            Private columnGLPrefix As Global.System.Data.DataColumn
+            
+            Private columnqAgentCode As Global.System.Data.DataColumn
+            
+            Private columnKeyInDate As Global.System.Data.DataColumn
+            
+            Private columnKeyInBy As Global.System.Data.DataColumn
+            
+            Private columnSubProductType As Global.System.Data.DataColumn
+            
+            Private columnCouponRate As Global.System.Data.DataColumn
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                ' Used when a table is created directly, not when one is read back from serialised
+                ' data.
+                MyBase.New
+                ' TableName is the element name the table is written and read under in XML and
+                ' diffgrams. A different name here would stop rows from matching the schema the
+                ' service publishes.
+                Me.TableName = "LorvoVexPositionMstHst"
+                ' BeginInit and EndInit wrap the column setup, so the table finishes initialising
+                ' as one batch before any caller can use it.
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            ''' <summary>
+            ''' Builds a typed shell around an existing untyped table. Only table-level settings are
+            ''' copied; no columns and no rows are copied. table.DataSet must be set, because each
+            ''' comparison below reads it and would throw on Nothing.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                ' CaseSensitive is set only when it differs from the DataSet's. Otherwise it is
+                ' left unset, so it keeps following the DataSet this table is later added to.
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Locales are compared by their culture name. As with CaseSensitive, a Locale that
+                ' matches the DataSet's is left to be inherited.
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                ' The Namespace is copied only when it differs, so a table in the DataSet's
+                ' namespace keeps following it.
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                ' Prefix and MinimumCapacity are copied without a comparison, because they do not
+                ' follow the DataSet.
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            ''' <summary>
+            ''' Deserialisation path. The base constructor rebuilds the columns and rows from info,
+            ''' so InitClass is not called again; a second call would try to add columns that
+            ''' already exist.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                MyBase.New(info, context)
+                ' The private column fields are not restored by the base constructor. They must be
+                ' bound again here, or every Column property would return Nothing after
+                ' deserialisation.
+                Me.InitVars
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qMasterFlagColumn() As Global.System.Data.DataColumn
+                Get
+                    ' The setter is withheld, so the column cannot be swapped out. Changing its
+                    ' settings still changes the table for every row.
+                    Return Me.columnqMasterFlag
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property HistoryDateColumn() As Global.System.Data.DataColumn
+                Get
+                    ' HistoryDate sits next to qMasterID and marks which snapshot of a position
+                    ' the row holds.
+                    Return Me.columnHistoryDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qMasterIDColumn() As Global.System.Data.DataColumn
+                Get
+                    ' Values written through this column are validated against the column's
+                    ' DataType when they are assigned.
+                    Return Me.columnqMasterID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qProductTypeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqProductType
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PurchaseDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPurchaseDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MarketValueDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMarketValueDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MaturityDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMaturityDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqFundCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qStockCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqStockCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ParcelIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnParcelID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property UnitFaceValueColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnUnitFaceValue
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CostSCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCostSC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CostFCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCostFC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property DevCostFCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnDevCostFC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnStatus
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BookValueColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBookValue
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BookValue1IntColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBookValue1Int
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MarketValueSCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMarketValueSC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MarketValueFCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMarketValueFC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property RefMarketValueFCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnRefMarketValueFC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property LastMarketValueColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnLastMarketValue
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ExchgRateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnExchgRate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property UnrealisedGainsStockColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnUnrealisedGainsStock
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property DRGainsStockColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnDRGainsStock
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRGainsStockColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRGainsStock
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property UnrealisedGainsExchgColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnUnrealisedGainsExchg
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property DRGainsExchgColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnDRGainsExchg
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRGainsExchgColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRGainsExchg
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TIncomeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTIncome
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TRealisedGainColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTRealisedGain
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TRealisedGainFXColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTRealisedGainFX
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TUnrealisedGainsStockColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTUnrealisedGainsStock
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TUnrealisedGainsExchgColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTUnrealisedGainsExchg
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ValGainsColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnValGains
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CheckValReturnColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCheckValReturn
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property RatioColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnRatio
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PriceCurrColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPriceCurr
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PurchaseYTMColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPurchaseYTM
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AmortYTMColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAmortYTM
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ValueYTMColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnValueYTM
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AccruedInterestSCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAccruedInterestSC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AccruedInterestColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAccruedInterest
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property DRAccruedIntColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnDRAccruedInt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRAccruedIntColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRAccruedInt
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AccIntFxColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAccIntFx
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property DrAccIntFxColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnDrAccIntFx
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CrAccIntFxColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCrAccIntFx
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AmortAccreationSCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAmortAccreationSC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AmortAccreationColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAmortAccreation
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property DRAmortAccreColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnDRAmortAccre
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRAmortAccreColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRAmortAccre
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AmortAccreFXColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAmortAccreFX
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' Raised before a change is committed to a history row. An exception from a handler
+            ''' stops the change and reaches the caller.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexPositionMstHstRowChanging As LorvoVexPositionMstHstRowChangeEventHandler
+            
+            ''' <summary>
+            ''' Raised after a history row change is committed. e.Action gives the kind of change.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexPositionMstHstRowChanged As LorvoVexPositionMstHstRowChangeEventHandler
+            
+            ''' <summary>
+            ''' Raised while the history row's current values can still be read.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexPositionMstHstRowDeleting As LorvoVexPositionMstHstRowChangeEventHandler
+            
+            ''' <summary>
+            ''' After this event only the original values of the row can be read.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event LorvoVexPositionMstHstRowDeleted As LorvoVexPositionMstHstRowChangeEventHandler
+            
+        End Class
+        
+    End Class
+    
+End Namespace

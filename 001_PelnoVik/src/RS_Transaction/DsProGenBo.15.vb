@@ -1,0 +1,569 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Xml.Serialization
+
+Namespace RS_Transaction
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        
+        ''' <summary>
+        ''' Builds a complete row from one value per column and adds it to the table in one step. A
+        ''' duplicate key, a Nothing passed for a required string, or a string over its MaxLength is
+        ''' rejected, and the row is then not kept.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function AddpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow( _
+                    qMasterFlag As Integer,  _
+                    HistoryDate As Date,  _
+                    qMasterID As String,  _
+                    qProductType As String,  _
+                    PurchaseDate As Date,  _
+                    MarketValueDate As Date,  _
+                    MaturityDate As Date,  _
+                    qFundCode As String,  _
+                    qStockCode As String,  _
+                    ParcelID As String,  _
+                    UnitFaceValue As Decimal,  _
+                    CostSC As Decimal,  _
+                    CostFC As Decimal,  _
+                    DevCostFC As Decimal,  _
+                    Status As String,  _
+                    BookValue As Decimal,  _
+                    BookValue1Int As Decimal,  _
+                    MarketValueSC As Decimal,  _
+                    MarketValueFC As Decimal,  _
+                    RefMarketValueFC As Decimal,  _
+                    LastMarketValue As Decimal,  _
+                    ExchgRate As Double,  _
+                    UnrealisedGainsStock As Decimal,  _
+                    DRGainsStock As String,  _
+                    CRGainsStock As String,  _
+                    UnrealisedGainsExchg As Decimal,  _
+                    DRGainsExchg As String,  _
+                    CRGainsExchg As String,  _
+                    ValGains As Decimal,  _
+                    CheckValReturn As Double,  _
+                    Ratio As Double,  _
+                    PriceCurr As Double,  _
+                    PurchaseYTM As Double,  _
+                    ValueYTM As Double,  _
+                    AccruedInterest As Decimal,  _
+                    DRAccruedInt As String,  _
+                    CRAccruedInt As String,  _
+                    AmortAccreation As Decimal,  _
+                    DRAmortAccre As String,  _
+                    CRAmortAccre As String,  _
+                    Diminution As Decimal,  _
+                    DRDiminution As String,  _
+                    CRDiminution As String,  _
+                    qBankAccNo As String,  _
+                    qIntSector As Short,  _
+                    qRank As Double,  _
+                    Board As String,  _
+                    CloseCycle As Integer,  _
+                    LCD As Date,  _
+                    NCD As Date,  _
+                    BndCalc_c As Double,  _
+                    ExFaceValue As Decimal,  _
+                    ExPreAcq As Decimal,  _
+                    ExPreAcqSC As Decimal,  _
+                    PreAcqSC As Decimal,  _
+                    TestValue As Decimal,  _
+                    vaHedgeTagKey As String,  _
+                    iMultiEvtFlag As Integer,  _
+                    fPriceMultiple As Double,  _
+                    fRefPrice As Double,  _
+                    iDelta As Short,  _
+                    ValFlag As Integer,  _
+                    Duration As Double,  _
+                    MaturityProfit As Decimal,  _
+                    StockCurrency As String,  _
+                    qCPCode As String,  _
+                    qCurrencyPair As String,  _
+                    qDerType As String,  _
+                    FixingPrice As Double,  _
+                    iCalcMethod As Short,  _
+                    ValCode As String,  _
+                    ReferenceNo As String,  _
+                    qVoucherID As String) As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+            ' NewRow hands back the typed row class only because NewRowFromBuilder is overridden
+            ' below. The row starts detached, so no constraint or read-only check has run yet.
+            Dim row_pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow = CType(Me.NewRow,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+            ' The array is positional and must list the 73 values in exactly the column order that
+            ' InitClass adds them. qMasterFlag goes to ordinal 0 and qVoucherID to ordinal 72.
+            ' Swapping two arguments of the same type, such as CostSC and CostFC, puts each value
+            ' in the other column with no error. Swapping types that do not convert fails instead.
+            ' A Nothing element is skipped by ItemArray and the column keeps its default of
+            ' DBNull.
+            Dim columnValuesArray() As Object = New Object() {qMasterFlag, HistoryDate, qMasterID, qProductType, PurchaseDate, MarketValueDate, MaturityDate, qFundCode, qStockCode, ParcelID, UnitFaceValue, CostSC, CostFC, DevCostFC, Status, BookValue, BookValue1Int, MarketValueSC, MarketValueFC, RefMarketValueFC, LastMarketValue, ExchgRate, UnrealisedGainsStock, DRGainsStock, CRGainsStock, UnrealisedGainsExchg, DRGainsExchg, CRGainsExchg, ValGains, CheckValReturn, Ratio, PriceCurr, PurchaseYTM, ValueYTM, AccruedInterest, DRAccruedInt, CRAccruedInt, AmortAccreation, DRAmortAccre, CRAmortAccre, Diminution, DRDiminution, CRDiminution, qBankAccNo, qIntSector, qRank, Board, CloseCycle, LCD, NCD, BndCalc_c, ExFaceValue, ExPreAcq, ExPreAcqSC, PreAcqSC, TestValue, vaHedgeTagKey, iMultiEvtFlag, fPriceMultiple, fRefPrice, iDelta, ValFlag, Duration, MaturityProfit, StockCurrency, qCPCode, qCurrencyPair, qDerType, FixingPrice, iCalcMethod, ValCode, ReferenceNo, qVoucherID}
+            row_pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow.ItemArray = columnValuesArray
+            ' The constraints are enforced here. If a row with the same qMasterFlag, HistoryDate
+            ' and qMasterID already exists, this throws ConstraintException. A DBNull left in any
+            ' required column throws NoNullAllowedException. In both cases the row is not added.
+            Me.Rows.Add(row_pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+            ' The returned row is the one now held by Rows, so edits to it change the table and
+            ' raise the row-changed events.
+            Return row_pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+        End Function
+        
+        ''' <summary>
+        ''' Looks a row up by its full primary key. It returns Nothing when no row matches, so
+        ''' callers must check before use.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByqMasterFlagHistoryDateqMasterID(qMasterFlag As Integer, HistoryDate As Date, qMasterID As String) As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+            ' The array order must follow the key column order of Constraint1 in InitClass: flag,
+            ' date, then ID. Find works only because that constraint is declared as the primary
+            ' key. HistoryDate is compared exactly, so a date that carries a time of day does not
+            ' match the same calendar date at midnight.
+            Return CType(Me.Rows.Find(New Object() {qMasterFlag, HistoryDate, qMasterID}),pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        End Function
+        
+        ''' <summary>
+        ''' Returns an empty table with the same schema and constraints. DataTable.Clone copies
+        ''' structure, not rows.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' The base Clone builds the new table through CreateInstance, which is why this cast
+            ' to the typed table succeeds.
+            Dim cln As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable = CType(MyBase.Clone,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable)
+            ' Points the clone's column fields at the clone's own columns, found by name, so its
+            ' typed accessors never reach into this table's columns.
+            cln.InitVars
+            Return cln
+        End Function
+        
+        ''' <summary>
+        ''' Lets Clone, Copy and similar base operations produce this typed table instead of a plain
+        ''' DataTable. Without it, the cast in Clone would fail.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityDataTable()
+        End Function
+        
+        ''' <summary>
+        ''' Re-reads every column field by name from the existing Columns collection. It is used
+        ''' after Clone, when the columns already exist and only the fields need binding.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            ' The names here must match those given in InitClass character for character. A name
+            ' not found returns Nothing, and the typed accessors for that column would then fail
+            ' at run time.
+            Me.columnqMasterFlag = MyBase.Columns("qMasterFlag")
+            Me.columnHistoryDate = MyBase.Columns("HistoryDate")
+            Me.columnqMasterID = MyBase.Columns("qMasterID")
+            Me.columnqProductType = MyBase.Columns("qProductType")
+            Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+            Me.columnMarketValueDate = MyBase.Columns("MarketValueDate")
+            Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+            Me.columnqFundCode = MyBase.Columns("qFundCode")
+            Me.columnqStockCode = MyBase.Columns("qStockCode")
+            Me.columnParcelID = MyBase.Columns("ParcelID")
+            Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+            Me.columnCostSC = MyBase.Columns("CostSC")
+            Me.columnCostFC = MyBase.Columns("CostFC")
+            Me.columnDevCostFC = MyBase.Columns("DevCostFC")
+            Me.columnStatus = MyBase.Columns("Status")
+            Me.columnBookValue = MyBase.Columns("BookValue")
+            Me.columnBookValue1Int = MyBase.Columns("BookValue1Int")
+            Me.columnMarketValueSC = MyBase.Columns("MarketValueSC")
+            Me.columnMarketValueFC = MyBase.Columns("MarketValueFC")
+            Me.columnRefMarketValueFC = MyBase.Columns("RefMarketValueFC")
+            Me.columnLastMarketValue = MyBase.Columns("LastMarketValue")
+            Me.columnExchgRate = MyBase.Columns("ExchgRate")
+            Me.columnUnrealisedGainsStock = MyBase.Columns("UnrealisedGainsStock")
+            Me.columnDRGainsStock = MyBase.Columns("DRGainsStock")
+            Me.columnCRGainsStock = MyBase.Columns("CRGainsStock")
+            Me.columnUnrealisedGainsExchg = MyBase.Columns("UnrealisedGainsExchg")
+            Me.columnDRGainsExchg = MyBase.Columns("DRGainsExchg")
+            Me.columnCRGainsExchg = MyBase.Columns("CRGainsExchg")
+            Me.columnValGains = MyBase.Columns("ValGains")
+            Me.columnCheckValReturn = MyBase.Columns("CheckValReturn")
+            Me.columnRatio = MyBase.Columns("Ratio")
+            Me.columnPriceCurr = MyBase.Columns("PriceCurr")
+            Me.columnPurchaseYTM = MyBase.Columns("PurchaseYTM")
+            Me.columnValueYTM = MyBase.Columns("ValueYTM")
+            Me.columnAccruedInterest = MyBase.Columns("AccruedInterest")
+            Me.columnDRAccruedInt = MyBase.Columns("DRAccruedInt")
+            Me.columnCRAccruedInt = MyBase.Columns("CRAccruedInt")
+            Me.columnAmortAccreation = MyBase.Columns("AmortAccreation")
+            Me.columnDRAmortAccre = MyBase.Columns("DRAmortAccre")
+            Me.columnCRAmortAccre = MyBase.Columns("CRAmortAccre")
+            Me.columnDiminution = MyBase.Columns("Diminution")
+            Me.columnDRDiminution = MyBase.Columns("DRDiminution")
+            Me.columnCRDiminution = MyBase.Columns("CRDiminution")
+            Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+            Me.columnqIntSector = MyBase.Columns("qIntSector")
+            Me.columnqRank = MyBase.Columns("qRank")
+            Me.columnBoard = MyBase.Columns("Board")
+            Me.columnCloseCycle = MyBase.Columns("CloseCycle")
+            Me.columnLCD = MyBase.Columns("LCD")
+            Me.columnNCD = MyBase.Columns("NCD")
+            Me.columnBndCalc_c = MyBase.Columns("BndCalc_c")
+            Me.columnExFaceValue = MyBase.Columns("ExFaceValue")
+            Me.columnExPreAcq = MyBase.Columns("ExPreAcq")
+            Me.columnExPreAcqSC = MyBase.Columns("ExPreAcqSC")
+            Me.columnPreAcqSC = MyBase.Columns("PreAcqSC")
+            Me.columnTestValue = MyBase.Columns("TestValue")
+            Me.columnvaHedgeTagKey = MyBase.Columns("vaHedgeTagKey")
+            Me.columniMultiEvtFlag = MyBase.Columns("iMultiEvtFlag")
+            Me.columnfPriceMultiple = MyBase.Columns("fPriceMultiple")
+            Me.columnfRefPrice = MyBase.Columns("fRefPrice")
+            Me.columniDelta = MyBase.Columns("iDelta")
+            Me.columnValFlag = MyBase.Columns("ValFlag")
+            Me.columnDuration = MyBase.Columns("Duration")
+            Me.columnMaturityProfit = MyBase.Columns("MaturityProfit")
+            Me.columnStockCurrency = MyBase.Columns("StockCurrency")
+            Me.columnqCPCode = MyBase.Columns("qCPCode")
+            Me.columnqCurrencyPair = MyBase.Columns("qCurrencyPair")
+            Me.columnqDerType = MyBase.Columns("qDerType")
+            Me.columnFixingPrice = MyBase.Columns("FixingPrice")
+            Me.columniCalcMethod = MyBase.Columns("iCalcMethod")
+            Me.columnValCode = MyBase.Columns("ValCode")
+            Me.columnReferenceNo = MyBase.Columns("ReferenceNo")
+            Me.columnqVoucherID = MyBase.Columns("qVoucherID")
+        End Sub
+        
+        ''' <summary>
+        ''' Creates the 73 columns, the primary key, and the null, length and read-only rules. The
+        ''' order in which columns are added fixes their ordinals, which
+        ''' AddpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow depends on.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            ' Each column maps as an XML element, so the table reads and writes its values as
+            ' child elements rather than attributes.
+            Me.columnqMasterFlag = New Global.System.Data.DataColumn("qMasterFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqMasterFlag)
+            Me.columnHistoryDate = New Global.System.Data.DataColumn("HistoryDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnHistoryDate)
+            Me.columnqMasterID = New Global.System.Data.DataColumn("qMasterID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqMasterID)
+            Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqProductType)
+            Me.columnPurchaseDate = New Global.System.Data.DataColumn("PurchaseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnPurchaseDate)
+            Me.columnMarketValueDate = New Global.System.Data.DataColumn("MarketValueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnMarketValueDate)
+            Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnMaturityDate)
+            Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqFundCode)
+            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqStockCode)
+            Me.columnParcelID = New Global.System.Data.DataColumn("ParcelID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnParcelID)
+            Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnUnitFaceValue)
+            Me.columnCostSC = New Global.System.Data.DataColumn("CostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnCostSC)
+            Me.columnCostFC = New Global.System.Data.DataColumn("CostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnCostFC)
+            Me.columnDevCostFC = New Global.System.Data.DataColumn("DevCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnDevCostFC)
+            Me.columnStatus = New Global.System.Data.DataColumn("Status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnStatus)
+            Me.columnBookValue = New Global.System.Data.DataColumn("BookValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnBookValue)
+            Me.columnBookValue1Int = New Global.System.Data.DataColumn("BookValue1Int", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnBookValue1Int)
+            Me.columnMarketValueSC = New Global.System.Data.DataColumn("MarketValueSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnMarketValueSC)
+            Me.columnMarketValueFC = New Global.System.Data.DataColumn("MarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnMarketValueFC)
+            Me.columnRefMarketValueFC = New Global.System.Data.DataColumn("RefMarketValueFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnRefMarketValueFC)
+            Me.columnLastMarketValue = New Global.System.Data.DataColumn("LastMarketValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnLastMarketValue)
+            Me.columnExchgRate = New Global.System.Data.DataColumn("ExchgRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnExchgRate)
+            Me.columnUnrealisedGainsStock = New Global.System.Data.DataColumn("UnrealisedGainsStock", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnUnrealisedGainsStock)
+            Me.columnDRGainsStock = New Global.System.Data.DataColumn("DRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnDRGainsStock)
+            Me.columnCRGainsStock = New Global.System.Data.DataColumn("CRGainsStock", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnCRGainsStock)
+            Me.columnUnrealisedGainsExchg = New Global.System.Data.DataColumn("UnrealisedGainsExchg", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnUnrealisedGainsExchg)
+            Me.columnDRGainsExchg = New Global.System.Data.DataColumn("DRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnDRGainsExchg)
+            Me.columnCRGainsExchg = New Global.System.Data.DataColumn("CRGainsExchg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnCRGainsExchg)
+            Me.columnValGains = New Global.System.Data.DataColumn("ValGains", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnValGains)
+            Me.columnCheckValReturn = New Global.System.Data.DataColumn("CheckValReturn", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnCheckValReturn)
+            Me.columnRatio = New Global.System.Data.DataColumn("Ratio", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnRatio)
+            Me.columnPriceCurr = New Global.System.Data.DataColumn("PriceCurr", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnPriceCurr)
+            Me.columnPurchaseYTM = New Global.System.Data.DataColumn("PurchaseYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnPurchaseYTM)
+            Me.columnValueYTM = New Global.System.Data.DataColumn("ValueYTM", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnValueYTM)
+            Me.columnAccruedInterest = New Global.System.Data.DataColumn("AccruedInterest", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnAccruedInterest)
+            Me.columnDRAccruedInt = New Global.System.Data.DataColumn("DRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnDRAccruedInt)
+            Me.columnCRAccruedInt = New Global.System.Data.DataColumn("CRAccruedInt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnCRAccruedInt)
+            Me.columnAmortAccreation = New Global.System.Data.DataColumn("AmortAccreation", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnAmortAccreation)
+            Me.columnDRAmortAccre = New Global.System.Data.DataColumn("DRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnDRAmortAccre)
+            Me.columnCRAmortAccre = New Global.System.Data.DataColumn("CRAmortAccre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnCRAmortAccre)
+            Me.columnDiminution = New Global.System.Data.DataColumn("Diminution", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnDiminution)
+            Me.columnDRDiminution = New Global.System.Data.DataColumn("DRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnDRDiminution)
+            Me.columnCRDiminution = New Global.System.Data.DataColumn("CRDiminution", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnCRDiminution)
+            Me.columnqBankAccNo = New Global.System.Data.DataColumn("qBankAccNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqBankAccNo)
+            Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqIntSector)
+            Me.columnqRank = New Global.System.Data.DataColumn("qRank", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqRank)
+            Me.columnBoard = New Global.System.Data.DataColumn("Board", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnBoard)
+            Me.columnCloseCycle = New Global.System.Data.DataColumn("CloseCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnCloseCycle)
+            Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnLCD)
+            Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnNCD)
+            Me.columnBndCalc_c = New Global.System.Data.DataColumn("BndCalc_c", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnBndCalc_c)
+            Me.columnExFaceValue = New Global.System.Data.DataColumn("ExFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnExFaceValue)
+            Me.columnExPreAcq = New Global.System.Data.DataColumn("ExPreAcq", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnExPreAcq)
+            Me.columnExPreAcqSC = New Global.System.Data.DataColumn("ExPreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnExPreAcqSC)
+            Me.columnPreAcqSC = New Global.System.Data.DataColumn("PreAcqSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnPreAcqSC)
+            Me.columnTestValue = New Global.System.Data.DataColumn("TestValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnTestValue)
+            Me.columnvaHedgeTagKey = New Global.System.Data.DataColumn("vaHedgeTagKey", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnvaHedgeTagKey)
+            Me.columniMultiEvtFlag = New Global.System.Data.DataColumn("iMultiEvtFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columniMultiEvtFlag)
+            Me.columnfPriceMultiple = New Global.System.Data.DataColumn("fPriceMultiple", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnfPriceMultiple)
+            Me.columnfRefPrice = New Global.System.Data.DataColumn("fRefPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnfRefPrice)
+            Me.columniDelta = New Global.System.Data.DataColumn("iDelta", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columniDelta)
+            Me.columnValFlag = New Global.System.Data.DataColumn("ValFlag", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnValFlag)
+            Me.columnDuration = New Global.System.Data.DataColumn("Duration", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnDuration)
+            Me.columnMaturityProfit = New Global.System.Data.DataColumn("MaturityProfit", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnMaturityProfit)
+            Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnStockCurrency)
+            Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqCPCode)
+            Me.columnqCurrencyPair = New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqCurrencyPair)
+            Me.columnqDerType = New Global.System.Data.DataColumn("qDerType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqDerType)
+            Me.columnFixingPrice = New Global.System.Data.DataColumn("FixingPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnFixingPrice)
+            Me.columniCalcMethod = New Global.System.Data.DataColumn("iCalcMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columniCalcMethod)
+            Me.columnValCode = New Global.System.Data.DataColumn("ValCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnValCode)
+            Me.columnReferenceNo = New Global.System.Data.DataColumn("ReferenceNo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnReferenceNo)
+            Me.columnqVoucherID = New Global.System.Data.DataColumn("qVoucherID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+             MyBase.Columns.Add(Me.columnqVoucherID)
+            ' The final True makes this unique constraint the table's primary key over
+            ' qMasterFlag, HistoryDate and qMasterID. Find depends on it, and Rows.Add rejects any
+            ' second row with the same three values.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqMasterFlag, Me.columnHistoryDate, Me.columnqMasterID}, true))
+            ' The three key columns must always hold a value. A primary key column cannot be
+            ' DBNull in any case, and this makes that explicit.
+            Me.columnqMasterFlag.AllowDBNull = false
+            Me.columnHistoryDate.AllowDBNull = false
+            Me.columnqMasterID.AllowDBNull = false
+            ' A string longer than its MaxLength is rejected. For example, qMasterID accepts up to
+            ' 100 characters, qProductType up to 3, Status exactly 0 or 1, and Board up to 2. Trim
+            ' or validate before adding rather than relying on the exception.
+            Me.columnqMasterID.MaxLength = 100
+            ' Every column from here through MaturityProfit is marked non-null, except
+            ' AccruedInterest and AmortAccreation, which are never given a rule and so accept
+            ' DBNull.
+            Me.columnqProductType.AllowDBNull = false
+            Me.columnqProductType.MaxLength = 3
+            Me.columnPurchaseDate.AllowDBNull = false
+            Me.columnMarketValueDate.AllowDBNull = false
+            Me.columnMaturityDate.AllowDBNull = false
+            Me.columnqFundCode.AllowDBNull = false
+            Me.columnqFundCode.MaxLength = 15
+            Me.columnqStockCode.AllowDBNull = false
+            Me.columnqStockCode.MaxLength = 50
+            Me.columnParcelID.AllowDBNull = false
+            Me.columnParcelID.MaxLength = 50
+            Me.columnUnitFaceValue.AllowDBNull = false
+            Me.columnCostSC.AllowDBNull = false
+            Me.columnCostFC.AllowDBNull = false
+            Me.columnDevCostFC.AllowDBNull = false
+            Me.columnStatus.AllowDBNull = false
+            Me.columnStatus.MaxLength = 1
+            Me.columnBookValue.AllowDBNull = false
+            Me.columnBookValue1Int.AllowDBNull = false
+            Me.columnMarketValueSC.AllowDBNull = false
+            Me.columnMarketValueFC.AllowDBNull = false
+            Me.columnRefMarketValueFC.AllowDBNull = false
+            Me.columnLastMarketValue.AllowDBNull = false
+            Me.columnExchgRate.AllowDBNull = false
+            Me.columnUnrealisedGainsStock.AllowDBNull = false
+            ' The debit and credit code pairs for stock gains, exchange gains, accrued interest,
+            ' amortisation and diminution all share a limit of 30 characters.
+            Me.columnDRGainsStock.AllowDBNull = false
+            Me.columnDRGainsStock.MaxLength = 30
+            Me.columnCRGainsStock.AllowDBNull = false
+            Me.columnCRGainsStock.MaxLength = 30
+            Me.columnUnrealisedGainsExchg.AllowDBNull = false
+            Me.columnDRGainsExchg.AllowDBNull = false
+            Me.columnDRGainsExchg.MaxLength = 30
+            Me.columnCRGainsExchg.AllowDBNull = false
+            Me.columnCRGainsExchg.MaxLength = 30
+            Me.columnValGains.AllowDBNull = false
+            Me.columnCheckValReturn.AllowDBNull = false
+            Me.columnRatio.AllowDBNull = false
+            Me.columnPriceCurr.AllowDBNull = false
+            Me.columnPurchaseYTM.AllowDBNull = false
+            Me.columnValueYTM.AllowDBNull = false
+            Me.columnDRAccruedInt.AllowDBNull = false
+            Me.columnDRAccruedInt.MaxLength = 30
+            Me.columnCRAccruedInt.AllowDBNull = false
+            Me.columnCRAccruedInt.MaxLength = 30
+            Me.columnDRAmortAccre.AllowDBNull = false
+            Me.columnDRAmortAccre.MaxLength = 30
+            Me.columnCRAmortAccre.AllowDBNull = false
+            Me.columnCRAmortAccre.MaxLength = 30
+            Me.columnDiminution.AllowDBNull = false
+            Me.columnDRDiminution.AllowDBNull = false
+            Me.columnDRDiminution.MaxLength = 30
+            Me.columnCRDiminution.AllowDBNull = false
+            Me.columnCRDiminution.MaxLength = 30
+            Me.columnqBankAccNo.AllowDBNull = false
+            Me.columnqBankAccNo.MaxLength = 20
+            Me.columnqIntSector.AllowDBNull = false
+            Me.columnqRank.AllowDBNull = false
+            Me.columnBoard.AllowDBNull = false
+            Me.columnBoard.MaxLength = 2
+            Me.columnCloseCycle.AllowDBNull = false
+            Me.columnLCD.AllowDBNull = false
+            Me.columnNCD.AllowDBNull = false
+            Me.columnBndCalc_c.AllowDBNull = false
+            Me.columnExFaceValue.AllowDBNull = false
+            Me.columnExPreAcq.AllowDBNull = false
+            Me.columnExPreAcqSC.AllowDBNull = false
+            Me.columnPreAcqSC.AllowDBNull = false
+            Me.columnTestValue.AllowDBNull = false
+            Me.columnvaHedgeTagKey.AllowDBNull = false
+            Me.columnvaHedgeTagKey.MaxLength = 30
+            Me.columniMultiEvtFlag.AllowDBNull = false
+            Me.columnfPriceMultiple.AllowDBNull = false
+            Me.columnfRefPrice.AllowDBNull = false
+            Me.columniDelta.AllowDBNull = false
+            Me.columnValFlag.AllowDBNull = false
+            Me.columnDuration.AllowDBNull = false
+            Me.columnMaturityProfit.AllowDBNull = false
+            ' From StockCurrency on, no column is marked non-null, so these columns may hold
+            ' DBNull. Code reading them must test for DBNull first.
+            Me.columnStockCurrency.MaxLength = 3
+            Me.columnqCPCode.MaxLength = 20
+            ' qCurrencyPair, FixingPrice, ValCode, ReferenceNo and qVoucherID are read-only. They
+            ' can be filled only before a row joins the table, either through the Add method or on
+            ' a detached row. Changing them afterwards throws ReadOnlyException.
+            Me.columnqCurrencyPair.ReadOnly = true
+            ' qCurrencyPair holds at most 7 characters.
+            Me.columnqCurrencyPair.MaxLength = 7
+            Me.columnqDerType.MaxLength = 3
+            Me.columnFixingPrice.ReadOnly = true
+            Me.columnValCode.ReadOnly = true
+            Me.columnValCode.MaxLength = 50
+            Me.columnReferenceNo.ReadOnly = true
+            Me.columnReferenceNo.MaxLength = 20
+            Me.columnqVoucherID.ReadOnly = true
+            Me.columnqVoucherID.MaxLength = 100
+        End Sub
+        
+        ''' <summary>
+        ''' Returns a detached row with every column at its default. The caller fills it and then
+        ''' passes it to Rows.Add. Until then it is not in the table, and neither the key nor the
+        ''' non-null rules have been checked.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function NewpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow() As pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow
+            ' The cast holds because NewRowFromBuilder creates the typed row class for every row
+            ' this table makes.
+            Return CType(Me.NewRow,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        End Function
+        
+        ''' <summary>
+        ''' Every row this table creates, including rows loaded from XML or by a data adapter, comes
+        ''' through here and so is the typed row class.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow(builder)
+        End Function
+        
+        ''' <summary>
+        ''' Tells the base table the row class used for arrays and row typing, so that it agrees
+        ''' with NewRowFromBuilder.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow)
+        End Function
+        
+        ''' <summary>
+        ''' Runs after any change to a row has been accepted, whether the row was added, changed,
+        ''' deleted or committed. It raises the typed event with the same row and action.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base call comes first, so handlers on the plain DataTable RowChanged event run
+            ' before handlers on the typed event.
+            MyBase.OnRowChanged(e)
+            ' The check skips building the event arguments when nothing is subscribed. The event
+            ' still fires whenever a handler is attached.
+            If (Not (Me.pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRowChangedEvent) Is Nothing) Then
+                ' The cast cannot fail, because this table only ever holds typed rows. e.Action
+                ' passes on the kind of change unaltered.
+                RaiseEvent pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRowChanged(Me, New pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow), e.Action))
+            End If
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,822 @@
+Namespace RS_WelneRio
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pvLorvoVexPositionMstHstGetBNDHoldingDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetBNDHoldingRow)
+        
+        ''' <summary>
+        ''' Supplies the XML schema type for this table through XmlSchemaProvider. The type is a
+        ''' sequence of wildcards plus two fixed attributes. As a side effect, the full dataset
+        ''' schema is placed in xs, at most once per identical copy.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            ' A fresh DsProGenBo is built only to read its namespace and schema. It is neither
+            ' returned nor kept after the call.
+            Dim ds As DsProGenBo = New DsProGenBo()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            ' The first wildcard accepts zero to unbounded elements from the XML Schema namespace,
+            ' which leaves room for an inline schema. Decimal.MaxValue stands for unbounded. Lax
+            ' processing validates content only where a declaration is available.
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            ' MinOccurs is 0, so a table serialized without an inline schema still matches this
+            ' type.
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            ' The second wildcard requires one diffgram element, since MinOccurs is 1 and
+            ' MaxOccurs keeps its default of 1. This lets the table travel with its row states.
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            ' The fixed namespace attribute ties the serialized table to the dataset namespace, so
+            ' a reader can find the matching schema in the set.
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            ' This literal must match the table class name exactly. Renaming the class without
+            ' updating the string would make the fixed attribute name a type that does not exist.
+            attribute2.FixedValue = "pvLorvoVexPositionMstHstGetBNDHoldingDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            ' GetSchemaSerializable yields the whole dataset schema, not just this table, so every
+            ' table of the dataset shares this one schema.
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' The dataset schema may already be in the set, for example when several typed tables
+            ' of this dataset are exported into one schema set. It is then compared byte for byte
+            ' against each schema already held for the same target namespace, so an identical copy
+            ' is never added twice.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                ' Two separate streams are used so that the reference bytes in s1 are written once
+                ' and kept. Only s2 is refilled for each candidate schema.
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    ' The dataset schema is written once, outside the loop, because it serves as
+                    ' the fixed reference for every comparison.
+                    dsSchema.Write(s1)
+                    ' Only schemas registered under the same target namespace as the dataset
+                    ' schema are candidates for the duplicate check.
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        ' Entries in the set for this namespace are XmlSchema objects, so the cast
+                        ' only names the type for Write.
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' s2 is reused for every candidate. It is truncated first so that bytes
+                        ' from a longer earlier schema cannot remain after a shorter one is
+                        ' written.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Equal length is checked first as a cheap rejection. Schemas of different
+                        ' sizes are never compared byte by byte.
+                        If (s1.Length = s2.Length) Then
+                            ' Write leaves both streams positioned at their end, so they are
+                            ' rewound before the comparison reads them.
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' Both streams advance one byte per test, and the loop stops at the
+                            ' first differing byte or at the end of s1. The empty body is
+                            ' intended, because all the work happens in the condition.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' Reaching the end of s1 means every byte matched, so the schema is
+                            ' already present. The type is returned without calling xs.Add. A
+                            ' mismatch falls through to the next candidate schema.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    ' The Finally block also runs on the early Return inside the loop, so both
+                    ' streams are closed on every exit path, including exceptions thrown by Write.
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' This is reached when the set holds no schema for this target namespace, or when none
+            ' of those schemas matched byte for byte. In both cases the dataset schema is added.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class pLorvoVexPositionMstHstSelectMVFCByAssetClassDetailDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pLorvoVexPositionMstHstSelectMVFCByAssetClassDetailRow)
+        
+        ''' <summary>
+        ''' Each field backs the matching Column property below. The property returns the field
+        ''' directly, without a name lookup, so the typed row code reads columns by reference.
+        ''' </summary>
+        Private columnHistoryDate As Global.System.Data.DataColumn
+        
+        Private columnqMasterID As Global.System.Data.DataColumn
+        
+        Private columnqProductType As Global.System.Data.DataColumn
+        
+        Private columnPurchaseDate As Global.System.Data.DataColumn
+        
+        Private columnMarketValueDate As Global.System.Data.DataColumn
+        
+        Private columnMaturityDate As Global.System.Data.DataColumn
+        
+        Private columnqFundCode As Global.System.Data.DataColumn
+        
+        Private columnqStockCode As Global.System.Data.DataColumn
+        
+        Private columnParcelID As Global.System.Data.DataColumn
+        
+        Private columnUnitFaceValue As Global.System.Data.DataColumn
+        
+        Private columnCostSC As Global.System.Data.DataColumn
+        
+        Private columnCostFC As Global.System.Data.DataColumn
+        
+        Private columnStatus As Global.System.Data.DataColumn
+        
+        Private columnBookValue As Global.System.Data.DataColumn
+        
+        Private columnBookValue1Int As Global.System.Data.DataColumn
+        
+        Private columnMarketValueSC As Global.System.Data.DataColumn
+        
+        Private columnMarketValueFC As Global.System.Data.DataColumn
+        
+        Private columnRefMarketValueFC As Global.System.Data.DataColumn
+        
+        Private columnLastMarketValue As Global.System.Data.DataColumn
+        
+        Private columnExchgRate As Global.System.Data.DataColumn
+        
+        Private columnUnrealisedGainsStock As Global.System.Data.DataColumn
+        
+        Private columnDRGainsStock As Global.System.Data.DataColumn
+        
+        Private columnCRGainsStock As Global.System.Data.DataColumn
+        
+        Private columnUnrealisedGainsExchg As Global.System.Data.DataColumn
+        
+        Private columnDRGainsExchg As Global.System.Data.DataColumn
+        
+        Private columnCRGainsExchg As Global.System.Data.DataColumn
+        
+        Private columnValGains As Global.System.Data.DataColumn
+        
+        Private columnCheckValReturn As Global.System.Data.DataColumn
+        
+        Private columnRatio As Global.System.Data.DataColumn
+        
+        Private columnPriceCurr As Global.System.Data.DataColumn
+        
+        Private columnPurchaseYTM As Global.System.Data.DataColumn
+        
+        Private columnValueYTM As Global.System.Data.DataColumn
+        
+        Private columnAccruedInterest As Global.System.Data.DataColumn
+        
+        Private columnDRAccruedInt As Global.System.Data.DataColumn
+        
+        Private columnCRAccruedInt As Global.System.Data.DataColumn
+        
+        Private columnAmortAccreation As Global.System.Data.DataColumn
+        
+        Private columnDRAmortAccre As Global.System.Data.DataColumn
+        
+        Private columnCRAmortAccre As Global.System.Data.DataColumn
+        
+        Private columnDiminution As Global.System.Data.DataColumn
+        
+        Private columnDRDiminution As Global.System.Data.DataColumn
+        
+        Private columnCRDiminution As Global.System.Data.DataColumn
+        
+        Private columnqIntSector As Global.System.Data.DataColumn
+        
+        Private columnqRank As Global.System.Data.DataColumn
+        
+        Private columnBoard As Global.System.Data.DataColumn
+        
+        Private columnCloseCycle As Global.System.Data.DataColumn
+        
+        Private columnLCD As Global.System.Data.DataColumn
+        
+        Private columnNCD As Global.System.Data.DataColumn
+        
+        Private columnBndCalc_c As Global.System.Data.DataColumn
+        
+        Private columnExFaceValue As Global.System.Data.DataColumn
+        
+        Private columnExPreAcq As Global.System.Data.DataColumn
+        
+        Private columnKeyInDate As Global.System.Data.DataColumn
+        
+        Private columnKeyInBy As Global.System.Data.DataColumn
+        
+        Private columnvaHedgeTagKey As Global.System.Data.DataColumn
+        
+        Private columniMultiEvtFlag As Global.System.Data.DataColumn
+        
+        Private columnfPriceMultiple As Global.System.Data.DataColumn
+        
+        Private columnfRefPrice As Global.System.Data.DataColumn
+        
+        Private columniDelta As Global.System.Data.DataColumn
+        
+        Private columnqAssetClass As Global.System.Data.DataColumn
+        
+        Private columnStockName As Global.System.Data.DataColumn
+        
+        Private columnStockCurrency As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            ' TableName is assigned before InitClass so that anything created during
+            ' initialization already sees the final name.
+            MyBase.New
+            Me.TableName = "pLorvoVexPositionMstHstSelectMVFCByAssetClassDetail"
+            ' BeginInit and EndInit bracket InitClass. Work such as constraint checking is held
+            ' back until the whole schema of the table is in place, so the order in which parts
+            ' are built does not matter.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            ' CaseSensitive, Locale and Namespace are set only when they differ from the owning
+            ' dataset. When they match, this table keeps inheriting them instead of pinning a
+            ' copy.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by their ToString names rather than by reference, so two equal
+            ' culture objects count as the same.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            ' Prefix and MinimumCapacity have no dataset-level counterpart, so they are always
+            ' copied.
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            ' The base serialization constructor restores the table contents from info. InitVars
+            ' is called afterwards, rather than InitClass, because the table is rebuilt from the
+            ' serialized data instead of being built from scratch.
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        ''' <summary>
+        ''' Column accessors hand out the DataColumn objects themselves. Using them instead of
+        ''' string names means a renamed or removed column breaks at compile time rather than at run
+        ''' time.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property HistoryDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHistoryDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qMasterIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqMasterID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qProductTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqProductType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PurchaseDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPurchaseDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MarketValueDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarketValueDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MaturityDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMaturityDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqFundCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qStockCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqStockCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ParcelIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParcelID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UnitFaceValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnitFaceValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CostSCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCostSC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CostFCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCostFC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BookValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBookValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BookValue1IntColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBookValue1Int
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MarketValueSCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarketValueSC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MarketValueFCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarketValueFC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RefMarketValueFCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRefMarketValueFC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LastMarketValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLastMarketValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ExchgRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExchgRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UnrealisedGainsStockColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnrealisedGainsStock
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DRGainsStockColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDRGainsStock
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CRGainsStockColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCRGainsStock
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UnrealisedGainsExchgColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnrealisedGainsExchg
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DRGainsExchgColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDRGainsExchg
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CRGainsExchgColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCRGainsExchg
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ValGainsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValGains
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CheckValReturnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCheckValReturn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RatioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRatio
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PriceCurrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPriceCurr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PurchaseYTMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPurchaseYTM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ValueYTMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValueYTM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AccruedInterestColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccruedInterest
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DRAccruedIntColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDRAccruedInt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CRAccruedIntColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCRAccruedInt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AmortAccreationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAmortAccreation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DRAmortAccreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDRAmortAccre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CRAmortAccreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCRAmortAccre
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DiminutionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDiminution
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DRDiminutionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDRDiminution
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CRDiminutionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCRDiminution
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qIntSectorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqIntSector
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qRankColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqRank
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BoardColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBoard
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CloseCycleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCloseCycle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property NCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BndCalc_cColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBndCalc_c
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ExFaceValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExFaceValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ExPreAcqColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExPreAcq
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property KeyInDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyInDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyInBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property vaHedgeTagKeyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvaHedgeTagKey
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property iMultiEvtFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniMultiEvtFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property fPriceMultipleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfPriceMultiple
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property fRefPriceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfRefPrice
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property iDeltaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniDelta
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qAssetClassColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqAssetClass
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StockCurrencyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockCurrency
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Count is the same value as Rows.Count, so it includes rows whose state is Deleted.
+        ''' Browsable(false) keeps it out of designer property grids.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Valid indexes run from 0 to Count minus 1. An index outside that range throws from the
+        ''' row collection before the cast is attempted. The cast expects every row to be of the
+        ''' typed row class.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As pLorvoVexPositionMstHstSelectMVFCByAssetClassDetailRow
+            Get
+                ' The cast adds no copying, so the returned row is the same object held in Rows,
+                ' and edits to it change the table.
+                Return CType(Me.Rows(index),pLorvoVexPositionMstHstSelectMVFCByAssetClassDetailRow)
+            End Get
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,549 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.CodeDom.Compiler
+Imports System.Collections.Generic
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Runtime.Serialization
+Imports System.Xml.Serialization
+
+Namespace RS_WelneRio
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class pvLorvoVexPositionMstHstGetEqtHoldingSelectDataTable
+            Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetEqtHoldingSelectRow)
+            
+            ''' <summary>
+            ''' The base handler runs first, so DataTable.RowDeleting subscribers are notified
+            ''' before the typed event. If the base call throws, the typed event is not raised.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleting(e)
+                ' The hidden event field is Nothing when no handler is attached. In that case no
+                ' typed event arguments are built.
+                If (Not (Me.pvLorvoVexPositionMstHstGetEqtHoldingSelectRowDeletingEvent) Is Nothing) Then
+                    ' CType throws InvalidCastException if e.Row is not a row of this typed table.
+                    RaiseEvent pvLorvoVexPositionMstHstGetEqtHoldingSelectRowDeleting(Me, New pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChangeEvent(CType(e.Row,pvLorvoVexPositionMstHstGetEqtHoldingSelectRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemovepvLorvoVexPositionMstHstGetEqtHoldingSelectRow(ByVal row As pvLorvoVexPositionMstHstGetEqtHoldingSelectRow)
+                ' Rows.Remove deletes the row and accepts the change at once. The removal is
+                ' therefore not kept as a pending deletion in the table's changes. To keep it
+                ' pending, call Delete on the row instead.
+                Me.Rows.Remove(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                ' The returned complex type describes the table only through wildcards and two
+                ' attributes. The column layout itself comes from the DataSet schema that is added
+                ' to xs.
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                ' A new DsProGenBo is created only to read its Namespace and serializable schema.
+                ' It holds no rows and is not returned.
+                Dim ds As DsProGenBo = New DsProGenBo()
+                ' The first wildcard lets the serialized table carry any number of elements from
+                ' the XML Schema namespace, including none. MinOccurs 0 and MaxOccurs
+                ' Decimal.MaxValue mean optional and unbounded.
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                ' The second wildcard requires exactly one element from the diffgram namespace.
+                ' MinOccurs is 1 and MaxOccurs keeps its default of 1. Lax processing validates
+                ' the content only when a schema for it is known.
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                ' The fixed namespace and tableTypeName attributes let a reader of the schema tell
+                ' which DataSet namespace and which typed table produced the XML.
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                attribute2.FixedValue = "pvLorvoVexPositionMstHstGetEqtHoldingSelectDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' The DataSet schema is added to xs only once per target namespace content. If xs
+                ' already holds schemas under the same target namespace, each one is serialized
+                ' and compared with this DataSet's schema before anything is added.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        ' s1 is written once and reused for every candidate. Each comparison
+                        ' rewinds it to position 0 instead of writing it again.
+                        dsSchema.Write(s1)
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' s2 is truncated before each candidate is written. Otherwise bytes
+                            ' from the previous schema would stay at the end and distort both the
+                            ' length check and the byte comparison.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Schemas of different serialized length cannot be equal, so only
+                            ' candidates of the same length are read byte by byte.
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' The loop stops at the first pair of bytes that differ or when s1
+                                ' is used up. Both streams advance on each read, so they stay in
+                                ' step. Reaching the end of s1 is taken to mean the stored schema
+                                ' matches this DataSet's schema.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                If (s1.Position = s1.Length) Then
+                                    ' A matching schema is already in xs, so only the table type
+                                    ' is returned and xs is left unchanged. The Finally block
+                                    ' still closes both streams on this early return.
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' This runs on every exit from the Try, including the Return inside the
+                        ' loop and any exception thrown while writing a schema.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' This is reached when xs has no schema under this target namespace, or when none
+                ' of the existing ones matched.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockDataTable
+            Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow)
+            
+            ''' <summary>
+            ''' Each column field is returned unchanged by the matching read-only Column property
+            ''' below. None of these fields is assigned in the code shown here, so each one stays
+            ''' Nothing until it is set.
+            ''' </summary>
+            Private columnqMasterFlag As Global.System.Data.DataColumn
+            
+            Private columnHistoryDate As Global.System.Data.DataColumn
+            
+            Private columnParcelID As Global.System.Data.DataColumn
+            
+            Private columnqMasterID As Global.System.Data.DataColumn
+            
+            Private columnPurchaseDate As Global.System.Data.DataColumn
+            
+            Private columnMarketValueDate As Global.System.Data.DataColumn
+            
+            Private columnMaturityDate As Global.System.Data.DataColumn
+            
+            Private columnqFundCode As Global.System.Data.DataColumn
+            
+            Private columnFundName As Global.System.Data.DataColumn
+            
+            Private columnqStockCode As Global.System.Data.DataColumn
+            
+            Private columnUnitFaceValue As Global.System.Data.DataColumn
+            
+            Private columnCostSC As Global.System.Data.DataColumn
+            
+            Private columnCostFC As Global.System.Data.DataColumn
+            
+            Private columnStatus As Global.System.Data.DataColumn
+            
+            Private columnBookValue As Global.System.Data.DataColumn
+            
+            Private columnBookValue1Int As Global.System.Data.DataColumn
+            
+            Private columnMarketValueSC As Global.System.Data.DataColumn
+            
+            Private columnMarketValueFC As Global.System.Data.DataColumn
+            
+            Private columnLastMarketValue As Global.System.Data.DataColumn
+            
+            Private columnAccruedInterest As Global.System.Data.DataColumn
+            
+            Private columnLCD As Global.System.Data.DataColumn
+            
+            Private columnNCD As Global.System.Data.DataColumn
+            
+            Private columnUTFlag As Global.System.Data.DataColumn
+            
+            Private columnPurchaseYTM As Global.System.Data.DataColumn
+            
+            Private columnPriceCurr As Global.System.Data.DataColumn
+            
+            Private columnTTLUnit As Global.System.Data.DataColumn
+            
+            Private columnNewMarketValueSC As Global.System.Data.DataColumn
+            
+            Private columnTotalFreezeUnit As Global.System.Data.DataColumn
+            
+            Private columnqInvType As Global.System.Data.DataColumn
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                MyBase.New
+                Me.TableName = "pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStock"
+                ' BeginInit and EndInit bracket InitClass, so the column setup is treated as one
+                ' initialization. TableName is set before both calls.
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                ' Only the settings that differ from the source table's DataSet are copied, so the
+                ' ones that match keep following the DataSet they inherit from. The source table
+                ' must belong to a DataSet; otherwise table.DataSet is Nothing and this line
+                ' throws.
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Locales are compared by their names, not by reference.
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                ' Prefix and MinimumCapacity are copied every time, whether or not they differ
+                ' from the DataSet.
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            ''' <summary>
+            ''' This constructor is used when the table is deserialized. The base constructor
+            ''' restores the table from info first, and InitVars runs only afterwards. InitClass is
+            ''' not called on this path.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qMasterFlagColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqMasterFlag
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property HistoryDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnHistoryDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property ParcelIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnParcelID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qMasterIDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqMasterID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PurchaseDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPurchaseDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MarketValueDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMarketValueDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MaturityDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMaturityDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qFundCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqFundCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property FundNameColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnFundName
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qStockCodeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqStockCode
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property UnitFaceValueColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnUnitFaceValue
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CostSCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCostSC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CostFCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCostFC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property StatusColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnStatus
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BookValueColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBookValue
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property BookValue1IntColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnBookValue1Int
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MarketValueSCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMarketValueSC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property MarketValueFCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnMarketValueFC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property LastMarketValueColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnLastMarketValue
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property AccruedInterestColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnAccruedInterest
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property LCDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnLCD
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property NCDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnNCD
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property UTFlagColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnUTFlag
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PurchaseYTMColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPurchaseYTM
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PriceCurrColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPriceCurr
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TTLUnitColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTTLUnit
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property NewMarketValueSCColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnNewMarketValueSC
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property TotalFreezeUnitColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnTotalFreezeUnit
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property qInvTypeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnqInvType
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             Global.System.ComponentModel.Browsable(false)>  _
+            Public ReadOnly Property Count() As Integer
+                Get
+                    ' This counts every row in Rows, including rows marked Deleted that have not
+                    ' yet been accepted.
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Default ReadOnly Property Item(ByVal index As Integer) As pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow
+                Get
+                    ' index runs from 0 to Count minus 1. Outside that range, Rows throws
+                    ' IndexOutOfRangeException.
+                    Return CType(Me.Rows(index),pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow)
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' The four typed events carry the row already cast to
+            ''' pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow, so handlers do not need to
+            ''' cast e.Row themselves.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRowChanging As pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRowChanged As pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRowDeleting As pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRowDeleted As pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddpvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow(ByVal row As pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow)
+                ' The row must be created by this table. Rows.Add throws ArgumentException if the
+                ' row already belongs to another table or has already been added.
+                Me.Rows.Add(row)
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

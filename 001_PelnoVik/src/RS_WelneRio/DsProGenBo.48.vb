@@ -1,0 +1,236 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.Xml.Serialization
+Imports System.ServiceModel
+
+Namespace RS_WelneRio
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class pvLorvoVexPositionMstHstGetEqtImpairmentHoldingDataTable
+            Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow)
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddpvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow(ByVal row As pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow)
+                ' The row must come from this table's NewRow and must not already belong to a
+                ' table; otherwise Rows.Add throws. Passing Nothing also throws.
+                Me.Rows.Add(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddpvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow( _
+                        ByVal qMasterFlag As Integer,  _
+                        ByVal HistoryDate As Date,  _
+                        ByVal qMasterID As String,  _
+                        ByVal qProductType As String,  _
+                        ByVal PurchaseDate As Date,  _
+                        ByVal MarketValueDate As Date,  _
+                        ByVal MaturityDate As Date,  _
+                        ByVal qFundCode As String,  _
+                        ByVal qStockCode As String,  _
+                        ByVal ParcelID As String,  _
+                        ByVal UnitFaceValue As Decimal,  _
+                        ByVal CostSC As Decimal,  _
+                        ByVal CostFC As Decimal,  _
+                        ByVal DevCostFC As Decimal,  _
+                        ByVal Status As String,  _
+                        ByVal BookValue As Decimal,  _
+                        ByVal BookValue1Int As Decimal,  _
+                        ByVal MarketValueSC As Decimal,  _
+                        ByVal MarketValueFC As Decimal,  _
+                        ByVal RefMarketValueFC As Decimal,  _
+                        ByVal LastMarketValue As Decimal,  _
+                        ByVal ExchgRate As Double,  _
+                        ByVal UnrealisedGainsStock As Decimal,  _
+                        ByVal DRGainsStock As String,  _
+                        ByVal CRGainsStock As String,  _
+                        ByVal UnrealisedGainsExchg As Decimal,  _
+                        ByVal DRGainsExchg As String,  _
+                        ByVal CRGainsExchg As String,  _
+                        ByVal TIncome As Decimal,  _
+                        ByVal TRealisedGain As Decimal,  _
+                        ByVal TRealisedGainFX As Decimal,  _
+                        ByVal TUnrealisedGainsStock As Decimal,  _
+                        ByVal TUnrealisedGainsExchg As Decimal,  _
+                        ByVal ValGains As Decimal,  _
+                        ByVal CheckValReturn As Double,  _
+                        ByVal Ratio As Double,  _
+                        ByVal PriceCurr As Double,  _
+                        ByVal PurchaseYTM As Double,  _
+                        ByVal ValueYTM As Double,  _
+                        ByVal AccruedInterest As Decimal,  _
+                        ByVal DRAccruedInt As String,  _
+                        ByVal CRAccruedInt As String,  _
+                        ByVal AmortAccreation As Decimal,  _
+                        ByVal DRAmortAccre As String,  _
+                        ByVal CRAmortAccre As String,  _
+                        ByVal Diminution As Decimal,  _
+                        ByVal DRDiminution As String,  _
+                        ByVal CRDiminution As String,  _
+                        ByVal qBankAccNo As String,  _
+                        ByVal qIntSector As Short,  _
+                        ByVal qRank As Double,  _
+                        ByVal Board As String,  _
+                        ByVal CloseCycle As Integer,  _
+                        ByVal LCD As Date,  _
+                        ByVal NCD As Date,  _
+                        ByVal BndCalc_c As Double,  _
+                        ByVal ExFaceValue As Decimal,  _
+                        ByVal ExPreAcq As Decimal,  _
+                        ByVal ExPreAcqSC As Decimal,  _
+                        ByVal PreAcqSC As Decimal,  _
+                        ByVal TestValue As Decimal,  _
+                        ByVal vaHedgeTagKey As String,  _
+                        ByVal iMultiEvtFlag As Integer,  _
+                        ByVal fPriceMultiple As Double,  _
+                        ByVal fRefPrice As Double,  _
+                        ByVal iDelta As Short,  _
+                        ByVal ValFlag As Integer,  _
+                        ByVal Duration As Double,  _
+                        ByVal MaturityProfit As Decimal,  _
+                        ByVal KeyInDate As Date,  _
+                        ByVal KeyInBy As String,  _
+                        ByVal StockName As String,  _
+                        ByVal StockCurrency As String) As pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow
+                ' The cast relies on NewRow producing rows of the typed row class for this table.
+                ' The new row is detached until it is added below.
+                Dim rowpvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow As pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow = CType(Me.NewRow,pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow)
+                ' ItemArray assigns values by position, not by name, so this array must list the
+                ' values in exactly the order of the table's columns. Reordering the parameters,
+                ' or adding or removing a column without editing this list, either throws or
+                ' silently puts values into the wrong columns. For example, swapping CostSC and
+                ' CostFC here would store each cost in the other's column with no error, because
+                ' both are Decimal. An array longer than the column count, or a value the column
+                ' cannot convert, throws before the row reaches the table.
+                Dim columnValuesArray() As Object = New Object() {qMasterFlag, HistoryDate, qMasterID, qProductType, PurchaseDate, MarketValueDate, MaturityDate, qFundCode, qStockCode, ParcelID, UnitFaceValue, CostSC, CostFC, DevCostFC, Status, BookValue, BookValue1Int, MarketValueSC, MarketValueFC, RefMarketValueFC, LastMarketValue, ExchgRate, UnrealisedGainsStock, DRGainsStock, CRGainsStock, UnrealisedGainsExchg, DRGainsExchg, CRGainsExchg, TIncome, TRealisedGain, TRealisedGainFX, TUnrealisedGainsStock, TUnrealisedGainsExchg, ValGains, CheckValReturn, Ratio, PriceCurr, PurchaseYTM, ValueYTM, AccruedInterest, DRAccruedInt, CRAccruedInt, AmortAccreation, DRAmortAccre, CRAmortAccre, Diminution, DRDiminution, CRDiminution, qBankAccNo, qIntSector, qRank, Board, CloseCycle, LCD, NCD, BndCalc_c, ExFaceValue, ExPreAcq, ExPreAcqSC, PreAcqSC, TestValue, vaHedgeTagKey, iMultiEvtFlag, fPriceMultiple, fRefPrice, iDelta, ValFlag, Duration, MaturityProfit, KeyInDate, KeyInBy, StockName, StockCurrency}
+                rowpvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow.ItemArray = columnValuesArray
+                ' If the table has a primary key, adding a second row with the same key throws
+                ' ConstraintException and the row is not added.
+                Me.Rows.Add(rowpvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow)
+                ' The returned row is already attached to the table, so later edits to it go
+                ' through the table's change events and constraints.
+                Return rowpvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByqMasterFlagHistoryDateqMasterID(ByVal qMasterFlag As Integer, ByVal HistoryDate As Date, ByVal qMasterID As String) As pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow
+                ' Rows.Find matches the array against the primary key columns in their key order,
+                ' so the values must be passed as flag, date, then id. It returns Nothing when no
+                ' row matches. It throws MissingPrimaryKeyException if the table has no primary
+                ' key.
+                Return CType(Me.Rows.Find(New Object() {qMasterFlag, HistoryDate, qMasterID}),pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                ' The cast holds because the base Clone builds the copy through CreateInstance,
+                ' which returns this table type.
+                Dim cln As pvLorvoVexPositionMstHstGetEqtImpairmentHoldingDataTable = CType(MyBase.Clone,pvLorvoVexPositionMstHstGetEqtImpairmentHoldingDataTable)
+                ' The fields of the clone must point at the clone's own Columns collection.
+                ' Without this call, the typed column fields of the clone would not be bound to
+                ' the columns it actually holds.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                ' The base class calls this to get an empty instance when it clones or copies the
+                ' table. Returning a plain DataTable here would make the cast in Clone fail.
+                Return New pvLorvoVexPositionMstHstGetEqtImpairmentHoldingDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Each lookup is by column name. If a name is not in the collection, the indexer
+                ' returns Nothing instead of throwing, so a renamed column leaves its field
+                ' Nothing. That field then fails only later, when it is used. Every name here must
+                ' match a column name in the table schema.
+                Me.columnqMasterFlag = MyBase.Columns("qMasterFlag")
+                Me.columnHistoryDate = MyBase.Columns("HistoryDate")
+                Me.columnqMasterID = MyBase.Columns("qMasterID")
+                Me.columnqProductType = MyBase.Columns("qProductType")
+                Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+                Me.columnMarketValueDate = MyBase.Columns("MarketValueDate")
+                Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnqStockCode = MyBase.Columns("qStockCode")
+                Me.columnParcelID = MyBase.Columns("ParcelID")
+                Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+                Me.columnCostSC = MyBase.Columns("CostSC")
+                Me.columnCostFC = MyBase.Columns("CostFC")
+                Me.columnDevCostFC = MyBase.Columns("DevCostFC")
+                Me.columnStatus = MyBase.Columns("Status")
+                Me.columnBookValue = MyBase.Columns("BookValue")
+                Me.columnBookValue1Int = MyBase.Columns("BookValue1Int")
+                Me.columnMarketValueSC = MyBase.Columns("MarketValueSC")
+                Me.columnMarketValueFC = MyBase.Columns("MarketValueFC")
+                Me.columnRefMarketValueFC = MyBase.Columns("RefMarketValueFC")
+                Me.columnLastMarketValue = MyBase.Columns("LastMarketValue")
+                Me.columnExchgRate = MyBase.Columns("ExchgRate")
+                Me.columnUnrealisedGainsStock = MyBase.Columns("UnrealisedGainsStock")
+                Me.columnDRGainsStock = MyBase.Columns("DRGainsStock")
+                Me.columnCRGainsStock = MyBase.Columns("CRGainsStock")
+                Me.columnUnrealisedGainsExchg = MyBase.Columns("UnrealisedGainsExchg")
+                Me.columnDRGainsExchg = MyBase.Columns("DRGainsExchg")
+                Me.columnCRGainsExchg = MyBase.Columns("CRGainsExchg")
+                Me.columnTIncome = MyBase.Columns("TIncome")
+                Me.columnTRealisedGain = MyBase.Columns("TRealisedGain")
+                Me.columnTRealisedGainFX = MyBase.Columns("TRealisedGainFX")
+                Me.columnTUnrealisedGainsStock = MyBase.Columns("TUnrealisedGainsStock")
+                Me.columnTUnrealisedGainsExchg = MyBase.Columns("TUnrealisedGainsExchg")
+                Me.columnValGains = MyBase.Columns("ValGains")
+                Me.columnCheckValReturn = MyBase.Columns("CheckValReturn")
+                Me.columnRatio = MyBase.Columns("Ratio")
+                Me.columnPriceCurr = MyBase.Columns("PriceCurr")
+                Me.columnPurchaseYTM = MyBase.Columns("PurchaseYTM")
+                Me.columnValueYTM = MyBase.Columns("ValueYTM")
+                Me.columnAccruedInterest = MyBase.Columns("AccruedInterest")
+                Me.columnDRAccruedInt = MyBase.Columns("DRAccruedInt")
+                Me.columnCRAccruedInt = MyBase.Columns("CRAccruedInt")
+                Me.columnAmortAccreation = MyBase.Columns("AmortAccreation")
+                Me.columnDRAmortAccre = MyBase.Columns("DRAmortAccre")
+                Me.columnCRAmortAccre = MyBase.Columns("CRAmortAccre")
+                Me.columnDiminution = MyBase.Columns("Diminution")
+                Me.columnDRDiminution = MyBase.Columns("DRDiminution")
+                Me.columnCRDiminution = MyBase.Columns("CRDiminution")
+                Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+                Me.columnqIntSector = MyBase.Columns("qIntSector")
+                Me.columnqRank = MyBase.Columns("qRank")
+                Me.columnBoard = MyBase.Columns("Board")
+                Me.columnCloseCycle = MyBase.Columns("CloseCycle")
+                Me.columnLCD = MyBase.Columns("LCD")
+                Me.columnNCD = MyBase.Columns("NCD")
+                Me.columnBndCalc_c = MyBase.Columns("BndCalc_c")
+                Me.columnExFaceValue = MyBase.Columns("ExFaceValue")
+                Me.columnExPreAcq = MyBase.Columns("ExPreAcq")
+                Me.columnExPreAcqSC = MyBase.Columns("ExPreAcqSC")
+                Me.columnPreAcqSC = MyBase.Columns("PreAcqSC")
+                Me.columnTestValue = MyBase.Columns("TestValue")
+                Me.columnvaHedgeTagKey = MyBase.Columns("vaHedgeTagKey")
+                Me.columniMultiEvtFlag = MyBase.Columns("iMultiEvtFlag")
+                Me.columnfPriceMultiple = MyBase.Columns("fPriceMultiple")
+                Me.columnfRefPrice = MyBase.Columns("fRefPrice")
+                Me.columniDelta = MyBase.Columns("iDelta")
+                Me.columnValFlag = MyBase.Columns("ValFlag")
+                Me.columnDuration = MyBase.Columns("Duration")
+                Me.columnMaturityProfit = MyBase.Columns("MaturityProfit")
+                Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+                Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+                Me.columnStockName = MyBase.Columns("StockName")
+                Me.columnStockCurrency = MyBase.Columns("StockCurrency")
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

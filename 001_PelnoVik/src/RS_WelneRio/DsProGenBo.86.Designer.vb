@@ -1,0 +1,626 @@
+Namespace RS_WelneRio
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class LorvoVexPositionTrnDataTable
+        Inherits Global.System.Data.TypedTableBase(Of LorvoVexPositionTrnRow)
+        
+        Private columnTranFXGnL As Global.System.Data.DataColumn
+        
+        Private columnAccFXGnL As Global.System.Data.DataColumn
+        
+        Private columnMarriedDeal As Global.System.Data.DataColumn
+        
+        Private columnBrokerageFee As Global.System.Data.DataColumn
+        
+        Private columnClearingFee As Global.System.Data.DataColumn
+        
+        Private columnStampDuty As Global.System.Data.DataColumn
+        
+        Private columnOtherFee As Global.System.Data.DataColumn
+        
+        Private columnVAT As Global.System.Data.DataColumn
+        
+        Private columnVATF As Global.System.Data.DataColumn
+        
+        Private columnSalesTax As Global.System.Data.DataColumn
+        
+        Private columnTransactionLevy As Global.System.Data.DataColumn
+        
+        Private columnGSTRevCharge As Global.System.Data.DataColumn
+        
+        Private columnCustodianFeeCC As Global.System.Data.DataColumn
+        
+        Private columnCustodianFeeFC As Global.System.Data.DataColumn
+        
+        Private columnCustodianCode As Global.System.Data.DataColumn
+        
+        Private columnCustDebitGL As Global.System.Data.DataColumn
+        
+        Private columnCustCreditGL As Global.System.Data.DataColumn
+        
+        Private columnCustSettleID As Global.System.Data.DataColumn
+        
+        Private columnCustCurrency As Global.System.Data.DataColumn
+        
+        Private columnSettFlag As Global.System.Data.DataColumn
+        
+        Private columnReversalFlag As Global.System.Data.DataColumn
+        
+        Private columnTrialBalanceRef As Global.System.Data.DataColumn
+        
+        Private columnqMasterID As Global.System.Data.DataColumn
+        
+        Private columnqEvtDeclareID As Global.System.Data.DataColumn
+        
+        Private columnPurchaseDate As Global.System.Data.DataColumn
+        
+        Private columnCapProcDate As Global.System.Data.DataColumn
+        
+        Private columnProcessDate As Global.System.Data.DataColumn
+        
+        Private columnCrossTrade As Global.System.Data.DataColumn
+        
+        Private columnContraTrade As Global.System.Data.DataColumn
+        
+        Private columnLCD As Global.System.Data.DataColumn
+        
+        Private columnNCD As Global.System.Data.DataColumn
+        
+        Private columnParcelID As Global.System.Data.DataColumn
+        
+        Private columnSellParcelID As Global.System.Data.DataColumn
+        
+        Private columnCshRollOverFlag As Global.System.Data.DataColumn
+        
+        Private columnShortSellStatus As Global.System.Data.DataColumn
+        
+        Private columnqInvType As Global.System.Data.DataColumn
+        
+        Private columnBCC As Global.System.Data.DataColumn
+        
+        Private columnCshTrnAccruedValuation As Global.System.Data.DataColumn
+        
+        Private columnParcelAveFlag As Global.System.Data.DataColumn
+        
+        Private columnZeroRatePriceOK As Global.System.Data.DataColumn
+        
+        Private columnValMethod As Global.System.Data.DataColumn
+        
+        Private columnRecalcTran As Global.System.Data.DataColumn
+        
+        Private columnUPFrCharRate As Global.System.Data.DataColumn
+        
+        Private columnUPFrCharAmt As Global.System.Data.DataColumn
+        
+        Private columnCpgUpFrAmt As Global.System.Data.DataColumn
+        
+        Private columnBaseCommRate As Global.System.Data.DataColumn
+        
+        Private columnBaseCommAmt As Global.System.Data.DataColumn
+        
+        Private columnCpgCommAmt As Global.System.Data.DataColumn
+        
+        Private columnServiceFee As Global.System.Data.DataColumn
+        
+        Private columnReleaseControl As Global.System.Data.DataColumn
+        
+        Private columnHWM As Global.System.Data.DataColumn
+        
+        Private columnqAgentCode As Global.System.Data.DataColumn
+        
+        Private columnDealerKeyInDate As Global.System.Data.DataColumn
+        
+        Private columnDealerKeyInBy As Global.System.Data.DataColumn
+        
+        Private columnKeyInDate As Global.System.Data.DataColumn
+        
+        Private columnKeyInBy As Global.System.Data.DataColumn
+        
+        Private columnTotalComm As Global.System.Data.DataColumn
+        
+        Private columnSubProductType As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TranFXGnLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTranFXGnL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AccFXGnLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAccFXGnL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MarriedDealColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMarriedDeal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BrokerageFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBrokerageFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ClearingFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnClearingFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StampDutyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStampDuty
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property OtherFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOtherFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property VATColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVAT
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property VATFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVATF
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SalesTaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalesTax
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TransactionLevyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTransactionLevy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property GSTRevChargeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGSTRevCharge
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CustodianFeeCCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustodianFeeCC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CustodianFeeFCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustodianFeeFC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CustodianCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustodianCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CustDebitGLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustDebitGL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CustCreditGLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustCreditGL
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CustSettleIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustSettleID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CustCurrencyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCustCurrency
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SettFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSettFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ReversalFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReversalFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TrialBalanceRefColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTrialBalanceRef
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qMasterIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqMasterID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qEvtDeclareIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqEvtDeclareID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PurchaseDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPurchaseDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CapProcDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCapProcDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ProcessDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProcessDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CrossTradeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCrossTrade
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ContraTradeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContraTrade
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property NCDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNCD
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ParcelIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParcelID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SellParcelIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSellParcelID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CshRollOverFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCshRollOverFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ShortSellStatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnShortSellStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qInvTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqInvType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BCCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBCC
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CshTrnAccruedValuationColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCshTrnAccruedValuation
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ParcelAveFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnParcelAveFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ZeroRatePriceOKColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnZeroRatePriceOK
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ValMethodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValMethod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RecalcTranColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRecalcTran
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UPFrCharRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUPFrCharRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property UPFrCharAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUPFrCharAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CpgUpFrAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCpgUpFrAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BaseCommRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBaseCommRate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BaseCommAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBaseCommAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CpgCommAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCpgCommAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ServiceFeeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnServiceFee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ReleaseControlColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReleaseControl
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property HWMColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHWM
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property qAgentCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqAgentCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DealerKeyInDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDealerKeyInDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DealerKeyInByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDealerKeyInBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property KeyInDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyInDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyInBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TotalCommColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotalComm
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SubProductTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubProductType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As LorvoVexPositionTrnRow
+            Get
+                Return CType(Me.Rows(index),LorvoVexPositionTrnRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event LorvoVexPositionTrnRowChanging As LorvoVexPositionTrnRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event LorvoVexPositionTrnRowChanged As LorvoVexPositionTrnRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event LorvoVexPositionTrnRowDeleting As LorvoVexPositionTrnRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event LorvoVexPositionTrnRowDeleted As LorvoVexPositionTrnRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddLorvoVexPositionTrnRow(ByVal row As LorvoVexPositionTrnRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

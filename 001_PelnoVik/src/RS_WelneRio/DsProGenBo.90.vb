@@ -1,0 +1,450 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RS_WelneRio
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class spUpdateTrnDefLCDNCDMatDateDataTable
+        Inherits Global.System.Data.TypedTableBase(Of spUpdateTrnDefLCDNCDMatDateRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            ' TableName is the key used to look the table up inside the DataSet and the element
+            ' name the rows carry in XML, so it must stay in step with the DataSet schema.
+            Me.TableName = "spUpdateTrnDefLCDNCDMatDate"
+            ' BeginInit and EndInit bracket InitClass so that the table is built as a single
+            ' initialization step.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            ' table.DataSet is read without a check, so the source table must belong to a DataSet.
+            ' CaseSensitive, Locale and Namespace are copied only where they differ from the
+            ' DataSet, so every other setting keeps following the owning DataSet.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by culture name through ToString rather than by reference.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            ' Prefix and MinimumCapacity are copied whether or not they differ.
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            ' The base constructor restores the table from the serialized state, and InitVars then
+            ' binds this instance's fields to the restored table.
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As spUpdateTrnDefLCDNCDMatDateRow
+            Get
+                ' An index outside zero to Count minus one throws from the row collection rather
+                ' than returning Nothing.
+                Return CType(Me.Rows(index),spUpdateTrnDefLCDNCDMatDateRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event spUpdateTrnDefLCDNCDMatDateRowChanging As spUpdateTrnDefLCDNCDMatDateRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event spUpdateTrnDefLCDNCDMatDateRowChanged As spUpdateTrnDefLCDNCDMatDateRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event spUpdateTrnDefLCDNCDMatDateRowDeleting As spUpdateTrnDefLCDNCDMatDateRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event spUpdateTrnDefLCDNCDMatDateRowDeleted As spUpdateTrnDefLCDNCDMatDateRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Sub AddspUpdateTrnDefLCDNCDMatDateRow(ByVal row As spUpdateTrnDefLCDNCDMatDateRow)
+            ' Rows.Add throws if the row already belongs to a table or was created by another
+            ' table.
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overloads Function AddspUpdateTrnDefLCDNCDMatDateRow() As spUpdateTrnDefLCDNCDMatDateRow
+            Dim rowspUpdateTrnDefLCDNCDMatDateRow As spUpdateTrnDefLCDNCDMatDateRow = CType(Me.NewRow,spUpdateTrnDefLCDNCDMatDateRow)
+            ' A zero-length array assigns no column, so the new row keeps its column defaults
+            ' before it is added.
+            Dim columnValuesArray() As Object = New Object(-1) {}
+            rowspUpdateTrnDefLCDNCDMatDateRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowspUpdateTrnDefLCDNCDMatDateRow)
+            Return rowspUpdateTrnDefLCDNCDMatDateRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            ' MyBase.Clone builds the copy through CreateInstance, so it is this typed class;
+            ' InitVars then binds the copy's own fields so they do not point at this table.
+            Dim cln As spUpdateTrnDefLCDNCDMatDateDataTable = CType(MyBase.Clone,spUpdateTrnDefLCDNCDMatDateDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            ' Clone and the other base copy paths depend on this returning the typed class; a
+            ' plain DataTable would make the cast in Clone fail.
+            Return New spUpdateTrnDefLCDNCDMatDateDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub InitVars()
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Private Sub InitClass()
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function NewspUpdateTrnDefLCDNCDMatDateRow() As spUpdateTrnDefLCDNCDMatDateRow
+            Return CType(Me.NewRow,spUpdateTrnDefLCDNCDMatDateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' NewRow and every row the base class creates come from here, so rows are always of
+            ' the typed row class; the casts in Item, the Add overload and the row events depend
+            ' on this.
+            Return New spUpdateTrnDefLCDNCDMatDateRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(spUpdateTrnDefLCDNCDMatDateRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            ' The base handler runs first, so handlers on the untyped RowChanged event see the
+            ' change before the typed event does. The typed event is raised only when something is
+            ' subscribed.
+            If (Not (Me.spUpdateTrnDefLCDNCDMatDateRowChangedEvent) Is Nothing) Then
+                RaiseEvent spUpdateTrnDefLCDNCDMatDateRowChanged(Me, New spUpdateTrnDefLCDNCDMatDateRowChangeEvent(CType(e.Row,spUpdateTrnDefLCDNCDMatDateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            ' RowChanging handlers may throw to reject the change, and an exception from either
+            ' the base or the typed handler stops the change.
+            If (Not (Me.spUpdateTrnDefLCDNCDMatDateRowChangingEvent) Is Nothing) Then
+                RaiseEvent spUpdateTrnDefLCDNCDMatDateRowChanging(Me, New spUpdateTrnDefLCDNCDMatDateRowChangeEvent(CType(e.Row,spUpdateTrnDefLCDNCDMatDateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            ' Handlers of this event see the row after it is marked Deleted, so reading its
+            ' current values there throws.
+            If (Not (Me.spUpdateTrnDefLCDNCDMatDateRowDeletedEvent) Is Nothing) Then
+                RaiseEvent spUpdateTrnDefLCDNCDMatDateRowDeleted(Me, New spUpdateTrnDefLCDNCDMatDateRowChangeEvent(CType(e.Row,spUpdateTrnDefLCDNCDMatDateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.spUpdateTrnDefLCDNCDMatDateRowDeletingEvent) Is Nothing) Then
+                RaiseEvent spUpdateTrnDefLCDNCDMatDateRowDeleting(Me, New spUpdateTrnDefLCDNCDMatDateRowChangeEvent(CType(e.Row,spUpdateTrnDefLCDNCDMatDateRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub RemovespUpdateTrnDefLCDNCDMatDateRow(ByVal row As spUpdateTrnDefLCDNCDMatDateRow)
+            ' Rows.Remove takes the row out of the collection at once instead of marking it
+            ' Deleted.
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DsProGenBo = New DsProGenBo()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            ' The first wildcard admits any number of XML Schema elements, from zero upward, and
+            ' Lax validates them only where a matching schema is known.
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            ' The second wildcard admits the diffgram block and, with MinOccurs 1, requires it, so
+            ' the table travels as a diffgram that carries row state.
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            ' A new DsProGenBo is built only to read its namespace and schema; the fixed attribute
+            ' values tie the XML type to this DataSet namespace and this table class.
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            ' This string must match the class name exactly, because the receiving side uses it to
+            ' choose the typed table to build.
+            attribute2.FixedValue = "spUpdateTrnDefLCDNCDMatDateDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' The DataSet schema is added to the set only once; if the set already holds a schema
+            ' under this target namespace with identical serialized bytes, the early return skips
+            ' a second Add.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' The stream is reused for every candidate, so it is truncated before each
+                        ' write; otherwise bytes from an earlier schema would remain after a
+                        ' shorter one.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Equal length is a cheap first filter; only schemas of the same size are
+                        ' compared byte by byte.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' The loop stops at the first differing byte or at the end of s1.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' Reaching the end of s1 means every byte matched, so an identical
+                            ' schema is already registered.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' With no identical schema found, including when the namespace is absent from the set,
+            ' the DataSet schema is registered here.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class sp_BoHoldingCheckDataTable
+        Inherits Global.System.Data.TypedTableBase(Of sp_BoHoldingCheckRow)
+        
+        ''' <summary>
+        ''' Each column property below returns its field as stored, so a field not yet bound returns
+        ''' Nothing from its property.
+        ''' </summary>
+        Private columnFundCode As Global.System.Data.DataColumn
+        
+        Private columnBFUnitFaceValue As Global.System.Data.DataColumn
+        
+        Private columnCurUnitFaceValue As Global.System.Data.DataColumn
+        
+        Private columnTranUnitFaceValue As Global.System.Data.DataColumn
+        
+        Private columnBFCost As Global.System.Data.DataColumn
+        
+        Private columnCurCost As Global.System.Data.DataColumn
+        
+        Private columnTranCost As Global.System.Data.DataColumn
+        
+        Private columnCheck As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            ' The name must match the table name in the DataSet schema, or rows read from XML for
+            ' this table will not land here.
+            Me.TableName = "sp_BoHoldingCheck"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            ' The base constructor restores the columns from the serialized state, and InitVars
+            ' then binds the column fields to them.
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FundCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFundCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BFUnitFaceValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBFUnitFaceValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CurUnitFaceValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCurUnitFaceValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TranUnitFaceValueColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTranUnitFaceValue
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BFCostColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBFCost
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CurCostColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCurCost
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property TranCostColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTranCost
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CheckColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCheck
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sp_BoHoldingCheckRow
+            Get
+                Return CType(Me.Rows(index),sp_BoHoldingCheckRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event sp_BoHoldingCheckRowChanging As sp_BoHoldingCheckRowChangeEventHandler
+        
+    End Class
+    
+End Class
+End Namespace

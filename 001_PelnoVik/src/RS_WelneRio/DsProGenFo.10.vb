@@ -1,0 +1,981 @@
+Namespace RS_WelneRio
+Partial Public Class DsProGenFo
+    Inherits Global.System.Data.DataSet
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class SELDALIX_MstClient2DataTable
+        Inherits Global.System.Data.TypedTableBase(Of SELDALIX_MstClient2Row)
+        
+        ''' <summary>
+        ''' Typed table for the SELDALIX_MstClient2 rows, nested in the DsProGenFo data set and typed
+        ''' over SELDALIX_MstClient2Row, so enumerating it and LINQ queries yield typed rows with no
+        ''' cast. The XmlSchemaProvider attribute makes XmlSerializer call a shared method named
+        ''' GetTypedTableSchema for this type's schema, so that name must stay as written. The
+        ''' Serializable attribute allows binary serialization, which goes through the protected
+        ''' constructor that takes SerializationInfo. Each columnX field below holds one DataColumn
+        ''' of this table. It is read back only through the matching XColumn property, and it stays
+        ''' Nothing until something sets it.
+        ''' </summary>
+        Private columncode As Global.System.Data.DataColumn
+        
+        Private columnAnnualIncm As Global.System.Data.DataColumn
+        
+        Private columnOthIncmDes As Global.System.Data.DataColumn
+        
+        Private columnOthIncmAmt As Global.System.Data.DataColumn
+        
+        Private columnConstitutional As Global.System.Data.DataColumn
+        
+        Private columnDateIncorp As Global.System.Data.DataColumn
+        
+        Private columnPlaceIncorp As Global.System.Data.DataColumn
+        
+        Private columnBizNature As Global.System.Data.DataColumn
+        
+        Private columnAuthCap As Global.System.Data.DataColumn
+        
+        Private columnPaidupCap As Global.System.Data.DataColumn
+        
+        Private columnRetainEarn As Global.System.Data.DataColumn
+        
+        Private columnAuthDate As Global.System.Data.DataColumn
+        
+        Private columnPaidupDate As Global.System.Data.DataColumn
+        
+        Private columnRetainDate As Global.System.Data.DataColumn
+        
+        Private columnECOSID As Global.System.Data.DataColumn
+        
+        Private columnECOSLmtChk As Global.System.Data.DataColumn
+        
+        Private columnECOSShChk As Global.System.Data.DataColumn
+        
+        Private columnECOSTrd As Global.System.Data.DataColumn
+        
+        Private columnLiveQuote As Global.System.Data.DataColumn
+        
+        Private columnActive As Global.System.Data.DataColumn
+        
+        Private columnDormant As Global.System.Data.DataColumn
+        
+        Private columnDefaulter As Global.System.Data.DataColumn
+        
+        Private columnBankruptcy As Global.System.Data.DataColumn
+        
+        Private columnOther As Global.System.Data.DataColumn
+        
+        Private columnOtherDesc As Global.System.Data.DataColumn
+        
+        Private columnStopPayment As Global.System.Data.DataColumn
+        
+        Private columnSuspend As Global.System.Data.DataColumn
+        
+        Private columnLegal As Global.System.Data.DataColumn
+        
+        Private columnSettleProposal As Global.System.Data.DataColumn
+        
+        Private columnRiskStatus As Global.System.Data.DataColumn
+        
+        Private columnNetWorth As Global.System.Data.DataColumn
+        
+        Private columnMrktDepBill As Global.System.Data.DataColumn
+        
+        ''' <summary>
+        ''' Relatives are held in four fixed slots, each pairing RelNameN with RelCodeN under the
+        ''' same suffix N. A fifth relative has no column to go in, and any code that reads these
+        ''' must check all four slots, since they are numbered fields and not a list.
+        ''' </summary>
+        Private columnRelName1 As Global.System.Data.DataColumn
+        
+        Private columnRelCode1 As Global.System.Data.DataColumn
+        
+        Private columnRelName2 As Global.System.Data.DataColumn
+        
+        Private columnRelCode2 As Global.System.Data.DataColumn
+        
+        Private columnRelName3 As Global.System.Data.DataColumn
+        
+        Private columnRelCode3 As Global.System.Data.DataColumn
+        
+        Private columnRelName4 As Global.System.Data.DataColumn
+        
+        Private columnRelCode4 As Global.System.Data.DataColumn
+        
+        ''' <summary>
+        ''' Bank details use three fixed slots, pairing BankCodeN with BankAcctNoN under the same
+        ''' suffix N. BankTransferor1 to BankTransferor3 further down use the same suffixes 1 to 3.
+        ''' A new slot means a new column in every one of these groups.
+        ''' </summary>
+        Private columnBankCode1 As Global.System.Data.DataColumn
+        
+        Private columnBankAcctNo1 As Global.System.Data.DataColumn
+        
+        Private columnBankCode2 As Global.System.Data.DataColumn
+        
+        Private columnBankAcctNo2 As Global.System.Data.DataColumn
+        
+        Private columnBankCode3 As Global.System.Data.DataColumn
+        
+        Private columnBankAcctNo3 As Global.System.Data.DataColumn
+        
+        ''' <summary>
+        ''' The Fatca columns form one group of declaration fields. GIIN values are kept in four
+        ''' separate columns (MFI, FFI, RFI and CFI) rather than in one column with a type field.
+        ''' </summary>
+        Private columnFatcaFrResidents As Global.System.Data.DataColumn
+        
+        Private columnFatcaFrAddress As Global.System.Data.DataColumn
+        
+        Private columnFatcaFrPOBirth As Global.System.Data.DataColumn
+        
+        Private columnFatcaFrPOBox As Global.System.Data.DataColumn
+        
+        Private columnFatcaPAGrantFrAddr As Global.System.Data.DataColumn
+        
+        Private columnFatcaFrAccount As Global.System.Data.DataColumn
+        
+        Private columnFatcaFrTel As Global.System.Data.DataColumn
+        
+        Private columnFatcaTIN As Global.System.Data.DataColumn
+        
+        Private columnFatcaNFFE As Global.System.Data.DataColumn
+        
+        Private columnFatcaPFFI As Global.System.Data.DataColumn
+        
+        Private columnFatcaMFIGIIN As Global.System.Data.DataColumn
+        
+        Private columnFatcaFFIGIIN As Global.System.Data.DataColumn
+        
+        Private columnFatcaRFIGIIN As Global.System.Data.DataColumn
+        
+        Private columnFatcaCFIGIIN As Global.System.Data.DataColumn
+        
+        Private columnFatcaExBO As Global.System.Data.DataColumn
+        
+        Private columnFatcaW8BEN As Global.System.Data.DataColumn
+        
+        Private columnFatcaW8BENE As Global.System.Data.DataColumn
+        
+        Private columnFatcaW9 As Global.System.Data.DataColumn
+        
+        ''' <summary>
+        ''' FatcaSignedDate and CRSSignedDate are separate columns, so the two declarations can
+        ''' carry different signing dates for the same client.
+        ''' </summary>
+        Private columnFatcaSignedDate As Global.System.Data.DataColumn
+        
+        Private columnFatcaRptAcc As Global.System.Data.DataColumn
+        
+        Private columnNFTF As Global.System.Data.DataColumn
+        
+        Private columnFatcaUSPortfolio As Global.System.Data.DataColumn
+        
+        Private columnBankTransferor1 As Global.System.Data.DataColumn
+        
+        Private columnBankTransferor2 As Global.System.Data.DataColumn
+        
+        Private columnBankTransferor3 As Global.System.Data.DataColumn
+        
+        Private columnReserve As Global.System.Data.DataColumn
+        
+        Private columnReserveDate As Global.System.Data.DataColumn
+        
+        Private columnSI As Global.System.Data.DataColumn
+        
+        ''' <summary>
+        ''' The CRS columns keep Ind fields and Cp fields apart, with a country and TIN pair for
+        ''' each. The Ind and Cp pairs are distinct columns, and filling one set has no effect on
+        ''' the other.
+        ''' </summary>
+        Private columnCRSIndClnt As Global.System.Data.DataColumn
+        
+        Private columnCRSIndFrTaxResident As Global.System.Data.DataColumn
+        
+        Private columnCRSIndCountry As Global.System.Data.DataColumn
+        
+        Private columnCRSIndTIN As Global.System.Data.DataColumn
+        
+        Private columnCRSCpFrTaxResident As Global.System.Data.DataColumn
+        
+        Private columnCRSCpCountry As Global.System.Data.DataColumn
+        
+        Private columnCRSCpTIN As Global.System.Data.DataColumn
+        
+        ''' <summary>
+        ''' These four CRS GIIN columns mirror the four Fatca GIIN columns above, one for each of
+        ''' MFI, FFI, RFI and CFI.
+        ''' </summary>
+        Private columnCRSMFIGIIN As Global.System.Data.DataColumn
+        
+        Private columnCRSFFIGIIN As Global.System.Data.DataColumn
+        
+        Private columnCRSRFIGIIN As Global.System.Data.DataColumn
+        
+        Private columnCRSCFIGIIN As Global.System.Data.DataColumn
+        
+        Private columnCRSExBO As Global.System.Data.DataColumn
+        
+        Private columnCRSSignedDate As Global.System.Data.DataColumn
+        
+        Private columnCRSReason As Global.System.Data.DataColumn
+        
+        Private columnCRSReasonRemark As Global.System.Data.DataColumn
+        
+        Private columnCRSRptAcct As Global.System.Data.DataColumn
+        
+        Private columnPEP As Global.System.Data.DataColumn
+        
+        Private columnsource_of_funds As Global.System.Data.DataColumn
+        
+        Private columnsource_of_funds_remarks As Global.System.Data.DataColumn
+        
+        Private columnRiskProfile As Global.System.Data.DataColumn
+        
+        Private columnIncProvRel As Global.System.Data.DataColumn
+        
+        Private columnEPFSS As Global.System.Data.DataColumn
+        
+        Private columnSI_asset_dec As Global.System.Data.DataColumn
+        
+        Private columnOP_ip As Global.System.Data.DataColumn
+        
+        ''' <summary>
+        ''' Creates an empty table under the fixed name SELDALIX_MstClient2.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            ' DataSet merging and XML reading match tables by TableName. If this string changes,
+            ' data that uses the old name no longer lands in this table.
+            Me.TableName = "SELDALIX_MstClient2"
+            ' BeginInit and EndInit bracket the setup done by InitClass. The table stays in
+            ' initialization mode until EndInit, and EndInit must come last so that it applies
+            ' whatever InitClass has set.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        ''' <summary>
+        ''' Builds a typed table that carries over the table-level settings of an existing untyped
+        ''' table. It copies no columns and no rows from it.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            ' Precondition: table and table.DataSet must both be non-Nothing. Each of the three
+            ' comparisons below reads a property of table.DataSet, so a table that belongs to no
+            ' data set throws NullReferenceException here.
+            MyBase.New
+            Me.TableName = table.TableName
+            ' CaseSensitive is set only when the source table differs from its data set. A
+            ' DataTable that was never given a value follows its DataSet, and setting the value
+            ' unconditionally would pin it so it no longer follows.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            ' Locales are compared by their ToString culture name, not by object identity. Two
+            ' CultureInfo objects with the same name count as equal and leave Locale unset, which
+            ' keeps it inherited from the data set.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            ' The same inherit-unless-different rule applies to Namespace. If the namespaces
+            ' match, the new table takes its namespace from whichever data set it joins.
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            ' Prefix and MinimumCapacity are copied unconditionally, with no comparison against
+            ' the data set.
+            Me.Prefix = table.Prefix
+            ' MinimumCapacity only pre-sizes row storage. It adds no rows, and a value of zero is
+            ' allowed.
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        ''' <summary>
+        ''' Deserialization constructor, used when a serialized instance of this Serializable table
+        ''' is rebuilt.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            ' The base constructor restores the table from info and context. It has no knowledge
+            ' of the columnX fields in this class and leaves them unset.
+            MyBase.New(info, context)
+            ' InitVars must run after the base call and before any XColumn property is read. Until
+            ' it runs, every columnX field is Nothing and each XColumn property returns Nothing.
+            Me.InitVars
+        End Sub
+        
+        ''' <summary>
+        ''' Returns the cached field and does no lookup by name. If the field was never set, the
+        ''' result is Nothing and no exception is raised, so a caller that goes on to use the column
+        ''' fails later and farther from the cause.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property codeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncode
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Every XColumn property follows the same pattern as codeColumn: it is read-only and
+        ''' returns its columnX field. The DebuggerNonUserCode attribute makes the debugger step
+        ''' over these getters.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AnnualIncmColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAnnualIncm
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property OthIncmDesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOthIncmDes
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property OthIncmAmtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOthIncmAmt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ConstitutionalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnConstitutional
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DateIncorpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDateIncorp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PlaceIncorpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPlaceIncorp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BizNatureColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBizNature
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AuthCapColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAuthCap
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PaidupCapColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPaidupCap
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RetainEarnColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRetainEarn
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property AuthDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAuthDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property PaidupDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPaidupDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RetainDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRetainDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ECOSIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnECOSID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ECOSLmtChkColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnECOSLmtChk
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ECOSShChkColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnECOSShChk
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ECOSTrdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnECOSTrd
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LiveQuoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLiveQuote
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ActiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActive
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DormantColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDormant
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property DefaulterColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDefaulter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BankruptcyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankruptcy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property OtherColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOther
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property OtherDescColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOtherDesc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property StopPaymentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStopPayment
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SuspendColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSuspend
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property LegalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLegal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SettleProposalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSettleProposal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RiskStatusColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRiskStatus
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property NetWorthColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNetWorth
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property MrktDepBillColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMrktDepBill
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' RelNameNColumn and RelCodeNColumn expose the four relative slots. The suffix in the
+        ''' property name matches the suffix of the field it returns.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RelName1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRelName1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RelCode1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRelCode1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RelName2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRelName2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RelCode2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRelCode2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RelName3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRelName3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RelCode3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRelCode3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RelName4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRelName4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property RelCode4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRelCode4
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' BankCodeNColumn and BankAcctNoNColumn expose the three bank slots under the same suffix
+        ''' scheme as the fields.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BankCode1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankCode1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BankAcctNo1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankAcctNo1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BankCode2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankCode2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BankAcctNo2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankAcctNo2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BankCode3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankCode3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BankAcctNo3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankAcctNo3
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' The Fatca column properties return their fields in the same order the fields are
+        ''' declared.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaFrResidentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaFrResidents
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaFrAddressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaFrAddress
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaFrPOBirthColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaFrPOBirth
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaFrPOBoxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaFrPOBox
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaPAGrantFrAddrColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaPAGrantFrAddr
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaFrAccountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaFrAccount
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaFrTelColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaFrTel
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaTINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaTIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaNFFEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaNFFE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaPFFIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaPFFI
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaMFIGIINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaMFIGIIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaFFIGIINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaFFIGIIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaRFIGIINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaRFIGIIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaCFIGIINColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaCFIGIIN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaExBOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaExBO
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaW8BENColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaW8BEN
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaW8BENEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaW8BENE
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaW9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaW9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaSignedDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaSignedDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaRptAccColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaRptAcc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property NFTFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNFTF
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property FatcaUSPortfolioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFatcaUSPortfolio
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BankTransferor1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankTransferor1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BankTransferor2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankTransferor2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property BankTransferor3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBankTransferor3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ReserveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReserve
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property ReserveDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnReserveDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property SIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSI
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' The CRS column properties follow the same field-for-property pattern as all the rest.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CRSIndClntColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCRSIndClnt
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CRSIndFrTaxResidentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCRSIndFrTaxResident
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public ReadOnly Property CRSIndCountryColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCRSIndCountry
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Typed change events that take an SELDALIX_MstClient2RowChangeEventHandler. Each handler
+        ''' is attached to one of four separate events, so subscribing to RowChanging does not also
+        ''' subscribe to RowChanged.
+        ''' </summary>
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event SELDALIX_MstClient2RowChanging As SELDALIX_MstClient2RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event SELDALIX_MstClient2RowChanged As SELDALIX_MstClient2RowChangeEventHandler
+        
+        ''' <summary>
+        ''' RowDeleting and RowDeleted are separate events from the changing and changed pair. A
+        ''' handler that must see both edits and deletions has to subscribe to both pairs.
+        ''' </summary>
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event SELDALIX_MstClient2RowDeleting As SELDALIX_MstClient2RowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event SELDALIX_MstClient2RowDeleted As SELDALIX_MstClient2RowChangeEventHandler
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,497 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Xml.Serialization
+
+Namespace RS_WelneRio
+    
+    Partial Public Class DsProGenFo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class SELDALIX_MstClient2DataTable
+            Inherits Global.System.Data.TypedTableBase(Of SELDALIX_MstClient2Row)
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSIndTINColumn() As Global.System.Data.DataColumn
+                Get
+                    ' This returns the cached field as is. It is Nothing before InitVars has run
+                    ' on this instance, and stale if columns were replaced without a rebind.
+                    Return Me.columnCRSIndTIN
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSCpFrTaxResidentColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSCpFrTaxResident
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSCpCountryColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSCpCountry
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSCpTINColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSCpTIN
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSMFIGIINColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSMFIGIIN
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSFFIGIINColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSFFIGIIN
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSRFIGIINColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSRFIGIIN
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSCFIGIINColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSCFIGIIN
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSExBOColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSExBO
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSSignedDateColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSSignedDate
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSReasonColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSReason
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSReasonRemarkColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSReasonRemark
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property CRSRptAcctColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnCRSRptAcct
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PEPColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPEP
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property source_of_fundsColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnsource_of_funds
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property source_of_funds_remarksColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnsource_of_funds_remarks
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property RiskProfileColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnRiskProfile
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property IncProvRelColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnIncProvRel
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property EPFSSColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnEPFSS
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SI_asset_decColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSI_asset_dec
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property OP_ipColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnOP_ip
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             Global.System.ComponentModel.Browsable(false)>  _
+            Public ReadOnly Property Count() As Integer
+                Get
+                    ' This counts every row in the collection, including rows marked Deleted,
+                    ' until AcceptChanges removes them. Do not treat it as the number of live
+                    ' client records.
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Default ReadOnly Property Item(ByVal index As Integer) As SELDALIX_MstClient2Row
+                Get
+                    ' Rows are addressed by position, and an index outside 0 to Count - 1 throws.
+                    ' The cast assumes every row in this table is an SELDALIX_MstClient2Row. A row
+                    ' marked Deleted is still returned, but reading its current values throws.
+                    Return CType(Me.Rows(index),SELDALIX_MstClient2Row)
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddSELDALIX_MstClient2Row(ByVal row As SELDALIX_MstClient2Row)
+                ' The row must come from this table's NewRow. Adding a row that already belongs to
+                ' a table, including this one, throws. The row is appended at the end of the
+                ' collection, so positional indexes of existing rows do not change.
+                Me.Rows.Add(row)
+            End Sub
+            
+            ''' <summary>
+            ''' This overload builds, fills and attaches a row in one call. The Integer parameters
+            ''' cannot carry DBNull, so those columns always get a number, 0 if the caller had
+            ''' nothing better. To store a null there, set it on the returned row afterward. String
+            ''' parameters passed as Nothing leave the column at its default. Amounts such as
+            ''' AuthCap, PaidupCap and NetWorth are Integer here, so values above 2,147,483,647
+            ''' cannot be passed through these parameters. Date-like values such as DateIncorp and
+            ''' CRSSignedDate arrive as strings and are converted by the column when stored.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddSELDALIX_MstClient2Row( _
+                        ByVal code As String,  _
+                        ByVal AnnualIncm As String,  _
+                        ByVal OthIncmDes As String,  _
+                        ByVal OthIncmAmt As Integer,  _
+                        ByVal Constitutional As String,  _
+                        ByVal DateIncorp As String,  _
+                        ByVal PlaceIncorp As String,  _
+                        ByVal BizNature As String,  _
+                        ByVal AuthCap As Integer,  _
+                        ByVal PaidupCap As Integer,  _
+                        ByVal RetainEarn As Integer,  _
+                        ByVal AuthDate As String,  _
+                        ByVal PaidupDate As String,  _
+                        ByVal RetainDate As String,  _
+                        ByVal ECOSID As String,  _
+                        ByVal ECOSLmtChk As Integer,  _
+                        ByVal ECOSShChk As Integer,  _
+                        ByVal ECOSTrd As Integer,  _
+                        ByVal LiveQuote As Integer,  _
+                        ByVal Active As Integer,  _
+                        ByVal Dormant As Integer,  _
+                        ByVal Defaulter As Integer,  _
+                        ByVal Bankruptcy As Integer,  _
+                        ByVal Other As Integer,  _
+                        ByVal OtherDesc As Integer,  _
+                        ByVal StopPayment As Integer,  _
+                        ByVal Suspend As Integer,  _
+                        ByVal Legal As Integer,  _
+                        ByVal SettleProposal As Integer,  _
+                        ByVal RiskStatus As String,  _
+                        ByVal NetWorth As Integer,  _
+                        ByVal MrktDepBill As String,  _
+                        ByVal RelName1 As String,  _
+                        ByVal RelCode1 As String,  _
+                        ByVal RelName2 As String,  _
+                        ByVal RelCode2 As String,  _
+                        ByVal RelName3 As String,  _
+                        ByVal RelCode3 As String,  _
+                        ByVal RelName4 As String,  _
+                        ByVal RelCode4 As String,  _
+                        ByVal BankCode1 As String,  _
+                        ByVal BankAcctNo1 As String,  _
+                        ByVal BankCode2 As String,  _
+                        ByVal BankAcctNo2 As String,  _
+                        ByVal BankCode3 As String,  _
+                        ByVal BankAcctNo3 As String,  _
+                        ByVal FatcaFrResidents As String,  _
+                        ByVal FatcaFrAddress As String,  _
+                        ByVal FatcaFrPOBirth As String,  _
+                        ByVal FatcaFrPOBox As String,  _
+                        ByVal FatcaPAGrantFrAddr As String,  _
+                        ByVal FatcaFrAccount As String,  _
+                        ByVal FatcaFrTel As String,  _
+                        ByVal FatcaTIN As String,  _
+                        ByVal FatcaNFFE As Integer,  _
+                        ByVal FatcaPFFI As Integer,  _
+                        ByVal FatcaMFIGIIN As String,  _
+                        ByVal FatcaFFIGIIN As String,  _
+                        ByVal FatcaRFIGIIN As String,  _
+                        ByVal FatcaCFIGIIN As String,  _
+                        ByVal FatcaExBO As Integer,  _
+                        ByVal FatcaW8BEN As Integer,  _
+                        ByVal FatcaW8BENE As Integer,  _
+                        ByVal FatcaW9 As Integer,  _
+                        ByVal FatcaSignedDate As String,  _
+                        ByVal FatcaRptAcc As Integer,  _
+                        ByVal NFTF As Integer,  _
+                        ByVal FatcaUSPortfolio As Integer,  _
+                        ByVal BankTransferor1 As String,  _
+                        ByVal BankTransferor2 As String,  _
+                        ByVal BankTransferor3 As String,  _
+                        ByVal Reserve As Integer,  _
+                        ByVal ReserveDate As String,  _
+                        ByVal SI As Integer,  _
+                        ByVal CRSIndClnt As Integer,  _
+                        ByVal CRSIndFrTaxResident As Integer,  _
+                        ByVal CRSIndCountry As String,  _
+                        ByVal CRSIndTIN As String,  _
+                        ByVal CRSCpFrTaxResident As Integer,  _
+                        ByVal CRSCpCountry As String,  _
+                        ByVal CRSCpTIN As String,  _
+                        ByVal CRSMFIGIIN As String,  _
+                        ByVal CRSFFIGIIN As String,  _
+                        ByVal CRSRFIGIIN As String,  _
+                        ByVal CRSCFIGIIN As String,  _
+                        ByVal CRSExBO As Integer,  _
+                        ByVal CRSSignedDate As String,  _
+                        ByVal CRSReason As String,  _
+                        ByVal CRSReasonRemark As String,  _
+                        ByVal CRSRptAcct As Integer,  _
+                        ByVal PEP As Integer,  _
+                        ByVal source_of_funds As String,  _
+                        ByVal source_of_funds_remarks As String,  _
+                        ByVal RiskProfile As String,  _
+                        ByVal IncProvRel As String,  _
+                        ByVal EPFSS As Integer,  _
+                        ByVal SI_asset_dec As Integer,  _
+                        ByVal OP_ip As String) As SELDALIX_MstClient2Row
+                ' NewRow fills each column with its default and leaves the row detached. Nothing
+                ' is visible in the table or counted in Count until it is added below.
+                Dim rowSELDALIX_MstClient2Row As SELDALIX_MstClient2Row = CType(Me.NewRow,SELDALIX_MstClient2Row)
+                ' Values are placed by position, not by name, so this array must follow the
+                ' table's column order exactly. There are 98 entries, one per column. If one entry
+                ' were dropped, every later value would shift one column left without any error
+                ' wherever the types still convert. For example, without OthIncmDes, the Integer
+                ' OthIncmAmt would land in column 2 and RiskStatus would land in column 28. The
+                ' last column would then keep its default.
+                Dim columnValuesArray() As Object = New Object() {code, AnnualIncm, OthIncmDes, OthIncmAmt, Constitutional, DateIncorp, PlaceIncorp, BizNature, AuthCap, PaidupCap, RetainEarn, AuthDate, PaidupDate, RetainDate, ECOSID, ECOSLmtChk, ECOSShChk, ECOSTrd, LiveQuote, Active, Dormant, Defaulter, Bankruptcy, Other, OtherDesc, StopPayment, Suspend, Legal, SettleProposal, RiskStatus, NetWorth, MrktDepBill, RelName1, RelCode1, RelName2, RelCode2, RelName3, RelCode3, RelName4, RelCode4, BankCode1, BankAcctNo1, BankCode2, BankAcctNo2, BankCode3, BankAcctNo3, FatcaFrResidents, FatcaFrAddress, FatcaFrPOBirth, FatcaFrPOBox, FatcaPAGrantFrAddr, FatcaFrAccount, FatcaFrTel, FatcaTIN, FatcaNFFE, FatcaPFFI, FatcaMFIGIIN, FatcaFFIGIIN, FatcaRFIGIIN, FatcaCFIGIIN, FatcaExBO, FatcaW8BEN, FatcaW8BENE, FatcaW9, FatcaSignedDate, FatcaRptAcc, NFTF, FatcaUSPortfolio, BankTransferor1, BankTransferor2, BankTransferor3, Reserve, ReserveDate, SI, CRSIndClnt, CRSIndFrTaxResident, CRSIndCountry, CRSIndTIN, CRSCpFrTaxResident, CRSCpCountry, CRSCpTIN, CRSMFIGIIN, CRSFFIGIIN, CRSRFIGIIN, CRSCFIGIIN, CRSExBO, CRSSignedDate, CRSReason, CRSReasonRemark, CRSRptAcct, PEP, source_of_funds, source_of_funds_remarks, RiskProfile, IncProvRel, EPFSS, SI_asset_dec, OP_ip}
+                ' Setting ItemArray applies all values as one edit. If any value cannot be
+                ' converted to its column's DataType, the edit is cancelled and an exception is
+                ' thrown, and the row keeps the defaults it had from NewRow. An array longer than
+                ' the column count throws. Entries that are Nothing are skipped, so those columns
+                ' keep their default value instead of being set.
+                rowSELDALIX_MstClient2Row.ItemArray = columnValuesArray
+                ' The row stays detached until this Add. If Add throws, for example on a
+                ' constraint, the row is not in the table and is not returned. The caller then has
+                ' no reference to it.
+                Me.Rows.Add(rowSELDALIX_MstClient2Row)
+                ' The returned row is the instance now held by the table, not a copy. Later edits
+                ' through it change the table directly, and the row stays in the Added state until
+                ' AcceptChanges.
+                Return rowSELDALIX_MstClient2Row
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                ' MyBase.Clone creates the new table through CreateInstance and copies the schema
+                ' only, so no rows come across. Event handlers attached to this table are not
+                ' carried over either, because the clone is a new object.
+                Dim cln As SELDALIX_MstClient2DataTable = CType(MyBase.Clone,SELDALIX_MstClient2DataTable)
+                ' The clone's cached column fields start as Nothing. Without this rebind, every
+                ' ...Column property on the copy would return Nothing even though its Columns
+                ' collection is fully populated.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                ' Clone and other DataTable copies call this to create the new instance. Returning
+                ' this typed class is what lets the CType in Clone succeed. A plain DataTable here
+                ' would make that cast fail.
+                Return New SELDALIX_MstClient2DataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Each field is bound by looking up the column name in this table's own Columns
+                ' collection. A name that is absent gives Nothing rather than an error, so a
+                ' renamed or missing column only shows up later as a null reference. The lookup
+                ' tries an exact match before a case-insensitive one. Run this again whenever
+                ' columns are added, removed or replaced, or the cached fields will point at stale
+                ' DataColumn objects.
+                Me.columncode = MyBase.Columns("code")
+                Me.columnAnnualIncm = MyBase.Columns("AnnualIncm")
+                Me.columnOthIncmDes = MyBase.Columns("OthIncmDes")
+                Me.columnOthIncmAmt = MyBase.Columns("OthIncmAmt")
+                Me.columnConstitutional = MyBase.Columns("Constitutional")
+                Me.columnDateIncorp = MyBase.Columns("DateIncorp")
+                Me.columnPlaceIncorp = MyBase.Columns("PlaceIncorp")
+                Me.columnBizNature = MyBase.Columns("BizNature")
+                Me.columnAuthCap = MyBase.Columns("AuthCap")
+                Me.columnPaidupCap = MyBase.Columns("PaidupCap")
+                Me.columnRetainEarn = MyBase.Columns("RetainEarn")
+                Me.columnAuthDate = MyBase.Columns("AuthDate")
+                Me.columnPaidupDate = MyBase.Columns("PaidupDate")
+                Me.columnRetainDate = MyBase.Columns("RetainDate")
+                Me.columnECOSID = MyBase.Columns("ECOSID")
+                Me.columnECOSLmtChk = MyBase.Columns("ECOSLmtChk")
+                Me.columnECOSShChk = MyBase.Columns("ECOSShChk")
+                Me.columnECOSTrd = MyBase.Columns("ECOSTrd")
+                Me.columnLiveQuote = MyBase.Columns("LiveQuote")
+                Me.columnActive = MyBase.Columns("Active")
+                Me.columnDormant = MyBase.Columns("Dormant")
+                Me.columnDefaulter = MyBase.Columns("Defaulter")
+                Me.columnBankruptcy = MyBase.Columns("Bankruptcy")
+                Me.columnOther = MyBase.Columns("Other")
+                Me.columnOtherDesc = MyBase.Columns("OtherDesc")
+                Me.columnStopPayment = MyBase.Columns("StopPayment")
+                Me.columnSuspend = MyBase.Columns("Suspend")
+                Me.columnLegal = MyBase.Columns("Legal")
+                Me.columnSettleProposal = MyBase.Columns("SettleProposal")
+                Me.columnRiskStatus = MyBase.Columns("RiskStatus")
+                Me.columnNetWorth = MyBase.Columns("NetWorth")
+                Me.columnMrktDepBill = MyBase.Columns("MrktDepBill")
+                Me.columnRelName1 = MyBase.Columns("RelName1")
+                Me.columnRelCode1 = MyBase.Columns("RelCode1")
+                Me.columnRelName2 = MyBase.Columns("RelName2")
+                Me.columnRelCode2 = MyBase.Columns("RelCode2")
+                Me.columnRelName3 = MyBase.Columns("RelName3")
+                Me.columnRelCode3 = MyBase.Columns("RelCode3")
+                Me.columnRelName4 = MyBase.Columns("RelName4")
+                Me.columnRelCode4 = MyBase.Columns("RelCode4")
+                Me.columnBankCode1 = MyBase.Columns("BankCode1")
+                Me.columnBankAcctNo1 = MyBase.Columns("BankAcctNo1")
+                Me.columnBankCode2 = MyBase.Columns("BankCode2")
+                Me.columnBankAcctNo2 = MyBase.Columns("BankAcctNo2")
+                Me.columnBankCode3 = MyBase.Columns("BankCode3")
+                Me.columnBankAcctNo3 = MyBase.Columns("BankAcctNo3")
+                Me.columnFatcaFrResidents = MyBase.Columns("FatcaFrResidents")
+                Me.columnFatcaFrAddress = MyBase.Columns("FatcaFrAddress")
+                Me.columnFatcaFrPOBirth = MyBase.Columns("FatcaFrPOBirth")
+                Me.columnFatcaFrPOBox = MyBase.Columns("FatcaFrPOBox")
+                Me.columnFatcaPAGrantFrAddr = MyBase.Columns("FatcaPAGrantFrAddr")
+                Me.columnFatcaFrAccount = MyBase.Columns("FatcaFrAccount")
+                Me.columnFatcaFrTel = MyBase.Columns("FatcaFrTel")
+                Me.columnFatcaTIN = MyBase.Columns("FatcaTIN")
+                Me.columnFatcaNFFE = MyBase.Columns("FatcaNFFE")
+                Me.columnFatcaPFFI = MyBase.Columns("FatcaPFFI")
+                Me.columnFatcaMFIGIIN = MyBase.Columns("FatcaMFIGIIN")
+                Me.columnFatcaFFIGIIN = MyBase.Columns("FatcaFFIGIIN")
+                Me.columnFatcaRFIGIIN = MyBase.Columns("FatcaRFIGIIN")
+                Me.columnFatcaCFIGIIN = MyBase.Columns("FatcaCFIGIIN")
+                Me.columnFatcaExBO = MyBase.Columns("FatcaExBO")
+                Me.columnFatcaW8BEN = MyBase.Columns("FatcaW8BEN")
+                Me.columnFatcaW8BENE = MyBase.Columns("FatcaW8BENE")
+                Me.columnFatcaW9 = MyBase.Columns("FatcaW9")
+                Me.columnFatcaSignedDate = MyBase.Columns("FatcaSignedDate")
+                Me.columnFatcaRptAcc = MyBase.Columns("FatcaRptAcc")
+                Me.columnNFTF = MyBase.Columns("NFTF")
+                Me.columnFatcaUSPortfolio = MyBase.Columns("FatcaUSPortfolio")
+                Me.columnBankTransferor1 = MyBase.Columns("BankTransferor1")
+                Me.columnBankTransferor2 = MyBase.Columns("BankTransferor2")
+                Me.columnBankTransferor3 = MyBase.Columns("BankTransferor3")
+                Me.columnReserve = MyBase.Columns("Reserve")
+                Me.columnReserveDate = MyBase.Columns("ReserveDate")
+                Me.columnSI = MyBase.Columns("SI")
+                Me.columnCRSIndClnt = MyBase.Columns("CRSIndClnt")
+                Me.columnCRSIndFrTaxResident = MyBase.Columns("CRSIndFrTaxResident")
+                Me.columnCRSIndCountry = MyBase.Columns("CRSIndCountry")
+                Me.columnCRSIndTIN = MyBase.Columns("CRSIndTIN")
+                Me.columnCRSCpFrTaxResident = MyBase.Columns("CRSCpFrTaxResident")
+                Me.columnCRSCpCountry = MyBase.Columns("CRSCpCountry")
+                Me.columnCRSCpTIN = MyBase.Columns("CRSCpTIN")
+                Me.columnCRSMFIGIIN = MyBase.Columns("CRSMFIGIIN")
+                Me.columnCRSFFIGIIN = MyBase.Columns("CRSFFIGIIN")
+                Me.columnCRSRFIGIIN = MyBase.Columns("CRSRFIGIIN")
+                Me.columnCRSCFIGIIN = MyBase.Columns("CRSCFIGIIN")
+                Me.columnCRSExBO = MyBase.Columns("CRSExBO")
+                Me.columnCRSSignedDate = MyBase.Columns("CRSSignedDate")
+                Me.columnCRSReason = MyBase.Columns("CRSReason")
+                Me.columnCRSReasonRemark = MyBase.Columns("CRSReasonRemark")
+                Me.columnCRSRptAcct = MyBase.Columns("CRSRptAcct")
+                Me.columnPEP = MyBase.Columns("PEP")
+                ' These names are lowercase with underscores, unlike the rest. The lookup must
+                ' match them as written, or fall back to a case-insensitive match, for the field
+                ' to be bound.
+                Me.columnsource_of_funds = MyBase.Columns("source_of_funds")
+                Me.columnsource_of_funds_remarks = MyBase.Columns("source_of_funds_remarks")
+                Me.columnRiskProfile = MyBase.Columns("RiskProfile")
+                Me.columnIncProvRel = MyBase.Columns("IncProvRel")
+                Me.columnEPFSS = MyBase.Columns("EPFSS")
+                Me.columnSI_asset_dec = MyBase.Columns("SI_asset_dec")
+                ' This is the last column. Its position must stay the final entry of the array in
+                ' AddSELDALIX_MstClient2Row for the positional assignment to line up.
+                Me.columnOP_ip = MyBase.Columns("OP_ip")
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,653 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Data
+
+Namespace RenvaNor
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class sp_RENNOTIA_DailyTransactionRow
+        Inherits Global.System.Data.DataRow
+        
+        ''' <summary>
+        ''' Reads GST_BROKERAGE as an Integer. A DBNull cell makes the cast fail with
+        ''' InvalidCastException, which is rethrown as StrongTypingException with the original as
+        ''' the inner exception. Call IsGST_BROKERAGENull first wherever the cell may be empty.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property GST_BROKERAGE() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_RENNOTIA_DailyTransaction.GST_BROKERAGEColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    ' The message names the column 'GST BROKERAGE' with a space. That is the
+                    ' underlying column name, not the property name, so search logs for this form.
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GST BROKERAGE' in table 'sp_RENNOTIA_DailyTransaction' is DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                ' Assignment goes through the DataRow indexer. The value is converted to the
+                ' column's DataType and column-change events fire. An Unchanged row becomes
+                ' Modified. Clear the cell with SetGST_BROKERAGENull, not through this setter.
+                Me(Me.tablesp_RENNOTIA_DailyTransaction.GST_BROKERAGEColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' This getter has no Try/Catch. A DBNull cell surfaces as a plain InvalidCastException,
+        ''' not StrongTypingException, so callers that catch only StrongTypingException will not see
+        ''' it here.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CLEARING_FEE() As Decimal
+            Get
+                Return CType(Me(Me.tablesp_RENNOTIA_DailyTransaction.CLEARING_FEEColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablesp_RENNOTIA_DailyTransaction.CLEARING_FEEColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Same read rule as GST_BROKERAGE. The result is an Integer, and DBNull becomes
+        ''' StrongTypingException.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property GST_CLEARING_FEES() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_RENNOTIA_DailyTransaction.GST_CLEARING_FEESColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    ' The literal is split over two lines but reads as one message naming the
+                    ' column 'GST CLEARING FEES'.
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GST CLEARING FEES' in table 'sp_RENNOTIA_DailyTransaction' is D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_RENNOTIA_DailyTransaction.GST_CLEARING_FEESColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Accrued interest comes back as an Integer, so this property only ever returns a whole
+        ''' number. DBNull raises StrongTypingException.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property INTEREST_AMT_ACCRUED() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_RENNOTIA_DailyTransaction.INTEREST_AMT_ACCRUEDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    ' Unlike the GST messages, this one keeps the underscores, matching this
+                    ' column's own name.
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'INTEREST_AMT_ACCRUED' in table 'sp_RENNOTIA_DailyTransaction' is "& _ 
+                            "DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_RENNOTIA_DailyTransaction.INTEREST_AMT_ACCRUEDColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' The Is...Null helpers test a cell for DBNull without casting. They are the way to check
+        ''' a cell before calling a getter that throws on DBNull.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTypeNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.TypeColumn)
+        End Function
+        
+        ''' <summary>
+        ''' The Set...Null helpers store Convert.DBNull, which is DBNull.Value. If the column does
+        ''' not allow nulls, the DataRow raises NoNullAllowedException instead of storing it.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTypeNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.TypeColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is_Custody_A_CNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction._Custody_A_CColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set_Custody_A_CNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction._Custody_A_CColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsRefNoNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.RefNoColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetRefNoNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.RefNoColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsNo_of_SharesNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.No_of_SharesColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetNo_of_SharesNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.No_of_SharesColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTrade_DateNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.Trade_DateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTrade_DateNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.Trade_DateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsSett_DateNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.Sett_DateColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetSett_DateNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.Sett_DateColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPRICENull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.PRICEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetPRICENull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.PRICEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsNet_Sett_AmountNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.Net_Sett_AmountColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetNet_Sett_AmountNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.Net_Sett_AmountColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsNon_BillableNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.Non_BillableColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetNon_BillableNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.Non_BillableColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsGlobal_AgentNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.Global_AgentColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetGlobal_AgentNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.Global_AgentColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function Is_Buyer___SellerNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction._Buyer___SellerColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub Set_Buyer___SellerNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction._Buyer___SellerColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsClearing_BrokerNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.Clearing_BrokerColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetClearing_BrokerNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.Clearing_BrokerColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPSETNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.PSETColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetPSETNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.PSETColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        ''' <summary>
+        ''' This guard belongs with the GST_BROKERAGE getter. Check it first, because the getter
+        ''' throws rather than returning zero for an empty cell.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsGST_BROKERAGENull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.GST_BROKERAGEColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetGST_BROKERAGENull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.GST_BROKERAGEColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        ''' <summary>
+        ''' This guard belongs with GST_CLEARING_FEES. An empty cell reads as an exception, never as
+        ''' zero.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsGST_CLEARING_FEESNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.GST_CLEARING_FEESColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetGST_CLEARING_FEESNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.GST_CLEARING_FEESColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        ''' <summary>
+        ''' This guard belongs with INTEREST_AMT_ACCRUED. An empty cell reads as an exception, never
+        ''' as zero.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsINTEREST_AMT_ACCRUEDNull() As Boolean
+            Return Me.IsNull(Me.tablesp_RENNOTIA_DailyTransaction.INTEREST_AMT_ACCRUEDColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetINTEREST_AMT_ACCRUEDNull()
+            Me(Me.tablesp_RENNOTIA_DailyTransaction.INTEREST_AMT_ACCRUEDColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class sp_BBG_ZALRORENTranBndEqtCisRow
+        Inherits Global.System.Data.DataRow
+        
+        ''' <summary>
+        ''' This class is not declared Partial, unlike the other row classes, so members cannot be
+        ''' added to it from a separate file.
+        ''' </summary>
+        Private tablesp_BBG_ZALRORENTranBndEqtCis As sp_BBG_ZALRORENTranBndEqtCisDataTable
+        
+        ''' <summary>
+        ''' The Friend constructor means rows come from the table's own row builder, never from
+        ''' callers directly. The cast of Me.Table assumes the builder belongs to
+        ''' sp_BBG_ZALRORENTranBndEqtCisDataTable. A row built for any other table type fails here with
+        ''' InvalidCastException.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            ' The base constructor must run first. Me.Table is only set once the builder has tied
+            ' the row to its table, so the cast below depends on this order.
+            MyBase.New(rb)
+            Me.tablesp_BBG_ZALRORENTranBndEqtCis = CType(Me.Table,sp_BBG_ZALRORENTranBndEqtCisDataTable)
+        End Sub
+        
+        ''' <summary>
+        ''' Security is read as a String. DBNull becomes neither Nothing nor an empty string; it
+        ''' throws StrongTypingException. Use IsSecurityNull to tell an absent value from an empty
+        ''' one.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Security() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.SecurityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Security' in table 'sp_BBG_ZALRORENTranBndEqtCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.SecurityColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Side is returned exactly as stored. No check limits it to a fixed set of values.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Side() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.SideColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Side' in table 'sp_BBG_ZALRORENTranBndEqtCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.SideColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Quantity is a Decimal while Price is a Double. Under Option Strict Off, multiplying them
+        ''' converts the Decimal to Double, so the product loses Decimal exactness. For example, 3D
+        ''' * 0.1 gives 0.30000000000000004.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Quantity() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.QuantityColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Quantity' in table 'sp_BBG_ZALRORENTranBndEqtCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                ' The setter stores any Decimal, including zero or a negative. Side is kept in its
+                ' own column, not in the sign of this value.
+                Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.QuantityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Account() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.AccountColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Account' in table 'sp_BBG_ZALRORENTranBndEqtCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.AccountColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Price is a Double, so values such as 99.1 are held as the nearest binary fraction, not
+        ''' exactly. Compare prices with a tolerance rather than with equality.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Price() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.PriceColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Price' in table 'sp_BBG_ZALRORENTranBndEqtCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.PriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Broker() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.BrokerColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Broker' in table 'sp_BBG_ZALRORENTranBndEqtCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.BrokerColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' IsSecurityNull, like the other guards in this class, checks the cell before the matching
+        ''' getter throws.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsSecurityNull() As Boolean
+            Return Me.IsNull(Me.tablesp_BBG_ZALRORENTranBndEqtCis.SecurityColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetSecurityNull()
+            ' Clearing a column that disallows nulls raises NoNullAllowedException here rather
+            ' than storing DBNull.
+            Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.SecurityColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsSideNull() As Boolean
+            Return Me.IsNull(Me.tablesp_BBG_ZALRORENTranBndEqtCis.SideColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetSideNull()
+            Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.SideColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsQuantityNull() As Boolean
+            Return Me.IsNull(Me.tablesp_BBG_ZALRORENTranBndEqtCis.QuantityColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetQuantityNull()
+            Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.QuantityColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsAccountNull() As Boolean
+            Return Me.IsNull(Me.tablesp_BBG_ZALRORENTranBndEqtCis.AccountColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetAccountNull()
+            Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.AccountColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPriceNull() As Boolean
+            Return Me.IsNull(Me.tablesp_BBG_ZALRORENTranBndEqtCis.PriceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetPriceNull()
+            Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.PriceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsBrokerNull() As Boolean
+            Return Me.IsNull(Me.tablesp_BBG_ZALRORENTranBndEqtCis.BrokerColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetBrokerNull()
+            Me(Me.tablesp_BBG_ZALRORENTranBndEqtCis.BrokerColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class sp_BBG_ZALRORENTranCisRow
+        Inherits Global.System.Data.DataRow
+        
+        ''' <summary>
+        ''' Only the table's row builder creates these rows. The cast of Me.Table requires that
+        ''' table to be a sp_BBG_ZALRORENTranCisDataTable.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablesp_BBG_ZALRORENTranCis = CType(Me.Table,sp_BBG_ZALRORENTranCisDataTable)
+        End Sub
+        
+        ''' <summary>
+        ''' This row carries the same six values as sp_BBG_ZALRORENTranBndEqtCisRow, and every getter
+        ''' follows the same rule: DBNull raises StrongTypingException naming sp_BBG_ZALRORENTranCis.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Security() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranCis.SecurityColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Security' in table 'sp_BBG_ZALRORENTranCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranCis.SecurityColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Quantity here is also a Decimal. Arithmetic with the Double Price below is carried out
+        ''' in Double.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Quantity() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranCis.QuantityColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Quantity' in table 'sp_BBG_ZALRORENTranCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranCis.QuantityColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Side() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranCis.SideColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Side' in table 'sp_BBG_ZALRORENTranCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranCis.SideColumn) = value
+            End Set
+        End Property
+        
+        ''' <summary>
+        ''' Price is a Double, so the comparison and tolerance rules for the other Price column
+        ''' apply here too.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Price() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranCis.PriceColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Price' in table 'sp_BBG_ZALRORENTranCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranCis.PriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Account() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranCis.AccountColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Account' in table 'sp_BBG_ZALRORENTranCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranCis.AccountColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Broker() As String
+            Get
+                Try 
+                    ' Broker is read as a String. An empty cell throws instead of returning
+                    ' Nothing, so code that groups trades by broker has to check for DBNull
+                    ' through the DataRow first.
+                    Return CType(Me(Me.tablesp_BBG_ZALRORENTranCis.BrokerColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Broker' in table 'sp_BBG_ZALRORENTranCis' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_BBG_ZALRORENTranCis.BrokerColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

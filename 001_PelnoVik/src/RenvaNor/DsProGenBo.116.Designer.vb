@@ -1,0 +1,621 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RenvaNor
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pLorvoVexDailyTrialBalanceMstSelectByRptGrp2IDRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BCC() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexDailyTrialBalanceMstSelectByRptGrp2ID.BCCColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexDailyTrialBalanceMstSelectByRptGrp2ID.BCCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Description() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexDailyTrialBalanceMstSelectByRptGrp2ID.DescriptionColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexDailyTrialBalanceMstSelectByRptGrp2ID.DescriptionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TotAmt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexDailyTrialBalanceMstSelectByRptGrp2ID.TotAmtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TotAmt' in table 'pLorvoVexDailyTrialBalanceMstSelectByRptGrp2ID' is D"& _ 
+                            "BNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexDailyTrialBalanceMstSelectByRptGrp2ID.TotAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsTotAmtNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexDailyTrialBalanceMstSelectByRptGrp2ID.TotAmtColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetTotAmtNull()
+            Me(Me.tablepLorvoVexDailyTrialBalanceMstSelectByRptGrp2ID.TotAmtColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class sp_SYSAccCheckingToolRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablesp_SYSAccCheckingTool As sp_SYSAccCheckingToolDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablesp_SYSAccCheckingTool = CType(Me.Table,sp_SYSAccCheckingToolDataTable)
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class pLorvoVexDailyTrialBalanceMstEOYRollingRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepLorvoVexDailyTrialBalanceMstEOYRolling As pLorvoVexDailyTrialBalanceMstEOYRollingDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepLorvoVexDailyTrialBalanceMstEOYRolling = CType(Me.Table,pLorvoVexDailyTrialBalanceMstEOYRollingDataTable)
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class pLorvoVexSettlementTrnUpdateBnkAmtBySettleIDRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepLorvoVexSettlementTrnUpdateBnkAmtBySettleID As pLorvoVexSettlementTrnUpdateBnkAmtBySettleIDDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepLorvoVexSettlementTrnUpdateBnkAmtBySettleID = CType(Me.Table,pLorvoVexSettlementTrnUpdateBnkAmtBySettleIDDataTable)
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class pLorvoVexPositionMstHstSelectFundDistintByHistoryDateNStockRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepLorvoVexPositionMstHstSelectFundDistintByHistoryDateNStock As pLorvoVexPositionMstHstSelectFundDistintByHistoryDateNStockDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepLorvoVexPositionMstHstSelectFundDistintByHistoryDateNStock = CType(Me.Table,pLorvoVexPositionMstHstSelectFundDistintByHistoryDateNStockDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectFundDistintByHistoryDateNStock.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectFundDistintByHistoryDateNStock.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class pLorvoVexPositionTrnCheckTranRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepLorvoVexPositionTrnCheckTran As pLorvoVexPositionTrnCheckTranDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepLorvoVexPositionTrnCheckTran = CType(Me.Table,pLorvoVexPositionTrnCheckTranDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Perc() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.PercColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Perc' in table 'pLorvoVexPositionTrnCheckTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.PercColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qEventTrxID() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.qEventTrxIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.qEventTrxIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qTrnCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.qTrnCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.qTrnCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qProductType() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.qProductTypeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.qProductTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SettCurrency() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.SettCurrencyColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.SettCurrencyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Remarks() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.RemarksColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.RemarksColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TradeDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.TradeDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.TradeDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AccDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.AccDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.AccDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TranPrice() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.TranPriceColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.TranPriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qStockCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.qStockCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.qStockCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnitFaceValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.UnitFaceValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.UnitFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Marketprice() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.MarketpriceColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Marketprice' in table 'pLorvoVexPositionTrnCheckTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.MarketpriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CloseCycle() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.CloseCycleColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CloseCycle' in table 'pLorvoVexPositionTrnCheckTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.CloseCycleColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Marketvalue() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.MarketvalueColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Marketvalue' in table 'pLorvoVexPositionTrnCheckTran' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.MarketvalueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SCNetProceed() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.SCNetProceedColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.SCNetProceedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTrnCheckTran.KeyInDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTrnCheckTran.KeyInDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPercNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexPositionTrnCheckTran.PercColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetPercNull()
+            Me(Me.tablepLorvoVexPositionTrnCheckTran.PercColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsMarketpriceNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexPositionTrnCheckTran.MarketpriceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetMarketpriceNull()
+            Me(Me.tablepLorvoVexPositionTrnCheckTran.MarketpriceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsCloseCycleNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexPositionTrnCheckTran.CloseCycleColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetCloseCycleNull()
+            Me(Me.tablepLorvoVexPositionTrnCheckTran.CloseCycleColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsMarketvalueNull() As Boolean
+            Return Me.IsNull(Me.tablepLorvoVexPositionTrnCheckTran.MarketvalueColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetMarketvalueNull()
+            Me(Me.tablepLorvoVexPositionTrnCheckTran.MarketvalueColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class sp_CheckInvalidTran_PriceThresHoldRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablesp_CheckInvalidTran_PriceThresHold As sp_CheckInvalidTran_PriceThresHoldDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablesp_CheckInvalidTran_PriceThresHold = CType(Me.Table,sp_CheckInvalidTran_PriceThresHoldDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablesp_CheckInvalidTran_PriceThresHold.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablesp_CheckInvalidTran_PriceThresHold.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qStockCode() As String
+            Get
+                Return CType(Me(Me.tablesp_CheckInvalidTran_PriceThresHold.qStockCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablesp_CheckInvalidTran_PriceThresHold.qStockCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qTrnCode() As String
+            Get
+                Return CType(Me(Me.tablesp_CheckInvalidTran_PriceThresHold.qTrnCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablesp_CheckInvalidTran_PriceThresHold.qTrnCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qProductType() As String
+            Get
+                Return CType(Me(Me.tablesp_CheckInvalidTran_PriceThresHold.qProductTypeColumn),String)
+            End Get
+            Set
+                Me(Me.tablesp_CheckInvalidTran_PriceThresHold.qProductTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnitFaceValue() As Decimal
+            Get
+                Return CType(Me(Me.tablesp_CheckInvalidTran_PriceThresHold.UnitFaceValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablesp_CheckInvalidTran_PriceThresHold.UnitFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TranPrice() As Double
+            Get
+                Return CType(Me(Me.tablesp_CheckInvalidTran_PriceThresHold.TranPriceColumn),Double)
+            End Get
+            Set
+                Me(Me.tablesp_CheckInvalidTran_PriceThresHold.TranPriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Price() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_CheckInvalidTran_PriceThresHold.PriceColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Price' in table 'sp_CheckInvalidTran_PriceThresHold' is DBNul"& _ 
+                            "l.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_CheckInvalidTran_PriceThresHold.PriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PriceMovement() As Double
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_CheckInvalidTran_PriceThresHold.PriceMovementColumn),Double)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PriceMovement' in table 'sp_CheckInvalidTran_PriceThresHold' "& _ 
+                            "is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_CheckInvalidTran_PriceThresHold.PriceMovementColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPriceNull() As Boolean
+            Return Me.IsNull(Me.tablesp_CheckInvalidTran_PriceThresHold.PriceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetPriceNull()
+            Me(Me.tablesp_CheckInvalidTran_PriceThresHold.PriceColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPriceMovementNull() As Boolean
+            Return Me.IsNull(Me.tablesp_CheckInvalidTran_PriceThresHold.PriceMovementColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetPriceMovementNull()
+            Me(Me.tablesp_CheckInvalidTran_PriceThresHold.PriceMovementColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class pvLorvoVexPositionMstHstGetDerHoldingSelectRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepvLorvoVexPositionMstHstGetDerHoldingSelect As pvLorvoVexPositionMstHstGetDerHoldingSelectDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect = CType(Me.Table,pvLorvoVexPositionMstHstGetDerHoldingSelectDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterFlag() As Integer
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qMasterFlagColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qMasterFlagColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property HistoryDate() As Date
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.HistoryDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.HistoryDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterID() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qMasterIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qMasterIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qProductType() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qProductTypeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qProductTypeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PurchaseDate() As Date
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.PurchaseDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.PurchaseDateColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,619 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RenvaNor
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pvLorvoVexPositionMstHstGetDerHoldingSelectRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueDate() As Date
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.MarketValueDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.MarketValueDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MaturityDate() As Date
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.MaturityDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.MaturityDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qStockCode() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qStockCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qStockCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParcelID() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ParcelIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ParcelIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnitFaceValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.UnitFaceValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.UnitFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CostSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CostSCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CostFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CostFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DevCostFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DevCostFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DevCostFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Status() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.StatusColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.StatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BookValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.BookValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.BookValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BookValue1Int() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.BookValue1IntColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.BookValue1IntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.MarketValueSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.MarketValueSCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.MarketValueFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.MarketValueFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property RefMarketValueFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.RefMarketValueFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.RefMarketValueFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property LastMarketValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.LastMarketValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.LastMarketValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExchgRate() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ExchgRateColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ExchgRateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnrealisedGainsStock() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.UnrealisedGainsStockColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.UnrealisedGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRGainsStock() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DRGainsStockColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DRGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRGainsStock() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CRGainsStockColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CRGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnrealisedGainsExchg() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.UnrealisedGainsExchgColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.UnrealisedGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRGainsExchg() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DRGainsExchgColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DRGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRGainsExchg() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CRGainsExchgColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CRGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TIncome() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.TIncomeColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.TIncomeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TRealisedGain() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.TRealisedGainColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.TRealisedGainColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TRealisedGainFX() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.TRealisedGainFXColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.TRealisedGainFXColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TUnrealisedGainsStock() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.TUnrealisedGainsStockColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.TUnrealisedGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TUnrealisedGainsExchg() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.TUnrealisedGainsExchgColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.TUnrealisedGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ValGains() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ValGainsColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ValGainsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CheckValReturn() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CheckValReturnColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CheckValReturnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Ratio() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.RatioColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.RatioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PriceCurr() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.PriceCurrColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.PriceCurrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PurchaseYTM() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.PurchaseYTMColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.PurchaseYTMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ValueYTM() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ValueYTMColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ValueYTMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AccruedInterest() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.AccruedInterestColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.AccruedInterestColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRAccruedInt() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DRAccruedIntColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DRAccruedIntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRAccruedInt() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CRAccruedIntColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CRAccruedIntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AmortAccreation() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.AmortAccreationColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.AmortAccreationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRAmortAccre() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DRAmortAccreColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DRAmortAccreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRAmortAccre() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CRAmortAccreColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CRAmortAccreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Diminution() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DiminutionColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DiminutionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRDiminution() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DRDiminutionColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.DRDiminutionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRDiminution() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CRDiminutionColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CRDiminutionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qBankAccNo() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qBankAccNoColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qBankAccNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qIntSector() As Short
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qIntSectorColumn),Short)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qIntSectorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qRank() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qRankColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.qRankColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Board() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.BoardColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.BoardColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CloseCycle() As Integer
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CloseCycleColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.CloseCycleColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property LCD() As Date
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.LCDColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.LCDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property NCD() As Date
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.NCDColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.NCDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BndCalc_c() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.BndCalc_cColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.BndCalc_cColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExFaceValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ExFaceValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ExFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExPreAcq() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ExPreAcqColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ExPreAcqColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExPreAcqSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ExPreAcqSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.ExPreAcqSCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PreAcqSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.PreAcqSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetDerHoldingSelect.PreAcqSCColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

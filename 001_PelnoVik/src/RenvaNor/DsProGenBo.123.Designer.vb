@@ -1,0 +1,631 @@
+Option Strict Off
+Option Explicit On
+
+Namespace RenvaNor
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pLorvoVexPositionMstHstSelectPerfAttrDataRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepLorvoVexPositionMstHstSelectPerfAttrData As pLorvoVexPositionMstHstSelectPerfAttrDataDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.MarketValueDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.MarketValueDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MaturityDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.MaturityDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.MaturityDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qStockCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.qStockCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.qStockCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ParcelID() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ParcelIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ParcelIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnitFaceValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.UnitFaceValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.UnitFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CostSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CostSCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CostFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CostFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CostFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DevCostFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DevCostFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DevCostFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Status() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.StatusColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.StatusColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BookValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.BookValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.BookValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BookValue1Int() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.BookValue1IntColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.BookValue1IntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.MarketValueSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.MarketValueSCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MarketValueFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.MarketValueFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.MarketValueFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property RefMarketValueFC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.RefMarketValueFCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.RefMarketValueFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property LastMarketValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.LastMarketValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.LastMarketValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExchgRate() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ExchgRateColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ExchgRateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnrealisedGainsStock() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.UnrealisedGainsStockColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.UnrealisedGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRGainsStock() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DRGainsStockColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DRGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRGainsStock() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CRGainsStockColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CRGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnrealisedGainsExchg() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.UnrealisedGainsExchgColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.UnrealisedGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRGainsExchg() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DRGainsExchgColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DRGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRGainsExchg() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CRGainsExchgColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CRGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TIncome() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.TIncomeColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.TIncomeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TRealisedGain() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.TRealisedGainColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.TRealisedGainColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TRealisedGainFX() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.TRealisedGainFXColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.TRealisedGainFXColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TUnrealisedGainsStock() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.TUnrealisedGainsStockColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.TUnrealisedGainsStockColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TUnrealisedGainsExchg() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.TUnrealisedGainsExchgColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.TUnrealisedGainsExchgColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ValGains() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ValGainsColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ValGainsColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CheckValReturn() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CheckValReturnColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CheckValReturnColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Ratio() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.RatioColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.RatioColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PriceCurr() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.PriceCurrColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.PriceCurrColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PurchaseYTM() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.PurchaseYTMColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.PurchaseYTMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ValueYTM() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ValueYTMColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ValueYTMColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AccruedInterest() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.AccruedInterestColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AccruedInterest' in table 'pLorvoVexPositionMstHstSelectPerfAttrData' "& _ 
+                            "is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.AccruedInterestColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRAccruedInt() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DRAccruedIntColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DRAccruedIntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRAccruedInt() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CRAccruedIntColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CRAccruedIntColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AmortAccreation() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.AmortAccreationColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AmortAccreation' in table 'pLorvoVexPositionMstHstSelectPerfAttrData' "& _ 
+                            "is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.AmortAccreationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRAmortAccre() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DRAmortAccreColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DRAmortAccreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRAmortAccre() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CRAmortAccreColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CRAmortAccreColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Diminution() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DiminutionColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DiminutionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property DRDiminution() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DRDiminutionColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.DRDiminutionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CRDiminution() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CRDiminutionColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CRDiminutionColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qBankAccNo() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.qBankAccNoColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.qBankAccNoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qIntSector() As Short
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.qIntSectorColumn),Short)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.qIntSectorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qRank() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.qRankColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.qRankColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Board() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.BoardColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.BoardColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property CloseCycle() As Integer
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CloseCycleColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.CloseCycleColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property LCD() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.LCDColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.LCDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property NCD() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.NCDColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.NCDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property BndCalc_c() As Double
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.BndCalc_cColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.BndCalc_cColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExFaceValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ExFaceValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ExFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExPreAcq() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ExPreAcqColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ExPreAcqColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ExPreAcqSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ExPreAcqSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.ExPreAcqSCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PreAcqSC() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.PreAcqSCColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionMstHstSelectPerfAttrData.PreAcqSCColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,609 @@
+Namespace RenvaNor
+Partial Public Class DsProGenBo
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property iMultiEvtFlag() As Integer
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.iMultiEvtFlagColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.iMultiEvtFlagColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property fPriceMultiple() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.fPriceMultipleColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.fPriceMultipleColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property fRefPrice() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.fRefPriceColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.fRefPriceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property iDelta() As Short
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.iDeltaColumn),Short)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.iDeltaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property ValFlag() As Integer
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.ValFlagColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.ValFlagColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Duration() As Double
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.DurationColumn),Double)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.DurationColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property MaturityProfit() As Decimal
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.MaturityProfitColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.MaturityProfitColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInDate() As Date
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.KeyInDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.KeyInDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInBy() As String
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.KeyInByColumn),String)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.KeyInByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockName() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.StockNameColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StockName' in table 'pvLorvoVexPositionMstHstGetEqtImpairm"& _ 
+                            "entHolding' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.StockNameColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockCurrency() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.StockCurrencyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StockCurrency' in table 'pvLorvoVexPositionMstHstGetEqtImpa"& _ 
+                            "irmentHolding' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.StockCurrencyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsStockNameNull() As Boolean
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.StockNameColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetStockNameNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.StockNameColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsStockCurrencyNull() As Boolean
+            Return Me.IsNull(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.StockCurrencyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetStockCurrencyNull()
+            Me(Me.tablepvLorvoVexPositionMstHstGetEqtImpairmentHolding.StockCurrencyColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class pLorvoVexPositionTranSettMasterDetailSelectRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepLorvoVexPositionTranSettMasterDetailSelect As pLorvoVexPositionTranSettMasterDetailSelectDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepLorvoVexPositionTranSettMasterDetailSelect = CType(Me.Table,pLorvoVexPositionTranSettMasterDetailSelectDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qEventTrxID() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.qEventTrxIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.qEventTrxIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qTrnCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.qTrnCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.qTrnCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qStockCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.qStockCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.qStockCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property TradeDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.TradeDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.TradeDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SettleID() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.SettleIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.SettleIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SCNetProceed() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.SCNetProceedColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.SCNetProceedColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SettCurrency() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.SettCurrencyColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.SettCurrencyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property UnitFaceValue() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.UnitFaceValueColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.UnitFaceValueColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AccDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.AccDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionTranSettMasterDetailSelect.AccDateColumn) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class pLorvoVexPositionSettMasterDetailSelectRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepLorvoVexPositionSettMasterDetailSelect As pLorvoVexPositionSettMasterDetailSelectDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepLorvoVexPositionSettMasterDetailSelect = CType(Me.Table,pLorvoVexPositionSettMasterDetailSelectDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qSettleID() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.qSettleIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.qSettleIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qEventTrxID() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.qEventTrxIDColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.qEventTrxIDColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SettleDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.SettleDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.SettleDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SettleAmt() As Decimal
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.SettleAmtColumn),Decimal)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.SettleAmtColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qFundCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.qFundCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.qFundCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property SettleBankAcc() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.SettleBankAccColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.SettleBankAccColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qCPCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.qCPCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.qCPCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInBy() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.KeyInByColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.KeyInByColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property KeyInDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.KeyInDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.KeyInDateColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qTrnCode() As String
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.qTrnCodeColumn),String)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.qTrnCodeColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property AccDate() As Date
+            Get
+                Return CType(Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.AccDateColumn),Date)
+            End Get
+            Set
+                Me(Me.tablepLorvoVexPositionSettMasterDetailSelect.AccDateColumn) = value
+            End Set
+        End Property
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Public Class sp_EodExchangeCheckRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablesp_EodExchangeCheck As sp_EodExchangeCheckDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablesp_EodExchangeCheck = CType(Me.Table,sp_EodExchangeCheckDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property FundCurrency() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_EodExchangeCheck.FundCurrencyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FundCurrency' in table 'sp_EodExchangeCheck' is DBNull."& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_EodExchangeCheck.FundCurrencyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property StockCurrency() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_EodExchangeCheck.StockCurrencyColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StockCurrency' in table 'sp_EodExchangeCheck' is DBNull."& _ 
+                            "",e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_EodExchangeCheck.StockCurrencyColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property PassFlag() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_EodExchangeCheck.PassFlagColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PassFlag' in table 'sp_EodExchangeCheck' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_EodExchangeCheck.PassFlagColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property Message() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_EodExchangeCheck.MessageColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Message' in table 'sp_EodExchangeCheck' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_EodExchangeCheck.MessageColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property FXSource() As Short
+            Get
+                Try 
+                    Return CType(Me(Me.tablesp_EodExchangeCheck.FXSourceColumn),Short)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FXSource' in table 'sp_EodExchangeCheck' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablesp_EodExchangeCheck.FXSourceColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsFundCurrencyNull() As Boolean
+            Return Me.IsNull(Me.tablesp_EodExchangeCheck.FundCurrencyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetFundCurrencyNull()
+            Me(Me.tablesp_EodExchangeCheck.FundCurrencyColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsStockCurrencyNull() As Boolean
+            Return Me.IsNull(Me.tablesp_EodExchangeCheck.StockCurrencyColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetStockCurrencyNull()
+            Me(Me.tablesp_EodExchangeCheck.StockCurrencyColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsPassFlagNull() As Boolean
+            Return Me.IsNull(Me.tablesp_EodExchangeCheck.PassFlagColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetPassFlagNull()
+            Me(Me.tablesp_EodExchangeCheck.PassFlagColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsMessageNull() As Boolean
+            Return Me.IsNull(Me.tablesp_EodExchangeCheck.MessageColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetMessageNull()
+            Me(Me.tablesp_EodExchangeCheck.MessageColumn) = Global.System.Convert.DBNull
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Function IsFXSourceNull() As Boolean
+            Return Me.IsNull(Me.tablesp_EodExchangeCheck.FXSourceColumn)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub SetFXSourceNull()
+            Me(Me.tablesp_EodExchangeCheck.FXSourceColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class pvLorvoVexPositionMstHstSelectCurrentUTFHoldingRow
+        Inherits Global.System.Data.DataRow
+        
+        Private tablepvLorvoVexPositionMstHstSelectCurrentUTFHolding As pvLorvoVexPositionMstHstSelectCurrentUTFHoldingDataTable
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablepvLorvoVexPositionMstHstSelectCurrentUTFHolding = CType(Me.Table,pvLorvoVexPositionMstHstSelectCurrentUTFHoldingDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Property qMasterFlag() As Integer
+            Get
+                Return CType(Me(Me.tablepvLorvoVexPositionMstHstSelectCurrentUTFHolding.qMasterFlagColumn),Integer)
+            End Get
+            Set
+                Me(Me.tablepvLorvoVexPositionMstHstSelectCurrentUTFHolding.qMasterFlagColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
+End Namespace

@@ -1,0 +1,333 @@
+Imports System
+Imports System.Data
+Imports System.ServiceModel
+
+Namespace RenvaNor
+    
+    Partial Public Class DsProGenBo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable
+            Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow)
+            
+            ''' <summary>
+            ''' The RowChanged, RowDeleting and RowDeleted events share one handler type, so a
+            ''' single handler method can be attached to any of them.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowChanged As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowDeleting As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowDeleted As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow(ByVal row As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow)
+                ' Rows.Add takes only a detached row built for this table. A row that already
+                ' belongs to a table makes it throw, so a row copied from another table has to
+                ' come from ImportRow or a fresh NewRow. A duplicate primary key or a null in a
+                ' non-null column also throws, and the row is then not added.
+                Me.Rows.Add(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow( _
+                        ByVal qEventTrxID As String,  _
+                        ByVal qTrnCode As String,  _
+                        ByVal qProductType As String,  _
+                        ByVal Remarks As String,  _
+                        ByVal SettleID As String,  _
+                        ByVal SettleGroup As String,  _
+                        ByVal qVoucherID As String,  _
+                        ByVal MasterBuyID As String,  _
+                        ByVal qTranMethod As Short,  _
+                        ByVal qFundCode As String,  _
+                        ByVal qCDSAcc As String,  _
+                        ByVal TradeDate As Date,  _
+                        ByVal ValueDate As Date,  _
+                        ByVal PayDate As Date,  _
+                        ByVal MaturityDate As Date,  _
+                        ByVal AccDate As Date,  _
+                        ByVal RevDate As Date,  _
+                        ByVal qAssetAccType As String,  _
+                        ByVal qCPCode As String,  _
+                        ByVal TranPrice As Double,  _
+                        ByVal fTranRefPrice As Double,  _
+                        ByVal WSPrice As Double,  _
+                        ByVal WSYTM As Double,  _
+                        ByVal WSProfit As Decimal,  _
+                        ByVal WSSettledValue As Decimal,  _
+                        ByVal SettCurrency As String,  _
+                        ByVal qBankAccNo As String,  _
+                        ByVal PaymentEntity As String,  _
+                        ByVal qStockCode As String,  _
+                        ByVal ContractNote As String,  _
+                        ByVal ExchgRateSF As Double,  _
+                        ByVal TranYTM As Double,  _
+                        ByVal SellYTM As Double,  _
+                        ByVal AmortYTM As Double,  _
+                        ByVal UnitFaceValue As Decimal,  _
+                        ByVal CummFV As Decimal,  _
+                        ByVal BaseMasterUnits As Decimal,  _
+                        ByVal ExFaceValue As Decimal,  _
+                        ByVal CostSC As Decimal,  _
+                        ByVal CostFC As Decimal,  _
+                        ByVal CummCost As Decimal,  _
+                        ByVal SCGrossProceed As Decimal,  _
+                        ByVal TranSCControl As Decimal,  _
+                        ByVal AccSCControl As String,  _
+                        ByVal SCNetProceed As Decimal,  _
+                        ByVal AccSCNetProceed As String,  _
+                        ByVal TranProceed As Decimal,  _
+                        ByVal AccProceed As String,  _
+                        ByVal TranBuyCapital As Decimal,  _
+                        ByVal AccCapital As String,  _
+                        ByVal TranIncome As Decimal,  _
+                        ByVal AccTI As String,  _
+                        ByVal TranGains As Decimal,  _
+                        ByVal AccGain As String,  _
+                        ByVal TranAmortAccre As Decimal,  _
+                        ByVal AccAmortAccre As String,  _
+                        ByVal TranPreAcq As Decimal,  _
+                        ByVal AccPreAcq As String,  _
+                        ByVal TranExpenses As Decimal,  _
+                        ByVal AccExpenses As String,  _
+                        ByVal TranFXGnL As Decimal,  _
+                        ByVal AccFXGnL As String,  _
+                        ByVal MarriedDeal As String,  _
+                        ByVal BrokerageFee As Decimal,  _
+                        ByVal ClearingFee As Decimal,  _
+                        ByVal StampDuty As Decimal,  _
+                        ByVal OtherFee As Decimal,  _
+                        ByVal VAT As Decimal,  _
+                        ByVal VATF As Decimal,  _
+                        ByVal SalesTax As Decimal,  _
+                        ByVal TransactionLevy As Decimal,  _
+                        ByVal GSTRevCharge As Decimal,  _
+                        ByVal CustodianFeeCC As Decimal,  _
+                        ByVal CustodianFeeFC As Decimal,  _
+                        ByVal CustodianCode As String,  _
+                        ByVal CustDebitGL As String,  _
+                        ByVal CustCreditGL As String,  _
+                        ByVal CustSettleID As String,  _
+                        ByVal CustCurrency As String,  _
+                        ByVal SettFlag As Short,  _
+                        ByVal ReversalFlag As Short,  _
+                        ByVal TrialBalanceRef As String,  _
+                        ByVal qMasterID As String,  _
+                        ByVal qEvtDeclareID As String,  _
+                        ByVal PurchaseDate As Date,  _
+                        ByVal CapProcDate As Date,  _
+                        ByVal ProcessDate As Date,  _
+                        ByVal CrossTrade As Short,  _
+                        ByVal ContraTrade As Short,  _
+                        ByVal LCD As Date,  _
+                        ByVal NCD As Date,  _
+                        ByVal ParcelID As String,  _
+                        ByVal SellParcelID As String,  _
+                        ByVal CshRollOverFlag As Integer,  _
+                        ByVal ShortSellStatus As Integer,  _
+                        ByVal qInvType As String,  _
+                        ByVal BCC As String,  _
+                        ByVal CshTrnAccruedValuation As Integer,  _
+                        ByVal ParcelAveFlag As String,  _
+                        ByVal ZeroRatePriceOK As String,  _
+                        ByVal ValMethod As String,  _
+                        ByVal DealerKeyInDate As Date,  _
+                        ByVal DealerKeyInBy As String,  _
+                        ByVal KeyInDate As Date,  _
+                        ByVal KeyInBy As String,  _
+                        ByVal MstTrnID As String,  _
+                        ByVal Coupon As Double) As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow
+                ' NewRow builds a detached row with this table's schema, and the cast only holds
+                ' because the table's row type is the typed row. The row is not in Rows yet, so
+                ' filling it below causes no constraint checks until Rows.Add.
+                Dim rowpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow = CType(Me.NewRow,pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow)
+                ' This array is matched to columns by position, not by name, so its order must
+                ' follow the order of the table's columns exactly. If a column is added, removed
+                ' or moved in the schema, this list and the parameter list must change with it.
+                ' Otherwise values go into the wrong columns, or fail conversion when the types
+                ' differ. For example, a qTranMethod Short landing in a Date column raises an
+                ' exception instead of storing the value.
+                Dim columnValuesArray() As Object = New Object() {qEventTrxID, qTrnCode, qProductType, Remarks, SettleID, SettleGroup, qVoucherID, MasterBuyID, qTranMethod, qFundCode, qCDSAcc, TradeDate, ValueDate, PayDate, MaturityDate, AccDate, RevDate, qAssetAccType, qCPCode, TranPrice, fTranRefPrice, WSPrice, WSYTM, WSProfit, WSSettledValue, SettCurrency, qBankAccNo, PaymentEntity, qStockCode, ContractNote, ExchgRateSF, TranYTM, SellYTM, AmortYTM, UnitFaceValue, CummFV, BaseMasterUnits, ExFaceValue, CostSC, CostFC, CummCost, SCGrossProceed, TranSCControl, AccSCControl, SCNetProceed, AccSCNetProceed, TranProceed, AccProceed, TranBuyCapital, AccCapital, TranIncome, AccTI, TranGains, AccGain, TranAmortAccre, AccAmortAccre, TranPreAcq, AccPreAcq, TranExpenses, AccExpenses, TranFXGnL, AccFXGnL, MarriedDeal, BrokerageFee, ClearingFee, StampDuty, OtherFee, VAT, VATF, SalesTax, TransactionLevy, GSTRevCharge, CustodianFeeCC, CustodianFeeFC, CustodianCode, CustDebitGL, CustCreditGL, CustSettleID, CustCurrency, SettFlag, ReversalFlag, TrialBalanceRef, qMasterID, qEvtDeclareID, PurchaseDate, CapProcDate, ProcessDate, CrossTrade, ContraTrade, LCD, NCD, ParcelID, SellParcelID, CshRollOverFlag, ShortSellStatus, qInvType, BCC, CshTrnAccruedValuation, ParcelAveFlag, ZeroRatePriceOK, ValMethod, DealerKeyInDate, DealerKeyInBy, KeyInDate, KeyInBy, MstTrnID, Coupon}
+                ' Setting ItemArray converts each value to its column's DataType and throws if one
+                ' cannot be converted; the row is then not added. A string argument passed as
+                ' Nothing takes that column's default value, which is DBNull unless a default is
+                ' set. Date, numeric and flag parameters are value types, so this overload cannot
+                ' store DBNull in them. A Date left unset arrives as Date.MinValue, and a number
+                ' left unset arrives as 0.
+                rowpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow.ItemArray = columnValuesArray
+                ' The row is added only after every value is in place. A primary key or non-null
+                ' check therefore sees the finished row, not a half-filled one.
+                Me.Rows.Add(rowpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow)
+                ' The returned row is attached to this table and in the Added state until
+                ' AcceptChanges is called, so an update will treat it as an insert.
+                Return rowpvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByqEventTrxID(ByVal qEventTrxID As String) As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow
+                ' Rows.Find searches on the table's PrimaryKey, not on a named column. It throws
+                ' MissingPrimaryKeyException when no primary key is set, and throws if the key has
+                ' a different number of columns than the one value given here. When no row
+                ' matches, it returns Nothing, so callers must check for Nothing before using the
+                ' result.
+                Return CType(Me.Rows.Find(New Object() {qEventTrxID}),pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                ' The base Clone copies the schema and constraints but not the rows. It gets its
+                ' new instance from CreateInstance, which is why the cast to this typed table
+                ' succeeds. The clone's column fields are still Nothing at this point, because the
+                ' copied columns are new objects.
+                Dim cln As pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable = CType(MyBase.Clone,pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable)
+                ' Without this call, the clone's column fields would stay Nothing, or the clone
+                ' would look up columns that no longer belong to it. InitVars rebinds every field
+                ' to the columns the clone actually owns.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                ' The base table calls this whenever it needs a new empty table of the same kind.
+                ' If it returned a plain DataTable, the CType in Clone would throw
+                ' InvalidCastException.
+                Return New pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Each lookup is by column name, and the result is Nothing if no column has that
+                ' name. A renamed or missing column leaves its field Nothing without any error
+                ' here; the failure only shows up later, where the field is used. The names must
+                ' therefore match the schema's column names.
+                Me.columnqEventTrxID = MyBase.Columns("qEventTrxID")
+                Me.columnqTrnCode = MyBase.Columns("qTrnCode")
+                Me.columnqProductType = MyBase.Columns("qProductType")
+                Me.columnRemarks = MyBase.Columns("Remarks")
+                Me.columnSettleID = MyBase.Columns("SettleID")
+                Me.columnSettleGroup = MyBase.Columns("SettleGroup")
+                Me.columnqVoucherID = MyBase.Columns("qVoucherID")
+                Me.columnMasterBuyID = MyBase.Columns("MasterBuyID")
+                Me.columnqTranMethod = MyBase.Columns("qTranMethod")
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnqCDSAcc = MyBase.Columns("qCDSAcc")
+                Me.columnTradeDate = MyBase.Columns("TradeDate")
+                Me.columnValueDate = MyBase.Columns("ValueDate")
+                Me.columnPayDate = MyBase.Columns("PayDate")
+                Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+                Me.columnAccDate = MyBase.Columns("AccDate")
+                Me.columnRevDate = MyBase.Columns("RevDate")
+                Me.columnqAssetAccType = MyBase.Columns("qAssetAccType")
+                Me.columnqCPCode = MyBase.Columns("qCPCode")
+                Me.columnTranPrice = MyBase.Columns("TranPrice")
+                Me.columnfTranRefPrice = MyBase.Columns("fTranRefPrice")
+                Me.columnWSPrice = MyBase.Columns("WSPrice")
+                Me.columnWSYTM = MyBase.Columns("WSYTM")
+                Me.columnWSProfit = MyBase.Columns("WSProfit")
+                Me.columnWSSettledValue = MyBase.Columns("WSSettledValue")
+                Me.columnSettCurrency = MyBase.Columns("SettCurrency")
+                Me.columnqBankAccNo = MyBase.Columns("qBankAccNo")
+                Me.columnPaymentEntity = MyBase.Columns("PaymentEntity")
+                Me.columnqStockCode = MyBase.Columns("qStockCode")
+                Me.columnContractNote = MyBase.Columns("ContractNote")
+                Me.columnExchgRateSF = MyBase.Columns("ExchgRateSF")
+                Me.columnTranYTM = MyBase.Columns("TranYTM")
+                Me.columnSellYTM = MyBase.Columns("SellYTM")
+                Me.columnAmortYTM = MyBase.Columns("AmortYTM")
+                Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+                Me.columnCummFV = MyBase.Columns("CummFV")
+                Me.columnBaseMasterUnits = MyBase.Columns("BaseMasterUnits")
+                Me.columnExFaceValue = MyBase.Columns("ExFaceValue")
+                Me.columnCostSC = MyBase.Columns("CostSC")
+                Me.columnCostFC = MyBase.Columns("CostFC")
+                Me.columnCummCost = MyBase.Columns("CummCost")
+                Me.columnSCGrossProceed = MyBase.Columns("SCGrossProceed")
+                Me.columnTranSCControl = MyBase.Columns("TranSCControl")
+                Me.columnAccSCControl = MyBase.Columns("AccSCControl")
+                Me.columnSCNetProceed = MyBase.Columns("SCNetProceed")
+                Me.columnAccSCNetProceed = MyBase.Columns("AccSCNetProceed")
+                Me.columnTranProceed = MyBase.Columns("TranProceed")
+                Me.columnAccProceed = MyBase.Columns("AccProceed")
+                Me.columnTranBuyCapital = MyBase.Columns("TranBuyCapital")
+                Me.columnAccCapital = MyBase.Columns("AccCapital")
+                Me.columnTranIncome = MyBase.Columns("TranIncome")
+                Me.columnAccTI = MyBase.Columns("AccTI")
+                Me.columnTranGains = MyBase.Columns("TranGains")
+                Me.columnAccGain = MyBase.Columns("AccGain")
+                Me.columnTranAmortAccre = MyBase.Columns("TranAmortAccre")
+                Me.columnAccAmortAccre = MyBase.Columns("AccAmortAccre")
+                Me.columnTranPreAcq = MyBase.Columns("TranPreAcq")
+                Me.columnAccPreAcq = MyBase.Columns("AccPreAcq")
+                Me.columnTranExpenses = MyBase.Columns("TranExpenses")
+                Me.columnAccExpenses = MyBase.Columns("AccExpenses")
+                Me.columnTranFXGnL = MyBase.Columns("TranFXGnL")
+                Me.columnAccFXGnL = MyBase.Columns("AccFXGnL")
+                Me.columnMarriedDeal = MyBase.Columns("MarriedDeal")
+                Me.columnBrokerageFee = MyBase.Columns("BrokerageFee")
+                Me.columnClearingFee = MyBase.Columns("ClearingFee")
+                Me.columnStampDuty = MyBase.Columns("StampDuty")
+                Me.columnOtherFee = MyBase.Columns("OtherFee")
+                Me.columnVAT = MyBase.Columns("VAT")
+                Me.columnVATF = MyBase.Columns("VATF")
+                Me.columnSalesTax = MyBase.Columns("SalesTax")
+                Me.columnTransactionLevy = MyBase.Columns("TransactionLevy")
+                Me.columnGSTRevCharge = MyBase.Columns("GSTRevCharge")
+                Me.columnCustodianFeeCC = MyBase.Columns("CustodianFeeCC")
+                Me.columnCustodianFeeFC = MyBase.Columns("CustodianFeeFC")
+                Me.columnCustodianCode = MyBase.Columns("CustodianCode")
+                Me.columnCustDebitGL = MyBase.Columns("CustDebitGL")
+                Me.columnCustCreditGL = MyBase.Columns("CustCreditGL")
+                Me.columnCustSettleID = MyBase.Columns("CustSettleID")
+                Me.columnCustCurrency = MyBase.Columns("CustCurrency")
+                Me.columnSettFlag = MyBase.Columns("SettFlag")
+                Me.columnReversalFlag = MyBase.Columns("ReversalFlag")
+                Me.columnTrialBalanceRef = MyBase.Columns("TrialBalanceRef")
+                Me.columnqMasterID = MyBase.Columns("qMasterID")
+                Me.columnqEvtDeclareID = MyBase.Columns("qEvtDeclareID")
+                Me.columnPurchaseDate = MyBase.Columns("PurchaseDate")
+                Me.columnCapProcDate = MyBase.Columns("CapProcDate")
+                Me.columnProcessDate = MyBase.Columns("ProcessDate")
+                Me.columnCrossTrade = MyBase.Columns("CrossTrade")
+                Me.columnContraTrade = MyBase.Columns("ContraTrade")
+                ' LCD and NCD are set by name here, just like every other column. Their position
+                ' in the row array above is what ties them to the LCD and NCD parameters of the
+                ' add method.
+                Me.columnLCD = MyBase.Columns("LCD")
+                Me.columnNCD = MyBase.Columns("NCD")
+                Me.columnParcelID = MyBase.Columns("ParcelID")
+                Me.columnSellParcelID = MyBase.Columns("SellParcelID")
+                Me.columnCshRollOverFlag = MyBase.Columns("CshRollOverFlag")
+                Me.columnShortSellStatus = MyBase.Columns("ShortSellStatus")
+                Me.columnqInvType = MyBase.Columns("qInvType")
+                Me.columnBCC = MyBase.Columns("BCC")
+                Me.columnCshTrnAccruedValuation = MyBase.Columns("CshTrnAccruedValuation")
+                Me.columnParcelAveFlag = MyBase.Columns("ParcelAveFlag")
+                Me.columnZeroRatePriceOK = MyBase.Columns("ZeroRatePriceOK")
+                Me.columnValMethod = MyBase.Columns("ValMethod")
+                Me.columnDealerKeyInDate = MyBase.Columns("DealerKeyInDate")
+                Me.columnDealerKeyInBy = MyBase.Columns("DealerKeyInBy")
+                Me.columnKeyInDate = MyBase.Columns("KeyInDate")
+                Me.columnKeyInBy = MyBase.Columns("KeyInBy")
+                Me.columnMstTrnID = MyBase.Columns("MstTrnID")
+                ' Coupon is the last column looked up here and also the last value in the add
+                ' method's array. Any column added after it must be appended both here and at the
+                ' end of that array, in the same order.
+                Me.columnCoupon = MyBase.Columns("Coupon")
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,489 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Xml.Serialization
+
+Namespace RenvaNor
+    
+    Partial Public Class DsProGenFo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class FoDORDAVIOTransactionTrnDataTable
+            Inherits Global.System.Data.TypedTableBase(Of FoDORDAVIOTransactionTrnRow)
+            
+            ''' <summary>
+            ''' Typed versions of the DataTable row events. Handlers receive the row already cast to
+            ''' FoDORDAVIOTransactionTrnRow, together with the DataRowAction that caused the event.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event FoDORDAVIOTransactionTrnRowChanged As FoDORDAVIOTransactionTrnRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event FoDORDAVIOTransactionTrnRowDeleting As FoDORDAVIOTransactionTrnRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event FoDORDAVIOTransactionTrnRowDeleted As FoDORDAVIOTransactionTrnRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddFoDORDAVIOTransactionTrnRow(ByVal row As FoDORDAVIOTransactionTrnRow)
+                ' The row must come from this table's NewFoDORDAVIOTransactionTrnRow. A row that
+                ' belongs to another table, or one already added, throws ArgumentException. The
+                ' null and uniqueness checks also run here.
+                Me.Rows.Add(row)
+            End Sub
+            
+            ''' <summary>
+            ''' Builds and adds a row in one call. Every column rejects null, so each parameter
+            ''' needs a value, including dates that do not apply to a given transaction. A Date
+            ''' parameter passed as Nothing becomes Date.MinValue and is accepted as a real value.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddFoDORDAVIOTransactionTrnRow( _
+                        ByVal qTempTrnID As String,  _
+                        ByVal qBatchID As String,  _
+                        ByVal qFundCode As String,  _
+                        ByVal qStockCode As String,  _
+                        ByVal qTrnCode As String,  _
+                        ByVal qTranMethod As Short,  _
+                        ByVal qProductType As String,  _
+                        ByVal qCPCode As String,  _
+                        ByVal qUniqueRef As String,  _
+                        ByVal AccDate As Date,  _
+                        ByVal TradeDate As Date,  _
+                        ByVal SettleDate As Date,  _
+                        ByVal MaturityDate As Date,  _
+                        ByVal SettCurrency As String,  _
+                        ByVal UnitFaceValue As Decimal,  _
+                        ByVal TranPrice As Double,  _
+                        ByVal ExchgRateSF As Double,  _
+                        ByVal GrossProceed As Decimal,  _
+                        ByVal NetProceed As Decimal,  _
+                        ByVal NetProceedFC As Decimal,  _
+                        ByVal SaleCostFC As Decimal,  _
+                        ByVal SaleCostSC As Decimal,  _
+                        ByVal BuyParcelID As String,  _
+                        ByVal YieldRate As Double,  _
+                        ByVal AccInt As Decimal,  _
+                        ByVal InterestToMaturity As Decimal,  _
+                        ByVal RolloverFlag As Short,  _
+                        ByVal IslamicFlag As Short,  _
+                        ByVal ExpBrokerageFee As Decimal,  _
+                        ByVal ExpClearingFee As Decimal,  _
+                        ByVal ExpStampDuty As Decimal,  _
+                        ByVal ExpTax As Decimal,  _
+                        ByVal ExpOtherFee As Decimal,  _
+                        ByVal CorpExIncome As Decimal,  _
+                        ByVal CorpExTax As Decimal,  _
+                        ByVal CorpExFee As Decimal,  _
+                        ByVal CorpExSettCurrency As String,  _
+                        ByVal OtherRef As String,  _
+                        ByVal ExercisePrice As Double,  _
+                        ByVal ExerciseDate As Date,  _
+                        ByVal CallDate As Date,  _
+                        ByVal LCD As Date,  _
+                        ByVal NCD As Date,  _
+                        ByVal NewStockCode As String,  _
+                        ByVal CurrencyPair As String,  _
+                        ByVal UploadFlag As String,  _
+                        ByVal ErrDesc As String,  _
+                        ByVal ValidationResult As String,  _
+                        ByVal FileCategory As String,  _
+                        ByVal RecordSeq As Integer,  _
+                        ByVal qAssetAccType As String) As FoDORDAVIOTransactionTrnRow
+                ' NewRow goes through NewRowFromBuilder, which is why this cast to the typed row
+                ' cannot fail.
+                Dim rowFoDORDAVIOTransactionTrnRow As FoDORDAVIOTransactionTrnRow = CType(Me.NewRow,FoDORDAVIOTransactionTrnRow)
+                ' The array positions must match the column order built in InitClass, because
+                ' ItemArray assigns values by index, not by name. Index 0 goes to qTempTrnID and
+                ' index 50 goes to qAssetAccType. If a column is inserted in InitClass without
+                ' inserting its value here at the same position, every later value shifts into the
+                ' wrong column, or the call fails when a value cannot convert to the column type.
+                Dim columnValuesArray() As Object = New Object() {qTempTrnID, qBatchID, qFundCode, qStockCode, qTrnCode, qTranMethod, qProductType, qCPCode, qUniqueRef, AccDate, TradeDate, SettleDate, MaturityDate, SettCurrency, UnitFaceValue, TranPrice, ExchgRateSF, GrossProceed, NetProceed, NetProceedFC, SaleCostFC, SaleCostSC, BuyParcelID, YieldRate, AccInt, InterestToMaturity, RolloverFlag, IslamicFlag, ExpBrokerageFee, ExpClearingFee, ExpStampDuty, ExpTax, ExpOtherFee, CorpExIncome, CorpExTax, CorpExFee, CorpExSettCurrency, OtherRef, ExercisePrice, ExerciseDate, CallDate, LCD, NCD, NewStockCode, CurrencyPair, UploadFlag, ErrDesc, ValidationResult, FileCategory, RecordSeq, qAssetAccType}
+                rowFoDORDAVIOTransactionTrnRow.ItemArray = columnValuesArray
+                ' Uniqueness and null checks run when the row is added. A qTempTrnID already in
+                ' the table throws ConstraintException. Every column disallows nulls, so a missing
+                ' value throws NoNullAllowedException. In either case the row is not added.
+                Me.Rows.Add(rowFoDORDAVIOTransactionTrnRow)
+                Return rowFoDORDAVIOTransactionTrnRow
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function FindByqTempTrnID(ByVal qTempTrnID As String) As FoDORDAVIOTransactionTrnRow
+                ' Returns Nothing when no row has this key. Rows taken out with
+                ' RemoveFoDORDAVIOTransactionTrnRow are not found. Rows from NewFoDORDAVIOTransactionTrnRow
+                ' that were never added are not found either.
+                Return CType(Me.Rows.Find(New Object() {qTempTrnID}),FoDORDAVIOTransactionTrnRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                ' The base Clone builds a new instance through CreateInstance and copies the
+                ' schema, but it leaves this class's column fields unset. InitVars rebinds them by
+                ' name so the typed column accessors work on the clone.
+                Dim cln As FoDORDAVIOTransactionTrnDataTable = CType(MyBase.Clone,FoDORDAVIOTransactionTrnDataTable)
+                ' InitVars is Friend, so only code in this assembly can rebind the column fields
+                ' this way.
+                cln.InitVars
+                Return cln
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                ' Clone and Copy create their new table through this method, so the result is of
+                ' this typed class and can be cast back to it.
+                Return New FoDORDAVIOTransactionTrnDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns are looked up by name, so every name here must match the name given in
+                ' InitClass exactly. A name that does not match leaves the field Nothing instead
+                ' of failing here, and the failure shows up later where the field is used.
+                Me.columnqTempTrnID = MyBase.Columns("qTempTrnID")
+                Me.columnqBatchID = MyBase.Columns("qBatchID")
+                Me.columnqFundCode = MyBase.Columns("qFundCode")
+                Me.columnqStockCode = MyBase.Columns("qStockCode")
+                Me.columnqTrnCode = MyBase.Columns("qTrnCode")
+                Me.columnqTranMethod = MyBase.Columns("qTranMethod")
+                Me.columnqProductType = MyBase.Columns("qProductType")
+                Me.columnqCPCode = MyBase.Columns("qCPCode")
+                Me.columnqUniqueRef = MyBase.Columns("qUniqueRef")
+                Me.columnAccDate = MyBase.Columns("AccDate")
+                Me.columnTradeDate = MyBase.Columns("TradeDate")
+                Me.columnSettleDate = MyBase.Columns("SettleDate")
+                Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+                Me.columnSettCurrency = MyBase.Columns("SettCurrency")
+                Me.columnUnitFaceValue = MyBase.Columns("UnitFaceValue")
+                Me.columnTranPrice = MyBase.Columns("TranPrice")
+                Me.columnExchgRateSF = MyBase.Columns("ExchgRateSF")
+                Me.columnGrossProceed = MyBase.Columns("GrossProceed")
+                Me.columnNetProceed = MyBase.Columns("NetProceed")
+                Me.columnNetProceedFC = MyBase.Columns("NetProceedFC")
+                Me.columnSaleCostFC = MyBase.Columns("SaleCostFC")
+                Me.columnSaleCostSC = MyBase.Columns("SaleCostSC")
+                Me.columnBuyParcelID = MyBase.Columns("BuyParcelID")
+                Me.columnYieldRate = MyBase.Columns("YieldRate")
+                Me.columnAccInt = MyBase.Columns("AccInt")
+                Me.columnInterestToMaturity = MyBase.Columns("InterestToMaturity")
+                Me.columnRolloverFlag = MyBase.Columns("RolloverFlag")
+                Me.columnIslamicFlag = MyBase.Columns("IslamicFlag")
+                Me.columnExpBrokerageFee = MyBase.Columns("ExpBrokerageFee")
+                Me.columnExpClearingFee = MyBase.Columns("ExpClearingFee")
+                Me.columnExpStampDuty = MyBase.Columns("ExpStampDuty")
+                Me.columnExpTax = MyBase.Columns("ExpTax")
+                Me.columnExpOtherFee = MyBase.Columns("ExpOtherFee")
+                Me.columnCorpExIncome = MyBase.Columns("CorpExIncome")
+                Me.columnCorpExTax = MyBase.Columns("CorpExTax")
+                Me.columnCorpExFee = MyBase.Columns("CorpExFee")
+                Me.columnCorpExSettCurrency = MyBase.Columns("CorpExSettCurrency")
+                Me.columnOtherRef = MyBase.Columns("OtherRef")
+                Me.columnExercisePrice = MyBase.Columns("ExercisePrice")
+                Me.columnExerciseDate = MyBase.Columns("ExerciseDate")
+                Me.columnCallDate = MyBase.Columns("CallDate")
+                Me.columnLCD = MyBase.Columns("LCD")
+                Me.columnNCD = MyBase.Columns("NCD")
+                Me.columnNewStockCode = MyBase.Columns("NewStockCode")
+                Me.columnCurrencyPair = MyBase.Columns("CurrencyPair")
+                Me.columnUploadFlag = MyBase.Columns("UploadFlag")
+                Me.columnErrDesc = MyBase.Columns("ErrDesc")
+                Me.columnValidationResult = MyBase.Columns("ValidationResult")
+                Me.columnFileCategory = MyBase.Columns("FileCategory")
+                Me.columnRecordSeq = MyBase.Columns("RecordSeq")
+                Me.columnqAssetAccType = MyBase.Columns("qAssetAccType")
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' The order of these Columns.Add calls fixes each column's position, and the
+                ' ItemArray in AddFoDORDAVIOTransactionTrnRow relies on that position. The table has 51
+                ' columns in all.
+                Me.columnqTempTrnID = New Global.System.Data.DataColumn("qTempTrnID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqTempTrnID)
+                Me.columnqBatchID = New Global.System.Data.DataColumn("qBatchID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqBatchID)
+                Me.columnqFundCode = New Global.System.Data.DataColumn("qFundCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqFundCode)
+                Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqStockCode)
+                Me.columnqTrnCode = New Global.System.Data.DataColumn("qTrnCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqTrnCode)
+                Me.columnqTranMethod = New Global.System.Data.DataColumn("qTranMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqTranMethod)
+                Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqProductType)
+                Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqCPCode)
+                Me.columnqUniqueRef = New Global.System.Data.DataColumn("qUniqueRef", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqUniqueRef)
+                Me.columnAccDate = New Global.System.Data.DataColumn("AccDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccDate)
+                Me.columnTradeDate = New Global.System.Data.DataColumn("TradeDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTradeDate)
+                Me.columnSettleDate = New Global.System.Data.DataColumn("SettleDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettleDate)
+                Me.columnMaturityDate = New Global.System.Data.DataColumn("MaturityDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnMaturityDate)
+                Me.columnSettCurrency = New Global.System.Data.DataColumn("SettCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSettCurrency)
+                Me.columnUnitFaceValue = New Global.System.Data.DataColumn("UnitFaceValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUnitFaceValue)
+                ' TranPrice, ExchgRateSF, YieldRate and ExercisePrice are Double, while the money
+                ' amounts are Decimal. A Double holds a value such as 0.1 only approximately, so
+                ' an equality test can fail on these columns where the same test would pass on a
+                ' Decimal column.
+                Me.columnTranPrice = New Global.System.Data.DataColumn("TranPrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnTranPrice)
+                Me.columnExchgRateSF = New Global.System.Data.DataColumn("ExchgRateSF", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExchgRateSF)
+                Me.columnGrossProceed = New Global.System.Data.DataColumn("GrossProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnGrossProceed)
+                Me.columnNetProceed = New Global.System.Data.DataColumn("NetProceed", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNetProceed)
+                Me.columnNetProceedFC = New Global.System.Data.DataColumn("NetProceedFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNetProceedFC)
+                Me.columnSaleCostFC = New Global.System.Data.DataColumn("SaleCostFC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSaleCostFC)
+                Me.columnSaleCostSC = New Global.System.Data.DataColumn("SaleCostSC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSaleCostSC)
+                Me.columnBuyParcelID = New Global.System.Data.DataColumn("BuyParcelID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnBuyParcelID)
+                Me.columnYieldRate = New Global.System.Data.DataColumn("YieldRate", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnYieldRate)
+                Me.columnAccInt = New Global.System.Data.DataColumn("AccInt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnAccInt)
+                Me.columnInterestToMaturity = New Global.System.Data.DataColumn("InterestToMaturity", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnInterestToMaturity)
+                ' RolloverFlag and IslamicFlag are Short, not Boolean, so any value from -32768 to
+                ' 32767 is accepted. The column itself enforces no narrower range.
+                Me.columnRolloverFlag = New Global.System.Data.DataColumn("RolloverFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRolloverFlag)
+                Me.columnIslamicFlag = New Global.System.Data.DataColumn("IslamicFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnIslamicFlag)
+                Me.columnExpBrokerageFee = New Global.System.Data.DataColumn("ExpBrokerageFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExpBrokerageFee)
+                Me.columnExpClearingFee = New Global.System.Data.DataColumn("ExpClearingFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExpClearingFee)
+                Me.columnExpStampDuty = New Global.System.Data.DataColumn("ExpStampDuty", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExpStampDuty)
+                Me.columnExpTax = New Global.System.Data.DataColumn("ExpTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExpTax)
+                Me.columnExpOtherFee = New Global.System.Data.DataColumn("ExpOtherFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExpOtherFee)
+                Me.columnCorpExIncome = New Global.System.Data.DataColumn("CorpExIncome", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCorpExIncome)
+                Me.columnCorpExTax = New Global.System.Data.DataColumn("CorpExTax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCorpExTax)
+                Me.columnCorpExFee = New Global.System.Data.DataColumn("CorpExFee", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCorpExFee)
+                Me.columnCorpExSettCurrency = New Global.System.Data.DataColumn("CorpExSettCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCorpExSettCurrency)
+                Me.columnOtherRef = New Global.System.Data.DataColumn("OtherRef", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnOtherRef)
+                Me.columnExercisePrice = New Global.System.Data.DataColumn("ExercisePrice", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExercisePrice)
+                Me.columnExerciseDate = New Global.System.Data.DataColumn("ExerciseDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnExerciseDate)
+                Me.columnCallDate = New Global.System.Data.DataColumn("CallDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCallDate)
+                Me.columnLCD = New Global.System.Data.DataColumn("LCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnLCD)
+                Me.columnNCD = New Global.System.Data.DataColumn("NCD", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNCD)
+                Me.columnNewStockCode = New Global.System.Data.DataColumn("NewStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnNewStockCode)
+                Me.columnCurrencyPair = New Global.System.Data.DataColumn("CurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnCurrencyPair)
+                Me.columnUploadFlag = New Global.System.Data.DataColumn("UploadFlag", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnUploadFlag)
+                Me.columnErrDesc = New Global.System.Data.DataColumn("ErrDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnErrDesc)
+                Me.columnValidationResult = New Global.System.Data.DataColumn("ValidationResult", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnValidationResult)
+                Me.columnFileCategory = New Global.System.Data.DataColumn("FileCategory", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnFileCategory)
+                Me.columnRecordSeq = New Global.System.Data.DataColumn("RecordSeq", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnRecordSeq)
+                Me.columnqAssetAccType = New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnqAssetAccType)
+                ' The final True makes qTempTrnID the table's primary key, and Rows.Find in
+                ' FindByqTempTrnID searches that key. Without the flag, that call throws
+                ' MissingPrimaryKeyException.
+                Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqTempTrnID}, true))
+                Me.columnqTempTrnID.AllowDBNull = false
+                Me.columnqTempTrnID.Unique = true
+                ' A string longer than its column's MaxLength is rejected with ArgumentException,
+                ' not truncated. qTempTrnID and qBatchID each allow at most 19 characters.
+                Me.columnqTempTrnID.MaxLength = 19
+                Me.columnqBatchID.AllowDBNull = false
+                Me.columnqBatchID.MaxLength = 19
+                Me.columnqFundCode.AllowDBNull = false
+                Me.columnqFundCode.MaxLength = 15
+                Me.columnqStockCode.AllowDBNull = false
+                Me.columnqStockCode.MaxLength = 50
+                Me.columnqTrnCode.AllowDBNull = false
+                ' qTrnCode, like UploadFlag further down, holds at most two characters. A
+                ' three-character code fails rather than being cut short.
+                Me.columnqTrnCode.MaxLength = 2
+                Me.columnqTranMethod.AllowDBNull = false
+                Me.columnqProductType.AllowDBNull = false
+                Me.columnqProductType.MaxLength = 3
+                Me.columnqCPCode.AllowDBNull = false
+                Me.columnqCPCode.MaxLength = 20
+                Me.columnqUniqueRef.AllowDBNull = false
+                Me.columnqUniqueRef.MaxLength = 50
+                ' Every date column, including MaturityDate, ExerciseDate, CallDate, LCD and NCD,
+                ' is required. A transaction type that has no such date still has to store a value
+                ' in it.
+                Me.columnAccDate.AllowDBNull = false
+                Me.columnTradeDate.AllowDBNull = false
+                Me.columnSettleDate.AllowDBNull = false
+                Me.columnMaturityDate.AllowDBNull = false
+                Me.columnSettCurrency.AllowDBNull = false
+                Me.columnSettCurrency.MaxLength = 3
+                Me.columnUnitFaceValue.AllowDBNull = false
+                Me.columnTranPrice.AllowDBNull = false
+                Me.columnExchgRateSF.AllowDBNull = false
+                Me.columnGrossProceed.AllowDBNull = false
+                Me.columnNetProceed.AllowDBNull = false
+                Me.columnNetProceedFC.AllowDBNull = false
+                Me.columnSaleCostFC.AllowDBNull = false
+                Me.columnSaleCostSC.AllowDBNull = false
+                Me.columnBuyParcelID.AllowDBNull = false
+                Me.columnBuyParcelID.MaxLength = 50
+                Me.columnYieldRate.AllowDBNull = false
+                Me.columnAccInt.AllowDBNull = false
+                Me.columnInterestToMaturity.AllowDBNull = false
+                Me.columnRolloverFlag.AllowDBNull = false
+                Me.columnIslamicFlag.AllowDBNull = false
+                Me.columnExpBrokerageFee.AllowDBNull = false
+                Me.columnExpClearingFee.AllowDBNull = false
+                Me.columnExpStampDuty.AllowDBNull = false
+                Me.columnExpTax.AllowDBNull = false
+                Me.columnExpOtherFee.AllowDBNull = false
+                Me.columnCorpExIncome.AllowDBNull = false
+                Me.columnCorpExTax.AllowDBNull = false
+                Me.columnCorpExFee.AllowDBNull = false
+                Me.columnCorpExSettCurrency.AllowDBNull = false
+                Me.columnCorpExSettCurrency.MaxLength = 3
+                Me.columnOtherRef.AllowDBNull = false
+                ' 2147483647 is Integer.MaxValue, so OtherRef, and ErrDesc further down, have no
+                ' practical length limit, unlike the other string columns.
+                Me.columnOtherRef.MaxLength = 2147483647
+                Me.columnExercisePrice.AllowDBNull = false
+                Me.columnExerciseDate.AllowDBNull = false
+                Me.columnCallDate.AllowDBNull = false
+                Me.columnLCD.AllowDBNull = false
+                Me.columnNCD.AllowDBNull = false
+                Me.columnNewStockCode.AllowDBNull = false
+                Me.columnNewStockCode.MaxLength = 50
+                Me.columnCurrencyPair.AllowDBNull = false
+                Me.columnCurrencyPair.MaxLength = 7
+                Me.columnUploadFlag.AllowDBNull = false
+                Me.columnUploadFlag.MaxLength = 2
+                Me.columnErrDesc.AllowDBNull = false
+                Me.columnErrDesc.MaxLength = 2147483647
+                Me.columnValidationResult.AllowDBNull = false
+                Me.columnValidationResult.MaxLength = 100
+                Me.columnFileCategory.AllowDBNull = false
+                Me.columnFileCategory.MaxLength = 50
+                Me.columnRecordSeq.AllowDBNull = false
+                Me.columnqAssetAccType.AllowDBNull = false
+                Me.columnqAssetAccType.MaxLength = 3
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewFoDORDAVIOTransactionTrnRow() As FoDORDAVIOTransactionTrnRow
+                ' The returned row is detached. It is not in Rows, has not been checked against
+                ' constraints, and is not found by FindByqTempTrnID until it is passed to
+                ' AddFoDORDAVIOTransactionTrnRow.
+                Return CType(Me.NewRow,FoDORDAVIOTransactionTrnRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                ' This override is what makes NewRow create a FoDORDAVIOTransactionTrnRow instead of a
+                ' plain DataRow.
+                Return New FoDORDAVIOTransactionTrnRow(builder)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                ' Tells the base table which row class to use when it creates arrays of rows.
+                Return GetType(FoDORDAVIOTransactionTrnRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' The base call runs first, so handlers of the untyped RowChanged event see the
+                ' change before handlers of this typed event.
+                MyBase.OnRowChanged(e)
+                ' The backing field is Nothing when no handler is attached. RaiseEvent with no
+                ' handlers does nothing anyway, so the check only avoids building the event
+                ' argument object.
+                If (Not (Me.FoDORDAVIOTransactionTrnRowChangedEvent) Is Nothing) Then
+                    RaiseEvent FoDORDAVIOTransactionTrnRowChanged(Me, New FoDORDAVIOTransactionTrnRowChangeEvent(CType(e.Row,FoDORDAVIOTransactionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                ' Same order as OnRowChanged: untyped handlers run before typed ones. An exception
+                ' thrown by a changing handler propagates to the caller, and the change does not
+                ' go through.
+                MyBase.OnRowChanging(e)
+                If (Not (Me.FoDORDAVIOTransactionTrnRowChangingEvent) Is Nothing) Then
+                    RaiseEvent FoDORDAVIOTransactionTrnRowChanging(Me, New FoDORDAVIOTransactionTrnRowChangeEvent(CType(e.Row,FoDORDAVIOTransactionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleted(e)
+                ' By the time this runs, the row has already been deleted, so handlers that read
+                ' its current values get an exception rather than data.
+                If (Not (Me.FoDORDAVIOTransactionTrnRowDeletedEvent) Is Nothing) Then
+                    RaiseEvent FoDORDAVIOTransactionTrnRowDeleted(Me, New FoDORDAVIOTransactionTrnRowChangeEvent(CType(e.Row,FoDORDAVIOTransactionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleting(e)
+                ' This is raised before the row is marked deleted, so it is the last point where
+                ' handlers can still read the row's current values.
+                If (Not (Me.FoDORDAVIOTransactionTrnRowDeletingEvent) Is Nothing) Then
+                    RaiseEvent FoDORDAVIOTransactionTrnRowDeleting(Me, New FoDORDAVIOTransactionTrnRowChangeEvent(CType(e.Row,FoDORDAVIOTransactionTrnRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemoveFoDORDAVIOTransactionTrnRow(ByVal row As FoDORDAVIOTransactionTrnRow)
+                ' Rows.Remove drops the row outright instead of marking it Deleted, so the removal
+                ' is not kept as a pending change. Passing a row that is not in this table throws
+                ' ArgumentException.
+                Me.Rows.Remove(row)
+            End Sub
+            
+        End Class
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,559 @@
+Option Strict Off
+Option Explicit On
+
+Imports System.ComponentModel
+Imports System.Runtime.Serialization
+Imports System.Xml.Serialization
+
+
+Namespace RenvaNor
+    
+    Partial Public Class DsProGenFo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class TmpFENNODEX_AIMS_TradeImportDataTable
+            Inherits Global.System.Data.TypedTableBase(Of TmpFENNODEX_AIMS_TradeImportRow)
+            
+            ''' <summary>
+            ''' Supplies the XML schema type for this table when it is serialized. It emits an
+            ''' optional, repeatable xs:any for an inline schema and a required xs:any for the
+            ''' diffgram. The dataset schema is added to xs only when no byte-identical schema with
+            ''' the same target namespace is already there.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                Dim ds As DsProGenFo = New DsProGenFo()
+                ' MinOccurs 0 with MaxOccurs Decimal.MaxValue makes the inline schema optional and
+                ' unbounded.
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                ' MaxOccurs keeps its default of 1 while MinOccurs is 1 below, so exactly one
+                ' diffgram element is expected.
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                ' Fixed attribute values tie the wire type to this dataset's namespace and to this
+                ' table class.
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                ' This text must match the class name; renaming the class without changing it
+                ' breaks the pairing.
+                attribute2.FixedValue = "TmpFENNODEX_AIMS_TradeImportDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                ' The fresh dataset instance exists only to produce this schema and its namespace.
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                ' Bytes are compared only when the namespace is already present; otherwise the
+                ' schema is added directly.
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        ' The candidate is written once, then each existing schema in the same
+                        ' namespace is written to s2 and compared with it.
+                        dsSchema.Write(s1)
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            ' Truncating to zero also resets the position, so a shorter schema
+                            ' cannot leave bytes behind from a longer one written before it.
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            ' Unequal lengths cannot match, so the byte loop runs only for equal
+                            ' sizes.
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                ' Stops at the first differing byte or at the end of s1; reaching
+                                ' the end means every byte matched.
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                ' An identical schema is already in the set, so it returns without
+                                ' adding a second copy.
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        ' Runs on every exit, including the early Return above, so both streams
+                        ' are always closed.
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                ' Reached when the namespace is absent or no existing schema matched byte for
+                ' byte. A schema with the same namespace but different content is added next to
+                ' the others.
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Public Class SELDALIX_MstClient_GetSIDataTable
+            Inherits Global.System.Data.TypedTableBase(Of SELDALIX_MstClient_GetSIRow)
+            
+            ''' <summary>
+            ''' Column fields are cached. InitClass sets them for a new table, and InitVars sets
+            ''' them again after deserialization or Clone.
+            ''' </summary>
+            Private columnPrincipal As Global.System.Data.DataColumn
+            
+            Private columnSIFlag As Global.System.Data.DataColumn
+            
+            ''' <summary>
+            ''' Columns are built between BeginInit and EndInit, and TableName is set before that.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                MyBase.New
+                Me.TableName = "SELDALIX_MstClient_GetSI"
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            ''' <summary>
+            ''' Copies only those settings that differ from the owning dataset, so the rest keep
+            ''' following the dataset. The source table must belong to a DataSet, because
+            ''' table.DataSet is read without a check. Columns and rows are not copied.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                ' Locales are compared by their string names, not as objects.
+                If (table.Locale.ToString() <> table.DataSet.Locale.ToString()) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                ' Prefix and MinimumCapacity are copied whether or not they differ.
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            ''' <summary>
+            ''' The base constructor restores the columns from info. InitVars then rebinds the
+            ''' fields; without it the column properties would return Nothing.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property PrincipalColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnPrincipal
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property SIFlagColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnSIFlag
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' Browsable(false) hides this from property designers. It equals Rows.Count, including
+            ''' rows marked deleted.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
+             Global.System.ComponentModel.Browsable(false)>  _
+            Public ReadOnly Property Count() As Integer
+                Get
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' The cast assumes the row came from this table. An index outside 0 to Count - 1
+            ''' throws from Rows.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Default ReadOnly Property Item(ByVal index As Integer) As SELDALIX_MstClient_GetSIRow
+                Get
+                    Return CType(Me.Rows(index),SELDALIX_MstClient_GetSIRow)
+                End Get
+            End Property
+            
+            ''' <summary>
+            ''' These typed events are raised after the base DataTable events and carry the typed
+            ''' row with the same action.
+            ''' </summary>
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event SELDALIX_MstClient_GetSIRowChanging As SELDALIX_MstClient_GetSIRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event SELDALIX_MstClient_GetSIRowChanged As SELDALIX_MstClient_GetSIRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event SELDALIX_MstClient_GetSIRowDeleting As SELDALIX_MstClient_GetSIRowChangeEventHandler
+            
+            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event SELDALIX_MstClient_GetSIRowDeleted As SELDALIX_MstClient_GetSIRowChangeEventHandler
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Sub AddSELDALIX_MstClient_GetSIRow(ByVal row As SELDALIX_MstClient_GetSIRow)
+                Me.Rows.Add(row)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overloads Function AddSELDALIX_MstClient_GetSIRow(ByVal Principal As String, ByVal SIFlag As Byte) As SELDALIX_MstClient_GetSIRow
+                Dim rowSELDALIX_MstClient_GetSIRow As SELDALIX_MstClient_GetSIRow = CType(Me.NewRow,SELDALIX_MstClient_GetSIRow)
+                Dim columnValuesArray() As Object = New Object() {Principal, SIFlag}
+                rowSELDALIX_MstClient_GetSIRow.ItemArray = columnValuesArray
+                Me.Rows.Add(rowSELDALIX_MstClient_GetSIRow)
+                Return rowSELDALIX_MstClient_GetSIRow
+            End Function
+            
+            ''' <summary>
+            ''' MyBase.Clone copies the schema without rows. InitVars then points the fields at the
+            ''' clone's own columns.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Overrides Function Clone() As Global.System.Data.DataTable
+                Dim cln As SELDALIX_MstClient_GetSIDataTable = CType(MyBase.Clone,SELDALIX_MstClient_GetSIDataTable)
+                cln.InitVars
+                Return cln
+            End Function
+            
+            ''' <summary>
+            ''' Base Clone and Copy call this, so it must return this typed table for their results
+            ''' to cast.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+                Return New SELDALIX_MstClient_GetSIDataTable()
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub InitVars()
+                ' Columns are looked up by name. If the name is missing, the field becomes Nothing
+                ' and the matching property returns Nothing.
+                Me.columnPrincipal = MyBase.Columns("Principal")
+                Me.columnSIFlag = MyBase.Columns("SIFlag")
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Private Sub InitClass()
+                ' The order of these Add calls sets the ItemArray order that
+                ' AddSELDALIX_MstClient_GetSIRow relies on.
+                Me.columnPrincipal = New Global.System.Data.DataColumn("Principal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnPrincipal)
+                Me.columnSIFlag = New Global.System.Data.DataColumn("SIFlag", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
+                MyBase.Columns.Add(Me.columnSIFlag)
+                ' Principal values over 50 characters fail when set. SIFlag is a Byte, so it only
+                ' holds 0 to 255.
+                Me.columnPrincipal.MaxLength = 50
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function NewSELDALIX_MstClient_GetSIRow() As SELDALIX_MstClient_GetSIRow
+                Return CType(Me.NewRow,SELDALIX_MstClient_GetSIRow)
+            End Function
+            
+            ''' <summary>
+            ''' This override makes NewRow build typed rows, and the CType casts in this class rely
+            ''' on it.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+                Return New SELDALIX_MstClient_GetSIRow(builder)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Function GetRowType() As Global.System.Type
+                Return GetType(SELDALIX_MstClient_GetSIRow)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowChanged(e)
+                ' The base handler runs first. The typed event args are created only when a
+                ' handler is attached.
+                If (Not (Me.SELDALIX_MstClient_GetSIRowChangedEvent) Is Nothing) Then
+                    RaiseEvent SELDALIX_MstClient_GetSIRowChanged(Me, New SELDALIX_MstClient_GetSIRowChangeEvent(CType(e.Row,SELDALIX_MstClient_GetSIRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowChanging(e)
+                If (Not (Me.SELDALIX_MstClient_GetSIRowChangingEvent) Is Nothing) Then
+                    RaiseEvent SELDALIX_MstClient_GetSIRowChanging(Me, New SELDALIX_MstClient_GetSIRowChangeEvent(CType(e.Row,SELDALIX_MstClient_GetSIRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleted(e)
+                If (Not (Me.SELDALIX_MstClient_GetSIRowDeletedEvent) Is Nothing) Then
+                    RaiseEvent SELDALIX_MstClient_GetSIRowDeleted(Me, New SELDALIX_MstClient_GetSIRowChangeEvent(CType(e.Row,SELDALIX_MstClient_GetSIRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+                MyBase.OnRowDeleting(e)
+                If (Not (Me.SELDALIX_MstClient_GetSIRowDeletingEvent) Is Nothing) Then
+                    RaiseEvent SELDALIX_MstClient_GetSIRowDeleting(Me, New SELDALIX_MstClient_GetSIRowChangeEvent(CType(e.Row,SELDALIX_MstClient_GetSIRow), e.Action))
+                End If
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub RemoveSELDALIX_MstClient_GetSIRow(ByVal row As SELDALIX_MstClient_GetSIRow)
+                Me.Rows.Remove(row)
+            End Sub
+            
+            ''' <summary>
+            ''' Same schema construction as above, but tableTypeName names this table's class.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+                Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+                Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+                Dim ds As DsProGenFo = New DsProGenFo()
+                Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+                any1.MinOccurs = New Decimal(0)
+                any1.MaxOccurs = Decimal.MaxValue
+                any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any1)
+                Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+                any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+                any2.MinOccurs = New Decimal(1)
+                any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+                sequence.Items.Add(any2)
+                Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute1.Name = "namespace"
+                attribute1.FixedValue = ds.Namespace
+                type.Attributes.Add(attribute1)
+                Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+                attribute2.Name = "tableTypeName"
+                ' Must match this class name.
+                attribute2.FixedValue = "SELDALIX_MstClient_GetSIDataTable"
+                type.Attributes.Add(attribute2)
+                type.Particle = sequence
+                Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+                If xs.Contains(dsSchema.TargetNamespace) Then
+                    Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                    Try 
+                        Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                        dsSchema.Write(s1)
+                        Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Do While schemas.MoveNext
+                            schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                            s2.SetLength(0)
+                            schema.Write(s2)
+                            If (s1.Length = s2.Length) Then
+                                s1.Position = 0
+                                s2.Position = 0
+                                
+                                Do While ((s1.Position <> s1.Length)  _
+                                            AndAlso (s1.ReadByte = s2.ReadByte))
+                                    
+                                    
+                                Loop
+                                If (s1.Position = s1.Length) Then
+                                    Return type
+                                End If
+                            End If
+                            
+                        Loop
+                    Finally
+                        If (Not (s1) Is Nothing) Then
+                            s1.Close
+                        End If
+                        If (Not (s2) Is Nothing) Then
+                            s2.Close
+                        End If
+                    End Try
+                End If
+                xs.Add(dsSchema)
+                Return type
+            End Function
+        End Class
+        
+        '''<summary>
+        '''Represents the strongly named DataTable class.
+        '''</summary>
+        <Global.System.Serializable(),  _
+         Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+        Partial Public Class SELDALIX_GetForceSellTransactionDataTable
+            Inherits Global.System.Data.TypedTableBase(Of SELDALIX_GetForceSellTransactionRow)
+            
+            ''' <summary>
+            ''' One field per column, filled by InitClass or InitVars. Each column property returns
+            ''' its field.
+            ''' </summary>
+            Private columnOP_PK_ID As Global.System.Data.DataColumn
+            
+            Private columnUW_order_no As Global.System.Data.DataColumn
+            
+            Private columnclient_code As Global.System.Data.DataColumn
+            
+            Private columnunit As Global.System.Data.DataColumn
+            
+            Private columnnav As Global.System.Data.DataColumn
+            
+            Private columnbranch As Global.System.Data.DataColumn
+            
+            Private columnnet_amount As Global.System.Data.DataColumn
+            
+            Private columngross_amount As Global.System.Data.DataColumn
+            
+            Private columnm_net_amount As Global.System.Data.DataColumn
+            
+            Private columnm_gross_amount As Global.System.Data.DataColumn
+            
+            Private columnsale_charge_amount As Global.System.Data.DataColumn
+            
+            Private columnsale_charge_rate As Global.System.Data.DataColumn
+            
+            Private columncurrency As Global.System.Data.DataColumn
+            
+            Private columncurrency_rate As Global.System.Data.DataColumn
+            
+            Private columnfund_id As Global.System.Data.DataColumn
+            
+            Private columntype As Global.System.Data.DataColumn
+            
+            Private columnstatus As Global.System.Data.DataColumn
+            
+            Private columnip_address As Global.System.Data.DataColumn
+            
+            ''' <summary>
+            ''' Same construction pattern as the table above. TableName must stay
+            ''' "SELDALIX_GetForceSellTransaction" to match the serialized data.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub New()
+                MyBase.New
+                Me.TableName = "SELDALIX_GetForceSellTransaction"
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal table As Global.System.Data.DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                If (table.Locale.ToString() <> table.DataSet.Locale.ToString()) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property OP_PK_IDColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnOP_PK_ID
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property UW_order_noColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnUW_order_no
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property client_codeColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnclient_code
+                End Get
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public ReadOnly Property unitColumn() As Global.System.Data.DataColumn
+                Get
+                    Return Me.columnunit
+                End Get
+            End Property
+            
+        End Class
+        
+    End Class
+    
+End Namespace

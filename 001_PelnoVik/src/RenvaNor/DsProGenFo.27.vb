@@ -1,0 +1,639 @@
+Option Strict Off
+Option Explicit On
+
+Imports System
+Imports System.Data
+Imports System.Diagnostics
+Imports System.Xml.Serialization
+
+Namespace RenvaNor
+    
+    Partial Public Class DsProGenFo
+        Inherits Global.System.Data.DataSet
+        
+        Partial Public Class SELDALIX_MstJointAcctRow
+            Inherits Global.System.Data.DataRow
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub Setcreated_ipNull()
+                ' Convert.DBNull is the same value as DBNull.Value. The write goes through the
+                ' DataRow indexer, so it raises the table's ColumnChanging and ColumnChanged
+                ' events, and it fails if the column does not allow nulls.
+                Me(Me.tableSELDALIX_MstJointAcct.created_ipColumn) = Global.System.Convert.DBNull
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function Isupdated_byNull() As Boolean
+                ' True when the current value is DBNull. Call this before reading the typed
+                ' property for the same column, because that property throws on DBNull instead of
+                ' returning Nothing.
+                Return Me.IsNull(Me.tableSELDALIX_MstJointAcct.updated_byColumn)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub Setupdated_byNull()
+                ' Empties the audit column by storing DBNull. Outside an explicit BeginEdit, the
+                ' change is committed to the row at once. A row that was Unchanged becomes
+                ' Modified, and an Added row stays Added.
+                Me(Me.tableSELDALIX_MstJointAcct.updated_byColumn) = Global.System.Convert.DBNull
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function Isupdated_atNull() As Boolean
+                ' Like the other null tests, this reads the row's default version. On a deleted
+                ' row it throws DeletedRowInaccessibleException instead of returning a Boolean.
+                Return Me.IsNull(Me.tableSELDALIX_MstJointAcct.updated_atColumn)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub Setupdated_atNull()
+                ' Only empties the column. No replacement value is written, so a caller that wants
+                ' a fresh audit value must assign it separately.
+                Me(Me.tableSELDALIX_MstJointAcct.updated_atColumn) = Global.System.Convert.DBNull
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Function Isupdated_ipNull() As Boolean
+                Return Me.IsNull(Me.tableSELDALIX_MstJointAcct.updated_ipColumn)
+            End Function
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Sub Setupdated_ipNull()
+                Me(Me.tableSELDALIX_MstJointAcct.updated_ipColumn) = Global.System.Convert.DBNull
+            End Sub
+        End Class
+        
+        '''<summary>
+        '''Represents strongly named DataRow class.
+        '''</summary>
+        Partial Public Class SELDALIX_MstClient2Row
+            Inherits Global.System.Data.DataRow
+            
+            ''' <summary>
+            ''' Rows are built by their table through a DataRowBuilder, not created directly. The
+            ''' constructor is Friend, so code outside this assembly cannot call it.
+            ''' </summary>
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+                MyBase.New(rb)
+                ' This must come after MyBase.New, because the base constructor attaches the row
+                ' to its table. The cast throws InvalidCastException if the builder belongs to a
+                ' table of another type.
+                Me.tableSELDALIX_MstClient2 = CType(Me.Table,SELDALIX_MstClient2DataTable)
+            End Sub
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property code() As String
+                Get
+                    ' If the column holds DBNull, the conversion below throws
+                    ' InvalidCastException. That exception is rethrown as StrongTypingException
+                    ' with the original kept as the inner exception. Test the column for DBNull
+                    ' before reading a property that may be empty.
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.codeColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        ' Every InvalidCastException from the conversion is reported with this
+                        ' DBNull message, including one caused by a non-null value of an
+                        ' incompatible type. Only that exception type is translated. Others, such
+                        ' as DeletedRowInaccessibleException from reading a deleted row, pass out
+                        ' unchanged.
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'code' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    ' The setter goes through the DataRow indexer. The DataColumn therefore checks
+                    ' the value against the column's data type, length limit and null rule, and
+                    ' raises ColumnChanging before storing it. A rejected value leaves the
+                    ' previous value in place.
+                    Me(Me.tableSELDALIX_MstClient2.codeColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property AnnualIncm() As String
+                Get
+                    Try 
+                        ' Annual income is held as text, so no numeric parsing or range check
+                        ' happens at this layer.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.AnnualIncmColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'AnnualIncm' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.AnnualIncmColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property OthIncmDes() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.OthIncmDesColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'OthIncmDes' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.OthIncmDesColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property OthIncmAmt() As Integer
+                Get
+                    Try 
+                        ' CType from Object to Integer. A stored DBNull fails here and is
+                        ' translated in the handler below. The property returns and accepts
+                        ' Integer, so amounts are whole numbers from -2,147,483,648 to
+                        ' 2,147,483,647.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.OthIncmAmtColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'OthIncmAmt' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.OthIncmAmtColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property Constitutional() As String
+                Get
+                    Try 
+                        ' Text column. No check in this class limits it to any set of values.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.ConstitutionalColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'Constitutional' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.ConstitutionalColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property DateIncorp() As String
+                Get
+                    Try 
+                        ' The date is stored and returned as a String and is not parsed here. Its
+                        ' format and validity depend on whoever filled the row, and ordering on it
+                        ' is textual, so "10" sorts before "9".
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.DateIncorpColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'DateIncorp' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.DateIncorpColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property PlaceIncorp() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.PlaceIncorpColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'PlaceIncorp' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.PlaceIncorpColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property BizNature() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.BizNatureColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'BizNature' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.BizNatureColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property AuthCap() As Integer
+                Get
+                    Try 
+                        ' Zero is a real stored value, distinct from DBNull. Since the getter
+                        ' throws rather than returning 0 for an empty column, only a null test
+                        ' tells an empty column from a zero amount.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.AuthCapColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'AuthCap' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.AuthCapColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property PaidupCap() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.PaidupCapColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'PaidupCap' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.PaidupCapColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property RetainEarn() As Integer
+                Get
+                    Try 
+                        ' Integer is signed, so negative amounts can be stored. Nothing in this
+                        ' row class rejects them.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.RetainEarnColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'RetainEarn' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.RetainEarnColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property AuthDate() As String
+                Get
+                    Try 
+                        ' Held as text like the incorporation date. The same rules apply: no
+                        ' parsing, and ordering is by characters.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.AuthDateColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'AuthDate' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.AuthDateColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property PaidupDate() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.PaidupDateColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'PaidupDate' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.PaidupDateColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property RetainDate() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.RetainDateColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'RetainDate' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.RetainDateColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property ECOSID() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.ECOSIDColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'ECOSID' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.ECOSIDColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property ECOSLmtChk() As Integer
+                Get
+                    Try 
+                        ' Stored as an Integer rather than a Boolean. This layer does not restrict
+                        ' it to particular values, so any whole number in the Integer range is
+                        ' accepted.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.ECOSLmtChkColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'ECOSLmtChk' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.ECOSLmtChkColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property ECOSShChk() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.ECOSShChkColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'ECOSShChk' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.ECOSShChkColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property ECOSTrd() As Integer
+                Get
+                    Try 
+                        ' Same conversion and DBNull rule as the other Integer columns. An empty
+                        ' column must be detected before reading, not inferred from a default.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.ECOSTrdColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'ECOSTrd' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.ECOSTrdColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property LiveQuote() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.LiveQuoteColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'LiveQuote' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.LiveQuoteColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property Active() As Integer
+                Get
+                    Try 
+                        ' Active, Dormant and the status columns after it are separate Integer
+                        ' columns. Nothing in this row class keeps them consistent with each
+                        ' other, so a row can carry any combination of values.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.ActiveColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'Active' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.ActiveColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property Dormant() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.DormantColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'Dormant' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.DormantColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property Defaulter() As Integer
+                Get
+                    Try 
+                        ' Each status column is read and written on its own. Setting one does not
+                        ' change another, and the order of assignments has no effect on the final
+                        ' row.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.DefaulterColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'Defaulter' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.DefaulterColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property Bankruptcy() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.BankruptcyColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'Bankruptcy' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.BankruptcyColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property Other() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.OtherColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'Other' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.OtherColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property OtherDesc() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.OtherDescColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'OtherDesc' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.OtherDescColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property StopPayment() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.StopPaymentColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'StopPayment' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.StopPaymentColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property Suspend() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.SuspendColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'Suspend' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.SuspendColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property Legal() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.LegalColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'Legal' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.LegalColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property SettleProposal() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.SettleProposalColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'SettleProposal' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.SettleProposalColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property RiskStatus() As String
+                Get
+                    Try 
+                        ' Held as free text. No list of allowed values is enforced here, and
+                        ' comparisons on it are ordinary string comparisons.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.RiskStatusColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'RiskStatus' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.RiskStatusColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property NetWorth() As Integer
+                Get
+                    Try 
+                        ' Same Integer range as the capital columns, whole numbers from
+                        ' -2,147,483,648 to 2,147,483,647. A DBNull value throws on read rather
+                        ' than reading as zero.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.NetWorthColumn),Integer)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'NetWorth' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.NetWorthColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property MrktDepBill() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.MrktDepBillColumn),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'MrktDepBill' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.MrktDepBillColumn) = value
+                End Set
+            End Property
+            
+            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Property RelName1() As String
+                Get
+                    Try 
+                        ' Text column. An empty string is a stored value and differs from DBNull,
+                        ' which makes this getter throw.
+                        Return CType(Me(Me.tableSELDALIX_MstClient2.RelName1Column),String)
+                    Catch e As Global.System.InvalidCastException
+                        Throw New Global.System.Data.StrongTypingException("The value for column 'RelName1' in table 'SELDALIX_MstClient2' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableSELDALIX_MstClient2.RelName1Column) = value
+                End Set
+            End Property
+        End Class
+        
+    End Class
+    
+End Namespace

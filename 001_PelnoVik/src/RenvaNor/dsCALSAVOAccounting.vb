@@ -1,0 +1,224 @@
+Imports System.Xml.Serialization
+
+Namespace RenvaNor
+    
+    Partial Public Class dsCALSAVOAccounting
+        Inherits DataSet
+        
+        ''' <summary>
+        ''' Restores the set from XML during serialization. When the payload carries its own schema,
+        ''' the schema and data are read into a plain DataSet first, and each known table is then
+        ''' rebuilt as its typed class. Otherwise only data is read into the schema this class
+        ''' already defines.
+        ''' </summary>
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Sub ReadXmlSerializable(ByVal reader As System.Xml.XmlReader)
+            If (Me.DetermineSchemaSerializationMode(reader) = System.Data.SchemaSerializationMode.IncludeSchema) Then
+                ' Reset removes every existing table and relation. Without it, adding a typed
+                ' table whose name is already present would throw a DuplicateNameException.
+                Me.Reset
+                ' The untyped set accepts whatever schema the XML declares. This lets tables be
+                ' matched by name below instead of failing on an unexpected layout.
+                Dim ds As DataSet = New DataSet()
+                ds.ReadXml(reader)
+                ' A table absent from the incoming XML is skipped without error, so that typed
+                ' table is simply not recreated. Names are matched exactly, so renaming a table
+                ' here or in the schema silently stops it being restored.
+                If (Not (ds.Tables("aaDORDAVIOAssetClassCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOAssetClassCalsavoDataTable(ds.Tables("aaDORDAVIOAssetClassCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOFinancialInstCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOFinancialInstCalsavoDataTable(ds.Tables("aaDORDAVIOFinancialInstCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOFinGrouping1Calsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOFinGrouping1CalsavoDataTable(ds.Tables("aaDORDAVIOFinGrouping1Calsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOFinGrouping2Calsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOFinGrouping2CalsavoDataTable(ds.Tables("aaDORDAVIOFinGrouping2Calsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOFinGroupingCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOFinGroupingCalsavoDataTable(ds.Tables("aaDORDAVIOFinGroupingCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOPaymentModeCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOPaymentModeCalsavoDataTable(ds.Tables("aaDORDAVIOPaymentModeCalsavo")))
+                End If
+                If (Not (ds.Tables("BoAAAGLChartCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New BoAAAGLChartCalsavoDataTable(ds.Tables("BoAAAGLChartCalsavo")))
+                End If
+                If (Not (ds.Tables("paaDORDAVIOBankAccountCalsavoSelectByPaymentEntity")) Is Nothing) Then
+                    MyBase.Tables.Add(New paaDORDAVIOBankAccountCalsavoSelectByPaymentEntityDataTable(ds.Tables("paaDORDAVIOBankAccountCalsavoSelectByPaymentEntity")))
+                End If
+                If (Not (ds.Tables("paaDORDAVIOPaymentModeCalsavoLookUp")) Is Nothing) Then
+                    MyBase.Tables.Add(New paaDORDAVIOPaymentModeCalsavoLookUpDataTable(ds.Tables("paaDORDAVIOPaymentModeCalsavoLookUp")))
+                End If
+                If (Not (ds.Tables("pBoAAAGLChartCalsavoSelectRecCntBlockCnt")) Is Nothing) Then
+                    MyBase.Tables.Add(New pBoAAAGLChartCalsavoSelectRecCntBlockCntDataTable(ds.Tables("pBoAAAGLChartCalsavoSelectRecCntBlockCnt")))
+                End If
+                If (Not (ds.Tables("BoAAAGLMapLibraryCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New BoAAAGLMapLibraryCalsavoDataTable(ds.Tables("BoAAAGLMapLibraryCalsavo")))
+                End If
+                If (Not (ds.Tables("paaDORDAVIOBankAccountCalsavoSelectBankGL")) Is Nothing) Then
+                    MyBase.Tables.Add(New paaDORDAVIOBankAccountCalsavoSelectBankGLDataTable(ds.Tables("paaDORDAVIOBankAccountCalsavoSelectBankGL")))
+                End If
+                If (Not (ds.Tables("paaDORDAVIOBankAccCalsavoLookupByPaymentEntity")) Is Nothing) Then
+                    MyBase.Tables.Add(New paaDORDAVIOBankAccCalsavoLookupByPaymentEntityDataTable(ds.Tables("paaDORDAVIOBankAccCalsavoLookupByPaymentEntity")))
+                End If
+                If (Not (ds.Tables("pBoAAAGLChartCalsavoSelectForMJ")) Is Nothing) Then
+                    MyBase.Tables.Add(New pBoAAAGLChartCalsavoSelectForMJDataTable(ds.Tables("pBoAAAGLChartCalsavoSelectForMJ")))
+                End If
+                If (Not (ds.Tables("spRptDEWithDist")) Is Nothing) Then
+                    MyBase.Tables.Add(New spRptDEWithDistDataTable(ds.Tables("spRptDEWithDist")))
+                End If
+                If (Not (ds.Tables("fn_GetTrnAccGLCode")) Is Nothing) Then
+                    MyBase.Tables.Add(New fn_GetTrnAccGLCodeDataTable(ds.Tables("fn_GetTrnAccGLCode")))
+                End If
+                If (Not (ds.Tables("fn_GetMstAccGLCode")) Is Nothing) Then
+                    MyBase.Tables.Add(New fn_GetMstAccGLCodeDataTable(ds.Tables("fn_GetMstAccGLCode")))
+                End If
+                If (Not (ds.Tables("fn_GetSettAccGLCode")) Is Nothing) Then
+                    MyBase.Tables.Add(New fn_GetSettAccGLCodeDataTable(ds.Tables("fn_GetSettAccGLCode")))
+                End If
+                If (Not (ds.Tables("sp_GetMstAccGLCode")) Is Nothing) Then
+                    MyBase.Tables.Add(New sp_GetMstAccGLCodeDataTable(ds.Tables("sp_GetMstAccGLCode")))
+                End If
+                If (Not (ds.Tables("LorvoVexFeeAccrualTypeCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New LorvoVexFeeAccrualTypeCalsavoDataTable(ds.Tables("LorvoVexFeeAccrualTypeCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOFinGrouping3Calsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOFinGrouping3CalsavoDataTable(ds.Tables("aaDORDAVIOFinGrouping3Calsavo")))
+                End If
+                If (Not (ds.Tables("BoAAAGLAssetFinGrpCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New BoAAAGLAssetFinGrpCalsavoDataTable(ds.Tables("BoAAAGLAssetFinGrpCalsavo")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOSettlementCodeCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOSettlementCodeCalsavoDataTable(ds.Tables("aaDORDAVIOSettlementCodeCalsavo")))
+                End If
+                If (Not (ds.Tables("sp_GetGLItemCode")) Is Nothing) Then
+                    MyBase.Tables.Add(New sp_GetGLItemCodeDataTable(ds.Tables("sp_GetGLItemCode")))
+                End If
+                If (Not (ds.Tables("spCreateFeeAccrualJournalPMEOM")) Is Nothing) Then
+                    MyBase.Tables.Add(New spCreateFeeAccrualJournalPMEOMDataTable(ds.Tables("spCreateFeeAccrualJournalPMEOM")))
+                End If
+                If (Not (ds.Tables("spCreateFeeAccrualPMEOMPmtJournal")) Is Nothing) Then
+                    MyBase.Tables.Add(New spCreateFeeAccrualPMEOMPmtJournalDataTable(ds.Tables("spCreateFeeAccrualPMEOMPmtJournal")))
+                End If
+                If (Not (ds.Tables("pvLorvoVexFeeAccrualEOMHstSelectByFundGrpNDate")) Is Nothing) Then
+                    MyBase.Tables.Add(New pvLorvoVexFeeAccrualEOMHstSelectByFundGrpNDateDataTable(ds.Tables("pvLorvoVexFeeAccrualEOMHstSelectByFundGrpNDate")))
+                End If
+                If (Not (ds.Tables("spGenAdHocMJ")) Is Nothing) Then
+                    MyBase.Tables.Add(New spGenAdHocMJDataTable(ds.Tables("spGenAdHocMJ")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOBankAccountCalsavoSql")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOBankAccountCalsavoSqlDataTable(ds.Tables("aaDORDAVIOBankAccountCalsavoSql")))
+                End If
+                If (Not (ds.Tables("LorvoVexFeeAccrualCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New LorvoVexFeeAccrualCalsavoDataTable(ds.Tables("LorvoVexFeeAccrualCalsavo")))
+                End If
+                If (Not (ds.Tables("LorvoVexFeeAccrualTempTrn")) Is Nothing) Then
+                    MyBase.Tables.Add(New LorvoVexFeeAccrualTempTrnDataTable(ds.Tables("LorvoVexFeeAccrualTempTrn")))
+                End If
+                If (Not (ds.Tables("LorvoVexFeeAccrualTrnHst")) Is Nothing) Then
+                    MyBase.Tables.Add(New LorvoVexFeeAccrualTrnHstDataTable(ds.Tables("LorvoVexFeeAccrualTrnHst")))
+                End If
+                If (Not (ds.Tables("spWrapAccountForceSelling")) Is Nothing) Then
+                    MyBase.Tables.Add(New spWrapAccountForceSellingDataTable(ds.Tables("spWrapAccountForceSelling")))
+                End If
+                If (Not (ds.Tables("spCreateWrapFeeAccrualJournal")) Is Nothing) Then
+                    MyBase.Tables.Add(New spCreateWrapFeeAccrualJournalDataTable(ds.Tables("spCreateWrapFeeAccrualJournal")))
+                End If
+                If (Not (ds.Tables("LorvoVexWrapFeeAccrualTmpPmt")) Is Nothing) Then
+                    MyBase.Tables.Add(New LorvoVexWrapFeeAccrualTmpPmtDataTable(ds.Tables("LorvoVexWrapFeeAccrualTmpPmt")))
+                End If
+                If (Not (ds.Tables("LorvoVexFeeAccrualEOMTmpPmt")) Is Nothing) Then
+                    MyBase.Tables.Add(New LorvoVexFeeAccrualEOMTmpPmtDataTable(ds.Tables("LorvoVexFeeAccrualEOMTmpPmt")))
+                End If
+                If (Not (ds.Tables("spCreateWrapFeePmtJournal")) Is Nothing) Then
+                    MyBase.Tables.Add(New spCreateWrapFeePmtJournalDataTable(ds.Tables("spCreateWrapFeePmtJournal")))
+                End If
+                If (Not (ds.Tables("pvLorvoVexWrapFeeAccrualHstSelectByFundGrpNDate")) Is Nothing) Then
+                    MyBase.Tables.Add(New pvLorvoVexWrapFeeAccrualHstSelectByFundGrpNDateDataTable(ds.Tables("pvLorvoVexWrapFeeAccrualHstSelectByFundGrpNDate")))
+                End If
+                If (Not (ds.Tables("spAutoWrapFeeSetOff")) Is Nothing) Then
+                    MyBase.Tables.Add(New spAutoWrapFeeSetOffDataTable(ds.Tables("spAutoWrapFeeSetOff")))
+                End If
+                If (Not (ds.Tables("LorvoVexWrapFeeAccrualHst")) Is Nothing) Then
+                    MyBase.Tables.Add(New LorvoVexWrapFeeAccrualHstDataTable(ds.Tables("LorvoVexWrapFeeAccrualHst")))
+                End If
+                If (Not (ds.Tables("pGetAutoWrapFeePaymentData")) Is Nothing) Then
+                    MyBase.Tables.Add(New pGetAutoWrapFeePaymentDataDataTable(ds.Tables("pGetAutoWrapFeePaymentData")))
+                End If
+                If (Not (ds.Tables("spCreateBankInterestMonthEnd")) Is Nothing) Then
+                    MyBase.Tables.Add(New spCreateBankInterestMonthEndDataTable(ds.Tables("spCreateBankInterestMonthEnd")))
+                End If
+                If (Not (ds.Tables("aaDORDAVIOBankAccountCalsavo")) Is Nothing) Then
+                    MyBase.Tables.Add(New aaDORDAVIOBankAccountCalsavoDataTable(ds.Tables("aaDORDAVIOBankAccountCalsavo")))
+                End If
+                If (Not (ds.Tables("spCreateMarginInterestJournal")) Is Nothing) Then
+                    MyBase.Tables.Add(New spCreateMarginInterestJournalDataTable(ds.Tables("spCreateMarginInterestJournal")))
+                End If
+                If (Not (ds.Tables("spCreateFeeAccrualJournal")) Is Nothing) Then
+                    MyBase.Tables.Add(New spCreateFeeAccrualJournalDataTable(ds.Tables("spCreateFeeAccrualJournal")))
+                End If
+                If (Not (ds.Tables("LorvoVexWrapFeeAccrualHst_FundList")) Is Nothing) Then
+                    MyBase.Tables.Add(New LorvoVexWrapFeeAccrualHst_FundListDataTable(ds.Tables("LorvoVexWrapFeeAccrualHst_FundList")))
+                End If
+                If (Not (ds.Tables("GetFundBizDateBankBalance")) Is Nothing) Then
+                    MyBase.Tables.Add(New GetFundBizDateBankBalanceDataTable(ds.Tables("GetFundBizDateBankBalance")))
+                End If
+                If (Not (ds.Tables("spSELDALIXNonWrapNPRSCashTransfer")) Is Nothing) Then
+                    MyBase.Tables.Add(New spSELDALIXNonWrapNPRSCashTransferDataTable(ds.Tables("spSELDALIXNonWrapNPRSCashTransfer")))
+                End If
+                If (Not (ds.Tables("LorvoVexFeeAccrualEOMHst")) Is Nothing) Then
+                    MyBase.Tables.Add(New LorvoVexFeeAccrualEOMHstDataTable(ds.Tables("LorvoVexFeeAccrualEOMHst")))
+                End If
+                ' The set-level settings are copied before the merge. That way string comparisons
+                ' during the merge, such as key matching, follow the incoming case and locale
+                ' rules rather than the defaults left by Reset.
+                Me.DataSetName = ds.DataSetName
+                Me.Prefix = ds.Prefix
+                Me.Namespace = ds.Namespace
+                Me.Locale = ds.Locale
+                Me.CaseSensitive = ds.CaseSensitive
+                Me.EnforceConstraints = ds.EnforceConstraints
+                ' Rows are copied from the untyped set into the typed tables built above. False
+                ' means incoming values replace existing ones rather than keeping local changes.
+                ' MissingSchemaAction.Add keeps any table or column in the XML that has no typed
+                ' counterpart, so nothing in the payload is dropped.
+                Me.Merge(ds, false, System.Data.MissingSchemaAction.Add)
+                ' The typed table fields still point at the tables dropped by Reset. They must be
+                ' rebound to the newly added instances, or the typed properties would return stale
+                ' or Nothing references.
+                Me.InitVars
+            Else
+                ' With the schema excluded from the payload, the columns come from this class
+                ' itself, so the XML is read straight into the existing typed tables.
+                Me.ReadXml(reader)
+                ' ReadXml may add tables, so the typed fields are refreshed here too.
+                Me.InitVars
+            End If
+        End Sub
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Protected Overrides Function GetSchemaSerializable() As System.Xml.Schema.XmlSchema
+            ' The schema is produced by writing this set's own schema into memory and parsing it
+            ' back. The result always reflects the tables currently in the set, including any
+            ' added by a schema-carrying merge.
+            Dim stream As System.IO.MemoryStream = New System.IO.MemoryStream()
+            Me.WriteXmlSchema(New System.Xml.XmlTextWriter(stream, Nothing))
+            ' Writing the schema leaves the stream positioned at its end. Without rewinding,
+            ' XmlSchema.Read would find no content.
+            stream.Position = 0
+            Return System.Xml.Schema.XmlSchema.Read(New System.Xml.XmlTextReader(stream), Nothing)
+        End Function
+        
+        <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Overloads Sub InitVars()
+            Me.InitVars(true)
+        End Sub
+        
+    End Class
+    
+End Namespace

@@ -1,0 +1,6 @@
+''' <summary>
+''' All controls, layout and tooltips come from the Designer partial class.
+''' </summary>
+Public Class UcRCBoCashReCreate
+
+End Class

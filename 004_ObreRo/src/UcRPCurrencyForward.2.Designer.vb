@@ -1,0 +1,57 @@
+Partial Class UcRPCurrencyForward
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents GcCcyFwd As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents XtraScrollableControl1 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents gcOrderInfo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents cmbSettledCurr As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents cmbFI As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents LblTradeDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSettleDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSettledCurr As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtpSpotDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtpTradeDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblCounterParty As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbCurrPair As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents lblCurrencyPair As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents pcFwdPt As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents CalcFwdPointBnk As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents CalcExRateBnk As DevExpress.XtraEditors.CalcEdit
+    Friend WithEvents lblFwdPointBnk As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents gcRelatedInfo As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents PanelControl7 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtTreasuryDealer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblTreasuryDealer As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtGroupID As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDealNo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDealer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblDealer As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents txtCshCP As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCurr As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCurr1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblStockCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCurr2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents lblHedgeCurr As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbHedgeCurr As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents dtpMaturityDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblMaturityDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblExRateBnk As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents PanelControl5 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents GvPCM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvFund As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvFaceValue As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvSettledAmt As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvProfit As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvRemarks As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvClientType As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GvInstructionID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnList As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSave As DevExpress.XtraEditors.SimpleButton
+End Class

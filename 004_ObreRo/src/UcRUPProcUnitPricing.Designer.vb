@@ -1,0 +1,56 @@
+Partial Class UcRUPProcUnitPricing
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents GridBand2 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
+    Friend WithEvents GridBand3 As DevExpress.XtraGrid.Views.BandedGrid.GridBand
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnReOpenUP As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents RadioGrpCloseFlag As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents CmbFundCycle As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents BtnCloseFund As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CmbFundGrp As FendarenControls.FendarenLookUpEdit
+    Friend WithEvents BtnGenerate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnShow As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents DateEditPricingDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents btnInput As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grpUnitPricing As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LblFundCycle As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblPricingDate As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LblFundCode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnPayment As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LblPricingMode As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cboPricingMode As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GridMain As DevExpress.XtraGrid.GridControl
+    Friend WithEvents BandedGridView1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridView
+    Friend WithEvents chkSelect As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents qValDate As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents LastValDate As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents Frequency As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents qFundCode As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents BuyPrice As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents NAV As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents PriceChange As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents CheckBS As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents CheckTB As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents CheckZero As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents CheckZeroAll As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents CloseFlag As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents FundName As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents MemoEditGeneral As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents MemoEditSuccess As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents CheckAll As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents MemoEditFail As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents CheckAllFunds As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents BtnChangeDate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CheckForeign As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnPriceChange As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BtnUpdDormant As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnEODLock As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Progress As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents RepositoryItemCheckEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCheckEdit
+    Friend WithEvents RPCloseUPProgress As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
+    Friend WithEvents btnMultiClassCALSAVO As DevExpress.XtraEditors.SimpleButton
+End Class
