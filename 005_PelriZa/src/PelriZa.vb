@@ -90,11 +90,12 @@ Public Class Utils
     Shared Function GetTagContent(ByVal MainStr As String, ByVal BeginTag As String, ByVal EndTag As String) As String
         Try
             Dim BeginIndex, EndIndex As Integer
-            ' InStr gives 1-based positions, or 0 when a tag is absent. Both searches start at the
-            ' beginning, so EndTag matches its first occurrence even before BeginTag.
+            ' InStr gives 1-based positions, or 0 when a tag is absent; Substring counts from 0.
+            ' Both searches start at the beginning, so EndTag matches its first occurrence even
+            ' before BeginTag.
             BeginIndex = InStr(1, MainStr, BeginTag, CompareMethod.Binary)
             EndIndex = InStr(1, MainStr, EndTag, CompareMethod.Binary)
-            Return Trim(MainStr.Substring(BeginIndex + Len(BeginTag), EndIndex - BeginIndex - Len(BeginTag) - 1))
+            Return Trim(MainStr.Substring(BeginIndex - 1 + Len(BeginTag), EndIndex - BeginIndex - Len(BeginTag)))
         Catch ex As Exception
             ' Any failure, such as a negative length or a Nothing MainStr, returns an empty
             ' string.

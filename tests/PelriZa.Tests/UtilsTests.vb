@@ -1,0 +1,16 @@
+Imports Xunit
+
+Public Class UtilsTests
+
+    <Fact>
+    Public Sub GetTagContentReturnsTheTextBetweenTheTags()
+        Assert.Equal("xyz", Utils.GetTagContent("<b>xyz</b>", "<b>", "</b>"))
+        Assert.Equal("abc", Utils.GetTagContent("head <i> abc </i> tail", "<i>", "</i>"))
+    End Sub
+
+    <Fact>
+    Public Sub GetTagContentWithoutTheEndTagReturnsEmpty()
+        Assert.Equal("", Utils.GetTagContent("<b>xyz", "<b>", "</b>"))
+    End Sub
+
+End Class
