@@ -101,17 +101,9 @@ Partial Public Class DsProGenBo
             End Get
         End Property
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexDailyTrialBalanceMstGetGSTRowChanging As pvLorvoVexDailyTrialBalanceMstGetGSTRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexDailyTrialBalanceMstGetGSTRowChanged As pvLorvoVexDailyTrialBalanceMstGetGSTRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexDailyTrialBalanceMstGetGSTRowDeleting As pvLorvoVexDailyTrialBalanceMstGetGSTRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexDailyTrialBalanceMstGetGSTRowDeleted As pvLorvoVexDailyTrialBalanceMstGetGSTRowChangeEventHandler
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -12,17 +12,9 @@ Namespace RS_LimitEngine
             ''' These events are declared with the row-specific handler type. Subscribers get the
             ''' typed row, not a general DataRowChangeEventArgs.
             ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-            Public Event pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRowChanging As pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRowChangeEventHandler
 
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-            Public Event pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRowChanged As pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRowChangeEventHandler
 
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-            Public Event pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRowDeleting As pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRowChangeEventHandler
 
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-            Public Event pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRowDeleted As pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRowChangeEventHandler
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>

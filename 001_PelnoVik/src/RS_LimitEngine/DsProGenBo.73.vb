@@ -716,17 +716,9 @@ Namespace RS_LimitEngine
             ''' pLorvoVexSettTranRowChangeEventHandler, so one handler method can subscribe to any of
             ''' them.
             ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexSettTranRowChanging As pLorvoVexSettTranRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexSettTranRowChanged As pLorvoVexSettTranRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexSettTranRowDeleting As pLorvoVexSettTranRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexSettTranRowDeleted As pLorvoVexSettTranRowChangeEventHandler
             
         End Class
         

@@ -385,8 +385,6 @@ Partial Public Class DsProGenBo
             End Get
         End Property
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionTrnGetFWDTrnListRowDeleting As pvLorvoVexPositionTrnGetFWDTrnListRowChangeEventHandler
         
         ''' <summary>
         ''' The row should come from this table's NewRow and must not already be attached to a
