@@ -14,17 +14,9 @@ Partial Public Class dsCALSAVOAccounting
         
         Private columnWrapFeePayDate As Global.System.Data.DataColumn
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexWrapFeeAccrualTmpPmtRowChanging As LorvoVexWrapFeeAccrualTmpPmtRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexWrapFeeAccrualTmpPmtRowChanged As LorvoVexWrapFeeAccrualTmpPmtRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexWrapFeeAccrualTmpPmtRowDeleting As LorvoVexWrapFeeAccrualTmpPmtRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexWrapFeeAccrualTmpPmtRowDeleted As LorvoVexWrapFeeAccrualTmpPmtRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

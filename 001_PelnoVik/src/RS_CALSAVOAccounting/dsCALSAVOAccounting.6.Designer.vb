@@ -415,17 +415,9 @@ Partial Public Class dsCALSAVOAccounting
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDORDAVIOFinGroupingCalsavoRowChanging As aaDORDAVIOFinGroupingCalsavoRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDORDAVIOFinGroupingCalsavoRowChanged As aaDORDAVIOFinGroupingCalsavoRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDORDAVIOFinGroupingCalsavoRowDeleting As aaDORDAVIOFinGroupingCalsavoRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDORDAVIOFinGroupingCalsavoRowDeleted As aaDORDAVIOFinGroupingCalsavoRowChangeEventHandler
         
     End Class
     
