@@ -5,6 +5,12 @@ Namespace RS_LimitEngine
     
     Partial Public Class DsProGenBo
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Overloads Sub InitVars()
+            Me.InitVars(true)
+        End Sub
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Delegate Sub pGetCurrentEquityHoldingByFIFORowChangeEventHandler(ByVal sender As Object, ByVal e As pGetCurrentEquityHoldingByFIFORowChangeEvent)
         
