@@ -732,16 +732,10 @@ Partial Public Class DsProGenBo
         ''' the row. Handlers run on the thread that makes the row change, and a slow handler slows
         ''' every edit made to this table.
         ''' </summary>
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
-        
         ''' <summary>
         ''' Anything done here runs after the change. Changing a row of this same table inside the
         ''' handler raises the events again, so guard against recursion.
         ''' </summary>
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
-        
     End Class
     
 End Class

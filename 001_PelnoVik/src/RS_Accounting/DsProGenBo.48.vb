@@ -708,18 +708,6 @@ Namespace RS_Accounting
             ''' another. All four share one handler type, so a single handler can be attached to any
             ''' of them.
             ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionTrnGetFWDTrnListRowChanging As pvLorvoVexPositionTrnGetFWDTrnListRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionTrnGetFWDTrnListRowChanged As pvLorvoVexPositionTrnGetFWDTrnListRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionTrnGetFWDTrnListRowDeleting As pvLorvoVexPositionTrnGetFWDTrnListRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionTrnGetFWDTrnListRowDeleted As pvLorvoVexPositionTrnGetFWDTrnListRowChangeEventHandler
-            
         End Class
         
     End Class

@@ -382,18 +382,6 @@ Namespace RS_Accounting
                 End Get
             End Property
             
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event v_LorvoVexDailyTBMstRowChanging As v_LorvoVexDailyTBMstRowChangeEventHandler
-            
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event v_LorvoVexDailyTBMstRowChanged As v_LorvoVexDailyTBMstRowChangeEventHandler
-            
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event v_LorvoVexDailyTBMstRowDeleting As v_LorvoVexDailyTBMstRowChangeEventHandler
-            
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event v_LorvoVexDailyTBMstRowDeleted As v_LorvoVexDailyTBMstRowChangeEventHandler
-            
             <DebuggerNonUserCodeAttribute(),  _
              CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Overloads Sub Addv_LorvoVexDailyTBMstRow(ByVal row As v_LorvoVexDailyTBMstRow)

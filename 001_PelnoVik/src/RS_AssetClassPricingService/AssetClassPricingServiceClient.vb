@@ -253,6 +253,19 @@ Namespace RS_AssetClassPricingService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Function RS_AssetClassPricingService_IAssetClassPricingService_GetPoolIDPools(ByVal request As PelnoVik.RS_AssetClassPricingService.GetPoolIDPoolsRequest) As PelnoVik.RS_AssetClassPricingService.GetPoolIDPoolsResponse Implements PelnoVik.RS_AssetClassPricingService.IAssetClassPricingService.GetPoolIDPools
+            Return MyBase.Channel.GetPoolIDPools(request)
+        End Function
+        
+        Public Function GetPoolIDPools(ByVal v_sPoolID As String, ByVal v_sPools As String) As DsProGenAc.BoAAAACFundPoolAssignedDataTable
+            Dim inValue As PelnoVik.RS_AssetClassPricingService.GetPoolIDPoolsRequest = New PelnoVik.RS_AssetClassPricingService.GetPoolIDPoolsRequest()
+            inValue.v_sPoolID = v_sPoolID
+            inValue.v_sPools = v_sPools
+            Dim retVal As PelnoVik.RS_AssetClassPricingService.GetPoolIDPoolsResponse = CType(Me, PelnoVik.RS_AssetClassPricingService.IAssetClassPricingService).GetPoolIDPools(inValue)
+            Return retVal.GetPoolIDPoolsResult
+        End Function
+        
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Function AssignFundToPool(ByVal request As PelnoVik.RS_AssetClassPricingService.AssignFundToPoolRequest) As PelnoVik.RS_AssetClassPricingService.AssignFundToPoolResponse Implements PelnoVik.RS_AssetClassPricingService.IAssetClassPricingService.AssignFundToPool
             Return MyBase.Channel.AssignFundToPool(request)
         End Function

@@ -124,6 +124,11 @@ Namespace RS_AssetClassPricingService
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function GetPoolID(ByVal request As GetPoolIDRequest) As GetPoolIDResponse
         
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IAssetClassPricingService/GetPoolIDPools", ReplyAction:="http://tempuri.org/IAssetClassPricingService/GetPoolIDPoolsResponse"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(ServiceFault), Action:="http://tempuri.org/IAssetClassPricingService/GetPoolIDPoolsServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/RiskkSvc"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function GetPoolIDPools(ByVal request As GetPoolIDPoolsRequest) As GetPoolIDPoolsResponse
+        
         ''' <summary>
         ''' The request type is AssignFundToPoolRequest, distinct from AddFundToPoolRequest. The two
         ''' cannot be passed in place of each other.

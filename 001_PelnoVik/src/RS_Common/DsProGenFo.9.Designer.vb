@@ -512,7 +512,7 @@ Partial Public Class DsProGenFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub AddFoIntBloombergAIMTrnRow(ByVal row As FoIntBloombergAIMTrnRow)
+        Public Overloads Sub AddFoIntBloombergAIMTrnRow(ByVal row As FoIntBloombergAIMTrnRow)
             Me.Rows.Add(row)
         End Sub
         

@@ -20,18 +20,6 @@ Partial Public Class DsProCshFo
         ''' Typed events are raised from the OnRow overrides below and carry the typed row instead
         ''' of a plain DataRow.
         ''' </summary>
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GenCashProjectionSummaryTotalSumSameDateRowChanging As sp_GenCashProjectionSummaryTotalSumSameDateRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GenCashProjectionSummaryTotalSumSameDateRowChanged As sp_GenCashProjectionSummaryTotalSumSameDateRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GenCashProjectionSummaryTotalSumSameDateRowDeleting As sp_GenCashProjectionSummaryTotalSumSameDateRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GenCashProjectionSummaryTotalSumSameDateRowDeleted As sp_GenCashProjectionSummaryTotalSumSameDateRowChangeEventHandler
-        
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub Addsp_GenCashProjectionSummaryTotalSumSameDateRow(ByVal row As sp_GenCashProjectionSummaryTotalSumSameDateRow)

@@ -728,18 +728,6 @@ Partial Public Class DsProCshFo
         ''' <summary>
         ''' Handlers receive the typed row and the action, so they need no cast from DataRow.
         ''' </summary>
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event FoCshPositionTrnHstRowChanging As FoCshPositionTrnHstRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event FoCshPositionTrnHstRowChanged As FoCshPositionTrnHstRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event FoCshPositionTrnHstRowDeleting As FoCshPositionTrnHstRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event FoCshPositionTrnHstRowDeleted As FoCshPositionTrnHstRowChangeEventHandler
-        
     End Class
     
 End Class

@@ -269,18 +269,6 @@ Namespace RS_ExcelReport
                 End Get
             End Property
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event LorvoVexAttributionWrkRowChanging As LorvoVexAttributionWrkRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event LorvoVexAttributionWrkRowChanged As LorvoVexAttributionWrkRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event LorvoVexAttributionWrkRowDeleting As LorvoVexAttributionWrkRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event LorvoVexAttributionWrkRowDeleted As LorvoVexAttributionWrkRowChangeEventHandler
-            
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Overloads Sub AddLorvoVexAttributionWrkRow(ByVal row As LorvoVexAttributionWrkRow)

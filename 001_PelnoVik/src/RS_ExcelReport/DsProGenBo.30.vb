@@ -703,24 +703,15 @@ Namespace RS_ExcelReport
             ''' table is filled if every loaded row must be seen, because events are not replayed
             ''' for rows already added.
             ''' </summary>
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChangeEventHandler
-            
             ''' <summary>
             ''' This pairs with the Changing event above. A handler that edits the same row from
             ''' here can cause further change events for that row, so guard against re-entry.
             ''' </summary>
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChangeEventHandler
-            
             ''' <summary>
             ''' This is raised for a row that is about to be deleted. Handlers can still read the
             ''' row's current values here, which is no longer possible once the row is marked
             ''' Deleted.
             ''' </summary>
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetEqtHoldingSelectRowDeleting As pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChangeEventHandler
-            
         End Class
         
     End Class

@@ -700,17 +700,11 @@ Namespace RS_ExcelReport
             ''' This is the typed counterpart of the base RowChanging event. Handlers receive the
             ''' row already as the typed row class, with no cast needed.
             ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
-            
             ''' <summary>
             ''' This is the typed counterpart of the base RowChanged event. Subscribe here rather
             ''' than to the base event when the handler needs the typed column properties of the
             ''' row.
             ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
-            
         End Class
         
     End Class

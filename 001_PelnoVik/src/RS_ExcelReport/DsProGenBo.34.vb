@@ -13,17 +13,11 @@ Namespace RS_ExcelReport
             ''' Raised while a row of this table is being deleted. The handler runs before the
             ''' deletion takes effect, so the row's current values can still be read.
             ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowDeleting As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
-            
             ''' <summary>
             ''' Raised once the deletion has taken effect. If the row was already committed it is
             ''' now in the Deleted state, and reading its current values throws
             ''' DeletedRowInaccessibleException, so handlers should read only original values.
             ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowDeleted As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
-            
             ''' <summary>
             ''' Adds a row built elsewhere, usually from NewRow. Rows.Add throws if the row already
             ''' belongs to this or another table. Its constraint checks run here, and a failure

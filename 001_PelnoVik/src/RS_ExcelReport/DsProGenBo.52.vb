@@ -22,18 +22,6 @@ Namespace RS_ExcelReport
                 End Get
             End Property
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_EodPriceCheckDLNRowChanging As sp_EodPriceCheckDLNRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_EodPriceCheckDLNRowChanged As sp_EodPriceCheckDLNRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_EodPriceCheckDLNRowDeleting As sp_EodPriceCheckDLNRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_EodPriceCheckDLNRowDeleted As sp_EodPriceCheckDLNRowChangeEventHandler
-            
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Overloads Sub Addsp_EodPriceCheckDLNRow(ByVal row As sp_EodPriceCheckDLNRow)

@@ -652,23 +652,14 @@ Namespace RS_MatchingEngine
             ''' Changing or Deleting event runs before the row is updated or removed, so it must not
             ''' depend on the final row state.
             ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectPerfAttrDataRowChanging As pLorvoVexPositionMstHstSelectPerfAttrDataRowChangeEventHandler
-            
             ''' <summary>
             ''' This event comes after the change has been applied, so a handler that writes back to
             ''' the same row starts another change on that row and can recurse.
             ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectPerfAttrDataRowChanged As pLorvoVexPositionMstHstSelectPerfAttrDataRowChangeEventHandler
-            
             ''' <summary>
             ''' At this point the row is still readable. Once the delete completes its current
             ''' values can no longer be read, so a handler that needs them must copy them here.
             ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectPerfAttrDataRowDeleting As pLorvoVexPositionMstHstSelectPerfAttrDataRowChangeEventHandler
-            
         End Class
         
     End Class

@@ -954,18 +954,6 @@ Partial Public Class DsProGenBo
         ''' by throwing. A handler of Changed or Deleted sees the row after the change has already
         ''' been applied.
         ''' </summary>
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetBNDHoldingRowChanging As pvLorvoVexPositionMstHstGetBNDHoldingRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetBNDHoldingRowChanged As pvLorvoVexPositionMstHstGetBNDHoldingRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetBNDHoldingRowDeleting As pvLorvoVexPositionMstHstGetBNDHoldingRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetBNDHoldingRowDeleted As pvLorvoVexPositionMstHstGetBNDHoldingRowChangeEventHandler
-        
     End Class
     
 End Class

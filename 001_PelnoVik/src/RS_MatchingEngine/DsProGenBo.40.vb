@@ -736,16 +736,10 @@ Namespace RS_MatchingEngine
             ''' referenced by this table until RemoveHandler, which keeps its target alive as long
             ''' as the table.
             ''' </summary>
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
-            
             ''' <summary>
             ''' This is a separate event from the Changing one. A handler attached to one is not
             ''' called for the other, so code that needs both must subscribe to each.
             ''' </summary>
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
-            
         End Class
         
     End Class

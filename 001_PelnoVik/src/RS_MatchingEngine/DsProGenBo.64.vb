@@ -494,15 +494,6 @@ Namespace RS_MatchingEngine
             <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Event pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowChanging As pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowChanged As pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowDeleting As pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowDeleted As pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowChangeEventHandler
-            
         End Class
         
     End Class

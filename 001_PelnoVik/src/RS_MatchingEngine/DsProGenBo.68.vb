@@ -668,20 +668,11 @@ Partial Public Class DsProGenBo
         ''' pvLorvoVexPositionTrnGetTrnMstExtRowChangeEventHandler. One handler can be attached to any
         ''' of them, but it must not assume which of the three invoked it.
         ''' </summary>
-        <GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionTrnGetTrnMstExtRowChanging As pvLorvoVexPositionTrnGetTrnMstExtRowChangeEventHandler
-        
         ''' <summary>
         ''' Changing and Changed are separate events. A subscriber attached to only one of them is
         ''' notified only at that stage, so code that must see both the pending and the completed
         ''' change has to attach to both.
         ''' </summary>
-        <GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionTrnGetTrnMstExtRowChanged As pvLorvoVexPositionTrnGetTrnMstExtRowChangeEventHandler
-        
-        <GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionTrnGetTrnMstExtRowDeleting As pvLorvoVexPositionTrnGetTrnMstExtRowChangeEventHandler
-        
     End Class
     
 End Class

@@ -14,18 +14,6 @@ Partial Public Class DsProGenBo
     Partial Public Class spRollByProductDataTable
         Inherits TypedTableBase(Of spRollByProductRow)
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowChanging As spRollByProductRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowChanged As spRollByProductRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowDeleting As spRollByProductRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowDeleted As spRollByProductRowChangeEventHandler
-        
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub New(ByVal table As DataTable)

@@ -119,18 +119,6 @@ Namespace RS_MelbeVel
                 End Get
             End Property
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event TELVORALocalDivClaimRowChanging As TELVORALocalDivClaimRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event TELVORALocalDivClaimRowChanged As TELVORALocalDivClaimRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event TELVORALocalDivClaimRowDeleting As TELVORALocalDivClaimRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event TELVORALocalDivClaimRowDeleted As TELVORALocalDivClaimRowChangeEventHandler
-            
             ''' <summary>
             ''' The row must come from this table's NewTELVORALocalDivClaimRow and not be attached yet.
             ''' A row that already belongs to a table is rejected. Constraint checks on Receipt and

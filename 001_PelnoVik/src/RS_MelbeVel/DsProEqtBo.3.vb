@@ -13,18 +13,6 @@ Partial Public Class DsProEqtBo
     Partial Public Class aaEqtBonusFreezeUnitTrnDataTable
         Inherits TypedTableBase(Of aaEqtBonusFreezeUnitTrnRow)
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaEqtBonusFreezeUnitTrnRowChanging As aaEqtBonusFreezeUnitTrnRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaEqtBonusFreezeUnitTrnRowChanged As aaEqtBonusFreezeUnitTrnRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaEqtBonusFreezeUnitTrnRowDeleting As aaEqtBonusFreezeUnitTrnRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaEqtBonusFreezeUnitTrnRowDeleted As aaEqtBonusFreezeUnitTrnRowChangeEventHandler
-        
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As DataTable

@@ -748,18 +748,12 @@ Namespace RS_MelbeVel
             ''' A handler that throws stops that change, and the exception reaches the code that
             ''' made the edit, so checks that must block a change belong here.
             ''' </summary>
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
-            
             ''' <summary>
             ''' This event comes after the change has been applied to the row. Throwing from a
             ''' handler here does not undo the edit, so rejecting bad values belongs on the changing
             ''' event instead. Both events use the same typed handler, so subscribers get the typed
             ''' row without a cast.
             ''' </summary>
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
-            
         End Class
         
     End Class

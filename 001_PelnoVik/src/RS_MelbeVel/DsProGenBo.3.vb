@@ -22,7 +22,7 @@ Namespace RS_MelbeVel
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Friend Sub InitVars()
+        Friend Overloads Sub InitVars()
             Me.InitVars(True)
         End Sub
         

@@ -19,9 +19,6 @@ Namespace RS_MelbeVel
             ''' Handlers attached here belong to this table instance only. A table made by Clone or
             ''' CreateInstance starts with no handlers.
             ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetEqtHoldingSelectRowDeleted As pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChangeEventHandler
-            
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Overloads Sub AddpvLorvoVexPositionMstHstGetEqtHoldingSelectRow(ByVal row As pvLorvoVexPositionMstHstGetEqtHoldingSelectRow)

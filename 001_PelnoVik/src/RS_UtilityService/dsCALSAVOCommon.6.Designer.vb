@@ -581,12 +581,6 @@ Partial Public Class dsCALSAVOCommon
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Event spGetRSPDataRowChanged As spGetRSPDataRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spGetRSPDataRowDeleting As spGetRSPDataRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spGetRSPDataRowDeleted As spGetRSPDataRowChangeEventHandler
-        
     End Class
     
 End Class

@@ -12,18 +12,6 @@ Partial Public Class dsCALSAVOSystem
         ''' Each event passes the typed row and its DataRowAction. The On overrides raise these
         ''' events, and only when a handler is attached.
         ''' </summary>
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event paaDORDAVIOTransactionCalsavoCorpLookUpRowChanging As paaDORDAVIOTransactionCalsavoCorpLookUpRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event paaDORDAVIOTransactionCalsavoCorpLookUpRowChanged As paaDORDAVIOTransactionCalsavoCorpLookUpRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event paaDORDAVIOTransactionCalsavoCorpLookUpRowDeleting As paaDORDAVIOTransactionCalsavoCorpLookUpRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event paaDORDAVIOTransactionCalsavoCorpLookUpRowDeleted As paaDORDAVIOTransactionCalsavoCorpLookUpRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub AddpaaDORDAVIOTransactionCalsavoCorpLookUpRow(ByVal row As paaDORDAVIOTransactionCalsavoCorpLookUpRow)

@@ -528,18 +528,6 @@ Namespace RS_UtilityService
                 End Get
             End Property
 
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event aaDORDAVIONotificationRowChanging As aaDORDAVIONotificationRowChangeEventHandler
-
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event aaDORDAVIONotificationRowChanged As aaDORDAVIONotificationRowChangeEventHandler
-
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event aaDORDAVIONotificationRowDeleting As aaDORDAVIONotificationRowChangeEventHandler
-
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event aaDORDAVIONotificationRowDeleted As aaDORDAVIONotificationRowChangeEventHandler
-
         End Class
 
     End Class
