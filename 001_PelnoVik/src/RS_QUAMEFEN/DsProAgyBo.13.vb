@@ -22,18 +22,6 @@ Partial Public Class DsProAgyBo
             End Get
         End Property
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _AgentLicenseInfoCalsavoRowChanging As _AgentLicenseInfoCalsavoRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _AgentLicenseInfoCalsavoRowChanged As _AgentLicenseInfoCalsavoRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _AgentLicenseInfoCalsavoRowDeleting As _AgentLicenseInfoCalsavoRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _AgentLicenseInfoCalsavoRowDeleted As _AgentLicenseInfoCalsavoRowChangeEventHandler
-        
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub Add_AgentLicenseInfoCalsavoRow(ByVal row As _AgentLicenseInfoCalsavoRow)

@@ -228,18 +228,6 @@ Partial Public Class DsProAgyBo
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetAgentListing_OverrideHistoryRowChanging As sp_GetAgentListing_OverrideHistoryRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetAgentListing_OverrideHistoryRowChanged As sp_GetAgentListing_OverrideHistoryRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetAgentListing_OverrideHistoryRowDeleting As sp_GetAgentListing_OverrideHistoryRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetAgentListing_OverrideHistoryRowDeleted As sp_GetAgentListing_OverrideHistoryRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub Addsp_GetAgentListing_OverrideHistoryRow(ByVal row As sp_GetAgentListing_OverrideHistoryRow)

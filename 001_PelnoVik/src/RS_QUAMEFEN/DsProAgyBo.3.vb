@@ -564,18 +564,6 @@ Partial Public Class DsProAgyBo
             End Get
         End Property
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _AgencyProcessSequenceCalsavoRowChanging As _AgencyProcessSequenceCalsavoRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _AgencyProcessSequenceCalsavoRowChanged As _AgencyProcessSequenceCalsavoRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _AgencyProcessSequenceCalsavoRowDeleting As _AgencyProcessSequenceCalsavoRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _AgencyProcessSequenceCalsavoRowDeleted As _AgencyProcessSequenceCalsavoRowChangeEventHandler
-        
     End Class
     
 End Class

@@ -157,18 +157,6 @@ Partial Public Class DsProAgyBo
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spGetTotalAgentOutstandingPmtByCommClassRowChanging As spGetTotalAgentOutstandingPmtByCommClassRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spGetTotalAgentOutstandingPmtByCommClassRowChanged As spGetTotalAgentOutstandingPmtByCommClassRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spGetTotalAgentOutstandingPmtByCommClassRowDeleting As spGetTotalAgentOutstandingPmtByCommClassRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spGetTotalAgentOutstandingPmtByCommClassRowDeleted As spGetTotalAgentOutstandingPmtByCommClassRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub AddspGetTotalAgentOutstandingPmtByCommClassRow(ByVal row As spGetTotalAgentOutstandingPmtByCommClassRow)

@@ -762,21 +762,6 @@ Partial Public Class DsProAgyBo
             End Get
         End Property
         
-        ''' <summary>
-        ''' These typed events mirror the DataTable row events and pass the typed row to handlers.
-        ''' </summary>
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spGetAgentOvrPaymentDetailsRowChanging As spGetAgentOvrPaymentDetailsRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spGetAgentOvrPaymentDetailsRowChanged As spGetAgentOvrPaymentDetailsRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spGetAgentOvrPaymentDetailsRowDeleting As spGetAgentOvrPaymentDetailsRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spGetAgentOvrPaymentDetailsRowDeleted As spGetAgentOvrPaymentDetailsRowChangeEventHandler
-        
     End Class
     
 End Class

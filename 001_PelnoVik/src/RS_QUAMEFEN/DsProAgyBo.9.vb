@@ -75,18 +75,6 @@ Partial Public Class DsProAgyBo
             End Get
         End Property
 
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-        Public Event _AgentTrailerCommCalsavoRowChanging As _AgentTrailerCommCalsavoRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-        Public Event _AgentTrailerCommCalsavoRowChanged As _AgentTrailerCommCalsavoRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-        Public Event _AgentTrailerCommCalsavoRowDeleting As _AgentTrailerCommCalsavoRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-        Public Event _AgentTrailerCommCalsavoRowDeleted As _AgentTrailerCommCalsavoRowChangeEventHandler
-
         <System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
         Public Overloads Sub Add_AgentTrailerCommCalsavoRow(ByVal row As _AgentTrailerCommCalsavoRow)

@@ -1423,7 +1423,7 @@ Namespace RS_QUAMEFEN
         ''' request message. There is no request-message member for it in this class. The return
         ''' value, if the channel member has one, is not used.
         ''' </summary>
-        Public Sub DeleteIssueSizeByHistDate(ByVal v_dtDate As Date)
+        Public Sub DeleteIssueSizeByHistDate(ByVal v_dtDate As Date) Implements PelnoVik.RS_QUAMEFEN.ISDFCPService.DeleteIssueSizeByHistDate
             Channel.DeleteIssueSizeByHistDate(v_dtDate)
         End Sub
         
