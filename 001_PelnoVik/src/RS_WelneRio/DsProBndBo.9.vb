@@ -6,22 +6,9 @@ Namespace RS_WelneRio
         Partial Public Class sp_RAMEclGenerateDataTable
             Inherits Global.System.Data.TypedTableBase(Of sp_RAMEclGenerateRow)
             
-            ''' <summary>
-            ''' The four row events mirror the base DataTable events with the typed row and its
-            ''' DataRowAction. Changing and Deleting fire before the change takes effect, and
-            ''' Changed and Deleted fire after it.
-            ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_RAMEclGenerateRowChanging As sp_RAMEclGenerateRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_RAMEclGenerateRowChanged As sp_RAMEclGenerateRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_RAMEclGenerateRowDeleting As sp_RAMEclGenerateRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_RAMEclGenerateRowDeleted As sp_RAMEclGenerateRowChangeEventHandler
             
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -208,21 +208,9 @@ Partial Public Class DsProGenBo
             End Get
         End Property
 
-        ''' <summary>
-        ''' The typed events carry the row already cast to LorvoVexMasterExtRow, together with the
-        ''' DataRowAction taken from the base event.
-        ''' </summary>
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-        Public Event LorvoVexMasterExtRowChanging As LorvoVexMasterExtRowChangeEventHandler
 
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-        Public Event LorvoVexMasterExtRowChanged As LorvoVexMasterExtRowChangeEventHandler
 
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-        Public Event LorvoVexMasterExtRowDeleting As LorvoVexMasterExtRowChangeEventHandler
 
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-        Public Event LorvoVexMasterExtRowDeleted As LorvoVexMasterExtRowChangeEventHandler
 
         <DebuggerNonUserCodeAttribute(),
          CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>

@@ -517,17 +517,9 @@ Namespace RS_WelneRio
                 End Get
             End Property
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event spFOAAATrnProcessRSPBatchRowChanging As spFOAAATrnProcessRSPBatchRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event spFOAAATrnProcessRSPBatchRowChanged As spFOAAATrnProcessRSPBatchRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event spFOAAATrnProcessRSPBatchRowDeleting As spFOAAATrnProcessRSPBatchRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event spFOAAATrnProcessRSPBatchRowDeleted As spFOAAATrnProcessRSPBatchRowChangeEventHandler
             
         End Class
         

@@ -796,21 +796,7 @@ Namespace RS_WelneRio
                 End Get
             End Property
             
-            ''' <summary>
-            ''' The handler gets the typed row. This event is a separate member from the base
-            ''' DataTable.RowChanging, so a handler added to one is not called through the other.
-            ''' Subscribe to the one the calling code expects to be raised.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
             
-            ''' <summary>
-            ''' This is the after-change partner of the Changing event above and uses the same
-            ''' handler type. It is a distinct event, so a handler added to one does not also
-            ''' receive the other.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
             
         End Class
         

@@ -15,8 +15,6 @@ Namespace RS_WelneRio
         Partial Public Class sp_EodZeroPriceCheckPDTDataTable
             Inherits Global.System.Data.TypedTableBase(Of sp_EodZeroPriceCheckPDTRow)
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_EodZeroPriceCheckPDTRowDeleted As sp_EodZeroPriceCheckPDTRowChangeEventHandler
             
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

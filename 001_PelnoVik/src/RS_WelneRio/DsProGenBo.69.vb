@@ -12,28 +12,9 @@ Namespace RS_WelneRio
         Partial Public Class pLorvoVexPositionMstHstSelectMstNProdDetailDataTable
             Inherits TypedTableBase(Of pLorvoVexPositionMstHstSelectMstNProdDetailRow)
             
-            ''' <summary>
-            ''' All four events share one handler type, so one method can serve each of them. They
-            ''' are separate from DataTable's own RowChanging, RowChanged, RowDeleting and
-            ''' RowDeleted events, and a handler attached to one set is not called by the other. A
-            ''' VB RaiseEvent with no handlers attached does nothing, so subscribing is optional.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectMstNProdDetailRowChanging As pLorvoVexPositionMstHstSelectMstNProdDetailRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectMstNProdDetailRowChanged As pLorvoVexPositionMstHstSelectMstNProdDetailRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectMstNProdDetailRowDeleting As pLorvoVexPositionMstHstSelectMstNProdDetailRowChangeEventHandler
             
-            ''' <summary>
-            ''' A row marked Deleted throws DeletedRowInaccessibleException when its current values
-            ''' are read. A handler that runs after deletion should read them with
-            ''' DataRowVersion.Original.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectMstNProdDetailRowDeleted As pLorvoVexPositionMstHstSelectMstNProdDetailRowChangeEventHandler
             
             ''' <summary>
             ''' Column properties return the DataColumn object, not a cell value. Passing it to

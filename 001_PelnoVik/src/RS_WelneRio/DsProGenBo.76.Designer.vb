@@ -10,7 +10,7 @@ Partial Public Class DsProGenBo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function Addpv_LorvoVexPositionTrnSelectUnSettleTrnRow( _
+        Public Overloads Function Addpv_LorvoVexPositionTrnSelectUnSettleTrnRow( _
                     ByVal qEventTrxID As String,  _
                     ByVal qTrnCode As String,  _
                     ByVal qProductType As String,  _

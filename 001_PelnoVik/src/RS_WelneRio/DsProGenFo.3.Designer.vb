@@ -467,17 +467,9 @@ Partial Public Class DsProGenFo
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event FoDORDAVIOInstructionTrnHstRowChanging As FoDORDAVIOInstructionTrnHstRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event FoDORDAVIOInstructionTrnHstRowChanged As FoDORDAVIOInstructionTrnHstRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event FoDORDAVIOInstructionTrnHstRowDeleting As FoDORDAVIOInstructionTrnHstRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event FoDORDAVIOInstructionTrnHstRowDeleted As FoDORDAVIOInstructionTrnHstRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -76,7 +76,7 @@ Public Class WelneRioServiceClient
     ''' Packs the argument into a request object and returns whatever table the response carries. No
     ''' null or empty check is made here, so an empty or null result reaches the caller unchanged.
     ''' </summary>
-    Public Function GetBNDByFundCode(ByVal v_strFundCode As String) As RiskkCommonLib.dsProBndFo.FoBndPositionTrnDataTable
+    Public Function GetBNDByFundCode(ByVal v_strFundCode As String) As dsProBndFo.FoBndPositionTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetBNDByFundCodeRequest = New PelnoVik.RS_WelneRio.GetBNDByFundCodeRequest()
         inValue.v_strFundCode = v_strFundCode
         ' The cast to the interface is what routes the call to the request-object implementation
@@ -110,7 +110,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetNAVbyValueDate(request)
     End Function
     
-    Public Function GetNAVbyValueDate(ByVal v_dtValueDate As Date) As RiskkCommonLib.DsProGenBo.LorvoVexNavTwrrHstDataTable
+    Public Function GetNAVbyValueDate(ByVal v_dtValueDate As Date) As DsProGenBo.LorvoVexNavTwrrHstDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetNAVbyValueDateRequest = New PelnoVik.RS_WelneRio.GetNAVbyValueDateRequest()
         inValue.v_dtValueDate = v_dtValueDate
         Dim retVal As PelnoVik.RS_WelneRio.GetNAVbyValueDateResponse = CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).GetNAVbyValueDate(inValue)
@@ -210,7 +210,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetFoBndTranbyTradeDate_Uploadedflag(request)
     End Function
     
-    Public Function GetFoBndTranbyTradeDate_Uploadedflag(ByVal v_dtTradeDate As Date) As RiskkCommonLib.dsProBndFo.FoBndPositionTrnDataTable
+    Public Function GetFoBndTranbyTradeDate_Uploadedflag(ByVal v_dtTradeDate As Date) As dsProBndFo.FoBndPositionTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetFoBndTranbyTradeDate_UploadedflagRequest = New PelnoVik.RS_WelneRio.GetFoBndTranbyTradeDate_UploadedflagRequest()
         inValue.v_dtTradeDate = v_dtTradeDate
         Dim retVal As PelnoVik.RS_WelneRio.GetFoBndTranbyTradeDate_UploadedflagResponse = CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).GetFoBndTranbyTradeDate_Uploadedflag(inValue)
@@ -330,7 +330,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetFoBndTranbyUploadedFlag(request)
     End Function
     
-    Public Function GetFoBndTranbyUploadedFlag(ByVal v_sFlag As String, ByVal v_sTrnCode As String, ByVal v_sStock As String, ByVal v_sFund As String) As RiskkCommonLib.dsProBndFo.FoBndPositionTrnDataTable
+    Public Function GetFoBndTranbyUploadedFlag(ByVal v_sFlag As String, ByVal v_sTrnCode As String, ByVal v_sStock As String, ByVal v_sFund As String) As dsProBndFo.FoBndPositionTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetFoBndTranbyUploadedFlagRequest = New PelnoVik.RS_WelneRio.GetFoBndTranbyUploadedFlagRequest()
         inValue.v_sFlag = v_sFlag
         inValue.v_sTrnCode = v_sTrnCode
@@ -345,7 +345,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetFoBndTranbyUploadedFlagwithHolding(request)
     End Function
     
-    Public Function GetFoBndTranbyUploadedFlagwithHolding(ByVal v_sFlag As String, ByVal v_sTrnCode As String, ByVal v_sStock As String, ByVal v_sFund As String) As RiskkCommonLib.dsProBndFo.pvFoBndPositionTrnSelectUploadedTrnWithHoldingDataTable
+    Public Function GetFoBndTranbyUploadedFlagwithHolding(ByVal v_sFlag As String, ByVal v_sTrnCode As String, ByVal v_sStock As String, ByVal v_sFund As String) As dsProBndFo.pvFoBndPositionTrnSelectUploadedTrnWithHoldingDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetFoBndTranbyUploadedFlagwithHoldingRequest = New PelnoVik.RS_WelneRio.GetFoBndTranbyUploadedFlagwithHoldingRequest()
         inValue.v_sFlag = v_sFlag
         inValue.v_sTrnCode = v_sTrnCode
@@ -364,7 +364,7 @@ Public Class WelneRioServiceClient
     ''' All six strings are forwarded unchanged into the request. The shape of the returned table is
     ''' fixed by pBondTransactionsDynamicDataTable, whatever column is requested.
     ''' </summary>
-    Public Function GetDataDynamically(ByVal v_sColumn As String, ByVal v_sTable As String, ByVal v_sField As String, ByVal v_sSign As String, ByVal v_sValue As String, ByVal v_sExtraCondition As String) As RiskkCommonLib.dsProBndFo.pBondTransactionsDynamicDataTable
+    Public Function GetDataDynamically(ByVal v_sColumn As String, ByVal v_sTable As String, ByVal v_sField As String, ByVal v_sSign As String, ByVal v_sValue As String, ByVal v_sExtraCondition As String) As dsProBndFo.pBondTransactionsDynamicDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetDataDynamicallyRequest = New PelnoVik.RS_WelneRio.GetDataDynamicallyRequest()
         inValue.v_sColumn = v_sColumn
         inValue.v_sTable = v_sTable
@@ -446,7 +446,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetFoBndTranByBreachID(request)
     End Function
     
-    Public Function GetFoBndTranByBreachID(ByVal v_strBreachID As String) As RiskkCommonLib.dsProBndFo.FoBndPositionTrnDataTable
+    Public Function GetFoBndTranByBreachID(ByVal v_strBreachID As String) As dsProBndFo.FoBndPositionTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetFoBndTranByBreachIDRequest = New PelnoVik.RS_WelneRio.GetFoBndTranByBreachIDRequest()
         inValue.v_strBreachID = v_strBreachID
         Dim retVal As PelnoVik.RS_WelneRio.GetFoBndTranByBreachIDResponse = CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).GetFoBndTranByBreachID(inValue)
@@ -477,7 +477,7 @@ Public Class WelneRioServiceClient
     ''' <summary>
     ''' This operation takes no input, so the request object is sent empty.
     ''' </summary>
-    Public Function GetBndConfirmationPrintData() As RiskkCommonLib.dsProBndFo.sp_RPTVBndConfirmationLetterDataTable
+    Public Function GetBndConfirmationPrintData() As dsProBndFo.sp_RPTVBndConfirmationLetterDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetBndConfirmationPrintDataRequest = New PelnoVik.RS_WelneRio.GetBndConfirmationPrintDataRequest()
         Dim retVal As PelnoVik.RS_WelneRio.GetBndConfirmationPrintDataResponse = CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).GetBndConfirmationPrintData(inValue)
         Return retVal.GetBndConfirmationPrintDataResult
@@ -492,7 +492,7 @@ Public Class WelneRioServiceClient
     ''' Returns the table built by the service from v_DTdataGrid. That is a separate object, so
     ''' edits to the returned table do not reach the grid's own table.
     ''' </summary>
-    Public Function AddFoBndTransaction(ByVal v_DTdataGrid As System.Data.DataTable, ByVal v_sStockCode As String, ByVal v_iTranMethod As Integer, ByVal v_sTran As String, ByVal v_iFrequency As Integer, ByVal v_dtTradeDate As Date, ByVal v_dtValueDate As Date, ByVal v_sSettCurr As String, ByVal v_dCoupon As Double, ByVal v_dYield As Double, ByVal v_sCPCode As String, ByVal v_dPrice As Double, ByVal v_dMaxPrice As Double, ByVal v_dtLCD As Date, ByVal v_dtNCD As Date, ByVal v_bFrontOffice As Boolean, ByVal v_dtMaturityDate As Date, ByVal v_sApprovalID As String, ByVal v_sBreachID As String, ByVal v_dtAccDate As Date, ByVal v_dWSPrice As Double, ByVal v_iCross As Integer, ByVal v_sPriceType As String, ByVal v_sRemark As String, ByVal v_sDealerName As String, ByVal ov_bOrder As Boolean, ByVal ov_sRepID As String) As RiskkCommonLib.dsProBndFo.FoBndPositionTrnDataTable
+    Public Function AddFoBndTransaction(ByVal v_DTdataGrid As System.Data.DataTable, ByVal v_sStockCode As String, ByVal v_iTranMethod As Integer, ByVal v_sTran As String, ByVal v_iFrequency As Integer, ByVal v_dtTradeDate As Date, ByVal v_dtValueDate As Date, ByVal v_sSettCurr As String, ByVal v_dCoupon As Double, ByVal v_dYield As Double, ByVal v_sCPCode As String, ByVal v_dPrice As Double, ByVal v_dMaxPrice As Double, ByVal v_dtLCD As Date, ByVal v_dtNCD As Date, ByVal v_bFrontOffice As Boolean, ByVal v_dtMaturityDate As Date, ByVal v_sApprovalID As String, ByVal v_sBreachID As String, ByVal v_dtAccDate As Date, ByVal v_dWSPrice As Double, ByVal v_iCross As Integer, ByVal v_sPriceType As String, ByVal v_sRemark As String, ByVal v_sDealerName As String, ByVal ov_bOrder As Boolean, ByVal ov_sRepID As String) As dsProBndFo.FoBndPositionTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.AddFoBndTransactionRequest = New PelnoVik.RS_WelneRio.AddFoBndTransactionRequest()
         inValue.v_DTdataGrid = v_DTdataGrid
         inValue.v_sStockCode = v_sStockCode
@@ -535,7 +535,7 @@ Public Class WelneRioServiceClient
     ''' arguments are adjacent Doubles, so their positional order at call sites is what keeps each
     ''' value under the right field name.
     ''' </summary>
-    Public Function AddFoBndTransactionWS(ByVal v_DTdataGrid As System.Data.DataTable, ByVal v_sStockCode As String, ByVal v_iTranMethod As Integer, ByVal v_sTran As String, ByVal v_iFrequency As Integer, ByVal v_dtTradeDate As Date, ByVal v_dtValueDate As Date, ByVal v_sSettCurr As String, ByVal v_dCoupon As Double, ByVal v_dYield As Double, ByVal v_sCPCode As String, ByVal v_dPrice As Double, ByVal v_dMaxPrice As Double, ByVal v_dtLCD As Date, ByVal v_dtNCD As Date, ByVal v_bFrontOffice As Boolean, ByVal v_dtMaturityDate As Date, ByVal v_sApprovalID As String, ByVal v_sBreachID As String, ByVal v_dtAccDate As Date, ByVal v_dWSPrice As Double, ByVal v_iCross As Integer, ByVal v_sPriceType As String, ByVal v_sRemark As String, ByVal v_sDealerName As String, ByVal ws_dYield As Double, ByVal sGlobalFundCode As String, ByVal v_dAllocateUnit As Double, ByVal v_dMarketValue As Double, ByVal v_dAccruedInt As Double, ByVal v_dWSProfit As Double, ByVal v_dProceed As Double, ByVal v_dWSSettValue As Double, ByVal v_dOtherfee As Double, ByVal ov_bOrder As Boolean, ByVal ov_sRepID As String, ByVal ov_bSkip As Boolean) As RiskkCommonLib.dsProBndFo.FoBndPositionTrnDataTable
+    Public Function AddFoBndTransactionWS(ByVal v_DTdataGrid As System.Data.DataTable, ByVal v_sStockCode As String, ByVal v_iTranMethod As Integer, ByVal v_sTran As String, ByVal v_iFrequency As Integer, ByVal v_dtTradeDate As Date, ByVal v_dtValueDate As Date, ByVal v_sSettCurr As String, ByVal v_dCoupon As Double, ByVal v_dYield As Double, ByVal v_sCPCode As String, ByVal v_dPrice As Double, ByVal v_dMaxPrice As Double, ByVal v_dtLCD As Date, ByVal v_dtNCD As Date, ByVal v_bFrontOffice As Boolean, ByVal v_dtMaturityDate As Date, ByVal v_sApprovalID As String, ByVal v_sBreachID As String, ByVal v_dtAccDate As Date, ByVal v_dWSPrice As Double, ByVal v_iCross As Integer, ByVal v_sPriceType As String, ByVal v_sRemark As String, ByVal v_sDealerName As String, ByVal ws_dYield As Double, ByVal sGlobalFundCode As String, ByVal v_dAllocateUnit As Double, ByVal v_dMarketValue As Double, ByVal v_dAccruedInt As Double, ByVal v_dWSProfit As Double, ByVal v_dProceed As Double, ByVal v_dWSSettValue As Double, ByVal v_dOtherfee As Double, ByVal ov_bOrder As Boolean, ByVal ov_sRepID As String, ByVal ov_bSkip As Boolean) As dsProBndFo.FoBndPositionTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.AddFoBndTransactionWSRequest = New PelnoVik.RS_WelneRio.AddFoBndTransactionWSRequest()
         inValue.v_DTdataGrid = v_DTdataGrid
         inValue.v_sStockCode = v_sStockCode
@@ -583,7 +583,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetHoldingForBndImpairment(request)
     End Function
     
-    Public Function GetHoldingForBndImpairment(ByVal v_dtImpairDate As Date, ByVal v_sFund As String, ByVal v_sStock As String) As RiskkCommonLib.DsProGenBo.LorvoVexPositionMstHstDataTable
+    Public Function GetHoldingForBndImpairment(ByVal v_dtImpairDate As Date, ByVal v_sFund As String, ByVal v_sStock As String) As DsProGenBo.LorvoVexPositionMstHstDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetHoldingForBndImpairmentRequest = New PelnoVik.RS_WelneRio.GetHoldingForBndImpairmentRequest()
         inValue.v_dtImpairDate = v_dtImpairDate
         inValue.v_sFund = v_sFund
@@ -597,7 +597,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetTrnbyFundStockTradeDTProdType(request)
     End Function
     
-    Public Function GetTrnbyFundStockTradeDTProdType(ByVal v_sFund As String, ByVal v_sStock As String, ByVal v_sProdType As String, ByVal v_sTrnCode As String, ByVal v_dtTradedate As Date) As RiskkCommonLib.DsProGenBo.pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable
+    Public Function GetTrnbyFundStockTradeDTProdType(ByVal v_sFund As String, ByVal v_sStock As String, ByVal v_sProdType As String, ByVal v_sTrnCode As String, ByVal v_dtTradedate As Date) As DsProGenBo.pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetTrnbyFundStockTradeDTProdTypeRequest = New PelnoVik.RS_WelneRio.GetTrnbyFundStockTradeDTProdTypeRequest()
         inValue.v_sFund = v_sFund
         inValue.v_sStock = v_sStock
@@ -613,7 +613,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetTrnbyMstBuyIDAccDate(request)
     End Function
     
-    Public Function GetTrnbyMstBuyIDAccDate(ByVal v_sMstBuyID As String, ByVal v_dtAccDate As Date) As RiskkCommonLib.DsProGenBo.LorvoVexPositionTrnDataTable
+    Public Function GetTrnbyMstBuyIDAccDate(ByVal v_sMstBuyID As String, ByVal v_dtAccDate As Date) As DsProGenBo.LorvoVexPositionTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetTrnbyMstBuyIDAccDateRequest = New PelnoVik.RS_WelneRio.GetTrnbyMstBuyIDAccDateRequest()
         inValue.v_sMstBuyID = v_sMstBuyID
         inValue.v_dtAccDate = v_dtAccDate
@@ -626,7 +626,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetSettlement4Reversal(request)
     End Function
     
-    Public Function GetSettlement4Reversal(ByVal v_dtAccDate As Date, ByVal v_sFundCode As String) As RiskkCommonLib.DsProGenBo.LorvoVexSettlementTrnDataTable
+    Public Function GetSettlement4Reversal(ByVal v_dtAccDate As Date, ByVal v_sFundCode As String) As DsProGenBo.LorvoVexSettlementTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetSettlement4ReversalRequest = New PelnoVik.RS_WelneRio.GetSettlement4ReversalRequest()
         inValue.v_dtAccDate = v_dtAccDate
         inValue.v_sFundCode = v_sFundCode
@@ -635,32 +635,18 @@ Public Class WelneRioServiceClient
     End Function
     
     ''' <summary>
-    ''' Renamed so that it does not clash with the request-object overload further down. Both
-    ''' implement overloads of IWelneRioService.GetSettbySettID.
+    ''' Renamed so that it does not clash with the plain-argument wrapper GetSettbySettID below.
     ''' </summary>
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
     Public Function RS_WelneRio_IWelneRioService_GetSettbySettID(ByVal request As PelnoVik.RS_WelneRio.GetSettbySettIDRequest) As PelnoVik.RS_WelneRio.GetSettbySettIDResponse Implements PelnoVik.RS_WelneRio.IWelneRioService.GetSettbySettID
         Return MyBase.Channel.GetSettbySettID(request)
     End Function
     
-    ''' <summary>
-    ''' Always goes through GetSettbySettIDRequest, never through the GetSettbySettIDRequest1
-    ''' overload.
-    ''' </summary>
-    Public Function GetSettbySettID(ByVal v_sSettleID As String) As RiskkCommonLib.DsProGenBo.LorvoVexSettlementTrnDataTable
+    Public Function GetSettbySettID(ByVal v_sSettleID As String) As DsProGenBo.LorvoVexSettlementTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetSettbySettIDRequest = New PelnoVik.RS_WelneRio.GetSettbySettIDRequest()
         inValue.v_sSettleID = v_sSettleID
         Dim retVal As PelnoVik.RS_WelneRio.GetSettbySettIDResponse = CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).GetSettbySettID(inValue)
         Return retVal.GetSettbySettIDResult
-    End Function
-    
-    ''' <summary>
-    ''' Second contract overload of GetSettbySettID. It has no plain-argument wrapper, so callers
-    ''' must build GetSettbySettIDRequest1 themselves.
-    ''' </summary>
-    <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-    Public Function GetSettbySettID(ByVal request As PelnoVik.RS_WelneRio.GetSettbySettIDRequest1) As PelnoVik.RS_WelneRio.GetSettbySettIDResponse1 Implements PelnoVik.RS_WelneRio.IWelneRioService.GetSettbySettID
-        Return MyBase.Channel.GetSettbySettID(request)
     End Function
     
     <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
@@ -668,7 +654,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetBNDCounponTrn(request)
     End Function
     
-    Public Function GetBNDCounponTrn(ByVal v_sStock As String, ByVal v_dtLCD As Date) As RiskkCommonLib.DsProGenBo.LorvoVexPositionTrnDataTable
+    Public Function GetBNDCounponTrn(ByVal v_sStock As String, ByVal v_dtLCD As Date) As DsProGenBo.LorvoVexPositionTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetBNDCounponTrnRequest = New PelnoVik.RS_WelneRio.GetBNDCounponTrnRequest()
         inValue.v_sStock = v_sStock
         inValue.v_dtLCD = v_dtLCD
@@ -681,7 +667,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetHoldingbyHistDateStockFund(request)
     End Function
     
-    Public Function GetHoldingbyHistDateStockFund(ByVal v_dtHistDate As Date, ByVal v_sStock As String, ByVal v_sFund As String) As RiskkCommonLib.DsProGenBo.LorvoVexPositionMstHstDataTable
+    Public Function GetHoldingbyHistDateStockFund(ByVal v_dtHistDate As Date, ByVal v_sStock As String, ByVal v_sFund As String) As DsProGenBo.LorvoVexPositionMstHstDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetHoldingbyHistDateStockFundRequest = New PelnoVik.RS_WelneRio.GetHoldingbyHistDateStockFundRequest()
         inValue.v_dtHistDate = v_dtHistDate
         inValue.v_sStock = v_sStock
@@ -699,7 +685,7 @@ Public Class WelneRioServiceClient
     ''' The result type comes from dsProBndFo. GetHoldingbyHistDateStockFund returns a table of the
     ''' same name from DsProGenBo, and the two types are not interchangeable.
     ''' </summary>
-    Public Function GetTop1HoldingbyStock(ByVal v_sStock As String) As RiskkCommonLib.dsProBndFo.LorvoVexPositionMstHstDataTable
+    Public Function GetTop1HoldingbyStock(ByVal v_sStock As String) As dsProBndFo.LorvoVexPositionMstHstDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetTop1HoldingbyStockRequest = New PelnoVik.RS_WelneRio.GetTop1HoldingbyStockRequest()
         inValue.v_sStock = v_sStock
         Dim retVal As PelnoVik.RS_WelneRio.GetTop1HoldingbyStockResponse = CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).GetTop1HoldingbyStock(inValue)
@@ -711,7 +697,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetReverseRepoBndbyFundCode(request)
     End Function
     
-    Public Function GetReverseRepoBndbyFundCode(ByVal v_qFundCode As String, ByVal v_PlacementDate As Date, ByVal v_MaturityDate As Date, ByVal v_case As Integer) As RiskkCommonLib.DsProBndBo.ReverseRepoBondDataDataTable
+    Public Function GetReverseRepoBndbyFundCode(ByVal v_qFundCode As String, ByVal v_PlacementDate As Date, ByVal v_MaturityDate As Date, ByVal v_case As Integer) As DsProBndBo.ReverseRepoBondDataDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetReverseRepoBndbyFundCodeRequest = New PelnoVik.RS_WelneRio.GetReverseRepoBndbyFundCodeRequest()
         inValue.v_qFundCode = v_qFundCode
         inValue.v_PlacementDate = v_PlacementDate
@@ -726,7 +712,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetReverseRepoRDdata(request)
     End Function
     
-    Public Function GetReverseRepoRDdata(ByVal v_PlacementDate As Date, ByVal v_qFundCode As String, ByVal v_qTrnCode As String) As RiskkCommonLib.DsProBndBo.ReverseRepoRDListingDataDataTable
+    Public Function GetReverseRepoRDdata(ByVal v_PlacementDate As Date, ByVal v_qFundCode As String, ByVal v_qTrnCode As String) As DsProBndBo.ReverseRepoRDListingDataDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetReverseRepoRDdataRequest = New PelnoVik.RS_WelneRio.GetReverseRepoRDdataRequest()
         inValue.v_PlacementDate = v_PlacementDate
         inValue.v_qFundCode = v_qFundCode
@@ -740,7 +726,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetReverseRepoREdata(request)
     End Function
     
-    Public Function GetReverseRepoREdata(ByVal v_PlacementDate As Date, ByVal v_qFundCode As String, ByVal v_qTrnCode As String) As RiskkCommonLib.DsProBndBo.ReverseRepoREListingDataDataTable
+    Public Function GetReverseRepoREdata(ByVal v_PlacementDate As Date, ByVal v_qFundCode As String, ByVal v_qTrnCode As String) As DsProBndBo.ReverseRepoREListingDataDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetReverseRepoREdataRequest = New PelnoVik.RS_WelneRio.GetReverseRepoREdataRequest()
         inValue.v_PlacementDate = v_PlacementDate
         inValue.v_qFundCode = v_qFundCode
@@ -754,7 +740,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetBondMstFundView(request)
     End Function
     
-    Public Function GetBondMstFundView(ByVal v_qFundCode As String, ByVal v_HistoryDate As Date, ByVal v_qProductType As String) As RiskkCommonLib.DsProBndBo.sp_GetBndMstFundViewDataTable
+    Public Function GetBondMstFundView(ByVal v_qFundCode As String, ByVal v_HistoryDate As Date, ByVal v_qProductType As String) As DsProBndBo.sp_GetBndMstFundViewDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetBondMstFundViewRequest = New PelnoVik.RS_WelneRio.GetBondMstFundViewRequest()
         inValue.v_qFundCode = v_qFundCode
         inValue.v_HistoryDate = v_HistoryDate
@@ -768,7 +754,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetBondMstStockView(request)
     End Function
     
-    Public Function GetBondMstStockView(ByVal v_qStockCode As String, ByVal v_HistoryDate As Date, ByVal v_qProductType As String) As RiskkCommonLib.DsProBndBo.sp_GetBndMstStockViewDataTable
+    Public Function GetBondMstStockView(ByVal v_qStockCode As String, ByVal v_HistoryDate As Date, ByVal v_qProductType As String) As DsProBndBo.sp_GetBndMstStockViewDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetBondMstStockViewRequest = New PelnoVik.RS_WelneRio.GetBondMstStockViewRequest()
         inValue.v_qStockCode = v_qStockCode
         inValue.v_HistoryDate = v_HistoryDate
@@ -782,7 +768,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetFoBondFundView(request)
     End Function
     
-    Public Function GetFoBondFundView(ByVal v_qFundCode As String) As RiskkCommonLib.dsProBndFo.FoBndFundViewDataTable
+    Public Function GetFoBondFundView(ByVal v_qFundCode As String) As dsProBndFo.FoBndFundViewDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetFoBondFundViewRequest = New PelnoVik.RS_WelneRio.GetFoBondFundViewRequest()
         inValue.v_qFundCode = v_qFundCode
         Dim retVal As PelnoVik.RS_WelneRio.GetFoBondFundViewResponse = CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).GetFoBondFundView(inValue)
@@ -794,7 +780,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetFoBondStockView(request)
     End Function
     
-    Public Function GetFoBondStockView(ByVal v_qStockCode As String) As RiskkCommonLib.dsProBndFo.FoBndStockViewDataTable
+    Public Function GetFoBondStockView(ByVal v_qStockCode As String) As dsProBndFo.FoBndStockViewDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetFoBondStockViewRequest = New PelnoVik.RS_WelneRio.GetFoBondStockViewRequest()
         inValue.v_qStockCode = v_qStockCode
         Dim retVal As PelnoVik.RS_WelneRio.GetFoBondStockViewResponse = CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).GetFoBondStockView(inValue)
@@ -810,7 +796,7 @@ Public Class WelneRioServiceClient
     ''' The whole typed table is serialized into the request. Any changes made to it on the service
     ''' side do not come back to this copy.
     ''' </summary>
-    Public Sub UpdateFoBndTransaction(ByVal DTFoBNDTRn As RiskkCommonLib.dsProBndFo.FoBndPositionTrnDataTable)
+    Public Sub UpdateFoBndTransaction(ByVal DTFoBNDTRn As dsProBndFo.FoBndPositionTrnDataTable)
         Dim inValue As PelnoVik.RS_WelneRio.UpdateFoBndTransactionRequest = New PelnoVik.RS_WelneRio.UpdateFoBndTransactionRequest()
         inValue.DTFoBNDTRn = DTFoBNDTRn
         CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).UpdateFoBndTransaction(inValue)
@@ -821,7 +807,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.UpdateInstructionDT(request)
     End Function
     
-    Public Sub UpdateInstructionDT(ByVal DTInst As RiskkCommonLib.DsProGenFo.FoDORDAVIOInstructionTrnDataTable)
+    Public Sub UpdateInstructionDT(ByVal DTInst As DsProGenFo.FoDORDAVIOInstructionTrnDataTable)
         Dim inValue As PelnoVik.RS_WelneRio.UpdateInstructionDTRequest = New PelnoVik.RS_WelneRio.UpdateInstructionDTRequest()
         inValue.DTInst = DTInst
         CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).UpdateInstructionDT(inValue)
@@ -832,7 +818,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.UpdateBreachAppDT(request)
     End Function
     
-    Public Sub UpdateBreachAppDT(ByVal DTApp As RiskkCommonLib.DsProRskMo._FoDORDAVIOBreachAprTrnDataTable)
+    Public Sub UpdateBreachAppDT(ByVal DTApp As DsProRskMo._FoDORDAVIOBreachAprTrnDataTable)
         Dim inValue As PelnoVik.RS_WelneRio.UpdateBreachAppDTRequest = New PelnoVik.RS_WelneRio.UpdateBreachAppDTRequest()
         inValue.DTApp = DTApp
         CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).UpdateBreachAppDT(inValue)
@@ -843,7 +829,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.UpdateBreachAppDetDT(request)
     End Function
     
-    Public Sub UpdateBreachAppDetDT(ByVal DTAppDet As RiskkCommonLib.DsProRskMo._FoDORDAVIOBreachDetailTrnDataTable)
+    Public Sub UpdateBreachAppDetDT(ByVal DTAppDet As DsProRskMo._FoDORDAVIOBreachDetailTrnDataTable)
         Dim inValue As PelnoVik.RS_WelneRio.UpdateBreachAppDetDTRequest = New PelnoVik.RS_WelneRio.UpdateBreachAppDetDTRequest()
         inValue.DTAppDet = DTAppDet
         CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).UpdateBreachAppDetDT(inValue)
@@ -889,7 +875,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetMstClientSIFlag(request)
     End Function
     
-    Public Function GetMstClientSIFlag(ByVal FundCode As String) As RiskkCommonLib.DsProGenFo.SELDALIX_MstClient_GetSIDataTable
+    Public Function GetMstClientSIFlag(ByVal FundCode As String) As DsProGenFo.SELDALIX_MstClient_GetSIDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetMstClientSIFlagRequest = New PelnoVik.RS_WelneRio.GetMstClientSIFlagRequest()
         inValue.FundCode = FundCode
         Dim retVal As PelnoVik.RS_WelneRio.GetMstClientSIFlagResponse = CType(Me,PelnoVik.RS_WelneRio.IWelneRioService).GetMstClientSIFlag(inValue)
@@ -905,7 +891,7 @@ Public Class WelneRioServiceClient
     ''' The unit, price and WS price are sent as exact Double values. How closely they must match is
     ''' decided by the service.
     ''' </summary>
-    Public Function GetFoBndTranDuplicate(ByVal v_sStock As String, ByVal v_sFund As String, ByVal v_dtTradeDate As Date, ByVal v_dUnit As Double, ByVal v_dPrice As Double, ByVal v_dWSPrice As Double, ByVal v_sCPCode As String) As RiskkCommonLib.dsProBndFo.FoBndPositionTrnDataTable
+    Public Function GetFoBndTranDuplicate(ByVal v_sStock As String, ByVal v_sFund As String, ByVal v_dtTradeDate As Date, ByVal v_dUnit As Double, ByVal v_dPrice As Double, ByVal v_dWSPrice As Double, ByVal v_sCPCode As String) As dsProBndFo.FoBndPositionTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetFoBndTranDuplicateRequest = New PelnoVik.RS_WelneRio.GetFoBndTranDuplicateRequest()
         inValue.v_sStock = v_sStock
         inValue.v_sFund = v_sFund
@@ -923,7 +909,7 @@ Public Class WelneRioServiceClient
         Return MyBase.Channel.GetFoBndPositionTrnTranApproval(request)
     End Function
     
-    Public Function GetFoBndPositionTrnTranApproval(ByVal v_sCAClass As String, ByVal v_dtTradeDate As Date) As RiskkCommonLib.dsProBndFo.FoBndPositionTrnDataTable
+    Public Function GetFoBndPositionTrnTranApproval(ByVal v_sCAClass As String, ByVal v_dtTradeDate As Date) As dsProBndFo.FoBndPositionTrnDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetFoBndPositionTrnTranApprovalRequest = New PelnoVik.RS_WelneRio.GetFoBndPositionTrnTranApprovalRequest()
         inValue.v_sCAClass = v_sCAClass
         inValue.v_dtTradeDate = v_dtTradeDate
@@ -940,7 +926,7 @@ Public Class WelneRioServiceClient
     ''' iMasterFlag and iStockCycle are forwarded as given. Their accepted values are defined by the
     ''' service.
     ''' </summary>
-    Public Function GetP2PHoldingNStatic(ByVal v_sFundGrpCode As String, ByVal v_dtHistoryDate As Date, ByVal iMasterFlag As Integer, ByVal v_sStockCode As String, ByVal v_sMasterID As String, ByVal v_sTrusteeOrArranger As String, ByVal iStockCycle As Integer, ByVal v_svaCoID As String) As RiskkCommonLib.DsProBndBo.pLorvoVexPositionMstHstSelectP2PHoldingNStaticDataTable
+    Public Function GetP2PHoldingNStatic(ByVal v_sFundGrpCode As String, ByVal v_dtHistoryDate As Date, ByVal iMasterFlag As Integer, ByVal v_sStockCode As String, ByVal v_sMasterID As String, ByVal v_sTrusteeOrArranger As String, ByVal iStockCycle As Integer, ByVal v_svaCoID As String) As DsProBndBo.pLorvoVexPositionMstHstSelectP2PHoldingNStaticDataTable
         Dim inValue As PelnoVik.RS_WelneRio.GetP2PHoldingNStaticRequest = New PelnoVik.RS_WelneRio.GetP2PHoldingNStaticRequest()
         inValue.v_sFundGrpCode = v_sFundGrpCode
         inValue.v_dtHistoryDate = v_dtHistoryDate
