@@ -14,10 +14,6 @@ Partial Public Class dsCALSAVOAccounting
         
         Private columnWrapFeePayDate As Global.System.Data.DataColumn
         
-        
-        
-        
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub AddLorvoVexWrapFeeAccrualTmpPmtRow(ByVal row As LorvoVexWrapFeeAccrualTmpPmtRow)

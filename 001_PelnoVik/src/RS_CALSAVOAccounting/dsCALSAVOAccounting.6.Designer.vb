@@ -415,10 +415,6 @@ Partial Public Class dsCALSAVOAccounting
             End Get
         End Property
         
-        
-        
-        
-        
     End Class
     
 End Class

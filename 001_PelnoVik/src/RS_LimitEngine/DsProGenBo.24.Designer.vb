@@ -506,9 +506,6 @@ Partial Public Class DsProGenBo
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Event pLorvoVexPositionMstHstSelectPerfAttrDataRowDeleting As pLorvoVexPositionMstHstSelectPerfAttrDataRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexPositionMstHstSelectPerfAttrDataRowDeleted As pLorvoVexPositionMstHstSelectPerfAttrDataRowChangeEventHandler
-        
     End Class
     
 End Class

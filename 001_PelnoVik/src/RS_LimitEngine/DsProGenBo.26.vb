@@ -13,8 +13,6 @@ Partial Public Class DsProGenBo
     Partial Public Class sp_GetRebateAmtListDataTable
         Inherits TypedTableBase(Of sp_GetRebateAmtListRow)
         
-        
-        
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As DataRowChangeEventArgs)

@@ -19,6 +19,8 @@ Namespace RS_LimitEngine
             ''' qMasterFlag, HistoryDate and qMasterID together. Column types, lengths and non-null
             ''' rules are set in InitClass and enforced whenever a row is assigned or added.
             ''' </summary>
+            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pLorvoVexPositionMstHstSelectPerfAttrDataRowDeleted As pLorvoVexPositionMstHstSelectPerfAttrDataRowChangeEventHandler
             
             ''' <summary>
             ''' Adds a row that the caller built, normally one taken from this table's NewRow. The

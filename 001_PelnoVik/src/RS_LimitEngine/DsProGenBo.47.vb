@@ -76,10 +76,6 @@ Namespace RS_LimitEngine
                 End Get
             End Property
             
-            
-            
-            
-            
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Overloads Sub Addsp_EodExchangeCheckDCIRow(ByVal row As sp_EodExchangeCheckDCIRow)

@@ -723,14 +723,16 @@ Namespace RS_LimitEngine
             ''' so a single handler method can be attached to any of them. Handlers receive the
             ''' typed row, so they need no cast of their own.
             ''' </summary>
-            
+            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChanging As pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangeEventHandler
             
             ''' <summary>
             ''' Deleting and Deleted use the same handler type as the change events. A handler
             ''' attached to both must decide which case it is in from the event it was wired to, not
             ''' from the delegate signature.
             ''' </summary>
-            
+            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowDeleting As pvLorvoVexPositionMstHstGetDCIHoldingForMaturityRowChangeEventHandler
             
         End Class
         

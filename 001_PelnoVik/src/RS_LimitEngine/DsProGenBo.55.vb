@@ -8,14 +8,6 @@ Namespace RS_LimitEngine
         Partial Public Class pvLorvoVexPositionMstHstGetEqtImpairmentHoldingDataTable
             Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow)
             
-            ''' <summary>
-            ''' These events are declared with the row-specific handler type. Subscribers get the
-            ''' typed row, not a general DataRowChangeEventArgs.
-            ''' </summary>
-
-
-
-
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
             Public Overloads Sub AddpvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow(ByVal row As pvLorvoVexPositionMstHstGetEqtImpairmentHoldingRow)

@@ -11,10 +11,6 @@ Partial Public Class DsProGenBo
         
         Private columnTotCostFC As Global.System.Data.DataColumn
         
-        
-        
-        
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub AddpGetTotFVByFundRow(ByVal row As pGetTotFVByFundRow)

@@ -672,17 +672,23 @@ Partial Public Class DsProGenBo
         ''' A plain Event declaration keeps each attached delegate on this table instance. A
         ''' subscriber stays reachable from the table until it is detached with RemoveHandler.
         ''' </summary>
+        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event pvLorvoVexPositionTrnGetTrnMstExtRowChanging As pvLorvoVexPositionTrnGetTrnMstExtRowChangeEventHandler
         
         ''' <summary>
         ''' Changing, Changed and Deleting share one delegate type, so one method can handle all
         ''' three. It then has to tell them apart by the event it was attached to.
         ''' </summary>
+        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event pvLorvoVexPositionTrnGetTrnMstExtRowChanged As pvLorvoVexPositionTrnGetTrnMstExtRowChangeEventHandler
         
         ''' <summary>
         ''' Visual Basic events run synchronously on the raising thread. A slow handler delays the
         ''' operation that raised it, and an exception thrown in a handler propagates back to that
         ''' caller.
         ''' </summary>
+        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Event pvLorvoVexPositionTrnGetTrnMstExtRowDeleting As pvLorvoVexPositionTrnGetTrnMstExtRowChangeEventHandler
         
     End Class
     

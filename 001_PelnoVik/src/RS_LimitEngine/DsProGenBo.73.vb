@@ -716,9 +716,8 @@ Namespace RS_LimitEngine
             ''' pLorvoVexSettTranRowChangeEventHandler, so one handler method can subscribe to any of
             ''' them.
             ''' </summary>
-            
-            
-            
+            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+            Public Event pLorvoVexSettTranRowChanging As pLorvoVexSettTranRowChangeEventHandler
             
         End Class
         

@@ -385,7 +385,6 @@ Partial Public Class DsProGenBo
             End Get
         End Property
         
-        
         ''' <summary>
         ''' The row should come from this table's NewRow and must not already be attached to a
         ''' table. Otherwise DataRowCollection.Add throws ArgumentException.
