@@ -7,7 +7,7 @@ Partial Public Class DsProGenBo
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-        Public Function Addsp_EODValUTFRollTBNAVGainsMktValDateNotEqualHistoryDateRow() As sp_EODValUTFRollTBNAVGainsMktValDateNotEqualHistoryDateRow
+        Public Overloads Function Addsp_EODValUTFRollTBNAVGainsMktValDateNotEqualHistoryDateRow() As sp_EODValUTFRollTBNAVGainsMktValDateNotEqualHistoryDateRow
             Dim rowsp_EODValUTFRollTBNAVGainsMktValDateNotEqualHistoryDateRow As sp_EODValUTFRollTBNAVGainsMktValDateNotEqualHistoryDateRow = CType(Me.NewRow,sp_EODValUTFRollTBNAVGainsMktValDateNotEqualHistoryDateRow)
             Dim columnValuesArray() As Object = New Object(-1) {}
             rowsp_EODValUTFRollTBNAVGainsMktValDateNotEqualHistoryDateRow.ItemArray = columnValuesArray

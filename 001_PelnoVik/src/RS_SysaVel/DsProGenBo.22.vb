@@ -382,9 +382,6 @@ Namespace RS_SysaVel
             Public Event sp_GetRebateAmtListRowChanged As sp_GetRebateAmtListRowChangeEventHandler
             
             <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_GetRebateAmtListRowDeleting As sp_GetRebateAmtListRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Event sp_GetRebateAmtListRowDeleted As sp_GetRebateAmtListRowChangeEventHandler
             
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -744,13 +744,6 @@ Partial Public Class DsProGenBo
         End Property
         
         ''' <summary>
-        ''' Both row events use the same handler type, so one method can subscribe to either event
-        ''' or both.
-        ''' </summary>
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
-        
-        ''' <summary>
         ''' The table holds a reference to each subscriber through its delegate. A long-lived table
         ''' therefore keeps handler objects alive until RemoveHandler is called for them.
         ''' </summary>

@@ -10,7 +10,7 @@ Partial Public Class DsProGenBo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow( _
+        Public Overloads Function AddpvLorvoVexPositionMstHstGetFWDHoldingForMaturityRow( _
                     ByVal qMasterFlag As Integer,  _
                     ByVal HistoryDate As Date,  _
                     ByVal qMasterID As String,  _

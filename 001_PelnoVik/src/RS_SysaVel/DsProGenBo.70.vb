@@ -12,18 +12,6 @@ Partial Public Class DsProGenBo
     Partial Public Class spRollByProductDataTable
         Inherits TypedTableBase(Of spRollByProductRow)
         
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowChanging As spRollByProductRowChangeEventHandler
-        
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowChanged As spRollByProductRowChangeEventHandler
-        
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowDeleting As spRollByProductRowChangeEventHandler
-        
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowDeleted As spRollByProductRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub New(ByVal table As DataTable)
