@@ -37,17 +37,9 @@ Namespace RS_OmgeoAdapter
                 End Get
             End Property
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_GetFinYearStartRowChanging As sp_GetFinYearStartRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_GetFinYearStartRowChanged As sp_GetFinYearStartRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_GetFinYearStartRowDeleting As sp_GetFinYearStartRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_GetFinYearStartRowDeleted As sp_GetFinYearStartRowChangeEventHandler
             
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

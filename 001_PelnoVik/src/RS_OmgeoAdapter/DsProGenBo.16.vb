@@ -14,17 +14,9 @@ Namespace RS_OmgeoAdapter
         Partial Public Class pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollDataTable
             Inherits TypedTableBase(Of pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRow)
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChanging As pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChanged As pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowDeleting As pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowDeleted As pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChangeEventHandler
             
             <DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -463,17 +463,9 @@ Namespace RS_OmgeoAdapter
                 Me.MinimumCapacity = table.MinimumCapacity
             End Sub
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pGetLimitPercentageRowChanging As pGetLimitPercentageRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pGetLimitPercentageRowChanged As pGetLimitPercentageRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pGetLimitPercentageRowDeleting As pGetLimitPercentageRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pGetLimitPercentageRowDeleted As pGetLimitPercentageRowChangeEventHandler
             
         End Class
         

@@ -670,28 +670,8 @@ Namespace RS_OmgeoAdapter
                 End Get
             End Property
             
-            ''' <summary>
-            ''' This typed event is distinct from the base DataTable events, so a handler attached
-            ''' here is separate from one on RowChanging. The event keeps a reference to every
-            ''' handler's target, so a subscriber that never calls RemoveHandler stays reachable for
-            ''' as long as this table does.
-            ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChangeEventHandler
             
-            ''' <summary>
-            ''' This is a separate event from the Changing one above. A handler attached to one is
-            ''' not called through the other, so code that needs both must subscribe to each.
-            ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChangeEventHandler
             
-            ''' <summary>
-            ''' Deleting is declared as its own event with the same handler type. A handler attached
-            ''' only to the Changing or Changed event does not receive anything through this one.
-            ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetEqtHoldingSelectRowDeleting As pvLorvoVexPositionMstHstGetEqtHoldingSelectRowChangeEventHandler
             
         End Class
         

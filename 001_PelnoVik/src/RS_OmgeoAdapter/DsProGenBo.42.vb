@@ -537,7 +537,7 @@ Namespace RS_OmgeoAdapter
             
             <DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Sub AddpvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow(ByVal row As pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow)
+            Public Overloads Sub AddpvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow(ByVal row As pvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow)
                 ' The row must come from this table's NewRow and must not already be in a table.
                 ' Rows.Add throws ArgumentException for a row of another table or one already
                 ' added, and it throws a constraint exception when a key or constraint is

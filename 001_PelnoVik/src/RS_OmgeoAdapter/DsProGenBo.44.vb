@@ -712,20 +712,7 @@ Namespace RS_OmgeoAdapter
                 End Get
             End Property
             
-            ''' <summary>
-            ''' Handlers get a handler type that is specific to this table rather than the general
-            ''' DataRowChangeEventHandler on the base DataTable. Code that needs both kinds of
-            ''' notification must subscribe to each one.
-            ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
             
-            ''' <summary>
-            ''' This is the after-change counterpart to the Changing event above, and it uses the
-            ''' same handler type.
-            ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
             
         End Class
         

@@ -422,17 +422,9 @@ Partial Public Class DsProGenBo
             End Get
         End Property
 
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetBndHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetBndHoldingSelectRowChangeEventHandler
 
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetBndHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetBndHoldingSelectRowChangeEventHandler
 
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetBndHoldingSelectRowDeleting As pvLorvoVexPositionMstHstGetBndHoldingSelectRowChangeEventHandler
 
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pvLorvoVexPositionMstHstGetBndHoldingSelectRowDeleted As pvLorvoVexPositionMstHstGetBndHoldingSelectRowChangeEventHandler
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

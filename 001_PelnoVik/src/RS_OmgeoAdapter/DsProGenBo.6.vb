@@ -15,17 +15,9 @@ Namespace RS_OmgeoAdapter
         Partial Public Class pGetTotFVByFundDataTable
             Inherits TypedTableBase(Of pGetTotFVByFundRow)
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pGetTotFVByFundRowChanging As pGetTotFVByFundRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pGetTotFVByFundRowChanged As pGetTotFVByFundRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pGetTotFVByFundRowDeleting As pGetTotFVByFundRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pGetTotFVByFundRowDeleted As pGetTotFVByFundRowChangeEventHandler
             
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

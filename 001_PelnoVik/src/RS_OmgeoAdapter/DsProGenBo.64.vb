@@ -18,7 +18,7 @@ Namespace RS_OmgeoAdapter
             ''' </summary>
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Function AddpvLorvoVexPositionMstHstSelectCurrentUTFHoldingRow( _
+            Public Overloads Function AddpvLorvoVexPositionMstHstSelectCurrentUTFHoldingRow( _
                         ByVal qMasterFlag As Integer,  _
                         ByVal HistoryDate As Date,  _
                         ByVal qMasterID As String,  _

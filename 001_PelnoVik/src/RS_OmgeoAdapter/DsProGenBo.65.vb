@@ -488,17 +488,9 @@ Namespace RS_OmgeoAdapter
                 End Get
             End Property
 
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-            Public Event sp_EodPriceCheckDLNRowChanging As sp_EodPriceCheckDLNRowChangeEventHandler
 
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-            Public Event sp_EodPriceCheckDLNRowChanged As sp_EodPriceCheckDLNRowChangeEventHandler
 
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-            Public Event sp_EodPriceCheckDLNRowDeleting As sp_EodPriceCheckDLNRowChangeEventHandler
 
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
-            Public Event sp_EodPriceCheckDLNRowDeleted As sp_EodPriceCheckDLNRowChangeEventHandler
 
         End Class
 

@@ -8,21 +8,9 @@ Partial Public Class DsProGenBo
     Partial Public Class spRollByProductDataTable
         Inherits Global.System.Data.TypedTableBase(Of spRollByProductRow)
         
-        ''' <summary>
-        ''' The typed events are raised after the matching base DataTable event and carry the row as
-        ''' spRollByProductRow.
-        ''' </summary>
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowChanging As spRollByProductRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowChanged As spRollByProductRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowDeleting As spRollByProductRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spRollByProductRowDeleted As spRollByProductRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

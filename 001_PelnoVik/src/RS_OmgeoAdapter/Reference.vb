@@ -142,4 +142,88 @@ Namespace RS_OmgeoAdapter
         Sub ReadAllInboundMessages()
     End Interface
     
+    ''' <summary>
+    ''' PartyCapacity travels by member name, so the spellings here, including Principle, are part
+    ''' of the contract.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.datacontract.org/2004/07/OmgeoAdapter")>  _
+    Public Enum PartyCapacity
+        
+        Agency = 0
+        
+        Principle = 1
+        
+        AgencyCross = 2
+        
+        CrossingAsAgent = 3
+        
+        CrossingAsPrinciple = 4
+        
+        ''' <summary>
+        ''' Else is a Visual Basic keyword, hence the brackets; the serialized name is still Else.
+        ''' </summary>
+        [Else] = 5
+    End Enum
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.datacontract.org/2004/07/OmgeoAdapter")>  _
+    Public Enum SettlementInstructionsSourceTypes
+        
+        ''' <summary>
+        ''' The wire values are the single letters A and O, and an unset field defaults to A.
+        ''' </summary>
+        A = 0
+        
+        O = 1
+    End Enum
+    
+    ''' <summary>
+    ''' An unset indicator defaults to CancelAgreed (0), not to a neutral value. Code must not read
+    ''' the default as meaning no status has been received.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.datacontract.org/2004/07/OmgeoAdapter")>  _
+    Public Enum TradeDetailStatusIndicator
+        
+        CancelAgreed = 0
+        
+        Canceled = 1
+        
+        Disqualified = 2
+        
+        Matched = 3
+    End Enum
+    
+    ''' <summary>
+    ''' Equity is 0 and therefore the default for an unset trade type, so a fixed-income trade must
+    ''' set FixedIncome explicitly.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.datacontract.org/2004/07/OmgeoAdapter")>  _
+    Public Enum TradeType
+        
+        Equity = 0
+        
+        FixedIncome = 1
+    End Enum
+    
+    ''' <summary>
+    ''' Yes is 0, so an unset YesNoIndicator serializes as Yes; this default is affirmative, not
+    ''' neutral.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.4084.0"),  _
+     System.SerializableAttribute(),  _
+     System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://schemas.datacontract.org/2004/07/OmgeoAdapter")>  _
+    Public Enum YesNoIndicator
+        
+        Yes = 0
+        
+        No = 1
+    End Enum
+    
 End Namespace
