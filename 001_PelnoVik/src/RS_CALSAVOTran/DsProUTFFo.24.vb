@@ -119,18 +119,6 @@ Namespace RS_CALSAVOTran
                 End Get
             End Property
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event aaUTFRSPOrderHstRowChanging As aaUTFRSPOrderHstRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event aaUTFRSPOrderHstRowChanged As aaUTFRSPOrderHstRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event aaUTFRSPOrderHstRowDeleting As aaUTFRSPOrderHstRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event aaUTFRSPOrderHstRowDeleted As aaUTFRSPOrderHstRowChangeEventHandler
-            
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Overloads Sub AddaaUTFRSPOrderHstRow(ByVal row As aaUTFRSPOrderHstRow)

@@ -501,18 +501,6 @@ Partial Public Class dsCALSAVOCompliance
             End Get
         End Property
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _Limit_TenorLimitCalsavoRowChanging As _Limit_TenorLimitCalsavoRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _Limit_TenorLimitCalsavoRowChanged As _Limit_TenorLimitCalsavoRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _Limit_TenorLimitCalsavoRowDeleting As _Limit_TenorLimitCalsavoRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _Limit_TenorLimitCalsavoRowDeleted As _Limit_TenorLimitCalsavoRowChangeEventHandler
-        
     End Class
     
 End Class

@@ -582,18 +582,6 @@ Partial Public Class dsCALSAVOTran
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDORDAVIOAddressCalsavoRowChanging As aaDORDAVIOAddressCalsavoRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDORDAVIOAddressCalsavoRowChanged As aaDORDAVIOAddressCalsavoRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDORDAVIOAddressCalsavoRowDeleting As aaDORDAVIOAddressCalsavoRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDORDAVIOAddressCalsavoRowDeleted As aaDORDAVIOAddressCalsavoRowChangeEventHandler
-        
     End Class
     
 End Class

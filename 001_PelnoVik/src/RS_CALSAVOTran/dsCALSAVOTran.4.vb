@@ -14,18 +14,6 @@ Partial Public Class dsCALSAVOTran
     Partial Public Class paaDORDAVIOFundCalsavoLookUpDataTable
         Inherits TypedTableBase(Of paaDORDAVIOFundCalsavoLookUpRow)
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event paaDORDAVIOFundCalsavoLookUpRowChanging As paaDORDAVIOFundCalsavoLookUpRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event paaDORDAVIOFundCalsavoLookUpRowChanged As paaDORDAVIOFundCalsavoLookUpRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event paaDORDAVIOFundCalsavoLookUpRowDeleting As paaDORDAVIOFundCalsavoLookUpRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event paaDORDAVIOFundCalsavoLookUpRowDeleted As paaDORDAVIOFundCalsavoLookUpRowChangeEventHandler
-        
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub AddpaaDORDAVIOFundCalsavoLookUpRow(ByVal row As paaDORDAVIOFundCalsavoLookUpRow)

@@ -548,18 +548,6 @@ Partial Public Class dsCALSAVOTran
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event tbl_aaDORDAVIOSecurityCALSAVOAllRowChanging As tbl_aaDORDAVIOSecurityCALSAVOAllRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event tbl_aaDORDAVIOSecurityCALSAVOAllRowChanged As tbl_aaDORDAVIOSecurityCALSAVOAllRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event tbl_aaDORDAVIOSecurityCALSAVOAllRowDeleting As tbl_aaDORDAVIOSecurityCALSAVOAllRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event tbl_aaDORDAVIOSecurityCALSAVOAllRowDeleted As tbl_aaDORDAVIOSecurityCALSAVOAllRowChangeEventHandler
-        
     End Class
     
 End Class
