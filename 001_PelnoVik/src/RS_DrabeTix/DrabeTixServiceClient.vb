@@ -74,7 +74,7 @@ Namespace RS_DrabeTix
         ''' table is rebuilt from the reply, so edits to it reach the service only when the table is
         ''' passed to UpdateRSPCalsavo, which takes this table type.
         ''' </summary>
-        Public Function GetRSPByFundCodeNPayRefNo(ByVal v_sFundCode As String, ByVal v_sPayRefNo As String) As PelnoVik.DsProUTFFo.aaUTFRSPCalsavoDataTable
+        Public Function GetRSPByFundCodeNPayRefNo(ByVal v_sFundCode As String, ByVal v_sPayRefNo As String) As DsProUTFFo.aaUTFRSPCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetRSPByFundCodeNPayRefNoRequest = New PelnoVik.RS_DrabeTix.GetRSPByFundCodeNPayRefNoRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sPayRefNo = v_sPayRefNo
@@ -99,7 +99,7 @@ Namespace RS_DrabeTix
         ''' Returns the same table type as GetRSPByFundCodeNPayRefNo, so rows from either lookup can
         ''' be sent to UpdateRSPCalsavo.
         ''' </summary>
-        Public Function GetDataByRSPNo(ByVal v_sRSPNo As String) As PelnoVik.DsProUTFFo.aaUTFRSPCalsavoDataTable
+        Public Function GetDataByRSPNo(ByVal v_sRSPNo As String) As DsProUTFFo.aaUTFRSPCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetDataByRSPNoRequest = New PelnoVik.RS_DrabeTix.GetDataByRSPNoRequest()
             inValue.v_sRSPNo = v_sRSPNo
             Dim retVal As PelnoVik.RS_DrabeTix.GetDataByRSPNoResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetDataByRSPNo(inValue)
@@ -116,7 +116,7 @@ Namespace RS_DrabeTix
         ''' size is bounded only by the binding's MaxReceivedMessageSize; a larger reply throws
         ''' CommunicationException instead of returning a partial table.
         ''' </summary>
-        Public Function GetRSPTable() As PelnoVik.DsProUTFFo.aaUTFRSPCalsavoDataTable
+        Public Function GetRSPTable() As DsProUTFFo.aaUTFRSPCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetRSPTableRequest = New PelnoVik.RS_DrabeTix.GetRSPTableRequest()
             Dim retVal As PelnoVik.RS_DrabeTix.GetRSPTableResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetRSPTable(inValue)
             Return retVal.GetRSPTableResult
@@ -131,7 +131,7 @@ Namespace RS_DrabeTix
         ''' The request has no fields. The returned aaUTFRSPOrderHstDataTable is the type
         ''' UpdateRSPOrderHst accepts.
         ''' </summary>
-        Public Function GetRSPOrderTable() As PelnoVik.DsProUTFFo.aaUTFRSPOrderHstDataTable
+        Public Function GetRSPOrderTable() As DsProUTFFo.aaUTFRSPOrderHstDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetRSPOrderTableRequest = New PelnoVik.RS_DrabeTix.GetRSPOrderTableRequest()
             Dim retVal As PelnoVik.RS_DrabeTix.GetRSPOrderTableResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetRSPOrderTable(inValue)
             Return retVal.GetRSPOrderTableResult
@@ -147,7 +147,7 @@ Namespace RS_DrabeTix
         ''' AcceptChanges before this call therefore changes what is sent. Nothing comes back, so
         ''' failure is visible only as an exception.
         ''' </summary>
-        Public Sub UpdateRSPOrderHst(ByVal v_DT As PelnoVik.DsProUTFFo.aaUTFRSPOrderHstDataTable)
+        Public Sub UpdateRSPOrderHst(ByVal v_DT As DsProUTFFo.aaUTFRSPOrderHstDataTable)
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateRSPOrderHstRequest = New PelnoVik.RS_DrabeTix.UpdateRSPOrderHstRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).UpdateRSPOrderHst(inValue)
@@ -163,7 +163,7 @@ Namespace RS_DrabeTix
         ''' GetRSPByFundCodeNPayRefNo and GetRSPTable. Row states travel with the table, as in
         ''' UpdateRSPOrderHst.
         ''' </summary>
-        Public Sub UpdateRSPCalsavo(ByVal v_DT As PelnoVik.DsProUTFFo.aaUTFRSPCalsavoDataTable)
+        Public Sub UpdateRSPCalsavo(ByVal v_DT As DsProUTFFo.aaUTFRSPCalsavoDataTable)
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateRSPCalsavoRequest = New PelnoVik.RS_DrabeTix.UpdateRSPCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).UpdateRSPCalsavo(inValue)
@@ -194,7 +194,7 @@ Namespace RS_DrabeTix
         ''' Takes TrnImportFileDataTable, the type GetDataByImportFileGroupNType returns. Row states
         ''' travel with the table.
         ''' </summary>
-        Public Sub UpdateTrnImportFile(ByVal v_DT As PelnoVik.DsProUTFFo.TrnImportFileDataTable)
+        Public Sub UpdateTrnImportFile(ByVal v_DT As DsProUTFFo.TrnImportFileDataTable)
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateTrnImportFileRequest = New PelnoVik.RS_DrabeTix.UpdateTrnImportFileRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).UpdateTrnImportFile(inValue)
@@ -209,7 +209,7 @@ Namespace RS_DrabeTix
         ''' Takes TrnImportFileMapDataTable, the type returned by GetDataByStatusNImportFileType and
         ''' GetDataByImpFileGroupMapping.
         ''' </summary>
-        Public Sub UpdateTrnImportFileMap(ByVal v_DT As PelnoVik.DsProUTFFo.TrnImportFileMapDataTable)
+        Public Sub UpdateTrnImportFileMap(ByVal v_DT As DsProUTFFo.TrnImportFileMapDataTable)
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateTrnImportFileMapRequest = New PelnoVik.RS_DrabeTix.UpdateTrnImportFileMapRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).UpdateTrnImportFileMap(inValue)
@@ -224,7 +224,7 @@ Namespace RS_DrabeTix
         ''' Both arguments are Strings in status-then-type order, so swapping them at a call site
         ''' compiles.
         ''' </summary>
-        Public Function GetDataByStatusNImportFileType(ByVal v_sStatus As String, ByVal v_sImportFileType As String) As PelnoVik.DsProUTFFo.TrnImportFileMapDataTable
+        Public Function GetDataByStatusNImportFileType(ByVal v_sStatus As String, ByVal v_sImportFileType As String) As DsProUTFFo.TrnImportFileMapDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetDataByStatusNImportFileTypeRequest = New PelnoVik.RS_DrabeTix.GetDataByStatusNImportFileTypeRequest()
             inValue.v_sStatus = v_sStatus
             inValue.v_sImportFileType = v_sImportFileType
@@ -237,7 +237,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetDataByImpFileGroupMapping(request)
         End Function
         
-        Public Function GetDataByImpFileGroupMapping(ByVal v_sImpFileGroupMapping As String) As PelnoVik.DsProUTFFo.TrnImportFileMapDataTable
+        Public Function GetDataByImpFileGroupMapping(ByVal v_sImpFileGroupMapping As String) As DsProUTFFo.TrnImportFileMapDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetDataByImpFileGroupMappingRequest = New PelnoVik.RS_DrabeTix.GetDataByImpFileGroupMappingRequest()
             inValue.v_sImpFileGroupMapping = v_sImpFileGroupMapping
             Dim retVal As PelnoVik.RS_DrabeTix.GetDataByImpFileGroupMappingResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetDataByImpFileGroupMapping(inValue)
@@ -253,7 +253,7 @@ Namespace RS_DrabeTix
         ''' The group comes first and the type second; both are Strings, so a swap is not caught by
         ''' the compiler.
         ''' </summary>
-        Public Function GetDataByImportFileGroupNType(ByVal v_sImportFileGroup As String, ByVal v_sImportFileType As String) As PelnoVik.DsProUTFFo.TrnImportFileDataTable
+        Public Function GetDataByImportFileGroupNType(ByVal v_sImportFileGroup As String, ByVal v_sImportFileType As String) As DsProUTFFo.TrnImportFileDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetDataByImportFileGroupNTypeRequest = New PelnoVik.RS_DrabeTix.GetDataByImportFileGroupNTypeRequest()
             inValue.v_sImportFileGroup = v_sImportFileGroup
             inValue.v_sImportFileType = v_sImportFileType
@@ -269,7 +269,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' Returns TrnClientBankDataTable. No operation in this client takes that type back.
         ''' </summary>
-        Public Function GetDataByClientBankNo(ByVal v_sClientBankNo As String) As PelnoVik.DsProUTFFo.TrnClientBankDataTable
+        Public Function GetDataByClientBankNo(ByVal v_sClientBankNo As String) As DsProUTFFo.TrnClientBankDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetDataByClientBankNoRequest = New PelnoVik.RS_DrabeTix.GetDataByClientBankNoRequest()
             inValue.v_sClientBankNo = v_sClientBankNo
             Dim retVal As PelnoVik.RS_DrabeTix.GetDataByClientBankNoResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetDataByClientBankNo(inValue)
@@ -286,7 +286,7 @@ Namespace RS_DrabeTix
         ''' though both are looked up by a plan key. Pick the lookup by the update that will receive
         ''' the rows.
         ''' </summary>
-        Public Function GetRSPByClientBankNo(ByVal v_sClientBankNo As String) As PelnoVik.DsProUTFFo.TrnRSPDataTable
+        Public Function GetRSPByClientBankNo(ByVal v_sClientBankNo As String) As DsProUTFFo.TrnRSPDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetRSPByClientBankNoRequest = New PelnoVik.RS_DrabeTix.GetRSPByClientBankNoRequest()
             inValue.v_sClientBankNo = v_sClientBankNo
             Dim retVal As PelnoVik.RS_DrabeTix.GetRSPByClientBankNoResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetRSPByClientBankNo(inValue)
@@ -302,7 +302,7 @@ Namespace RS_DrabeTix
         ''' Same table type as GetRSPByClientBankNo; rows from either lookup can go to
         ''' UpdateTrnRSPCalsavo.
         ''' </summary>
-        Public Function GetRSPByRSPNo(ByVal v_sRSPNo As String) As PelnoVik.DsProUTFFo.TrnRSPDataTable
+        Public Function GetRSPByRSPNo(ByVal v_sRSPNo As String) As DsProUTFFo.TrnRSPDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetRSPByRSPNoRequest = New PelnoVik.RS_DrabeTix.GetRSPByRSPNoRequest()
             inValue.v_sRSPNo = v_sRSPNo
             Dim retVal As PelnoVik.RS_DrabeTix.GetRSPByRSPNoResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetRSPByRSPNo(inValue)
@@ -318,7 +318,7 @@ Namespace RS_DrabeTix
         ''' Despite the Calsavo in its name, this takes TrnRSPDataTable, not aaUTFRSPCalsavoDataTable.
         ''' Passing the wrong table does not compile.
         ''' </summary>
-        Public Sub UpdateTrnRSPCalsavo(ByVal v_DT As PelnoVik.DsProUTFFo.TrnRSPDataTable)
+        Public Sub UpdateTrnRSPCalsavo(ByVal v_DT As DsProUTFFo.TrnRSPDataTable)
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateTrnRSPCalsavoRequest = New PelnoVik.RS_DrabeTix.UpdateTrnRSPCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).UpdateTrnRSPCalsavo(inValue)
@@ -334,7 +334,7 @@ Namespace RS_DrabeTix
         ''' the rest are Strings, so a misplaced argument compiles. Every value is sent whether or
         ''' not it is filled.
         ''' </summary>
-        Public Function GetUTFOrderByFundHouseNTradeDt(ByVal v_dtTradeDate As Date, ByVal v_sCPCode As String, ByVal v_BusinessDate As Date, ByVal v_sStockCode As String, ByVal v_iGroup As Integer, ByVal v_sFundCoID As String, ByVal v_sUTFTrnID As String, ByVal v_sAccType As String, ByVal v_sUTFProcessGrpID As String) As PelnoVik.DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable
+        Public Function GetUTFOrderByFundHouseNTradeDt(ByVal v_dtTradeDate As Date, ByVal v_sCPCode As String, ByVal v_BusinessDate As Date, ByVal v_sStockCode As String, ByVal v_iGroup As Integer, ByVal v_sFundCoID As String, ByVal v_sUTFTrnID As String, ByVal v_sAccType As String, ByVal v_sUTFProcessGrpID As String) As DsProUTFFo.sp_GetUTFOrderByFundHouseNTradeDtDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFOrderByFundHouseNTradeDtRequest = New PelnoVik.RS_DrabeTix.GetUTFOrderByFundHouseNTradeDtRequest()
             inValue.v_dtTradeDate = v_dtTradeDate
             inValue.v_sCPCode = v_sCPCode
@@ -358,7 +358,7 @@ Namespace RS_DrabeTix
         ''' Thirteen String parameters in a row, so any two can be swapped without a compile error.
         ''' The result is a table from dsCALSAVOAccounting, not DsProUTFFo.
         ''' </summary>
-        Public Function AddFeeAccrualToGrid(ByVal v_sFundCode As String, ByVal v_sFeeType As String, ByVal v_sFeeCalcMethod As String, ByVal v_sBaseValue As String, ByVal v_sAssetClass As String, ByVal v_sSettleCode As String, ByVal v_sFormula As String, ByVal v_sFormulaField As String, ByVal v_sCloseCycle As String, ByVal v_sFrequency As String, ByVal v_sLeapYearMethod As String, ByVal v_sCurrency As String, ByVal v_sIndexBenchmark As String) As PelnoVik.dsCALSAVOAccounting.LorvoVexFeeAccrualCalsavoDataTable
+        Public Function AddFeeAccrualToGrid(ByVal v_sFundCode As String, ByVal v_sFeeType As String, ByVal v_sFeeCalcMethod As String, ByVal v_sBaseValue As String, ByVal v_sAssetClass As String, ByVal v_sSettleCode As String, ByVal v_sFormula As String, ByVal v_sFormulaField As String, ByVal v_sCloseCycle As String, ByVal v_sFrequency As String, ByVal v_sLeapYearMethod As String, ByVal v_sCurrency As String, ByVal v_sIndexBenchmark As String) As dsCALSAVOAccounting.LorvoVexFeeAccrualCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.AddFeeAccrualToGridRequest = New PelnoVik.RS_DrabeTix.AddFeeAccrualToGridRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sFeeType = v_sFeeType
@@ -386,7 +386,7 @@ Namespace RS_DrabeTix
         ''' Four String filters sent as given. An empty string is sent as an empty string, not as
         ''' Nothing.
         ''' </summary>
-        Public Function GetUTFFOListing(ByVal v_sCPCode As String, ByVal v_sAccType As String, ByVal v_sTranType As String, ByVal v_sUploadedFlag As String) As PelnoVik.DsProUTFFo.spUTFFoListingDataTable
+        Public Function GetUTFFOListing(ByVal v_sCPCode As String, ByVal v_sAccType As String, ByVal v_sTranType As String, ByVal v_sUploadedFlag As String) As DsProUTFFo.spUTFFoListingDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFFOListingRequest = New PelnoVik.RS_DrabeTix.GetUTFFOListingRequest()
             inValue.v_sCPCode = v_sCPCode
             inValue.v_sAccType = v_sAccType
@@ -404,7 +404,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' v_iMode is sent unchanged; this client attaches no meaning to its values.
         ''' </summary>
-        Public Function GetUTFGetInterSwitchView(ByVal v_sCPCode As String, ByVal v_sFundGrpCode As String, ByVal v_sStockCode As String, ByVal v_iMode As Integer, ByVal v_sCurrency As String) As PelnoVik.DsProUTFFo.sp_UTFGetInterSwitchViewDataTable
+        Public Function GetUTFGetInterSwitchView(ByVal v_sCPCode As String, ByVal v_sFundGrpCode As String, ByVal v_sStockCode As String, ByVal v_iMode As Integer, ByVal v_sCurrency As String) As DsProUTFFo.sp_UTFGetInterSwitchViewDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFGetInterSwitchViewRequest = New PelnoVik.RS_DrabeTix.GetUTFGetInterSwitchViewRequest()
             inValue.v_sCPCode = v_sCPCode
             inValue.v_sFundGrpCode = v_sFundGrpCode
@@ -450,7 +450,7 @@ Namespace RS_DrabeTix
         ''' Returns sp_UTFGetInterSwitchEditingDataTable, a different type from the view returned by
         ''' GetUTFGetInterSwitchView.
         ''' </summary>
-        Public Function GetUTFEditingByqTrnCode(ByVal v_sTrnCode As String) As PelnoVik.DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable
+        Public Function GetUTFEditingByqTrnCode(ByVal v_sTrnCode As String) As DsProUTFFo.sp_UTFGetInterSwitchEditingDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFEditingByqTrnCodeRequest = New PelnoVik.RS_DrabeTix.GetUTFEditingByqTrnCodeRequest()
             inValue.v_sTrnCode = v_sTrnCode
             Dim retVal As PelnoVik.RS_DrabeTix.GetUTFEditingByqTrnCodeResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetUTFEditingByqTrnCode(inValue)
@@ -555,7 +555,7 @@ Namespace RS_DrabeTix
         ''' Returns FoUTFPositionTrnDataTable, the type UpdateFoUTFPositionTrn takes, so rows can be
         ''' edited and sent back.
         ''' </summary>
-        Public Function GetUTFOrderList(ByVal vs_FundGrp As String) As PelnoVik.DsProUTFFo.FoUTFPositionTrnDataTable
+        Public Function GetUTFOrderList(ByVal vs_FundGrp As String) As DsProUTFFo.FoUTFPositionTrnDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFOrderListRequest = New PelnoVik.RS_DrabeTix.GetUTFOrderListRequest()
             inValue.vs_FundGrp = vs_FundGrp
             Dim retVal As PelnoVik.RS_DrabeTix.GetUTFOrderListResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetUTFOrderList(inValue)
@@ -573,7 +573,7 @@ Namespace RS_DrabeTix
         ''' Date literal, is sent as written. A trade date can therefore move across midnight when
         ''' the two sides sit in different time zones.
         ''' </summary>
-        Public Function GetFoUTFPositionTrnForTranApproval(ByVal v_dtTradeDate As Date) As PelnoVik.DsProUTFFo.pGetFoUTFTranApprovalByTradeDateDataTable
+        Public Function GetFoUTFPositionTrnForTranApproval(ByVal v_dtTradeDate As Date) As DsProUTFFo.pGetFoUTFTranApprovalByTradeDateDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetFoUTFPositionTrnForTranApprovalRequest = New PelnoVik.RS_DrabeTix.GetFoUTFPositionTrnForTranApprovalRequest()
             inValue.v_dtTradeDate = v_dtTradeDate
             Dim retVal As PelnoVik.RS_DrabeTix.GetFoUTFPositionTrnForTranApprovalResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetFoUTFPositionTrnForTranApproval(inValue)
@@ -606,7 +606,7 @@ Namespace RS_DrabeTix
         ''' Row states and original values travel with the table, so AcceptChanges before this call
         ''' changes what is sent.
         ''' </summary>
-        Public Sub UpdateFoUTFPositionTrn(ByVal v_DT As PelnoVik.DsProUTFFo.FoUTFPositionTrnDataTable)
+        Public Sub UpdateFoUTFPositionTrn(ByVal v_DT As DsProUTFFo.FoUTFPositionTrnDataTable)
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateFoUTFPositionTrnRequest = New PelnoVik.RS_DrabeTix.UpdateFoUTFPositionTrnRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).UpdateFoUTFPositionTrn(inValue)
@@ -617,7 +617,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetFoUTFLoadDataOrder(request)
         End Function
         
-        Public Function GetFoUTFLoadDataOrder(ByVal fundgrpCode As String) As PelnoVik.DsProUTFFo.FoUTFLoaddataorderDataTable
+        Public Function GetFoUTFLoadDataOrder(ByVal fundgrpCode As String) As DsProUTFFo.FoUTFLoaddataorderDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetFoUTFLoadDataOrderRequest = New PelnoVik.RS_DrabeTix.GetFoUTFLoadDataOrderRequest()
             inValue.fundgrpCode = fundgrpCode
             Dim retVal As PelnoVik.RS_DrabeTix.GetFoUTFLoadDataOrderResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetFoUTFLoadDataOrder(inValue)
@@ -668,7 +668,7 @@ Namespace RS_DrabeTix
         ''' v_dtTradeDate is subject to the Date Kind rule noted at
         ''' GetFoUTFPositionTrnForTranApproval.
         ''' </summary>
-        Public Function GetFOUTFTrnByFundNDateNStatus(ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date, ByVal v_sUploaded As String) As PelnoVik.DsProUTFFo.FoUTFPositionTrnDataTable
+        Public Function GetFOUTFTrnByFundNDateNStatus(ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date, ByVal v_sUploaded As String) As DsProUTFFo.FoUTFPositionTrnDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetFOUTFTrnByFundNDateNStatusRequest = New PelnoVik.RS_DrabeTix.GetFOUTFTrnByFundNDateNStatusRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtTradeDate = v_dtTradeDate
@@ -682,7 +682,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetFOUTFTrnByOrderID(request)
         End Function
         
-        Public Function GetFOUTFTrnByOrderID(ByVal v_sOrderID As String) As PelnoVik.DsProUTFFo.FoUTFPositionTrnDataTable
+        Public Function GetFOUTFTrnByOrderID(ByVal v_sOrderID As String) As DsProUTFFo.FoUTFPositionTrnDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetFOUTFTrnByOrderIDRequest = New PelnoVik.RS_DrabeTix.GetFOUTFTrnByOrderIDRequest()
             inValue.v_sOrderID = v_sOrderID
             Dim retVal As PelnoVik.RS_DrabeTix.GetFOUTFTrnByOrderIDResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetFOUTFTrnByOrderID(inValue)
@@ -694,7 +694,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetFOUTFTrnByTrnID(request)
         End Function
         
-        Public Function GetFOUTFTrnByTrnID(ByVal v_sTrnID As String) As PelnoVik.DsProUTFFo.FoUTFPositionTrnDataTable
+        Public Function GetFOUTFTrnByTrnID(ByVal v_sTrnID As String) As DsProUTFFo.FoUTFPositionTrnDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetFOUTFTrnByTrnIDRequest = New PelnoVik.RS_DrabeTix.GetFOUTFTrnByTrnIDRequest()
             inValue.v_sTrnID = v_sTrnID
             Dim retVal As PelnoVik.RS_DrabeTix.GetFOUTFTrnByTrnIDResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetFOUTFTrnByTrnID(inValue)
@@ -706,7 +706,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetFOUTFTrnByBreachID(request)
         End Function
         
-        Public Function GetFOUTFTrnByBreachID(ByVal v_sBreachID As String) As PelnoVik.DsProUTFFo.FoUTFPositionTrnDataTable
+        Public Function GetFOUTFTrnByBreachID(ByVal v_sBreachID As String) As DsProUTFFo.FoUTFPositionTrnDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetFOUTFTrnByBreachIDRequest = New PelnoVik.RS_DrabeTix.GetFOUTFTrnByBreachIDRequest()
             inValue.v_sBreachID = v_sBreachID
             Dim retVal As PelnoVik.RS_DrabeTix.GetFOUTFTrnByBreachIDResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetFOUTFTrnByBreachID(inValue)
@@ -722,7 +722,7 @@ Namespace RS_DrabeTix
         ''' The single argument is sent in the request member named v_sBreachID, the same member
         ''' GetFOUTFTrnByBreachID fills. The two wrappers differ only in the operation invoked.
         ''' </summary>
-        Public Function GetFOUTFTrnByGrpID(ByVal v_sBreachID As String) As PelnoVik.DsProUTFFo.FoUTFPositionTrnDataTable
+        Public Function GetFOUTFTrnByGrpID(ByVal v_sBreachID As String) As DsProUTFFo.FoUTFPositionTrnDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetFOUTFTrnByGrpIDRequest = New PelnoVik.RS_DrabeTix.GetFOUTFTrnByGrpIDRequest()
             inValue.v_sBreachID = v_sBreachID
             Dim retVal As PelnoVik.RS_DrabeTix.GetFOUTFTrnByGrpIDResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetFOUTFTrnByGrpID(inValue)
@@ -769,7 +769,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' The request carries only these two values.
         ''' </summary>
-        Public Function GetFOUTFTrnByTrnCodeStatusNUser(ByVal v_sTrnCode As String, ByVal v_sUploaded As String) As PelnoVik.DsProUTFFo.FoUTFPositionTrnDataTable
+        Public Function GetFOUTFTrnByTrnCodeStatusNUser(ByVal v_sTrnCode As String, ByVal v_sUploaded As String) As DsProUTFFo.FoUTFPositionTrnDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetFOUTFTrnByTrnCodeStatusNUserRequest = New PelnoVik.RS_DrabeTix.GetFOUTFTrnByTrnCodeStatusNUserRequest()
             inValue.v_sTrnCode = v_sTrnCode
             inValue.v_sUploaded = v_sUploaded
@@ -786,7 +786,7 @@ Namespace RS_DrabeTix
         ''' The request has no fields, so the result depends only on service-side state and on what
         ''' the binding sends with the call.
         ''' </summary>
-        Public Function GetFOUTFSwitchTrnByUser() As PelnoVik.DsProUTFFo.pFoUTFSwitchTrnDataTable
+        Public Function GetFOUTFSwitchTrnByUser() As DsProUTFFo.pFoUTFSwitchTrnDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetFOUTFSwitchTrnByUserRequest = New PelnoVik.RS_DrabeTix.GetFOUTFSwitchTrnByUserRequest()
             Dim retVal As PelnoVik.RS_DrabeTix.GetFOUTFSwitchTrnByUserResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetFOUTFSwitchTrnByUser(inValue)
             Return retVal.GetFOUTFSwitchTrnByUserResult
@@ -800,7 +800,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' Six positional parameters, five of them Strings, so a misplaced argument compiles.
         ''' </summary>
-        Public Function GetCurrentUnitsValueforRedemption(ByVal v_dtAccDate As Date, ByVal v_sFund As String, ByVal v_sStock As String, ByVal v_sOrderID As String, ByVal v_sAgent As String, ByVal v_sCompanyID As String) As PelnoVik.DsProUTFFo.sp_UTFGetCurrentUnitnValueForRedeemptionDataTable
+        Public Function GetCurrentUnitsValueforRedemption(ByVal v_dtAccDate As Date, ByVal v_sFund As String, ByVal v_sStock As String, ByVal v_sOrderID As String, ByVal v_sAgent As String, ByVal v_sCompanyID As String) As DsProUTFFo.sp_UTFGetCurrentUnitnValueForRedeemptionDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetCurrentUnitsValueforRedemptionRequest = New PelnoVik.RS_DrabeTix.GetCurrentUnitsValueforRedemptionRequest()
             inValue.v_dtAccDate = v_dtAccDate
             inValue.v_sFund = v_sFund
@@ -832,7 +832,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetUnitTransferByGroupID(request)
         End Function
         
-        Public Function GetUnitTransferByGroupID(ByVal v_sGrpID As String) As PelnoVik.DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable
+        Public Function GetUnitTransferByGroupID(ByVal v_sGrpID As String) As DsProUTFFo.sp_GetUnitTransferByDateNGroupIDDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUnitTransferByGroupIDRequest = New PelnoVik.RS_DrabeTix.GetUnitTransferByGroupIDRequest()
             inValue.v_sGrpID = v_sGrpID
             Dim retVal As PelnoVik.RS_DrabeTix.GetUnitTransferByGroupIDResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetUnitTransferByGroupID(inValue)
@@ -867,7 +867,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' startDate and endDate are both Date, so reversing them compiles.
         ''' </summary>
-        Public Function GetUTFEntryView(ByVal fundCode As String, ByVal stockCode As String, ByVal startDate As Date, ByVal endDate As Date) As PelnoVik.DsProUTFFo.UTFEntryViewDataTable
+        Public Function GetUTFEntryView(ByVal fundCode As String, ByVal stockCode As String, ByVal startDate As Date, ByVal endDate As Date) As DsProUTFFo.UTFEntryViewDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFEntryViewRequest = New PelnoVik.RS_DrabeTix.GetUTFEntryViewRequest()
             inValue.fundCode = fundCode
             inValue.stockCode = stockCode
@@ -959,7 +959,7 @@ Namespace RS_DrabeTix
         ''' VB identifiers are case-insensitive, so a member named GetUTFSecurity with the same
         ''' parameters would clash with this one.
         ''' </summary>
-        Public Function getUTFSecurity(ByVal stockCode As String) As PelnoVik.DsProUTFFo.aaUTFSecurityPdfDataTable
+        Public Function getUTFSecurity(ByVal stockCode As String) As DsProUTFFo.aaUTFSecurityPdfDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.getUTFSecurityRequest = New PelnoVik.RS_DrabeTix.getUTFSecurityRequest()
             inValue.stockCode = stockCode
             Dim retVal As PelnoVik.RS_DrabeTix.getUTFSecurityResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).getUTFSecurity(inValue)
@@ -996,7 +996,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetUTFEvtDeclareIDLookUp(request)
         End Function
         
-        Public Function GetUTFEvtDeclareIDLookUp(ByVal v_EvtDeclareID As String) As PelnoVik.DsProUTFFo.aaUTFCorporateEventDataTable
+        Public Function GetUTFEvtDeclareIDLookUp(ByVal v_EvtDeclareID As String) As DsProUTFFo.aaUTFCorporateEventDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFEvtDeclareIDLookUpRequest = New PelnoVik.RS_DrabeTix.GetUTFEvtDeclareIDLookUpRequest()
             inValue.v_EvtDeclareID = v_EvtDeclareID
             Dim retVal As PelnoVik.RS_DrabeTix.GetUTFEvtDeclareIDLookUpResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetUTFEvtDeclareIDLookUp(inValue)
@@ -1008,7 +1008,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.getUTFSecurityByCompanyID(request)
         End Function
         
-        Public Function getUTFSecurityByCompanyID(ByVal qCompanyID As String) As PelnoVik.DsProUTFFo.aaUTFSecurityPdfDataTable
+        Public Function getUTFSecurityByCompanyID(ByVal qCompanyID As String) As DsProUTFFo.aaUTFSecurityPdfDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.getUTFSecurityByCompanyIDRequest = New PelnoVik.RS_DrabeTix.getUTFSecurityByCompanyIDRequest()
             inValue.qCompanyID = qCompanyID
             Dim retVal As PelnoVik.RS_DrabeTix.getUTFSecurityByCompanyIDResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).getUTFSecurityByCompanyID(inValue)
@@ -1020,7 +1020,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.getUTFSecurityByStockCodeFundHouse(request)
         End Function
         
-        Public Function getUTFSecurityByStockCodeFundHouse(ByVal v_sStockCode As String, ByVal v_sFundHouse As String) As PelnoVik.DsProUTFFo.aaUTFSecurityPdfDataTable
+        Public Function getUTFSecurityByStockCodeFundHouse(ByVal v_sStockCode As String, ByVal v_sFundHouse As String) As DsProUTFFo.aaUTFSecurityPdfDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.getUTFSecurityByStockCodeFundHouseRequest = New PelnoVik.RS_DrabeTix.getUTFSecurityByStockCodeFundHouseRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_sFundHouse = v_sFundHouse
@@ -1036,7 +1036,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' Returns aaUTFIncomeDistMethodCalsavoDataTable, the type UpdateIncomeDistMethodCalsavo accepts.
         ''' </summary>
-        Public Function GetIncomeDistMethodByFundByStock(ByVal fundCode As String, ByVal stockCode As String) As PelnoVik.DsProUTFFo.aaUTFIncomeDistMethodCalsavoDataTable
+        Public Function GetIncomeDistMethodByFundByStock(ByVal fundCode As String, ByVal stockCode As String) As DsProUTFFo.aaUTFIncomeDistMethodCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetIncomeDistMethodByFundByStockRequest = New PelnoVik.RS_DrabeTix.GetIncomeDistMethodByFundByStockRequest()
             inValue.fundCode = fundCode
             inValue.stockCode = stockCode
@@ -1052,7 +1052,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' v_dtStartDate and v_dtEndDate are both Date, so reversing them compiles.
         ''' </summary>
-        Public Function GetDailyIncomeDistribution(ByVal v_sStockCode As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date) As PelnoVik.DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable
+        Public Function GetDailyIncomeDistribution(ByVal v_sStockCode As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date) As DsProUTFFo.sp_tmpUTFDailyIncomeDistTrnGetDataDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetDailyIncomeDistributionRequest = New PelnoVik.RS_DrabeTix.GetDailyIncomeDistributionRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_dtStartDate = v_dtStartDate
@@ -1069,7 +1069,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' Row states travel with the table, as in UpdateRSPOrderHst.
         ''' </summary>
-        Public Sub UpdateIncomeDistMethodCalsavo(ByVal v_DT As PelnoVik.DsProUTFFo.aaUTFIncomeDistMethodCalsavoDataTable)
+        Public Sub UpdateIncomeDistMethodCalsavo(ByVal v_DT As DsProUTFFo.aaUTFIncomeDistMethodCalsavoDataTable)
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateIncomeDistMethodCalsavoRequest = New PelnoVik.RS_DrabeTix.UpdateIncomeDistMethodCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).UpdateIncomeDistMethodCalsavo(inValue)
@@ -1094,7 +1094,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetIncomeDistEventByID(request)
         End Function
         
-        Public Function GetIncomeDistEventByID(ByVal v_sEventID As String) As PelnoVik.DsProUTFFo.aaUTFIncomeDistEventDataTable
+        Public Function GetIncomeDistEventByID(ByVal v_sEventID As String) As DsProUTFFo.aaUTFIncomeDistEventDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetIncomeDistEventByIDRequest = New PelnoVik.RS_DrabeTix.GetIncomeDistEventByIDRequest()
             inValue.v_sEventID = v_sEventID
             Dim retVal As PelnoVik.RS_DrabeTix.GetIncomeDistEventByIDResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetIncomeDistEventByID(inValue)
@@ -1106,7 +1106,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetIncomeDistEventbyExDate(request)
         End Function
         
-        Public Function GetIncomeDistEventbyExDate(ByVal v_dtExDate As Date) As PelnoVik.DsProUTFFo.aaUTFIncomeDistEventDataTable
+        Public Function GetIncomeDistEventbyExDate(ByVal v_dtExDate As Date) As DsProUTFFo.aaUTFIncomeDistEventDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetIncomeDistEventbyExDateRequest = New PelnoVik.RS_DrabeTix.GetIncomeDistEventbyExDateRequest()
             inValue.v_dtExDate = v_dtExDate
             Dim retVal As PelnoVik.RS_DrabeTix.GetIncomeDistEventbyExDateResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetIncomeDistEventbyExDate(inValue)
@@ -1121,7 +1121,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' Both arguments are Strings, with the stock first and the company ID second.
         ''' </summary>
-        Public Function GetIncomeDistEventbyStockNCoID(ByVal v_sStock As String, ByVal v_sStockCoID As String) As PelnoVik.DsProUTFFo.aaUTFIncomeDistEventDataTable
+        Public Function GetIncomeDistEventbyStockNCoID(ByVal v_sStock As String, ByVal v_sStockCoID As String) As DsProUTFFo.aaUTFIncomeDistEventDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetIncomeDistEventbyStockNCoIDRequest = New PelnoVik.RS_DrabeTix.GetIncomeDistEventbyStockNCoIDRequest()
             inValue.v_sStock = v_sStock
             inValue.v_sStockCoID = v_sStockCoID
@@ -1165,7 +1165,7 @@ Namespace RS_DrabeTix
         ''' Takes aaUTFIncomeDistEventDataTable, the type returned by the three GetIncomeDistEvent
         ''' lookups.
         ''' </summary>
-        Public Sub UpdateIncomeDistEvent(ByVal v_DT As PelnoVik.DsProUTFFo.aaUTFIncomeDistEventDataTable)
+        Public Sub UpdateIncomeDistEvent(ByVal v_DT As DsProUTFFo.aaUTFIncomeDistEventDataTable)
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateIncomeDistEventRequest = New PelnoVik.RS_DrabeTix.UpdateIncomeDistEventRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).UpdateIncomeDistEvent(inValue)
@@ -1267,7 +1267,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetDistUnitByFundAccDetails(request)
         End Function
         
-        Public Function GetDistUnitByFundAccDetails(ByVal v_sStockCode As String, ByVal v_dtDate As Date, ByVal v_sDistMethod As String) As PelnoVik.DsProUTFFo.spIncomeDistAccUnitsDetailsDataTable
+        Public Function GetDistUnitByFundAccDetails(ByVal v_sStockCode As String, ByVal v_dtDate As Date, ByVal v_sDistMethod As String) As DsProUTFFo.spIncomeDistAccUnitsDetailsDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetDistUnitByFundAccDetailsRequest = New PelnoVik.RS_DrabeTix.GetDistUnitByFundAccDetailsRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_dtDate = v_dtDate
@@ -1285,7 +1285,7 @@ Namespace RS_DrabeTix
         ''' Seven positional arguments, with String and Integer values mixed in. Every value is sent
         ''' as given.
         ''' </summary>
-        Public Function GetDataByValueDateNStockCode(ByVal sMode As String, ByVal ValueDate As Date, ByVal sStockCode As String, ByVal v_iCycle As Integer, ByVal v_sUTFProcessGrpID As String, ByVal v_sFundCode As String, ByVal v_sFundCoID As String) As PelnoVik.DsProUTFFo.sp_UTFGetOrderDetailsDataTable
+        Public Function GetDataByValueDateNStockCode(ByVal sMode As String, ByVal ValueDate As Date, ByVal sStockCode As String, ByVal v_iCycle As Integer, ByVal v_sUTFProcessGrpID As String, ByVal v_sFundCode As String, ByVal v_sFundCoID As String) As DsProUTFFo.sp_UTFGetOrderDetailsDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetDataByValueDateNStockCodeRequest = New PelnoVik.RS_DrabeTix.GetDataByValueDateNStockCodeRequest()
             inValue.sMode = sMode
             inValue.ValueDate = ValueDate
@@ -1307,7 +1307,7 @@ Namespace RS_DrabeTix
         ''' bOvrUpfrontRate and dOvrupfrontRate are both always sent. The rate goes even when the
         ''' flag is False.
         ''' </summary>
-        Public Function GetUTFCommisionChargesRate(ByVal ValueDate As Date, ByVal sStockCode As String, ByVal sAgentCode As String, ByVal sFundCode As String, ByVal sCampaignCode As String, ByVal dGrossProceed As Double, ByVal sTrnCode As String, ByVal bOvrUpfrontRate As Boolean, ByVal dOvrupfrontRate As Double) As PelnoVik.DsProUTFFo.sp_GetCommisionChargesRateDataTable
+        Public Function GetUTFCommisionChargesRate(ByVal ValueDate As Date, ByVal sStockCode As String, ByVal sAgentCode As String, ByVal sFundCode As String, ByVal sCampaignCode As String, ByVal dGrossProceed As Double, ByVal sTrnCode As String, ByVal bOvrUpfrontRate As Boolean, ByVal dOvrupfrontRate As Double) As DsProUTFFo.sp_GetCommisionChargesRateDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFCommisionChargesRateRequest = New PelnoVik.RS_DrabeTix.GetUTFCommisionChargesRateRequest()
             inValue.ValueDate = ValueDate
             inValue.sStockCode = sStockCode
@@ -1330,7 +1330,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' dValueDate and dBoBizDate are both Date, so reversing them compiles.
         ''' </summary>
-        Public Function GetUTFSetProcessAccDate(ByVal dValueDate As Date, ByVal dBoBizDate As Date, ByVal sfundCompanyId As String) As PelnoVik.DsProUTFFo.fn_UTFSetProcessAccDateDataTable
+        Public Function GetUTFSetProcessAccDate(ByVal dValueDate As Date, ByVal dBoBizDate As Date, ByVal sfundCompanyId As String) As DsProUTFFo.fn_UTFSetProcessAccDateDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFSetProcessAccDateRequest = New PelnoVik.RS_DrabeTix.GetUTFSetProcessAccDateRequest()
             inValue.dValueDate = dValueDate
             inValue.dBoBizDate = dBoBizDate
@@ -1344,7 +1344,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetProcessSequecebyRootScript(request)
         End Function
         
-        Public Function GetProcessSequecebyRootScript(ByVal v_sRootScript As String) As PelnoVik.DsProUTFFo.BoUTFProcessSequenceCalsavoDataTable
+        Public Function GetProcessSequecebyRootScript(ByVal v_sRootScript As String) As DsProUTFFo.BoUTFProcessSequenceCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetProcessSequecebyRootScriptRequest = New PelnoVik.RS_DrabeTix.GetProcessSequecebyRootScriptRequest()
             inValue.v_sRootScript = v_sRootScript
             Dim retVal As PelnoVik.RS_DrabeTix.GetProcessSequecebyRootScriptResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetProcessSequecebyRootScript(inValue)
@@ -1356,7 +1356,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetNonSelectedScriptByRootScript(request)
         End Function
         
-        Public Function GetNonSelectedScriptByRootScript(ByVal v_sRootScript As String) As PelnoVik.DsProUTFFo.BoUTFProcessSequenceCalsavoDataTable
+        Public Function GetNonSelectedScriptByRootScript(ByVal v_sRootScript As String) As DsProUTFFo.BoUTFProcessSequenceCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetNonSelectedScriptByRootScriptRequest = New PelnoVik.RS_DrabeTix.GetNonSelectedScriptByRootScriptRequest()
             inValue.v_sRootScript = v_sRootScript
             Dim retVal As PelnoVik.RS_DrabeTix.GetNonSelectedScriptByRootScriptResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetNonSelectedScriptByRootScript(inValue)
@@ -1368,7 +1368,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetAllProcessSequecebyRootScript(request)
         End Function
         
-        Public Function GetAllProcessSequecebyRootScript(ByVal v_sRootScript As String) As PelnoVik.DsProUTFFo.BoUTFProcessSequenceCalsavoDataTable
+        Public Function GetAllProcessSequecebyRootScript(ByVal v_sRootScript As String) As DsProUTFFo.BoUTFProcessSequenceCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetAllProcessSequecebyRootScriptRequest = New PelnoVik.RS_DrabeTix.GetAllProcessSequecebyRootScriptRequest()
             inValue.v_sRootScript = v_sRootScript
             Dim retVal As PelnoVik.RS_DrabeTix.GetAllProcessSequecebyRootScriptResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetAllProcessSequecebyRootScript(inValue)
@@ -1424,7 +1424,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetUTFProcessGrpByID(request)
         End Function
         
-        Public Function GetUTFProcessGrpByID(ByVal v_sUTFProcessGrpID As String) As PelnoVik.DsProUTFFo.BoUTFProcessGrpCalsavoDataTable
+        Public Function GetUTFProcessGrpByID(ByVal v_sUTFProcessGrpID As String) As DsProUTFFo.BoUTFProcessGrpCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFProcessGrpByIDRequest = New PelnoVik.RS_DrabeTix.GetUTFProcessGrpByIDRequest()
             inValue.v_sUTFProcessGrpID = v_sUTFProcessGrpID
             Dim retVal As PelnoVik.RS_DrabeTix.GetUTFProcessGrpByIDResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetUTFProcessGrpByID(inValue)
@@ -1457,7 +1457,7 @@ Namespace RS_DrabeTix
         ''' v_dtValueDate and v_dtLastValDate are adjacent Dates, and so are the two Strings that
         ''' follow.
         ''' </summary>
-        Public Function GetStockPriceView(ByVal v_dtValueDate As Date, ByVal v_dtLastValDate As Date, ByVal v_sStockCode As String, ByVal v_sFundHouse As String) As PelnoVik.DsProUTFFo.sp_UTFGetStockPriceDataTable
+        Public Function GetStockPriceView(ByVal v_dtValueDate As Date, ByVal v_dtLastValDate As Date, ByVal v_sStockCode As String, ByVal v_sFundHouse As String) As DsProUTFFo.sp_UTFGetStockPriceDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetStockPriceViewRequest = New PelnoVik.RS_DrabeTix.GetStockPriceViewRequest()
             inValue.v_dtValueDate = v_dtValueDate
             inValue.v_dtLastValDate = v_dtLastValDate
@@ -1472,7 +1472,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetUnitPricesTrnbyStockValuedate(request)
         End Function
         
-        Public Function GetUnitPricesTrnbyStockValuedate(ByVal v_sStockCode As String, ByVal v_dtValueDate As Date) As PelnoVik.DsProUTFFo.BoUTFUnitPricesTrnDataTable
+        Public Function GetUnitPricesTrnbyStockValuedate(ByVal v_sStockCode As String, ByVal v_dtValueDate As Date) As DsProUTFFo.BoUTFUnitPricesTrnDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUnitPricesTrnbyStockValuedateRequest = New PelnoVik.RS_DrabeTix.GetUnitPricesTrnbyStockValuedateRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_dtValueDate = v_dtValueDate
@@ -1489,7 +1489,7 @@ Namespace RS_DrabeTix
         ''' Takes BoUTFUnitPricesTrnDataTable, the type both unit-price lookups return. Row states
         ''' travel with the table.
         ''' </summary>
-        Public Sub UpdateBoUTFUnitPrices(ByVal v_DT As PelnoVik.DsProUTFFo.BoUTFUnitPricesTrnDataTable)
+        Public Sub UpdateBoUTFUnitPrices(ByVal v_DT As DsProUTFFo.BoUTFUnitPricesTrnDataTable)
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateBoUTFUnitPricesRequest = New PelnoVik.RS_DrabeTix.UpdateBoUTFUnitPricesRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).UpdateBoUTFUnitPrices(inValue)
@@ -1500,7 +1500,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetUnitPricesTrnbyStockValuedateRange(request)
         End Function
         
-        Public Function GetUnitPricesTrnbyStockValuedateRange(ByVal v_sStockCode As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sFundHouse As String) As PelnoVik.DsProUTFFo.BoUTFUnitPricesTrnDataTable
+        Public Function GetUnitPricesTrnbyStockValuedateRange(ByVal v_sStockCode As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sFundHouse As String) As DsProUTFFo.BoUTFUnitPricesTrnDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUnitPricesTrnbyStockValuedateRangeRequest = New PelnoVik.RS_DrabeTix.GetUnitPricesTrnbyStockValuedateRangeRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_dtStartDate = v_dtStartDate
@@ -1537,7 +1537,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' Two Dates, then three Strings, all positional.
         ''' </summary>
-        Public Function GetCrCnSummaryByValueDate(ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sUTFUniverse As String, ByVal v_sStockCode As String, ByVal v_sUTFProcessGrpID As String) As PelnoVik.DsProUTFFo.pGetCrCnSumbyValueDateDataTable
+        Public Function GetCrCnSummaryByValueDate(ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sUTFUniverse As String, ByVal v_sStockCode As String, ByVal v_sUTFProcessGrpID As String) As DsProUTFFo.pGetCrCnSumbyValueDateDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetCrCnSummaryByValueDateRequest = New PelnoVik.RS_DrabeTix.GetCrCnSummaryByValueDateRequest()
             inValue.v_dtStartDate = v_dtStartDate
             inValue.v_dtEndDate = v_dtEndDate
@@ -1574,7 +1574,7 @@ Namespace RS_DrabeTix
         ''' Seven positional parameters. The first two are Dates, four Strings follow, and the last
         ''' is an Integer mode.
         ''' </summary>
-        Public Function GetEditnReversalView(ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sAgentCode As String, ByVal v_sTrnCode As String, ByVal v_iMode As Integer) As PelnoVik.DsProUTFFo.sp_UTFGetEditnReversalViewDataTable
+        Public Function GetEditnReversalView(ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sAgentCode As String, ByVal v_sTrnCode As String, ByVal v_iMode As Integer) As DsProUTFFo.sp_UTFGetEditnReversalViewDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetEditnReversalViewRequest = New PelnoVik.RS_DrabeTix.GetEditnReversalViewRequest()
             inValue.v_dtStartDate = v_dtStartDate
             inValue.v_dtEndDate = v_dtEndDate
@@ -1672,7 +1672,7 @@ Namespace RS_DrabeTix
         ''' v_dRatio and v_dDecimalPlaces are Decimal while v_iRoundingMethod is Integer. Each is
         ''' sent unchanged.
         ''' </summary>
-        Public Function GetDataAfterCorpEvt(ByVal v_iBasis As Integer, ByVal v_dRatio As Decimal, ByVal v_dtDate As Date, ByVal v_sStockCode As String, ByVal v_iRoundingMethod As Integer, ByVal v_dDecimalPlaces As Decimal) As PelnoVik.DsProUTFFo.sp_GetDataAfterUTFCorpEventDataTable
+        Public Function GetDataAfterCorpEvt(ByVal v_iBasis As Integer, ByVal v_dRatio As Decimal, ByVal v_dtDate As Date, ByVal v_sStockCode As String, ByVal v_iRoundingMethod As Integer, ByVal v_dDecimalPlaces As Decimal) As DsProUTFFo.sp_GetDataAfterUTFCorpEventDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetDataAfterCorpEvtRequest = New PelnoVik.RS_DrabeTix.GetDataAfterCorpEvtRequest()
             inValue.v_iBasis = v_iBasis
             inValue.v_dRatio = v_dRatio
@@ -1689,7 +1689,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetCurUTFCorpList(request)
         End Function
         
-        Public Function GetCurUTFCorpList(ByVal v_bMstHolding As Boolean, ByVal v_dtHistoryDate As Date, ByVal v_sStockCode As String) As PelnoVik.DsProUTFFo.pLorvoVexPositionMstHstSelectUTFCurCorpDataTable
+        Public Function GetCurUTFCorpList(ByVal v_bMstHolding As Boolean, ByVal v_dtHistoryDate As Date, ByVal v_sStockCode As String) As DsProUTFFo.pLorvoVexPositionMstHstSelectUTFCurCorpDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetCurUTFCorpListRequest = New PelnoVik.RS_DrabeTix.GetCurUTFCorpListRequest()
             inValue.v_bMstHolding = v_bMstHolding
             inValue.v_dtHistoryDate = v_dtHistoryDate
@@ -1720,7 +1720,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' The String result is the only report of the outcome besides an exception.
         ''' </summary>
-        Public Function UpdateUTFCorpEvt(ByVal v_DTUTFCorpEvt As PelnoVik.DsProUTFFo.aaUTFCorporateEventDataTable, ByVal v_bNewRecFlag As Boolean) As String
+        Public Function UpdateUTFCorpEvt(ByVal v_DTUTFCorpEvt As DsProUTFFo.aaUTFCorporateEventDataTable, ByVal v_bNewRecFlag As Boolean) As String
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateUTFCorpEvtRequest = New PelnoVik.RS_DrabeTix.UpdateUTFCorpEvtRequest()
             inValue.v_DTUTFCorpEvt = v_DTUTFCorpEvt
             inValue.v_bNewRecFlag = v_bNewRecFlag
@@ -1737,7 +1737,7 @@ Namespace RS_DrabeTix
         ''' Sixteen positional parameters. The _UI variants repeat the types of earlier parameters,
         ''' so swapping a value with its _UI counterpart compiles. Both sets are always sent.
         ''' </summary>
-        Public Function GetUTFMatchingData(ByVal v_sStockCode As String, ByVal v_dtTradeDate As Date, ByVal v_dtValueDate As Date, ByVal v_sTranType As String, ByVal v_sAccType As String, ByVal v_sEventID As String, ByVal v_bOvrPrice As Boolean, ByVal v_dTrnPrice As Double, ByVal v_sCPCode As String, ByVal v_sTrnCode As String, ByVal v_sOrderID As String, ByVal v_bMatchSwitchPair As Boolean, ByVal v_sStockCode_UI As String, ByVal v_bOvrPrice_UI As Boolean, ByVal v_dTranPrice_UI As Double, ByVal v_dtValueDate_UI As Date) As PelnoVik.DsProUTFFo.spUTFMatchingProcessDataTable
+        Public Function GetUTFMatchingData(ByVal v_sStockCode As String, ByVal v_dtTradeDate As Date, ByVal v_dtValueDate As Date, ByVal v_sTranType As String, ByVal v_sAccType As String, ByVal v_sEventID As String, ByVal v_bOvrPrice As Boolean, ByVal v_dTrnPrice As Double, ByVal v_sCPCode As String, ByVal v_sTrnCode As String, ByVal v_sOrderID As String, ByVal v_bMatchSwitchPair As Boolean, ByVal v_sStockCode_UI As String, ByVal v_bOvrPrice_UI As Boolean, ByVal v_dTranPrice_UI As Double, ByVal v_dtValueDate_UI As Date) As DsProUTFFo.spUTFMatchingProcessDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFMatchingDataRequest = New PelnoVik.RS_DrabeTix.GetUTFMatchingDataRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_dtTradeDate = v_dtTradeDate
@@ -1767,7 +1767,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' Eight adjacent Doubles after v_sOrderID. Any two can be swapped without a compile error.
         ''' </summary>
-        Public Function GetUTFMatchingRetailData(ByVal v_sStockCode As String, ByVal v_dtTradeDate As Date, ByVal v_dtValueDate As Date, ByVal v_sTranType As String, ByVal v_sAccType As String, ByVal v_sEventID As String, ByVal v_bOvrPrice As Boolean, ByVal v_dTrnPrice As Double, ByVal v_sCPCode As String, ByVal v_sTrnCode As String, ByVal v_sOrderID As String, ByVal v_dFHUnit As Double, ByVal v_dFHGrossProceed As Double, ByVal v_dFHUpFrCharge As Double, ByVal v_dFHServiceFee As Double, ByVal v_dFHOtherFee As Double, ByVal v_dFHNetInvAmt As Double, ByVal v_dFHPrice As Double, ByVal v_dFHGSTAmt As Double) As PelnoVik.DsProUTFFo.spUTFMatchingProcessRetailDataTable
+        Public Function GetUTFMatchingRetailData(ByVal v_sStockCode As String, ByVal v_dtTradeDate As Date, ByVal v_dtValueDate As Date, ByVal v_sTranType As String, ByVal v_sAccType As String, ByVal v_sEventID As String, ByVal v_bOvrPrice As Boolean, ByVal v_dTrnPrice As Double, ByVal v_sCPCode As String, ByVal v_sTrnCode As String, ByVal v_sOrderID As String, ByVal v_dFHUnit As Double, ByVal v_dFHGrossProceed As Double, ByVal v_dFHUpFrCharge As Double, ByVal v_dFHServiceFee As Double, ByVal v_dFHOtherFee As Double, ByVal v_dFHNetInvAmt As Double, ByVal v_dFHPrice As Double, ByVal v_dFHGSTAmt As Double) As DsProUTFFo.spUTFMatchingProcessRetailDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFMatchingRetailDataRequest = New PelnoVik.RS_DrabeTix.GetUTFMatchingRetailDataRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_dtTradeDate = v_dtTradeDate
@@ -1800,7 +1800,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' v_EPFFlag and v_PRSFlag are adjacent Integers, so a swap compiles.
         ''' </summary>
-        Public Function GetUTFMatchingDataEdit(ByVal v_sTrnCode As String, ByVal v_dtTradeDate As Date, ByVal v_sCPCode As String, ByVal v_sStockCode As String, ByVal v_EPFFlag As Integer, ByVal v_PRSFlag As Integer, ByVal v_sOrderID As String) As PelnoVik.DsProUTFFo.spUTFMatchingProcessEditDataTable
+        Public Function GetUTFMatchingDataEdit(ByVal v_sTrnCode As String, ByVal v_dtTradeDate As Date, ByVal v_sCPCode As String, ByVal v_sStockCode As String, ByVal v_EPFFlag As Integer, ByVal v_PRSFlag As Integer, ByVal v_sOrderID As String) As DsProUTFFo.spUTFMatchingProcessEditDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFMatchingDataEditRequest = New PelnoVik.RS_DrabeTix.GetUTFMatchingDataEditRequest()
             inValue.v_sTrnCode = v_sTrnCode
             inValue.v_dtTradeDate = v_dtTradeDate
@@ -1822,7 +1822,7 @@ Namespace RS_DrabeTix
         ''' The sum dates and settle group are sent even when v_bSum is False. Takes the table type
         ''' GetUTFMatchingData returns.
         ''' </summary>
-        Public Function SaveUTFMatchingTrn(ByVal v_DT As PelnoVik.DsProUTFFo.spUTFMatchingProcessDataTable, ByVal v_bSum As Boolean, ByVal v_dtSumValueDate As Date, ByVal v_dtSumSettleDate As Date, ByVal v_sSumSettleGroup As String) As Boolean
+        Public Function SaveUTFMatchingTrn(ByVal v_DT As DsProUTFFo.spUTFMatchingProcessDataTable, ByVal v_bSum As Boolean, ByVal v_dtSumValueDate As Date, ByVal v_dtSumSettleDate As Date, ByVal v_sSumSettleGroup As String) As Boolean
             Dim inValue As PelnoVik.RS_DrabeTix.SaveUTFMatchingTrnRequest = New PelnoVik.RS_DrabeTix.SaveUTFMatchingTrnRequest()
             inValue.v_DT = v_DT
             inValue.v_bSum = v_bSum
@@ -1842,7 +1842,7 @@ Namespace RS_DrabeTix
         ''' Takes the retail table from GetUTFMatchingRetailData. r_sErrMsg round-trips after a
         ''' reply.
         ''' </summary>
-        Public Function SaveUTFMatchingRetailTrn(ByVal v_DT As PelnoVik.DsProUTFFo.spUTFMatchingProcessRetailDataTable, ByVal v_bSum As Boolean, ByVal v_dtSumValueDate As Date, ByVal v_dtSumSettleDate As Date, ByVal v_sSumSettleGroup As String, ByRef r_sErrMsg As String) As Boolean
+        Public Function SaveUTFMatchingRetailTrn(ByVal v_DT As DsProUTFFo.spUTFMatchingProcessRetailDataTable, ByVal v_bSum As Boolean, ByVal v_dtSumValueDate As Date, ByVal v_dtSumSettleDate As Date, ByVal v_sSumSettleGroup As String, ByRef r_sErrMsg As String) As Boolean
             Dim inValue As PelnoVik.RS_DrabeTix.SaveUTFMatchingRetailTrnRequest = New PelnoVik.RS_DrabeTix.SaveUTFMatchingRetailTrnRequest()
             inValue.v_DT = v_DT
             inValue.v_bSum = v_bSum
@@ -1863,7 +1863,7 @@ Namespace RS_DrabeTix
         ''' <summary>
         ''' Takes the table returned by GetUTFMatchingDataEdit. The sum fields are always sent.
         ''' </summary>
-        Public Function SaveUTFMatchingTrnEdit(ByVal v_DT As PelnoVik.DsProUTFFo.spUTFMatchingProcessEditDataTable, ByVal v_bSum As Boolean, ByVal v_dtSumValueDate As Date, ByVal v_dtSumSettleDate As Date, ByVal v_sSumSettleGroup As String) As Boolean
+        Public Function SaveUTFMatchingTrnEdit(ByVal v_DT As DsProUTFFo.spUTFMatchingProcessEditDataTable, ByVal v_bSum As Boolean, ByVal v_dtSumValueDate As Date, ByVal v_dtSumSettleDate As Date, ByVal v_sSumSettleGroup As String) As Boolean
             Dim inValue As PelnoVik.RS_DrabeTix.SaveUTFMatchingTrnEditRequest = New PelnoVik.RS_DrabeTix.SaveUTFMatchingTrnEditRequest()
             inValue.v_DT = v_DT
             inValue.v_bSum = v_bSum
@@ -1907,7 +1907,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetUTFEvtDeclareTrnListNStatus(request)
         End Function
         
-        Public Function GetUTFEvtDeclareTrnListNStatus(ByVal v_dtExeDate As Date, ByVal v_iCycle As Integer) As PelnoVik.DsProUTFFo.paaUTFCorporateEventSelectStatusDataTable
+        Public Function GetUTFEvtDeclareTrnListNStatus(ByVal v_dtExeDate As Date, ByVal v_iCycle As Integer) As DsProUTFFo.paaUTFCorporateEventSelectStatusDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetUTFEvtDeclareTrnListNStatusRequest = New PelnoVik.RS_DrabeTix.GetUTFEvtDeclareTrnListNStatusRequest()
             inValue.v_dtExeDate = v_dtExeDate
             inValue.v_iCycle = v_iCycle
@@ -1967,7 +1967,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetaaUTFAttributeCodeCalsavoByAttributeCode(request)
         End Function
         
-        Public Function GetaaUTFAttributeCodeCalsavoByAttributeCode(ByVal v_sAttributeCode As String) As PelnoVik.DsProUTFFo.aaUTFAttributeCodeCalsavoDataTable
+        Public Function GetaaUTFAttributeCodeCalsavoByAttributeCode(ByVal v_sAttributeCode As String) As DsProUTFFo.aaUTFAttributeCodeCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetaaUTFAttributeCodeCalsavoByAttributeCodeRequest = New PelnoVik.RS_DrabeTix.GetaaUTFAttributeCodeCalsavoByAttributeCodeRequest()
             inValue.v_sAttributeCode = v_sAttributeCode
             Dim retVal As PelnoVik.RS_DrabeTix.GetaaUTFAttributeCodeCalsavoByAttributeCodeResponse = CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).GetaaUTFAttributeCodeCalsavoByAttributeCode(inValue)
@@ -1979,7 +1979,7 @@ Namespace RS_DrabeTix
             Return MyBase.Channel.GetaaUTFAttributeCalsavoByAttributeCodeNAttribute(request)
         End Function
         
-        Public Function GetaaUTFAttributeCalsavoByAttributeCodeNAttribute(ByVal v_sAttributeCode As String, ByVal v_sAttribute As String) As PelnoVik.DsProUTFFo.aaUTFAttributeCalsavoDataTable
+        Public Function GetaaUTFAttributeCalsavoByAttributeCodeNAttribute(ByVal v_sAttributeCode As String, ByVal v_sAttribute As String) As DsProUTFFo.aaUTFAttributeCalsavoDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.GetaaUTFAttributeCalsavoByAttributeCodeNAttributeRequest = New PelnoVik.RS_DrabeTix.GetaaUTFAttributeCalsavoByAttributeCodeNAttributeRequest()
             inValue.v_sAttributeCode = v_sAttributeCode
             inValue.v_sAttribute = v_sAttribute
@@ -1996,7 +1996,7 @@ Namespace RS_DrabeTix
         ''' Takes aaUTFAttributeCalsavoDataTable, the type GetaaUTFAttributeCalsavoByAttributeCodeNAttribute
         ''' returns.
         ''' </summary>
-        Public Sub UpdateaaUTFAttributeCalsavo(ByVal v_DT As PelnoVik.DsProUTFFo.aaUTFAttributeCalsavoDataTable)
+        Public Sub UpdateaaUTFAttributeCalsavo(ByVal v_DT As DsProUTFFo.aaUTFAttributeCalsavoDataTable)
             Dim inValue As PelnoVik.RS_DrabeTix.UpdateaaUTFAttributeCalsavoRequest = New PelnoVik.RS_DrabeTix.UpdateaaUTFAttributeCalsavoRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_DrabeTix.IDrabeTixService).UpdateaaUTFAttributeCalsavo(inValue)
@@ -2011,7 +2011,7 @@ Namespace RS_DrabeTix
         ''' Eighteen positional parameters, most of them Decimal, so any two amounts can be swapped
         ''' without a compile error. Every value is sent as given.
         ''' </summary>
-        Public Function SimulateIncomeDistribution(ByVal v_sEventID As String, ByVal v_sStockCode As String, ByVal v_dtEntitlementDate As Date, ByVal v_dtReinvestDate As Date, ByVal v_dGrossDistPerUnit As Decimal, ByVal v_dTotalUnits As Decimal, ByVal v_dNewUnitPrice As Decimal, ByVal v_sStatus As String, ByVal dTotDE As Decimal, ByVal dTotTaxableInc As Decimal, ByVal dTotLocTax As Decimal, ByVal dTotForTax As Decimal, ByVal dTotNonAllowExp As Decimal, ByVal dTotNonTaxableInc As Decimal, ByVal dDistWTHTaxRate As Decimal, ByVal dWTHUnit As Decimal, ByVal v_CashEPF As String, ByVal v_CompanyID As String) As PelnoVik.DsProUTFFo.spSimulateIncomeDistributionDataTable
+        Public Function SimulateIncomeDistribution(ByVal v_sEventID As String, ByVal v_sStockCode As String, ByVal v_dtEntitlementDate As Date, ByVal v_dtReinvestDate As Date, ByVal v_dGrossDistPerUnit As Decimal, ByVal v_dTotalUnits As Decimal, ByVal v_dNewUnitPrice As Decimal, ByVal v_sStatus As String, ByVal dTotDE As Decimal, ByVal dTotTaxableInc As Decimal, ByVal dTotLocTax As Decimal, ByVal dTotForTax As Decimal, ByVal dTotNonAllowExp As Decimal, ByVal dTotNonTaxableInc As Decimal, ByVal dDistWTHTaxRate As Decimal, ByVal dWTHUnit As Decimal, ByVal v_CashEPF As String, ByVal v_CompanyID As String) As DsProUTFFo.spSimulateIncomeDistributionDataTable
             Dim inValue As PelnoVik.RS_DrabeTix.SimulateIncomeDistributionRequest = New PelnoVik.RS_DrabeTix.SimulateIncomeDistributionRequest()
             inValue.v_sEventID = v_sEventID
             inValue.v_sStockCode = v_sStockCode

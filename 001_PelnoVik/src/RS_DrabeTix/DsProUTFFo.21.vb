@@ -169,18 +169,6 @@ Namespace RS_DrabeTix
                 End Get
             End Property
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_UTFGetEditnReversalViewRowChanging As sp_UTFGetEditnReversalViewRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_UTFGetEditnReversalViewRowChanged As sp_UTFGetEditnReversalViewRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_UTFGetEditnReversalViewRowDeleting As sp_UTFGetEditnReversalViewRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_UTFGetEditnReversalViewRowDeleted As sp_UTFGetEditnReversalViewRowChangeEventHandler
-            
             ''' <summary>
             ''' The row must come from this table's NewRow. A row from another table or one already
             ''' added is rejected. A duplicate or null qEventTrxID fails the key constraint.

@@ -506,7 +506,7 @@ Partial Public Class DsProUTFFo
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub AddTrnClientBankRow(ByVal row As TrnClientBankRow)
+        Public Overloads Sub AddTrnClientBankRow(ByVal row As TrnClientBankRow)
             Me.Rows.Add(row)
         End Sub
         

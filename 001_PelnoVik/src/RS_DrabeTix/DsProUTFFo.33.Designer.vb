@@ -434,18 +434,6 @@ Partial Public Class DsProUTFFo
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_UTFGetInterSwitchEditingRowChanging As sp_UTFGetInterSwitchEditingRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_UTFGetInterSwitchEditingRowChanged As sp_UTFGetInterSwitchEditingRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_UTFGetInterSwitchEditingRowDeleting As sp_UTFGetInterSwitchEditingRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_UTFGetInterSwitchEditingRowDeleted As sp_UTFGetInterSwitchEditingRowChangeEventHandler
-        
     End Class
     
 End Class

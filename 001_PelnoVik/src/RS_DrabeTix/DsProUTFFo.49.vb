@@ -184,18 +184,6 @@ Partial Public Class DsProUTFFo
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetCommisionChargesRateRowChanging As sp_GetCommisionChargesRateRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetCommisionChargesRateRowChanged As sp_GetCommisionChargesRateRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetCommisionChargesRateRowDeleting As sp_GetCommisionChargesRateRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetCommisionChargesRateRowDeleted As sp_GetCommisionChargesRateRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub Addsp_GetCommisionChargesRateRow(ByVal row As sp_GetCommisionChargesRateRow)

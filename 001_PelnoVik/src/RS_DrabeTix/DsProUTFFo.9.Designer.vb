@@ -50,18 +50,6 @@ Partial Public Class DsProUTFFo
         
         Private columnPerfFeePayableAmt As Global.System.Data.DataColumn
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pGetCrCnSumbyValueDateRowChanging As pGetCrCnSumbyValueDateRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pGetCrCnSumbyValueDateRowChanged As pGetCrCnSumbyValueDateRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pGetCrCnSumbyValueDateRowDeleting As pGetCrCnSumbyValueDateRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pGetCrCnSumbyValueDateRowDeleted As pGetCrCnSumbyValueDateRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Sub InitClass()

@@ -20,7 +20,7 @@ Namespace RS_DrabeTix
         ''' </summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Friend Sub InitVars(ByVal initTable As Boolean)
+        Friend Overloads Sub InitVars(ByVal initTable As Boolean)
             ' The field is overwritten on every call, whatever initTable is. If the table has been
             ' removed from Tables, the lookup yields Nothing and the field is cleared rather than
             ' left pointing at a detached table. If a table is stored under this name but is not a
