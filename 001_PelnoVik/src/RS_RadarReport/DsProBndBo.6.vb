@@ -543,17 +543,9 @@ Partial Public Class DsProBndBo
             End Get
         End Property
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ECLDiminutionReportRowChanging As ECLDiminutionReportRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ECLDiminutionReportRowChanged As ECLDiminutionReportRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ECLDiminutionReportRowDeleting As ECLDiminutionReportRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ECLDiminutionReportRowDeleted As ECLDiminutionReportRowChangeEventHandler
         
     End Class
     

@@ -75,7 +75,7 @@ Namespace RS_RadarReport
         ''' The string is wrapped in a request message and the table is unwrapped from the response.
         ''' The string is passed through unchanged.
         ''' </summary>
-        Public Function GetCollateEmailByMailGroup(ByVal v_iMailGroup As String) As Global.PelnoVik.dsCALSAVOGeneral._RptMailListDataTable
+        Public Function GetCollateEmailByMailGroup(ByVal v_iMailGroup As String) As dsCALSAVOGeneral._RptMailListDataTable
             Dim inValue As PelnoVik.RS_RadarReport.GetCollateEmailByMailGroupRequest = New PelnoVik.RS_RadarReport.GetCollateEmailByMailGroupRequest()
             inValue.v_iMailGroup = v_iMailGroup
             ' The cast to the interface is what reaches the channel. The interface member is
@@ -114,7 +114,7 @@ Namespace RS_RadarReport
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetCollateEmailByMailGroup(ByVal result As System.IAsyncResult) As Global.PelnoVik.dsCALSAVOGeneral._RptMailListDataTable
+        Public Function EndGetCollateEmailByMailGroup(ByVal result As System.IAsyncResult) As dsCALSAVOGeneral._RptMailListDataTable
             ' The response message is unwrapped to the bare table so that callers of the Begin/End
             ' pair never handle the message type.
             Dim retVal As PelnoVik.RS_RadarReport.GetCollateEmailByMailGroupResponse = CType(Me,PelnoVik.RS_RadarReport.IRadarReportService).EndGetCollateEmailByMailGroup(result)

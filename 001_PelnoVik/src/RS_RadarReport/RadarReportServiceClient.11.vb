@@ -16,7 +16,7 @@ Namespace RS_RadarReport
         ''' completion delegate, with userState handed back unchanged, so a caller running several
         ''' updates at once can tell them apart.
         ''' </summary>
-        Public Sub UpdateCollateEmailAsync(ByVal v_sMailGroup As String, ByVal v_sDesc As String, ByVal v_sEmail As String, ByVal v_sOriginalMailGroup As String, ByVal v_sType As String, ByVal userState As Object)
+        Public Overloads Sub UpdateCollateEmailAsync(ByVal v_sMailGroup As String, ByVal v_sDesc As String, ByVal v_sEmail As String, ByVal v_sOriginalMailGroup As String, ByVal v_sType As String, ByVal userState As Object)
             ' The three delegates are built on first use and kept in fields, so later calls reuse
             ' them instead of allocating new ones.
             If (Me.onBeginUpdateCollateEmailDelegate Is Nothing) Then

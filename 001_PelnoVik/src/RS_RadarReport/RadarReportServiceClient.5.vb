@@ -261,7 +261,7 @@ Namespace RS_RadarReport
         ''' Both arguments go to the service unparsed. How v_sSelectTop affects the rows is decided
         ''' on the service side.
         ''' </summary>
-        Public Function GetRepWizardLookUp(ByVal qRepID As String, ByVal v_sSelectTop As String) As PelnoVik.dsCALSAVOGeneral.paaDORDAVIORepWizLookUpDataTable
+        Public Function GetRepWizardLookUp(ByVal qRepID As String, ByVal v_sSelectTop As String) As dsCALSAVOGeneral.paaDORDAVIORepWizLookUpDataTable
             Dim inValue As PelnoVik.RS_RadarReport.GetRepWizardLookUpRequest = New PelnoVik.RS_RadarReport.GetRepWizardLookUpRequest()
             inValue.qRepID = qRepID
             inValue.v_sSelectTop = v_sSelectTop
@@ -288,7 +288,7 @@ Namespace RS_RadarReport
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetRepWizardLookUp(ByVal result As System.IAsyncResult) As PelnoVik.dsCALSAVOGeneral.paaDORDAVIORepWizLookUpDataTable
+        Public Function EndGetRepWizardLookUp(ByVal result As System.IAsyncResult) As dsCALSAVOGeneral.paaDORDAVIORepWizLookUpDataTable
             ' End blocks until the lookup rows arrive and rethrows any fault from the call.
             Dim retVal As PelnoVik.RS_RadarReport.GetRepWizardLookUpResponse = CType(Me, PelnoVik.RS_RadarReport.IRadarReportService).EndGetRepWizardLookUp(result)
             Return retVal.GetRepWizardLookUpResult
@@ -301,7 +301,7 @@ Namespace RS_RadarReport
         End Function
         
         Private Function OnEndGetRepWizardLookUp(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.dsCALSAVOGeneral.paaDORDAVIORepWizLookUpDataTable = Me.EndGetRepWizardLookUp(result)
+            Dim retVal As dsCALSAVOGeneral.paaDORDAVIORepWizLookUpDataTable = Me.EndGetRepWizardLookUp(result)
             ' The lookup table becomes the single element of the results passed to
             ' GetRepWizardLookUpCompletedEventArgs.
             Return New Object() {retVal}
@@ -347,7 +347,7 @@ Namespace RS_RadarReport
         ''' The request has no fields set but is still sent, because the interface operation takes a
         ''' request object.
         ''' </summary>
-        Public Function GetReportWizardTree() As PelnoVik.dsClReportWizard._ReportWizardTreeDataTable
+        Public Function GetReportWizardTree() As dsClReportWizard._ReportWizardTreeDataTable
             Dim inValue As PelnoVik.RS_RadarReport.GetReportWizardTreeRequest = New PelnoVik.RS_RadarReport.GetReportWizardTreeRequest()
             Dim retVal As PelnoVik.RS_RadarReport.GetReportWizardTreeResponse = CType(Me, PelnoVik.RS_RadarReport.IRadarReportService).GetReportWizardTree(inValue)
             Return retVal.GetReportWizardTreeResult
@@ -370,7 +370,7 @@ Namespace RS_RadarReport
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetReportWizardTree(ByVal result As System.IAsyncResult) As PelnoVik.dsClReportWizard._ReportWizardTreeDataTable
+        Public Function EndGetReportWizardTree(ByVal result As System.IAsyncResult) As dsClReportWizard._ReportWizardTreeDataTable
             ' End blocks until the tree arrives and rethrows any fault from the call.
             Dim retVal As PelnoVik.RS_RadarReport.GetReportWizardTreeResponse = CType(Me, PelnoVik.RS_RadarReport.IRadarReportService).EndGetReportWizardTree(result)
             Return retVal.GetReportWizardTreeResult
@@ -382,7 +382,7 @@ Namespace RS_RadarReport
         End Function
         
         Private Function OnEndGetReportWizardTree(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.dsClReportWizard._ReportWizardTreeDataTable = Me.EndGetReportWizardTree(result)
+            Dim retVal As dsClReportWizard._ReportWizardTreeDataTable = Me.EndGetReportWizardTree(result)
             ' The tree table becomes the single element of the results passed to
             ' GetReportWizardTreeCompletedEventArgs.
             Return New Object() {retVal}
@@ -426,7 +426,7 @@ Namespace RS_RadarReport
         ''' This returns the same table type as GetReportWizardTree. Any narrowing by userId is done
         ''' by the service, not here.
         ''' </summary>
-        Public Function GetReportWizardTreeWithPermission(ByVal userId As String) As PelnoVik.dsClReportWizard._ReportWizardTreeDataTable
+        Public Function GetReportWizardTreeWithPermission(ByVal userId As String) As dsClReportWizard._ReportWizardTreeDataTable
             Dim inValue As PelnoVik.RS_RadarReport.GetReportWizardTreeWithPermissionRequest = New PelnoVik.RS_RadarReport.GetReportWizardTreeWithPermissionRequest()
             inValue.userId = userId
             Dim retVal As PelnoVik.RS_RadarReport.GetReportWizardTreeWithPermissionResponse = CType(Me, PelnoVik.RS_RadarReport.IRadarReportService).GetReportWizardTreeWithPermission(inValue)
@@ -451,7 +451,7 @@ Namespace RS_RadarReport
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetReportWizardTreeWithPermission(ByVal result As System.IAsyncResult) As PelnoVik.dsClReportWizard._ReportWizardTreeDataTable
+        Public Function EndGetReportWizardTreeWithPermission(ByVal result As System.IAsyncResult) As dsClReportWizard._ReportWizardTreeDataTable
             ' End blocks until the filtered tree arrives and rethrows any fault from the call.
             Dim retVal As PelnoVik.RS_RadarReport.GetReportWizardTreeWithPermissionResponse = CType(Me, PelnoVik.RS_RadarReport.IRadarReportService).EndGetReportWizardTreeWithPermission(result)
             Return retVal.GetReportWizardTreeWithPermissionResult
@@ -465,7 +465,7 @@ Namespace RS_RadarReport
         End Function
         
         Private Function OnEndGetReportWizardTreeWithPermission(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.dsClReportWizard._ReportWizardTreeDataTable = Me.EndGetReportWizardTreeWithPermission(result)
+            Dim retVal As dsClReportWizard._ReportWizardTreeDataTable = Me.EndGetReportWizardTreeWithPermission(result)
             ' The filtered tree is the single element of the results passed to the completed
             ' event's arguments.
             Return New Object() {retVal}

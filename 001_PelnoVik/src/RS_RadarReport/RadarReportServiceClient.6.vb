@@ -269,7 +269,7 @@ Namespace RS_RadarReport
         ''' Global roots the lookup at the top namespace, so dsCALSAVOGeneral is not searched for under
         ''' PelnoVik.RS_RadarReport. The request has no fields to set, so an empty request is sent.
         ''' </summary>
-        Public Function GetUnGroupedReport() As Global.dsCALSAVOGeneral.paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable
+        Public Function GetUnGroupedReport() As dsCALSAVOGeneral.paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable
             Dim inValue As PelnoVik.RS_RadarReport.GetUnGroupedReportRequest = New PelnoVik.RS_RadarReport.GetUnGroupedReportRequest()
             Return CType(Me,PelnoVik.RS_RadarReport.IRadarReportService).GetUnGroupedReport(inValue).GetUnGroupedReportResult
         End Function
@@ -291,7 +291,7 @@ Namespace RS_RadarReport
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetUnGroupedReport(result As System.IAsyncResult) As Global.dsCALSAVOGeneral.paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable
+        Public Function EndGetUnGroupedReport(result As System.IAsyncResult) As dsCALSAVOGeneral.paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable
             Return CType(Me,PelnoVik.RS_RadarReport.IRadarReportService).EndGetUnGroupedReport(result).GetUnGroupedReportResult
         End Function
         
@@ -306,7 +306,7 @@ Namespace RS_RadarReport
         ''' The typed table goes in at index 0 of the results array.
         ''' </summary>
         Private Function OnEndGetUnGroupedReport(result As System.IAsyncResult) As Object()
-            Dim retVal As Global.dsCALSAVOGeneral.paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable = Me.EndGetUnGroupedReport(result)
+            Dim retVal As dsCALSAVOGeneral.paaDORDAVIORepWizCALSAVOSelectUngroupReportIDDataTable = Me.EndGetUnGroupedReport(result)
             Return New Object() {retVal}
         End Function
         

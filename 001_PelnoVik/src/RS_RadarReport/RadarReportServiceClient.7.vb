@@ -22,7 +22,7 @@ Namespace RS_RadarReport
             Return MyBase.Channel.GetReportType(request)
         End Function
         
-        Function GetReportType(ByVal v_sRptType As String) As PelnoVik.dsCALSAVOGeneral.paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable
+        Function GetReportType(ByVal v_sRptType As String) As dsCALSAVOGeneral.paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable
             Dim inValue As PelnoVik.RS_RadarReport.GetReportTypeRequest = New PelnoVik.RS_RadarReport.GetReportTypeRequest()
             inValue.v_sRptType = v_sRptType
             ' Casting to the interface routes the call through the explicit implementation, which
@@ -59,7 +59,7 @@ Namespace RS_RadarReport
         ''' unwraps the response to the table.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Function EndGetReportType(ByVal result As System.IAsyncResult) As PelnoVik.dsCALSAVOGeneral.paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable
+        Function EndGetReportType(ByVal result As System.IAsyncResult) As dsCALSAVOGeneral.paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable
             Dim retVal As PelnoVik.RS_RadarReport.GetReportTypeResponse = CType(Me,PelnoVik.RS_RadarReport.IRadarReportService).EndGetReportType(result)
             Return retVal.GetReportTypeResult
         End Function
@@ -78,7 +78,7 @@ Namespace RS_RadarReport
         ''' index 0.
         ''' </summary>
         Private Function OnEndGetReportType(ByVal result As System.IAsyncResult) As Object()
-            Dim results As PelnoVik.dsCALSAVOGeneral.paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable = Me.EndGetReportType(result)
+            Dim results As dsCALSAVOGeneral.paaDORDAVIORptTypeSelectByAssociateByRptTypeDataTable = Me.EndGetReportType(result)
             Return New Object() {results}
         End Function
         
@@ -426,7 +426,7 @@ Namespace RS_RadarReport
         ''' <summary>
         ''' Returns the table from the response exactly as received.
         ''' </summary>
-        Function GetReportTemplateByName(ByVal v_sRptName As String) As PelnoVik.dsCALSAVOGeneral.aaDORDAVIORptWizardTemplateSaveDataTable
+        Function GetReportTemplateByName(ByVal v_sRptName As String) As dsCALSAVOGeneral.aaDORDAVIORptWizardTemplateSaveDataTable
             Dim inValue As PelnoVik.RS_RadarReport.GetReportTemplateByNameRequest = New PelnoVik.RS_RadarReport.GetReportTemplateByNameRequest()
             inValue.v_sRptName = v_sRptName
             Dim retVal As PelnoVik.RS_RadarReport.GetReportTemplateByNameResponse = CType(Me,PelnoVik.RS_RadarReport.IRadarReportService).GetReportTemplateByName(inValue)
@@ -451,7 +451,7 @@ Namespace RS_RadarReport
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Function EndGetReportTemplateByName(ByVal result As System.IAsyncResult) As PelnoVik.dsCALSAVOGeneral.aaDORDAVIORptWizardTemplateSaveDataTable
+        Function EndGetReportTemplateByName(ByVal result As System.IAsyncResult) As dsCALSAVOGeneral.aaDORDAVIORptWizardTemplateSaveDataTable
             Dim retVal As PelnoVik.RS_RadarReport.GetReportTemplateByNameResponse = CType(Me,PelnoVik.RS_RadarReport.IRadarReportService).EndGetReportTemplateByName(result)
             Return retVal.GetReportTemplateByNameResult
         End Function
@@ -469,7 +469,7 @@ Namespace RS_RadarReport
         ''' The table must stay at index 0, because the completed event args read it from Results.
         ''' </summary>
         Private Function OnEndGetReportTemplateByName(ByVal result As System.IAsyncResult) As Object()
-            Dim results As PelnoVik.dsCALSAVOGeneral.aaDORDAVIORptWizardTemplateSaveDataTable = Me.EndGetReportTemplateByName(result)
+            Dim results As dsCALSAVOGeneral.aaDORDAVIORptWizardTemplateSaveDataTable = Me.EndGetReportTemplateByName(result)
             Return New Object() {results}
         End Function
         

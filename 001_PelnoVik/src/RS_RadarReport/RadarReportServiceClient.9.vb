@@ -4,7 +4,7 @@ Namespace RS_RadarReport
         Inherits System.ServiceModel.ClientBase(Of PelnoVik.RS_RadarReport.IRadarReportService)
         Implements PelnoVik.RS_RadarReport.IRadarReportService
         
-        Public Sub SaveProcSettingAsync(ByVal v_sProcName As String, ByVal v_sType As String, ByVal v_sExternalLink As String, ByVal v_sParam As String, ByVal v_sAutoValue As String, ByVal v_sPath As String, ByVal v_sTemplate As String, ByVal v_sFileFormat As String, ByVal v_sDefValue As String, ByVal v_sCaption As String, ByVal userState As Object)
+        Public Overloads Sub SaveProcSettingAsync(ByVal v_sProcName As String, ByVal v_sType As String, ByVal v_sExternalLink As String, ByVal v_sParam As String, ByVal v_sAutoValue As String, ByVal v_sPath As String, ByVal v_sTemplate As String, ByVal v_sFileFormat As String, ByVal v_sDefValue As String, ByVal v_sCaption As String, ByVal userState As Object)
             ' The three delegates are created on first use and reused for every later call on this
             ' client. Racing first calls may each assign one, which does no harm because every
             ' assignment points at the same method.

@@ -135,17 +135,9 @@ Namespace RS_RadarReport
                 End Get
             End Property
 
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event aaDORDAVIOSqlEnqCalsavoRowChanging As aaDORDAVIOSqlEnqCalsavoRowChangeEventHandler
 
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event aaDORDAVIOSqlEnqCalsavoRowChanged As aaDORDAVIOSqlEnqCalsavoRowChangeEventHandler
 
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event aaDORDAVIOSqlEnqCalsavoRowDeleting As aaDORDAVIOSqlEnqCalsavoRowChangeEventHandler
 
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event aaDORDAVIOSqlEnqCalsavoRowDeleted As aaDORDAVIOSqlEnqCalsavoRowChangeEventHandler
 
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

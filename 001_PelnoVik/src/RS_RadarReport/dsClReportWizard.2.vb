@@ -11,17 +11,9 @@ Namespace RS_RadarReport
         Partial Public Class _ReportWizardTreeDataTable
             Inherits Global.System.Data.TypedTableBase(Of _ReportWizardTreeRow)
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event _ReportWizardTreeRowChanging As _ReportWizardTreeRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event _ReportWizardTreeRowChanged As _ReportWizardTreeRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event _ReportWizardTreeRowDeleting As _ReportWizardTreeRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event _ReportWizardTreeRowDeleted As _ReportWizardTreeRowChangeEventHandler
             
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -5,11 +5,7 @@ Partial Public Class dsClReportWizard
     Partial Public Class aaDORDAVIORptAttributeCalsavoDataTable
         Inherits Global.System.Data.TypedTableBase(Of aaDORDAVIORptAttributeCalsavoRow)
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDORDAVIORptAttributeCalsavoRowDeleting As aaDORDAVIORptAttributeCalsavoRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDORDAVIORptAttributeCalsavoRowDeleted As aaDORDAVIORptAttributeCalsavoRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
