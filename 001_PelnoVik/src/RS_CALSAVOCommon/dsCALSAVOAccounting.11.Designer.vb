@@ -207,44 +207,6 @@ Partial Public Class dsCALSAVOAccounting
     Partial Public Class spRptDEWithDistDataTable
         Inherits Global.System.Data.TypedTableBase(Of spRptDEWithDistRow)
         
-        Private columnqValDate As Global.System.Data.DataColumn
-        
-        Private columnqFundCode As Global.System.Data.DataColumn
-        
-        Private columnDE As Global.System.Data.DataColumn
-        
-        Private columnUDI As Global.System.Data.DataColumn
-        
-        Private columnYTDDE As Global.System.Data.DataColumn
-        
-        Private columnFee As Global.System.Data.DataColumn
-        
-        Private columnJournalFee As Global.System.Data.DataColumn
-        
-        Private columnDistAmt As Global.System.Data.DataColumn
-        
-        Private columnFundPrefix As Global.System.Data.DataColumn
-        
-        Private columnFundDesc As Global.System.Data.DataColumn
-        
-        Private columnTotalUnits As Global.System.Data.DataColumn
-        
-        Private columnUnitsCreated As Global.System.Data.DataColumn
-        
-        Private columnUnitsRedeem As Global.System.Data.DataColumn
-        
-        Private columnUnitsReinvest As Global.System.Data.DataColumn
-        
-        Private columnUnitsBonus As Global.System.Data.DataColumn
-        
-        Private columnMngFee As Global.System.Data.DataColumn
-        
-        Private columnTrusteeFee As Global.System.Data.DataColumn
-        
-        Private columnExDistFeeAdj As Global.System.Data.DataColumn
-        
-        Private columnRFee As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()

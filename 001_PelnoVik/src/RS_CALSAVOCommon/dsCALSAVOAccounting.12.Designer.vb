@@ -8,32 +8,6 @@ Partial Public Class dsCALSAVOAccounting
     Partial Public Class fn_GetTrnAccGLCodeDataTable
         Inherits Global.System.Data.TypedTableBase(Of fn_GetTrnAccGLCodeRow)
         
-        Private columnqAssestAccType As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranSCControl As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranSCNetProceed As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranProceed As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranCapital As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranTI As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranGain As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranAmortAccre As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranPreAcq As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranExpenses As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranFXGnL As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranDbCust As Global.System.Data.DataColumn
-        
-        Private columnAcc_TranCrCust As Global.System.Data.DataColumn
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Event fn_GetTrnAccGLCodeRowDeleting As fn_GetTrnAccGLCodeRowChangeEventHandler
         
