@@ -149,6 +149,30 @@ Namespace RS_CALSAVOCash
          System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
         Function UpdateBankAcc(ByVal request As UpdateBankAccRequest) As UpdateBankAccResponse
         
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ISDFAccountingService/UpdateBankAccNo", ReplyAction:="http://tempuri.org/ISDFAccountingService/UpdateBankAccNoResponse"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(ServiceFault), Action:="http://tempuri.org/ISDFAccountingService/UpdateBankAccNoServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/FendarenSvc"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function UpdateBankAccNo(ByVal request As UpdateBankAccNoRequest) As UpdateBankAccNoResponse
+        
+        ''' <summary>
+        ''' The operation name is used exactly as written. Its action strings must keep the same
+        ''' letter case as the method name.
+        ''' </summary>
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ISDFAccountingService/GetaaDORDAVIOBankAccCALSAVO", ReplyAction:="http://tempuri.org/ISDFAccountingService/GetaaDORDAVIOBankAccCALSAVOResponse"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(ServiceFault), Action:="http://tempuri.org/ISDFAccountingService/GetaaDORDAVIOBankAccCALSAVOServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/FendarenSvc"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function GetaaDORDAVIOBankAccCALSAVO(ByVal request As GetaaDORDAVIOBankAccCALSAVORequest) As GetaaDORDAVIOBankAccCALSAVOResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ISDFAccountingService/GetBankAccByPK", ReplyAction:="http://tempuri.org/ISDFAccountingService/GetBankAccByPKResponse"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(ServiceFault), Action:="http://tempuri.org/ISDFAccountingService/GetBankAccByPKServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/FendarenSvc"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function GetBankAccByPK(ByVal request As GetBankAccByPKRequest) As GetBankAccByPKResponse
+        
+        <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/ISDFAccountingService/GetDataByBankAccNo", ReplyAction:="http://tempuri.org/ISDFAccountingService/GetDataByBankAccNoResponse"),  _
+         System.ServiceModel.FaultContractAttribute(GetType(ServiceFault), Action:="http://tempuri.org/ISDFAccountingService/GetDataByBankAccNoServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/FendarenSvc"),  _
+         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+        Function GetDataByBankAccNo(ByVal request As GetDataByBankAccNoRequest) As GetDataByBankAccNoResponse
+        
         ''' <summary>
         ''' The fee accrual operations from here on each use their own request type; parameters
         ''' cannot be shared between them at compile time.
