@@ -13,17 +13,9 @@ Partial Public Class DsProBndBo
     Partial Public Class spUpdInvTypeCalcDataTable
         Inherits TypedTableBase(Of spUpdInvTypeCalcRow)
         
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spUpdInvTypeCalcRowChanging As spUpdInvTypeCalcRowChangeEventHandler
         
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spUpdInvTypeCalcRowChanged As spUpdInvTypeCalcRowChangeEventHandler
         
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spUpdInvTypeCalcRowDeleting As spUpdInvTypeCalcRowChangeEventHandler
         
-        <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spUpdInvTypeCalcRowDeleted As spUpdInvTypeCalcRowChangeEventHandler
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

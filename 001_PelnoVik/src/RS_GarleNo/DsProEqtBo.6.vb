@@ -207,17 +207,9 @@ Namespace RS_GarleNo
                 End Get
             End Property
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvaaEqtBonusFreezeUnitTrnViewRowChanging As pvaaEqtBonusFreezeUnitTrnViewRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvaaEqtBonusFreezeUnitTrnViewRowChanged As pvaaEqtBonusFreezeUnitTrnViewRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvaaEqtBonusFreezeUnitTrnViewRowDeleting As pvaaEqtBonusFreezeUnitTrnViewRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvaaEqtBonusFreezeUnitTrnViewRowDeleted As pvaaEqtBonusFreezeUnitTrnViewRowChangeEventHandler
             
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

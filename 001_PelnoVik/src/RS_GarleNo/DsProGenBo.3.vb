@@ -14,17 +14,9 @@ Namespace RS_GarleNo
         Partial Public Class LorvoVexAttributionWrkDataTable
             Inherits Global.System.Data.TypedTableBase(Of LorvoVexAttributionWrkRow)
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event LorvoVexAttributionWrkRowChanging As LorvoVexAttributionWrkRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event LorvoVexAttributionWrkRowChanged As LorvoVexAttributionWrkRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event LorvoVexAttributionWrkRowDeleting As LorvoVexAttributionWrkRowChangeEventHandler
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event LorvoVexAttributionWrkRowDeleted As LorvoVexAttributionWrkRowChangeEventHandler
             
             ''' <summary>
             ''' Each column accessor returns the cached field instead of looking the column up by

@@ -8,14 +8,8 @@ Partial Public Class DsProGenBo
     Partial Public Class pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCDataTable
         Inherits Global.System.Data.TypedTableBase(Of pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRow)
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowChanged As pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowDeleting As pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowDeleted As pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

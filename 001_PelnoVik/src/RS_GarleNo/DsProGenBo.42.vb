@@ -12,14 +12,7 @@ Namespace RS_GarleNo
         Partial Public Class pvLorvoVexPositionMstHstGetCashHoldingSelectDataTable
             Inherits TypedTableBase(Of pvLorvoVexPositionMstHstGetCashHoldingSelectRow)
             
-            ''' <summary>
-            ''' Declared with the same handler type as the Deleted event.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowDeleting As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetCashHoldingSelectRowDeleted As pvLorvoVexPositionMstHstGetCashHoldingSelectRowChangeEventHandler
             
             ''' <summary>
             ''' Adds a row the caller has already filled. Rows.Add throws if the row is Nothing or

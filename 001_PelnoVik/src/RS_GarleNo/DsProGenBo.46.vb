@@ -14,8 +14,6 @@ Namespace RS_GarleNo
         Partial Public Class pvLorvoVexPositionMstHstSelectCurrentFWDHoldingByStockDataTable
             Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionMstHstSelectCurrentFWDHoldingByStockRow)
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstSelectCurrentFWDHoldingByStockRowDeleting As pvLorvoVexPositionMstHstSelectCurrentFWDHoldingByStockRowChangeEventHandler
             
             ''' <summary>
             ''' By the time this fires the row is in the Deleted state, and reading its current

@@ -9,25 +9,9 @@ Partial Public Class DsProGenBo
 Partial Public Class pvLorvoVexPositionTrnGetFWDTrnListDataTable
     Inherits Global.System.Data.TypedTableBase(Of pvLorvoVexPositionTrnGetFWDTrnListRow)
     
-    ''' <summary>
-    ''' All four row events share one handler type, so one handler method can be attached to any of
-    ''' them.
-    ''' </summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Event pvLorvoVexPositionTrnGetFWDTrnListRowChanging As pvLorvoVexPositionTrnGetFWDTrnListRowChangeEventHandler
     
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Event pvLorvoVexPositionTrnGetFWDTrnListRowChanged As pvLorvoVexPositionTrnGetFWDTrnListRowChangeEventHandler
     
-    ''' <summary>
-    ''' Deleting and Deleted carry the same handler type as the change events. A handler can check
-    ''' the event's row and action to tell a delete from an edit.
-    ''' </summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Event pvLorvoVexPositionTrnGetFWDTrnListRowDeleting As pvLorvoVexPositionTrnGetFWDTrnListRowChangeEventHandler
     
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Event pvLorvoVexPositionTrnGetFWDTrnListRowDeleted As pvLorvoVexPositionTrnGetFWDTrnListRowChangeEventHandler
     
     ''' <summary>
     ''' Returns the column object itself, not a value. Use it with a row's indexer, IsNull checks or
