@@ -72,7 +72,7 @@ Namespace RS_CALSAVOGeneral
         ''' original values and any deleted rows. The row states the caller leaves before this call
         ''' are therefore the ones that reach the service, and AcceptChanges beforehand clears them.
         ''' </summary>
-        Public Sub Update_RptWidget(ByVal v_DT As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._RptWidgetDataTable)
+        Public Sub Update_RptWidget(ByVal v_DT As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._RptWidgetDataTable)
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.Update_RptWidgetRequest = New PelnoVik.RS_CALSAVOGeneral.Update_RptWidgetRequest()
             inValue.v_DT = v_DT
             ' retVal is never read because the response carries no data. The call is still kept,
@@ -89,7 +89,7 @@ Namespace RS_CALSAVOGeneral
         ''' The result is returned exactly as the service sent it, and a Nothing result reaches the
         ''' caller unchanged.
         ''' </summary>
-        Public Function Get_RptWidgetByUserID(ByVal v_UserID As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._RptWidgetDataTable
+        Public Function Get_RptWidgetByUserID(ByVal v_UserID As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._RptWidgetDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.Get_RptWidgetByUserIDRequest = New PelnoVik.RS_CALSAVOGeneral.Get_RptWidgetByUserIDRequest()
             inValue.v_UserID = v_UserID
             ' Calling through the interface cast runs the interface member above, so anything
@@ -107,7 +107,7 @@ Namespace RS_CALSAVOGeneral
         ''' Returns the same table type as GetEmailSettingbyID. The two differ only in the key they
         ''' send.
         ''' </summary>
-        Public Function GetEmailSetting(ByVal sEmailID As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._EmailSettingDataTable
+        Public Function GetEmailSetting(ByVal sEmailID As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._EmailSettingDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetEmailSettingRequest = New PelnoVik.RS_CALSAVOGeneral.GetEmailSettingRequest()
             inValue.sEmailID = sEmailID
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetEmailSettingResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetEmailSetting(inValue)
@@ -123,7 +123,7 @@ Namespace RS_CALSAVOGeneral
         ''' The table is sent as a diffgram, as in Update_RptWidget, so the row states left by the
         ''' caller matter.
         ''' </summary>
-        Public Sub Update_RptWidgetUser(ByVal v_DT As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._RptWidgetUserDataTable)
+        Public Sub Update_RptWidgetUser(ByVal v_DT As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._RptWidgetUserDataTable)
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.Update_RptWidgetUserRequest = New PelnoVik.RS_CALSAVOGeneral.Update_RptWidgetUserRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.Update_RptWidgetUserResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).Update_RptWidgetUser(inValue)
@@ -138,7 +138,7 @@ Namespace RS_CALSAVOGeneral
         ''' Returns _RptWidgetUserDataTable, the type Update_RptWidgetUser accepts, so a read result
         ''' can be edited and sent back.
         ''' </summary>
-        Public Function Get_RptWidgetUserByUserID(ByVal v_UserID As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._RptWidgetUserDataTable
+        Public Function Get_RptWidgetUserByUserID(ByVal v_UserID As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._RptWidgetUserDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.Get_RptWidgetUserByUserIDRequest = New PelnoVik.RS_CALSAVOGeneral.Get_RptWidgetUserByUserIDRequest()
             inValue.v_UserID = v_UserID
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.Get_RptWidgetUserByUserIDResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).Get_RptWidgetUserByUserID(inValue)
@@ -154,7 +154,7 @@ Namespace RS_CALSAVOGeneral
         ''' Sends an empty request. GetGroupValidationByFieldName returns the same table type
         ''' narrowed to one field name.
         ''' </summary>
-        Public Function GetGroupValidation() As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOGrpValidationCalsavoDataTable
+        Public Function GetGroupValidation() As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOGrpValidationCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetGroupValidationRequest = New PelnoVik.RS_CALSAVOGeneral.GetGroupValidationRequest()
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetGroupValidationResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetGroupValidation(inValue)
             Return retVal.GetGroupValidationResult
@@ -168,7 +168,7 @@ Namespace RS_CALSAVOGeneral
         ''' <summary>
         ''' Same table type as GetGroupValidation, filtered by v_sFieldName.
         ''' </summary>
-        Public Function GetGroupValidationByFieldName(ByVal v_sFieldName As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOGrpValidationCalsavoDataTable
+        Public Function GetGroupValidationByFieldName(ByVal v_sFieldName As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOGrpValidationCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetGroupValidationByFieldNameRequest = New PelnoVik.RS_CALSAVOGeneral.GetGroupValidationByFieldNameRequest()
             inValue.v_sFieldName = v_sFieldName
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetGroupValidationByFieldNameResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetGroupValidationByFieldName(inValue)
@@ -184,7 +184,7 @@ Namespace RS_CALSAVOGeneral
         ''' Sends an empty request. GetaaDORDAVIOManagerCalsavoByIntExt returns the same table type narrowed
         ''' by one Integer.
         ''' </summary>
-        Public Function GetaaDORDAVIOManagerCalsavo() As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngCalsavoDataTable
+        Public Function GetaaDORDAVIOManagerCalsavo() As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOManagerCalsavoRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOManagerCalsavoRequest()
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOManagerCalsavoResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetaaDORDAVIOManagerCalsavo(inValue)
             Return retVal.GetaaDORDAVIOManagerCalsavoResult
@@ -198,7 +198,7 @@ Namespace RS_CALSAVOGeneral
         ''' <summary>
         ''' v_iIntExt is sent as given, and nothing here checks its range.
         ''' </summary>
-        Public Function GetaaDORDAVIOManagerCalsavoByIntExt(ByVal v_iIntExt As Integer) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngCalsavoDataTable
+        Public Function GetaaDORDAVIOManagerCalsavoByIntExt(ByVal v_iIntExt As Integer) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOManagerCalsavoByIntExtRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOManagerCalsavoByIntExtRequest()
             inValue.v_iIntExt = v_iIntExt
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOManagerCalsavoByIntExtResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetaaDORDAVIOManagerCalsavoByIntExt(inValue)
@@ -214,7 +214,7 @@ Namespace RS_CALSAVOGeneral
         ''' Sends an empty request. The three methods that follow return the same table type
         ''' narrowed by stock code, by code, or by both.
         ''' </summary>
-        Public Function GetaaDORDAVIOMngExtMapCashCPPdf() As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable
+        Public Function GetaaDORDAVIOMngExtMapCashCPPdf() As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfRequest()
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetaaDORDAVIOMngExtMapCashCPPdf(inValue)
             Return retVal.GetaaDORDAVIOMngExtMapCashCPPdfResult
@@ -225,7 +225,7 @@ Namespace RS_CALSAVOGeneral
             Return MyBase.Channel.GetaaDORDAVIOMngExtMapCashCPPdfByStockCode(request)
         End Function
         
-        Public Function GetaaDORDAVIOMngExtMapCashCPPdfByStockCode(ByVal v_sStockCode As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable
+        Public Function GetaaDORDAVIOMngExtMapCashCPPdfByStockCode(ByVal v_sStockCode As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfByStockCodeRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfByStockCodeRequest()
             inValue.v_sStockCode = v_sStockCode
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfByStockCodeResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetaaDORDAVIOMngExtMapCashCPPdfByStockCode(inValue)
@@ -237,7 +237,7 @@ Namespace RS_CALSAVOGeneral
             Return MyBase.Channel.GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCode(request)
         End Function
         
-        Public Function GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCode(ByVal v_sExtMgrCPCode As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable
+        Public Function GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCode(ByVal v_sExtMgrCPCode As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCodeRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCodeRequest()
             inValue.v_sExtMgrCPCode = v_sExtMgrCPCode
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCodeResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCode(inValue)
@@ -253,7 +253,7 @@ Namespace RS_CALSAVOGeneral
         ''' Both arguments are Strings, so swapping them compiles and queries the wrong pair. The
         ''' stock code must come first.
         ''' </summary>
-        Public Function GetaaDORDAVIOMngExtMapCashCPPdfByStockCodeExtMgrCPCode(ByVal v_sStockCode As String, ByVal v_sExtMgrCPCode As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable
+        Public Function GetaaDORDAVIOMngExtMapCashCPPdfByStockCodeExtMgrCPCode(ByVal v_sStockCode As String, ByVal v_sExtMgrCPCode As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfByStockCodeExtMgrCPCodeRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOMngExtMapCashCPPdfByStockCodeExtMgrCPCodeRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_sExtMgrCPCode = v_sExtMgrCPCode
@@ -270,7 +270,7 @@ Namespace RS_CALSAVOGeneral
         ''' The table is sent as a diffgram, so row states, original values and deleted rows reach
         ''' the service.
         ''' </summary>
-        Public Sub Update_aaDORDAVIOMngExtMapCashCPPdf(ByVal v_DT As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable)
+        Public Sub Update_aaDORDAVIOMngExtMapCashCPPdf(ByVal v_DT As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable)
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.Update_aaDORDAVIOMngExtMapCashCPPdfRequest = New PelnoVik.RS_CALSAVOGeneral.Update_aaDORDAVIOMngExtMapCashCPPdfRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.Update_aaDORDAVIOMngExtMapCashCPPdfResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).Update_aaDORDAVIOMngExtMapCashCPPdf(inValue)
@@ -305,7 +305,7 @@ Namespace RS_CALSAVOGeneral
         ''' Takes a dsClReportWizard table, not a dsCALSAVOGeneral one. The report attribute reads below
         ''' return this same type, so their results can be edited and passed back here.
         ''' </summary>
-        Public Sub UpdateRptAttributeCalsavo(ByVal DT As PelnoVik.RS_CALSAVOGeneral.dsClReportWizard.aaDORDAVIORptAttributeCalsavoDataTable)
+        Public Sub UpdateRptAttributeCalsavo(ByVal DT As PelnoVik.RS_RadarReport.dsClReportWizard.aaDORDAVIORptAttributeCalsavoDataTable)
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.UpdateRptAttributeCalsavoRequest = New PelnoVik.RS_CALSAVOGeneral.UpdateRptAttributeCalsavoRequest()
             inValue.DT = DT
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.UpdateRptAttributeCalsavoResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).UpdateRptAttributeCalsavo(inValue)
@@ -320,7 +320,7 @@ Namespace RS_CALSAVOGeneral
         ''' GetStockRptAttributeByAttribute takes the same argument and returns the same type. Only
         ''' the choice of method decides which query runs.
         ''' </summary>
-        Public Function GetFundRptAttributeByAttribute(ByVal v_strAttribute As String) As PelnoVik.RS_CALSAVOGeneral.dsClReportWizard.aaDORDAVIORptAttributeCalsavoDataTable
+        Public Function GetFundRptAttributeByAttribute(ByVal v_strAttribute As String) As PelnoVik.RS_RadarReport.dsClReportWizard.aaDORDAVIORptAttributeCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetFundRptAttributeByAttributeRequest = New PelnoVik.RS_CALSAVOGeneral.GetFundRptAttributeByAttributeRequest()
             inValue.v_strAttribute = v_strAttribute
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetFundRptAttributeByAttributeResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetFundRptAttributeByAttribute(inValue)
@@ -336,7 +336,7 @@ Namespace RS_CALSAVOGeneral
         ''' Same signature and result type as GetFundRptAttributeByAttribute; the two differ only in
         ''' the operation called.
         ''' </summary>
-        Public Function GetStockRptAttributeByAttribute(ByVal v_strAttribute As String) As PelnoVik.RS_CALSAVOGeneral.dsClReportWizard.aaDORDAVIORptAttributeCalsavoDataTable
+        Public Function GetStockRptAttributeByAttribute(ByVal v_strAttribute As String) As PelnoVik.RS_RadarReport.dsClReportWizard.aaDORDAVIORptAttributeCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetStockRptAttributeByAttributeRequest = New PelnoVik.RS_CALSAVOGeneral.GetStockRptAttributeByAttributeRequest()
             inValue.v_strAttribute = v_strAttribute
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetStockRptAttributeByAttributeResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetStockRptAttributeByAttribute(inValue)
@@ -352,7 +352,7 @@ Namespace RS_CALSAVOGeneral
         ''' Returns the same table type as the other report attribute reads, narrowed here by stock
         ''' code.
         ''' </summary>
-        Public Function GetReportAttributeByStockCode(ByVal v_strStockCode As String) As PelnoVik.RS_CALSAVOGeneral.dsClReportWizard.aaDORDAVIORptAttributeCalsavoDataTable
+        Public Function GetReportAttributeByStockCode(ByVal v_strStockCode As String) As PelnoVik.RS_RadarReport.dsClReportWizard.aaDORDAVIORptAttributeCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetReportAttributeByStockCodeRequest = New PelnoVik.RS_CALSAVOGeneral.GetReportAttributeByStockCodeRequest()
             inValue.v_strStockCode = v_strStockCode
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetReportAttributeByStockCodeResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetReportAttributeByStockCode(inValue)
@@ -368,7 +368,7 @@ Namespace RS_CALSAVOGeneral
         ''' The group comes first and the attribute second. Both are Strings, so a swap goes
         ''' unnoticed at compile time.
         ''' </summary>
-        Public Function GetReportAttributeByRptAttGrpNAttribute(ByVal v_strRptAttGrp As String, ByVal v_strAttribute As String) As PelnoVik.RS_CALSAVOGeneral.dsClReportWizard.aaDORDAVIORptAttributeCalsavoDataTable
+        Public Function GetReportAttributeByRptAttGrpNAttribute(ByVal v_strRptAttGrp As String, ByVal v_strAttribute As String) As PelnoVik.RS_RadarReport.dsClReportWizard.aaDORDAVIORptAttributeCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetReportAttributeByRptAttGrpNAttributeRequest = New PelnoVik.RS_CALSAVOGeneral.GetReportAttributeByRptAttGrpNAttributeRequest()
             inValue.v_strRptAttGrp = v_strRptAttGrp
             inValue.v_strAttribute = v_strAttribute
@@ -403,7 +403,7 @@ Namespace RS_CALSAVOGeneral
         ''' <summary>
         ''' The table is sent as a diffgram; GetBudget and Get_BudgetDataByID return this same type.
         ''' </summary>
-        Public Sub Update_Budget(ByVal v_DT As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._BudgetDataTable)
+        Public Sub Update_Budget(ByVal v_DT As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._BudgetDataTable)
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.Update_BudgetRequest = New PelnoVik.RS_CALSAVOGeneral.Update_BudgetRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.Update_BudgetResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).Update_Budget(inValue)
@@ -418,7 +418,7 @@ Namespace RS_CALSAVOGeneral
         ''' Takes five String keys in a fixed order, including the year as text. A swapped pair
         ''' compiles and sends the wrong keys.
         ''' </summary>
-        Public Function Get_BudgetDataByID(ByVal v_qBudgetCode As String, ByVal v_Year As String, ByVal v_GroupTitle As String, ByVal v_Currency As String, ByVal v_qAssetClass As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._BudgetDataTable
+        Public Function Get_BudgetDataByID(ByVal v_qBudgetCode As String, ByVal v_Year As String, ByVal v_GroupTitle As String, ByVal v_Currency As String, ByVal v_qAssetClass As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._BudgetDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.Get_BudgetDataByIDRequest = New PelnoVik.RS_CALSAVOGeneral.Get_BudgetDataByIDRequest()
             inValue.v_qBudgetCode = v_qBudgetCode
             inValue.v_Year = v_Year
@@ -438,7 +438,7 @@ Namespace RS_CALSAVOGeneral
         ''' Takes three String keys in the order stock code, product type, counterparty code.
         ''' Swapping any two compiles without warning.
         ''' </summary>
-        Public Function GetDataByStockcodeProductTypeCPcode(ByVal qStockCode As String, ByVal qProductType As String, ByVal qCPCode As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.FoDORDAVIOQuotationTrnDataTable
+        Public Function GetDataByStockcodeProductTypeCPcode(ByVal qStockCode As String, ByVal qProductType As String, ByVal qCPCode As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.FoDORDAVIOQuotationTrnDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetDataByStockcodeProductTypeCPcodeRequest = New PelnoVik.RS_CALSAVOGeneral.GetDataByStockcodeProductTypeCPcodeRequest()
             inValue.qStockCode = qStockCode
             inValue.qProductType = qProductType
@@ -452,7 +452,7 @@ Namespace RS_CALSAVOGeneral
             Return MyBase.Channel.GetDataByqQuotationID(request)
         End Function
         
-        Public Function GetDataByqQuotationID(ByVal qQuotationID As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.FoDORDAVIOQuotationTrnDataTable
+        Public Function GetDataByqQuotationID(ByVal qQuotationID As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.FoDORDAVIOQuotationTrnDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetDataByqQuotationIDRequest = New PelnoVik.RS_CALSAVOGeneral.GetDataByqQuotationIDRequest()
             inValue.qQuotationID = qQuotationID
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetDataByqQuotationIDResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetDataByqQuotationID(inValue)
@@ -469,7 +469,7 @@ Namespace RS_CALSAVOGeneral
         ''' GetDataByStockcodeProductTypeCPcode return this same type, so their results can be
         ''' edited and sent back here.
         ''' </summary>
-        Public Sub UpdateFoDORDAVIOQuotationTrn(ByVal v_dtTable As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.FoDORDAVIOQuotationTrnDataTable)
+        Public Sub UpdateFoDORDAVIOQuotationTrn(ByVal v_dtTable As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.FoDORDAVIOQuotationTrnDataTable)
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.UpdateFoDORDAVIOQuotationTrnRequest = New PelnoVik.RS_CALSAVOGeneral.UpdateFoDORDAVIOQuotationTrnRequest()
             inValue.v_dtTable = v_dtTable
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.UpdateFoDORDAVIOQuotationTrnResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).UpdateFoDORDAVIOQuotationTrn(inValue)
@@ -591,7 +591,7 @@ Namespace RS_CALSAVOGeneral
         ''' start and end dates come first. In Email_RefreshEmailStatus they come after the fund
         ''' code and report type.
         ''' </summary>
-        Public Function Email_GetLog(ByVal StartDate As Date, ByVal EndDate As Date, ByVal qFundCode As String, ByVal ReportType As String, ByVal Status As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._EmailNotificationDataTable
+        Public Function Email_GetLog(ByVal StartDate As Date, ByVal EndDate As Date, ByVal qFundCode As String, ByVal ReportType As String, ByVal Status As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._EmailNotificationDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.Email_GetLogRequest = New PelnoVik.RS_CALSAVOGeneral.Email_GetLogRequest()
             inValue.StartDate = StartDate
             inValue.EndDate = EndDate
@@ -646,7 +646,7 @@ Namespace RS_CALSAVOGeneral
         ''' The table is sent as a diffgram, as with the other table updates, so row states and
         ''' deleted rows go with it.
         ''' </summary>
-        Public Sub UpdateGeneralStaticCalsavo(ByVal v_qDT As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticCalsavoDataTable)
+        Public Sub UpdateGeneralStaticCalsavo(ByVal v_qDT As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticCalsavoDataTable)
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.UpdateGeneralStaticCalsavoRequest = New PelnoVik.RS_CALSAVOGeneral.UpdateGeneralStaticCalsavoRequest()
             inValue.v_qDT = v_qDT
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.UpdateGeneralStaticCalsavoResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).UpdateGeneralStaticCalsavo(inValue)
@@ -660,7 +660,7 @@ Namespace RS_CALSAVOGeneral
         ''' <summary>
         ''' Sends an empty request, so no filter is applied on this side.
         ''' </summary>
-        Public Function GetaaDORDAVIOGeneralStaticCalsavoData() As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticCalsavoDataTable
+        Public Function GetaaDORDAVIOGeneralStaticCalsavoData() As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticCalsavoDataRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticCalsavoDataRequest()
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticCalsavoDataResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetaaDORDAVIOGeneralStaticCalsavoData(inValue)
             Return retVal.GetaaDORDAVIOGeneralStaticCalsavoDataResult
@@ -675,7 +675,7 @@ Namespace RS_CALSAVOGeneral
         ''' Returns a table, and nothing here ensures it holds exactly one row. Check Rows.Count
         ''' before reading Rows(0).
         ''' </summary>
-        Public Function GetaaDORDAVIOGeneralStaticCalsavoOneRowData(ByVal v_qTable As String, ByVal v_qColumn As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticCalsavoDataTable
+        Public Function GetaaDORDAVIOGeneralStaticCalsavoOneRowData(ByVal v_qTable As String, ByVal v_qColumn As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticCalsavoOneRowDataRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticCalsavoOneRowDataRequest()
             inValue.v_qTable = v_qTable
             inValue.v_qColumn = v_qColumn
@@ -691,7 +691,7 @@ Namespace RS_CALSAVOGeneral
         ''' <summary>
         ''' Returns the same table type as GetaaDORDAVIOGeneralStaticCalsavoData, narrowed to one table name.
         ''' </summary>
-        Public Function GetaaDORDAVIOGeneralStaticSdfbyqTable(ByVal v_qTable As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticCalsavoDataTable
+        Public Function GetaaDORDAVIOGeneralStaticSdfbyqTable(ByVal v_qTable As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticSdfbyqTableRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticSdfbyqTableRequest()
             inValue.v_qTable = v_qTable
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticSdfbyqTableResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetaaDORDAVIOGeneralStaticSdfbyqTable(inValue)
@@ -723,7 +723,7 @@ Namespace RS_CALSAVOGeneral
         ''' Takes table name first, then field name. Both are Strings, so a swap compiles without
         ''' warning.
         ''' </summary>
-        Public Function GetaaDORDAVIOGeneralStaticHstbyTableNamenFieldName(ByVal v_Table As String, ByVal v_FieldName As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticHstDataTable
+        Public Function GetaaDORDAVIOGeneralStaticHstbyTableNamenFieldName(ByVal v_Table As String, ByVal v_FieldName As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticHstDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticHstbyTableNamenFieldNameRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticHstbyTableNamenFieldNameRequest()
             inValue.v_Table = v_Table
             inValue.v_FieldName = v_FieldName
@@ -740,7 +740,7 @@ Namespace RS_CALSAVOGeneral
         ''' InsertGeneralStaticSdHst takes the same table type. Which of the two is called decides
         ''' the operation, not the table's contents.
         ''' </summary>
-        Public Sub UpdateGeneralStaticSdHst(ByVal v_qDT As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticHstDataTable)
+        Public Sub UpdateGeneralStaticSdHst(ByVal v_qDT As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticHstDataTable)
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.UpdateGeneralStaticSdHstRequest = New PelnoVik.RS_CALSAVOGeneral.UpdateGeneralStaticSdHstRequest()
             inValue.v_qDT = v_qDT
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.UpdateGeneralStaticSdHstResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).UpdateGeneralStaticSdHst(inValue)
@@ -755,7 +755,7 @@ Namespace RS_CALSAVOGeneral
         ''' The arguments run Table, FieldName, Date, IDCode, which is not the order the method name
         ''' lists them. v_Date cannot be Nothing, and Nothing sends Date.MinValue.
         ''' </summary>
-        Public Function GetaaDORDAVIOGeneralStaticHstbyDatenTableNamenFieldNamenIDCode(ByVal v_Table As String, ByVal v_FieldName As String, ByVal v_Date As Date, ByVal v_IDCode As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticHstDataTable
+        Public Function GetaaDORDAVIOGeneralStaticHstbyDatenTableNamenFieldNamenIDCode(ByVal v_Table As String, ByVal v_FieldName As String, ByVal v_Date As Date, ByVal v_IDCode As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticHstDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticHstbyDatenTableNamenFieldNamenIDCodeRequest = New PelnoVik.RS_CALSAVOGeneral.GetaaDORDAVIOGeneralStaticHstbyDatenTableNamenFieldNamenIDCodeRequest()
             inValue.v_Table = v_Table
             inValue.v_FieldName = v_FieldName
@@ -773,7 +773,7 @@ Namespace RS_CALSAVOGeneral
         ''' <summary>
         ''' Same table type as UpdateGeneralStaticSdHst; only the operation invoked differs.
         ''' </summary>
-        Public Sub InsertGeneralStaticSdHst(ByVal v_qDT As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticHstDataTable)
+        Public Sub InsertGeneralStaticSdHst(ByVal v_qDT As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOGeneralStaticHstDataTable)
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.InsertGeneralStaticSdHstRequest = New PelnoVik.RS_CALSAVOGeneral.InsertGeneralStaticSdHstRequest()
             inValue.v_qDT = v_qDT
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.InsertGeneralStaticSdHstResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).InsertGeneralStaticSdHst(inValue)
@@ -787,7 +787,7 @@ Namespace RS_CALSAVOGeneral
         ''' <summary>
         ''' Sends an empty request and returns the same table type that Update_Budget accepts.
         ''' </summary>
-        Public Function GetBudget() As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._BudgetDataTable
+        Public Function GetBudget() As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._BudgetDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetBudgetRequest = New PelnoVik.RS_CALSAVOGeneral.GetBudgetRequest()
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetBudgetResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetBudget(inValue)
             Return retVal.GetBudgetResult
@@ -801,7 +801,7 @@ Namespace RS_CALSAVOGeneral
         ''' <summary>
         ''' Sends an empty request, so no filter is applied on this side.
         ''' </summary>
-        Public Function GetFileUploadOptionCalsavo() As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOFileUploadOptionCalsavoDataTable
+        Public Function GetFileUploadOptionCalsavo() As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOFileUploadOptionCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetFileUploadOptionCalsavoRequest = New PelnoVik.RS_CALSAVOGeneral.GetFileUploadOptionCalsavoRequest()
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetFileUploadOptionCalsavoResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetFileUploadOptionCalsavo(inValue)
             Return retVal.GetFileUploadOptionCalsavoResult
@@ -815,7 +815,7 @@ Namespace RS_CALSAVOGeneral
         ''' <summary>
         ''' Same result type as GetEmailSetting, queried by a different key.
         ''' </summary>
-        Public Function GetEmailSettingbyID(ByVal v_settleID As String) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._EmailSettingDataTable
+        Public Function GetEmailSettingbyID(ByVal v_settleID As String) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._EmailSettingDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetEmailSettingbyIDRequest = New PelnoVik.RS_CALSAVOGeneral.GetEmailSettingbyIDRequest()
             inValue.v_settleID = v_settleID
             Dim retVal As PelnoVik.RS_CALSAVOGeneral.GetEmailSettingbyIDResponse = CType(Me,PelnoVik.RS_CALSAVOGeneral.ISDFGeneralService).GetEmailSettingbyID(inValue)
@@ -831,7 +831,7 @@ Namespace RS_CALSAVOGeneral
         ''' v_arrParamValue is a single String, not an array. i_Auto is sent as given and is not
         ''' checked here.
         ''' </summary>
-        Public Function GetspGetCRExportDistinctValue(ByVal v_sRptID As String, ByVal v_sParamName As String, ByVal v_arrParamValue As String, ByVal i_Auto As Integer) As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.spGetCRExportDistinctValueDataTable
+        Public Function GetspGetCRExportDistinctValue(ByVal v_sRptID As String, ByVal v_sParamName As String, ByVal v_arrParamValue As String, ByVal i_Auto As Integer) As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.spGetCRExportDistinctValueDataTable
             Dim inValue As PelnoVik.RS_CALSAVOGeneral.GetspGetCRExportDistinctValueRequest = New PelnoVik.RS_CALSAVOGeneral.GetspGetCRExportDistinctValueRequest()
             inValue.v_sRptID = v_sRptID
             inValue.v_sParamName = v_sParamName
