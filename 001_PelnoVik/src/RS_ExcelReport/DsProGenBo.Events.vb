@@ -509,5 +509,11 @@ Namespace RS_ExcelReport
             End Property
         End Class
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Friend Overloads Sub InitVars()
+            Me.InitVars(true)
+        End Sub
+        
     End Class
 End Namespace

@@ -74,7 +74,7 @@ Namespace RS_Setting
             
             <DebuggerNonUserCodeAttribute(),  _
              CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Protected Sub New(ByVal info As Serialization.SerializationInfo, ByVal context As Serialization.StreamingContext)
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
                 ' The base constructor restores the columns from the serialized data. InitVars
                 ' then points the private fields at them, since InitClass is not run on this path.
                 MyBase.New(info, context)
@@ -472,7 +472,7 @@ Namespace RS_Setting
             
             <DebuggerNonUserCodeAttribute(),  _
              CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Protected Sub New(ByVal info As Serialization.SerializationInfo, ByVal context As Serialization.StreamingContext)
+            Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
                 ' After deserialization the columns come from the base constructor, and InitVars
                 ' binds the fields to them.
                 MyBase.New(info, context)

@@ -253,32 +253,32 @@ Namespace RS_UtilityService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function RS_UtilityService_IUtilityService_GetRiskkRunNo(ByVal request As PelnoVik.RS_UtilityService.GetRiskkRunNoRequest) As PelnoVik.RS_UtilityService.GetRiskkRunNoResponse Implements PelnoVik.RS_UtilityService.IUtilityService.GetRiskkRunNo
-            Return MyBase.Channel.GetRiskkRunNo(request)
+        Public Function RS_UtilityService_IUtilityService_GetFendarenRunNo(ByVal request As PelnoVik.RS_UtilityService.GetFendarenRunNoRequest) As PelnoVik.RS_UtilityService.GetFendarenRunNoResponse Implements PelnoVik.RS_UtilityService.IUtilityService.GetFendarenRunNo
+            Return MyBase.Channel.GetFendarenRunNo(request)
         End Function
         
         ''' <summary>
         ''' Each call asks the service again, and nothing here keeps an earlier result. If the same
         ''' number is needed twice, hold on to the returned value.
         ''' </summary>
-        Public Function GetRiskkRunNo(ByVal v_ModeCode As String) As String
-            Dim inValue As PelnoVik.RS_UtilityService.GetRiskkRunNoRequest = New PelnoVik.RS_UtilityService.GetRiskkRunNoRequest()
+        Public Function GetFendarenRunNo(ByVal v_ModeCode As String) As String
+            Dim inValue As PelnoVik.RS_UtilityService.GetFendarenRunNoRequest = New PelnoVik.RS_UtilityService.GetFendarenRunNoRequest()
             inValue.v_ModeCode = v_ModeCode
-            Dim retVal As PelnoVik.RS_UtilityService.GetRiskkRunNoResponse = CType(Me,PelnoVik.RS_UtilityService.IUtilityService).GetRiskkRunNo(inValue)
-            Return retVal.GetRiskkRunNoResult
+            Dim retVal As PelnoVik.RS_UtilityService.GetFendarenRunNoResponse = CType(Me,PelnoVik.RS_UtilityService.IUtilityService).GetFendarenRunNo(inValue)
+            Return retVal.GetFendarenRunNoResult
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function GetRiskkRunNoWithTrnCode(ByVal request As PelnoVik.RS_UtilityService.GetRiskkRunNoWithTrnCodeRequest) As PelnoVik.RS_UtilityService.GetRiskkRunNoWithTrnCodeResponse Implements PelnoVik.RS_UtilityService.IUtilityService.GetRiskkRunNoWithTrnCode
-            Return MyBase.Channel.GetRiskkRunNoWithTrnCode(request)
+        Public Function GetFendarenRunNoWithTrnCode(ByVal request As PelnoVik.RS_UtilityService.GetFendarenRunNoWithTrnCodeRequest) As PelnoVik.RS_UtilityService.GetFendarenRunNoWithTrnCodeResponse Implements PelnoVik.RS_UtilityService.IUtilityService.GetFendarenRunNoWithTrnCode
+            Return MyBase.Channel.GetFendarenRunNoWithTrnCode(request)
         End Function
         
-        Public Function GetRiskkRunNoWithTrnCode(ByVal v_ModeCode As String, ByVal v_sTrnCode As String) As String
-            Dim inValue As PelnoVik.RS_UtilityService.GetRiskkRunNoWithTrnCodeRequest = New PelnoVik.RS_UtilityService.GetRiskkRunNoWithTrnCodeRequest()
+        Public Function GetFendarenRunNoWithTrnCode(ByVal v_ModeCode As String, ByVal v_sTrnCode As String) As String
+            Dim inValue As PelnoVik.RS_UtilityService.GetFendarenRunNoWithTrnCodeRequest = New PelnoVik.RS_UtilityService.GetFendarenRunNoWithTrnCodeRequest()
             inValue.v_ModeCode = v_ModeCode
             inValue.v_sTrnCode = v_sTrnCode
-            Dim retVal As PelnoVik.RS_UtilityService.GetRiskkRunNoWithTrnCodeResponse = CType(Me,PelnoVik.RS_UtilityService.IUtilityService).GetRiskkRunNoWithTrnCode(inValue)
-            Return retVal.GetRiskkRunNoWithTrnCodeResult
+            Dim retVal As PelnoVik.RS_UtilityService.GetFendarenRunNoWithTrnCodeResponse = CType(Me,PelnoVik.RS_UtilityService.IUtilityService).GetFendarenRunNoWithTrnCode(inValue)
+            Return retVal.GetFendarenRunNoWithTrnCodeResult
         End Function
         
         ''' <summary>
@@ -473,7 +473,7 @@ Namespace RS_UtilityService
         ''' The result is typed as dsCALSAVOGeneral.GeneralLookUpDataTable whatever v_sColumnsList asks
         ''' for. All six strings are forwarded as given.
         ''' </summary>
-        Public Function GetLookUpData(ByVal v_sColumnsList As String, ByVal v_sTableName As String, ByVal v_sKey As String, ByVal v_sCriteria As String, ByVal v_sFilterBy As String, ByVal v_sOrderBy As String) As dsCALSAVOGeneral.GeneralLookUpDataTable
+        Public Function GetLookUpData(ByVal v_sColumnsList As String, ByVal v_sTableName As String, ByVal v_sKey As String, Optional ByVal v_sCriteria As String = Nothing, Optional ByVal v_sFilterBy As String = Nothing, Optional ByVal v_sOrderBy As String = Nothing) As dsCALSAVOGeneral.GeneralLookUpDataTable
             Dim inValue As PelnoVik.RS_UtilityService.GetLookUpDataRequest = New PelnoVik.RS_UtilityService.GetLookUpDataRequest()
             inValue.v_sColumnsList = v_sColumnsList
             inValue.v_sTableName = v_sTableName
@@ -620,11 +620,12 @@ Namespace RS_UtilityService
         End Function
         
         ''' <summary>
-        ''' This call takes eighteen positional arguments, many of them adjacent Strings. A swapped
-        ''' pair still compiles, so named arguments help keep them straight. Only a Boolean comes
-        ''' back; none of the created record's details are returned.
+        ''' This call takes eighteen positional arguments, many of them adjacent Strings; the last
+        ''' two, rate and basis, may be left out and then go as 0. A swapped pair still compiles,
+        ''' so named arguments help keep them straight. Only a Boolean comes back; none of the
+        ''' created record's details are returned.
         ''' </summary>
-        Public Function AutoCreateSecurity(ByVal v_sStockCode As String, ByVal v_sStockName As String, ByVal v_sStockDesc As String, ByVal v_sProductType As String, ByVal v_sAssetClass As String, ByVal v_sCPCode As String, ByVal v_sSettCurr As String, ByVal v_sAccType As String, ByVal v_sSecPdfTable As String, ByVal v_sSecPdfType As String, ByVal v_iCycle As Integer, ByVal v_bApprove As Boolean, ByVal v_sDevFloatCurr As String, ByVal v_sDevFixCode As String, ByVal v_iCalcMethod As Integer, ByVal v_sCurrencyPair As String, ByVal v_dIntRate As Double, ByVal v_iBasis As Integer) As Boolean
+        Public Function AutoCreateSecurity(ByVal v_sStockCode As String, ByVal v_sStockName As String, ByVal v_sStockDesc As String, ByVal v_sProductType As String, ByVal v_sAssetClass As String, ByVal v_sCPCode As String, ByVal v_sSettCurr As String, ByVal v_sAccType As String, ByVal v_sSecPdfTable As String, ByVal v_sSecPdfType As String, ByVal v_iCycle As Integer, ByVal v_bApprove As Boolean, ByVal v_sDevFloatCurr As String, ByVal v_sDevFixCode As String, ByVal v_iCalcMethod As Integer, ByVal v_sCurrencyPair As String, Optional ByVal v_dIntRate As Double = 0, Optional ByVal v_iBasis As Integer = 0) As Boolean
             Dim inValue As PelnoVik.RS_UtilityService.AutoCreateSecurityRequest = New PelnoVik.RS_UtilityService.AutoCreateSecurityRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_sStockName = v_sStockName
