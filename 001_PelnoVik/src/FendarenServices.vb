@@ -14,6 +14,9 @@ Imports Microsoft.ServiceModel.Samples
 
 Public Class FendarenServices
     Public Shared BaseWebServiceAddress As String
+    ' The host of the CTM and LOGIFY services: the setting CTMLogifyWebServiceAddress, or the
+    ' host the program always used when the configuration has none.
+    Public Shared CTMLogifyWebServiceAddress As String = If(System.Configuration.ConfigurationManager.AppSettings("CTMLogifyWebServiceAddress"), "http://203.0.113.10")
     Public Shared AccountingService As RS_Accounting.AccountingServiceClient
     Public Shared CALSAVOAccoutingService As RS_CALSAVOAccounting.CALSAVOAccountingServiceClient
     Public Shared CALSAVOBondService As RS_CALSAVOBond.CALSAVOBondServiceClient
@@ -77,15 +80,18 @@ Public Class FendarenServices
                 _HttpsEnabled = False
             End If
 
+            ' Mono has no DTC for the transaction flow and cannot open the secure conversation, so
+            ' there the binding is GZip(binary) over HTTP alone.
+            Dim OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
             Dim customBinding As New CustomBinding
             Dim TransactionBindingElement As New TransactionFlowBindingElement
-            customBinding.Elements.Add(TransactionBindingElement)
+            If Not OnMono Then customBinding.Elements.Add(TransactionBindingElement)
 
             Dim USBE As SymmetricSecurityBindingElement = SecurityBindingElement.CreateUserNameForSslBindingElement()
             USBE.MessageSecurityVersion = MessageSecurityVersion.WSSecurity11WSTrustFebruary2005WSSecureConversationFebruary2005WSSecurityPolicy11BasicSecurityProfile10
             Dim SBE As SymmetricSecurityBindingElement = SecurityBindingElement.CreateSecureConversationBindingElement(USBE)
             SBE.MessageSecurityVersion = MessageSecurityVersion.WSSecurity11WSTrustFebruary2005WSSecureConversationFebruary2005WSSecurityPolicy11BasicSecurityProfile10
-            customBinding.Elements.Add(SBE)
+            If Not OnMono Then customBinding.Elements.Add(SBE)
             customBinding.CloseTimeout = TimeSpan.FromMinutes(10)
             customBinding.SendTimeout = TimeSpan.FromMinutes(60)
             customBinding.OpenTimeout = TimeSpan.FromMinutes(10)
@@ -237,11 +243,11 @@ Public Class FendarenServices
 
             Dim plainBinding As New BasicHttpBinding() With {.MaxReceivedMessageSize = 104857600}
 
-            CTM_WCFService = New CTM_WCFService.EmailServiceClient(plainBinding, New EndpointAddress("http://203.0.113.10/CTM_WCF/EmailService.svc"))
+            CTM_WCFService = New CTM_WCFService.EmailServiceClient(plainBinding, New EndpointAddress(CTMLogifyWebServiceAddress & "/CTM_WCF/EmailService.svc"))
 
-            LOGIFYService = New LOGIFY.LogifyClient(plainBinding, New EndpointAddress("http://203.0.113.10/LOGIFY/Logify.svc"))
+            LOGIFYService = New LOGIFY.LogifyClient(plainBinding, New EndpointAddress(CTMLogifyWebServiceAddress & "/LOGIFY/Logify.svc"))
 
-            CTM_WCFImportTranService = New CTM_WCFImportTran.ImportTranServiceClient(plainBinding, New EndpointAddress("http://203.0.113.10/CTM_WCF/ImportTranService.svc"))
+            CTM_WCFImportTranService = New CTM_WCFImportTran.ImportTranServiceClient(plainBinding, New EndpointAddress(CTMLogifyWebServiceAddress & "/CTM_WCF/ImportTranService.svc"))
 
         Catch ex As Exception
 
