@@ -8,8 +8,6 @@ Partial Public Class DsProGenBo
     Partial Public Class [pvLorvoVexPositionTrnGetTrnMstExtRow]
         Inherits Global.System.Data.DataRow
 
-        Private tablepvLorvoVexPositionTrnGetTrnMstExt As pvLorvoVexPositionTrnGetTrnMstExtDataTable
-
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Property qCPCode() As String

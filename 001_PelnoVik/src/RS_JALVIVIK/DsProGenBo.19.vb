@@ -18,17 +18,6 @@ Namespace RS_JALVIVIK
         Partial Public Class pvLorvoVexPositionMstHstGetDerHoldingSelectDataTable
             Inherits TypedTableBase(Of pvLorvoVexPositionMstHstGetDerHoldingSelectRow)
             
-            ''' <summary>
-            ''' Row event handlers belong to one table instance. A table made through the Friend or
-            ''' the serialization constructor starts with no handlers attached, so subscribers must
-            ''' attach again after a copy or a deserialization.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
-            
             <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowDeleting As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
             

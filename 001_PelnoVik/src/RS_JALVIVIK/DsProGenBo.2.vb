@@ -24,7 +24,7 @@ Namespace RS_JALVIVIK
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Friend Sub InitVars()
+        Friend Overloads Sub InitVars()
             Me.InitVars(true)
         End Sub
         

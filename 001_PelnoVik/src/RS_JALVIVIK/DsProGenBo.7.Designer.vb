@@ -8,15 +8,6 @@ Partial Public Class DsProGenBo
     Partial Public Class LorvoVexDailyTrialBalanceMstTBCheckDataTable
         Inherits Global.System.Data.TypedTableBase(Of LorvoVexDailyTrialBalanceMstTBCheckRow)
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexDailyTrialBalanceMstTBCheckRowChanging As LorvoVexDailyTrialBalanceMstTBCheckRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexDailyTrialBalanceMstTBCheckRowDeleting As LorvoVexDailyTrialBalanceMstTBCheckRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexDailyTrialBalanceMstTBCheckRowDeleted As LorvoVexDailyTrialBalanceMstTBCheckRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)

@@ -413,18 +413,6 @@ Namespace RS_JALVIVIK
                 End Get
             End Property
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexSettTranRowChanging As pLorvoVexSettTranRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexSettTranRowChanged As pLorvoVexSettTranRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexSettTranRowDeleting As pLorvoVexSettTranRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexSettTranRowDeleted As pLorvoVexSettTranRowChangeEventHandler
-            
             ''' <summary>
             ''' Appends a row the caller has already filled. Values set on the row before this call
             ''' are checked against the constraints only when it is added.

@@ -19,7 +19,7 @@ Namespace RS_JALVIVIK
             ''' </summary>
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Function Addpv_LorvoVexPositionTrnSelectUnSettleTrnRow( _
+            Public Overloads Function Addpv_LorvoVexPositionTrnSelectUnSettleTrnRow( _
                         ByVal qEventTrxID As String,  _
                         ByVal qTrnCode As String,  _
                         ByVal qProductType As String,  _

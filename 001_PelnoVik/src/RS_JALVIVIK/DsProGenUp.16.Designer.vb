@@ -529,18 +529,6 @@ Partial Public Class DsProGenUp
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeRowChanging As pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeRowChanged As pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeRowDeleting As pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeRowDeleted As pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub AddpLorvoVexPositionTrnSelectUnsettleTrnByFundCodeRow(ByVal row As pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeRow)

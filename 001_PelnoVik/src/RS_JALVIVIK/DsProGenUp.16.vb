@@ -384,21 +384,6 @@ Namespace RS_JALVIVIK
                 End Get
             End Property
             
-            ''' <summary>
-            ''' Handlers receive the typed row and the action, so they need no cast.
-            ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pBoAAAUPricingTrnGetMCRSumRowChanging As pBoAAAUPricingTrnGetMCRSumRowChangeEventHandler
-            
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pBoAAAUPricingTrnGetMCRSumRowChanged As pBoAAAUPricingTrnGetMCRSumRowChangeEventHandler
-            
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pBoAAAUPricingTrnGetMCRSumRowDeleting As pBoAAAUPricingTrnGetMCRSumRowChangeEventHandler
-            
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pBoAAAUPricingTrnGetMCRSumRowDeleted As pBoAAAUPricingTrnGetMCRSumRowChangeEventHandler
-            
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Overloads Sub AddpBoAAAUPricingTrnGetMCRSumRow(ByVal row As pBoAAAUPricingTrnGetMCRSumRow)

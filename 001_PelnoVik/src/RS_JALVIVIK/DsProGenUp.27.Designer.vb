@@ -440,18 +440,6 @@ Partial Public Class DsProGenUp
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spCalcUPPerfFeeRowChanging As spCalcUPPerfFeeRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spCalcUPPerfFeeRowChanged As spCalcUPPerfFeeRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spCalcUPPerfFeeRowDeleting As spCalcUPPerfFeeRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spCalcUPPerfFeeRowDeleted As spCalcUPPerfFeeRowChangeEventHandler
-        
     End Class
     
 End Class

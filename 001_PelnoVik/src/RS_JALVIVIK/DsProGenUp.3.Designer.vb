@@ -7,7 +7,7 @@ Partial Public Class DsProGenUp
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableLorvoVexUnitPricingSPTrn = CType(MyBase.Tables("LorvoVexUnitPricingSPTrn"),LorvoVexUnitPricingSPTrnDataTable)
         If (initTable = true) Then
             If (Not (Me.tableLorvoVexUnitPricingSPTrn) Is Nothing) Then

@@ -105,18 +105,6 @@ Namespace RS_JALVIVIK
                 End Get
             End Property
             
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pBoAAAUPricingTrnSelectFundUPListByDateRowChanging As pBoAAAUPricingTrnSelectFundUPListByDateRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pBoAAAUPricingTrnSelectFundUPListByDateRowChanged As pBoAAAUPricingTrnSelectFundUPListByDateRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pBoAAAUPricingTrnSelectFundUPListByDateRowDeleting As pBoAAAUPricingTrnSelectFundUPListByDateRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pBoAAAUPricingTrnSelectFundUPListByDateRowDeleted As pBoAAAUPricingTrnSelectFundUPListByDateRowChangeEventHandler
-            
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Overloads Sub AddpBoAAAUPricingTrnSelectFundUPListByDateRow(ByVal row As pBoAAAUPricingTrnSelectFundUPListByDateRow)

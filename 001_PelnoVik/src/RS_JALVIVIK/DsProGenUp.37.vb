@@ -644,16 +644,6 @@ Namespace RS_JALVIVIK
             
             Private columnKeyInBy As Global.System.Data.DataColumn
             
-            ''' <summary>
-            ''' The typed events for this table carry the typed row. Subscribers receive the same
-            ''' e.Action the base event carries.
-            ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event BoAAAUPricingTrnRowChanging As BoAAAUPricingTrnRowChangeEventHandler
-            
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event BoAAAUPricingTrnRowChanged As BoAAAUPricingTrnRowChangeEventHandler
-            
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Sub New()

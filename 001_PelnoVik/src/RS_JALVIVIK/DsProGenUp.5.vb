@@ -9,12 +9,6 @@ Namespace RS_JALVIVIK
         Partial Public Class sp_RptUPricingTrnSelectByDateDataTable
             Inherits Global.System.Data.TypedTableBase(Of sp_RptUPricingTrnSelectByDateRow)
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_RptUPricingTrnSelectByDateRowDeleting As sp_RptUPricingTrnSelectByDateRowChangeEventHandler
-            
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_RptUPricingTrnSelectByDateRowDeleted As sp_RptUPricingTrnSelectByDateRowChangeEventHandler
-            
             ''' <summary>
             ''' The row returned is detached. It is not part of Rows until it is added, and the
             ''' change events do not fire for it until then.
