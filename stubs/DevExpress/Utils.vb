@@ -202,6 +202,33 @@ Namespace Utils
         End Function
     End Class
 
+    ''' <summary>The surface a custom-draw handler draws on, with the brushes it asks for (disposed with it).</summary>
+    Public Class GraphicsCache
+        Implements IDisposable
+
+        Private ReadOnly brushes As New List(Of Brush)
+
+        Public Sub New(ByVal graphics As Graphics)
+            Me.Graphics = graphics
+        End Sub
+
+        Public ReadOnly Property Graphics As Graphics
+
+        ''' <summary>A brush that shades from one colour to the other across the rectangle.</summary>
+        Public Function GetGradientBrush(ByVal rect As Rectangle, ByVal startColor As Color, ByVal endColor As Color, ByVal mode As Drawing2D.LinearGradientMode) As Brush
+            Dim brush As New Drawing2D.LinearGradientBrush(New Rectangle(rect.X, rect.Y, Math.Max(1, rect.Width), Math.Max(1, rect.Height)), startColor, endColor, mode)
+            brushes.Add(brush)
+            Return brush
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            For Each b In brushes
+                b.Dispose()
+            Next
+            brushes.Clear()
+        End Sub
+    End Class
+
 #Region "Tooltips"
 
     Public Class ToolTipItem

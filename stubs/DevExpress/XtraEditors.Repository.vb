@@ -326,6 +326,28 @@ Namespace XtraEditors.Repository
         End Function
     End Class
 
+    ''' <summary>A lookup whose popup is a grid view (PopupView) of the rows.</summary>
+    Public Class RepositoryItemSearchLookUpEdit
+        Inherits RepositoryItemLookUpEdit
+
+        Public Property PopupView As XtraGrid.Views.Base.ColumnView
+    End Class
+
+    ''' <summary>The repository items of a grid (each once), which its columns and cells use as editors.</summary>
+    Public Class RepositoryItemCollection
+        Inherits Collection(Of RepositoryItem)
+
+        Public Sub AddRange(ByVal items() As RepositoryItem)
+            For Each i In items
+                Add(i)
+            Next
+        End Sub
+
+        Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As RepositoryItem)
+            If Not Contains(item) Then MyBase.InsertItem(index, item)
+        End Sub
+    End Class
+
     Public Class RepositoryItemDateEdit
         Inherits XtraEditors.Properties.PopupBaseProperties
 
