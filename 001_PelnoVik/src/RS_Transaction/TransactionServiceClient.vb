@@ -197,7 +197,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetTranByUTAccPayDate(request)
         End Function
         
-        Public Function GetTranByUTAccPayDate(ByVal v_dtValDate As Date, ByVal v_dtLstValDate As Date) As DsProGenBo.v_LorvoVexPositionTrnDataTable
+        Public Function GetTranByUTAccPayDate(ByVal v_dtValDate As Date, ByVal v_dtLstValDate As Date) As RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetTranByUTAccPayDateRequest = New PelnoVik.RS_Transaction.GetTranByUTAccPayDateRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_dtLstValDate = v_dtLstValDate
@@ -210,7 +210,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetUTTBBy2SpecDate(request)
         End Function
         
-        Public Function GetUTTBBy2SpecDate(ByVal v_dtValDate As Date, ByVal v_dtLstValDate As Date) As DsProGenBo.v_LorvoVexDailyTBMstDataTable
+        Public Function GetUTTBBy2SpecDate(ByVal v_dtValDate As Date, ByVal v_dtLstValDate As Date) As RS_JALVIVIK.DsProGenBo.v_LorvoVexDailyTBMstDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetUTTBBy2SpecDateRequest = New PelnoVik.RS_Transaction.GetUTTBBy2SpecDateRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_dtLstValDate = v_dtLstValDate
@@ -223,7 +223,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetEvtDeclareIDLookUp(request)
         End Function
         
-        Public Function GetEvtDeclareIDLookUp(ByVal v_EvtDeclareID As String, ByVal v_sSelectTop As String) As DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable
+        Public Function GetEvtDeclareIDLookUp(ByVal v_EvtDeclareID As String, ByVal v_sSelectTop As String) As RS_MelbeVel.DsProEqtBo.pBoEqtEvtDeclareTrnLookUpDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetEvtDeclareIDLookUpRequest = New PelnoVik.RS_Transaction.GetEvtDeclareIDLookUpRequest()
             inValue.v_EvtDeclareID = v_EvtDeclareID
             inValue.v_sSelectTop = v_sSelectTop
@@ -236,7 +236,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetEvtDeclareTrnByID(request)
         End Function
         
-        Public Function GetEvtDeclareTrnByID(ByVal v_sEvtdeclareID As String) As DsProEqtBo.BoEqtEvtDeclareTrnDataTable
+        Public Function GetEvtDeclareTrnByID(ByVal v_sEvtdeclareID As String) As RS_MelbeVel.DsProEqtBo.BoEqtEvtDeclareTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetEvtDeclareTrnByIDRequest = New PelnoVik.RS_Transaction.GetEvtDeclareTrnByIDRequest()
             inValue.v_sEvtdeclareID = v_sEvtdeclareID
             Dim retVal As PelnoVik.RS_Transaction.GetEvtDeclareTrnByIDResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetEvtDeclareTrnByID(inValue)
@@ -248,7 +248,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetEvtDeclareTrnListNStatus(request)
         End Function
         
-        Public Function GetEvtDeclareTrnListNStatus(ByVal v_dtExeDate As Date, ByVal v_iCycle As Integer) As DsProEqtBo.pBoEqtEvtDeclareTrnSelectStatusDataTable
+        Public Function GetEvtDeclareTrnListNStatus(ByVal v_dtExeDate As Date, ByVal v_iCycle As Integer) As RS_MelbeVel.DsProEqtBo.pBoEqtEvtDeclareTrnSelectStatusDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetEvtDeclareTrnListNStatusRequest = New PelnoVik.RS_Transaction.GetEvtDeclareTrnListNStatusRequest()
             inValue.v_dtExeDate = v_dtExeDate
             inValue.v_iCycle = v_iCycle
@@ -261,7 +261,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetCurEqtCorpList(request)
         End Function
         
-        Public Function GetCurEqtCorpList(ByVal v_bMstHolding As Boolean, ByVal v_dtHistoryDate As Date, ByVal v_sStockCode As String, ByVal v_sRightsCode As String) As DsProGenBo.pLorvoVexPositionMstHstSelectCurCorpDataTable
+        Public Function GetCurEqtCorpList(ByVal v_bMstHolding As Boolean, ByVal v_dtHistoryDate As Date, ByVal v_sStockCode As String, ByVal v_sRightsCode As String) As RS_JALVIVIK.DsProGenBo.pLorvoVexPositionMstHstSelectCurCorpDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetCurEqtCorpListRequest = New PelnoVik.RS_Transaction.GetCurEqtCorpListRequest()
             inValue.v_bMstHolding = v_bMstHolding
             inValue.v_dtHistoryDate = v_dtHistoryDate
@@ -310,7 +310,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.UpdateEqtCorpEvt(request)
         End Function
         
-        Public Function UpdateEqtCorpEvt(ByVal v_DTEqtCorpEvt As DsProEqtBo.BoEqtEvtDeclareTrnDataTable, ByVal v_bNewRecFlag As Boolean) As String
+        Public Function UpdateEqtCorpEvt(ByVal v_DTEqtCorpEvt As RS_MelbeVel.DsProEqtBo.BoEqtEvtDeclareTrnDataTable, ByVal v_bNewRecFlag As Boolean) As String
             Dim inValue As PelnoVik.RS_Transaction.UpdateEqtCorpEvtRequest = New PelnoVik.RS_Transaction.UpdateEqtCorpEvtRequest()
             inValue.v_DTEqtCorpEvt = v_DTEqtCorpEvt
             inValue.v_bNewRecFlag = v_bNewRecFlag
@@ -323,7 +323,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetUnDeclareCorpEvt(request)
         End Function
         
-        Public Function GetUnDeclareCorpEvt() As DsProEqtBo.BoEqtEvtDecTmpDataTable
+        Public Function GetUnDeclareCorpEvt() As RS_MelbeVel.DsProEqtBo.BoEqtEvtDecTmpDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetUnDeclareCorpEvtRequest = New PelnoVik.RS_Transaction.GetUnDeclareCorpEvtRequest()
             Dim retVal As PelnoVik.RS_Transaction.GetUnDeclareCorpEvtResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetUnDeclareCorpEvt(inValue)
             Return retVal.GetUnDeclareCorpEvtResult
@@ -356,7 +356,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetBoEqtEvtDeclareTrnByExeDate(request)
         End Function
         
-        Public Function GetBoEqtEvtDeclareTrnByExeDate(ByVal v_dtCurBizDate As Date) As DsProEqtBo.BoEqtEvtDeclareTrnDataTable
+        Public Function GetBoEqtEvtDeclareTrnByExeDate(ByVal v_dtCurBizDate As Date) As RS_MelbeVel.DsProEqtBo.BoEqtEvtDeclareTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetBoEqtEvtDeclareTrnByExeDateRequest = New PelnoVik.RS_Transaction.GetBoEqtEvtDeclareTrnByExeDateRequest()
             inValue.v_dtCurBizDate = v_dtCurBizDate
             Dim retVal As PelnoVik.RS_Transaction.GetBoEqtEvtDeclareTrnByExeDateResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetBoEqtEvtDeclareTrnByExeDate(inValue)
@@ -368,7 +368,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetTranByCycleEvtDecID(request)
         End Function
         
-        Public Function GetTranByCycleEvtDecID(ByVal v_sEvtDecID As String, ByVal v_iCloseCycle As Integer) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetTranByCycleEvtDecID(ByVal v_sEvtDecID As String, ByVal v_iCloseCycle As Integer) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetTranByCycleEvtDecIDRequest = New PelnoVik.RS_Transaction.GetTranByCycleEvtDecIDRequest()
             inValue.v_sEvtDecID = v_sEvtDecID
             inValue.v_iCloseCycle = v_iCloseCycle
@@ -459,7 +459,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(request)
         End Function
         
-        Public Function GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sCPCode As String, ByVal v_dtTradeDate As Date, ByVal v_sTrnCode As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sCPCode As String, ByVal v_dtTradeDate As Date, ByVal v_sTrnCode As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCodeRequest = New PelnoVik.RS_Transaction.GetTransactionDataByFund_Stock_CP_TradeDate_TrnCodeRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sStockCode = v_sStockCode
@@ -475,7 +475,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetTransactionDataByPurchaseDate_ContraTrade(request)
         End Function
         
-        Public Function GetTransactionDataByPurchaseDate_ContraTrade(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sCPCode As String, ByVal v_dtPurchaseDate As Date, ByVal v_dtTradeDate As Date) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetTransactionDataByPurchaseDate_ContraTrade(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sCPCode As String, ByVal v_dtPurchaseDate As Date, ByVal v_dtTradeDate As Date) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetTransactionDataByPurchaseDate_ContraTradeRequest = New PelnoVik.RS_Transaction.GetTransactionDataByPurchaseDate_ContraTradeRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sStockCode = v_sStockCode
@@ -491,7 +491,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetLorvoVexPositionTrnByTradeDateCP_EQTSBL(request)
         End Function
         
-        Public Function GetLorvoVexPositionTrnByTradeDateCP_EQTSBL(ByVal v_dtTradeDate As Date, ByVal v_sCPCode As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetLorvoVexPositionTrnByTradeDateCP_EQTSBL(ByVal v_dtTradeDate As Date, ByVal v_sCPCode As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetLorvoVexPositionTrnByTradeDateCP_EQTSBLRequest = New PelnoVik.RS_Transaction.GetLorvoVexPositionTrnByTradeDateCP_EQTSBLRequest()
             inValue.v_dtTradeDate = v_dtTradeDate
             inValue.v_sCPCode = v_sCPCode
@@ -504,7 +504,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetEQTHandlingFee(request)
         End Function
         
-        Public Function GetEQTHandlingFee(ByVal v_dtEffectiveDt As Date, ByVal v_sExchangeCode As String, ByVal v_sTranCode As String, ByVal v_sCountry As String, ByVal v_sFundCode As String, ByVal v_sBranch As String) As DsProEqtBo.aaEQTHandlingFeeCalsavoDataTable
+        Public Function GetEQTHandlingFee(ByVal v_dtEffectiveDt As Date, ByVal v_sExchangeCode As String, ByVal v_sTranCode As String, ByVal v_sCountry As String, ByVal v_sFundCode As String, ByVal v_sBranch As String) As RS_MelbeVel.DsProEqtBo.aaEQTHandlingFeeCalsavoDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetEQTHandlingFeeRequest = New PelnoVik.RS_Transaction.GetEQTHandlingFeeRequest()
             inValue.v_dtEffectiveDt = v_dtEffectiveDt
             inValue.v_sExchangeCode = v_sExchangeCode
@@ -521,7 +521,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.UpdateHandlingFeeList(request)
         End Function
         
-        Public Sub UpdateHandlingFeeList(ByVal v_DT As DsProEqtBo.aaEQTHandlingFeeCalsavoDataTable)
+        Public Sub UpdateHandlingFeeList(ByVal v_DT As RS_MelbeVel.DsProEqtBo.aaEQTHandlingFeeCalsavoDataTable)
             Dim inValue As PelnoVik.RS_Transaction.UpdateHandlingFeeListRequest = New PelnoVik.RS_Transaction.UpdateHandlingFeeListRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_Transaction.ITransactionService).UpdateHandlingFeeList(inValue)
@@ -532,7 +532,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetselectedHandlingFee(request)
         End Function
         
-        Public Function GetselectedHandlingFee(ByVal v_dtEffectiveDt As Date, ByVal v_sExchangeCode As String, ByVal v_sTranCode As String, ByVal v_sCountry As String, ByVal v_sFundCode As String, ByVal v_sBranch As String) As DsProEqtBo.aaEQTHandlingFeeCalsavoDataTable
+        Public Function GetselectedHandlingFee(ByVal v_dtEffectiveDt As Date, ByVal v_sExchangeCode As String, ByVal v_sTranCode As String, ByVal v_sCountry As String, ByVal v_sFundCode As String, ByVal v_sBranch As String) As RS_MelbeVel.DsProEqtBo.aaEQTHandlingFeeCalsavoDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetselectedHandlingFeeRequest = New PelnoVik.RS_Transaction.GetselectedHandlingFeeRequest()
             inValue.v_dtEffectiveDt = v_dtEffectiveDt
             inValue.v_sExchangeCode = v_sExchangeCode
@@ -648,7 +648,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetTransaction(request)
         End Function
         
-        Public Function GetTransaction(ByVal v_sSQL As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetTransaction(ByVal v_sSQL As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetTransactionRequest = New PelnoVik.RS_Transaction.GetTransactionRequest()
             inValue.v_sSQL = v_sSQL
             Dim retVal As PelnoVik.RS_Transaction.GetTransactionResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetTransaction(inValue)
@@ -660,7 +660,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetTransactionView(request)
         End Function
         
-        Public Function GetTransactionView(ByVal ov_sFundCode As String, ByVal ov_sProdType As String, ByVal ov_sAssetClass As String, ByVal ov_sTrnCode As String, ByVal ov_sMasterID As String, ByVal ov_iReversalFlag As Integer, ByVal ov_sEventTrxID As String, ByVal ov_dtTradeStart As Date, ByVal ov_dtTradeEnd As Date, ByVal ov_iSettFlag As Integer, ByVal ov_sSQL As String) As DsProGenBo.v_LorvoVexPositionTrnDataTable
+        Public Function GetTransactionView(ByVal ov_sFundCode As String, ByVal ov_sProdType As String, ByVal ov_sAssetClass As String, ByVal ov_sTrnCode As String, ByVal ov_sMasterID As String, ByVal ov_iReversalFlag As Integer, ByVal ov_sEventTrxID As String, ByVal ov_dtTradeStart As Date, ByVal ov_dtTradeEnd As Date, ByVal ov_iSettFlag As Integer, ByVal ov_sSQL As String) As RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetTransactionViewRequest = New PelnoVik.RS_Transaction.GetTransactionViewRequest()
             inValue.ov_sFundCode = ov_sFundCode
             inValue.ov_sProdType = ov_sProdType
@@ -695,7 +695,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetTranByEventID(request)
         End Function
         
-        Public Function GetTranByEventID(ByVal TranID As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetTranByEventID(ByVal TranID As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetTranByEventIDRequest = New PelnoVik.RS_Transaction.GetTranByEventIDRequest()
             inValue.TranID = TranID
             Dim retVal As PelnoVik.RS_Transaction.GetTranByEventIDResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetTranByEventID(inValue)
@@ -707,7 +707,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetTranByVoucherID(request)
         End Function
         
-        Public Function GetTranByVoucherID(ByVal VoucherID As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetTranByVoucherID(ByVal VoucherID As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetTranByVoucherIDRequest = New PelnoVik.RS_Transaction.GetTranByVoucherIDRequest()
             inValue.VoucherID = VoucherID
             Dim retVal As PelnoVik.RS_Transaction.GetTranByVoucherIDResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetTranByVoucherID(inValue)
@@ -719,7 +719,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.UpdateLorvoVexPositionTrn(request)
         End Function
         
-        Public Sub UpdateLorvoVexPositionTrn(ByVal v_DT As DsProGenBo.LorvoVexPositionTrnDataTable)
+        Public Sub UpdateLorvoVexPositionTrn(ByVal v_DT As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable)
             Dim inValue As PelnoVik.RS_Transaction.UpdateLorvoVexPositionTrnRequest = New PelnoVik.RS_Transaction.UpdateLorvoVexPositionTrnRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_Transaction.ITransactionService).UpdateLorvoVexPositionTrn(inValue)
@@ -730,7 +730,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.UpdateServiceView(request)
         End Function
         
-        Public Sub UpdateServiceView(ByVal v_DT As DsProGenBo.aaServiceViewDataTable)
+        Public Sub UpdateServiceView(ByVal v_DT As RS_JALVIVIK.DsProGenBo.aaServiceViewDataTable)
             Dim inValue As PelnoVik.RS_Transaction.UpdateServiceViewRequest = New PelnoVik.RS_Transaction.UpdateServiceViewRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_Transaction.ITransactionService).UpdateServiceView(inValue)
@@ -741,7 +741,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetLstTrnByProductTypeNPrincipal(request)
         End Function
         
-        Public Function GetLstTrnByProductTypeNPrincipal(ByVal v_sProductType As String, ByVal v_sPrincipal As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetLstTrnByProductTypeNPrincipal(ByVal v_sProductType As String, ByVal v_sPrincipal As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetLstTrnByProductTypeNPrincipalRequest = New PelnoVik.RS_Transaction.GetLstTrnByProductTypeNPrincipalRequest()
             inValue.v_sProductType = v_sProductType
             inValue.v_sPrincipal = v_sPrincipal
@@ -754,7 +754,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetClientViewListing(request)
         End Function
         
-        Public Function GetClientViewListing(ByVal v_dtBizDate As Date, ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sPrincipal As String, ByVal v_sProductType As String, ByVal v_iLevel As Integer) As DsProGenBo.sp_ClientViewListingDataTable
+        Public Function GetClientViewListing(ByVal v_dtBizDate As Date, ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sPrincipal As String, ByVal v_sProductType As String, ByVal v_iLevel As Integer) As RS_JALVIVIK.DsProGenBo.sp_ClientViewListingDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetClientViewListingRequest = New PelnoVik.RS_Transaction.GetClientViewListingRequest()
             inValue.v_dtBizDate = v_dtBizDate
             inValue.v_sFundCode = v_sFundCode
@@ -771,7 +771,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetAccountViewListing(request)
         End Function
         
-        Public Function GetAccountViewListing(ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sProductType As String, ByVal v_iLevel As Integer) As DsProGenBo.sp_AccountViewListingDataTable
+        Public Function GetAccountViewListing(ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sProductType As String, ByVal v_iLevel As Integer) As RS_JALVIVIK.DsProGenBo.sp_AccountViewListingDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetAccountViewListingRequest = New PelnoVik.RS_Transaction.GetAccountViewListingRequest()
             inValue.v_dtStartDate = v_dtStartDate
             inValue.v_dtEndDate = v_dtEndDate
@@ -786,7 +786,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetClientViewTrans(request)
         End Function
         
-        Public Function GetClientViewTrans(ByVal v_sFundCode As String, ByVal v_sAgentCode As String, ByVal v_sStockCode As String, ByVal v_sProductType As String) As DsProGenBo.sp_ClientViewTransDataTable
+        Public Function GetClientViewTrans(ByVal v_sFundCode As String, ByVal v_sAgentCode As String, ByVal v_sStockCode As String, ByVal v_sProductType As String) As RS_JALVIVIK.DsProGenBo.sp_ClientViewTransDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetClientViewTransRequest = New PelnoVik.RS_Transaction.GetClientViewTransRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sAgentCode = v_sAgentCode
@@ -859,7 +859,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetLorvoVexPositionTrn_SBL_Outstanding(request)
         End Function
         
-        Public Function GetLorvoVexPositionTrn_SBL_Outstanding(ByVal v_dtBizDate As Date, ByVal v_sStockCode As String, ByVal v_sFundCode As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetLorvoVexPositionTrn_SBL_Outstanding(ByVal v_dtBizDate As Date, ByVal v_sStockCode As String, ByVal v_sFundCode As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetLorvoVexPositionTrn_SBL_OutstandingRequest = New PelnoVik.RS_Transaction.GetLorvoVexPositionTrn_SBL_OutstandingRequest()
             inValue.v_dtBizDate = v_dtBizDate
             inValue.v_sStockCode = v_sStockCode
@@ -965,7 +965,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetUnsettleSBLTrn(request)
         End Function
         
-        Public Function GetUnsettleSBLTrn(ByVal PayDate As Date) As DsProGenBo.pv_LorvoVexPositionTrnSelectUnSettleTrnDataTable
+        Public Function GetUnsettleSBLTrn(ByVal PayDate As Date) As RS_JALVIVIK.DsProGenBo.pv_LorvoVexPositionTrnSelectUnSettleTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetUnsettleSBLTrnRequest = New PelnoVik.RS_Transaction.GetUnsettleSBLTrnRequest()
             inValue.PayDate = PayDate
             Dim retVal As PelnoVik.RS_Transaction.GetUnsettleSBLTrnResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetUnsettleSBLTrn(inValue)
@@ -1009,7 +1009,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetMstSBLByStock(request)
         End Function
         
-        Public Function GetMstSBLByStock(ByVal v_sStockCode As String) As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function GetMstSBLByStock(ByVal v_sStockCode As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetMstSBLByStockRequest = New PelnoVik.RS_Transaction.GetMstSBLByStockRequest()
             inValue.v_sStockCode = v_sStockCode
             Dim retVal As PelnoVik.RS_Transaction.GetMstSBLByStockResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetMstSBLByStock(inValue)
@@ -1157,7 +1157,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetFoDORDAVIOTransactionTrn_Error(request)
         End Function
         
-        Public Function GetFoDORDAVIOTransactionTrn_Error() As DsProGenFo.FoDORDAVIOTransactionTrnDataTable
+        Public Function GetFoDORDAVIOTransactionTrn_Error() As RS_UtilityService.DsProGenFo.FoDORDAVIOTransactionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetFoDORDAVIOTransactionTrn_ErrorRequest = New PelnoVik.RS_Transaction.GetFoDORDAVIOTransactionTrn_ErrorRequest()
             Dim retVal As PelnoVik.RS_Transaction.GetFoDORDAVIOTransactionTrn_ErrorResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetFoDORDAVIOTransactionTrn_Error(inValue)
             Return retVal.GetFoDORDAVIOTransactionTrn_ErrorResult
@@ -1168,7 +1168,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.UpdateFoDORDAVIOTransactionTrn(request)
         End Function
         
-        Public Sub UpdateFoDORDAVIOTransactionTrn(ByVal v_DT As DsProGenFo.FoDORDAVIOTransactionTrnDataTable)
+        Public Sub UpdateFoDORDAVIOTransactionTrn(ByVal v_DT As RS_UtilityService.DsProGenFo.FoDORDAVIOTransactionTrnDataTable)
             Dim inValue As PelnoVik.RS_Transaction.UpdateFoDORDAVIOTransactionTrnRequest = New PelnoVik.RS_Transaction.UpdateFoDORDAVIOTransactionTrnRequest()
             inValue.v_DT = v_DT
             CType(Me,PelnoVik.RS_Transaction.ITransactionService).UpdateFoDORDAVIOTransactionTrn(inValue)
@@ -1183,7 +1183,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.ValidateXenosImportData(request)
         End Function
         
-        Public Sub ValidateXenosImportData(ByRef r_DT As DsProGenFo.FoDORDAVIOTransactionTrnDataTable, ByVal v_bFix As Boolean)
+        Public Sub ValidateXenosImportData(ByRef r_DT As RS_UtilityService.DsProGenFo.FoDORDAVIOTransactionTrnDataTable, ByVal v_bFix As Boolean)
             Dim inValue As PelnoVik.RS_Transaction.ValidateXenosImportDataRequest = New PelnoVik.RS_Transaction.ValidateXenosImportDataRequest()
             inValue.r_DT = r_DT
             inValue.v_bFix = v_bFix
@@ -1196,7 +1196,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetFoDORDAVIOTransactionTrnByUploadFlagEXC(request)
         End Function
         
-        Public Function GetFoDORDAVIOTransactionTrnByUploadFlagEXC() As DsProGenFo.FoDORDAVIOTransactionTrnDataTable
+        Public Function GetFoDORDAVIOTransactionTrnByUploadFlagEXC() As RS_UtilityService.DsProGenFo.FoDORDAVIOTransactionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetFoDORDAVIOTransactionTrnByUploadFlagEXCRequest = New PelnoVik.RS_Transaction.GetFoDORDAVIOTransactionTrnByUploadFlagEXCRequest()
             Dim retVal As PelnoVik.RS_Transaction.GetFoDORDAVIOTransactionTrnByUploadFlagEXCResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetFoDORDAVIOTransactionTrnByUploadFlagEXC(inValue)
             Return retVal.GetFoDORDAVIOTransactionTrnByUploadFlagEXCResult
@@ -1207,7 +1207,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetFoDORDAVIOTransactionTrnByUploadFlagEXCBondUpload(request)
         End Function
         
-        Public Function GetFoDORDAVIOTransactionTrnByUploadFlagEXCBondUpload() As DsProGenFo.FoDORDAVIOTransactionTrnDataTable
+        Public Function GetFoDORDAVIOTransactionTrnByUploadFlagEXCBondUpload() As RS_UtilityService.DsProGenFo.FoDORDAVIOTransactionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetFoDORDAVIOTransactionTrnByUploadFlagEXCBondUploadRequest = New PelnoVik.RS_Transaction.GetFoDORDAVIOTransactionTrnByUploadFlagEXCBondUploadRequest()
             Dim retVal As PelnoVik.RS_Transaction.GetFoDORDAVIOTransactionTrnByUploadFlagEXCBondUploadResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetFoDORDAVIOTransactionTrnByUploadFlagEXCBondUpload(inValue)
             Return retVal.GetFoDORDAVIOTransactionTrnByUploadFlagEXCBondUploadResult
@@ -1255,7 +1255,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetXenosSchedulerException(request)
         End Function
         
-        Public Function GetXenosSchedulerException() As dsCALSAVOGeneral.aaDORDAVIOAuditLogDataTable
+        Public Function GetXenosSchedulerException() As RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOAuditLogDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetXenosSchedulerExceptionRequest = New PelnoVik.RS_Transaction.GetXenosSchedulerExceptionRequest()
             Dim retVal As PelnoVik.RS_Transaction.GetXenosSchedulerExceptionResponse = CType(Me,PelnoVik.RS_Transaction.ITransactionService).GetXenosSchedulerException(inValue)
             Return retVal.GetXenosSchedulerExceptionResult
@@ -1266,7 +1266,7 @@ Namespace RS_Transaction
             Return MyBase.Channel.GetPosTrnForEditingScreen(request)
         End Function
         
-        Public Function GetPosTrnForEditingScreen(ByVal v_sTrnCode As String, ByVal v_dtAccDate As Date, ByVal v_dtEndDate As Date, ByVal v_sAccount As String, ByVal v_sFund As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetPosTrnForEditingScreen(ByVal v_sTrnCode As String, ByVal v_dtAccDate As Date, ByVal v_dtEndDate As Date, ByVal v_sAccount As String, ByVal v_sFund As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_Transaction.GetPosTrnForEditingScreenRequest = New PelnoVik.RS_Transaction.GetPosTrnForEditingScreenRequest()
             inValue.v_sTrnCode = v_sTrnCode
             inValue.v_dtAccDate = v_dtAccDate
