@@ -4,8 +4,8 @@ Imports FendarenCommonLib
 Imports ZallaNia
 Imports PelnoVik
 Public Class FormUnitPricingJournalCalsavo
-    Private DT As New RS_UnitPricing.DsProGenUp.BoAAAUPricingJournalCalsavoDataTable
-    Private DR As RS_UnitPricing.DsProGenUp.BoAAAUPricingJournalCalsavoRow
+    Private DT As New RS_JALVIVIK.DsProGenUp.BoAAAUPricingJournalCalsavoDataTable
+    Private DR As RS_JALVIVIK.DsProGenUp.BoAAAUPricingJournalCalsavoRow
     Public Sub New()
         InitializeComponent()
         ApplyUIText()
@@ -96,7 +96,7 @@ Public Class FormUnitPricingJournalCalsavo
             If dvpUPJournal.Validate Then
                 ' The bound table carries the user's edits. If the update returns False, no
                 ' message is shown and the edits stay on screen.
-                DT = CType(gcUPJournal.DataSource, RS_UnitPricing.DsProGenUp.BoAAAUPricingJournalCalsavoDataTable)
+                DT = CType(gcUPJournal.DataSource, RS_JALVIVIK.DsProGenUp.BoAAAUPricingJournalCalsavoDataTable)
                 If FendarenServices.UnitPricingService.UpdateUPJournal(DT) Then
                     MessageBox.Show(MYLanguage.Str_Done & "!", MYLanguage.Hdr_Save, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Initialise()

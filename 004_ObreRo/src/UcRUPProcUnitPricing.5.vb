@@ -42,7 +42,7 @@ Partial Public Class UcRUPProcUnitPricing
             End If
 
             'Popup Form to inform user if there are multiple open state in database
-            Dim dtblCountOpenStateUP As New DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable
+            Dim dtblCountOpenStateUP As New RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable
             ' v_bResult starts False, so the open-state popup appears only if it is True after the
             ' call.
             Dim v_bResult As Boolean = False
@@ -53,9 +53,9 @@ Partial Public Class UcRUPProcUnitPricing
                 UCPopUpMsgOpenState.ShowDialog()
             End If
 
-            Dim dtblFund As New DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable
-            Dim dtblFundList As New DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable
-            Dim dtblMultiClass As New DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable
+            Dim dtblFund As New RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable
+            Dim dtblFundList As New RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable
+            Dim dtblMultiClass As New RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable
             Dim iFundCycleIndex As Integer = 0
             ' sFundGrp starts as "0", so the check below always takes the combo value. Only modes
             ' 2 and 3 may later replace it with "%%".

@@ -76,7 +76,7 @@ Namespace RS_UnitPricing
         ''' same after the call as before, and sending the same table again sends the same rows with
         ''' the same states.
         ''' </summary>
-        Public Sub UpdateBoAAAUPricingInputTrnLimit(ByVal v_DT As PelnoVik.DsProGenUp.BoAAAUPricingInputTrnLimitDataTable)
+        Public Sub UpdateBoAAAUPricingInputTrnLimit(ByVal v_DT As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingInputTrnLimitDataTable)
             Dim inValue As PelnoVik.RS_UnitPricing.UpdateBoAAAUPricingInputTrnLimitRequest = New PelnoVik.RS_UnitPricing.UpdateBoAAAUPricingInputTrnLimitRequest()
             inValue.v_DT = v_DT
             ' Nothing from this Response reaches the caller. A fault from the service still
@@ -182,7 +182,7 @@ Namespace RS_UnitPricing
         ''' The request carries no filter. The size of the returned table is bounded only by the
         ''' service and by the binding's receive quota.
         ''' </summary>
-        Public Function GetUnitPricingTrn() As PelnoVik.DsProGenUp.BoAAAUPricingTrnDataTable
+        Public Function GetUnitPricingTrn() As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingTrnRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingTrnRequest()
             Dim retVal As PelnoVik.RS_UnitPricing.GetUnitPricingTrnResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUnitPricingTrn(inValue)
             Return retVal.GetUnitPricingTrnResult
@@ -196,7 +196,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' Date is a value type. Passing Nothing for v_dtValDate sends 1 January 0001, not a null.
         ''' </summary>
-        Public Function GetUnitPricingTrnByDateByFund(ByVal v_sFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.DsProGenUp.BoAAAUPricingTrnDataTable
+        Public Function GetUnitPricingTrnByDateByFund(ByVal v_sFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingTrnByDateByFundRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingTrnByDateByFundRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtValDate = v_dtValDate
@@ -214,7 +214,7 @@ Namespace RS_UnitPricing
         ''' multi-class fund code and returns a different typed table, so the two results cannot be
         ''' swapped at the call site.
         ''' </summary>
-        Public Function GetUnitPricingInvDetail(ByVal v_dtValDate As Date, ByVal v_sFundCode As String, ByVal v_sAssetClass As String) As PelnoVik.DsProGenBo.pLorvoVexPositionMstHstSelectMVFCByAssetClassDetailDataTable
+        Public Function GetUnitPricingInvDetail(ByVal v_dtValDate As Date, ByVal v_sFundCode As String, ByVal v_sAssetClass As String) As PelnoVik.RS_JALVIVIK.DsProGenBo.pLorvoVexPositionMstHstSelectMVFCByAssetClassDetailDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingInvDetailRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingInvDetailRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFundCode = v_sFundCode
@@ -232,7 +232,7 @@ Namespace RS_UnitPricing
         ''' Three Strings follow the asset class, so fund currency and multi-class fund code can be
         ''' swapped without a compile error.
         ''' </summary>
-        Public Function GetUnitPricingInvDetailMC(ByVal v_dtValDate As Date, ByVal v_sFundCode As String, ByVal v_sAssetClass As String, ByVal v_sFundCurr As String, ByVal v_sMCFundCode As String) As PelnoVik.DsProGenBo.pLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetailDataTable
+        Public Function GetUnitPricingInvDetailMC(ByVal v_dtValDate As Date, ByVal v_sFundCode As String, ByVal v_sAssetClass As String, ByVal v_sFundCurr As String, ByVal v_sMCFundCode As String) As PelnoVik.RS_JALVIVIK.DsProGenBo.pLorvoVexPositionMstHstSelectMVFCByAssetClassMCDetailDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingInvDetailMCRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingInvDetailMCRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFundCode = v_sFundCode
@@ -248,7 +248,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetDailyTBByRptGrp2(request)
         End Function
         
-        Public Function GetDailyTBByRptGrp2(ByVal v_sFundCode As String, ByVal v_dtValDate As Date, ByVal v_sRptGrp As String) As PelnoVik.DsProGenBo.pLorvoVexDailyTrialBalanceMstSelectByRptGrp2IDDataTable
+        Public Function GetDailyTBByRptGrp2(ByVal v_sFundCode As String, ByVal v_dtValDate As Date, ByVal v_sRptGrp As String) As PelnoVik.RS_JALVIVIK.DsProGenBo.pLorvoVexDailyTrialBalanceMstSelectByRptGrp2IDDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetDailyTBByRptGrp2Request = New PelnoVik.RS_UnitPricing.GetDailyTBByRptGrp2Request()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtValDate = v_dtValDate
@@ -265,7 +265,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' This returns the same table type as GetUnitPricingTrn, not a fee-specific table.
         ''' </summary>
-        Public Function GetFeeFormula(ByVal v_sFundCode As String, ByVal v_dtDate As Date) As PelnoVik.DsProGenUp.BoAAAUPricingTrnDataTable
+        Public Function GetFeeFormula(ByVal v_sFundCode As String, ByVal v_dtDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetFeeFormulaRequest = New PelnoVik.RS_UnitPricing.GetFeeFormulaRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtDate = v_dtDate
@@ -300,7 +300,7 @@ Namespace RS_UnitPricing
         ''' for a String one fails to compile. Swapping v_sForeignFlag and v_sUTFlag, both Strings
         ''' and adjacent, compiles silently.
         ''' </summary>
-        Public Function GetUnitPricingFundByDate(ByVal v_dtValDate As Date, ByVal v_sFundGroup As String, ByVal v_iFundCycle As Integer, ByVal v_sCloseFlag As String, ByVal v_iGreaterFlag As Integer, ByVal v_sForeignFlag As String, ByVal v_sUTFlag As String) As PelnoVik.DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable
+        Public Function GetUnitPricingFundByDate(ByVal v_dtValDate As Date, ByVal v_sFundGroup As String, ByVal v_iFundCycle As Integer, ByVal v_sCloseFlag As String, ByVal v_iGreaterFlag As Integer, ByVal v_sForeignFlag As String, ByVal v_sUTFlag As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectFundUPListByDateDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingFundByDateRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingFundByDateRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFundGroup = v_sFundGroup
@@ -321,7 +321,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' v_qValDate is a Date, so Nothing sends 1 January 0001.
         ''' </summary>
-        Public Function GetUnitPricingTrnByValDate(ByVal v_qValDate As Date) As PelnoVik.DsProGenUp.BoAAAUPricingTrnDataTable
+        Public Function GetUnitPricingTrnByValDate(ByVal v_qValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingTrnByValDateRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingTrnByValDateRequest()
             inValue.v_qValDate = v_qValDate
             Dim retVal As PelnoVik.RS_UnitPricing.GetUnitPricingTrnByValDateResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUnitPricingTrnByValDate(inValue)
@@ -333,7 +333,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUnitPricingTrnByValDateWithFund(request)
         End Function
         
-        Public Function GetUnitPricingTrnByValDateWithFund(ByVal v_dtValDate As Date) As PelnoVik.DsProGenUp.spRptPriceStandeeDataTable
+        Public Function GetUnitPricingTrnByValDateWithFund(ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.spRptPriceStandeeDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingTrnByValDateWithFundRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingTrnByValDateWithFundRequest()
             inValue.v_dtValDate = v_dtValDate
             Dim retVal As PelnoVik.RS_UnitPricing.GetUnitPricingTrnByValDateWithFundResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUnitPricingTrnByValDateWithFund(inValue)
@@ -350,7 +350,7 @@ Namespace RS_UnitPricing
         ''' even when v_bByDate is False, and passing Nothing sends 1 January 0001. v_sForeignFlag,
         ''' v_sMultiClassType and v_sUTFlag are adjacent Strings, so a swap among them compiles.
         ''' </summary>
-        Public Function GetUnitPricingTrnByCompanyByState(ByVal v_sFundCode As String, ByVal v_sClosesFlag As String, ByVal v_bByDate As Boolean, ByVal v_pDate As Date, ByVal v_iFundCycle As Integer, ByVal v_sForeignFlag As String, ByVal v_sMultiClassType As String, ByVal v_sUTFlag As String) As PelnoVik.DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable
+        Public Function GetUnitPricingTrnByCompanyByState(ByVal v_sFundCode As String, ByVal v_sClosesFlag As String, ByVal v_bByDate As Boolean, ByVal v_pDate As Date, ByVal v_iFundCycle As Integer, ByVal v_sForeignFlag As String, ByVal v_sMultiClassType As String, ByVal v_sUTFlag As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingTrnByCompanyByStateRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingTrnByCompanyByStateRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sClosesFlag = v_sClosesFlag
@@ -373,7 +373,7 @@ Namespace RS_UnitPricing
         ''' r_bMultipleOpen is sent with its incoming value as well as returned. After a normal
         ''' return the caller's variable holds the service's value. On an exception it is unchanged.
         ''' </summary>
-        Public Function GetMultipleOpenStateUnitPricingList(ByRef r_bMultipleOpen As Boolean) As PelnoVik.DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable
+        Public Function GetMultipleOpenStateUnitPricingList(ByRef r_bMultipleOpen As Boolean) As PelnoVik.RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectOpenStateCountDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetMultipleOpenStateUnitPricingListRequest = New PelnoVik.RS_UnitPricing.GetMultipleOpenStateUnitPricingListRequest()
             inValue.r_bMultipleOpen = r_bMultipleOpen
             Dim retVal As PelnoVik.RS_UnitPricing.GetMultipleOpenStateUnitPricingListResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetMultipleOpenStateUnitPricingList(inValue)
@@ -400,7 +400,7 @@ Namespace RS_UnitPricing
         ''' This is a separate contract operation from GetUnitPricingTrnByValDate, though both take
         ''' a single date and return the same table type.
         ''' </summary>
-        Public Function GetUnitPricingtrnByDate(ByVal v_dtValDate As Date) As PelnoVik.DsProGenUp.BoAAAUPricingTrnDataTable
+        Public Function GetUnitPricingtrnByDate(ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingtrnByDateRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingtrnByDateRequest()
             inValue.v_dtValDate = v_dtValDate
             Dim retVal As PelnoVik.RS_UnitPricing.GetUnitPricingtrnByDateResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUnitPricingtrnByDate(inValue)
@@ -415,7 +415,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' v_sFile is forwarded unchanged alongside the date.
         ''' </summary>
-        Public Function GetUnitPricingtrnByDateNFile(ByVal v_dtValDate As Date, ByVal v_sFile As String) As PelnoVik.DsProGenUp.sp_RptUPricingTrnSelectByDateDataTable
+        Public Function GetUnitPricingtrnByDateNFile(ByVal v_dtValDate As Date, ByVal v_sFile As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.sp_RptUPricingTrnSelectByDateDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingtrnByDateNFileRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingtrnByDateNFileRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFile = v_sFile
@@ -432,7 +432,7 @@ Namespace RS_UnitPricing
         ''' The cash flag is text and the local flag is a Boolean. The multi-class variant below
         ''' differs only by the trailing multi-class fund code and its table type.
         ''' </summary>
-        Public Function GetUnitPricingCFDetail(ByVal v_dtValDate As Date, ByVal v_sFundCode As String, ByVal v_sCashFlag As String, ByVal v_bLocalFlag As Boolean) As PelnoVik.DsProGenBo.pLorvoVexDailyTrialBalanceMstSelectByCashFlagDataTable
+        Public Function GetUnitPricingCFDetail(ByVal v_dtValDate As Date, ByVal v_sFundCode As String, ByVal v_sCashFlag As String, ByVal v_bLocalFlag As Boolean) As PelnoVik.RS_JALVIVIK.DsProGenBo.pLorvoVexDailyTrialBalanceMstSelectByCashFlagDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingCFDetailRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingCFDetailRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFundCode = v_sFundCode
@@ -451,7 +451,7 @@ Namespace RS_UnitPricing
         ''' This is the same as GetUnitPricingCFDetail plus v_sMCFundCode, returning the multi-class
         ''' table type.
         ''' </summary>
-        Public Function GetUnitPricingMCCFDetail(ByVal v_dtValDate As Date, ByVal v_sFundCode As String, ByVal v_sCashFlag As String, ByVal v_bLocalFlag As Boolean, ByVal v_sMCFundCode As String) As PelnoVik.DsProGenBo.pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCDataTable
+        Public Function GetUnitPricingMCCFDetail(ByVal v_dtValDate As Date, ByVal v_sFundCode As String, ByVal v_sCashFlag As String, ByVal v_bLocalFlag As Boolean, ByVal v_sMCFundCode As String) As PelnoVik.RS_JALVIVIK.DsProGenBo.pLorvoVexDailyTrialBalanceMstSelectByCashFlagMCDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingMCCFDetailRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingMCCFDetailRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFundCode = v_sFundCode
@@ -467,7 +467,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetRebateList(request)
         End Function
         
-        Public Function GetRebateList(ByVal v_sFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.DsProGenBo.sp_GetRebateAmtListDataTable
+        Public Function GetRebateList(ByVal v_sFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenBo.sp_GetRebateAmtListDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetRebateListRequest = New PelnoVik.RS_UnitPricing.GetRebateListRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtValDate = v_dtValDate
@@ -498,7 +498,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUnitPricingInputTrnByDate(request)
         End Function
         
-        Public Function GetUnitPricingInputTrnByDate(ByVal v_dtValDate As Date) As PelnoVik.DsProGenUp.BoAAAUPricingInputTrnDataTable
+        Public Function GetUnitPricingInputTrnByDate(ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingInputTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnByDateRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnByDateRequest()
             inValue.v_dtValDate = v_dtValDate
             Dim retVal As PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnByDateResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUnitPricingInputTrnByDate(inValue)
@@ -514,7 +514,7 @@ Namespace RS_UnitPricing
         ''' Both dates are Dates, so passing the settlement date where the valuation date belongs
         ''' compiles.
         ''' </summary>
-        Public Function GetUnitPricingInputTrnByFundValNSettleDate(ByVal v_sFundCode As String, ByVal v_dtValDate As Date, ByVal v_dSettleDate As Date) As PelnoVik.DsProGenUp.BoAAAUPricingInputTrnDataTable
+        Public Function GetUnitPricingInputTrnByFundValNSettleDate(ByVal v_sFundCode As String, ByVal v_dtValDate As Date, ByVal v_dSettleDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingInputTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnByFundValNSettleDateRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnByFundValNSettleDateRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtValDate = v_dtValDate
@@ -528,7 +528,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUnitPricingInputTrnLimitByDate(request)
         End Function
         
-        Public Function GetUnitPricingInputTrnLimitByDate(ByVal v_dtValDate As Date) As PelnoVik.DsProGenUp.BoAAAUPricingInputTrnLimitDataTable
+        Public Function GetUnitPricingInputTrnLimitByDate(ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingInputTrnLimitDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnLimitByDateRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnLimitByDateRequest()
             inValue.v_dtValDate = v_dtValDate
             Dim retVal As PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnLimitByDateResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUnitPricingInputTrnLimitByDate(inValue)
@@ -540,7 +540,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUnitPricingInputTrnByFundByDate(request)
         End Function
         
-        Public Function GetUnitPricingInputTrnByFundByDate(ByVal v_dtValDate As Date, ByVal v_sFundCode As String) As PelnoVik.DsProGenUp.BoAAAUPricingInputTrnDataTable
+        Public Function GetUnitPricingInputTrnByFundByDate(ByVal v_dtValDate As Date, ByVal v_sFundCode As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingInputTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnByFundByDateRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnByFundByDateRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFundCode = v_sFundCode
@@ -553,7 +553,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUnitPricingInputTrnLimitByFundByDate(request)
         End Function
         
-        Public Function GetUnitPricingInputTrnLimitByFundByDate(ByVal v_dtValDate As Date, ByVal v_sFundCode As String) As PelnoVik.DsProGenUp.BoAAAUPricingInputTrnLimitDataTable
+        Public Function GetUnitPricingInputTrnLimitByFundByDate(ByVal v_dtValDate As Date, ByVal v_sFundCode As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingInputTrnLimitDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnLimitByFundByDateRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingInputTrnLimitByFundByDateRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFundCode = v_sFundCode
@@ -571,7 +571,7 @@ Namespace RS_UnitPricing
         ''' UpdateBoAAAUPricingInputTrn takes the same table type but is a separate contract
         ''' operation and returns nothing.
         ''' </summary>
-        Public Function UpdateUnitPricingInputTrn(ByVal v_DTUPricingInput As PelnoVik.DsProGenUp.BoAAAUPricingInputTrnDataTable) As String
+        Public Function UpdateUnitPricingInputTrn(ByVal v_DTUPricingInput As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingInputTrnDataTable) As String
             Dim inValue As PelnoVik.RS_UnitPricing.UpdateUnitPricingInputTrnRequest = New PelnoVik.RS_UnitPricing.UpdateUnitPricingInputTrnRequest()
             inValue.v_DTUPricingInput = v_DTUPricingInput
             Dim retVal As PelnoVik.RS_UnitPricing.UpdateUnitPricingInputTrnResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).UpdateUnitPricingInputTrn(inValue)
@@ -588,7 +588,7 @@ Namespace RS_UnitPricing
         ''' both take the same limit table type. This one returns a String, and that one returns
         ''' nothing.
         ''' </summary>
-        Public Function UpdateUnitPricingInputTrnLimit(ByVal v_DTUPricingInput As PelnoVik.DsProGenUp.BoAAAUPricingInputTrnLimitDataTable) As String
+        Public Function UpdateUnitPricingInputTrnLimit(ByVal v_DTUPricingInput As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingInputTrnLimitDataTable) As String
             Dim inValue As PelnoVik.RS_UnitPricing.UpdateUnitPricingInputTrnLimitRequest = New PelnoVik.RS_UnitPricing.UpdateUnitPricingInputTrnLimitRequest()
             inValue.v_DTUPricingInput = v_DTUPricingInput
             Dim retVal As PelnoVik.RS_UnitPricing.UpdateUnitPricingInputTrnLimitResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).UpdateUnitPricingInputTrnLimit(inValue)
@@ -684,7 +684,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUnSettleByFundCode(request)
         End Function
         
-        Public Function GetUnSettleByFundCode(ByVal v_dtValDate As Date, ByVal v_sFundCode As String) As PelnoVik.DsProGenUp.pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeDataTable
+        Public Function GetUnSettleByFundCode(ByVal v_dtValDate As Date, ByVal v_sFundCode As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.pLorvoVexPositionTrnSelectUnsettleTrnByFundCodeDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnSettleByFundCodeRequest = New PelnoVik.RS_UnitPricing.GetUnSettleByFundCodeRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFundCode = v_sFundCode
@@ -810,7 +810,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetPricingTrnByDateFund(request)
         End Function
         
-        Public Function GetPricingTrnByDateFund(ByVal v_dtValDate As Date, ByVal v_sFund As String) As PelnoVik.DsProGenUp.LorvoVexUnitPricingTrnDataTable
+        Public Function GetPricingTrnByDateFund(ByVal v_dtValDate As Date, ByVal v_sFund As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.LorvoVexUnitPricingTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetPricingTrnByDateFundRequest = New PelnoVik.RS_UnitPricing.GetPricingTrnByDateFundRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFund = v_sFund
@@ -827,7 +827,7 @@ Namespace RS_UnitPricing
         ''' v_bSettled is always sent. False is a real value passed to the service, not the absence
         ''' of a filter.
         ''' </summary>
-        Public Function GetSettlementTrnByFundNDate(ByVal v_sFundCode As String, ByVal v_dtSettleDate As Date, ByVal v_bSettled As Boolean) As PelnoVik.DsProGenUp.spChangeSettlementDateDataTable
+        Public Function GetSettlementTrnByFundNDate(ByVal v_sFundCode As String, ByVal v_dtSettleDate As Date, ByVal v_bSettled As Boolean) As PelnoVik.RS_JALVIVIK.DsProGenUp.spChangeSettlementDateDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetSettlementTrnByFundNDateRequest = New PelnoVik.RS_UnitPricing.GetSettlementTrnByFundNDateRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtSettleDate = v_dtSettleDate
@@ -898,7 +898,7 @@ Namespace RS_UnitPricing
         ''' The table is serialized for the request. No generated keys or other values come back
         ''' into the caller's rows.
         ''' </summary>
-        Public Sub AddUnitPricingInput(ByVal v_DTUPricingInput As PelnoVik.DsProGenUp.BoAAAUPricingInputTrnDataTable)
+        Public Sub AddUnitPricingInput(ByVal v_DTUPricingInput As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingInputTrnDataTable)
             Dim inValue As PelnoVik.RS_UnitPricing.AddUnitPricingInputRequest = New PelnoVik.RS_UnitPricing.AddUnitPricingInputRequest()
             inValue.v_DTUPricingInput = v_DTUPricingInput
             Dim retVal As PelnoVik.RS_UnitPricing.AddUnitPricingInputResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).AddUnitPricingInput(inValue)
@@ -909,7 +909,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUnitPriceCheckByDate(request)
         End Function
         
-        Public Function GetUnitPriceCheckByDate(ByVal v_PricingDate As Date) As PelnoVik.DsProGenUp.sp_UnitPriceCheckDataTable
+        Public Function GetUnitPriceCheckByDate(ByVal v_PricingDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.sp_UnitPriceCheckDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPriceCheckByDateRequest = New PelnoVik.RS_UnitPricing.GetUnitPriceCheckByDateRequest()
             inValue.v_PricingDate = v_PricingDate
             Dim retVal As PelnoVik.RS_UnitPricing.GetUnitPriceCheckByDateResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUnitPriceCheckByDate(inValue)
@@ -921,7 +921,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUPricingTrnExtByDateByFund(request)
         End Function
         
-        Public Function GetUPricingTrnExtByDateByFund(ByVal v_sFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.DsProGenUp.BoAAAUPricingTrnExtDataTable
+        Public Function GetUPricingTrnExtByDateByFund(ByVal v_sFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingTrnExtDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUPricingTrnExtByDateByFundRequest = New PelnoVik.RS_UnitPricing.GetUPricingTrnExtByDateByFundRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtValDate = v_dtValDate
@@ -934,7 +934,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetMCSDFByFundNBaseFund(request)
         End Function
         
-        Public Function GetMCSDFByFundNBaseFund(ByVal v_sFund As String, ByVal v_sBaseFund As String) As PelnoVik.DsProGenUp.BoAAAUPricingMultiClassCalsavoDataTable
+        Public Function GetMCSDFByFundNBaseFund(ByVal v_sFund As String, ByVal v_sBaseFund As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingMultiClassCalsavoDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetMCSDFByFundNBaseFundRequest = New PelnoVik.RS_UnitPricing.GetMCSDFByFundNBaseFundRequest()
             inValue.v_sFund = v_sFund
             inValue.v_sBaseFund = v_sBaseFund
@@ -950,7 +950,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' Both parameters are Strings of the same kind, so passing them in reverse compiles.
         ''' </summary>
-        Public Function GetMCSDFByBaseFund(ByVal v_sBaseFund As String, ByVal v_sExBaseFund As String) As PelnoVik.DsProGenUp.BoAAAUPricingMultiClassCalsavoDataTable
+        Public Function GetMCSDFByBaseFund(ByVal v_sBaseFund As String, ByVal v_sExBaseFund As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingMultiClassCalsavoDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetMCSDFByBaseFundRequest = New PelnoVik.RS_UnitPricing.GetMCSDFByBaseFundRequest()
             inValue.v_sBaseFund = v_sBaseFund
             inValue.v_sExBaseFund = v_sExBaseFund
@@ -966,7 +966,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' The two Strings here can be swapped without a compile error, as in GetMCSDFByBaseFund.
         ''' </summary>
-        Public Function GetMCSDFByMultiClassFund(ByVal v_sMultiClassFund As String, ByVal v_sExMultiClassFund As String) As PelnoVik.DsProGenUp.BoAAAUPricingMultiClassCalsavoDataTable
+        Public Function GetMCSDFByMultiClassFund(ByVal v_sMultiClassFund As String, ByVal v_sExMultiClassFund As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingMultiClassCalsavoDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetMCSDFByMultiClassFundRequest = New PelnoVik.RS_UnitPricing.GetMCSDFByMultiClassFundRequest()
             inValue.v_sMultiClassFund = v_sMultiClassFund
             inValue.v_sExMultiClassFund = v_sExMultiClassFund
@@ -984,7 +984,7 @@ Namespace RS_UnitPricing
         ''' is a Sub, so only an exception signals failure, and the caller's row states are left as
         ''' they were.
         ''' </summary>
-        Public Sub UpdateBoAAAUPricingInputTrn(ByVal v_DT As PelnoVik.DsProGenUp.BoAAAUPricingInputTrnDataTable)
+        Public Sub UpdateBoAAAUPricingInputTrn(ByVal v_DT As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingInputTrnDataTable)
             Dim inValue As PelnoVik.RS_UnitPricing.UpdateBoAAAUPricingInputTrnRequest = New PelnoVik.RS_UnitPricing.UpdateBoAAAUPricingInputTrnRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_UnitPricing.UpdateBoAAAUPricingInputTrnResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).UpdateBoAAAUPricingInputTrn(inValue)
@@ -998,7 +998,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' The table is sent as the request, and nothing is copied back into it.
         ''' </summary>
-        Public Sub UpdateMultiClassCALSAVO(ByVal v_DT As PelnoVik.DsProGenUp.BoAAAUPricingMultiClassCalsavoDataTable)
+        Public Sub UpdateMultiClassCALSAVO(ByVal v_DT As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingMultiClassCalsavoDataTable)
             Dim inValue As PelnoVik.RS_UnitPricing.UpdateMultiClassCALSAVORequest = New PelnoVik.RS_UnitPricing.UpdateMultiClassCALSAVORequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_UnitPricing.UpdateMultiClassCALSAVOResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).UpdateMultiClassCALSAVO(inValue)
@@ -1015,7 +1015,7 @@ Namespace RS_UnitPricing
         ''' before any request is built. v_bByDate does not make v_pDate optional. A Date is always
         ''' sent, and passing Nothing sends 1 January 0001.
         ''' </summary>
-        Public Function GetMultiClassUnitPricingTrn(ByVal v_sFundCode As String, ByVal v_sClosesFlag As String, ByVal v_bByDate As Boolean, ByVal v_pDate As Date, ByVal v_iFundCycle As Integer, ByVal v_sForeignFlag As String, ByVal v_iGreaterFlag As Integer, ByVal v_iBaseFundMCType As Short, ByVal v_iMCFundMCType As Short) As PelnoVik.DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable
+        Public Function GetMultiClassUnitPricingTrn(ByVal v_sFundCode As String, ByVal v_sClosesFlag As String, ByVal v_bByDate As Boolean, ByVal v_pDate As Date, ByVal v_iFundCycle As Integer, ByVal v_sForeignFlag As String, ByVal v_iGreaterFlag As Integer, ByVal v_iBaseFundMCType As Short, ByVal v_iMCFundMCType As Short) As PelnoVik.RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetMultiClassUnitPricingTrnRequest = New PelnoVik.RS_UnitPricing.GetMultiClassUnitPricingTrnRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sClosesFlag = v_sClosesFlag
@@ -1062,7 +1062,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUPJournalCalsavoByJournalGrp(request)
         End Function
         
-        Public Function GetUPJournalCalsavoByJournalGrp(ByVal v_sJournalGrp As String) As PelnoVik.DsProGenUp.BoAAAUPricingJournalCalsavoDataTable
+        Public Function GetUPJournalCalsavoByJournalGrp(ByVal v_sJournalGrp As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingJournalCalsavoDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUPJournalCalsavoByJournalGrpRequest = New PelnoVik.RS_UnitPricing.GetUPJournalCalsavoByJournalGrpRequest()
             inValue.v_sJournalGrp = v_sJournalGrp
             Dim retVal As PelnoVik.RS_UnitPricing.GetUPJournalCalsavoByJournalGrpResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUPJournalCalsavoByJournalGrp(inValue)
@@ -1077,7 +1077,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' Both keys are Strings and are positional.
         ''' </summary>
-        Public Function GetUPJournalCalsavoByJournalGrpNUPricingColName(ByVal v_sJournalGrp As String, ByVal v_sUPricingColName As String) As PelnoVik.DsProGenUp.BoAAAUPricingJournalCalsavoDataTable
+        Public Function GetUPJournalCalsavoByJournalGrpNUPricingColName(ByVal v_sJournalGrp As String, ByVal v_sUPricingColName As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingJournalCalsavoDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUPJournalCalsavoByJournalGrpNUPricingColNameRequest = New PelnoVik.RS_UnitPricing.GetUPJournalCalsavoByJournalGrpNUPricingColNameRequest()
             inValue.v_sJournalGrp = v_sJournalGrp
             inValue.v_sUPricingColName = v_sUPricingColName
@@ -1093,7 +1093,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' The Boolean is the only result. The caller's table is not updated from the response.
         ''' </summary>
-        Public Function UpdateUPJournal(ByVal v_DT As PelnoVik.DsProGenUp.BoAAAUPricingJournalCalsavoDataTable) As Boolean
+        Public Function UpdateUPJournal(ByVal v_DT As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingJournalCalsavoDataTable) As Boolean
             Dim inValue As PelnoVik.RS_UnitPricing.UpdateUPJournalRequest = New PelnoVik.RS_UnitPricing.UpdateUPJournalRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_UnitPricing.UpdateUPJournalResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).UpdateUPJournal(inValue)
@@ -1150,7 +1150,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetMCCurUPTrn(request)
         End Function
         
-        Public Function GetMCCurUPTrn(ByVal v_sRefFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.DsProGenUp.BoAAAUPricingTrnDataTable
+        Public Function GetMCCurUPTrn(ByVal v_sRefFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetMCCurUPTrnRequest = New PelnoVik.RS_UnitPricing.GetMCCurUPTrnRequest()
             inValue.v_sRefFundCode = v_sRefFundCode
             inValue.v_dtValDate = v_dtValDate
@@ -1184,7 +1184,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUPFundPrices(request)
         End Function
         
-        Public Function GetUPFundPrices(ByVal v_sFundCode As String) As PelnoVik.DsProGenUp.pBoAAAUPricingTrnGetFundPricesDataTable
+        Public Function GetUPFundPrices(ByVal v_sFundCode As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnGetFundPricesDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUPFundPricesRequest = New PelnoVik.RS_UnitPricing.GetUPFundPricesRequest()
             inValue.v_sFundCode = v_sFundCode
             Dim retVal As PelnoVik.RS_UnitPricing.GetUPFundPricesResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUPFundPrices(inValue)
@@ -1196,7 +1196,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetCurHedgeFWDMstList(request)
         End Function
         
-        Public Function GetCurHedgeFWDMstList(ByVal v_sFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.DsProGenUp.pGetMultiClassFWDMstHstDataTable
+        Public Function GetCurHedgeFWDMstList(ByVal v_sFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.pGetMultiClassFWDMstHstDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetCurHedgeFWDMstListRequest = New PelnoVik.RS_UnitPricing.GetCurHedgeFWDMstListRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtValDate = v_dtValDate
@@ -1209,7 +1209,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetMultiClassFundMCRSum(request)
         End Function
         
-        Public Function GetMultiClassFundMCRSum(ByVal v_sFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.DsProGenUp.pBoAAAUPricingTrnGetMCRSumDataTable
+        Public Function GetMultiClassFundMCRSum(ByVal v_sFundCode As String, ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnGetMCRSumDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetMultiClassFundMCRSumRequest = New PelnoVik.RS_UnitPricing.GetMultiClassFundMCRSumRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtValDate = v_dtValDate
@@ -1222,7 +1222,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetUPSwitchTrn(request)
         End Function
         
-        Public Function GetUPSwitchTrn(ByVal v_dtValDate As Date) As PelnoVik.DsProGenUp.BoAAAUPricingSwitchTrnDataTable
+        Public Function GetUPSwitchTrn(ByVal v_dtValDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingSwitchTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUPSwitchTrnRequest = New PelnoVik.RS_UnitPricing.GetUPSwitchTrnRequest()
             inValue.v_dtValDate = v_dtValDate
             Dim retVal As PelnoVik.RS_UnitPricing.GetUPSwitchTrnResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUPSwitchTrn(inValue)
@@ -1238,7 +1238,7 @@ Namespace RS_UnitPricing
         ''' The three fund codes are adjacent Strings, so their order is not checked by the
         ''' compiler.
         ''' </summary>
-        Public Function GetUPSwithcTrnByFundNDate(ByVal v_dtValDate As Date, ByVal v_sFundFrom As String, ByVal v_sFundTo As String, ByVal v_sBaseFundCode As String) As PelnoVik.DsProGenUp.BoAAAUPricingSwitchTrnDataTable
+        Public Function GetUPSwithcTrnByFundNDate(ByVal v_dtValDate As Date, ByVal v_sFundFrom As String, ByVal v_sFundTo As String, ByVal v_sBaseFundCode As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingSwitchTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUPSwithcTrnByFundNDateRequest = New PelnoVik.RS_UnitPricing.GetUPSwithcTrnByFundNDateRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_sFundFrom = v_sFundFrom
@@ -1257,7 +1257,7 @@ Namespace RS_UnitPricing
         ''' This is a different contract operation from UpdateUnitPricingSwtichTrn, which takes the
         ''' same table type. This one returns a String, and that one returns nothing.
         ''' </summary>
-        Public Function UpdateUPricingSwitchTrn(ByVal v_DTUPSwitchTrn As PelnoVik.DsProGenUp.BoAAAUPricingSwitchTrnDataTable) As String
+        Public Function UpdateUPricingSwitchTrn(ByVal v_DTUPSwitchTrn As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingSwitchTrnDataTable) As String
             Dim inValue As PelnoVik.RS_UnitPricing.UpdateUPricingSwitchTrnRequest = New PelnoVik.RS_UnitPricing.UpdateUPricingSwitchTrnRequest()
             inValue.v_DTUPSwitchTrn = v_DTUPSwitchTrn
             Dim retVal As PelnoVik.RS_UnitPricing.UpdateUPricingSwitchTrnResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).UpdateUPricingSwitchTrn(inValue)
@@ -1272,7 +1272,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' The call returns nothing, so only an exception tells the caller that it failed.
         ''' </summary>
-        Public Sub UpdateUnitPricingSwtichTrn(ByVal v_DTUPSwitch As PelnoVik.DsProGenUp.BoAAAUPricingSwitchTrnDataTable)
+        Public Sub UpdateUnitPricingSwtichTrn(ByVal v_DTUPSwitch As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingSwitchTrnDataTable)
             Dim inValue As PelnoVik.RS_UnitPricing.UpdateUnitPricingSwtichTrnRequest = New PelnoVik.RS_UnitPricing.UpdateUnitPricingSwtichTrnRequest()
             inValue.v_DTUPSwitch = v_DTUPSwitch
             Dim retVal As PelnoVik.RS_UnitPricing.UpdateUnitPricingSwtichTrnResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).UpdateUnitPricingSwtichTrn(inValue)
@@ -1286,7 +1286,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' This takes the ex-date only. Passing Nothing sends 1 January 0001.
         ''' </summary>
-        Public Function GetFundIncomeDistEventByExDate(ByVal v_dtExDate As Date) As PelnoVik.DsProGenUp.aaDORDAVIOFundIncomeDistEventDataTable
+        Public Function GetFundIncomeDistEventByExDate(ByVal v_dtExDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenUp.aaDORDAVIOFundIncomeDistEventDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetFundIncomeDistEventByExDateRequest = New PelnoVik.RS_UnitPricing.GetFundIncomeDistEventByExDateRequest()
             inValue.v_dtExDate = v_dtExDate
             Dim retVal As PelnoVik.RS_UnitPricing.GetFundIncomeDistEventByExDateResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetFundIncomeDistEventByExDate(inValue)
@@ -1298,7 +1298,7 @@ Namespace RS_UnitPricing
             Return MyBase.Channel.GetFundIncomeDistEventByEventID(request)
         End Function
         
-        Public Function GetFundIncomeDistEventByEventID(ByVal v_sEventID As String) As PelnoVik.DsProGenUp.aaDORDAVIOFundIncomeDistEventDataTable
+        Public Function GetFundIncomeDistEventByEventID(ByVal v_sEventID As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.aaDORDAVIOFundIncomeDistEventDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetFundIncomeDistEventByEventIDRequest = New PelnoVik.RS_UnitPricing.GetFundIncomeDistEventByEventIDRequest()
             inValue.v_sEventID = v_sEventID
             Dim retVal As PelnoVik.RS_UnitPricing.GetFundIncomeDistEventByEventIDResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetFundIncomeDistEventByEventID(inValue)
@@ -1313,7 +1313,7 @@ Namespace RS_UnitPricing
         ''' <summary>
         ''' The event table is sent as the request, and nothing flows back into it.
         ''' </summary>
-        Public Sub UpdateFundIncomeDistEvent(ByVal v_DTFundIncDist As PelnoVik.DsProGenUp.aaDORDAVIOFundIncomeDistEventDataTable)
+        Public Sub UpdateFundIncomeDistEvent(ByVal v_DTFundIncDist As PelnoVik.RS_JALVIVIK.DsProGenUp.aaDORDAVIOFundIncomeDistEventDataTable)
             Dim inValue As PelnoVik.RS_UnitPricing.UpdateFundIncomeDistEventRequest = New PelnoVik.RS_UnitPricing.UpdateFundIncomeDistEventRequest()
             inValue.v_DTFundIncDist = v_DTFundIncDist
             Dim retVal As PelnoVik.RS_UnitPricing.UpdateFundIncomeDistEventResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).UpdateFundIncomeDistEvent(inValue)
@@ -1345,7 +1345,7 @@ Namespace RS_UnitPricing
         ''' Only the fund code is sent, so what the returned rows have in common is decided by the
         ''' service.
         ''' </summary>
-        Public Function GetUnitPricingByFundCodeByCloseFlagN(ByVal v_sFundCode As String) As PelnoVik.DsProGenUp.BoAAAUPricingTrnDataTable
+        Public Function GetUnitPricingByFundCodeByCloseFlagN(ByVal v_sFundCode As String) As PelnoVik.RS_JALVIVIK.DsProGenUp.BoAAAUPricingTrnDataTable
             Dim inValue As PelnoVik.RS_UnitPricing.GetUnitPricingByFundCodeByCloseFlagNRequest = New PelnoVik.RS_UnitPricing.GetUnitPricingByFundCodeByCloseFlagNRequest()
             inValue.v_sFundCode = v_sFundCode
             Dim retVal As PelnoVik.RS_UnitPricing.GetUnitPricingByFundCodeByCloseFlagNResponse = CType(Me,PelnoVik.RS_UnitPricing.IUnitPricingService).GetUnitPricingByFundCodeByCloseFlagN(inValue)
