@@ -12,7 +12,7 @@ Namespace RS_CashService
         ''' The completion is delivered to OnEditPlacementCompleted together with the userState
         ''' passed here.
         ''' </summary>
-        Public Overloads Sub EditPlacementAsync(ByVal DT As DsProCshFo.FoCshPositionTrnDataTable, ByVal userState As Object)
+        Public Overloads Sub EditPlacementAsync(ByVal DT As RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable, ByVal userState As Object)
             ' The three delegates are created on first use and kept for the life of the client, so
             ' later calls reuse them instead of allocating new ones each time.
             If (Me.onBeginEditPlacementDelegate Is Nothing) Then

@@ -406,7 +406,7 @@ Namespace RS_CashService
         ''' Sends the fund code and trade date as given. Neither is checked before the request is
         ''' built.
         ''' </summary>
-        Public Function GetCashCurrentHoldingByFundNTradeDate(ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date) As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function GetCashCurrentHoldingByFundNTradeDate(ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Dim inValue As PelnoVik.RS_CashService.GetCashCurrentHoldingByFundNTradeDateRequest = New PelnoVik.RS_CashService.GetCashCurrentHoldingByFundNTradeDateRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtTradeDate = v_dtTradeDate
@@ -433,7 +433,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetCashCurrentHoldingByFundNTradeDate(ByVal result As System.IAsyncResult) As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function EndGetCashCurrentHoldingByFundNTradeDate(ByVal result As System.IAsyncResult) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             ' Pass the IAsyncResult from the matching BeginGetCashCurrentHoldingByFundNTradeDate.
             Dim retVal As PelnoVik.RS_CashService.GetCashCurrentHoldingByFundNTradeDateResponse = CType(Me,PelnoVik.RS_CashService.ICashService).EndGetCashCurrentHoldingByFundNTradeDate(result)
             Return retVal.GetCashCurrentHoldingByFundNTradeDateResult
@@ -448,7 +448,7 @@ Namespace RS_CashService
         End Function
         
         Private Function OnEndGetCashCurrentHoldingByFundNTradeDate(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As DsProGenBo.LorvoVexPositionMstHstDataTable = Me.EndGetCashCurrentHoldingByFundNTradeDate(result)
+            Dim retVal As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable = Me.EndGetCashCurrentHoldingByFundNTradeDate(result)
             Return New Object() {retVal}
         End Function
         
@@ -489,7 +489,7 @@ Namespace RS_CashService
         ''' LorvoVexPositionTrnDataTable, not the holdings table. A result assigned to the wrong table
         ''' type fails only at runtime under Option Strict Off.
         ''' </summary>
-        Public Function GetFRXTrnListing(ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetFRXTrnListing(ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_CashService.GetFRXTrnListingRequest = New PelnoVik.RS_CashService.GetFRXTrnListingRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtTradeDate = v_dtTradeDate

@@ -19,7 +19,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetFRXTrnListing(ByVal result As System.IAsyncResult) As PelnoVik.DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function EndGetFRXTrnListing(ByVal result As System.IAsyncResult) As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             ' The cast routes the call to the prefixed interface implementation above. The result
             ' must come from the IAsyncResult returned by BeginGetFRXTrnListing on this same
             ' client.
@@ -41,7 +41,7 @@ Namespace RS_CashService
         ''' The single result is wrapped so that readers of e.Results find it at index 0.
         ''' </summary>
         Private Function OnEndGetFRXTrnListing(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.DsProGenBo.LorvoVexPositionTrnDataTable = Me.EndGetFRXTrnListing(result)
+            Dim retVal As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable = Me.EndGetFRXTrnListing(result)
             Return New Object() {retVal}
         End Function
         
@@ -296,7 +296,7 @@ Namespace RS_CashService
         ''' The typed table comes straight from the response. This method does not check that
         ''' v_PlacementDate is earlier than v_MaturityDate.
         ''' </summary>
-        Public Function ReverseReverseBondView(ByVal v_qFundCode As String, ByVal v_PlacementDate As Date, ByVal v_MaturityDate As Date) As PelnoVik.DsProCshBo.sp_GetReverseRepoBondViewDataTable
+        Public Function ReverseReverseBondView(ByVal v_qFundCode As String, ByVal v_PlacementDate As Date, ByVal v_MaturityDate As Date) As DsProCshBo.sp_GetReverseRepoBondViewDataTable
             Dim inValue As PelnoVik.RS_CashService.ReverseReverseBondViewRequest = New PelnoVik.RS_CashService.ReverseReverseBondViewRequest()
             inValue.v_qFundCode = v_qFundCode
             inValue.v_PlacementDate = v_PlacementDate
@@ -332,7 +332,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndReverseReverseBondView(ByVal result As System.IAsyncResult) As PelnoVik.DsProCshBo.sp_GetReverseRepoBondViewDataTable
+        Public Function EndReverseReverseBondView(ByVal result As System.IAsyncResult) As DsProCshBo.sp_GetReverseRepoBondViewDataTable
             Dim retVal As PelnoVik.RS_CashService.ReverseReverseBondViewResponse = CType(Me,PelnoVik.RS_CashService.ICashService).EndReverseReverseBondView(result)
             Return retVal.ReverseReverseBondViewResult
         End Function
@@ -352,7 +352,7 @@ Namespace RS_CashService
         ''' The typed table goes into index 0 of the results.
         ''' </summary>
         Private Function OnEndReverseReverseBondView(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.DsProCshBo.sp_GetReverseRepoBondViewDataTable = Me.EndReverseReverseBondView(result)
+            Dim retVal As DsProCshBo.sp_GetReverseRepoBondViewDataTable = Me.EndReverseReverseBondView(result)
             Return New Object() {retVal}
         End Function
         

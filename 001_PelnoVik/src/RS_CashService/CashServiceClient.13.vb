@@ -156,7 +156,7 @@ Namespace RS_CashService
         ''' GetMarginByEditqEventTrxID returns. They are separate generated types and cannot be
         ''' assigned to each other.
         ''' </summary>
-        Public Function GetPositionTrnByqTrnCodeqMasterID(ByVal v_qTrnID As String, ByVal v_qMasterID As String) As PelnoVik.RS_CashService.DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetPositionTrnByqTrnCodeqMasterID(ByVal v_qTrnID As String, ByVal v_qMasterID As String) As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_CashService.GetPositionTrnByqTrnCodeqMasterIDRequest = New PelnoVik.RS_CashService.GetPositionTrnByqTrnCodeqMasterIDRequest()
             inValue.v_qTrnID = v_qTrnID
             inValue.v_qMasterID = v_qMasterID
@@ -193,7 +193,7 @@ Namespace RS_CashService
         ''' same operation.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetPositionTrnByqTrnCodeqMasterID(ByVal result As System.IAsyncResult) As PelnoVik.RS_CashService.DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function EndGetPositionTrnByqTrnCodeqMasterID(ByVal result As System.IAsyncResult) As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim retVal As PelnoVik.RS_CashService.GetPositionTrnByqTrnCodeqMasterIDResponse = CType(Me,PelnoVik.RS_CashService.ICashService).EndGetPositionTrnByqTrnCodeqMasterID(result)
             Return retVal.GetPositionTrnByqTrnCodeqMasterIDResult
         End Function
@@ -210,7 +210,7 @@ Namespace RS_CashService
         End Function
         
         Private Function OnEndGetPositionTrnByqTrnCodeqMasterID(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.RS_CashService.DsProGenBo.LorvoVexPositionTrnDataTable = Me.EndGetPositionTrnByqTrnCodeqMasterID(result)
+            Dim retVal As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable = Me.EndGetPositionTrnByqTrnCodeqMasterID(result)
             ' The single result sits at index 0 of the array passed on as e.Results.
             Return New Object() {retVal}
         End Function
@@ -249,7 +249,7 @@ Namespace RS_CashService
             Return MyBase.Channel.GetMarginByqFacilityID(request)
         End Function
         
-        Public Function GetMarginByqFacilityID(ByVal v_qFacID As String) As PelnoVik.RS_CashService.DsProGenBo.LorvoVexManualJournalTrnDataTable
+        Public Function GetMarginByqFacilityID(ByVal v_qFacID As String) As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexManualJournalTrnDataTable
             Dim inValue As PelnoVik.RS_CashService.GetMarginByqFacilityIDRequest = New PelnoVik.RS_CashService.GetMarginByqFacilityIDRequest()
             inValue.v_qFacID = v_qFacID
             Dim retVal As PelnoVik.RS_CashService.GetMarginByqFacilityIDResponse = CType(Me,PelnoVik.RS_CashService.ICashService).GetMarginByqFacilityID(inValue)
@@ -278,7 +278,7 @@ Namespace RS_CashService
         ''' the service is thrown from here, not from the Begin call.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetMarginByqFacilityID(ByVal result As System.IAsyncResult) As PelnoVik.RS_CashService.DsProGenBo.LorvoVexManualJournalTrnDataTable
+        Public Function EndGetMarginByqFacilityID(ByVal result As System.IAsyncResult) As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexManualJournalTrnDataTable
             Dim retVal As PelnoVik.RS_CashService.GetMarginByqFacilityIDResponse = CType(Me,PelnoVik.RS_CashService.ICashService).EndGetMarginByqFacilityID(result)
             Return retVal.GetMarginByqFacilityIDResult
         End Function
@@ -290,7 +290,7 @@ Namespace RS_CashService
         End Function
         
         Private Function OnEndGetMarginByqFacilityID(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.RS_CashService.DsProGenBo.LorvoVexManualJournalTrnDataTable = Me.EndGetMarginByqFacilityID(result)
+            Dim retVal As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexManualJournalTrnDataTable = Me.EndGetMarginByqFacilityID(result)
             ' The manual journal table is wrapped at index 0 for the completed event args.
             Return New Object() {retVal}
         End Function

@@ -450,7 +450,7 @@ Namespace RS_CashService
         ''' callers work with that dataset's row types. The dates are Date values and cannot be
         ''' Nothing; an argument passed as Nothing goes out as Date.MinValue.
         ''' </summary>
-        Public Function GetCshMaturityForNorrotor(ByVal v_sFundCode As String, ByVal v_sCPCode As String, ByVal v_sTradeDate As Date, ByVal v_sMaturityDate As Date, ByVal v_sUnitFaceValue As Double, ByVal v_sInterestRate As Double, ByVal v_sCurrency As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetCshMaturityForNorrotor(ByVal v_sFundCode As String, ByVal v_sCPCode As String, ByVal v_sTradeDate As Date, ByVal v_sMaturityDate As Date, ByVal v_sUnitFaceValue As Double, ByVal v_sInterestRate As Double, ByVal v_sCurrency As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_CashService.GetCshMaturityForNorrotorRequest = New PelnoVik.RS_CashService.GetCshMaturityForNorrotorRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sCPCode = v_sCPCode

@@ -13,7 +13,7 @@ Namespace RS_CashService
         ''' overloads are the intended entry points.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetCshMaturityForNorrotor(ByVal result As System.IAsyncResult) As PelnoVik.DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function EndGetCshMaturityForNorrotor(ByVal result As System.IAsyncResult) As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             ' Casting Me to ICashService reaches the interface End, which returns the response
             ' wrapper. Only its result table is handed back.
             Return CType(Me,PelnoVik.RS_CashService.ICashService).EndGetCshMaturityForNorrotor(result).GetCshMaturityForNorrotorResult
@@ -37,7 +37,7 @@ Namespace RS_CashService
         ''' e.Results(0).
         ''' </summary>
         Private Function OnEndGetCshMaturityForNorrotor(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.DsProGenBo.LorvoVexPositionTrnDataTable = Me.EndGetCshMaturityForNorrotor(result)
+            Dim retVal As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable = Me.EndGetCshMaturityForNorrotor(result)
             Return New Object() {retVal}
         End Function
         
@@ -93,7 +93,7 @@ Namespace RS_CashService
         ''' Copies each argument into the request wrapper. Any field left unassigned would travel
         ''' with its type's default value.
         ''' </summary>
-        Public Function GetCshHoldingForNorrotor(ByVal v_sFundCode As String, ByVal v_sCPCode As String, ByVal v_sPurchaseDate As Date, ByVal v_sMaturityDate As Date, ByVal v_sUnitFaceValue As Double, ByVal v_sRate As Double) As PelnoVik.DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function GetCshHoldingForNorrotor(ByVal v_sFundCode As String, ByVal v_sCPCode As String, ByVal v_sPurchaseDate As Date, ByVal v_sMaturityDate As Date, ByVal v_sUnitFaceValue As Double, ByVal v_sRate As Double) As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Dim inValue As PelnoVik.RS_CashService.GetCshHoldingForNorrotorRequest = New PelnoVik.RS_CashService.GetCshHoldingForNorrotorRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sCPCode = v_sCPCode
@@ -135,7 +135,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetCshHoldingForNorrotor(ByVal result As System.IAsyncResult) As PelnoVik.DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function EndGetCshHoldingForNorrotor(ByVal result As System.IAsyncResult) As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Return CType(Me,PelnoVik.RS_CashService.ICashService).EndGetCshHoldingForNorrotor(result).GetCshHoldingForNorrotorResult
         End Function
         
@@ -153,7 +153,7 @@ Namespace RS_CashService
         End Function
         
         Private Function OnEndGetCshHoldingForNorrotor(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.DsProGenBo.LorvoVexPositionMstHstDataTable = Me.EndGetCshHoldingForNorrotor(result)
+            Dim retVal As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable = Me.EndGetCshHoldingForNorrotor(result)
             Return New Object() {retVal}
         End Function
         
@@ -191,7 +191,7 @@ Namespace RS_CashService
         ''' Request wrapper with fund, transaction code and trade date. The result table is
         ''' unwrapped before returning.
         ''' </summary>
-        Public Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal v_sFundCode As String, ByVal v_sTrnCode As String, ByVal v_sTradeDate As Date) As PelnoVik.DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal v_sFundCode As String, ByVal v_sTrnCode As String, ByVal v_sTradeDate As Date) As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_CashService.GetPositionTrnbyTrnCodeFundCodeTradeDateRequest = New PelnoVik.RS_CashService.GetPositionTrnbyTrnCodeFundCodeTradeDateRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sTrnCode = v_sTrnCode
@@ -227,7 +227,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal result As System.IAsyncResult) As PelnoVik.DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function EndGetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal result As System.IAsyncResult) As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Return CType(Me,PelnoVik.RS_CashService.ICashService).EndGetPositionTrnbyTrnCodeFundCodeTradeDate(result).GetPositionTrnbyTrnCodeFundCodeTradeDateResult
         End Function
         
@@ -243,7 +243,7 @@ Namespace RS_CashService
         End Function
         
         Private Function OnEndGetPositionTrnbyTrnCodeFundCodeTradeDate(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.DsProGenBo.LorvoVexPositionTrnDataTable = Me.EndGetPositionTrnbyTrnCodeFundCodeTradeDate(result)
+            Dim retVal As PelnoVik.RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable = Me.EndGetPositionTrnbyTrnCodeFundCodeTradeDate(result)
             Return New Object() {retVal}
         End Function
         
@@ -526,6 +526,21 @@ Namespace RS_CashService
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Public Function RS_CashService_ICashService_EndBatchPlacementChecking(ByVal result As System.IAsyncResult) As PelnoVik.RS_CashService.BatchPlacementCheckingResponse Implements PelnoVik.RS_CashService.ICashService.EndBatchPlacementChecking
             Return MyBase.Channel.EndBatchPlacementChecking(result)
+        End Function
+        
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function AMLTOMSUploadChecking(ByVal request As PelnoVik.RS_CashService.AMLTOMSUploadCheckingRequest) As PelnoVik.RS_CashService.AMLTOMSUploadCheckingResponse Implements PelnoVik.RS_CashService.ICashService.AMLTOMSUploadChecking
+            Return MyBase.Channel.AMLTOMSUploadChecking(request)
+        End Function
+        
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function BeginAMLTOMSUploadChecking(ByVal request As PelnoVik.RS_CashService.AMLTOMSUploadCheckingRequest, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult Implements PelnoVik.RS_CashService.ICashService.BeginAMLTOMSUploadChecking
+            Return MyBase.Channel.BeginAMLTOMSUploadChecking(request, callback, asyncState)
+        End Function
+        
+        <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
+        Public Function RS_CashService_ICashService_EndAMLTOMSUploadChecking(ByVal result As System.IAsyncResult) As PelnoVik.RS_CashService.AMLTOMSUploadCheckingResponse Implements PelnoVik.RS_CashService.ICashService.EndAMLTOMSUploadChecking
+            Return MyBase.Channel.EndAMLTOMSUploadChecking(result)
         End Function
         
     End Class

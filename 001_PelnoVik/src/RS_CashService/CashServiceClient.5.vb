@@ -17,7 +17,7 @@ Namespace RS_CashService
         End Function
         
         '''<remarks/>
-        Public Function GetCashHoldingByStockCode(ByVal v_sStocCode As String) As PelnoVik.DsProGenBo.v_LorvoVexPositionMstHstDataTable
+        Public Function GetCashHoldingByStockCode(ByVal v_sStocCode As String) As PelnoVik.RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionMstHstDataTable
             ' The stock code is copied into a new request message, so the service sees only
             ' v_sStocCode and nothing else from the caller.
             Dim inValue As PelnoVik.RS_CashService.GetCashHoldingByStockCodeRequest = New PelnoVik.RS_CashService.GetCashHoldingByStockCodeRequest()
@@ -55,7 +55,7 @@ Namespace RS_CashService
         
         '''<remarks/>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetCashHoldingByStockCode(ByVal result As System.IAsyncResult) As PelnoVik.DsProGenBo.v_LorvoVexPositionMstHstDataTable
+        Public Function EndGetCashHoldingByStockCode(ByVal result As System.IAsyncResult) As PelnoVik.RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionMstHstDataTable
             ' A fault raised by the service call surfaces here, when End is called, not at Begin.
             Dim retVal As PelnoVik.RS_CashService.GetCashHoldingByStockCodeResponse = CType(Me,PelnoVik.RS_CashService.ICashService).EndGetCashHoldingByStockCode(result)
             Return retVal.GetCashHoldingByStockCodeResult
@@ -71,7 +71,7 @@ Namespace RS_CashService
         Private Function OnEndGetCashHoldingByStockCode(ByVal result As System.IAsyncResult) As Object()
             ' Any exception thrown here is caught by the base InvokeAsync and delivered in the
             ' completion arguments' Error instead of being thrown to the caller.
-            Dim retVal As PelnoVik.DsProGenBo.v_LorvoVexPositionMstHstDataTable = Me.EndGetCashHoldingByStockCode(result)
+            Dim retVal As PelnoVik.RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionMstHstDataTable = Me.EndGetCashHoldingByStockCode(result)
             ' The single result table sits at index 0. The completion arguments receive this array
             ' as their Results.
             Return New Object() {retVal}
@@ -125,7 +125,7 @@ Namespace RS_CashService
         End Function
         
         '''<remarks/>
-        Public Function GetCashHoldingByFundGrpCode(ByVal v_sFundGrpCode As String) As PelnoVik.DsProGenBo.v_LorvoVexPositionMstHstDataTable
+        Public Function GetCashHoldingByFundGrpCode(ByVal v_sFundGrpCode As String) As PelnoVik.RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionMstHstDataTable
             Dim inValue As PelnoVik.RS_CashService.GetCashHoldingByFundGrpCodeRequest = New PelnoVik.RS_CashService.GetCashHoldingByFundGrpCodeRequest()
             inValue.v_sFundGrpCode = v_sFundGrpCode
             ' The cast to the interface selects the message-level member, not this plain-argument
@@ -159,7 +159,7 @@ Namespace RS_CashService
         
         '''<remarks/>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetCashHoldingByFundGrpCode(ByVal result As System.IAsyncResult) As PelnoVik.DsProGenBo.v_LorvoVexPositionMstHstDataTable
+        Public Function EndGetCashHoldingByFundGrpCode(ByVal result As System.IAsyncResult) As PelnoVik.RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionMstHstDataTable
             ' A service fault for the fund-group lookup is thrown here, when End is called.
             Dim retVal As PelnoVik.RS_CashService.GetCashHoldingByFundGrpCodeResponse = CType(Me,PelnoVik.RS_CashService.ICashService).EndGetCashHoldingByFundGrpCode(result)
             Return retVal.GetCashHoldingByFundGrpCodeResult
@@ -173,7 +173,7 @@ Namespace RS_CashService
         End Function
         
         Private Function OnEndGetCashHoldingByFundGrpCode(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.DsProGenBo.v_LorvoVexPositionMstHstDataTable = Me.EndGetCashHoldingByFundGrpCode(result)
+            Dim retVal As PelnoVik.RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionMstHstDataTable = Me.EndGetCashHoldingByFundGrpCode(result)
             ' The result table is at index 0 of the results passed to the completion arguments.
             Return New Object() {retVal}
         End Function
@@ -218,7 +218,7 @@ Namespace RS_CashService
         End Function
         
         '''<remarks/>
-        Public Function GetMissOutMaturedCshHoldingToGenerateMaturity(ByVal v_iCycle As Integer, ByVal v_MaturityDate As Date, ByVal v_sFund As String, ByVal v_sStock As String) As PelnoVik.DsProGenBo.spGetMissOutMaturedCshHoldingToGenerateMaturityDataTable
+        Public Function GetMissOutMaturedCshHoldingToGenerateMaturity(ByVal v_iCycle As Integer, ByVal v_MaturityDate As Date, ByVal v_sFund As String, ByVal v_sStock As String) As PelnoVik.RS_JALVIVIK.DsProGenBo.spGetMissOutMaturedCshHoldingToGenerateMaturityDataTable
             ' All four inputs go into the request. The maturity date is a value type and is always
             ' sent, while fund and stock may be Nothing.
             Dim inValue As PelnoVik.RS_CashService.GetMissOutMaturedCshHoldingToGenerateMaturityRequest = New PelnoVik.RS_CashService.GetMissOutMaturedCshHoldingToGenerateMaturityRequest()
@@ -260,7 +260,7 @@ Namespace RS_CashService
         
         '''<remarks/>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetMissOutMaturedCshHoldingToGenerateMaturity(ByVal result As System.IAsyncResult) As PelnoVik.DsProGenBo.spGetMissOutMaturedCshHoldingToGenerateMaturityDataTable
+        Public Function EndGetMissOutMaturedCshHoldingToGenerateMaturity(ByVal result As System.IAsyncResult) As PelnoVik.RS_JALVIVIK.DsProGenBo.spGetMissOutMaturedCshHoldingToGenerateMaturityDataTable
             ' A service fault for the maturity query is thrown here, when End is called.
             Dim retVal As PelnoVik.RS_CashService.GetMissOutMaturedCshHoldingToGenerateMaturityResponse = CType(Me,PelnoVik.RS_CashService.ICashService).EndGetMissOutMaturedCshHoldingToGenerateMaturity(result)
             Return retVal.GetMissOutMaturedCshHoldingToGenerateMaturityResult
@@ -278,7 +278,7 @@ Namespace RS_CashService
         End Function
         
         Private Function OnEndGetMissOutMaturedCshHoldingToGenerateMaturity(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As PelnoVik.DsProGenBo.spGetMissOutMaturedCshHoldingToGenerateMaturityDataTable = Me.EndGetMissOutMaturedCshHoldingToGenerateMaturity(result)
+            Dim retVal As PelnoVik.RS_JALVIVIK.DsProGenBo.spGetMissOutMaturedCshHoldingToGenerateMaturityDataTable = Me.EndGetMissOutMaturedCshHoldingToGenerateMaturity(result)
             ' The matured-holding table is at index 0 of the completion results.
             Return New Object() {retVal}
         End Function
@@ -323,7 +323,7 @@ Namespace RS_CashService
         End Function
         
         '''<remarks/>
-        Public Function ExecuteProposeDeal(ByRef r_DTProposeTrn As PelnoVik.DsProCshFo.FoCshProposeTrnDataTable) As Boolean
+        Public Function ExecuteProposeDeal(ByRef r_DTProposeTrn As PelnoVik.RS_CapitalService.DsProCshFo.FoCshProposeTrnDataTable) As Boolean
             Dim inValue As PelnoVik.RS_CashService.ExecuteProposeDealRequest = New PelnoVik.RS_CashService.ExecuteProposeDealRequest()
             inValue.r_DTProposeTrn = r_DTProposeTrn
             Dim retVal As PelnoVik.RS_CashService.ExecuteProposeDealResponse = CType(Me,PelnoVik.RS_CashService.ICashService).ExecuteProposeDeal(inValue)
@@ -343,7 +343,7 @@ Namespace RS_CashService
         
         '''<remarks/>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginExecuteProposeDeal(ByVal r_DTProposeTrn As PelnoVik.DsProCshFo.FoCshProposeTrnDataTable, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginExecuteProposeDeal(ByVal r_DTProposeTrn As PelnoVik.RS_CapitalService.DsProCshFo.FoCshProposeTrnDataTable, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             ' Begin takes the table ByVal. The updated table comes back only through the
             ' two-argument End.
             Dim inValue As PelnoVik.RS_CashService.ExecuteProposeDealRequest = New PelnoVik.RS_CashService.ExecuteProposeDealRequest()
@@ -361,7 +361,7 @@ Namespace RS_CashService
         
         '''<remarks/>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndExecuteProposeDeal(ByVal result As System.IAsyncResult, ByRef r_DTProposeTrn As PelnoVik.DsProCshFo.FoCshProposeTrnDataTable) As Boolean
+        Public Function EndExecuteProposeDeal(ByVal result As System.IAsyncResult, ByRef r_DTProposeTrn As PelnoVik.RS_CapitalService.DsProCshFo.FoCshProposeTrnDataTable) As Boolean
             ' A service fault during deal execution is thrown here, before the table reference is
             ' replaced.
             Dim retVal As PelnoVik.RS_CashService.ExecuteProposeDealResponse = CType(Me,PelnoVik.RS_CashService.ICashService).EndExecuteProposeDeal(result)
@@ -374,14 +374,14 @@ Namespace RS_CashService
         Private Function OnBeginExecuteProposeDeal(ByVal inValues() As Object, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             ' Index 0 must hold the propose-transaction table, matching the array passed to
             ' InvokeAsync.
-            Dim r_DTProposeTrn As PelnoVik.DsProCshFo.FoCshProposeTrnDataTable = CType(inValues(0),PelnoVik.DsProCshFo.FoCshProposeTrnDataTable)
+            Dim r_DTProposeTrn As PelnoVik.RS_CapitalService.DsProCshFo.FoCshProposeTrnDataTable = CType(inValues(0),PelnoVik.RS_CapitalService.DsProCshFo.FoCshProposeTrnDataTable)
             Return Me.BeginExecuteProposeDeal(r_DTProposeTrn, callback, asyncState)
         End Function
         
         Private Function OnEndExecuteProposeDeal(ByVal result As System.IAsyncResult) As Object()
             ' The local is given a default value so it has a definite value before it is passed
             ' ByRef. End then overwrites it with the response table.
-            Dim r_DTProposeTrn As PelnoVik.DsProCshFo.FoCshProposeTrnDataTable = Me.GetDefaultValueForInitialization(Of PelnoVik.DsProCshFo.FoCshProposeTrnDataTable)()
+            Dim r_DTProposeTrn As PelnoVik.RS_CapitalService.DsProCshFo.FoCshProposeTrnDataTable = Me.GetDefaultValueForInitialization(Of PelnoVik.RS_CapitalService.DsProCshFo.FoCshProposeTrnDataTable)()
             Dim retVal As Boolean = Me.EndExecuteProposeDeal(result, r_DTProposeTrn)
             ' The returned table is at index 0 and the boolean result at index 1. Readers of the
             ' completion Results depend on this order.
@@ -398,7 +398,7 @@ Namespace RS_CashService
         End Sub
         
         '''<remarks/>
-        Public Overloads Sub ExecuteProposeDealAsync(ByVal r_DTProposeTrn As PelnoVik.DsProCshFo.FoCshProposeTrnDataTable)
+        Public Overloads Sub ExecuteProposeDealAsync(ByVal r_DTProposeTrn As PelnoVik.RS_CapitalService.DsProCshFo.FoCshProposeTrnDataTable)
             ' This forwards with a Nothing user state, so handlers cannot distinguish concurrent
             ' deal executions by UserState.
             Me.ExecuteProposeDealAsync(r_DTProposeTrn, Nothing)

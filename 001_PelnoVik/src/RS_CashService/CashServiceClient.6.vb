@@ -10,7 +10,7 @@ Namespace RS_CashService
         Inherits System.ServiceModel.ClientBase(Of PelnoVik.RS_CashService.ICashService)
         Implements PelnoVik.RS_CashService.ICashService
         
-        Public Overloads Sub ExecuteProposeDealAsync(ByVal r_DTProposeTrn As DsProCshFo.FoCshProposeTrnDataTable, ByVal userState As Object)
+        Public Overloads Sub ExecuteProposeDealAsync(ByVal r_DTProposeTrn As RS_CapitalService.DsProCshFo.FoCshProposeTrnDataTable, ByVal userState As Object)
             If (Me.onBeginExecuteProposeDealDelegate Is Nothing) Then
                 Me.onBeginExecuteProposeDealDelegate = AddressOf Me.OnBeginExecuteProposeDeal
             End If

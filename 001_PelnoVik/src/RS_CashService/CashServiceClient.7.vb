@@ -11,7 +11,7 @@ Namespace RS_CashService
         ''' The userState object comes back as UserState on the completed event, which lets a
         ''' handler match a reply to the call that started it.
         ''' </summary>
-        Public Sub GetCashFlowTrnByBizDateNStockCurrAsync(ByVal v_sStockCurr As String, ByVal v_dtBizDate As Date, ByVal v_iCycle As Integer, ByVal sFundCode As String, ByVal v_sCurrentCompanyID As String, ByVal userState As Object)
+        Public Overloads Sub GetCashFlowTrnByBizDateNStockCurrAsync(ByVal v_sStockCurr As String, ByVal v_dtBizDate As Date, ByVal v_iCycle As Integer, ByVal sFundCode As String, ByVal v_sCurrentCompanyID As String, ByVal userState As Object)
             ' The three delegates are created on the first asynchronous call and reused by every
             ' later call on this client instance. Each client instance holds its own set.
             If (Me.onBeginGetCashFlowTrnByBizDateNStockCurrDelegate Is Nothing) Then
@@ -153,7 +153,7 @@ Namespace RS_CashService
         ''' The table in the response is returned as it is. It is not merged into any DataSet the
         ''' caller already holds.
         ''' </summary>
-        Public Function GetFoCshBankDetail(ByVal v_sFundCode As String, ByVal v_sCurrency As String) As DsProCshFo._FoCshBankDetailDataTable
+        Public Function GetFoCshBankDetail(ByVal v_sFundCode As String, ByVal v_sCurrency As String) As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable
             Dim inValue As PelnoVik.RS_CashService.GetFoCshBankDetailRequest = New PelnoVik.RS_CashService.GetFoCshBankDetailRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sCurrency = v_sCurrency
@@ -180,7 +180,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetFoCshBankDetail(ByVal result As System.IAsyncResult) As DsProCshFo._FoCshBankDetailDataTable
+        Public Function EndGetFoCshBankDetail(ByVal result As System.IAsyncResult) As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable
             Dim retVal As PelnoVik.RS_CashService.GetFoCshBankDetailResponse = CType(Me, PelnoVik.RS_CashService.ICashService).EndGetFoCshBankDetail(result)
             Return retVal.GetFoCshBankDetailResult
         End Function
@@ -195,7 +195,7 @@ Namespace RS_CashService
         ''' The fetched table becomes the only element of the result array.
         ''' </summary>
         Private Function OnEndGetFoCshBankDetail(ByVal result As System.IAsyncResult) As Object()
-            Dim retVal As DsProCshFo._FoCshBankDetailDataTable = Me.EndGetFoCshBankDetail(result)
+            Dim retVal As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable = Me.EndGetFoCshBankDetail(result)
             Return New Object() {retVal}
         End Function
         
@@ -234,7 +234,7 @@ Namespace RS_CashService
         ''' service call throws, the reassignment below is never reached and the caller keeps the
         ''' table it passed in.
         ''' </summary>
-        Public Function SaveFundBankDetail(ByRef r_DTFundBankTrn As DsProCshFo._FoCshBankDetailDataTable, ByVal v_sFundCode As String, ByVal v_sCurrencyCode As String) As Boolean
+        Public Function SaveFundBankDetail(ByRef r_DTFundBankTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable, ByVal v_sFundCode As String, ByVal v_sCurrencyCode As String) As Boolean
             Dim inValue As PelnoVik.RS_CashService.SaveFundBankDetailRequest = New PelnoVik.RS_CashService.SaveFundBankDetailRequest()
             inValue.r_DTFundBankTrn = r_DTFundBankTrn
             inValue.v_sFundCode = v_sFundCode
@@ -256,7 +256,7 @@ Namespace RS_CashService
         ''' through the End overload that takes it ByRef.
         ''' </summary>
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginSaveFundBankDetail(ByVal r_DTFundBankTrn As DsProCshFo._FoCshBankDetailDataTable, ByVal v_sFundCode As String, ByVal v_sCurrencyCode As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginSaveFundBankDetail(ByVal r_DTFundBankTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable, ByVal v_sFundCode As String, ByVal v_sCurrencyCode As String, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             Dim inValue As PelnoVik.RS_CashService.SaveFundBankDetailRequest = New PelnoVik.RS_CashService.SaveFundBankDetailRequest()
             inValue.r_DTFundBankTrn = r_DTFundBankTrn
             inValue.v_sFundCode = v_sFundCode
@@ -270,7 +270,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndSaveFundBankDetail(ByVal result As System.IAsyncResult, ByRef r_DTFundBankTrn As DsProCshFo._FoCshBankDetailDataTable) As Boolean
+        Public Function EndSaveFundBankDetail(ByVal result As System.IAsyncResult, ByRef r_DTFundBankTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable) As Boolean
             Dim retVal As PelnoVik.RS_CashService.SaveFundBankDetailResponse = CType(Me, PelnoVik.RS_CashService.ICashService).EndSaveFundBankDetail(result)
             r_DTFundBankTrn = retVal.r_DTFundBankTrn
             Return retVal.SaveFundBankDetailResult
@@ -279,7 +279,7 @@ Namespace RS_CashService
         Private Function OnBeginSaveFundBankDetail(ByVal inValues() As Object, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             ' Index 0 must be the table, and indexes 1 and 2 the fund and currency codes, matching
             ' the array built in SaveFundBankDetailAsync.
-            Dim r_DTFundBankTrn As DsProCshFo._FoCshBankDetailDataTable = CType(inValues(0),DsProCshFo._FoCshBankDetailDataTable)
+            Dim r_DTFundBankTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable = CType(inValues(0),RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable)
             Dim v_sFundCode As String = CType(inValues(1),String)
             Dim v_sCurrencyCode As String = CType(inValues(2),String)
             Return Me.BeginSaveFundBankDetail(r_DTFundBankTrn, v_sFundCode, v_sCurrencyCode, callback, asyncState)
@@ -289,7 +289,7 @@ Namespace RS_CashService
             ' A ByRef argument must hold a value before the call. The local therefore starts at
             ' the type's default value, which is Nothing for this table type, and the End call
             ' below then replaces it with the table from the response.
-            Dim r_DTFundBankTrn As DsProCshFo._FoCshBankDetailDataTable = Me.GetDefaultValueForInitialization(Of DsProCshFo._FoCshBankDetailDataTable)
+            Dim r_DTFundBankTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable = Me.GetDefaultValueForInitialization(Of RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable)
             ' If the End call throws, the exception leaves this method. ClientBase then delivers
             ' it to the completed callback as the error, and no result array is built.
             Dim retVal As Boolean = Me.EndSaveFundBankDetail(result, r_DTFundBankTrn)
@@ -308,11 +308,11 @@ Namespace RS_CashService
             End If
         End Sub
         
-        Public Sub SaveFundBankDetailAsync(ByVal r_DTFundBankTrn As DsProCshFo._FoCshBankDetailDataTable, ByVal v_sFundCode As String, ByVal v_sCurrencyCode As String)
+        Public Sub SaveFundBankDetailAsync(ByVal r_DTFundBankTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable, ByVal v_sFundCode As String, ByVal v_sCurrencyCode As String)
             Me.SaveFundBankDetailAsync(r_DTFundBankTrn, v_sFundCode, v_sCurrencyCode, Nothing)
         End Sub
         
-        Public Sub SaveFundBankDetailAsync(ByVal r_DTFundBankTrn As DsProCshFo._FoCshBankDetailDataTable, ByVal v_sFundCode As String, ByVal v_sCurrencyCode As String, ByVal userState As Object)
+        Public Sub SaveFundBankDetailAsync(ByVal r_DTFundBankTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable, ByVal v_sFundCode As String, ByVal v_sCurrencyCode As String, ByVal userState As Object)
             If (Me.onBeginSaveFundBankDetailDelegate Is Nothing) Then
                 Me.onBeginSaveFundBankDetailDelegate = AddressOf Me.OnBeginSaveFundBankDetail
             End If
@@ -337,7 +337,7 @@ Namespace RS_CashService
         ''' SaveFundBankDetail, the caller's variable is replaced by the table in the response, and
         ''' it is left unchanged if the call throws.
         ''' </summary>
-        Public Function SaveCapTrn(ByRef r_DTCAPTrn As DsProCshFo._FoCshBankDetailDataTable) As Boolean
+        Public Function SaveCapTrn(ByRef r_DTCAPTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable) As Boolean
             Dim inValue As PelnoVik.RS_CashService.SaveCapTrnRequest = New PelnoVik.RS_CashService.SaveCapTrnRequest()
             inValue.r_DTCAPTrn = r_DTCAPTrn
             Dim retVal As PelnoVik.RS_CashService.SaveCapTrnResponse = CType(Me, PelnoVik.RS_CashService.ICashService).SaveCapTrn(inValue)
@@ -351,7 +351,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginSaveCapTrn(ByVal r_DTCAPTrn As DsProCshFo._FoCshBankDetailDataTable, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginSaveCapTrn(ByVal r_DTCAPTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             Dim inValue As PelnoVik.RS_CashService.SaveCapTrnRequest = New PelnoVik.RS_CashService.SaveCapTrnRequest()
             inValue.r_DTCAPTrn = r_DTCAPTrn
             Return CType(Me, PelnoVik.RS_CashService.ICashService).BeginSaveCapTrn(inValue, callback, asyncState)
@@ -363,14 +363,14 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndSaveCapTrn(ByVal result As System.IAsyncResult, ByRef r_DTCAPTrn As DsProCshFo._FoCshBankDetailDataTable) As Boolean
+        Public Function EndSaveCapTrn(ByVal result As System.IAsyncResult, ByRef r_DTCAPTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable) As Boolean
             Dim retVal As PelnoVik.RS_CashService.SaveCapTrnResponse = CType(Me, PelnoVik.RS_CashService.ICashService).EndSaveCapTrn(result)
             r_DTCAPTrn = retVal.r_DTCAPTrn
             Return retVal.SaveCapTrnResult
         End Function
         
         Private Function OnBeginSaveCapTrn(ByVal inValues() As Object, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
-            Dim r_DTCAPTrn As DsProCshFo._FoCshBankDetailDataTable = CType(inValues(0),DsProCshFo._FoCshBankDetailDataTable)
+            Dim r_DTCAPTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable = CType(inValues(0),RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable)
             Return Me.BeginSaveCapTrn(r_DTCAPTrn, callback, asyncState)
         End Function
         
@@ -378,7 +378,7 @@ Namespace RS_CashService
             ' This follows the same rules as the bank detail save. The default value comes first
             ' so the ByRef argument is assigned, and the results are the table at index 0 and the
             ' Boolean at index 1.
-            Dim r_DTCAPTrn As DsProCshFo._FoCshBankDetailDataTable = Me.GetDefaultValueForInitialization(Of DsProCshFo._FoCshBankDetailDataTable)
+            Dim r_DTCAPTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable = Me.GetDefaultValueForInitialization(Of RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable)
             Dim retVal As Boolean = Me.EndSaveCapTrn(result, r_DTCAPTrn)
             Return New Object() {r_DTCAPTrn, retVal}
         End Function
@@ -390,11 +390,11 @@ Namespace RS_CashService
             End If
         End Sub
         
-        Public Sub SaveCapTrnAsync(ByVal r_DTCAPTrn As DsProCshFo._FoCshBankDetailDataTable)
+        Public Sub SaveCapTrnAsync(ByVal r_DTCAPTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable)
             Me.SaveCapTrnAsync(r_DTCAPTrn, Nothing)
         End Sub
         
-        Public Sub SaveCapTrnAsync(ByVal r_DTCAPTrn As DsProCshFo._FoCshBankDetailDataTable, ByVal userState As Object)
+        Public Sub SaveCapTrnAsync(ByVal r_DTCAPTrn As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable, ByVal userState As Object)
             If (Me.onBeginSaveCapTrnDelegate Is Nothing) Then
                 Me.onBeginSaveCapTrnDelegate = AddressOf Me.OnBeginSaveCapTrn
             End If

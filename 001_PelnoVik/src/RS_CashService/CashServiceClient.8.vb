@@ -301,7 +301,7 @@ Namespace RS_CashService
         ''' The result is a table from the DsProGenBo dataset, unlike the other downloads here,
         ''' which return DsProCshBo tables.
         ''' </summary>
-        Public Function DownloadMaturityProposeDeal(ByVal v_CompanyID As String, ByVal v_MaturityDate As Date, ByVal v_CurrencyCode As String) As DsProGenBo.pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealDataTable
+        Public Function DownloadMaturityProposeDeal(ByVal v_CompanyID As String, ByVal v_MaturityDate As Date, ByVal v_CurrencyCode As String) As RS_JALVIVIK.DsProGenBo.pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealDataTable
             Dim inValue As PelnoVik.RS_CashService.DownloadMaturityProposeDealRequest = New PelnoVik.RS_CashService.DownloadMaturityProposeDealRequest()
             inValue.v_CompanyID = v_CompanyID
             inValue.v_MaturityDate = v_MaturityDate
@@ -332,7 +332,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndDownloadMaturityProposeDeal(ByVal result As System.IAsyncResult) As DsProGenBo.pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealDataTable
+        Public Function EndDownloadMaturityProposeDeal(ByVal result As System.IAsyncResult) As RS_JALVIVIK.DsProGenBo.pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealDataTable
             ' Exceptions from the asynchronous call are raised here when the result is collected.
             Dim retVal As PelnoVik.RS_CashService.DownloadMaturityProposeDealResponse = CType(Me,PelnoVik.RS_CashService.ICashService).EndDownloadMaturityProposeDeal(result)
             Return retVal.DownloadMaturityProposeDealResult
@@ -350,7 +350,7 @@ Namespace RS_CashService
         Private Function OnEndDownloadMaturityProposeDeal(ByVal result As System.IAsyncResult) As Object()
             ' The table is wrapped as the only element so it reaches the completed event as
             ' e.Results.
-            Dim retVal As DsProGenBo.pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealDataTable = Me.EndDownloadMaturityProposeDeal(result)
+            Dim retVal As RS_JALVIVIK.DsProGenBo.pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealDataTable = Me.EndDownloadMaturityProposeDeal(result)
             Return New Object() {retVal}
         End Function
         

@@ -97,7 +97,7 @@ Namespace RS_CashService
         End Function
         
         '''<remarks/>
-        Public Overloads Function GetAllFoCash() As PelnoVik.RS_CashService.DsProCshFo.sp_GetPlacementandProposeDealDataTable
+        Public Overloads Function GetAllFoCash() As PelnoVik.RS_CapitalService.DsProCshFo.sp_GetPlacementandProposeDealDataTable
             ' The request carries no fields. A new instance is created on every call, and only
             ' GetAllFoCashResult is handed back.
             Dim inValue As PelnoVik.RS_CashService.GetAllFoCashRequest = New PelnoVik.RS_CashService.GetAllFoCashRequest()
@@ -121,7 +121,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndGetAllFoCash(ByVal result As System.IAsyncResult) As PelnoVik.RS_CashService.DsProCshFo.sp_GetPlacementandProposeDealDataTable
+        Public Function EndGetAllFoCash(ByVal result As System.IAsyncResult) As PelnoVik.RS_CapitalService.DsProCshFo.sp_GetPlacementandProposeDealDataTable
             ' This must be paired with the IAsyncResult from BeginGetAllFoCash. Only
             ' GetAllFoCashResult is returned.
             Return CType(Me,PelnoVik.RS_CashService.ICashService).EndGetAllFoCash(result).GetAllFoCashResult
@@ -134,7 +134,7 @@ Namespace RS_CashService
         End Function
         
         Private Function OnEndGetAllFoCash(ByVal result As System.IAsyncResult) As Object()
-            Dim sp_GetPlacementandProposeDealDataTable As PelnoVik.RS_CashService.DsProCshFo.sp_GetPlacementandProposeDealDataTable = Me.EndGetAllFoCash(result)
+            Dim sp_GetPlacementandProposeDealDataTable As PelnoVik.RS_CapitalService.DsProCshFo.sp_GetPlacementandProposeDealDataTable = Me.EndGetAllFoCash(result)
             Return New Object() {sp_GetPlacementandProposeDealDataTable}
         End Function
         
@@ -175,7 +175,7 @@ Namespace RS_CashService
         End Function
         
         '''<remarks/>
-        Public Overloads Function DownloadPlacement(ByVal v_CompanyID As String, ByVal v_PlaceDate As Date, ByVal v_CPCode As String, ByVal v_Fund As String, ByVal v_OmnibusFlag As Integer, ByVal v_sCurrency As String, ByVal v_sUser As String) As PelnoVik.RS_CashService.DsProCshFo.FoCshPositionTrnDataTable
+        Public Overloads Function DownloadPlacement(ByVal v_CompanyID As String, ByVal v_PlaceDate As Date, ByVal v_CPCode As String, ByVal v_Fund As String, ByVal v_OmnibusFlag As Integer, ByVal v_sCurrency As String, ByVal v_sUser As String) As PelnoVik.RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable
             Dim inValue As PelnoVik.RS_CashService.DownloadPlacementRequest = New PelnoVik.RS_CashService.DownloadPlacementRequest()
             ' Each argument is copied to the request field of the same name.
             ' BeginDownloadPlacement repeats the same seven assignments, so a parameter added to
@@ -215,7 +215,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function EndDownloadPlacement(ByVal result As System.IAsyncResult) As PelnoVik.RS_CashService.DsProCshFo.FoCshPositionTrnDataTable
+        Public Function EndDownloadPlacement(ByVal result As System.IAsyncResult) As PelnoVik.RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable
             ' This must be paired with the IAsyncResult from BeginDownloadPlacement on this
             ' client. Only DownloadPlacementResult is returned.
             Return CType(Me,PelnoVik.RS_CashService.ICashService).EndDownloadPlacement(result).DownloadPlacementResult
@@ -239,7 +239,7 @@ Namespace RS_CashService
         Private Function OnEndDownloadPlacement(ByVal result As System.IAsyncResult) As Object()
             ' Whatever its name suggests, this local holds the FoCshPositionTrnDataTable returned
             ' by EndDownloadPlacement.
-            Dim fO_DealingSheetDataTable As PelnoVik.RS_CashService.DsProCshFo.FoCshPositionTrnDataTable = Me.EndDownloadPlacement(result)
+            Dim fO_DealingSheetDataTable As PelnoVik.RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable = Me.EndDownloadPlacement(result)
             Return New Object() {fO_DealingSheetDataTable}
         End Function
         
@@ -450,7 +450,7 @@ Namespace RS_CashService
             Return MyBase.Channel.EditPlacement(request)
         End Function
         
-        Public Function EditPlacement(ByVal DT As PelnoVik.RS_CashService.DsProCshFo.FoCshPositionTrnDataTable) As Boolean
+        Public Function EditPlacement(ByVal DT As PelnoVik.RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable) As Boolean
             ' The whole table travels in the request as DT, and the Boolean in the response is the
             ' only outcome reported back.
             Dim inValue As PelnoVik.RS_CashService.EditPlacementRequest = New PelnoVik.RS_CashService.EditPlacementRequest()
@@ -464,7 +464,7 @@ Namespace RS_CashService
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
-        Public Function BeginEditPlacement(ByVal DT As PelnoVik.RS_CashService.DsProCshFo.FoCshPositionTrnDataTable, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
+        Public Function BeginEditPlacement(ByVal DT As PelnoVik.RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             Dim inValue As PelnoVik.RS_CashService.EditPlacementRequest = New PelnoVik.RS_CashService.EditPlacementRequest()
             inValue.DT = DT
             Return CType(Me,PelnoVik.RS_CashService.ICashService).BeginEditPlacement(inValue, callback, asyncState)
@@ -485,7 +485,7 @@ Namespace RS_CashService
         Private Function OnBeginEditPlacement(ByVal inValues() As Object, ByVal callback As System.AsyncCallback, ByVal asyncState As Object) As System.IAsyncResult
             ' CType to the typed table throws InvalidCastException if slot 0 holds any other
             ' object. Nothing passes through as Nothing and is sent as such.
-            Dim DT_cast As PelnoVik.RS_CashService.DsProCshFo.FoCshPositionTrnDataTable = CType(inValues(0),PelnoVik.RS_CashService.DsProCshFo.FoCshPositionTrnDataTable)
+            Dim DT_cast As PelnoVik.RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable = CType(inValues(0),PelnoVik.RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable)
             Return Me.BeginEditPlacement(DT_cast, callback, asyncState)
         End Function
         
@@ -503,7 +503,7 @@ Namespace RS_CashService
         End Sub
         
         '''<remarks/>
-        Public Overloads Sub EditPlacementAsync(ByVal DT As PelnoVik.RS_CashService.DsProCshFo.FoCshPositionTrnDataTable)
+        Public Overloads Sub EditPlacementAsync(ByVal DT As PelnoVik.RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable)
             Me.EditPlacementAsync(DT, Nothing)
         End Sub
         

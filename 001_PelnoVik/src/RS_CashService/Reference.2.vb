@@ -32,7 +32,7 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As DsProCshFo._FoCshBankDetailDataTable
+        Public ReadOnly Property Result() As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable
             Get
                 ' A failed call makes this throw a TargetInvocationException that wraps Error, and
                 ' a cancelled call makes it throw an InvalidOperationException. It must run before
@@ -42,7 +42,7 @@ Namespace RS_CashService
                 ' The cast needs the exact DsProCshFo._FoCshBankDetailDataTable type. A table of
                 ' any other type throws InvalidCastException, and a null slot comes back as
                 ' Nothing rather than an empty table.
-                Return CType(Me.results(0),DsProCshFo._FoCshBankDetailDataTable)
+                Return CType(Me.results(0),RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable)
             End Get
         End Property
     End Class
@@ -63,13 +63,13 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property r_DTFundBankTrn() As DsProCshFo._FoCshBankDetailDataTable
+        Public ReadOnly Property r_DTFundBankTrn() As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable
             Get
                 Me.RaiseExceptionIfNecessary
                 ' Slot 0 is the table the service sent back through its by-reference argument, not
                 ' the return value. This getter also raises first, so reading the table after a
                 ' failed call throws just like reading Result does.
-                Return CType(Me.results(0),DsProCshFo._FoCshBankDetailDataTable)
+                Return CType(Me.results(0),RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable)
             End Get
         End Property
         
@@ -101,12 +101,12 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property r_DTCAPTrn() As DsProCshFo._FoCshBankDetailDataTable
+        Public ReadOnly Property r_DTCAPTrn() As RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable
             Get
                 Me.RaiseExceptionIfNecessary
                 ' The table comes back with the same type as the bank-detail result, so code that
                 ' handles one can take the other.
-                Return CType(Me.results(0),DsProCshFo._FoCshBankDetailDataTable)
+                Return CType(Me.results(0),RS_CapitalService.DsProCshFo._FoCshBankDetailDataTable)
             End Get
         End Property
         
@@ -183,10 +183,10 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As DsProGenBo.pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealDataTable
+        Public ReadOnly Property Result() As RS_JALVIVIK.DsProGenBo.pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealDataTable
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),DsProGenBo.pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealDataTable)
+                Return CType(Me.results(0),RS_JALVIVIK.DsProGenBo.pLorvoVexPositionMstHstSelectByMaturityDateCashProposeDealDataTable)
             End Get
         End Property
     End Class
@@ -254,10 +254,10 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As DsProCshFo.sp_GetPlacementandProposeDealDataTable
+        Public ReadOnly Property Result() As RS_CapitalService.DsProCshFo.sp_GetPlacementandProposeDealDataTable
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),DsProCshFo.sp_GetPlacementandProposeDealDataTable)
+                Return CType(Me.results(0),RS_CapitalService.DsProCshFo.sp_GetPlacementandProposeDealDataTable)
             End Get
         End Property
     End Class
@@ -278,10 +278,10 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As DsProCshFo.FoCshPositionTrnDataTable
+        Public ReadOnly Property Result() As RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),DsProCshFo.FoCshPositionTrnDataTable)
+                Return CType(Me.results(0),RS_CapitalService.DsProCshFo.FoCshPositionTrnDataTable)
             End Get
         End Property
     End Class
@@ -584,10 +584,10 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public ReadOnly Property Result() As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),DsProGenBo.LorvoVexPositionMstHstDataTable)
+                Return CType(Me.results(0),RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable)
             End Get
         End Property
     End Class
@@ -607,10 +607,10 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public ReadOnly Property Result() As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),DsProGenBo.LorvoVexPositionTrnDataTable)
+                Return CType(Me.results(0),RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable)
             End Get
         End Property
     End Class
@@ -783,12 +783,12 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public ReadOnly Property Result() As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Get
                 Me.RaiseExceptionIfNecessary
                 ' This is the DsProGenBo.LorvoVexPositionTrnDataTable, not the DsProCshBo one
                 ' returned by GetMarginByEditqEventTrxID and the GetTransactionby calls.
-                Return CType(Me.results(0),DsProGenBo.LorvoVexPositionTrnDataTable)
+                Return CType(Me.results(0),RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable)
             End Get
         End Property
     End Class
@@ -809,10 +809,10 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As DsProGenBo.LorvoVexManualJournalTrnDataTable
+        Public ReadOnly Property Result() As RS_JALVIVIK.DsProGenBo.LorvoVexManualJournalTrnDataTable
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),DsProGenBo.LorvoVexManualJournalTrnDataTable)
+                Return CType(Me.results(0),RS_JALVIVIK.DsProGenBo.LorvoVexManualJournalTrnDataTable)
             End Get
         End Property
     End Class
@@ -970,10 +970,10 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public ReadOnly Property Result() As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),DsProGenBo.LorvoVexPositionTrnDataTable)
+                Return CType(Me.results(0),RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable)
             End Get
         End Property
     End Class
@@ -994,10 +994,10 @@ Namespace RS_CashService
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public ReadOnly Property Result() As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),DsProGenBo.LorvoVexPositionMstHstDataTable)
+                Return CType(Me.results(0),RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable)
             End Get
         End Property
     End Class
