@@ -239,7 +239,7 @@ Public Class FormCYDATRAWithdrawalProcess
                         ' A FULL row costs one ledger query on its own ProcessDate, for its own
                         ' fund only.
                         If dtCapital(i)("Type") = "FULL" Then
-                            Dim dtGetFund As New RS_RadarPortFolio.DsProGenBo.sp_AccountMovementDataTable
+                            Dim dtGetFund As New RS_JALVIVIK.DsProGenBo.sp_AccountMovementDataTable
                             dtGetFund = FendarenServices.RadarPortFolioService.AccountMovement(dtCapital(i)("ProcessDate"), dtCapital(i)("ProcessDate"), dtCapital(i)("qFundCode"), dtCapital(i)("qFundCode"), g_CurrentCompanyID)
                             For Each drGetFund As DataRow In dtGetFund.Rows
                                 ' This keeps only the last six characters of GLCode. A GLCode

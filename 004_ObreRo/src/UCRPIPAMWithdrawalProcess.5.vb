@@ -122,7 +122,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                     ' start and the end of the range, so one day's balances are summed.
                     If dtTab(x).Type = "FULL" AndAlso v_sStatus = "S" Then
                         Dim dAmt As Double = 0
-                        Dim dtTrans As New RS_RadarPortFolio.DsProGenBo.sp_AccountMovementDataTable
+                        Dim dtTrans As New RS_JALVIVIK.DsProGenBo.sp_AccountMovementDataTable
                         dtTrans = FendarenServices.RadarPortFolioService.AccountMovement(dtBoBizDateCycle2, dtBoBizDateCycle2, dtTab(x).qFundCode, dtTab(x).qFundCode, g_CurrentCompanyID)
                         For Each dr2 As DataRow In dtTrans.Rows
                             ' Keeps only the last six characters of GLCode, e.g. "ABC123456"
@@ -228,7 +228,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                     ' the status it was asked for.
                     If dtTab(x).Type = "FULL" AndAlso dtTab(x).Status = "S" Then
                         Dim dAmt As Double = 0
-                        Dim dtTrans As New RS_RadarPortFolio.DsProGenBo.sp_AccountMovementDataTable
+                        Dim dtTrans As New RS_JALVIVIK.DsProGenBo.sp_AccountMovementDataTable
                         dtTrans = FendarenServices.RadarPortFolioService.AccountMovement(dtBoBizDateCycle2, dtBoBizDateCycle2, dtTab(x).qFundCode, dtTab(x).qFundCode, g_CurrentCompanyID)
                         For Each dr2 As DataRow In dtTrans.Rows
                             Dim sGLCode As String = dr2("GLCode").ToString.Remove(0, dr2("GLCode").ToString.Length - 6)
@@ -288,7 +288,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
 
                         If dtTab2(x).Type = "FULL" AndAlso dtTab2(x).Status = "S" Then
                             Dim dAmt As Double = 0
-                            Dim dtTrans As New RS_RadarPortFolio.DsProGenBo.sp_AccountMovementDataTable
+                            Dim dtTrans As New RS_JALVIVIK.DsProGenBo.sp_AccountMovementDataTable
                             dtTrans = FendarenServices.RadarPortFolioService.AccountMovement(dtBoBizDateCycle2, dtBoBizDateCycle2, dtTab2(x).qFundCode, dtTab2(x).qFundCode, g_CurrentCompanyID)
                             For Each dr2 As DataRow In dtTrans.Rows
                                 Dim sGLCode As String = dr2("GLCode").ToString.Remove(0, dr2("GLCode").ToString.Length - 6)

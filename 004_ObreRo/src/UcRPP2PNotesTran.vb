@@ -492,7 +492,7 @@ Public Class UcRPP2PNotesTran
 
     Private Sub BtnCalcIncomeProfit_Click(sender As Object, e As EventArgs) Handles BtnCalcIncomeProfit.Click
         Try
-            Dim dpsqlBenDd As New RS_RadarPortFolio.DsProGenBo.LorvoVexPositionMstHstDataTable
+            Dim dpsqlBenDd As New RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Dim df As Date
             ' When the working day for the accounting date is the business date, 01-JAN-3000 is
             ' used as the history date. IsToday is then set to 1 for the lookup below.

@@ -73,7 +73,7 @@ Namespace RS_RadarPortFolio
         ''' calls. A Date argument given as Nothing is sent as Date.MinValue, because Date is a
         ''' value type and cannot be null.
         ''' </summary>
-        Public Function GetGSTTrnByFundNPayDate(ByVal v_sFundCode As String, ByVal v_dtPayDate As Date, ByVal v_dtEndate As Date, ByVal v_iUploadFlag As Integer) As DsProGenGST.BoAAAGSTPaymentTrnDataTable
+        Public Function GetGSTTrnByFundNPayDate(ByVal v_sFundCode As String, ByVal v_dtPayDate As Date, ByVal v_dtEndate As Date, ByVal v_iUploadFlag As Integer) As RS_CALSAVORateRef.DsProGenGST.BoAAAGSTPaymentTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetGSTTrnByFundNPayDateRequest = New RS_RadarPortFolio.GetGSTTrnByFundNPayDateRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtPayDate = v_dtPayDate
@@ -90,7 +90,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetDailyTrialBalancebyTBDateqFundCodeGLCode(request)
         End Function
         
-        Public Function GetDailyTrialBalancebyTBDateqFundCodeGLCode(ByVal v_TBDate As Date, ByVal v_sqFundCode As String, ByVal v_sGLCode As String) As DsProGenBo.LorvoVexDailyTrialBalanceMstDataTable
+        Public Function GetDailyTrialBalancebyTBDateqFundCodeGLCode(ByVal v_TBDate As Date, ByVal v_sqFundCode As String, ByVal v_sGLCode As String) As RS_JALVIVIK.DsProGenBo.LorvoVexDailyTrialBalanceMstDataTable
             Dim inValue As RS_RadarPortFolio.GetDailyTrialBalancebyTBDateqFundCodeGLCodeRequest = New RS_RadarPortFolio.GetDailyTrialBalancebyTBDateqFundCodeGLCodeRequest()
             inValue.v_TBDate = v_TBDate
             inValue.v_sqFundCode = v_sqFundCode
@@ -104,7 +104,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetGSTAmtNServAmtbyTBDateNShortGL(request)
         End Function
         
-        Public Function GetGSTAmtNServAmtbyTBDateNShortGL(ByVal v_TBDate As Date, ByVal v_sGSTGL As String, ByVal v_sServGL As String) As DsProGenBo.pvLorvoVexDailyTrialBalanceMstGetGSTDataTable
+        Public Function GetGSTAmtNServAmtbyTBDateNShortGL(ByVal v_TBDate As Date, ByVal v_sGSTGL As String, ByVal v_sServGL As String) As RS_JALVIVIK.DsProGenBo.pvLorvoVexDailyTrialBalanceMstGetGSTDataTable
             Dim inValue As RS_RadarPortFolio.GetGSTAmtNServAmtbyTBDateNShortGLRequest = New RS_RadarPortFolio.GetGSTAmtNServAmtbyTBDateNShortGLRequest()
             inValue.v_TBDate = v_TBDate
             inValue.v_sGSTGL = v_sGSTGL
@@ -124,7 +124,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetGSTTrnByInvNo(request)
         End Function
         
-        Public Function GetGSTTrnByInvNo(ByVal v_sInv As String) As DsProGenGST.BoAAAGSTPaymentTrnDataTable
+        Public Function GetGSTTrnByInvNo(ByVal v_sInv As String) As RS_CALSAVORateRef.DsProGenGST.BoAAAGSTPaymentTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetGSTTrnByInvNoRequest = New RS_RadarPortFolio.GetGSTTrnByInvNoRequest()
             inValue.v_sInv = v_sInv
             Dim retVal As RS_RadarPortFolio.GetGSTTrnByInvNoResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetGSTTrnByInvNo(inValue)
@@ -136,7 +136,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetGSTByUploadFlag(request)
         End Function
         
-        Public Function GetGSTByUploadFlag(ByVal v_iFlag As Integer) As DsProGenGST.BoAAAGSTPaymentTrnDataTable
+        Public Function GetGSTByUploadFlag(ByVal v_iFlag As Integer) As RS_CALSAVORateRef.DsProGenGST.BoAAAGSTPaymentTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetGSTByUploadFlagRequest = New RS_RadarPortFolio.GetGSTByUploadFlagRequest()
             inValue.v_iFlag = v_iFlag
             Dim retVal As RS_RadarPortFolio.GetGSTByUploadFlagResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetGSTByUploadFlag(inValue)
@@ -152,7 +152,7 @@ Namespace RS_RadarPortFolio
         ''' An empty request is still sent, so even this argument-free read is a full round trip to
         ''' the service.
         ''' </summary>
-        Public Function GetGSTRateCalsavo() As DsProGenGST.aaAAAVATRateCalsavoDataTable
+        Public Function GetGSTRateCalsavo() As RS_CALSAVORateRef.DsProGenGST.aaAAAVATRateCalsavoDataTable
             Dim inValue As RS_RadarPortFolio.GetGSTRateCalsavoRequest = New RS_RadarPortFolio.GetGSTRateCalsavoRequest()
             Dim retVal As RS_RadarPortFolio.GetGSTRateCalsavoResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetGSTRateCalsavo(inValue)
             Return retVal.GetGSTRateCalsavoResult
@@ -163,7 +163,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetGSTClientCalsavo(request)
         End Function
         
-        Public Function GetGSTClientCalsavo() As DsProGenGST.aaAAAGSTClientCalsavoDataTable
+        Public Function GetGSTClientCalsavo() As RS_CALSAVORateRef.DsProGenGST.aaAAAGSTClientCalsavoDataTable
             Dim inValue As RS_RadarPortFolio.GetGSTClientCalsavoRequest = New RS_RadarPortFolio.GetGSTClientCalsavoRequest()
             Dim retVal As RS_RadarPortFolio.GetGSTClientCalsavoResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetGSTClientCalsavo(inValue)
             Return retVal.GetGSTClientCalsavoResult
@@ -174,7 +174,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetGSTRateCalsavoByCountryNDate(request)
         End Function
         
-        Public Function GetGSTRateCalsavoByCountryNDate(ByVal v_sCountry As String, ByVal v_EffectiveDate As Date) As DsProGenGST.aaAAAVATRateCalsavoDataTable
+        Public Function GetGSTRateCalsavoByCountryNDate(ByVal v_sCountry As String, ByVal v_EffectiveDate As Date) As RS_CALSAVORateRef.DsProGenGST.aaAAAVATRateCalsavoDataTable
             Dim inValue As RS_RadarPortFolio.GetGSTRateCalsavoByCountryNDateRequest = New RS_RadarPortFolio.GetGSTRateCalsavoByCountryNDateRequest()
             inValue.v_sCountry = v_sCountry
             inValue.v_EffectiveDate = v_EffectiveDate
@@ -187,7 +187,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetGSTClientCalsavoByClientCode(request)
         End Function
         
-        Public Function GetGSTClientCalsavoByClientCode(ByVal v_sClientCode As String) As DsProGenGST.aaAAAGSTClientCalsavoDataTable
+        Public Function GetGSTClientCalsavoByClientCode(ByVal v_sClientCode As String) As RS_CALSAVORateRef.DsProGenGST.aaAAAGSTClientCalsavoDataTable
             Dim inValue As RS_RadarPortFolio.GetGSTClientCalsavoByClientCodeRequest = New RS_RadarPortFolio.GetGSTClientCalsavoByClientCodeRequest()
             inValue.v_sClientCode = v_sClientCode
             Dim retVal As RS_RadarPortFolio.GetGSTClientCalsavoByClientCodeResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetGSTClientCalsavoByClientCode(inValue)
@@ -204,7 +204,7 @@ Namespace RS_RadarPortFolio
         ''' states serialize with the table, so calling AcceptChanges before this call changes what
         ''' the service receives.
         ''' </summary>
-        Public Sub UpdateGSTRate(ByVal v_DT As DsProGenGST.aaAAAVATRateCalsavoDataTable)
+        Public Sub UpdateGSTRate(ByVal v_DT As RS_CALSAVORateRef.DsProGenGST.aaAAAVATRateCalsavoDataTable)
             Dim inValue As RS_RadarPortFolio.UpdateGSTRateRequest = New RS_RadarPortFolio.UpdateGSTRateRequest()
             inValue.v_DT = v_DT
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).UpdateGSTRate(inValue)
@@ -218,7 +218,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Same as UpdateGSTRate: nothing comes back, and row states travel with the table.
         ''' </summary>
-        Public Sub UpdateGSTClient(ByVal v_DT As DsProGenGST.aaAAAGSTClientCalsavoDataTable)
+        Public Sub UpdateGSTClient(ByVal v_DT As RS_CALSAVORateRef.DsProGenGST.aaAAAGSTClientCalsavoDataTable)
             Dim inValue As RS_RadarPortFolio.UpdateGSTClientRequest = New RS_RadarPortFolio.UpdateGSTClientRequest()
             inValue.v_DT = v_DT
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).UpdateGSTClient(inValue)
@@ -229,7 +229,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetGAFByDate(request)
         End Function
         
-        Public Function GetGAFByDate(ByVal v_StartDate As Date, ByVal v_EndDate As Date) As DsProGenGST.sp_GenerateGAFTxtDataTable
+        Public Function GetGAFByDate(ByVal v_StartDate As Date, ByVal v_EndDate As Date) As RS_CALSAVORateRef.DsProGenGST.sp_GenerateGAFTxtDataTable
             Dim inValue As RS_RadarPortFolio.GetGAFByDateRequest = New RS_RadarPortFolio.GetGAFByDateRequest()
             inValue.v_StartDate = v_StartDate
             inValue.v_EndDate = v_EndDate
@@ -242,7 +242,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.EInvoiceEnquiry(request)
         End Function
         
-        Public Function EInvoiceEnquiry(ByVal v_StartDate As Date, ByVal v_EndDate As Date, ByVal v_sType As String, ByVal v_sCompanyID As String, ByVal v_sPrintType As String) As DsProGenGST.sp_GenerateEInvoiceDataTable
+        Public Function EInvoiceEnquiry(ByVal v_StartDate As Date, ByVal v_EndDate As Date, ByVal v_sType As String, ByVal v_sCompanyID As String, ByVal v_sPrintType As String) As RS_CALSAVORateRef.DsProGenGST.sp_GenerateEInvoiceDataTable
             Dim inValue As RS_RadarPortFolio.EInvoiceEnquiryRequest = New RS_RadarPortFolio.EInvoiceEnquiryRequest()
             inValue.v_StartDate = v_StartDate
             inValue.v_EndDate = v_EndDate
@@ -258,7 +258,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.CreditNoteEnquiry(request)
         End Function
         
-        Public Function CreditNoteEnquiry(ByVal v_StartDate As Date, ByVal v_EndDate As Date, ByVal v_sTypeCode As String, ByVal v_sCompanyID As String, ByVal v_sPrintType As String) As DsProGenGST.sp_GenerateCreditNoteDataTable
+        Public Function CreditNoteEnquiry(ByVal v_StartDate As Date, ByVal v_EndDate As Date, ByVal v_sTypeCode As String, ByVal v_sCompanyID As String, ByVal v_sPrintType As String) As RS_CALSAVORateRef.DsProGenGST.sp_GenerateCreditNoteDataTable
             Dim inValue As RS_RadarPortFolio.CreditNoteEnquiryRequest = New RS_RadarPortFolio.CreditNoteEnquiryRequest()
             inValue.v_StartDate = v_StartDate
             inValue.v_EndDate = v_EndDate
@@ -295,7 +295,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GenerateEInvoice(request)
         End Function
         
-        Public Function GenerateEInvoice(ByVal v_StartDate As Date, ByVal v_EndDate As Date, ByVal v_sPath As String, ByVal v_sType As String, ByVal v_sPrintType As String) As DsProGenGST.sp_GenerateEInvoiceDataTable
+        Public Function GenerateEInvoice(ByVal v_StartDate As Date, ByVal v_EndDate As Date, ByVal v_sPath As String, ByVal v_sType As String, ByVal v_sPrintType As String) As RS_CALSAVORateRef.DsProGenGST.sp_GenerateEInvoiceDataTable
             Dim inValue As RS_RadarPortFolio.GenerateEInvoiceRequest = New RS_RadarPortFolio.GenerateEInvoiceRequest()
             inValue.v_StartDate = v_StartDate
             inValue.v_EndDate = v_EndDate
@@ -311,7 +311,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetEInvoiceCPByCPCode(request)
         End Function
         
-        Public Function GetEInvoiceCPByCPCode(ByVal v_sCPCode As String) As DsProGenGST.aaAAAEInvoiceCounterPartyCalsavoDataTable
+        Public Function GetEInvoiceCPByCPCode(ByVal v_sCPCode As String) As RS_CALSAVORateRef.DsProGenGST.aaAAAEInvoiceCounterPartyCalsavoDataTable
             Dim inValue As RS_RadarPortFolio.GetEInvoiceCPByCPCodeRequest = New RS_RadarPortFolio.GetEInvoiceCPByCPCodeRequest()
             inValue.v_sCPCode = v_sCPCode
             Dim retVal As RS_RadarPortFolio.GetEInvoiceCPByCPCodeResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetEInvoiceCPByCPCode(inValue)
@@ -338,7 +338,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Nothing comes back, and the rows' states travel with the table.
         ''' </summary>
-        Public Sub UpdateEInvoiceCP(ByVal v_DTInvEvt As DsProGenGST.aaAAAEInvoiceCounterPartyCalsavoDataTable)
+        Public Sub UpdateEInvoiceCP(ByVal v_DTInvEvt As RS_CALSAVORateRef.DsProGenGST.aaAAAEInvoiceCounterPartyCalsavoDataTable)
             Dim inValue As RS_RadarPortFolio.UpdateEInvoiceCPRequest = New RS_RadarPortFolio.UpdateEInvoiceCPRequest()
             inValue.v_DTInvEvt = v_DTInvEvt
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).UpdateEInvoiceCP(inValue)
@@ -349,7 +349,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetEqtImpairmentHolding(request)
         End Function
         
-        Public Function GetEqtImpairmentHolding(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_dtDate As Date) As DsProGenBo.pvLorvoVexPositionMstHstGetEqtImpairmentHoldingDataTable
+        Public Function GetEqtImpairmentHolding(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_dtDate As Date) As RS_JALVIVIK.DsProGenBo.pvLorvoVexPositionMstHstGetEqtImpairmentHoldingDataTable
             Dim inValue As RS_RadarPortFolio.GetEqtImpairmentHoldingRequest = New RS_RadarPortFolio.GetEqtImpairmentHoldingRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sStockCode = v_sStockCode
@@ -406,7 +406,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetCollateralHoldingByqFundCode(request)
         End Function
         
-        Public Function GetCollateralHoldingByqFundCode(ByVal qFundCode As String) As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function GetCollateralHoldingByqFundCode(ByVal qFundCode As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Dim inValue As RS_RadarPortFolio.GetCollateralHoldingByqFundCodeRequest = New RS_RadarPortFolio.GetCollateralHoldingByqFundCodeRequest()
             inValue.qFundCode = qFundCode
             Dim retVal As RS_RadarPortFolio.GetCollateralHoldingByqFundCodeResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetCollateralHoldingByqFundCode(inValue)
@@ -491,7 +491,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetCorpEvtSplitList(request)
         End Function
         
-        Public Function GetCorpEvtSplitList(ByVal v_dtTradeDate As Date, ByVal v_sTrnCode As String, ByVal v_sFundCode As String, ByVal v_sStockCode As String) As DsProGenBo.v_LorvoVexPositionTrnDataTable
+        Public Function GetCorpEvtSplitList(ByVal v_dtTradeDate As Date, ByVal v_sTrnCode As String, ByVal v_sFundCode As String, ByVal v_sStockCode As String) As RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetCorpEvtSplitListRequest = New RS_RadarPortFolio.GetCorpEvtSplitListRequest()
             inValue.v_dtTradeDate = v_dtTradeDate
             inValue.v_sTrnCode = v_sTrnCode
@@ -506,7 +506,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetCorpEventAfterSplit(request)
         End Function
         
-        Public Function GetCorpEventAfterSplit(ByVal v_sEventID As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sTrnCode As String) As DsProEqtBo.spGetCorpEvtSplitDataDataTable
+        Public Function GetCorpEventAfterSplit(ByVal v_sEventID As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sTrnCode As String) As RS_MelbeVel.DsProEqtBo.spGetCorpEvtSplitDataDataTable
             Dim inValue As RS_RadarPortFolio.GetCorpEventAfterSplitRequest = New RS_RadarPortFolio.GetCorpEventAfterSplitRequest()
             inValue.v_sEventID = v_sEventID
             inValue.v_dtStartDate = v_dtStartDate
@@ -545,7 +545,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetTranbyAssetClassTrnCodeFundStock(request)
         End Function
         
-        Public Function GetTranbyAssetClassTrnCodeFundStock(ByVal v_sAssetClass As String, ByVal v_sTrnCode As String, ByVal v_sFund As String, ByVal v_sStock As String, ByVal v_dtAccDate As Date) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetTranbyAssetClassTrnCodeFundStock(ByVal v_sAssetClass As String, ByVal v_sTrnCode As String, ByVal v_sFund As String, ByVal v_sStock As String, ByVal v_dtAccDate As Date) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetTranbyAssetClassTrnCodeFundStockRequest = New RS_RadarPortFolio.GetTranbyAssetClassTrnCodeFundStockRequest()
             inValue.v_sAssetClass = v_sAssetClass
             inValue.v_sTrnCode = v_sTrnCode
@@ -726,7 +726,7 @@ Namespace RS_RadarPortFolio
         ''' Calls the channel with the plain argument; no request class is used for this operation.
         ''' Nothing comes back besides normal completion or an exception.
         ''' </summary>
-        Public Sub GenCSVRamEcl(ByVal GenDate As Date)
+        Public Sub GenCSVRamEcl(ByVal GenDate As Date) Implements RS_RadarPortFolio.IRadarPortFolioService.GenCSVRamEcl
             MyBase.Channel.GenCSVRamEcl(GenDate)
         End Sub
         
@@ -771,7 +771,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GenerateSPPIPassFailReport(request)
         End Function
         
-        Public Function GenerateSPPIPassFailReport(ByVal v_dtReportDate As Date) As DsProBndBo.SPPIPassFailReportDataTable
+        Public Function GenerateSPPIPassFailReport(ByVal v_dtReportDate As Date) As RS_WelneRio.DsProBndBo.SPPIPassFailReportDataTable
             Dim inValue As RS_RadarPortFolio.GenerateSPPIPassFailReportRequest = New RS_RadarPortFolio.GenerateSPPIPassFailReportRequest()
             inValue.v_dtReportDate = v_dtReportDate
             Dim retVal As RS_RadarPortFolio.GenerateSPPIPassFailReportResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GenerateSPPIPassFailReport(inValue)
@@ -783,7 +783,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetBoAAASSPIHstByDateStock(request)
         End Function
         
-        Public Function GetBoAAASSPIHstByDateStock(ByVal v_dtDate As Date, ByVal v_sStockCode As String) As DsProBndBo.BoAAASPPIHstDataTable
+        Public Function GetBoAAASSPIHstByDateStock(ByVal v_dtDate As Date, ByVal v_sStockCode As String) As RS_WelneRio.DsProBndBo.BoAAASPPIHstDataTable
             Dim inValue As RS_RadarPortFolio.GetBoAAASSPIHstByDateStockRequest = New RS_RadarPortFolio.GetBoAAASSPIHstByDateStockRequest()
             inValue.v_dtDate = v_dtDate
             inValue.v_sStockCode = v_sStockCode
@@ -799,7 +799,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Nothing comes back, and the rows' states travel with the table.
         ''' </summary>
-        Public Sub UpdateBoAAASSPIHst(ByVal v_dt As DsProBndBo.BoAAASPPIHstDataTable)
+        Public Sub UpdateBoAAASSPIHst(ByVal v_dt As RS_WelneRio.DsProBndBo.BoAAASPPIHstDataTable)
             Dim inValue As RS_RadarPortFolio.UpdateBoAAASSPIHstRequest = New RS_RadarPortFolio.UpdateBoAAASSPIHstRequest()
             inValue.v_dt = v_dt
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).UpdateBoAAASSPIHst(inValue)
@@ -809,7 +809,7 @@ Namespace RS_RadarPortFolio
         ''' A direct channel call with the plain argument. There is no request class and no return
         ''' value.
         ''' </summary>
-        Public Sub UpdateMstFromSPPIHst(ByVal v_dtDate As Date)
+        Public Sub UpdateMstFromSPPIHst(ByVal v_dtDate As Date) Implements RS_RadarPortFolio.IRadarPortFolioService.UpdateMstFromSPPIHst
             MyBase.Channel.UpdateMstFromSPPIHst(v_dtDate)
         End Sub
         
@@ -874,7 +874,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GenerateECLDiminutionReport(request)
         End Function
         
-        Public Function GenerateECLDiminutionReport(ByVal v_dtReportDate As Date) As DsProBndBo.ECLDiminutionReportDataTable
+        Public Function GenerateECLDiminutionReport(ByVal v_dtReportDate As Date) As RS_WelneRio.DsProBndBo.ECLDiminutionReportDataTable
             Dim inValue As RS_RadarPortFolio.GenerateECLDiminutionReportRequest = New RS_RadarPortFolio.GenerateECLDiminutionReportRequest()
             inValue.v_dtReportDate = v_dtReportDate
             Dim retVal As RS_RadarPortFolio.GenerateECLDiminutionReportResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GenerateECLDiminutionReport(inValue)
@@ -886,7 +886,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetMultiPurposeHolding(request)
         End Function
         
-        Public Function GetMultiPurposeHolding(ByVal v_dtHistoryDate As Date, ByVal v_sFundCode As String, ByVal v_sStockCode As String) As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function GetMultiPurposeHolding(ByVal v_dtHistoryDate As Date, ByVal v_sFundCode As String, ByVal v_sStockCode As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Dim inValue As RS_RadarPortFolio.GetMultiPurposeHoldingRequest = New RS_RadarPortFolio.GetMultiPurposeHoldingRequest()
             inValue.v_dtHistoryDate = v_dtHistoryDate
             inValue.v_sFundCode = v_sFundCode
@@ -900,7 +900,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetModelPortfolioOverview(request)
         End Function
         
-        Public Function GetModelPortfolioOverview() As DsProGenFo.ModelPortfolioOverviewDataTable
+        Public Function GetModelPortfolioOverview() As RS_UtilityService.DsProGenFo.ModelPortfolioOverviewDataTable
             Dim inValue As RS_RadarPortFolio.GetModelPortfolioOverviewRequest = New RS_RadarPortFolio.GetModelPortfolioOverviewRequest()
             Dim retVal As RS_RadarPortFolio.GetModelPortfolioOverviewResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetModelPortfolioOverview(inValue)
             Return retVal.GetModelPortfolioOverviewResult
@@ -911,7 +911,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetModelPortfolioFundList(request)
         End Function
         
-        Public Function GetModelPortfolioFundList(ByVal v_sModelCode As String) As DsProGenFo.ModelPortfolioFundListDataTable
+        Public Function GetModelPortfolioFundList(ByVal v_sModelCode As String) As RS_UtilityService.DsProGenFo.ModelPortfolioFundListDataTable
             Dim inValue As RS_RadarPortFolio.GetModelPortfolioFundListRequest = New RS_RadarPortFolio.GetModelPortfolioFundListRequest()
             inValue.v_sModelCode = v_sModelCode
             Dim retVal As RS_RadarPortFolio.GetModelPortfolioFundListResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetModelPortfolioFundList(inValue)
@@ -923,7 +923,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetModelPortfolioFundDetail(request)
         End Function
         
-        Public Function GetModelPortfolioFundDetail(ByVal v_sFundCode As String) As DsProGenFo.ModelPortfolioFundDetailsDataTable
+        Public Function GetModelPortfolioFundDetail(ByVal v_sFundCode As String) As RS_UtilityService.DsProGenFo.ModelPortfolioFundDetailsDataTable
             Dim inValue As RS_RadarPortFolio.GetModelPortfolioFundDetailRequest = New RS_RadarPortFolio.GetModelPortfolioFundDetailRequest()
             inValue.v_sFundCode = v_sFundCode
             Dim retVal As RS_RadarPortFolio.GetModelPortfolioFundDetailResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetModelPortfolioFundDetail(inValue)
@@ -951,28 +951,28 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Despite the Get prefix, this takes no arguments and returns nothing to the caller.
         ''' </summary>
-        Public Sub GetFPXEMandateRecord()
+        Public Sub GetFPXEMandateRecord() Implements RS_RadarPortFolio.IRadarPortFolioService.GetFPXEMandateRecord
             MyBase.Channel.GetFPXEMandateRecord()
         End Sub
         
         ''' <summary>
         ''' A direct channel call with no arguments and no return value.
         ''' </summary>
-        Public Sub GenerateRSPRecord()
+        Public Sub GenerateRSPRecord() Implements RS_RadarPortFolio.IRadarPortFolioService.GenerateRSPRecord
             MyBase.Channel.GenerateRSPRecord()
         End Sub
         
         ''' <summary>
         ''' Despite the Get prefix, nothing is returned to the caller.
         ''' </summary>
-        Public Sub GetActiveRSPRecord()
+        Public Sub GetActiveRSPRecord() Implements RS_RadarPortFolio.IRadarPortFolioService.GetActiveRSPRecord
             MyBase.Channel.GetActiveRSPRecord()
         End Sub
         
         ''' <summary>
         ''' Despite the Get prefix, nothing is returned to the caller.
         ''' </summary>
-        Public Sub GetPaymentGatewayRecord()
+        Public Sub GetPaymentGatewayRecord() Implements RS_RadarPortFolio.IRadarPortFolioService.GetPaymentGatewayRecord
             MyBase.Channel.GetPaymentGatewayRecord()
         End Sub
         
@@ -1039,7 +1039,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetUOBKHSIFlag(request)
         End Function
         
-        Public Function GetUOBKHSIFlag(ByVal v_sFundCode As String) As DsProGenFo.SELDALIX_MstClient_GetSIDataTable
+        Public Function GetUOBKHSIFlag(ByVal v_sFundCode As String) As RS_UtilityService.DsProGenFo.SELDALIX_MstClient_GetSIDataTable
             Dim inValue As RS_RadarPortFolio.GetUOBKHSIFlagRequest = New RS_RadarPortFolio.GetUOBKHSIFlagRequest()
             inValue.v_sFundCode = v_sFundCode
             Dim retVal As RS_RadarPortFolio.GetUOBKHSIFlagResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetUOBKHSIFlag(inValue)
@@ -1049,14 +1049,14 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' A direct channel call with no arguments and no return value.
         ''' </summary>
-        Public Sub SELDALIX_LoadCSV_AgentMiscCommTran()
+        Public Sub SELDALIX_LoadCSV_AgentMiscCommTran() Implements RS_RadarPortFolio.IRadarPortFolioService.SELDALIX_LoadCSV_AgentMiscCommTran
             MyBase.Channel.SELDALIX_LoadCSV_AgentMiscCommTran()
         End Sub
         
         ''' <summary>
         ''' A direct channel call with no arguments and no return value.
         ''' </summary>
-        Public Sub TemporaryqAgentCodeImport()
+        Public Sub TemporaryqAgentCodeImport() Implements RS_RadarPortFolio.IRadarPortFolioService.TemporaryqAgentCodeImport
             MyBase.Channel.TemporaryqAgentCodeImport()
         End Sub
         
@@ -1170,7 +1170,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.FENNODEX_GetImportedTransactionProcessFlagX(request)
         End Function
         
-        Public Function FENNODEX_GetImportedTransactionProcessFlagX() As DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable
+        Public Function FENNODEX_GetImportedTransactionProcessFlagX() As RS_UtilityService.DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable
             Dim inValue As RS_RadarPortFolio.FENNODEX_GetImportedTransactionProcessFlagXRequest = New RS_RadarPortFolio.FENNODEX_GetImportedTransactionProcessFlagXRequest()
             Dim retVal As RS_RadarPortFolio.FENNODEX_GetImportedTransactionProcessFlagXResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).FENNODEX_GetImportedTransactionProcessFlagX(inValue)
             Return retVal.FENNODEX_GetImportedTransactionProcessFlagXResult
@@ -1181,7 +1181,7 @@ Namespace RS_RadarPortFolio
         ''' FENNODEX_GetImportedTransactionProcessFlagX, so the count and a later fetch can disagree
         ''' if rows change between the two calls.
         ''' </summary>
-        Public Function FENNODEX_GetImportedTransactionProcessFlagX_Count() As Integer
+        Public Function FENNODEX_GetImportedTransactionProcessFlagX_Count() As Integer Implements RS_RadarPortFolio.IRadarPortFolioService.FENNODEX_GetImportedTransactionProcessFlagX_Count
             Return MyBase.Channel.FENNODEX_GetImportedTransactionProcessFlagX_Count()
         End Function
         
@@ -1193,7 +1193,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Nothing comes back, and the rows' states travel with the table.
         ''' </summary>
-        Public Sub UpdateTmpFENNODEX_AIMS_TradeImport(ByVal v_DT As DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable)
+        Public Sub UpdateTmpFENNODEX_AIMS_TradeImport(ByVal v_DT As RS_UtilityService.DsProGenFo.TmpFENNODEX_AIMS_TradeImportDataTable)
             Dim inValue As RS_RadarPortFolio.UpdateTmpFENNODEX_AIMS_TradeImportRequest = New RS_RadarPortFolio.UpdateTmpFENNODEX_AIMS_TradeImportRequest()
             inValue.v_DT = v_DT
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).UpdateTmpFENNODEX_AIMS_TradeImport(inValue)
@@ -1207,7 +1207,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Nothing comes back, and the rows' states travel with the table.
         ''' </summary>
-        Public Sub Update_aaEqtFreezeTrnLog(ByVal v_DT As DsProEqtBo.aaEqtFreezeTrnLogDataTable)
+        Public Sub Update_aaEqtFreezeTrnLog(ByVal v_DT As RS_MelbeVel.DsProEqtBo.aaEqtFreezeTrnLogDataTable)
             Dim inValue As RS_RadarPortFolio.Update_aaEqtFreezeTrnLogRequest = New RS_RadarPortFolio.Update_aaEqtFreezeTrnLogRequest()
             inValue.v_DT = v_DT
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).Update_aaEqtFreezeTrnLog(inValue)
@@ -1222,7 +1222,7 @@ Namespace RS_RadarPortFolio
         ''' v_sUploaded is a String, unlike the Integer upload flag taken by
         ''' GetGSTTrnByFundNPayDate.
         ''' </summary>
-        Public Function GetExpPaymentByFundNExpNDateNUploaded(ByVal v_sFundCode As String, ByVal v_sExpType As String, ByVal v_dtPayDate As Date, ByVal v_dtEndDate As Date, ByVal v_sUploaded As String) As DsProGenGST.LorvoVexExpPaymentTrnDataTable
+        Public Function GetExpPaymentByFundNExpNDateNUploaded(ByVal v_sFundCode As String, ByVal v_sExpType As String, ByVal v_dtPayDate As Date, ByVal v_dtEndDate As Date, ByVal v_sUploaded As String) As RS_CALSAVORateRef.DsProGenGST.LorvoVexExpPaymentTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetExpPaymentByFundNExpNDateNUploadedRequest = New RS_RadarPortFolio.GetExpPaymentByFundNExpNDateNUploadedRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sExpType = v_sExpType
@@ -1243,7 +1243,7 @@ Namespace RS_RadarPortFolio
         ''' tested separately. Row states serialize with the table, so calling AcceptChanges before
         ''' this call changes what the service receives.
         ''' </summary>
-        Public Function SaveFundExpensesPayment(ByVal v_DT As DsProGenGST.LorvoVexExpPaymentTrnDataTable, ByRef sErrMsg As String) As Boolean
+        Public Function SaveFundExpensesPayment(ByVal v_DT As RS_CALSAVORateRef.DsProGenGST.LorvoVexExpPaymentTrnDataTable, ByRef sErrMsg As String) As Boolean
             Dim inValue As RS_RadarPortFolio.SaveFundExpensesPaymentRequest = New RS_RadarPortFolio.SaveFundExpensesPaymentRequest()
             inValue.v_DT = v_DT
             inValue.sErrMsg = sErrMsg
@@ -1278,7 +1278,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Nothing comes back; only an exception signals that the call failed.
         ''' </summary>
-        Public Sub CancelFundExpensesPayment(ByVal v_DT As DsProGenGST.LorvoVexExpPaymentTrnDataTable)
+        Public Sub CancelFundExpensesPayment(ByVal v_DT As RS_CALSAVORateRef.DsProGenGST.LorvoVexExpPaymentTrnDataTable)
             Dim inValue As RS_RadarPortFolio.CancelFundExpensesPaymentRequest = New RS_RadarPortFolio.CancelFundExpensesPaymentRequest()
             inValue.v_DT = v_DT
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).CancelFundExpensesPayment(inValue)
@@ -1289,7 +1289,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetFundExpenses4TranApproval(request)
         End Function
         
-        Public Function GetFundExpenses4TranApproval(ByVal v_dtPayDate As Date, ByVal v_dtBizDate As Date, ByVal v_sCountryID As String, ByVal v_sCompanyID As String) As DsProGenGST.sp_GetFundExpenses4TranApprovalDataTable
+        Public Function GetFundExpenses4TranApproval(ByVal v_dtPayDate As Date, ByVal v_dtBizDate As Date, ByVal v_sCountryID As String, ByVal v_sCompanyID As String) As RS_CALSAVORateRef.DsProGenGST.sp_GetFundExpenses4TranApprovalDataTable
             Dim inValue As RS_RadarPortFolio.GetFundExpenses4TranApprovalRequest = New RS_RadarPortFolio.GetFundExpenses4TranApprovalRequest()
             inValue.v_dtPayDate = v_dtPayDate
             inValue.v_dtBizDate = v_dtBizDate
@@ -1304,7 +1304,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetFoDORDAVIOInstructionTrnByID(request)
         End Function
         
-        Public Function GetFoDORDAVIOInstructionTrnByID(ByVal v_sID As String) As DsProGenFo.FoDORDAVIOInstructionTrnDataTable
+        Public Function GetFoDORDAVIOInstructionTrnByID(ByVal v_sID As String) As RS_UtilityService.DsProGenFo.FoDORDAVIOInstructionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnByIDRequest = New RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnByIDRequest()
             inValue.v_sID = v_sID
             Dim retVal As RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnByIDResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetFoDORDAVIOInstructionTrnByID(inValue)
@@ -1316,7 +1316,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetFoDORDAVIOInstructionTrn(request)
         End Function
         
-        Public Function GetFoDORDAVIOInstructionTrn() As DsProGenFo.FoDORDAVIOInstructionTrnDataTable
+        Public Function GetFoDORDAVIOInstructionTrn() As RS_UtilityService.DsProGenFo.FoDORDAVIOInstructionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnRequest = New RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnRequest()
             Dim retVal As RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetFoDORDAVIOInstructionTrn(inValue)
             Return retVal.GetFoDORDAVIOInstructionTrnResult
@@ -1345,7 +1345,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Nothing comes back, and the rows' states travel with the table.
         ''' </summary>
-        Public Sub UpdateFoDORDAVIOInstructionTrn(ByVal v_DT As DsProGenFo.FoDORDAVIOInstructionTrnDataTable)
+        Public Sub UpdateFoDORDAVIOInstructionTrn(ByVal v_DT As RS_UtilityService.DsProGenFo.FoDORDAVIOInstructionTrnDataTable)
             Dim inValue As RS_RadarPortFolio.UpdateFoDORDAVIOInstructionTrnRequest = New RS_RadarPortFolio.UpdateFoDORDAVIOInstructionTrnRequest()
             inValue.v_DT = v_DT
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).UpdateFoDORDAVIOInstructionTrn(inValue)
@@ -1356,7 +1356,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetFoDORDAVIOInstructionTrnByStatus(request)
         End Function
         
-        Public Function GetFoDORDAVIOInstructionTrnByStatus() As DsProGenFo.FoDORDAVIOInstructionTrnDataTable
+        Public Function GetFoDORDAVIOInstructionTrnByStatus() As RS_UtilityService.DsProGenFo.FoDORDAVIOInstructionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnByStatusRequest = New RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnByStatusRequest()
             Dim retVal As RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnByStatusResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetFoDORDAVIOInstructionTrnByStatus(inValue)
             Return retVal.GetFoDORDAVIOInstructionTrnByStatusResult
@@ -1367,7 +1367,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetFoDORDAVIOInstructionTrnByMultipleID(request)
         End Function
         
-        Public Function GetFoDORDAVIOInstructionTrnByMultipleID(ByVal v_sMultipleID As String) As DsProGenFo.FoDORDAVIOInstructionTrnDataTable
+        Public Function GetFoDORDAVIOInstructionTrnByMultipleID(ByVal v_sMultipleID As String) As RS_UtilityService.DsProGenFo.FoDORDAVIOInstructionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnByMultipleIDRequest = New RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnByMultipleIDRequest()
             inValue.v_sMultipleID = v_sMultipleID
             Dim retVal As RS_RadarPortFolio.GetFoDORDAVIOInstructionTrnByMultipleIDResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetFoDORDAVIOInstructionTrnByMultipleID(inValue)
@@ -1407,7 +1407,7 @@ Namespace RS_RadarPortFolio
         ''' The master flag comes first and the master ID second. GetDataByHistoryDateNMasterID puts
         ''' the flag last, after the ID.
         ''' </summary>
-        Public Function GetLorvovexPositionMstHstByMasterFlagMasterID(ByVal v_iMasterFlag As Integer, ByVal v_sMasterID As String) As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function GetLorvovexPositionMstHstByMasterFlagMasterID(ByVal v_iMasterFlag As Integer, ByVal v_sMasterID As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Dim inValue As RS_RadarPortFolio.GetLorvovexPositionMstHstByMasterFlagMasterIDRequest = New RS_RadarPortFolio.GetLorvovexPositionMstHstByMasterFlagMasterIDRequest()
             inValue.v_iMasterFlag = v_iMasterFlag
             inValue.v_sMasterID = v_sMasterID
@@ -1424,7 +1424,7 @@ Namespace RS_RadarPortFolio
         ''' The array is sent as it is. This proxy checks neither its length nor the contents of any
         ''' slot.
         ''' </summary>
-        Public Function GetMstByCommonCriteria(ByVal v_sParam() As String) As DsProGenBo.pLorvoVexPositionMstHstSelectMstNProdDetailDataTable
+        Public Function GetMstByCommonCriteria(ByVal v_sParam() As String) As RS_JALVIVIK.DsProGenBo.pLorvoVexPositionMstHstSelectMstNProdDetailDataTable
             Dim inValue As RS_RadarPortFolio.GetMstByCommonCriteriaRequest = New RS_RadarPortFolio.GetMstByCommonCriteriaRequest()
             inValue.v_sParam = v_sParam
             Dim retVal As RS_RadarPortFolio.GetMstByCommonCriteriaResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetMstByCommonCriteria(inValue)
@@ -1436,7 +1436,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetValuation2SpecDate(request)
         End Function
         
-        Public Function GetValuation2SpecDate(ByVal v_dtValDate As Date, ByVal v_dtLstValDate As Date) As DsProGenBo.v_LorvoVexPositionMstHstDataTable
+        Public Function GetValuation2SpecDate(ByVal v_dtValDate As Date, ByVal v_dtLstValDate As Date) As RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionMstHstDataTable
             Dim inValue As RS_RadarPortFolio.GetValuation2SpecDateRequest = New RS_RadarPortFolio.GetValuation2SpecDateRequest()
             inValue.v_dtValDate = v_dtValDate
             inValue.v_dtLstValDate = v_dtLstValDate
@@ -1453,7 +1453,7 @@ Namespace RS_RadarPortFolio
         ''' Four Strings in a row (fund, stock, master ID, product type), so a slip in order
         ''' compiles.
         ''' </summary>
-        Public Function GetStock(ByVal qMasterFlag As Integer, ByVal qFundCode As String, ByVal qStockCode As String, ByVal qMasterID As String, ByVal qProductType As String) As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function GetStock(ByVal qMasterFlag As Integer, ByVal qFundCode As String, ByVal qStockCode As String, ByVal qMasterID As String, ByVal qProductType As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Dim inValue As RS_RadarPortFolio.GetStockRequest = New RS_RadarPortFolio.GetStockRequest()
             inValue.qMasterFlag = qMasterFlag
             inValue.qFundCode = qFundCode
@@ -1469,7 +1469,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetDataByStock(request)
         End Function
         
-        Public Function GetDataByStock(ByVal qStockCode As String) As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function GetDataByStock(ByVal qStockCode As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Dim inValue As RS_RadarPortFolio.GetDataByStockRequest = New RS_RadarPortFolio.GetDataByStockRequest()
             inValue.qStockCode = qStockCode
             Dim retVal As RS_RadarPortFolio.GetDataByStockResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetDataByStock(inValue)
@@ -1484,7 +1484,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Nothing comes back, and the rows' states travel with the table.
         ''' </summary>
-        Public Sub AddPositionMstHst(ByVal DT As DsProGenBo.LorvoVexPositionMstHstDataTable)
+        Public Sub AddPositionMstHst(ByVal DT As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable)
             Dim inValue As RS_RadarPortFolio.AddPositionMstHstRequest = New RS_RadarPortFolio.AddPositionMstHstRequest()
             inValue.DT = DT
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).AddPositionMstHst(inValue)
@@ -1516,7 +1516,7 @@ Namespace RS_RadarPortFolio
         ''' The master flag comes last here, after the ID.
         ''' GetLorvovexPositionMstHstByMasterFlagMasterID takes the flag first.
         ''' </summary>
-        Public Function GetDataByHistoryDateNMasterID(ByVal v_dtHistoryDate As Date, ByVal v_sMasterID As String, ByVal v_iMasterFlag As Integer) As DsProGenBo.LorvoVexPositionMstHstDataTable
+        Public Function GetDataByHistoryDateNMasterID(ByVal v_dtHistoryDate As Date, ByVal v_sMasterID As String, ByVal v_iMasterFlag As Integer) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionMstHstDataTable
             Dim inValue As RS_RadarPortFolio.GetDataByHistoryDateNMasterIDRequest = New RS_RadarPortFolio.GetDataByHistoryDateNMasterIDRequest()
             inValue.v_dtHistoryDate = v_dtHistoryDate
             inValue.v_sMasterID = v_sMasterID
@@ -1530,7 +1530,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetBonusFreezeTrnBYStockCode(request)
         End Function
         
-        Public Function GetBonusFreezeTrnBYStockCode(ByVal StockCode As String) As DsProEqtBo.pvaaEqtBonusFreezeUnitTrnViewDataTable
+        Public Function GetBonusFreezeTrnBYStockCode(ByVal StockCode As String) As RS_MelbeVel.DsProEqtBo.pvaaEqtBonusFreezeUnitTrnViewDataTable
             Dim inValue As RS_RadarPortFolio.GetBonusFreezeTrnBYStockCodeRequest = New RS_RadarPortFolio.GetBonusFreezeTrnBYStockCodeRequest()
             inValue.StockCode = StockCode
             Dim retVal As RS_RadarPortFolio.GetBonusFreezeTrnBYStockCodeResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetBonusFreezeTrnBYStockCode(inValue)
@@ -1546,7 +1546,7 @@ Namespace RS_RadarPortFolio
         ''' Has the same parameter list as GetSettMasterDetails; only the returned table type
         ''' differs.
         ''' </summary>
-        Public Function GetTranSettMasterDetails(ByVal TrnID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal TradeDate As Date) As DsProGenBo.pLorvoVexPositionTranSettMasterDetailSelectDataTable
+        Public Function GetTranSettMasterDetails(ByVal TrnID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal TradeDate As Date) As RS_JALVIVIK.DsProGenBo.pLorvoVexPositionTranSettMasterDetailSelectDataTable
             Dim inValue As RS_RadarPortFolio.GetTranSettMasterDetailsRequest = New RS_RadarPortFolio.GetTranSettMasterDetailsRequest()
             inValue.TrnID = TrnID
             inValue.FundCode = FundCode
@@ -1566,7 +1566,7 @@ Namespace RS_RadarPortFolio
         ''' dates come second and third and the GL code fifth; in AccountMovDtl the GL code is
         ''' second. coID, fundcode, GLcode and tranID are all Strings, so a slip in order compiles.
         ''' </summary>
-        Public Function GenAccountMov(ByVal coID As String, ByVal MaxTBDate As Date, ByVal BoBizDate As Date, ByVal fundcode As String, ByVal GLcode As String, ByVal ishowrelatedGL As Integer, ByVal tranID As String) As DsProGenBo.sp_GenAccountMovementDataTable
+        Public Function GenAccountMov(ByVal coID As String, ByVal MaxTBDate As Date, ByVal BoBizDate As Date, ByVal fundcode As String, ByVal GLcode As String, ByVal ishowrelatedGL As Integer, ByVal tranID As String) As RS_JALVIVIK.DsProGenBo.sp_GenAccountMovementDataTable
             Dim inValue As RS_RadarPortFolio.GenAccountMovRequest = New RS_RadarPortFolio.GenAccountMovRequest()
             inValue.coID = coID
             inValue.MaxTBDate = MaxTBDate
@@ -1584,7 +1584,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.AccountMovement(request)
         End Function
         
-        Public Function AccountMovement(ByVal fromDate As Date, ByVal toDate As Date, ByVal criteria As String, ByVal fund As String, ByVal coID As String) As DsProGenBo.sp_AccountMovementDataTable
+        Public Function AccountMovement(ByVal fromDate As Date, ByVal toDate As Date, ByVal criteria As String, ByVal fund As String, ByVal coID As String) As RS_JALVIVIK.DsProGenBo.sp_AccountMovementDataTable
             Dim inValue As RS_RadarPortFolio.AccountMovementRequest = New RS_RadarPortFolio.AccountMovementRequest()
             inValue.fromDate = fromDate
             inValue.toDate = toDate
@@ -1604,7 +1604,7 @@ Namespace RS_RadarPortFolio
         ''' The GL code sits in second place here, while GenAccountMov puts it after the dates and
         ''' the fund. Check the order when moving a call between the two.
         ''' </summary>
-        Public Function AccountMovDtl(ByVal coID As String, ByVal GLcode As String, ByVal MaxTBDate As Date, ByVal BoBizDate As Date, ByVal fund As String, ByVal showRelated As Integer, ByVal TranID As String) As DsProGenBo.sp_AccMovementDtlDataTable
+        Public Function AccountMovDtl(ByVal coID As String, ByVal GLcode As String, ByVal MaxTBDate As Date, ByVal BoBizDate As Date, ByVal fund As String, ByVal showRelated As Integer, ByVal TranID As String) As RS_JALVIVIK.DsProGenBo.sp_AccMovementDtlDataTable
             Dim inValue As RS_RadarPortFolio.AccountMovDtlRequest = New RS_RadarPortFolio.AccountMovDtlRequest()
             inValue.coID = coID
             inValue.GLcode = GLcode
@@ -1622,7 +1622,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetSettMasterDetails(request)
         End Function
         
-        Public Function GetSettMasterDetails(ByVal TrnID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal TradeDate As Date) As DsProGenBo.pLorvoVexPositionSettMasterDetailSelectDataTable
+        Public Function GetSettMasterDetails(ByVal TrnID As String, ByVal FundCode As String, ByVal StockCode As String, ByVal TradeDate As Date) As RS_JALVIVIK.DsProGenBo.pLorvoVexPositionSettMasterDetailSelectDataTable
             Dim inValue As RS_RadarPortFolio.GetSettMasterDetailsRequest = New RS_RadarPortFolio.GetSettMasterDetailsRequest()
             inValue.TrnID = TrnID
             inValue.FundCode = FundCode
@@ -1641,7 +1641,7 @@ Namespace RS_RadarPortFolio
         ''' Same shape as GetSettMasterDetails, but the third String is a CP code rather than a
         ''' stock code, and the ID is a settlement ID.
         ''' </summary>
-        Public Function GetSettlementMasterDetails(ByVal SettleID As String, ByVal FundCode As String, ByVal CPCode As String, ByVal SettleDate As Date) As DsProGenBo.pLorvoVexSettlementMasterDetailSelectDataTable
+        Public Function GetSettlementMasterDetails(ByVal SettleID As String, ByVal FundCode As String, ByVal CPCode As String, ByVal SettleDate As Date) As RS_JALVIVIK.DsProGenBo.pLorvoVexSettlementMasterDetailSelectDataTable
             Dim inValue As RS_RadarPortFolio.GetSettlementMasterDetailsRequest = New RS_RadarPortFolio.GetSettlementMasterDetailsRequest()
             inValue.SettleID = SettleID
             inValue.FundCode = FundCode
@@ -1656,7 +1656,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetUnsettleTrnByPayDateandProductType(request)
         End Function
         
-        Public Function GetUnsettleTrnByPayDateandProductType(ByVal PayDate As Date, ByVal ProductType As String) As DsProGenBo.pv_LorvoVexPositionTrnSelectUnSettleTrnDataTable
+        Public Function GetUnsettleTrnByPayDateandProductType(ByVal PayDate As Date, ByVal ProductType As String) As RS_JALVIVIK.DsProGenBo.pv_LorvoVexPositionTrnSelectUnSettleTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetUnsettleTrnByPayDateandProductTypeRequest = New RS_RadarPortFolio.GetUnsettleTrnByPayDateandProductTypeRequest()
             inValue.PayDate = PayDate
             inValue.ProductType = ProductType
@@ -1672,7 +1672,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' The request carries only these five values; there is no separate UT flag argument.
         ''' </summary>
-        Public Function GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag(ByVal PayDate As Date, ByVal ProductType As String, ByVal FundCode As String, ByVal StockCode As String, ByVal CPCode As String) As DsProGenBo.pv_LorvoVexPositionTrnSelectUnSettleTrnDataTable
+        Public Function GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag(ByVal PayDate As Date, ByVal ProductType As String, ByVal FundCode As String, ByVal StockCode As String, ByVal CPCode As String) As RS_JALVIVIK.DsProGenBo.pv_LorvoVexPositionTrnSelectUnSettleTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlagRequest = New RS_RadarPortFolio.GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlagRequest()
             inValue.PayDate = PayDate
             inValue.ProductType = ProductType
@@ -1688,7 +1688,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetUnReversedTrnByTradeDateandProductType(request)
         End Function
         
-        Public Function GetUnReversedTrnByTradeDateandProductType(ByVal TradeDate As Date, ByVal ProductType As String) As DsProGenBo.v_LorvoVexPositionTrnDataTable
+        Public Function GetUnReversedTrnByTradeDateandProductType(ByVal TradeDate As Date, ByVal ProductType As String) As RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetUnReversedTrnByTradeDateandProductTypeRequest = New RS_RadarPortFolio.GetUnReversedTrnByTradeDateandProductTypeRequest()
             inValue.TradeDate = TradeDate
             inValue.ProductType = ProductType
@@ -1701,7 +1701,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetTranByEventID(request)
         End Function
         
-        Public Function GetTranByEventID(ByVal TranID As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetTranByEventID(ByVal TranID As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetTranByEventIDRequest = New RS_RadarPortFolio.GetTranByEventIDRequest()
             inValue.TranID = TranID
             Dim retVal As RS_RadarPortFolio.GetTranByEventIDResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetTranByEventID(inValue)
@@ -1713,7 +1713,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetTranByEInvoiceCode(request)
         End Function
         
-        Public Function GetTranByEInvoiceCode(ByVal EInvoiceCode As String) As DsProGenGST.TmpEInvoiceHstDataTable
+        Public Function GetTranByEInvoiceCode(ByVal EInvoiceCode As String) As RS_CALSAVORateRef.DsProGenGST.TmpEInvoiceHstDataTable
             Dim inValue As RS_RadarPortFolio.GetTranByEInvoiceCodeRequest = New RS_RadarPortFolio.GetTranByEInvoiceCodeRequest()
             inValue.EInvoiceCode = EInvoiceCode
             Dim retVal As RS_RadarPortFolio.GetTranByEInvoiceCodeResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetTranByEInvoiceCode(inValue)
@@ -1736,7 +1736,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetEInvoiceCP(request)
         End Function
         
-        Public Function GetEInvoiceCP() As DsProGenGST.aaAAAEInvoiceCounterPartyCalsavoDataTable
+        Public Function GetEInvoiceCP() As RS_CALSAVORateRef.DsProGenGST.aaAAAEInvoiceCounterPartyCalsavoDataTable
             Dim inValue As RS_RadarPortFolio.GetEInvoiceCPRequest = New RS_RadarPortFolio.GetEInvoiceCPRequest()
             Dim retVal As RS_RadarPortFolio.GetEInvoiceCPResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetEInvoiceCP(inValue)
             Return retVal.GetEInvoiceCPResult
@@ -1747,7 +1747,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetSettBySettID(request)
         End Function
         
-        Public Function GetSettBySettID(ByVal Sett As String) As DsProGenBo.LorvoVexSettlementTrnDataTable
+        Public Function GetSettBySettID(ByVal Sett As String) As RS_JALVIVIK.DsProGenBo.LorvoVexSettlementTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetSettBySettIDRequest = New RS_RadarPortFolio.GetSettBySettIDRequest()
             inValue.Sett = Sett
             Dim retVal As RS_RadarPortFolio.GetSettBySettIDResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetSettBySettID(inValue)
@@ -1759,7 +1759,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetTranByTradeDate(request)
         End Function
         
-        Public Function GetTranByTradeDate(ByVal v_dtTradeDate As Date, ByVal ov_sFundCode As String, ByVal ov_sStockCode As String, ByVal ov_sProductType As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetTranByTradeDate(ByVal v_dtTradeDate As Date, ByVal ov_sFundCode As String, ByVal ov_sStockCode As String, ByVal ov_sProductType As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetTranByTradeDateRequest = New RS_RadarPortFolio.GetTranByTradeDateRequest()
             inValue.v_dtTradeDate = v_dtTradeDate
             inValue.ov_sFundCode = ov_sFundCode
@@ -1774,7 +1774,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetSettByAccDate(request)
         End Function
         
-        Public Function GetSettByAccDate(ByVal v_dtAccDate As Date, ByVal ov_sFundCode As String, ByVal ov_sStockCode As String, ByVal ov_sProductType As String) As DsProGenBo.pLorvoVexSettTranDataTable
+        Public Function GetSettByAccDate(ByVal v_dtAccDate As Date, ByVal ov_sFundCode As String, ByVal ov_sStockCode As String, ByVal ov_sProductType As String) As RS_JALVIVIK.DsProGenBo.pLorvoVexSettTranDataTable
             Dim inValue As RS_RadarPortFolio.GetSettByAccDateRequest = New RS_RadarPortFolio.GetSettByAccDateRequest()
             inValue.v_dtAccDate = v_dtAccDate
             inValue.ov_sFundCode = ov_sFundCode
@@ -1844,7 +1844,7 @@ Namespace RS_RadarPortFolio
         ''' The product type comes first here, then the date, fund and stock. GetSettByAccDate and
         ''' GetTranByTradeDate take the product type last.
         ''' </summary>
-        Public Function GetSettlementView(ByVal v_sProdType As String, ByVal v_dtAccDate As Date, ByVal ov_sFund As String, ByVal ov_sStock As String) As DsProGenBo.v_LorvoVexSettlementTrnReversalDataTable
+        Public Function GetSettlementView(ByVal v_sProdType As String, ByVal v_dtAccDate As Date, ByVal ov_sFund As String, ByVal ov_sStock As String) As RS_JALVIVIK.DsProGenBo.v_LorvoVexSettlementTrnReversalDataTable
             Dim inValue As RS_RadarPortFolio.GetSettlementViewRequest = New RS_RadarPortFolio.GetSettlementViewRequest()
             inValue.v_sProdType = v_sProdType
             inValue.v_dtAccDate = v_dtAccDate
@@ -1862,7 +1862,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Same order as GetSettlementView, with v_sTrnCode inserted after the date.
         ''' </summary>
-        Public Function GetSettlementViewbyTrnCode(ByVal v_sProdType As String, ByVal v_dtAccDate As Date, ByVal v_sTrnCode As String, ByVal ov_sFund As String, ByVal ov_sStock As String) As DsProGenBo.v_LorvoVexSettlementTrnReversalDataTable
+        Public Function GetSettlementViewbyTrnCode(ByVal v_sProdType As String, ByVal v_dtAccDate As Date, ByVal v_sTrnCode As String, ByVal ov_sFund As String, ByVal ov_sStock As String) As RS_JALVIVIK.DsProGenBo.v_LorvoVexSettlementTrnReversalDataTable
             Dim inValue As RS_RadarPortFolio.GetSettlementViewbyTrnCodeRequest = New RS_RadarPortFolio.GetSettlementViewbyTrnCodeRequest()
             inValue.v_sProdType = v_sProdType
             inValue.v_dtAccDate = v_dtAccDate
@@ -1940,7 +1940,7 @@ Namespace RS_RadarPortFolio
         ''' read through this variable, not through an earlier reference to the table passed in. An
         ''' exception leaves it unchanged.
         ''' </summary>
-        Public Sub AddAcc(ByRef r_DRTran As DsProGenBo.LorvoVexPositionTrnDataTable)
+        Public Sub AddAcc(ByRef r_DRTran As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable)
             Dim inValue As RS_RadarPortFolio.AddAccRequest = New RS_RadarPortFolio.AddAccRequest()
             inValue.r_DRTran = r_DRTran
             Dim retVal As RS_RadarPortFolio.AddAccResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).AddAcc(inValue)
@@ -1956,7 +1956,7 @@ Namespace RS_RadarPortFolio
         ''' Same ByRef handling as AddAcc: r_DTTran is rebound to the response table only when the
         ''' call returns normally.
         ''' </summary>
-        Public Sub CommitTran(ByRef r_DTTran As DsProGenBo.LorvoVexPositionTrnDataTable)
+        Public Sub CommitTran(ByRef r_DTTran As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable)
             Dim inValue As RS_RadarPortFolio.CommitTranRequest = New RS_RadarPortFolio.CommitTranRequest()
             inValue.r_DTTran = r_DTTran
             Dim retVal As RS_RadarPortFolio.CommitTranResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).CommitTran(inValue)
@@ -1968,7 +1968,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetBonusFreezeTrnByMasterID(request)
         End Function
         
-        Public Function GetBonusFreezeTrnByMasterID(ByVal MasterID As String) As DsProEqtBo.aaEqtBonusFreezeUnitTrnDataTable
+        Public Function GetBonusFreezeTrnByMasterID(ByVal MasterID As String) As RS_MelbeVel.DsProEqtBo.aaEqtBonusFreezeUnitTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetBonusFreezeTrnByMasterIDRequest = New RS_RadarPortFolio.GetBonusFreezeTrnByMasterIDRequest()
             inValue.MasterID = MasterID
             Dim retVal As RS_RadarPortFolio.GetBonusFreezeTrnByMasterIDResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetBonusFreezeTrnByMasterID(inValue)
@@ -1980,7 +1980,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetBonusFreezeTrnByqFreezeID(request)
         End Function
         
-        Public Function GetBonusFreezeTrnByqFreezeID(ByVal qFreezeID As String) As DsProEqtBo.aaEqtBonusFreezeUnitTrnDataTable
+        Public Function GetBonusFreezeTrnByqFreezeID(ByVal qFreezeID As String) As RS_MelbeVel.DsProEqtBo.aaEqtBonusFreezeUnitTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetBonusFreezeTrnByqFreezeIDRequest = New RS_RadarPortFolio.GetBonusFreezeTrnByqFreezeIDRequest()
             inValue.qFreezeID = qFreezeID
             Dim retVal As RS_RadarPortFolio.GetBonusFreezeTrnByqFreezeIDResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetBonusFreezeTrnByqFreezeID(inValue)
@@ -1995,7 +1995,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Nothing comes back, and the rows' states travel with the table.
         ''' </summary>
-        Public Sub AddNewBonusFreezeTrn(ByVal DT As DsProEqtBo.aaEqtBonusFreezeUnitTrnDataTable)
+        Public Sub AddNewBonusFreezeTrn(ByVal DT As RS_MelbeVel.DsProEqtBo.aaEqtBonusFreezeUnitTrnDataTable)
             Dim inValue As RS_RadarPortFolio.AddNewBonusFreezeTrnRequest = New RS_RadarPortFolio.AddNewBonusFreezeTrnRequest()
             inValue.DT = DT
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).AddNewBonusFreezeTrn(inValue)
@@ -2009,7 +2009,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' The array is sent as it is, as in GetMstByCommonCriteria.
         ''' </summary>
-        Public Function GetAllTrnByCommonCriteria(ByVal v_sParam() As String) As DsProGenBo.v_LorvoVexPositionTrnDataTable
+        Public Function GetAllTrnByCommonCriteria(ByVal v_sParam() As String) As RS_JALVIVIK.DsProGenBo.v_LorvoVexPositionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetAllTrnByCommonCriteriaRequest = New RS_RadarPortFolio.GetAllTrnByCommonCriteriaRequest()
             inValue.v_sParam = v_sParam
             Dim retVal As RS_RadarPortFolio.GetAllTrnByCommonCriteriaResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetAllTrnByCommonCriteria(inValue)
@@ -2025,7 +2025,7 @@ Namespace RS_RadarPortFolio
         ''' UTFlag is a Short, not a Boolean or an Integer. date1 and date2 are adjacent Dates, so a
         ''' swap compiles.
         ''' </summary>
-        Public Function pPriceChangeCheck(ByVal date1 As Date, ByVal date2 As Date, ByVal companyID As String, ByVal fund As String, ByVal corpEvent As String, ByVal UTFlag As Short) As DsProGenBo.pPriceChangeCheckDataTable
+        Public Function pPriceChangeCheck(ByVal date1 As Date, ByVal date2 As Date, ByVal companyID As String, ByVal fund As String, ByVal corpEvent As String, ByVal UTFlag As Short) As RS_JALVIVIK.DsProGenBo.pPriceChangeCheckDataTable
             Dim inValue As RS_RadarPortFolio.pPriceChangeCheckRequest = New RS_RadarPortFolio.pPriceChangeCheckRequest()
             inValue.date1 = date1
             inValue.date2 = date2
@@ -2042,7 +2042,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.pGetLimitPercentage(request)
         End Function
         
-        Public Function pGetLimitPercentage() As DsProGenBo.pGetLimitPercentageDataTable
+        Public Function pGetLimitPercentage() As RS_JALVIVIK.DsProGenBo.pGetLimitPercentageDataTable
             Dim inValue As RS_RadarPortFolio.pGetLimitPercentageRequest = New RS_RadarPortFolio.pGetLimitPercentageRequest()
             Dim retVal As RS_RadarPortFolio.pGetLimitPercentageResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).pGetLimitPercentage(inValue)
             Return retVal.pGetLimitPercentageResult
@@ -2053,7 +2053,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetPriceChangeLimitByCorpEvtType(request)
         End Function
         
-        Public Function GetPriceChangeLimitByCorpEvtType(ByVal ABFCorpEvent As String) As DsProGenBo.pGetLimitPercentageDataTable
+        Public Function GetPriceChangeLimitByCorpEvtType(ByVal ABFCorpEvent As String) As RS_JALVIVIK.DsProGenBo.pGetLimitPercentageDataTable
             Dim inValue As RS_RadarPortFolio.GetPriceChangeLimitByCorpEvtTypeRequest = New RS_RadarPortFolio.GetPriceChangeLimitByCorpEvtTypeRequest()
             inValue.ABFCorpEvent = ABFCorpEvent
             Dim retVal As RS_RadarPortFolio.GetPriceChangeLimitByCorpEvtTypeResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetPriceChangeLimitByCorpEvtType(inValue)
@@ -2068,7 +2068,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Nothing comes back, and the rows' states travel with the table.
         ''' </summary>
-        Public Sub AddPositionTrn(ByVal DT As DsProGenBo.LorvoVexPositionTrnDataTable)
+        Public Sub AddPositionTrn(ByVal DT As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable)
             Dim inValue As RS_RadarPortFolio.AddPositionTrnRequest = New RS_RadarPortFolio.AddPositionTrnRequest()
             inValue.DT = DT
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).AddPositionTrn(inValue)
@@ -2079,7 +2079,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetCshTranLookUp(request)
         End Function
         
-        Public Function GetCshTranLookUp(ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date) As DsProGenBo.pLorvoVexPositionTrnLookUpDataTable
+        Public Function GetCshTranLookUp(ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date) As RS_JALVIVIK.DsProGenBo.pLorvoVexPositionTrnLookUpDataTable
             Dim inValue As RS_RadarPortFolio.GetCshTranLookUpRequest = New RS_RadarPortFolio.GetCshTranLookUpRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtTradeDate = v_dtTradeDate
@@ -2166,7 +2166,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetsettleTrnByAccDate(request)
         End Function
         
-        Public Function GetsettleTrnByAccDate(ByVal AccDate As Date) As DsProGenBo.LorvoVexSettlementTrnDataTable
+        Public Function GetsettleTrnByAccDate(ByVal AccDate As Date) As RS_JALVIVIK.DsProGenBo.LorvoVexSettlementTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetsettleTrnByAccDateRequest = New RS_RadarPortFolio.GetsettleTrnByAccDateRequest()
             inValue.AccDate = AccDate
             Dim retVal As RS_RadarPortFolio.GetsettleTrnByAccDateResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetsettleTrnByAccDate(inValue)
@@ -2182,7 +2182,7 @@ Namespace RS_RadarPortFolio
         ''' r_DTSettleTran is rebound to the response table, and the Boolean result is returned
         ''' separately. Both come from the same response, so on an exception neither is set.
         ''' </summary>
-        Public Function UpdateSettleTranByDate(ByRef r_DTSettleTran As DsProGenBo.LorvoVexSettlementTrnDataTable) As Boolean
+        Public Function UpdateSettleTranByDate(ByRef r_DTSettleTran As RS_JALVIVIK.DsProGenBo.LorvoVexSettlementTrnDataTable) As Boolean
             Dim inValue As RS_RadarPortFolio.UpdateSettleTranByDateRequest = New RS_RadarPortFolio.UpdateSettleTranByDateRequest()
             inValue.r_DTSettleTran = r_DTSettleTran
             Dim retVal As RS_RadarPortFolio.UpdateSettleTranByDateResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).UpdateSettleTranByDate(inValue)
@@ -2209,7 +2209,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetIRSCashFlow(request)
         End Function
         
-        Public Function GetIRSCashFlow(ByVal v_sMasterID As String) As DsProDevBo.BoAAAIRSCashFlowTrnDataTable
+        Public Function GetIRSCashFlow(ByVal v_sMasterID As String) As RS_GarleNo.DsProDevBo.BoAAAIRSCashFlowTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetIRSCashFlowRequest = New RS_RadarPortFolio.GetIRSCashFlowRequest()
             inValue.v_sMasterID = v_sMasterID
             Dim retVal As RS_RadarPortFolio.GetIRSCashFlowResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetIRSCashFlow(inValue)
@@ -2278,7 +2278,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetLorvoVexPositionTrnByStockCode(request)
         End Function
         
-        Public Function GetLorvoVexPositionTrnByStockCode(ByVal StockCode As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetLorvoVexPositionTrnByStockCode(ByVal StockCode As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetLorvoVexPositionTrnByStockCodeRequest = New RS_RadarPortFolio.GetLorvoVexPositionTrnByStockCodeRequest()
             inValue.StockCode = StockCode
             Dim retVal As RS_RadarPortFolio.GetLorvoVexPositionTrnByStockCodeResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetLorvoVexPositionTrnByStockCode(inValue)
@@ -2290,7 +2290,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetDataByStockCodeWithdrawalFlag(request)
         End Function
         
-        Public Function GetDataByStockCodeWithdrawalFlag(ByVal StockCode As String) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetDataByStockCodeWithdrawalFlag(ByVal StockCode As String) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetDataByStockCodeWithdrawalFlagRequest = New RS_RadarPortFolio.GetDataByStockCodeWithdrawalFlagRequest()
             inValue.StockCode = StockCode
             Dim retVal As RS_RadarPortFolio.GetDataByStockCodeWithdrawalFlagResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetDataByStockCodeWithdrawalFlag(inValue)
@@ -2302,7 +2302,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetLorvoVexPositionTrnCPListByTradeDate(request)
         End Function
         
-        Public Function GetLorvoVexPositionTrnCPListByTradeDate(ByVal v_dtTradeDate As Date) As DsProGenBo.LorvoVexPositionTrn_CPListByTradeDate_EQTSBLDataTable
+        Public Function GetLorvoVexPositionTrnCPListByTradeDate(ByVal v_dtTradeDate As Date) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrn_CPListByTradeDate_EQTSBLDataTable
             Dim inValue As RS_RadarPortFolio.GetLorvoVexPositionTrnCPListByTradeDateRequest = New RS_RadarPortFolio.GetLorvoVexPositionTrnCPListByTradeDateRequest()
             inValue.v_dtTradeDate = v_dtTradeDate
             Dim retVal As RS_RadarPortFolio.GetLorvoVexPositionTrnCPListByTradeDateResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetLorvoVexPositionTrnCPListByTradeDate(inValue)
@@ -2337,7 +2337,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' Nothing comes back, and the rows' states travel with the table.
         ''' </summary>
-        Public Sub UpdateaaDORDAVIOSqlEnqCalsavo(ByVal v_dtTable As dsCALSAVOGeneral.aaDORDAVIOSqlEnqCalsavoDataTable)
+        Public Sub UpdateaaDORDAVIOSqlEnqCalsavo(ByVal v_dtTable As RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOSqlEnqCalsavoDataTable)
             Dim inValue As RS_RadarPortFolio.UpdateaaDORDAVIOSqlEnqCalsavoRequest = New RS_RadarPortFolio.UpdateaaDORDAVIOSqlEnqCalsavoRequest()
             inValue.v_dtTable = v_dtTable
             CType(Me,RS_RadarPortFolio.IRadarPortFolioService).UpdateaaDORDAVIOSqlEnqCalsavo(inValue)
@@ -2348,7 +2348,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetaaDORDAVIOSqlEnqCalsavoByID(request)
         End Function
         
-        Public Function GetaaDORDAVIOSqlEnqCalsavoByID(ByVal v_strID As String) As dsCALSAVOGeneral.aaDORDAVIOSqlEnqCalsavoDataTable
+        Public Function GetaaDORDAVIOSqlEnqCalsavoByID(ByVal v_strID As String) As RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOSqlEnqCalsavoDataTable
             Dim inValue As RS_RadarPortFolio.GetaaDORDAVIOSqlEnqCalsavoByIDRequest = New RS_RadarPortFolio.GetaaDORDAVIOSqlEnqCalsavoByIDRequest()
             inValue.v_strID = v_strID
             Dim retVal As RS_RadarPortFolio.GetaaDORDAVIOSqlEnqCalsavoByIDResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetaaDORDAVIOSqlEnqCalsavoByID(inValue)
@@ -2360,7 +2360,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetaaDORDAVIOEnquiryCalsavoByID(request)
         End Function
         
-        Public Function GetaaDORDAVIOEnquiryCalsavoByID(ByVal v_strID As String) As dsCALSAVOGeneral.aaDORDAVIOEnquiryCalsavoDataTable
+        Public Function GetaaDORDAVIOEnquiryCalsavoByID(ByVal v_strID As String) As RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOEnquiryCalsavoDataTable
             Dim inValue As RS_RadarPortFolio.GetaaDORDAVIOEnquiryCalsavoByIDRequest = New RS_RadarPortFolio.GetaaDORDAVIOEnquiryCalsavoByIDRequest()
             inValue.v_strID = v_strID
             Dim retVal As RS_RadarPortFolio.GetaaDORDAVIOEnquiryCalsavoByIDResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetaaDORDAVIOEnquiryCalsavoByID(inValue)
@@ -2438,7 +2438,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' ov_sMasterID is sent whatever the value of ov_bGetByMasterID.
         ''' </summary>
-        Public Function GetIRSTrnListing(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sTrnCode As String, ByVal ov_bGetByMasterID As Boolean, ByVal ov_sMasterID As String) As DsProGenBo.pvLorvoVexPositionTrnGetTrnMstExtDataTable
+        Public Function GetIRSTrnListing(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sTrnCode As String, ByVal ov_bGetByMasterID As Boolean, ByVal ov_sMasterID As String) As RS_JALVIVIK.DsProGenBo.pvLorvoVexPositionTrnGetTrnMstExtDataTable
             Dim inValue As RS_RadarPortFolio.GetIRSTrnListingRequest = New RS_RadarPortFolio.GetIRSTrnListingRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sStockCode = v_sStockCode
@@ -2508,7 +2508,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.LoadIRSHoldingbyFundNStock(request)
         End Function
         
-        Public Function LoadIRSHoldingbyFundNStock(ByVal v_sFundCode As String, ByVal v_sStockCode As String) As DsProGenBo.pvLorvoVexPositionMstHstSelectCurrentIRSHoldingbyStockDataTable
+        Public Function LoadIRSHoldingbyFundNStock(ByVal v_sFundCode As String, ByVal v_sStockCode As String) As RS_JALVIVIK.DsProGenBo.pvLorvoVexPositionMstHstSelectCurrentIRSHoldingbyStockDataTable
             Dim inValue As RS_RadarPortFolio.LoadIRSHoldingbyFundNStockRequest = New RS_RadarPortFolio.LoadIRSHoldingbyFundNStockRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sStockCode = v_sStockCode
@@ -2540,7 +2540,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.LoadFWDHoldingbyFundNStock(request)
         End Function
         
-        Public Function LoadFWDHoldingbyFundNStock(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_MasterID As String) As DsProGenBo.pvLorvoVexPositionMstHstSelectCurrentFWDHoldingByStockDataTable
+        Public Function LoadFWDHoldingbyFundNStock(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_MasterID As String) As RS_JALVIVIK.DsProGenBo.pvLorvoVexPositionMstHstSelectCurrentFWDHoldingByStockDataTable
             Dim inValue As RS_RadarPortFolio.LoadFWDHoldingbyFundNStockRequest = New RS_RadarPortFolio.LoadFWDHoldingbyFundNStockRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sStockCode = v_sStockCode
@@ -2554,7 +2554,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetFWDTrnListing(request)
         End Function
         
-        Public Function GetFWDTrnListing(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sTrnCode As String) As DsProGenBo.pvLorvoVexPositionTrnGetFWDTrnListDataTable
+        Public Function GetFWDTrnListing(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sTrnCode As String) As RS_JALVIVIK.DsProGenBo.pvLorvoVexPositionTrnGetFWDTrnListDataTable
             Dim inValue As RS_RadarPortFolio.GetFWDTrnListingRequest = New RS_RadarPortFolio.GetFWDTrnListingRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sStockCode = v_sStockCode
@@ -2589,7 +2589,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.IRSCshFlow(request)
         End Function
         
-        Public Function IRSCshFlow(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sMasterID As String, ByVal v_sIRSType As String) As DsProDevBo.spGenIRSCashFlowDataTable
+        Public Function IRSCshFlow(ByVal v_sFundCode As String, ByVal v_sStockCode As String, ByVal v_sMasterID As String, ByVal v_sIRSType As String) As RS_GarleNo.DsProDevBo.spGenIRSCashFlowDataTable
             Dim inValue As RS_RadarPortFolio.IRSCshFlowRequest = New RS_RadarPortFolio.IRSCshFlowRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sStockCode = v_sStockCode
@@ -2604,7 +2604,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.UpdateInvEventTrn(request)
         End Function
         
-        Public Function UpdateInvEventTrn(ByVal v_DTInvEvt As DsProEqtBo.LorvoVexInvEventTrnDataTable, ByVal v_sGroupID As String) As String
+        Public Function UpdateInvEventTrn(ByVal v_DTInvEvt As RS_MelbeVel.DsProEqtBo.LorvoVexInvEventTrnDataTable, ByVal v_sGroupID As String) As String
             Dim inValue As RS_RadarPortFolio.UpdateInvEventTrnRequest = New RS_RadarPortFolio.UpdateInvEventTrnRequest()
             inValue.v_DTInvEvt = v_DTInvEvt
             inValue.v_sGroupID = v_sGroupID
@@ -2620,7 +2620,7 @@ Namespace RS_RadarPortFolio
         ''' <summary>
         ''' v_sTop is an Integer despite its prefix.
         ''' </summary>
-        Public Function GetInvEvtGrpIDLookup(ByVal v_sEvtDecID As String, ByVal v_sTop As Integer) As DsProEqtBo.InvEventLookupDataTable
+        Public Function GetInvEvtGrpIDLookup(ByVal v_sEvtDecID As String, ByVal v_sTop As Integer) As RS_MelbeVel.DsProEqtBo.InvEventLookupDataTable
             Dim inValue As RS_RadarPortFolio.GetInvEvtGrpIDLookupRequest = New RS_RadarPortFolio.GetInvEvtGrpIDLookupRequest()
             inValue.v_sEvtDecID = v_sEvtDecID
             inValue.v_sTop = v_sTop
@@ -2633,7 +2633,7 @@ Namespace RS_RadarPortFolio
             Return MyBase.Channel.GetInvEvtGrpRec(request)
         End Function
         
-        Public Function GetInvEvtGrpRec(ByVal v_sGroupID As String) As DsProEqtBo.LorvoVexInvEventTrnDataTable
+        Public Function GetInvEvtGrpRec(ByVal v_sGroupID As String) As RS_MelbeVel.DsProEqtBo.LorvoVexInvEventTrnDataTable
             Dim inValue As RS_RadarPortFolio.GetInvEvtGrpRecRequest = New RS_RadarPortFolio.GetInvEvtGrpRecRequest()
             inValue.v_sGroupID = v_sGroupID
             Dim retVal As RS_RadarPortFolio.GetInvEvtGrpRecResponse = CType(Me,RS_RadarPortFolio.IRadarPortFolioService).GetInvEvtGrpRec(inValue)
