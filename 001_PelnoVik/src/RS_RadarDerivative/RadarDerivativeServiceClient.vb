@@ -249,7 +249,7 @@ Namespace RS_RadarDerivative
         ''' The result is a DsProGenBo table, not the DsProDevFo FoLnkPositionTrnDataTable the other
         ''' LNK lookups return, so rows from it cannot be added to those tables directly.
         ''' </summary>
-        Public Function GetLNKTrnListing(ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date, ByVal v_sTrnCode As String) As DsProGenBo.pvLorvoVexPositionTrnGetTrnMstExtDataTable
+        Public Function GetLNKTrnListing(ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date, ByVal v_sTrnCode As String) As RS_JALVIVIK.DsProGenBo.pvLorvoVexPositionTrnGetTrnMstExtDataTable
             Dim inValue As PelnoVik.RS_RadarDerivative.GetLNKTrnListingRequest = New PelnoVik.RS_RadarDerivative.GetLNKTrnListingRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_dtTradeDate = v_dtTradeDate
@@ -469,7 +469,7 @@ Namespace RS_RadarDerivative
         ''' <summary>
         ''' v_iCycle is sent as given, without a local range check.
         ''' </summary>
-        Public Function GetLNKHoldingForMaturity(ByVal v_sStockCode As String, ByVal v_sFundCode As String, ByVal v_iCycle As Integer, ByVal v_dtMaturityDate As Date, ByVal v_sDerType As String) As DsProGenBo.pvLorvoVexPositionMstHstGetDCIHoldingForMaturityDataTable
+        Public Function GetLNKHoldingForMaturity(ByVal v_sStockCode As String, ByVal v_sFundCode As String, ByVal v_iCycle As Integer, ByVal v_dtMaturityDate As Date, ByVal v_sDerType As String) As RS_JALVIVIK.DsProGenBo.pvLorvoVexPositionMstHstGetDCIHoldingForMaturityDataTable
             Dim inValue As PelnoVik.RS_RadarDerivative.GetLNKHoldingForMaturityRequest = New PelnoVik.RS_RadarDerivative.GetLNKHoldingForMaturityRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_sFundCode = v_sFundCode
@@ -853,7 +853,7 @@ Namespace RS_RadarDerivative
             Return MyBase.Channel.LoadGENHoldingbyFundNStock(request)
         End Function
         
-        Public Function LoadGENHoldingbyFundNStock(ByVal v_sFundCode As String, ByVal v_sStockCode As String) As DsProGenBo.pvLorvoVexPositionMstHstSelectCurrentGENHoldingDataTable
+        Public Function LoadGENHoldingbyFundNStock(ByVal v_sFundCode As String, ByVal v_sStockCode As String) As RS_JALVIVIK.DsProGenBo.pvLorvoVexPositionMstHstSelectCurrentGENHoldingDataTable
             Dim inValue As PelnoVik.RS_RadarDerivative.LoadGENHoldingbyFundNStockRequest = New PelnoVik.RS_RadarDerivative.LoadGENHoldingbyFundNStockRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sStockCode = v_sStockCode
@@ -908,7 +908,7 @@ Namespace RS_RadarDerivative
         ''' match that spelling exactly, because VB parameter names are case-insensitive but are
         ''' still checked against the declaration.
         ''' </summary>
-        Public Function GetGENTrnListing(ByVal v_sFundCode As String, ByVal v_sStockcode As String, ByVal v_dtTradeDate As Date) As DsProGenBo.LorvoVexPositionTrnDataTable
+        Public Function GetGENTrnListing(ByVal v_sFundCode As String, ByVal v_sStockcode As String, ByVal v_dtTradeDate As Date) As RS_JALVIVIK.DsProGenBo.LorvoVexPositionTrnDataTable
             Dim inValue As PelnoVik.RS_RadarDerivative.GetGENTrnListingRequest = New PelnoVik.RS_RadarDerivative.GetGENTrnListingRequest()
             inValue.v_sFundCode = v_sFundCode
             inValue.v_sStockcode = v_sStockcode
