@@ -176,7 +176,14 @@ Namespace Utils
 
         ''' <summary>Gives a control the colours and font that are set here.</summary>
         Friend Sub ApplyTo(ByVal target As Control)
-            If fBackColor <> Color.Empty Then target.BackColor = fBackColor
+            If fBackColor <> Color.Empty Then
+                If fBackColor.A < 255 AndAlso TypeOf target Is TextBoxBase Then
+                    ' A plain text box can't be see-through: it takes the colour behind the editor.
+                    If target.Parent IsNot Nothing Then target.BackColor = target.Parent.BackColor
+                Else
+                    target.BackColor = fBackColor
+                End If
+            End If
             If fForeColor <> Color.Empty Then target.ForeColor = fForeColor
             If fFont IsNot Nothing Then target.Font = fFont
         End Sub

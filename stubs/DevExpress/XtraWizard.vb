@@ -462,6 +462,12 @@ Namespace XtraWizard
             End If
         End Sub
 
+        ''' <summary>A wizard whose size the designer already gave lays out its header, buttons and page when it is first shown.</summary>
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            PerformLayout()
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             SuspendLayout()
         End Sub
