@@ -764,12 +764,6 @@ Partial Class FormFundWizard
         Me.cmbSkipAmortAccre.Properties.Items.AddRange(New Object() {"0 - Not Applicable", "1 - Saturday Valuation"})
         Me.cmbSkipAmortAccre.Size = New System.Drawing.Size(175, 22)
         Me.cmbSkipAmortAccre.TabIndex = 196
-        '
-        'FormFundWizard
-        '
-        Me.ClientSize = New System.Drawing.Size(795, 711)
-        Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.Name = "FormFundWizard"
         CType(Me.txtWebsite.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtEmail.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtPostalCode.Properties, System.ComponentModel.ISupportInitialize).EndInit()

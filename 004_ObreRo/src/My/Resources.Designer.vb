@@ -1,0 +1,50 @@
+Namespace My.Resources
+
+    '''<summary>
+    '''  The program's image resources (My\Resources.resx), looked up by name.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "16.0.0.0"),
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Private resourceCulture As Global.System.Globalization.CultureInfo
+
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("ObreRo.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>
+        Friend Property Culture() As Global.System.Globalization.CultureInfo
+            Get
+                Return resourceCulture
+            End Get
+            Set(ByVal value As Global.System.Globalization.CultureInfo)
+                resourceCulture = value
+            End Set
+        End Property
+
+        Friend ReadOnly Property Fendaren_Icon_Wizard_B() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Icon_Wizard_B", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Indicator_Yes() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Indicator_Yes", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+    End Module
+
+End Namespace
