@@ -6,8 +6,27 @@ Namespace RS_Security
      System.ServiceModel.MessageContractAttribute(WrapperName:="Authentication", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Public Class AuthenticationRequest
         
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sUserID As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1)>  _
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sPassword As String
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=2)>  _
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_tblUser As dsClSecurity._UserDataTable
+        
         Public Sub New()
             MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal v_sUserID As String, ByVal v_sPassword As String, ByVal r_tblUser As dsClSecurity._UserDataTable)
+            MyBase.New
+            Me.v_sUserID = v_sUserID
+            Me.v_sPassword = v_sPassword
+            Me.r_tblUser = r_tblUser
         End Sub
     End Class
     
@@ -17,8 +36,21 @@ Namespace RS_Security
      System.ServiceModel.MessageContractAttribute(WrapperName:="AuthenticationResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Public Class AuthenticationResponse
         
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        Public AuthenticationResult As ClassSecurityAuthenticationResult
+        
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=1)>  _
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_tblUser As dsClSecurity._UserDataTable
+        
         Public Sub New()
             MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal AuthenticationResult As ClassSecurityAuthenticationResult, ByVal r_tblUser As dsClSecurity._UserDataTable)
+            MyBase.New
+            Me.AuthenticationResult = AuthenticationResult
+            Me.r_tblUser = r_tblUser
         End Sub
     End Class
     
@@ -204,8 +236,17 @@ Namespace RS_Security
      System.ServiceModel.MessageContractAttribute(WrapperName:="GetUserFormPermission", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Public Class GetUserFormPermissionRequest
         
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sUserID As String
+        
         Public Sub New()
             MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal v_sUserID As String)
+            MyBase.New
+            Me.v_sUserID = v_sUserID
         End Sub
     End Class
     
@@ -215,8 +256,17 @@ Namespace RS_Security
      System.ServiceModel.MessageContractAttribute(WrapperName:="GetUserFormPermissionResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Public Class GetUserFormPermissionResponse
         
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public GetUserFormPermissionResult As dsClSecurity._UserPermissionDataTable
+        
         Public Sub New()
             MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal GetUserFormPermissionResult As dsClSecurity._UserPermissionDataTable)
+            MyBase.New
+            Me.GetUserFormPermissionResult = GetUserFormPermissionResult
         End Sub
     End Class
     

@@ -44,9 +44,26 @@ Namespace RS_Security
             Return MyBase.Channel.Authentication(request)
         End Function
         
+        Public Function Authentication(ByVal v_sUserID As String, ByVal v_sPassword As String, ByRef r_tblUser As dsClSecurity._UserDataTable) As ClassSecurityAuthenticationResult
+            Dim inValue As PelnoVik.RS_Security.AuthenticationRequest = New PelnoVik.RS_Security.AuthenticationRequest()
+            inValue.v_sUserID = v_sUserID
+            inValue.v_sPassword = v_sPassword
+            inValue.r_tblUser = r_tblUser
+            Dim retVal As PelnoVik.RS_Security.AuthenticationResponse = CType(Me,PelnoVik.RS_Security.ISecurityService).Authentication(inValue)
+            r_tblUser = retVal.r_tblUser
+            Return retVal.AuthenticationResult
+        End Function
+        
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Function GetUserFormPermission(ByVal request As PelnoVik.RS_Security.GetUserFormPermissionRequest) As PelnoVik.RS_Security.GetUserFormPermissionResponse Implements PelnoVik.RS_Security.ISecurityService.GetUserFormPermission
             Return MyBase.Channel.GetUserFormPermission(request)
+        End Function
+        
+        Public Function GetUserFormPermission(ByVal v_sUserID As String) As dsClSecurity._UserPermissionDataTable
+            Dim inValue As PelnoVik.RS_Security.GetUserFormPermissionRequest = New PelnoVik.RS_Security.GetUserFormPermissionRequest()
+            inValue.v_sUserID = v_sUserID
+            Dim retVal As PelnoVik.RS_Security.GetUserFormPermissionResponse = CType(Me,PelnoVik.RS_Security.ISecurityService).GetUserFormPermission(inValue)
+            Return retVal.GetUserFormPermissionResult
         End Function
         
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
