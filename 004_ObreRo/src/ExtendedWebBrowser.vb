@@ -26,3 +26,5 @@ Public Class ExtendedWebBrowser
 
     Public Event Closing As ClosingEventHandler
 End Class
+
+Public Delegate Sub ClosingEventHandler(ByVal sender As Object, ByVal e As EventArgs)

@@ -156,7 +156,7 @@ Partial Module ModClientUtility
     Friend Function DbDate(ByVal dt As Date) As String
         ' Month and day are padded to two digits (yyyyMMdd). The time part follows the current
         ' culture's short time.
-        DbDate = Year(dt) & Right("0" & Month(dt), 2) & Right("0" & Day(dt), 2) & " " & FormatDateTime(dt, DateFormat.ShortTime)
+        DbDate = Year(dt) & Right("0" & Month(dt), 2) & Right("0" & DateAndTime.Day(dt), 2) & " " & FormatDateTime(dt, DateFormat.ShortTime)
     End Function
 
     Friend Function GetDayCount(ByVal dtmVdate As Date, ByVal dBasis As Double) As Double
@@ -168,16 +168,16 @@ Partial Module ModClientUtility
                 ' day of next February. This avoids building 29 Feb in a non-leap year, and it
                 ' gives 366 when that February has 29 days.
                 If Month(dtmVdate) = 2 Then
-                    Select Case Day(dtmVdate)
+                    Select Case DateAndTime.Day(dtmVdate)
                         Case 28, 29
-                            GetDayCount = DateDiff(DateInterval.Day, dtmVdate, DateAdd(DateInterval.Day, -1, (Year(dtmVdate) + 1) & "-Mar-1"))
+                            GetDayCount = DateDiff(DateInterval.Day, dtmVdate, DateAdd(DateInterval.Day, -1, CDate((Year(dtmVdate) + 1) & "-Mar-1")))
                         Case Else
-                            GetDayCount = DateDiff(DateInterval.Day, dtmVdate, (Year(dtmVdate) + 1) & "-" & Month(dtmVdate) & "-" & Day(dtmVdate))
+                            GetDayCount = DateDiff(DateInterval.Day, dtmVdate, CDate((Year(dtmVdate) + 1) & "-" & Month(dtmVdate) & "-" & DateAndTime.Day(dtmVdate)))
                     End Select
                 Else
                     ' Actual basis: days from this date to the same date one year later, built as
                     ' a string and converted to Date.
-                    GetDayCount = DateDiff(DateInterval.Day, dtmVdate, (Year(dtmVdate) + 1) & "-" & Month(dtmVdate) & "-" & Day(dtmVdate))
+                    GetDayCount = DateDiff(DateInterval.Day, dtmVdate, CDate((Year(dtmVdate) + 1) & "-" & Month(dtmVdate) & "-" & DateAndTime.Day(dtmVdate)))
                 End If
             Case 2
                 GetDayCount = 360
