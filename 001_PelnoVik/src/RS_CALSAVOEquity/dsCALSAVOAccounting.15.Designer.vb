@@ -8,21 +8,9 @@ Partial Public Class dsCALSAVOAccounting
     Partial Public Class spCreateFeeAccrualJournalPMEOMDataTable
         Inherits Global.System.Data.TypedTableBase(Of spCreateFeeAccrualJournalPMEOMRow)
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spCreateFeeAccrualJournalPMEOMRowChanging As spCreateFeeAccrualJournalPMEOMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spCreateFeeAccrualJournalPMEOMRowChanged As spCreateFeeAccrualJournalPMEOMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spCreateFeeAccrualJournalPMEOMRowDeleting As spCreateFeeAccrualJournalPMEOMRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event spCreateFeeAccrualJournalPMEOMRowDeleted As spCreateFeeAccrualJournalPMEOMRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddspCreateFeeAccrualJournalPMEOMRow() As spCreateFeeAccrualJournalPMEOMRow
+        Public Overloads Function AddspCreateFeeAccrualJournalPMEOMRow() As spCreateFeeAccrualJournalPMEOMRow
             Dim rowspCreateFeeAccrualJournalPMEOMRow As spCreateFeeAccrualJournalPMEOMRow = CType(Me.NewRow,spCreateFeeAccrualJournalPMEOMRow)
             Dim columnValuesArray() As Object = New Object(-1) {}
             rowspCreateFeeAccrualJournalPMEOMRow.ItemArray = columnValuesArray
