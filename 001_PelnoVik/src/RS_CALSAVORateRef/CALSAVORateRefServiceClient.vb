@@ -82,7 +82,7 @@ Namespace RS_CALSAVORateRef
         ''' The request carries no fields, but an empty request message is still sent and the table
         ''' comes back in the response.
         ''' </summary>
-        Public Function GetIndexCALSAVO() As PelnoVik.dsCALSAVORateRef.LorvoVexIndexCalsavoDataTable
+        Public Function GetIndexCALSAVO() As dsCALSAVORateRef.LorvoVexIndexCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetIndexCALSAVORequest = New PelnoVik.RS_CALSAVORateRef.GetIndexCALSAVORequest()
             ' The cast to the contract interface routes the call to the hidden message-level
             ' member, not back to this wrapper. Every wrapper uses the same cast, whether or not
@@ -103,7 +103,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.UpdateCurrencyRateCalsavo(request)
         End Function
         
-        Public Sub UpdateCurrencyRateCalsavo(ByVal v_DT As PelnoVik.dsCALSAVORateRef.aaDORDAVIOCurrencyRateCalsavoDataTable)
+        Public Sub UpdateCurrencyRateCalsavo(ByVal v_DT As dsCALSAVORateRef.aaDORDAVIOCurrencyRateCalsavoDataTable)
             Dim inValue As PelnoVik.RS_CALSAVORateRef.UpdateCurrencyRateCalsavoRequest = New PelnoVik.RS_CALSAVORateRef.UpdateCurrencyRateCalsavoRequest()
             inValue.v_DT = v_DT
             ' The response is kept only because the operation is request-reply; it carries no
@@ -124,7 +124,7 @@ Namespace RS_CALSAVORateRef
         ''' Both dates and the source code are forwarded unchanged. There is no client-side check
         ''' that v_dtValDay comes before v_dtLstValDay.
         ''' </summary>
-        Public Function GetCurrencyRateByDateRange(ByVal v_dtValDay As Date, ByVal v_dtLstValDay As Date, ByVal v_iSource As Integer) As PelnoVik.dsCALSAVORateRef.aaDORDAVIOCurrencyRateCalsavoDataTable
+        Public Function GetCurrencyRateByDateRange(ByVal v_dtValDay As Date, ByVal v_dtLstValDay As Date, ByVal v_iSource As Integer) As dsCALSAVORateRef.aaDORDAVIOCurrencyRateCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetCurrencyRateByDateRangeRequest = New PelnoVik.RS_CALSAVORateRef.GetCurrencyRateByDateRangeRequest()
             inValue.v_dtValDay = v_dtValDay
             inValue.v_dtLstValDay = v_dtLstValDay
@@ -138,7 +138,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetCurrencyByDateCommPrice(request)
         End Function
         
-        Public Function GetCurrencyByDateCommPrice(ByVal CurrencyDate As Date, ByVal qCommodityCurrID As String, ByVal qPriceCurrID As String, ByVal v_iSource As Integer) As PelnoVik.dsCALSAVORateRef.aaDORDAVIOCurrencyRateCalsavoDataTable
+        Public Function GetCurrencyByDateCommPrice(ByVal CurrencyDate As Date, ByVal qCommodityCurrID As String, ByVal qPriceCurrID As String, ByVal v_iSource As Integer) As dsCALSAVORateRef.aaDORDAVIOCurrencyRateCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetCurrencyByDateCommPriceRequest = New PelnoVik.RS_CALSAVORateRef.GetCurrencyByDateCommPriceRequest()
             inValue.CurrencyDate = CurrencyDate
             inValue.qCommodityCurrID = qCommodityCurrID
@@ -153,7 +153,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetExchgRateByFundStock(request)
         End Function
         
-        Public Function GetExchgRateByFundStock(ByVal CurrencyDate As Date, ByVal fundCode As String, ByVal stockCode As String, ByVal v_iSource As Integer) As PelnoVik.dsCALSAVORateRef.aaDORDAVIOCurrencyRateCalsavoDataTable
+        Public Function GetExchgRateByFundStock(ByVal CurrencyDate As Date, ByVal fundCode As String, ByVal stockCode As String, ByVal v_iSource As Integer) As dsCALSAVORateRef.aaDORDAVIOCurrencyRateCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetExchgRateByFundStockRequest = New PelnoVik.RS_CALSAVORateRef.GetExchgRateByFundStockRequest()
             inValue.CurrencyDate = CurrencyDate
             inValue.fundCode = fundCode
@@ -186,7 +186,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.UpdatePriceCALSAVO(request)
         End Function
         
-        Public Sub UpdatePriceCALSAVO(ByVal v_DT As PelnoVik.dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable)
+        Public Sub UpdatePriceCALSAVO(ByVal v_DT As dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable)
             Dim inValue As PelnoVik.RS_CALSAVORateRef.UpdatePriceCALSAVORequest = New PelnoVik.RS_CALSAVORateRef.UpdatePriceCALSAVORequest()
             ' A DataTable is serialised with its schema and as a DiffGram, so each row's RowState
             ' and original values travel with it. Rows taken out with Rows.Remove are not sent at
@@ -219,7 +219,7 @@ Namespace RS_CALSAVORateRef
         ''' <summary>
         ''' No ordering check is made between v_dStartDate and v_dEndDate before sending.
         ''' </summary>
-        Public Function GetPriceByStockDateRange(ByVal v_strStockCode As String, ByVal v_dStartDate As Date, ByVal v_dEndDate As Date) As PelnoVik.dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable
+        Public Function GetPriceByStockDateRange(ByVal v_strStockCode As String, ByVal v_dStartDate As Date, ByVal v_dEndDate As Date) As dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetPriceByStockDateRangeRequest = New PelnoVik.RS_CALSAVORateRef.GetPriceByStockDateRangeRequest()
             inValue.v_strStockCode = v_strStockCode
             inValue.v_dStartDate = v_dStartDate
@@ -233,7 +233,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetPriceCloseByDateCodeSource(request)
         End Function
         
-        Public Function GetPriceCloseByDateCodeSource(ByVal PriceDate As Date, ByVal StockCode As String, ByVal Source As Integer) As PelnoVik.dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable
+        Public Function GetPriceCloseByDateCodeSource(ByVal PriceDate As Date, ByVal StockCode As String, ByVal Source As Integer) As dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetPriceCloseByDateCodeSourceRequest = New PelnoVik.RS_CALSAVORateRef.GetPriceCloseByDateCodeSourceRequest()
             inValue.PriceDate = PriceDate
             inValue.StockCode = StockCode
@@ -247,7 +247,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetPriceByDate(request)
         End Function
         
-        Public Function GetPriceByDate(ByVal v_dtDate As Date) As PelnoVik.dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable
+        Public Function GetPriceByDate(ByVal v_dtDate As Date) As dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetPriceByDateRequest = New PelnoVik.RS_CALSAVORateRef.GetPriceByDateRequest()
             inValue.v_dtDate = v_dtDate
             Dim retVal As PelnoVik.RS_CALSAVORateRef.GetPriceByDateResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).GetPriceByDate(inValue)
@@ -259,7 +259,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetPriceByStockCode(request)
         End Function
         
-        Public Function GetPriceByStockCode(ByVal StockCode As String) As PelnoVik.dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable
+        Public Function GetPriceByStockCode(ByVal StockCode As String) As dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetPriceByStockCodeRequest = New PelnoVik.RS_CALSAVORateRef.GetPriceByStockCodeRequest()
             inValue.StockCode = StockCode
             Dim retVal As PelnoVik.RS_CALSAVORateRef.GetPriceByStockCodeResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).GetPriceByStockCode(inValue)
@@ -275,7 +275,7 @@ Namespace RS_CALSAVORateRef
         ''' Unlike UpdatePriceCALSAVO, this returns a Boolean. A False result is not an exception, so
         ''' callers have to test it. The table is sent as a DiffGram with its row states.
         ''' </summary>
-        Public Function UploadPrice(ByVal v_DT As PelnoVik.dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable) As Boolean
+        Public Function UploadPrice(ByVal v_DT As dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable) As Boolean
             Dim inValue As PelnoVik.RS_CALSAVORateRef.UploadPriceRequest = New PelnoVik.RS_CALSAVORateRef.UploadPriceRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_CALSAVORateRef.UploadPriceResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).UploadPrice(inValue)
@@ -287,7 +287,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetPriceChartDataByStockDateRange(request)
         End Function
         
-        Public Function GetPriceChartDataByStockDateRange(ByVal v_sStockCode As String, ByVal v_iSource As Integer, ByVal v_dtBeginDate As Date, ByVal v_dtEndDate As Date) As PelnoVik.dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable
+        Public Function GetPriceChartDataByStockDateRange(ByVal v_sStockCode As String, ByVal v_iSource As Integer, ByVal v_dtBeginDate As Date, ByVal v_dtEndDate As Date) As dsCALSAVORateRef.aaDORDAVIOPriceCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetPriceChartDataByStockDateRangeRequest = New PelnoVik.RS_CALSAVORateRef.GetPriceChartDataByStockDateRangeRequest()
             inValue.v_sStockCode = v_sStockCode
             inValue.v_iSource = v_iSource
@@ -336,7 +336,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetBenchMarkRate(request)
         End Function
         
-        Public Function GetBenchMarkRate(ByVal v_dtDate As Date, ByVal v_sBenchMark As String) As PelnoVik.dsCALSAVORateRef.paaDORDAVIOFloatIndexRateCALSAVOSelectDataTable
+        Public Function GetBenchMarkRate(ByVal v_dtDate As Date, ByVal v_sBenchMark As String) As dsCALSAVORateRef.paaDORDAVIOFloatIndexRateCALSAVOSelectDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetBenchMarkRateRequest = New PelnoVik.RS_CALSAVORateRef.GetBenchMarkRateRequest()
             inValue.v_dtDate = v_dtDate
             inValue.v_sBenchMark = v_sBenchMark
@@ -353,7 +353,7 @@ Namespace RS_CALSAVORateRef
         ''' The date and benchmark go alongside the table but are not used here to filter or
         ''' validate its rows. A mismatch between them reaches the service unchanged.
         ''' </summary>
-        Public Sub UpdateBenchMarkRate(ByVal v_dtDate As Date, ByVal v_sBenchMark As String, ByVal v_DT As PelnoVik.dsCALSAVORateRef.paaDORDAVIOFloatIndexRateCALSAVOSelectDataTable)
+        Public Sub UpdateBenchMarkRate(ByVal v_dtDate As Date, ByVal v_sBenchMark As String, ByVal v_DT As dsCALSAVORateRef.paaDORDAVIOFloatIndexRateCALSAVOSelectDataTable)
             Dim inValue As PelnoVik.RS_CALSAVORateRef.UpdateBenchMarkRateRequest = New PelnoVik.RS_CALSAVORateRef.UpdateBenchMarkRateRequest()
             inValue.v_dtDate = v_dtDate
             inValue.v_sBenchMark = v_sBenchMark
@@ -366,7 +366,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetSpecialIndexCalsavo(request)
         End Function
         
-        Public Function GetSpecialIndexCalsavo() As PelnoVik.dsCALSAVORateRef.LorvoVexSpecialIndexCalsavoDataTable
+        Public Function GetSpecialIndexCalsavo() As dsCALSAVORateRef.LorvoVexSpecialIndexCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetSpecialIndexCalsavoRequest = New PelnoVik.RS_CALSAVORateRef.GetSpecialIndexCalsavoRequest()
             Dim retVal As PelnoVik.RS_CALSAVORateRef.GetSpecialIndexCalsavoResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).GetSpecialIndexCalsavo(inValue)
             Return retVal.GetSpecialIndexCalsavoResult
@@ -381,7 +381,7 @@ Namespace RS_CALSAVORateRef
         ''' Special-index rows are sent with their row states. Whatever the service applies depends
         ''' on what those states say when this call is made.
         ''' </summary>
-        Public Sub UpdateSpecialIndexCalsavo(ByVal v_DT As PelnoVik.dsCALSAVORateRef.LorvoVexSpecialIndexCalsavoDataTable)
+        Public Sub UpdateSpecialIndexCalsavo(ByVal v_DT As dsCALSAVORateRef.LorvoVexSpecialIndexCalsavoDataTable)
             Dim inValue As PelnoVik.RS_CALSAVORateRef.UpdateSpecialIndexCalsavoRequest = New PelnoVik.RS_CALSAVORateRef.UpdateSpecialIndexCalsavoRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_CALSAVORateRef.UpdateSpecialIndexCalsavoResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).UpdateSpecialIndexCalsavo(inValue)
@@ -424,7 +424,7 @@ Namespace RS_CALSAVORateRef
         ''' <summary>
         ''' Start and end dates are forwarded without an ordering check.
         ''' </summary>
-        Public Function GetIndexByDate(ByVal v_sIndex As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date) As PelnoVik.dsCALSAVORateRef.LorvoVexIndexTrnDataTable
+        Public Function GetIndexByDate(ByVal v_sIndex As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date) As dsCALSAVORateRef.LorvoVexIndexTrnDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetIndexByDateRequest = New PelnoVik.RS_CALSAVORateRef.GetIndexByDateRequest()
             inValue.v_sIndex = v_sIndex
             inValue.v_dtStartDate = v_dtStartDate
@@ -438,7 +438,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.UpdateIndexTrn(request)
         End Function
         
-        Public Sub UpdateIndexTrn(ByVal v_DT As PelnoVik.dsCALSAVORateRef.LorvoVexIndexTrnDataTable)
+        Public Sub UpdateIndexTrn(ByVal v_DT As dsCALSAVORateRef.LorvoVexIndexTrnDataTable)
             Dim inValue As PelnoVik.RS_CALSAVORateRef.UpdateIndexTrnRequest = New PelnoVik.RS_CALSAVORateRef.UpdateIndexTrnRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_CALSAVORateRef.UpdateIndexTrnResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).UpdateIndexTrn(inValue)
@@ -449,7 +449,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetMaxIndexDate(request)
         End Function
         
-        Public Function GetMaxIndexDate(ByVal v_sIndex As String, ByVal v_dtValDate As Date) As PelnoVik.dsCALSAVORateRef.LorvoVexIndexTrnDataTable
+        Public Function GetMaxIndexDate(ByVal v_sIndex As String, ByVal v_dtValDate As Date) As dsCALSAVORateRef.LorvoVexIndexTrnDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetMaxIndexDateRequest = New PelnoVik.RS_CALSAVORateRef.GetMaxIndexDateRequest()
             inValue.v_sIndex = v_sIndex
             inValue.v_dtValDate = v_dtValDate
@@ -497,7 +497,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetLastUploadIndexDate(request)
         End Function
         
-        Public Function GetLastUploadIndexDate(ByVal v_dtValueDate As Date) As PelnoVik.dsCALSAVORateRef.pLorvoVexIndexTrnGetLastUploadDateDataTable
+        Public Function GetLastUploadIndexDate(ByVal v_dtValueDate As Date) As dsCALSAVORateRef.pLorvoVexIndexTrnGetLastUploadDateDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetLastUploadIndexDateRequest = New PelnoVik.RS_CALSAVORateRef.GetLastUploadIndexDateRequest()
             inValue.v_dtValueDate = v_dtValueDate
             Dim retVal As PelnoVik.RS_CALSAVORateRef.GetLastUploadIndexDateResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).GetLastUploadIndexDate(inValue)
@@ -509,7 +509,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetPivotIndexData(request)
         End Function
         
-        Public Function GetPivotIndexData(ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sBMList As String, ByVal v_sBMColList As String, ByVal v_sBMType As String) As PelnoVik.dsCALSAVORateRef.spGetPivotBenchmarkDataDataTable
+        Public Function GetPivotIndexData(ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date, ByVal v_sBMList As String, ByVal v_sBMColList As String, ByVal v_sBMType As String) As dsCALSAVORateRef.spGetPivotBenchmarkDataDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetPivotIndexDataRequest = New PelnoVik.RS_CALSAVORateRef.GetPivotIndexDataRequest()
             inValue.v_dtStartDate = v_dtStartDate
             inValue.v_dtEndDate = v_dtEndDate
@@ -525,7 +525,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetIndexType(request)
         End Function
         
-        Public Function GetIndexType() As PelnoVik.dsCALSAVORateRef.aaDORDAVIOIndexTypeCalsavoDataTable
+        Public Function GetIndexType() As dsCALSAVORateRef.aaDORDAVIOIndexTypeCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetIndexTypeRequest = New PelnoVik.RS_CALSAVORateRef.GetIndexTypeRequest()
             Dim retVal As PelnoVik.RS_CALSAVORateRef.GetIndexTypeResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).GetIndexType(inValue)
             Return retVal.GetIndexTypeResult
@@ -539,7 +539,7 @@ Namespace RS_CALSAVORateRef
         ''' <summary>
         ''' As with GetIndexByDate, the date range is not validated here.
         ''' </summary>
-        Public Function GetSpIndexRate(ByVal v_sIndex As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date) As PelnoVik.dsCALSAVORateRef.LorvoVexSpIndexIntRateTrnDataTable
+        Public Function GetSpIndexRate(ByVal v_sIndex As String, ByVal v_dtStartDate As Date, ByVal v_dtEndDate As Date) As dsCALSAVORateRef.LorvoVexSpIndexIntRateTrnDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetSpIndexRateRequest = New PelnoVik.RS_CALSAVORateRef.GetSpIndexRateRequest()
             inValue.v_sIndex = v_sIndex
             inValue.v_dtStartDate = v_dtStartDate
@@ -553,7 +553,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.UpdateLorvoVexSpIndexIntRateTrn(request)
         End Function
         
-        Public Sub UpdateLorvoVexSpIndexIntRateTrn(ByVal v_DT As PelnoVik.dsCALSAVORateRef.LorvoVexSpIndexIntRateTrnDataTable)
+        Public Sub UpdateLorvoVexSpIndexIntRateTrn(ByVal v_DT As dsCALSAVORateRef.LorvoVexSpIndexIntRateTrnDataTable)
             Dim inValue As PelnoVik.RS_CALSAVORateRef.UpdateLorvoVexSpIndexIntRateTrnRequest = New PelnoVik.RS_CALSAVORateRef.UpdateLorvoVexSpIndexIntRateTrnRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_CALSAVORateRef.UpdateLorvoVexSpIndexIntRateTrnResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).UpdateLorvoVexSpIndexIntRateTrn(inValue)
@@ -588,7 +588,7 @@ Namespace RS_CALSAVORateRef
         ''' The pair table travels as a DiffGram, so add, modify and delete states reach the service
         ''' only if AcceptChanges has not been called first.
         ''' </summary>
-        Public Sub UpdateCurrencyPairCalsavo(ByVal v_DT As PelnoVik.dsCALSAVORateRef.aaDORDAVIOCurrencyPairCalsavoDataTable)
+        Public Sub UpdateCurrencyPairCalsavo(ByVal v_DT As dsCALSAVORateRef.aaDORDAVIOCurrencyPairCalsavoDataTable)
             Dim inValue As PelnoVik.RS_CALSAVORateRef.UpdateCurrencyPairCalsavoRequest = New PelnoVik.RS_CALSAVORateRef.UpdateCurrencyPairCalsavoRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_CALSAVORateRef.UpdateCurrencyPairCalsavoResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).UpdateCurrencyPairCalsavo(inValue)
@@ -613,7 +613,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetCurrencyPairDetails(request)
         End Function
         
-        Public Function GetCurrencyPairDetails(ByVal v_sCurrencyPair As String) As PelnoVik.dsCALSAVORateRef.aaDORDAVIOCurrencyPairCalsavoDataTable
+        Public Function GetCurrencyPairDetails(ByVal v_sCurrencyPair As String) As dsCALSAVORateRef.aaDORDAVIOCurrencyPairCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetCurrencyPairDetailsRequest = New PelnoVik.RS_CALSAVORateRef.GetCurrencyPairDetailsRequest()
             inValue.v_sCurrencyPair = v_sCurrencyPair
             Dim retVal As PelnoVik.RS_CALSAVORateRef.GetCurrencyPairDetailsResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).GetCurrencyPairDetails(inValue)
@@ -625,7 +625,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetIndexbyCategory(request)
         End Function
         
-        Public Function GetIndexbyCategory(ByVal v_iCategory As Integer) As PelnoVik.dsCALSAVORateRef.aaDORDAVIOIndexTypeCalsavoDataTable
+        Public Function GetIndexbyCategory(ByVal v_iCategory As Integer) As dsCALSAVORateRef.aaDORDAVIOIndexTypeCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetIndexbyCategoryRequest = New PelnoVik.RS_CALSAVORateRef.GetIndexbyCategoryRequest()
             inValue.v_iCategory = v_iCategory
             Dim retVal As PelnoVik.RS_CALSAVORateRef.GetIndexbyCategoryResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).GetIndexbyCategory(inValue)
@@ -637,7 +637,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetBenchmark(request)
         End Function
         
-        Public Function GetBenchmark() As PelnoVik.dsCALSAVORateRef.aaDORDAVIOBenchmarkCalsavoDataTable
+        Public Function GetBenchmark() As dsCALSAVORateRef.aaDORDAVIOBenchmarkCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetBenchmarkRequest = New PelnoVik.RS_CALSAVORateRef.GetBenchmarkRequest()
             Dim retVal As PelnoVik.RS_CALSAVORateRef.GetBenchmarkResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).GetBenchmark(inValue)
             Return retVal.GetBenchmarkResult
@@ -652,7 +652,7 @@ Namespace RS_CALSAVORateRef
         ''' The benchmark code and dates are forwarded unchanged, and a result of Nothing is passed
         ''' straight back to the caller.
         ''' </summary>
-        Public Function GetSelectedBenchmarkRate(ByVal v_qBenchmarkCode As String, ByVal v_dtStart As Date, ByVal v_dtEnd As Date) As PelnoVik.dsCALSAVORateRef.aaDORDAVIORateBenchmarkCalsavoDataTable
+        Public Function GetSelectedBenchmarkRate(ByVal v_qBenchmarkCode As String, ByVal v_dtStart As Date, ByVal v_dtEnd As Date) As dsCALSAVORateRef.aaDORDAVIORateBenchmarkCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetSelectedBenchmarkRateRequest = New PelnoVik.RS_CALSAVORateRef.GetSelectedBenchmarkRateRequest()
             inValue.v_qBenchmarkCode = v_qBenchmarkCode
             inValue.v_dtStart = v_dtStart
@@ -666,7 +666,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.UpdateaaDORDAVIORateBenchmarkCalsavo(request)
         End Function
         
-        Public Sub UpdateaaDORDAVIORateBenchmarkCalsavo(ByVal v_DT As PelnoVik.dsCALSAVORateRef.aaDORDAVIORateBenchmarkCalsavoDataTable)
+        Public Sub UpdateaaDORDAVIORateBenchmarkCalsavo(ByVal v_DT As dsCALSAVORateRef.aaDORDAVIORateBenchmarkCalsavoDataTable)
             Dim inValue As PelnoVik.RS_CALSAVORateRef.UpdateaaDORDAVIORateBenchmarkCalsavoRequest = New PelnoVik.RS_CALSAVORateRef.UpdateaaDORDAVIORateBenchmarkCalsavoRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_CALSAVORateRef.UpdateaaDORDAVIORateBenchmarkCalsavoResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).UpdateaaDORDAVIORateBenchmarkCalsavo(inValue)
@@ -693,7 +693,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.UpdateLorvoVexIndexBasketDefCalsavo(request)
         End Function
         
-        Public Sub UpdateLorvoVexIndexBasketDefCalsavo(ByVal v_DT As PelnoVik.dsCALSAVORateRef.LorvoVexIndexBasketDefCalsavoDataTable)
+        Public Sub UpdateLorvoVexIndexBasketDefCalsavo(ByVal v_DT As dsCALSAVORateRef.LorvoVexIndexBasketDefCalsavoDataTable)
             Dim inValue As PelnoVik.RS_CALSAVORateRef.UpdateLorvoVexIndexBasketDefCalsavoRequest = New PelnoVik.RS_CALSAVORateRef.UpdateLorvoVexIndexBasketDefCalsavoRequest()
             inValue.v_DT = v_DT
             Dim retVal As PelnoVik.RS_CALSAVORateRef.UpdateLorvoVexIndexBasketDefCalsavoResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).UpdateLorvoVexIndexBasketDefCalsavo(inValue)
@@ -704,7 +704,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetIndexBasketByValueDateNIndex(request)
         End Function
         
-        Public Function GetIndexBasketByValueDateNIndex(ByVal v_dtValueDate As Date, ByVal v_sIndex As String) As PelnoVik.dsCALSAVORateRef.LorvoVexIndexBasketDefCalsavoDataTable
+        Public Function GetIndexBasketByValueDateNIndex(ByVal v_dtValueDate As Date, ByVal v_sIndex As String) As dsCALSAVORateRef.LorvoVexIndexBasketDefCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetIndexBasketByValueDateNIndexRequest = New PelnoVik.RS_CALSAVORateRef.GetIndexBasketByValueDateNIndexRequest()
             inValue.v_dtValueDate = v_dtValueDate
             inValue.v_sIndex = v_sIndex
@@ -721,7 +721,7 @@ Namespace RS_CALSAVORateRef
         ''' v_bNew is forwarded as given, and the table, value date and benchmark are not
         ''' cross-checked here. A False result raises nothing, so callers must test it.
         ''' </summary>
-        Public Function SaveIndexBasket(ByVal v_DTInsert As PelnoVik.dsCALSAVORateRef.LorvoVexIndexBasketDefCalsavoDataTable, ByVal v_dtValueDate As Date, ByVal v_sIndexBenchmark As String, ByVal v_bNew As Boolean) As Boolean
+        Public Function SaveIndexBasket(ByVal v_DTInsert As dsCALSAVORateRef.LorvoVexIndexBasketDefCalsavoDataTable, ByVal v_dtValueDate As Date, ByVal v_sIndexBenchmark As String, ByVal v_bNew As Boolean) As Boolean
             Dim inValue As PelnoVik.RS_CALSAVORateRef.SaveIndexBasketRequest = New PelnoVik.RS_CALSAVORateRef.SaveIndexBasketRequest()
             inValue.v_DTInsert = v_DTInsert
             inValue.v_dtValueDate = v_dtValueDate
@@ -736,7 +736,7 @@ Namespace RS_CALSAVORateRef
             Return MyBase.Channel.GetLorvoVexIndexBasketDefCalsavoByStockCode(request)
         End Function
         
-        Public Function GetLorvoVexIndexBasketDefCalsavoByStockCode(ByVal v_sStockCode As String) As PelnoVik.dsCALSAVORateRef.LorvoVexIndexBasketDefCalsavoDataTable
+        Public Function GetLorvoVexIndexBasketDefCalsavoByStockCode(ByVal v_sStockCode As String) As dsCALSAVORateRef.LorvoVexIndexBasketDefCalsavoDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetLorvoVexIndexBasketDefCalsavoByStockCodeRequest = New PelnoVik.RS_CALSAVORateRef.GetLorvoVexIndexBasketDefCalsavoByStockCodeRequest()
             inValue.v_sStockCode = v_sStockCode
             Dim retVal As PelnoVik.RS_CALSAVORateRef.GetLorvoVexIndexBasketDefCalsavoByStockCodeResponse = CType(Me,PelnoVik.RS_CALSAVORateRef.ISDFRateRefService).GetLorvoVexIndexBasketDefCalsavoByStockCode(inValue)
@@ -806,7 +806,7 @@ Namespace RS_CALSAVORateRef
         ''' The result table belongs to DsProGenGST, not dsCALSAVORateRef, so callers need that
         ''' dataset's types to read it.
         ''' </summary>
-        Public Function GetGSTGAFByDate(ByVal v_StartDate As Date, ByVal v_EndDate As Date, ByVal v_COID As String) As PelnoVik.DsProGenGST.sp_GenerateGSTGAFDataTable
+        Public Function GetGSTGAFByDate(ByVal v_StartDate As Date, ByVal v_EndDate As Date, ByVal v_COID As String) As DsProGenGST.sp_GenerateGSTGAFDataTable
             Dim inValue As PelnoVik.RS_CALSAVORateRef.GetGSTGAFByDateRequest = New PelnoVik.RS_CALSAVORateRef.GetGSTGAFByDateRequest()
             inValue.v_StartDate = v_StartDate
             inValue.v_EndDate = v_EndDate

@@ -15,16 +15,6 @@ Namespace RS_CALSAVORateRef
         Partial Public Class TmpEInvoiceHstDataTable
             Inherits TypedTableBase(Of TmpEInvoiceHstRow)
             
-            ''' <summary>
-            ''' Deleting and Deleted carry the typed row and the DataRowAction. They are raised from
-            ''' the overrides below, and only when handlers are attached.
-            ''' </summary>
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event TmpEInvoiceHstRowDeleting As TmpEInvoiceHstRowChangeEventHandler
-            
-            <CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event TmpEInvoiceHstRowDeleted As TmpEInvoiceHstRowChangeEventHandler
-            
             <DebuggerNonUserCodeAttribute(),  _
              CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Protected Overrides Sub OnRowDeleted(ByVal e As DataRowChangeEventArgs)

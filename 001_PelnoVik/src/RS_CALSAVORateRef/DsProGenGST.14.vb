@@ -15,23 +15,6 @@ Namespace RS_CALSAVORateRef
         Partial Public Class sp_GenerateEInvoiceDataTable
             Inherits TypedTableBase(Of sp_GenerateEInvoiceRow)
             
-            ''' <summary>
-            ''' All four row events share sp_GenerateEInvoiceRowChangeEventHandler. One handler
-            ''' method can therefore be attached to any of them, and a handler that must tell them
-            ''' apart has to do so by which event it was attached to.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event sp_GenerateEInvoiceRowChanging As sp_GenerateEInvoiceRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event sp_GenerateEInvoiceRowChanged As sp_GenerateEInvoiceRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event sp_GenerateEInvoiceRowDeleting As sp_GenerateEInvoiceRowChangeEventHandler
-            
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event sp_GenerateEInvoiceRowDeleted As sp_GenerateEInvoiceRowChangeEventHandler
-            
             <System.Diagnostics.DebuggerNonUserCodeAttribute(), _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
             Public ReadOnly Property TotalExcludeTaxColumn() As DataColumn
@@ -557,7 +540,7 @@ Namespace RS_CALSAVORateRef
             ''' </summary>
             <System.Diagnostics.DebuggerNonUserCodeAttribute(), _
              System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Sub Addsp_GenerateEInvoiceRow(ByVal row As sp_GenerateEInvoiceRow)
+            Public Overloads Sub Addsp_GenerateEInvoiceRow(ByVal row As sp_GenerateEInvoiceRow)
                 ' Rows.Add throws ArgumentNullException for Nothing. It throws ArgumentException
                 ' when the row already belongs to this table or to another one, and a detached row
                 ' made by another table's NewRow counts as another table's row. It throws

@@ -70,18 +70,6 @@ Namespace RS_CALSAVORateRef
                 End Get
             End Property
             
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_GetFundExpenses4TranApprovalRowChanging As sp_GetFundExpenses4TranApprovalRowChangeEventHandler
-            
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_GetFundExpenses4TranApprovalRowChanged As sp_GetFundExpenses4TranApprovalRowChangeEventHandler
-            
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_GetFundExpenses4TranApprovalRowDeleting As sp_GetFundExpenses4TranApprovalRowChangeEventHandler
-            
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event sp_GetFundExpenses4TranApprovalRowDeleted As sp_GetFundExpenses4TranApprovalRowChangeEventHandler
-            
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
             Public Overloads Sub Addsp_GetFundExpenses4TranApprovalRow(ByVal row As sp_GetFundExpenses4TranApprovalRow)

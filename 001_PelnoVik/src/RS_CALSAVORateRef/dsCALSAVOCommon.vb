@@ -13,7 +13,7 @@ Namespace RS_CALSAVORateRef
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Friend Sub InitVars(ByVal initTable As Boolean)
+        Friend Overloads Sub InitVars(ByVal initTable As Boolean)
             ' Each field is rebound by table name, so every name here must match the name the
             ' table is given in its own constructor.
             Me.tableaaDORDAVIOCityCalsavo = CType(MyBase.Tables("aaDORDAVIOCityCalsavo"),aaDORDAVIOCityCalsavoDataTable)

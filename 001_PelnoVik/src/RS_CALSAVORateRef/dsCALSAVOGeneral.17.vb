@@ -65,18 +65,6 @@ Partial Public Class dsCALSAVOGeneral
             End Get
         End Property
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _EmailNotificationRowChanging As _EmailNotificationRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _EmailNotificationRowChanged As _EmailNotificationRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _EmailNotificationRowDeleting As _EmailNotificationRowChangeEventHandler
-        
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event _EmailNotificationRowDeleted As _EmailNotificationRowChangeEventHandler
-        
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub Add_EmailNotificationRow(ByVal row As _EmailNotificationRow)

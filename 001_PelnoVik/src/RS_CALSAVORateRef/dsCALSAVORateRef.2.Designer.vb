@@ -100,18 +100,6 @@ Partial Public Class dsCALSAVORateRef
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexIndexCalsavoRowChanging As LorvoVexIndexCalsavoRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexIndexCalsavoRowChanged As LorvoVexIndexCalsavoRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexIndexCalsavoRowDeleting As LorvoVexIndexCalsavoRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event LorvoVexIndexCalsavoRowDeleted As LorvoVexIndexCalsavoRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overloads Sub AddLorvoVexIndexCalsavoRow(ByVal row As LorvoVexIndexCalsavoRow)
