@@ -9,17 +9,9 @@ Partial Public Class DsProBndBo
     Partial Public Class ReverseRepoBondDataDataTable
         Inherits TypedTableBase(Of ReverseRepoBondDataRow)
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ReverseRepoBondDataRowChanging As ReverseRepoBondDataRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ReverseRepoBondDataRowChanged As ReverseRepoBondDataRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ReverseRepoBondDataRowDeleting As ReverseRepoBondDataRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ReverseRepoBondDataRowDeleted As ReverseRepoBondDataRowChangeEventHandler
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -751,20 +751,7 @@ Namespace RenvaNor
                 End Get
             End Property
             
-            ''' <summary>
-            ''' This event is declared with the typed row-change handler, so subscribers get the
-            ''' typed row. RaiseEvent with no subscribers does nothing, so attaching a handler is
-            ''' optional.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowChanging As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
             
-            ''' <summary>
-            ''' This event shares the same handler type as the Changing event. A single method with
-            ''' that signature can be attached to both.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pvLorvoVexPositionMstHstGetDerHoldingSelectRowChanged As pvLorvoVexPositionMstHstGetDerHoldingSelectRowChangeEventHandler
             
         End Class
         

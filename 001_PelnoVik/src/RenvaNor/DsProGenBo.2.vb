@@ -5,6 +5,12 @@ Namespace RenvaNor
 Partial Public Class DsProGenBo
     Inherits Global.System.Data.DataSet
     
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
     ''' <summary>
     ''' Rebinds every typed table field to the table of the same name now held in MyBase.Tables. The
     ''' container runs this after loading, because loading can replace the table objects the fields

@@ -16,7 +16,7 @@ Partial Public Class DsProGenBo
         ''' </summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddpvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow( _
+        Public Overloads Function AddpvLorvoVexPositionMstHstSelectCurrentBondHoldingbyStockRow( _
                     ByVal qMasterFlag As Integer,  _
                     ByVal HistoryDate As Date,  _
                     ByVal ParcelID As String,  _

@@ -514,28 +514,9 @@ Namespace RenvaNor
                 End Get
             End Property
 
-            ''' <summary>
-            ''' All four events share one handler type, so a single handler method can be attached
-            ''' to any of them. The base DataTable events RowChanging, RowChanged, RowDeleting and
-            ''' RowDeleted still exist beside these, and a handler attached to both sets is called
-            ''' once for each.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectMstNProdDetailRowChanging As pLorvoVexPositionMstHstSelectMstNProdDetailRowChangeEventHandler
 
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectMstNProdDetailRowChanged As pLorvoVexPositionMstHstSelectMstNProdDetailRowChangeEventHandler
 
-            ''' <summary>
-            ''' A Deleting handler runs while the row is still readable. After a Deleted event,
-            ''' reading a current value from the row throws DeletedRowInaccessibleException until
-            ''' the deletion is rejected or accepted.
-            ''' </summary>
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectMstNProdDetailRowDeleting As pLorvoVexPositionMstHstSelectMstNProdDetailRowChangeEventHandler
 
-            <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Event pLorvoVexPositionMstHstSelectMstNProdDetailRowDeleted As pLorvoVexPositionMstHstSelectMstNProdDetailRowChangeEventHandler
 
             ''' <summary>
             ''' Constraints are checked while Rows.Add runs, so fill every column before calling

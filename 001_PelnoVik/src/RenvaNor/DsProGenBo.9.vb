@@ -322,17 +322,9 @@ Partial Public Class DsProGenBo
             End Get
         End Property
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChanging As pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChanged As pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowDeleting As pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowDeleted As pLorvoVexDailyTrialBalanceMstGetLstTB4EOYRollRowChangeEventHandler
         
     End Class
     

@@ -343,22 +343,9 @@ Namespace RenvaNor
                 End Get
             End Property
 
-            ''' <summary>
-            ''' Handlers of these four events receive the typed row, so they need no cast of the
-            ''' event argument. A handler that throws during a Changing or Deleting notification
-            ''' stops that add, change or delete from completing.
-            ''' </summary>
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event SELDALIX_GenerateEODTransactionRowChanging As SELDALIX_GenerateEODTransactionRowChangeEventHandler
 
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event SELDALIX_GenerateEODTransactionRowChanged As SELDALIX_GenerateEODTransactionRowChangeEventHandler
 
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event SELDALIX_GenerateEODTransactionRowDeleting As SELDALIX_GenerateEODTransactionRowChangeEventHandler
 
-            <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _
-            Public Event SELDALIX_GenerateEODTransactionRowDeleted As SELDALIX_GenerateEODTransactionRowChangeEventHandler
 
             <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
              Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")> _

@@ -12,17 +12,9 @@ Partial Public Class DsProUTFFo
         
         Private columnTotalValues As Global.System.Data.DataColumn
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_UTFGetCurrentUnitnValueForRedeemptionRowChanging As sp_UTFGetCurrentUnitnValueForRedeemptionRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_UTFGetCurrentUnitnValueForRedeemptionRowChanged As sp_UTFGetCurrentUnitnValueForRedeemptionRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_UTFGetCurrentUnitnValueForRedeemptionRowDeleting As sp_UTFGetCurrentUnitnValueForRedeemptionRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_UTFGetCurrentUnitnValueForRedeemptionRowDeleted As sp_UTFGetCurrentUnitnValueForRedeemptionRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

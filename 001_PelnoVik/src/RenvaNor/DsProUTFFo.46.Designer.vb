@@ -822,17 +822,9 @@ Partial Public Class DsProUTFFo
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetUTFOrderByFundHouseNTradeDtRowChanging As sp_GetUTFOrderByFundHouseNTradeDtRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetUTFOrderByFundHouseNTradeDtRowChanged As sp_GetUTFOrderByFundHouseNTradeDtRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetUTFOrderByFundHouseNTradeDtRowDeleting As sp_GetUTFOrderByFundHouseNTradeDtRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_GetUTFOrderByFundHouseNTradeDtRowDeleted As sp_GetUTFOrderByFundHouseNTradeDtRowChangeEventHandler
         
     End Class
     

@@ -56,17 +56,9 @@ Partial Public Class DsProUTFFo
         
         Private columnFundName As Global.System.Data.DataColumn
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_tmpUTFDailyIncomeDistTrnGetDataRowChanging As sp_tmpUTFDailyIncomeDistTrnGetDataRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_tmpUTFDailyIncomeDistTrnGetDataRowChanged As sp_tmpUTFDailyIncomeDistTrnGetDataRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_tmpUTFDailyIncomeDistTrnGetDataRowDeleting As sp_tmpUTFDailyIncomeDistTrnGetDataRowChangeEventHandler
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event sp_tmpUTFDailyIncomeDistTrnGetDataRowDeleted As sp_tmpUTFDailyIncomeDistTrnGetDataRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -4,7 +4,7 @@ Partial Public Class dsCALSAVOAccounting
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableaaDORDAVIOAssetClassCalsavo = CType(MyBase.Tables("aaDORDAVIOAssetClassCalsavo"),aaDORDAVIOAssetClassCalsavoDataTable)
         If (initTable = true) Then
             If (Not (Me.tableaaDORDAVIOAssetClassCalsavo) Is Nothing) Then

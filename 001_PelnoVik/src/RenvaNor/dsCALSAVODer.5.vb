@@ -16,17 +16,9 @@ Partial Public Class dsCALSAVODer
     Partial Public Class aaDerAttributeCodeCalsavoDataTable
         Inherits TypedTableBase(Of aaDerAttributeCodeCalsavoRow)
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDerAttributeCodeCalsavoRowChanging As aaDerAttributeCodeCalsavoRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDerAttributeCodeCalsavoRowChanged As aaDerAttributeCodeCalsavoRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDerAttributeCodeCalsavoRowDeleting As aaDerAttributeCodeCalsavoRowChangeEventHandler
         
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event aaDerAttributeCodeCalsavoRowDeleted As aaDerAttributeCodeCalsavoRowChangeEventHandler
         
         <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
