@@ -164,7 +164,7 @@ Namespace RS_Processing
         ''' then replaced. v_sUTFlag comes last, after the outputs, so positional calls must keep it
         ''' there.
         ''' </summary>
-        Public Sub TranProcessing(ByVal v_sProdType As String, ByVal v_iCycle As Integer, ByRef r_iPend As Integer, ByRef r_iDone As Integer, ByRef r_iFailed As Integer, ByRef r_sMsg As String, ByVal v_sUTFlag As String)
+        Public Sub TranProcessing(ByVal v_sProdType As String, ByVal v_iCycle As Integer, ByRef r_iPend As Integer, ByRef r_iDone As Integer, ByRef r_iFailed As Integer, ByRef r_sMsg As String, Optional ByVal v_sUTFlag As String = Nothing)
             Dim inValue As PelnoVik.RS_Processing.TranProcessingRequest = New PelnoVik.RS_Processing.TranProcessingRequest()
             inValue.v_sProdType = v_sProdType
             inValue.v_iCycle = v_iCycle
@@ -1151,7 +1151,7 @@ Namespace RS_Processing
         ''' <summary>
         ''' v_DT is ByVal. casePlacement and b_SkipRoll are sent as given, and nothing is returned.
         ''' </summary>
-        Public Sub UploadAllTypeCashBatchUpload(ByVal v_DT As System.Data.DataTable, ByVal casePlacement As String, ByVal b_SkipRoll As Boolean)
+        Public Sub UploadAllTypeCashBatchUpload(ByVal v_DT As System.Data.DataTable, ByVal casePlacement As String, Optional ByVal b_SkipRoll As Boolean = False)
             Dim inValue As PelnoVik.RS_Processing.UploadAllTypeCashBatchUploadRequest = New PelnoVik.RS_Processing.UploadAllTypeCashBatchUploadRequest()
             inValue.v_DT = v_DT
             inValue.casePlacement = casePlacement
@@ -1639,7 +1639,7 @@ Namespace RS_Processing
         ''' adjacent Strings, Dates, Doubles and Booleans, a shifted positional argument still
         ''' compiles. Named arguments avoid that.
         ''' </summary>
-        Public Sub RecreateFWDEvent(ByVal v_sTrnID As String, ByVal v_sTrnCloseID As String, ByVal v_sTrnCode As String, ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date, ByVal v_dtSettleDate As Date, ByVal v_dtMaturityDate As Date, ByVal v_dtAccDate As Date, ByVal v_dtFixDate As Date, ByVal v_dFaceValue As Double, ByVal v_dSettledAmt As Double, ByVal v_sCPCode As String, ByVal v_dExRate As Decimal, ByVal v_dFwdPointClient As Decimal, ByVal v_dFwdPointBank As Decimal, ByVal v_dWSRefPrice As Double, ByVal v_dClientRefPrice As Double, ByVal v_dSettledBnkAmt As Double, ByVal v_dWSProfit As Double, ByVal v_sSettCurrency As String, ByVal v_sStockCode As String, ByVal v_sCustodianCode As String, ByVal v_sRemarks As String, ByVal v_dtDealerKeyInDate As Date, ByVal v_sDealerKeyInBy As String, ByVal v_sGroupID As String, ByVal v_bBOKeyInDeal As Boolean, ByVal v_bAutoSettleMaturity As Boolean, ByVal v_bReverse As Boolean, ByVal v_sHedgeTagKey As String, ByVal v_sMasterBuyID As String, ByVal v_sValCode As String, ByVal v_sOpenRefNo As String, ByVal v_dtPurchaseDate As Date, ByVal v_sRefNo As String, ByVal v_dCloseRefPrice As Double, ByVal v_iDeliverFXFlag As Integer)
+        Public Sub RecreateFWDEvent(ByVal v_sTrnID As String, ByVal v_sTrnCloseID As String, ByVal v_sTrnCode As String, ByVal v_sFundCode As String, ByVal v_dtTradeDate As Date, ByVal v_dtSettleDate As Date, ByVal v_dtMaturityDate As Date, ByVal v_dtAccDate As Date, ByVal v_dtFixDate As Date, ByVal v_dFaceValue As Double, ByVal v_dSettledAmt As Double, ByVal v_sCPCode As String, ByVal v_dExRate As Decimal, ByVal v_dFwdPointClient As Decimal, ByVal v_dFwdPointBank As Decimal, ByVal v_dWSRefPrice As Double, ByVal v_dClientRefPrice As Double, ByVal v_dSettledBnkAmt As Double, ByVal v_dWSProfit As Double, ByVal v_sSettCurrency As String, ByVal v_sStockCode As String, ByVal v_sCustodianCode As String, ByVal v_sRemarks As String, ByVal v_dtDealerKeyInDate As Date, ByVal v_sDealerKeyInBy As String, ByVal v_sGroupID As String, ByVal v_bBOKeyInDeal As Boolean, ByVal v_bAutoSettleMaturity As Boolean, ByVal v_bReverse As Boolean, ByVal v_sHedgeTagKey As String, ByVal v_sMasterBuyID As String, ByVal v_sValCode As String, ByVal v_sOpenRefNo As String, ByVal v_dtPurchaseDate As Date, ByVal v_sRefNo As String, ByVal v_dCloseRefPrice As Double, Optional ByVal v_iDeliverFXFlag As Integer = 0)
             Dim inValue As PelnoVik.RS_Processing.RecreateFWDEventRequest = New PelnoVik.RS_Processing.RecreateFWDEventRequest()
             inValue.v_sTrnID = v_sTrnID
             inValue.v_sTrnCloseID = v_sTrnCloseID
