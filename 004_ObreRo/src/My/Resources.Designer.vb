@@ -45,6 +45,54 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property Add() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Add", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Excel() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Excel", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Char_Cash() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Char_Cash", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Default() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Default", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Logo() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Logo", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Generate() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Generate", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Save() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Save", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Search() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Search", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
     End Module
 
 End Namespace
