@@ -78,7 +78,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("http://appserver.example:8099/PortfolioSvc")>
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8099/PortfolioSvc")>
         Public Property BaseWebServiceAddress() As String
             Get
                 Return CType(Me("BaseWebServiceAddress"), String)
