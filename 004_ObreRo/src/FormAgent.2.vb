@@ -21,4 +21,22 @@ Partial Public Class FormAgent
             End If
         End Try
     End Sub
+
+    Private Sub ChkMailAddress_CheckedChanged(sender As Object, e As EventArgs) Handles ChkMailAddress.CheckedChanged
+        Try
+            ' The business address is copied once, when the box is checked, and the mailing
+            ' address stays locked until it is unchecked.
+            If ChkMailAddress.Checked = True Then
+                TxtMailAddress.Text = TxtAddress.Text
+                TxtMailAddress.Enabled = False
+            Else
+                TxtMailAddress.Text = ""
+                TxtMailAddress.Enabled = True
+            End If
+        Catch ex As Exception
+            If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
 End Class

@@ -93,6 +93,54 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property Fendaren_Save() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Save", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Clear() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Clear", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Add() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Add", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Search_S() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Search_S", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Cancel() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Cancel", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Company_Diamond() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Company_Diamond", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Delete() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Delete", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Edit() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Edit", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
     End Module
 
 End Namespace
