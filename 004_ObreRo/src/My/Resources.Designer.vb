@@ -141,6 +141,42 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property Cancel() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Cancel", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Download() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Download", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_New() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_New", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Refresh_S() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Refresh_S", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Reverse() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Reverse", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property List() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("List", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
     End Module
 
 End Namespace
