@@ -19,14 +19,6 @@ Imports Microsoft.Practices.EnterpriseLibrary.ExceptionHandling
 Partial Public Class UcRPCurrencyForward
     Inherits DevExpress.XtraEditors.XtraUserControl
 
-    ''' <summary>
-    ''' This Win32 call fills lpdwProcessId with the id of the process owning hwnd. Its return value
-    ''' is the thread id, which is not used here.
-    ''' </summary>
-    Public Declare Function GetWindowThreadProcessId Lib "user32.dll" ( _
-        ByVal hwnd As IntPtr, _
-        ByRef lpdwProcessId As Integer) As Integer
-
     Private Sub SaveExcelToFO()
         Try
 
@@ -528,10 +520,13 @@ Partial Public Class UcRPCurrencyForward
                 GC.Collect()
                 GC.WaitForPendingFinalizers()
                 Dim processId As Integer
-                GetWindowThreadProcessId(hWnd2, processId)
                 ' GetWindowThreadProcessId gives the process that owns Excel's window. Killing it
-                ' ensures the Excel process does not keep running after Quit.
-                Process.GetProcessById(processId).Kill()
+                ' ensures the Excel process does not keep running after Quit. An Excel without a
+                ' window (handle 0) runs no process of its own, so there is none to end.
+                If hWnd2 <> IntPtr.Zero Then
+                    GetWindowThreadProcessId(hWnd2, processId)
+                    Process.GetProcessById(processId).Kill()
+                End If
 
             End If
 
@@ -548,8 +543,10 @@ Partial Public Class UcRPCurrencyForward
                 GC.Collect()
                 GC.WaitForPendingFinalizers()
                 Dim processId As Integer
-                GetWindowThreadProcessId(hWnd2, processId)
-                Process.GetProcessById(processId).Kill()
+                If hWnd2 <> IntPtr.Zero Then
+                    GetWindowThreadProcessId(hWnd2, processId)
+                    Process.GetProcessById(processId).Kill()
+                End If
 
                 Throw
 

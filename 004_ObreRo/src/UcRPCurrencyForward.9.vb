@@ -122,11 +122,32 @@ Partial Public Class UcRPCurrencyForward
             System.GC.Collect()
             System.GC.WaitForPendingFinalizers()
             'KILL EXCEL PROCESS DIRECTLY
-            GetWindowThreadProcessId(e, id)
-            Dim p = Process.GetProcessById(id)
-            p.Kill()
+            If e <> IntPtr.Zero Then
+                GetWindowThreadProcessId(e, id)
+                Dim p = Process.GetProcessById(id)
+                p.Kill()
+            End If
             Throw
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Opens the workbook in xlApp, which the caller closes, and reads the deals of its first sheet
+    ''' into the grid. r_bPassed comes back True when every imported row passes the upload checks;
+    ''' otherwise the first failure is listed under 'Error'.
+    ''' </summary>
+    Private Sub RunProcess(ByVal v_sFileName As String, ByRef r_bPassed As Boolean)
+        Dim objSheet As Microsoft.Office.Interop.Excel.Worksheet
+        Dim sErrMsg As String = ""
+
+        xlApp = CreateObject("Excel.Application")
+        objSheet = xlApp.Workbooks.Open(v_sFileName).Sheets(1)
+        ImportProcess(CurrencyForward, objSheet, GetMaxRecord(objSheet))
+
+        r_bPassed = ValidateFWDExcelEntry(sErrMsg)
+        If r_bPassed = False Then
+            ListBoxExcelUpload.Items.Add(sErrMsg)
+        End If
     End Sub
 
     Private Sub btnListHolding_Click(sender As Object, e As EventArgs) Handles btnListHolding.Click
