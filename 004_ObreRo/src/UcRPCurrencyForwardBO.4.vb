@@ -377,6 +377,49 @@ Partial Public Class UcRPCurrencyForwardBO
         End Try
     End Sub
 
+    Private Sub dtpMaturityDate_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpMaturityDate.EditValueChanged
+        Try
+            ' The fixing date is two working days before maturity on the global currency's
+            ' calendar; the valuation code carries the maturity date.
+            If IsDate(dtpMaturityDate.EditValue) Then
+                dtpFixDate.EditValue = FendarenServices.UtilityService.GetWorkDay(CDate(dtpMaturityDate.EditValue), -2, sGlobalCountryCode)
+                Call SetValCode()
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    Private Sub chkValCode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkValCode.CheckedChanged
+        Try
+            Call SetValCode()
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    Private Sub chkOvrRefPrice_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkOvrRefPrice.CheckedChanged
+        Try
+            ' Ticked, the reference price of the closing deal can be overwritten. Unticked, it is
+            ' locked again at the price the position was opened with, and the amounts follow.
+            CalcListRefPrice.Properties.ReadOnly = Not chkOvrRefPrice.Checked
+            If chkOvrRefPrice.Checked Then
+                CalcListRefPrice.BackColor = Color.LightGoldenrodYellow
+            Else
+                CalcListRefPrice.BackColor = Color.White
+                CalcListRefPrice.Value = CalcOriRefPrice.Value
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
 #End Region
 
 End Class

@@ -26,7 +26,7 @@ Partial Public Class UcRPCurrencyForwardBO
 
             ' The pair description has the form "CUR1/CUR2", and both currencies are offered in
             ' both lists.
-            Dim strdesc AS String = GetDesc("qCurrencyPair", "aaDORDAVIOCurrencyPairCalsavo", "qCurrencyPair", cmbCurrPair.Text, "")
+            Dim strdesc AS String = UtilityService.GetDesc("qCurrencyPair", "aaDORDAVIOCurrencyPairCalsavo", "qCurrencyPair", cmbCurrPair.Text, "")
             Dim strCurr1 As String = GetParam(strdesc, "/", 1).ToString
             Dim strCurr2 As String = GetParam(strdesc, "/", 2).ToString
 
@@ -252,7 +252,7 @@ Partial Public Class UcRPCurrencyForwardBO
             ' The pair is set only after the face value and prices are loaded, and while bLoad is
             ' True its change handler leaves them as they are. The pair change also clears the
             ' hedge and settlement fields, so those are filled after this line.
-            cmbCurrPair.SetMyValue(GetDesc("qCurrencyPair", "aaDerSecurityPdf", "qStockCode", strstockCd, ""))
+            cmbCurrPair.SetMyValue(UtilityService.GetDesc("qCurrencyPair", "aaDerSecurityPdf", "qStockCode", strstockCd, ""))
 
             ' Setting the hedge currency runs its change handler. That handler picks the other
             ' currency of the pair as the settlement currency and rewrites txtCurr1 and txtCurr2
@@ -305,6 +305,149 @@ Partial Public Class UcRPCurrencyForwardBO
         Try
             Init()
 
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' In closing mode, the holding picked from the list becomes the position this deal closes:
+    ''' its fund, dates, face value, prices and IDs fill the screen as Edit fills a loaded closing
+    ''' deal, and the deal is saved as new.
+    ''' </summary>
+    Private Sub btnListHolding_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnListHolding.Click
+        Try
+            Dim strstockCd As String = ""
+            Dim strClientRegion As String = ""
+            Dim strClientType As String = ""
+
+            Dim frmListHolding As New FormCurrencyFwdHolding
+
+            Me.Cursor = Cursors.WaitCursor
+
+            ' One deal closes one holding.
+            frmListHolding.Initialize(False)
+            frmListHolding.ShowDialog()
+
+            Me.DTGrid = frmListHolding.ReturnSelectedTran()
+            Me.Cursor = Cursors.Default
+
+            If Me.DTGrid Is Nothing Then
+                Exit Sub
+            End If
+
+            If Me.DTGrid.Rows.Count = 0 Then
+                Exit Sub
+            End If
+
+            bLoad = True
+
+            ' The face value is that of the holding; the save sends it negated as a closing deal.
+            CalcFaceValue.EditValue = Me.DTGrid(0).Item("UnitFaceValue")
+            CalcListWSPrice.Properties.ReadOnly = True
+            CalcListWSPrice.BackColor = Color.White
+            CalcListRefPrice.Properties.ReadOnly = True
+            CalcListRefPrice.BackColor = Color.White
+
+            ' The closing deal cannot be booked before the position was bought.
+            dtPurchaseDate = Me.DTGrid(0).Item("PurchaseDate")
+            dtpAccDate.Properties.MinValue = dtPurchaseDate
+
+            cmbFundCode.SetMyValue(Me.DTGrid(0).Item("qFundCode").ToString)
+
+            dtpMaturityDate.DateTime = Me.DTGrid(0).Item("MaturityDate")
+            dtpFixDate.DateTime = Me.DTGrid(0).Item("NCD")
+
+            CalcListRefPrice.Value = Me.DTGrid(0).Item("fRefPrice")
+            CalcOriRefPrice.Value = Me.DTGrid(0).Item("fRefPrice")
+            CalcListWSPrice.Value = Me.DTGrid(0).Item("WSPrice")
+
+            ' The holding's stock code is DCF*hedge currency*settlement currency*counterparty.
+            strstockCd = Me.DTGrid(0).Item("qStockCode").ToString
+            cmbFI.SetMyValue(GetParam(strstockCd, "*", 4))
+            txtCurr1.Text = GetParam(strstockCd, "*", 2)
+            txtCurr2.Text = GetParam(strstockCd, "*", 3)
+            txtCshCP.Text = GetParam(strstockCd, "*", 4)
+
+            txtGroupID.Text = ""
+            txtMasterID.Text = Me.DTGrid(0).Item("qMasterID").ToString
+            txtParcelID.Text = Me.DTGrid(0).Item("ParcelID").ToString
+
+            cmbCurrPair.SetMyValue(UtilityService.GetDesc("qCurrencyPair", "aaDerSecurityPdf", "qStockCode", strstockCd, ""))
+            cmbHedgeCurr.Text = GetParam(strstockCd, "*", 2).ToString
+            cmbSettledCurr.Text = GetParam(strstockCd, "*", 3).ToString
+
+            SetClientInfo(Me.DTGrid(0).Item("qFundCode"), strClientRegion, strClientType)
+            txtClientRegion.Text = strClientRegion
+            txtClientType.Text = strClientType
+
+            txtHedgeTagKey.Text = Me.DTGrid(0).Item("vaHedgeTagKey")
+            txtValCode.Text = Me.DTGrid(0).Item("ValCode")
+            txtOpenRefNo.Text = Me.DTGrid(0).Item("ContractNote")
+            txtOpenRefNo.Visible = True
+            lblOpenRefNo.Visible = True
+
+            EnableCtrl(Me.objClose, True)
+
+            ' The closing deal keeps the counterparty, pair and hedge currency of its holding.
+            cmbFI.Enabled = False
+            cmbCurrPair.Enabled = False
+            cmbHedgeCurr.Enabled = False
+            btnSave.Enabled = True
+
+            bLoad = False
+
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+            Me.Cursor = Cursors.Default
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reverses the position of the deal loaded through Edit, on the reversal accounting date and
+    ''' the reversal date.
+    ''' </summary>
+    Private Sub btnReverse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReverse.Click
+        Try
+            Dim strStockCode As String = txtCurr.Text & "*" & txtCurr1.EditValue & "*" & txtCurr2.EditValue & "*" & txtCshCP.EditValue
+
+            If MsgBox(MYLanguage.Str_ConfirmReverse & txtMasterID.Text & "?", MsgBoxStyle.OkCancel, MYLanguage.Str_Confirmation) = MsgBoxResult.Cancel Then
+                Exit Sub
+            End If
+
+            If RadarPortFolioService.ReverseFWDEvent(txtMasterID.Text, dtpRevAccDate.DateTime, dtpRevDate.DateTime, strStockCode) Then
+                DevExpress.XtraEditors.XtraMessageBox.Show("Reverse Currency Forward Event Done.",
+                                                               MYLanguage.Str_Done, MessageBoxButtons.OK,
+                                                               MessageBoxIcon.Information)
+                Init()
+            Else
+                DevExpress.XtraEditors.XtraMessageBox.Show("Reverse Currency Forward Event Failed.",
+                                                               MYLanguage.Hdr_Error, MessageBoxButtons.OK,
+                                                               MessageBoxIcon.Error)
+            End If
+
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Edit locks the valuation code of a closing deal. This frees the code of the loaded deal
+    ''' (built again from its parts for an opening deal), and Update then sends it.
+    ''' </summary>
+    Private Sub btnChgValCode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChgValCode.Click
+        Try
+            If cmbTrnType.SelectedIndex = 1 Then
+                txtValCode.Enabled = True
+                chkValCode.Enabled = True
+                Call SetValCode()
+            End If
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
