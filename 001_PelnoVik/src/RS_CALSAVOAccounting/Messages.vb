@@ -133,21 +133,21 @@ Namespace RS_CALSAVOAccounting
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public r_DTFS As dsCALSAVOAccounting.spWrapAccountForceSellingDataTable
+        Public CreateWrapFeePmtJournalResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public CreateWrapFeePmtJournalResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_DTFS As dsCALSAVOAccounting.spWrapAccountForceSellingDataTable
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal r_DTFS As dsCALSAVOAccounting.spWrapAccountForceSellingDataTable, ByVal CreateWrapFeePmtJournalResult As Boolean)
+        Public Sub New(ByVal CreateWrapFeePmtJournalResult As Boolean, ByVal r_DTFS As dsCALSAVOAccounting.spWrapAccountForceSellingDataTable)
             MyBase.New
-            Me.r_DTFS = r_DTFS
             Me.CreateWrapFeePmtJournalResult = CreateWrapFeePmtJournalResult
+            Me.r_DTFS = r_DTFS
         End Sub
     End Class
     

@@ -254,21 +254,21 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public v_sErrMsg As String
+        Public CancelInterSwitchResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public CancelInterSwitchResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sErrMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal v_sErrMsg As String, ByVal CancelInterSwitchResult As Boolean)
+        Public Sub New(ByVal CancelInterSwitchResult As Boolean, ByVal v_sErrMsg As String)
             MyBase.New
-            Me.v_sErrMsg = v_sErrMsg
             Me.CancelInterSwitchResult = CancelInterSwitchResult
+            Me.v_sErrMsg = v_sErrMsg
         End Sub
     End Class
     
@@ -398,27 +398,27 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public VarsMesg As String
+        Public EditOrReverseUTFTranResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
         <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public VarsErrMesg As String
+        Public VarsMesg As String
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=2)>  _
-        Public EditOrReverseUTFTranResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public VarsErrMesg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal VarsMesg As String, ByVal VarsErrMesg As String, ByVal EditOrReverseUTFTranResult As Boolean)
+        Public Sub New(ByVal EditOrReverseUTFTranResult As Boolean, ByVal VarsMesg As String, ByVal VarsErrMesg As String)
             MyBase.New
+            Me.EditOrReverseUTFTranResult = EditOrReverseUTFTranResult
             Me.VarsMesg = VarsMesg
             Me.VarsErrMesg = VarsErrMesg
-            Me.EditOrReverseUTFTranResult = EditOrReverseUTFTranResult
         End Sub
     End Class
     
@@ -4190,21 +4190,21 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public v_ErrMsg As String
+        Public SaveDailyIncomeDistResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public SaveDailyIncomeDistResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_ErrMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal v_ErrMsg As String, ByVal SaveDailyIncomeDistResult As Boolean)
+        Public Sub New(ByVal SaveDailyIncomeDistResult As Boolean, ByVal v_ErrMsg As String)
             MyBase.New
-            Me.v_ErrMsg = v_ErrMsg
             Me.SaveDailyIncomeDistResult = SaveDailyIncomeDistResult
+            Me.v_ErrMsg = v_ErrMsg
         End Sub
     End Class
     
@@ -4256,21 +4256,21 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public v_sErrMsg As String
+        Public SaveInterSwitchResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public SaveInterSwitchResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sErrMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal v_sErrMsg As String, ByVal SaveInterSwitchResult As Boolean)
+        Public Sub New(ByVal SaveInterSwitchResult As Boolean, ByVal v_sErrMsg As String)
             MyBase.New
-            Me.v_sErrMsg = v_sErrMsg
             Me.SaveInterSwitchResult = SaveInterSwitchResult
+            Me.v_sErrMsg = v_sErrMsg
         End Sub
     End Class
     
@@ -4317,21 +4317,21 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public v_ErrMsg As String
+        Public SaveManualIncomeDistResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public SaveManualIncomeDistResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_ErrMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal v_ErrMsg As String, ByVal SaveManualIncomeDistResult As Boolean)
+        Public Sub New(ByVal SaveManualIncomeDistResult As Boolean, ByVal v_ErrMsg As String)
             MyBase.New
-            Me.v_ErrMsg = v_ErrMsg
             Me.SaveManualIncomeDistResult = SaveManualIncomeDistResult
+            Me.v_ErrMsg = v_ErrMsg
         End Sub
     End Class
     
@@ -4372,21 +4372,21 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public v_ErrMsg As String
+        Public SaveUTFEntryResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public SaveUTFEntryResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_ErrMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal v_ErrMsg As String, ByVal SaveUTFEntryResult As Boolean)
+        Public Sub New(ByVal SaveUTFEntryResult As Boolean, ByVal v_ErrMsg As String)
             MyBase.New
-            Me.v_ErrMsg = v_ErrMsg
             Me.SaveUTFEntryResult = SaveUTFEntryResult
+            Me.v_ErrMsg = v_ErrMsg
         End Sub
     End Class
     
@@ -4497,21 +4497,21 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public r_sErrMsg As String
+        Public SaveUTFMatchingRetailTrnResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public SaveUTFMatchingRetailTrnResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sErrMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal r_sErrMsg As String, ByVal SaveUTFMatchingRetailTrnResult As Boolean)
+        Public Sub New(ByVal SaveUTFMatchingRetailTrnResult As Boolean, ByVal r_sErrMsg As String)
             MyBase.New
-            Me.r_sErrMsg = r_sErrMsg
             Me.SaveUTFMatchingRetailTrnResult = SaveUTFMatchingRetailTrnResult
+            Me.r_sErrMsg = r_sErrMsg
         End Sub
     End Class
     
@@ -4910,21 +4910,21 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public s_ErrMsg As String
+        Public TransferUTFCorpEvtResult As Integer
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public TransferUTFCorpEvtResult As Integer
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public s_ErrMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal s_ErrMsg As String, ByVal TransferUTFCorpEvtResult As Integer)
+        Public Sub New(ByVal TransferUTFCorpEvtResult As Integer, ByVal s_ErrMsg As String)
             MyBase.New
-            Me.s_ErrMsg = s_ErrMsg
             Me.TransferUTFCorpEvtResult = TransferUTFCorpEvtResult
+            Me.s_ErrMsg = s_ErrMsg
         End Sub
     End Class
     
@@ -4989,39 +4989,39 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public r_sRtnMesg As String
+        Public UTFBatchProcessResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
         <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public r_sRtnErr As String
+        Public r_sRtnMesg As String
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=2)>  _
         <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public r_sRtnWarning As String
+        Public r_sRtnErr As String
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=3)>  _
         <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public r_sUTFProcessExp As String
+        Public r_sRtnWarning As String
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=4)>  _
-        Public UTFBatchProcessResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sUTFProcessExp As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal r_sRtnMesg As String, ByVal r_sRtnErr As String, ByVal r_sRtnWarning As String, ByVal r_sUTFProcessExp As String, ByVal UTFBatchProcessResult As Boolean)
+        Public Sub New(ByVal UTFBatchProcessResult As Boolean, ByVal r_sRtnMesg As String, ByVal r_sRtnErr As String, ByVal r_sRtnWarning As String, ByVal r_sUTFProcessExp As String)
             MyBase.New
+            Me.UTFBatchProcessResult = UTFBatchProcessResult
             Me.r_sRtnMesg = r_sRtnMesg
             Me.r_sRtnErr = r_sRtnErr
             Me.r_sRtnWarning = r_sRtnWarning
             Me.r_sUTFProcessExp = r_sUTFProcessExp
-            Me.UTFBatchProcessResult = UTFBatchProcessResult
         End Sub
     End Class
     
@@ -5222,27 +5222,27 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public sMsg As String
+        Public UTFDealEntryResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
         <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public sErrMsg As String
+        Public sMsg As String
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=2)>  _
-        Public UTFDealEntryResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public sErrMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal sMsg As String, ByVal sErrMsg As String, ByVal UTFDealEntryResult As Boolean)
+        Public Sub New(ByVal UTFDealEntryResult As Boolean, ByVal sMsg As String, ByVal sErrMsg As String)
             MyBase.New
+            Me.UTFDealEntryResult = UTFDealEntryResult
             Me.sMsg = sMsg
             Me.sErrMsg = sErrMsg
-            Me.UTFDealEntryResult = UTFDealEntryResult
         End Sub
     End Class
     
@@ -5328,21 +5328,21 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public r_sMsg As String
+        Public UpdateFoUTFPositionTrnOrderIDByTrnIDResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public UpdateFoUTFPositionTrnOrderIDByTrnIDResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal r_sMsg As String, ByVal UpdateFoUTFPositionTrnOrderIDByTrnIDResult As Boolean)
+        Public Sub New(ByVal UpdateFoUTFPositionTrnOrderIDByTrnIDResult As Boolean, ByVal r_sMsg As String)
             MyBase.New
-            Me.r_sMsg = r_sMsg
             Me.UpdateFoUTFPositionTrnOrderIDByTrnIDResult = UpdateFoUTFPositionTrnOrderIDByTrnIDResult
+            Me.r_sMsg = r_sMsg
         End Sub
     End Class
     
@@ -5530,21 +5530,21 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public v_sErrMsg As String
+        Public UpdateInterSwitchResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public UpdateInterSwitchResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sErrMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal v_sErrMsg As String, ByVal UpdateInterSwitchResult As Boolean)
+        Public Sub New(ByVal UpdateInterSwitchResult As Boolean, ByVal v_sErrMsg As String)
             MyBase.New
-            Me.v_sErrMsg = v_sErrMsg
             Me.UpdateInterSwitchResult = UpdateInterSwitchResult
+            Me.v_sErrMsg = v_sErrMsg
         End Sub
     End Class
     
@@ -6050,21 +6050,21 @@ Namespace RS_DrabeTix
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public v_sMsg As String
+        Public UploadCRCNToOPResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public UploadCRCNToOPResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_sMsg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal v_sMsg As String, ByVal UploadCRCNToOPResult As Boolean)
+        Public Sub New(ByVal UploadCRCNToOPResult As Boolean, ByVal v_sMsg As String)
             MyBase.New
-            Me.v_sMsg = v_sMsg
             Me.UploadCRCNToOPResult = UploadCRCNToOPResult
+            Me.v_sMsg = v_sMsg
         End Sub
     End Class
     

@@ -566,20 +566,20 @@ Namespace RS_LimitEngine
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        Public v_bLimitFlag As Boolean
+        Public GetDealerLimitResult As Double
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public GetDealerLimitResult As Double
+        Public v_bLimitFlag As Boolean
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal v_bLimitFlag As Boolean, ByVal GetDealerLimitResult As Double)
+        Public Sub New(ByVal GetDealerLimitResult As Double, ByVal v_bLimitFlag As Boolean)
             MyBase.New
-            Me.v_bLimitFlag = v_bLimitFlag
             Me.GetDealerLimitResult = GetDealerLimitResult
+            Me.v_bLimitFlag = v_bLimitFlag
         End Sub
     End Class
     
@@ -631,20 +631,20 @@ Namespace RS_LimitEngine
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        Public v_dtTradeDate As Date
+        Public GetDealerLimit_SBLResult As Double
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public GetDealerLimit_SBLResult As Double
+        Public v_dtTradeDate As Date
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal v_dtTradeDate As Date, ByVal GetDealerLimit_SBLResult As Double)
+        Public Sub New(ByVal GetDealerLimit_SBLResult As Double, ByVal v_dtTradeDate As Date)
             MyBase.New
-            Me.v_dtTradeDate = v_dtTradeDate
             Me.GetDealerLimit_SBLResult = GetDealerLimit_SBLResult
+            Me.v_dtTradeDate = v_dtTradeDate
         End Sub
     End Class
     
@@ -1431,21 +1431,21 @@ Namespace RS_LimitEngine
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public Veto As String
+        Public GetVetoByFundStockResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public GetVetoByFundStockResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public Veto As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal Veto As String, ByVal GetVetoByFundStockResult As Boolean)
+        Public Sub New(ByVal GetVetoByFundStockResult As Boolean, ByVal Veto As String)
             MyBase.New
-            Me.Veto = Veto
             Me.GetVetoByFundStockResult = GetVetoByFundStockResult
+            Me.Veto = Veto
         End Sub
     End Class
     
@@ -1503,21 +1503,21 @@ Namespace RS_LimitEngine
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public Veto As String
+        Public GetVetoByFundStockWithSSResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public GetVetoByFundStockWithSSResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public Veto As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal Veto As String, ByVal GetVetoByFundStockWithSSResult As Boolean)
+        Public Sub New(ByVal GetVetoByFundStockWithSSResult As Boolean, ByVal Veto As String)
             MyBase.New
-            Me.Veto = Veto
             Me.GetVetoByFundStockWithSSResult = GetVetoByFundStockWithSSResult
+            Me.Veto = Veto
         End Sub
     End Class
     

@@ -160,21 +160,21 @@ Namespace RS_SysaVel
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public r_DTProposeTrn As DsProCshFo.FoCshProposeTrnDataTable
+        Public DeleteFoCshProposeDealResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public DeleteFoCshProposeDealResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_DTProposeTrn As DsProCshFo.FoCshProposeTrnDataTable
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal r_DTProposeTrn As DsProCshFo.FoCshProposeTrnDataTable, ByVal DeleteFoCshProposeDealResult As Boolean)
+        Public Sub New(ByVal DeleteFoCshProposeDealResult As Boolean, ByVal r_DTProposeTrn As DsProCshFo.FoCshProposeTrnDataTable)
             MyBase.New
-            Me.r_DTProposeTrn = r_DTProposeTrn
             Me.DeleteFoCshProposeDealResult = DeleteFoCshProposeDealResult
+            Me.r_DTProposeTrn = r_DTProposeTrn
         End Sub
     End Class
     
@@ -2063,21 +2063,21 @@ Namespace RS_SysaVel
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=0)>  _
-        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
-        Public r_sMesg As String
+        Public ImportCFNorrotorResult As Boolean
         
         '''<remarks/>
         <System.ServiceModel.MessageBodyMemberAttribute([Namespace]:="http://tempuri.org/", Order:=1)>  _
-        Public ImportCFNorrotorResult As Boolean
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public r_sMesg As String
         
         Public Sub New()
             MyBase.New
         End Sub
         
-        Public Sub New(ByVal r_sMesg As String, ByVal ImportCFNorrotorResult As Boolean)
+        Public Sub New(ByVal ImportCFNorrotorResult As Boolean, ByVal r_sMesg As String)
             MyBase.New
-            Me.r_sMesg = r_sMesg
             Me.ImportCFNorrotorResult = ImportCFNorrotorResult
+            Me.r_sMesg = r_sMesg
         End Sub
     End Class
     
