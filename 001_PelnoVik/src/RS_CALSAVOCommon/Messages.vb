@@ -379,7 +379,7 @@ Namespace RS_CALSAVOCommon
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="DeleteCommonHoliday", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetCommonHolidayByHol", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetCommonHolidayByHolRequest
         
         '''<remarks/>
@@ -407,7 +407,7 @@ Namespace RS_CALSAVOCommon
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="DeleteCommonHolidayResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetCommonHolidayByHolResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetCommonHolidayByHolResponse
         
         '''<remarks/>

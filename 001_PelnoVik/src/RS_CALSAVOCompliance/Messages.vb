@@ -734,7 +734,7 @@ Namespace RS_CALSAVOCompliance
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGro", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGroupNBreachCode", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGroupNBreachCodeRequest
         
         '''<remarks/>
@@ -768,7 +768,7 @@ Namespace RS_CALSAVOCompliance
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGroResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGroupNBreachCodeResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGroupNBreachCodeResponse
         
         '''<remarks/>
@@ -790,7 +790,7 @@ Namespace RS_CALSAVOCompliance
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGro", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGroup", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGroupRequest
         
         '''<remarks/>
@@ -818,7 +818,7 @@ Namespace RS_CALSAVOCompliance
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGroResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGroupResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetAMLCompositeRuleDetailByCompositeRuleCodeNProductGroupResponse
         
         '''<remarks/>
@@ -2723,7 +2723,7 @@ Namespace RS_CALSAVOCompliance
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="Get_Limit_DelegationHstByRecUserCAClassCompanyStartD", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="Get_Limit_DelegationHstByRecUserCAClassCompanyStartDate", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class Get_Limit_DelegationHstByRecUserCAClassCompanyStartDateRequest
         
         '''<remarks/>
@@ -2762,7 +2762,7 @@ Namespace RS_CALSAVOCompliance
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="Get_Limit_DelegationHstByRecUserCAClassCompanyStartDResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="Get_Limit_DelegationHstByRecUserCAClassCompanyStartDateResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class Get_Limit_DelegationHstByRecUserCAClassCompanyStartDateResponse
         
         '''<remarks/>
@@ -3406,7 +3406,7 @@ Namespace RS_CALSAVOCompliance
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="Get_Limit_TransactionLimit_UserComplianceAssetClassChec", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="Get_Limit_TransactionLimit_UserComplianceAssetClassCheckLevel", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class Get_Limit_TransactionLimit_UserComplianceAssetClassCheckLevelRequest
         
         '''<remarks/>
@@ -3439,7 +3439,7 @@ Namespace RS_CALSAVOCompliance
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="Get_Limit_TransactionLimit_UserComplianceAssetClassChecResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="Get_Limit_TransactionLimit_UserComplianceAssetClassCheckLevelResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class Get_Limit_TransactionLimit_UserComplianceAssetClassCheckLevelResponse
         
         '''<remarks/>

@@ -263,7 +263,7 @@ Namespace RS_CALSAVOGeneral
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GenerateReportAttachmentAndSendMailInBackg", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GenerateReportAttachmentAndSendMailInBackground", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GenerateReportAttachmentAndSendMailInBackgroundRequest
         
         '''<remarks/>
@@ -309,7 +309,7 @@ Namespace RS_CALSAVOGeneral
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GenerateReportAttachmentAndSendMailInBackgResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GenerateReportAttachmentAndSendMailInBackgroundResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GenerateReportAttachmentAndSendMailInBackgroundResponse
         
         Public Sub New()
@@ -1027,7 +1027,7 @@ Namespace RS_CALSAVOGeneral
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticCalsavoDatabyqTablenqColu", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticCalsavoDatabyqTablenqColumn", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetaaDORDAVIOGeneralStaticCalsavoDatabyqTablenqColumnRequest
         
         '''<remarks/>
@@ -1055,7 +1055,7 @@ Namespace RS_CALSAVOGeneral
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticCalsavoDatabyqTablenqColuResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticCalsavoDatabyqTablenqColumnResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetaaDORDAVIOGeneralStaticCalsavoDatabyqTablenqColumnResponse
         
         '''<remarks/>
@@ -1126,7 +1126,7 @@ Namespace RS_CALSAVOGeneral
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticHstbyDatenTableNamen", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticHstbyDatenTableNamenFieldNamenIDCode", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetaaDORDAVIOGeneralStaticHstbyDatenTableNamenFieldNamenIDCodeRequest
         
         '''<remarks/>
@@ -1165,7 +1165,7 @@ Namespace RS_CALSAVOGeneral
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticHstbyDatenTableNamenResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticHstbyDatenTableNamenFieldNamenIDCodeResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetaaDORDAVIOGeneralStaticHstbyDatenTableNamenFieldNamenIDCodeResponse
         
         '''<remarks/>
@@ -1187,7 +1187,7 @@ Namespace RS_CALSAVOGeneral
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticHstbyTableNamenFiel", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticHstbyTableNamenFieldName", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetaaDORDAVIOGeneralStaticHstbyTableNamenFieldNameRequest
         
         '''<remarks/>
@@ -1215,7 +1215,7 @@ Namespace RS_CALSAVOGeneral
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticHstbyTableNamenFielResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetaaDORDAVIOGeneralStaticHstbyTableNamenFieldNameResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetaaDORDAVIOGeneralStaticHstbyTableNamenFieldNameResponse
         
         '''<remarks/>

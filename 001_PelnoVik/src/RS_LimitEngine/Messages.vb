@@ -7,7 +7,7 @@ Namespace RS_LimitEngine
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetBreachAprTrnByAdditionalLimitByDealerByComplian", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetBreachAprTrnByAdditionalLimitByDealerByComplianceAssetClassByType", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetBreachAprTrnByAdditionalLimitByDealerByComplianceAssetClassByTypeRequest
         
         '''<remarks/>
@@ -53,7 +53,7 @@ Namespace RS_LimitEngine
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetBreachAprTrnByAdditionalLimitByDealerByComplianResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetBreachAprTrnByAdditionalLimitByDealerByComplianceAssetClassByTypeResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetBreachAprTrnByAdditionalLimitByDealerByComplianceAssetClassByTypeResponse
         
         '''<remarks/>

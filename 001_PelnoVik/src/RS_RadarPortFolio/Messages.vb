@@ -66,7 +66,7 @@ Namespace RS_RadarPortFolio
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetDailyTrialBalancebyTBDateqFundCodeGLCo", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetDailyTrialBalancebyTBDateqFundCodeGLCode", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetDailyTrialBalancebyTBDateqFundCodeGLCodeRequest
         
         '''<remarks/>
@@ -99,7 +99,7 @@ Namespace RS_RadarPortFolio
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetDailyTrialBalancebyTBDateqFundCodeGLCoResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetDailyTrialBalancebyTBDateqFundCodeGLCodeResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetDailyTrialBalancebyTBDateqFundCodeGLCodeResponse
         
         '''<remarks/>
@@ -5037,7 +5037,7 @@ Namespace RS_RadarPortFolio
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTF", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlag", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlagRequest
         
         '''<remarks/>
@@ -5082,7 +5082,7 @@ Namespace RS_RadarPortFolio
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlagResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetUnsettleTrnByPayDateProdtypeFundStockCPCodeUTFlagResponse
         
         '''<remarks/>

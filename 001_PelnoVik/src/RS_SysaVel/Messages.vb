@@ -2603,7 +2603,7 @@ Namespace RS_SysaVel
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="ClearPlacements", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getDataForRptCshPlacementSlip", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class getDataForRptCshPlacementSlipRequest
         
         '''<remarks/>
@@ -2643,7 +2643,7 @@ Namespace RS_SysaVel
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="ClearPlacementsResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="getDataForRptCshPlacementSlipResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class getDataForRptCshPlacementSlipResponse
         
         '''<remarks/>

@@ -966,7 +966,7 @@ Namespace RS_Transaction
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetTransactionDataByFund_Stock_CP_TradeDate_TrnCo", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetTransactionDataByFund_Stock_CP_TradeDate_TrnCode", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetTransactionDataByFund_Stock_CP_TradeDate_TrnCodeRequest
         
         '''<remarks/>
@@ -1011,7 +1011,7 @@ Namespace RS_Transaction
     <System.Diagnostics.DebuggerStepThroughAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.ServiceModel", "4.0.0.0"),  _
      System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced),  _
-     System.ServiceModel.MessageContractAttribute(WrapperName:="GetTransactionDataByFund_Stock_CP_TradeDate_TrnCoResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
+     System.ServiceModel.MessageContractAttribute(WrapperName:="GetTransactionDataByFund_Stock_CP_TradeDate_TrnCodeResponse", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Partial Public Class GetTransactionDataByFund_Stock_CP_TradeDate_TrnCodeResponse
         
         '''<remarks/>
