@@ -209,6 +209,8 @@ Public NotInheritable Class OperationHandler
             Else
                 Table = Activator.CreateInstance(ValueType)
                 Holder.Tables.Add(Table)
+                ' a typed table that declares no columns takes them from the file's schema
+                If Table.Columns.Count = 0 Then Table.ReadXmlSchema(FileName)
                 Holder.ReadXml(FileName, XmlReadMode.IgnoreSchema)
             End If
             Holder.Tables.Remove(Table)

@@ -13,9 +13,7 @@ Public Class ModClientUtilityTests
         Server.Dispose()
     End Sub
 
-    ' GetLookUpData's table (GeneralLookUp) has no columns of its own; the stand-in server reads a
-    ' typed table's data file without its schema, so the rows come back without columns.
-    <Fact(Skip:="the stand-in server gives a typed table without columns no columns from its data file")>
+    <Fact>
     Public Sub QuickCMBLoadFillsTheLookupWithTheRowsOfGetLookUpData()
         Dim Currencies As New DataTable("GeneralLookUp")
         Currencies.Columns.Add("qCurrencyCode")
