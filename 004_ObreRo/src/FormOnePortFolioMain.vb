@@ -5,7 +5,8 @@ Imports PelnoVik
 ''' The main window: one entry per row of the user's form permissions, under the row's module.
 ''' Choosing an entry creates the class that the row's WinForm names; a user control opens docked
 ''' in a tab of this window, a form is shown. Where the row gives a PropertyName, that setter of the
-''' screen is called with PropertyValue before the screen opens. After the idle time the server
+''' screen is called with PropertyValue before the screen opens; a screen whose New takes values
+''' (FormStrategyWizard, FormUTFFoTrnListing) gets PropertyValue, split at "|". After the idle time the server
 ''' gives (GetAuthenticationPeriod, in minutes) the user is logged out.
 ''' </summary>
 Public Class FormOnePortFolioMain
@@ -62,7 +63,8 @@ Public Class FormOnePortFolioMain
             End If
         Next
 
-        Dim oScreen As Object = Activator.CreateInstance(GetType(FormOnePortFolioMain).Assembly.GetType("ObreRo." & rowPermission.WinForm, True, True))
+        Dim tScreen As Type = GetType(FormOnePortFolioMain).Assembly.GetType("ObreRo." & rowPermission.WinForm, True, True)
+        Dim oScreen As Object = If(tScreen.GetConstructor(Type.EmptyTypes) Is Nothing, Activator.CreateInstance(tScreen, rowPermission.PropertyValue.Split("|"c)), Activator.CreateInstance(tScreen))
         If rowPermission.PropertyName <> "" Then
             CallByName(oScreen, rowPermission.PropertyName, CallType.Method, rowPermission.PropertyValue)
         End If
