@@ -169,7 +169,7 @@ Namespace XtraGrid.Views.Base
         Friend Overrides Sub OnDataSourceChanged()
             Dim source = If(IsShown, GridControl.DataSource, Nothing)
             Dim list As IList = Nothing
-            If source IsNot Nothing Then list = ListBindingHelper.GetList(source)
+            If source IsNot Nothing Then list = TryCast(ListBindingHelper.GetList(source), IList)
             If list IsNot fList Then
                 Dim oldBinding = TryCast(fList, IBindingList)
                 If oldBinding IsNot Nothing Then RemoveHandler oldBinding.ListChanged, AddressOf List_ListChanged
