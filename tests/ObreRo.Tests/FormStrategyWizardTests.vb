@@ -1,0 +1,77 @@
+Imports ObreRo
+Imports Xunit
+
+''' <summary>
+''' The strategy wizard lists a strategy's stocks with the cash left over, adds a stock's percentage
+''' through FormStrategyPercent and deletes a stock from the row's button.
+''' </summary>
+Public Class FormStrategyWizardTests
+
+    Private Shared Sub WriteStocks(ByVal Server As TestServer)
+        Server.WriteRows("CALSAVOTranService", "GetStrategyStockByStrategyCode", New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOStrategyStockCalsavoDataTable,
+            "qStrategyCode=GROWTH;qStockCode=1155;StrategyPercentage=40", "qStrategyCode=GROWTH;qStockCode=5347;StrategyPercentage=35")
+    End Sub
+
+    <Fact>
+    Public Sub ListsTheStocksAndAddsOne()
+        Using Server As New TestServer
+            WriteStocks(Server)
+            Server.WritePermission("FormStrategyWizard", "", "GROWTH|Growth")
+            Server.Start()
+            Dim Screen As FormStrategyWizard = Server.OpenScreen("FormStrategyWizard")
+            Assert.Contains("v_sStrategyCode = GROWTH", Server.Request("GetStrategyStockByStrategyCode"))
+            Assert.Equal(2, Screen.GridView.RowCount)
+            Assert.Equal("Cash Balance: 25%", Screen.LblCashBalance.Text)
+
+            Using Answers As New ModalAnswers(Sub(Dialog)
+                                                   Dim Percent As FormStrategyPercent = Dialog
+                                                   Percent.CmbStockCode.EditValue = "1023"
+                                                   Percent.CalcPercentage.EditValue = 20
+                                                   Percent.BtnSave.PerformClick()
+                                               End Sub)
+                Screen.btnNew.PerformClick()
+            End Using
+            Dim Sent As String = Server.Request("UpdateStrategyStockCalsavo")
+            Assert.Contains("<qStrategyCode>GROWTH</qStrategyCode>", Sent)
+            Assert.Contains("<qStockCode>1023</qStockCode>", Sent)
+            Assert.Contains("<StrategyPercentage>20</StrategyPercentage>", Sent)
+            Assert.Contains("<KeyInBy>" & TestServer.UserID & "</KeyInBy>", Sent)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheRowsDeleteButtonDeletesItsStockAfterAYes()
+        Using Server As New TestServer
+            WriteStocks(Server)
+            Server.WriteRows("CALSAVOTranService", "GetStrategyStockByStrategyCodeStockCode", New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOStrategyStockCalsavoDataTable,
+                "qStrategyCode=GROWTH;qStockCode=5347;StrategyPercentage=35")
+            Server.WritePermission("FormStrategyWizard", "", "GROWTH|Growth")
+            Server.Start()
+            Dim Screen As FormStrategyWizard = Server.OpenScreen("FormStrategyWizard")
+            Dim Grid As DataGridView = Screen.GridStrategy.Controls.OfType(Of DataGridView)().First()
+            Dim Delete = Function() As Button
+                             Grid.CurrentCell = Grid(2, 1)
+                             Grid.BeginEdit(True)
+                             Return Descendants(Grid.EditingControl).OfType(Of Button)().Last()
+                         End Function
+
+            Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.No))
+                Delete().PerformClick()
+            End Using
+            Assert.Equal("", Server.Request("UpdateStrategyStockCalsavo"))
+
+            Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes))
+                Delete().PerformClick()
+            End Using
+            Dim Asked As String = Server.Request("GetStrategyStockByStrategyCodeStockCode")
+            Assert.Contains("v_sStrategyCode = GROWTH", Asked)
+            Assert.Contains("v_sStockCode = 5347", Asked)
+            Assert.NotEqual("", Server.Request("UpdateStrategyStockCalsavo"))
+        End Using
+    End Sub
+
+    Private Shared Function Descendants(ByVal Parent As Control) As IEnumerable(Of Control)
+        Return Parent.Controls.Cast(Of Control)().SelectMany(Function(Child) {Child}.Concat(Descendants(Child)))
+    End Function
+
+End Class

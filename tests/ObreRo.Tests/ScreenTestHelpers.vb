@@ -1,0 +1,92 @@
+Imports System.Reflection
+Imports System.Runtime.CompilerServices
+
+''' <summary>What the screen tests read from the stand-in server's journal.</summary>
+Public Module ScreenTestHelpers
+
+    ''' <summary>
+    ''' The values of the last request of Operation in the journal, one "name = value" line each
+    ''' (tables as XML), or "" when the server had none.
+    ''' </summary>
+    <Extension>
+    Public Function Request(ByVal Server As TestServer, ByVal Operation As String) As String
+        Dim Lines() As String = Server.Journal.Replace(vbCrLf, vbLf).Split(vbLf)
+        Dim Found As Integer = -1
+        For i As Integer = 0 To Lines.Length - 1
+            If Not Lines(i).StartsWith(" ") AndAlso Lines(i).EndsWith(" " & Operation) Then Found = i
+        Next
+        If Found < 0 Then Return ""
+        Return String.Join(vbLf, Lines.Skip(Found + 1).TakeWhile(Function(Line) Line.StartsWith(" ") OrElse (Line <> "" AndAlso Not Char.IsDigit(Line(0)))).Select(Function(Line) Line.Trim()))
+    End Function
+
+    ''' <summary>
+    ''' Writes rows of a typed table as the answer of an operation. Each row is "column=value;…"; the
+    ''' columns that may not be empty and are not given get their type's empty value, as a back end's
+    ''' row has them.
+    ''' </summary>
+    <Extension>
+    Public Sub WriteRows(ByVal Server As TestServer, ByVal Service As String, ByVal Operation As String, ByVal Table As DataTable, ByVal ParamArray Rows() As String)
+        For Each Text As String In Rows
+            Dim Row As DataRow = Table.NewRow()
+            For Each Column As DataColumn In Table.Columns
+                If Not Column.AllowDBNull Then
+                    Row(Column) = If(Column.DataType Is GetType(String), "", If(Column.DataType Is GetType(Date), CObj(New Date(2000, 1, 1)), Activator.CreateInstance(Column.DataType)))
+                End If
+            Next
+            For Each Pair As String In Text.Split(";"c)
+                Dim Parts() As String = Pair.Split({"="c}, 2)
+                Row(Parts(0)) = Convert.ChangeType(Parts(1), Table.Columns(Parts(0)).DataType, Globalization.CultureInfo.InvariantCulture)
+            Next
+            Table.Rows.Add(Row)
+        Next
+        Dim Writer As New IO.StringWriter
+        Table.WriteXml(Writer)
+        Server.WriteData(Service, Operation, Writer.ToString())
+    End Sub
+
+End Module
+
+
+''' <summary>
+''' Answers the modal windows (message boxes and dialogs) that a screen opens while a test clicks:
+''' each new modal window gets the next answer in turn, from a timer that runs in the window's own
+''' message loop. Text lists what each one said: a message box's caption and message, a dialog's
+''' caption.
+''' </summary>
+Public Class ModalAnswers
+    Implements IDisposable
+
+    Public ReadOnly Text As New List(Of String)
+    Private ReadOnly Answers As Queue(Of Action(Of Form))
+    Private ReadOnly Seen As New HashSet(Of Form)
+    Private WithEvents Tick As New Timer With {.Interval = 50}
+
+    Public Sub New(ParamArray Answers() As Action(Of Form))
+        Me.Answers = New Queue(Of Action(Of Form))(Answers)
+        Tick.Start()
+    End Sub
+
+    ''' <summary>Presses the button of a message box that gives this result.</summary>
+    Public Shared Function Press(ByVal Result As DialogResult) As Action(Of Form)
+        Return Sub(Box) Box.DialogResult = Result
+    End Function
+
+    Private Sub Tick_Tick(sender As Object, e As EventArgs) Handles Tick.Tick
+        For Each Window As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Window.Modal AndAlso Window.Visible AndAlso Seen.Add(Window) Then
+                Dim Message As FieldInfo = Window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Text.Add(Window.Text & If(Message Is Nothing, "", ": " & CStr(Message.GetValue(Window))))
+                If Answers.Count > 0 Then
+                    Answers.Dequeue()(Window)
+                Else
+                    Window.DialogResult = DialogResult.Cancel
+                End If
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Tick.Dispose()
+    End Sub
+
+End Class
