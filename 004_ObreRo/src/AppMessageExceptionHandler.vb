@@ -155,7 +155,7 @@ Public Class AppMessageExceptionHandler : Implements IExceptionHandler
         ' letter case; a missing row or any other value sends the report.
         If SettingDT.Rows.Count > 0 AndAlso Not String.IsNullOrEmpty(SettingDT(0).S_Value) AndAlso SettingDT(0).S_Value.Equals("False", StringComparison.OrdinalIgnoreCase) Then
         Else
-            LogifyReportEvant(g_ServerName, SecurityManager.CurrentUser.U_ID, SecurityManager.CurrentUser.Email, Host.AddressList.GetValue(0).ToString, Environment.MachineName, Now, e.Message, errorMsg, My.Application.Deployment.CurrentVersion.ToString)
+            LogifyReportEvant(g_ServerName, SecurityManager.CurrentUser.U_ID, SecurityManager.CurrentUser.Email, Host.AddressList.GetValue(0).ToString, Environment.MachineName, Now, e.Message, errorMsg, ClientAppVersion())
         End If
 
         ' TargetSite is Nothing for an exception that was never thrown, so the method and type
@@ -213,6 +213,15 @@ Public Class AppMessageExceptionHandler : Implements IExceptionHandler
         'end asynchronous code
 
     End Sub
+
+    ''' <summary>
+    ''' The deployed version. It stands in a method of its own so that where System.Deployment
+    ''' can't be loaded (Mono) the failure is raised at the call, which On Error Resume Next skips,
+    ''' as it skips the version of a program that was not deployed.
+    ''' </summary>
+    Private Function ClientAppVersion() As String
+        Return My.Application.Deployment.CurrentVersion.ToString
+    End Function
 
     Private Sub FilterMsg(ByRef r_ShowMsg)
         Dim v_intPos As Long
