@@ -71,6 +71,23 @@ Public Class ModalAnswers
         Return Sub(Box) Box.DialogResult = Result
     End Function
 
+    ''' <summary>Types Path as the file name of an open or save file dialog and presses its button.</summary>
+    Public Shared Function PickFile(ByVal Path As String) As Action(Of Form)
+        Return Sub(Dialog)
+                   Dim Children As New List(Of Control)
+                   Dim Add As Action(Of Control) = Sub(Parent)
+                                                      For Each Child As Control In Parent.Controls
+                                                          Children.Add(Child)
+                                                          Add(Child)
+                                                      Next
+                                                  End Sub
+                   Add(Dialog)
+                   ' Mono's file name box is the one combo box that can be typed in.
+                   Children.OfType(Of ComboBox)().First(Function(Box) Box.DropDownStyle = ComboBoxStyle.DropDown).Text = Path
+                   Children.OfType(Of Button)().First(Function(Pressed) {"Open", "Save"}.Contains(Pressed.Text.Replace("&", ""))).PerformClick()
+               End Sub
+    End Function
+
     Private Sub Tick_Tick(sender As Object, e As EventArgs) Handles Tick.Tick
         For Each Window As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Window.Modal AndAlso Window.Visible AndAlso Seen.Add(Window) Then
