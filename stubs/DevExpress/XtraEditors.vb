@@ -166,6 +166,26 @@ Namespace XtraEditors
 
     Public Class SplitContainerControl
         Inherits SplitContainer
+
+        ''' <summary>True: the two panels side by side; False: one above the other.</summary>
+        Public Property Horizontal As Boolean
+            Get
+                Return Orientation = Orientation.Vertical
+            End Get
+            Set(value As Boolean)
+                Orientation = If(value, Orientation.Vertical, Orientation.Horizontal)
+            End Set
+        End Property
+
+        ''' <summary>The size of the first panel.</summary>
+        Public Property SplitterPosition As Integer
+            Get
+                Return SplitterDistance
+            End Get
+            Set(value As Integer)
+                SplitterDistance = value
+            End Set
+        End Property
     End Class
 
 #End Region
