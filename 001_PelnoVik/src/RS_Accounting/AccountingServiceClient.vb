@@ -36,6 +36,12 @@ Namespace RS_Accounting
             Return MyBase.Channel.UpdateLorvoVexManualJournalTrn(request)
         End Function
         
+        Public Sub UpdateLorvoVexManualJournalTrn(ByVal v_DT As DsProGenBo.LorvoVexManualJournalTrnDataTable)
+            Dim inValue As PelnoVik.RS_Accounting.UpdateLorvoVexManualJournalTrnRequest = New PelnoVik.RS_Accounting.UpdateLorvoVexManualJournalTrnRequest
+            inValue.v_DT = v_DT
+            Dim retVal As PelnoVik.RS_Accounting.UpdateLorvoVexManualJournalTrnResponse = CType(Me,PelnoVik.RS_Accounting.IAccountingService).UpdateLorvoVexManualJournalTrn(inValue)
+        End Sub
+        
         <System.ComponentModel.EditorBrowsableAttribute(System.ComponentModel.EditorBrowsableState.Advanced)>  _
         Function GetLorvoVexManualJournalTrnByAccDate(ByVal request As PelnoVik.RS_Accounting.GetLorvoVexManualJournalTrnByAccDateRequest) As PelnoVik.RS_Accounting.GetLorvoVexManualJournalTrnByAccDateResponse Implements PelnoVik.RS_Accounting.IAccountingService.GetLorvoVexManualJournalTrnByAccDate
             Return MyBase.Channel.GetLorvoVexManualJournalTrnByAccDate(request)

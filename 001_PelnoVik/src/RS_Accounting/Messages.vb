@@ -208,8 +208,17 @@ Namespace RS_Accounting
      System.ServiceModel.MessageContractAttribute(WrapperName:="UpdateLorvoVexManualJournalTrn", WrapperNamespace:="http://tempuri.org/", IsWrapped:=true)>  _
     Public Class UpdateLorvoVexManualJournalTrnRequest
         
+        <System.ServiceModel.MessageBodyMemberAttribute(Namespace:="http://tempuri.org/", Order:=0)>  _
+        <System.Xml.Serialization.XmlElementAttribute(IsNullable:=true)>  _
+        Public v_DT As DsProGenBo.LorvoVexManualJournalTrnDataTable
+        
         Public Sub New()
             MyBase.New
+        End Sub
+        
+        Public Sub New(ByVal v_DT As DsProGenBo.LorvoVexManualJournalTrnDataTable)
+            MyBase.New
+            Me.v_DT = v_DT
         End Sub
     End Class
     
