@@ -408,7 +408,7 @@ Namespace XtraGrid.Views.Grid
                 grid.RowCount = 0
                 grid.Columns.Clear()
                 If ShowsSelector Then
-                    grid.Columns.Add(New DataGridViewCheckBoxColumn With {.Tag = SelectorTag, .HeaderText = "", .ReadOnly = True, .Frozen = True,
+                    grid.Columns.Add(New DataGridViewCheckBoxColumn With {.Tag = SelectorTag, .HeaderText = "", .ReadOnly = True, .Frozen = True, .AutoSizeMode = DataGridViewAutoSizeColumnMode.None,
                         .Width = If(OptionsSelection.CheckBoxSelectorColumnWidth > 0, OptionsSelection.CheckBoxSelectorColumnWidth, 30), .Resizable = DataGridViewTriState.False})
                 End If
                 For Each column In ShownColumns()
