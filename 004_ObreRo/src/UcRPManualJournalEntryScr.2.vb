@@ -281,4 +281,59 @@ Partial Public Class UcRPManualJournalEntryScr
 
 #End Region
 
+#Region "Holiday"
+
+    ''' <summary>
+    ''' Loads the company's holidays for the year of the accounting date (or of the business date
+    ''' while no date is chosen): the dated public holidays of its country and state, and the
+    ''' common holidays of its country, which come as "ddMM" and fall in every year.
+    ''' </summary>
+    Private Sub GetHoliday()
+        Try
+            Dim iYear As Integer = dtBoBizDate.Year
+            If TypeOf dtpAccDate.EditValue Is Date Then iYear = dtpAccDate.DateTime.Year
+
+            arrHolidays.Clear()
+            arrHolidayNames.Clear()
+            arrComHolidays.Clear()
+            arrComHolidayNames.Clear()
+
+            Dim dtPubHoliday As PelnoVik.RS_CALSAVOCommon.dsCALSAVOCommon.aaDORDAVIOHolidayCalsavoDataTable = FendarenServices.CALSAVOCommonService.GetHoliday(sCoCountryID, sStateID, iYear)
+            For iRow As Integer = 0 To dtPubHoliday.Rows.Count - 1
+                arrHolidays.Add(dtPubHoliday(iRow).HolidayDate.Date)
+                arrHolidayNames.Add(dtPubHoliday(iRow).HolidayDesc)
+            Next
+
+            Dim dtComHoliday As PelnoVik.RS_CALSAVOCommon.dsCALSAVOCommon.aaDORDAVIOCommonHolidayCalsavoDataTable = FendarenServices.CALSAVOCommonService.GetCommonHoliday(sCoCountryID)
+            For iRow As Integer = 0 To dtComHoliday.Rows.Count - 1
+                arrComHolidays.Add(dtComHoliday(iRow).ComHolidayDate)
+                arrComHolidayNames.Add(dtComHoliday(iRow).ComHolidayDesc)
+            Next
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Draws the holidays in red on the calendar: public holidays by date, common holidays by day
+    ''' and month.
+    ''' </summary>
+    Private Sub dtp_ShowHoliday(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.CalendarDayDrawEventArgs)
+        If arrHolidays.Contains(e.Date.Date) Or arrComHolidays.Contains(e.Date.ToString("ddMM")) Then
+            e.Appearance.ForeColor = Color.Red
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The holidays are reloaded each time the calendar opens, so they follow the year of the date
+    ''' shown.
+    ''' </summary>
+    Private Sub dtp_Popup(ByVal sender As Object, ByVal e As EventArgs)
+        GetHoliday()
+    End Sub
+
+#End Region
+
 End Class

@@ -308,5 +308,224 @@ Partial Public Class UcRPManualJournalEntryScr
         End Try
     End Sub
 
+    Private Sub btnBatchUpload_Click(sender As Object, e As EventArgs) Handles btnBatchUpload.Click
+        Try
+            ' The sheet holds one ledger line a row from row 2 down to the first row without a fund
+            ' code: A fund code, B account, C asset account code, D currency, E debit, F credit, G
+            ' description. Lines of a fund that is not found are left out and the fund is listed.
+            Dim fDialog As New System.Windows.Forms.OpenFileDialog
+            fDialog.Filter = "Excel Files(*.xls;*.xlsx)|*.xls;*.xlsx"
+            If fDialog.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                xlApp = New Microsoft.Office.Interop.Excel.Application
+                Dim wb As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Open(fDialog.FileName, ReadOnly:=True)
+                Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.Sheets(1)
+                Dim strErrorFund As String = ""
+                Dim iRow As Integer = 2
+
+                dtMJTrn.Clear()
+                Do While Trim(CStr(ws.Cells(iRow, 1).Value & "")) <> ""
+                    Dim strFundCode As String = Trim(CStr(ws.Cells(iRow, 1).Value))
+                    Dim strsubGLCode As String = PelnoVik.FendarenServices.UtilityService.GetDesc("FundPrefix", "aaDORDAVIOFundCalsavo", "qFundCode", strFundCode, "")
+                    If strsubGLCode = "" Then
+                        If Not (", " & strErrorFund & ", ").Contains(", " & strFundCode & ", ") Then
+                            strErrorFund = IIf(strErrorFund = "", strFundCode, strErrorFund & ", " & strFundCode)
+                        End If
+                    Else
+                        Dim dr As DataRow = dtMJTrn.NewRow
+                        dr("FundCode") = strFundCode
+                        dr("Account") = Trim(CStr(ws.Cells(iRow, 2).Value & ""))
+                        dr("AssetAccCode") = Trim(CStr(ws.Cells(iRow, 3).Value & ""))
+                        dr("Currency") = Trim(CStr(ws.Cells(iRow, 4).Value & ""))
+                        dr("GLCode") = strsubGLCode & "-" & dr("Currency") & dr("AssetAccCode") & "-" & dr("Account")
+                        dr("Debit") = Math.Round(Val(ws.Cells(iRow, 5).Value & ""), 2, MidpointRounding.AwayFromZero)
+                        dr("Credit") = Math.Round(Val(ws.Cells(iRow, 6).Value & ""), 2, MidpointRounding.AwayFromZero)
+                        dr("Description") = CStr(ws.Cells(iRow, 7).Value & "")
+                        dr("GL") = dr("Account")
+                        dtMJTrn.Rows.Add(dr)
+                    End If
+                    iRow += 1
+                Loop
+
+                wb.Close(False)
+                xlApp.Quit()
+                xlApp = Nothing
+
+                ' The journal takes the fund of its first line, as a single entry does.
+                If dtMJTrn.Rows.Count > 0 Then
+                    CmbFundCode.SetMyValue(dtMJTrn.Rows(0)("FundCode"))
+                End If
+                lblErrorFundList.Text = MYLanguage.Str_FundList & ": " & strErrorFund
+                lblErrorFundList.Visible = (strErrorFund <> "")
+
+                ' Batch upload keeps the manual input groups closed and turns off single entry.
+                btnSingleEntry.Enabled = False
+                CType(gcLedger.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView).BestFitColumns()
+                CalculateChecking()
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
+        Try
+            ' The saved journal stays in the ledger grid until the screen is reset, so the grid is
+            ' what is printed.
+            GridView.ShowPrintPreview()
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+    Private Sub btnSavePrint_Click(sender As Object, e As EventArgs) Handles btnSavePrint.Click
+        Try
+            If dtMJTrn.Rows.Count > 0 Then
+                If Math.Round(calOutOfBalance.Value, 2, MidpointRounding.AwayFromZero) > 0 Then
+                    XtraMessageBox.Show(MYLanguage.Str_LedgerNotBalance, MYLanguage.Str_LedgerNotBalTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Else
+                    SaveMJTrn(True)
+                End If
+            Else
+                XtraMessageBox.Show(MYLanguage.Str_NoLedgerEntry, MYLanguage.Str_NoRecord, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
+#Region "Methods"
+
+    ''' <summary>
+    ''' Starts a new journal: no ledger lines, the business date as accounting date, and the fund,
+    ''' ledger and optional groups closed until an entry mode is chosen.
+    ''' </summary>
+    Private Sub Init()
+        If dtMJTrn.Columns.Count = 0 Then
+            QuickDTColumn(dtMJTrn, "FundCode|GLCode|Account|AssetAccCode|Debit,Double,0|Credit,Double,0|Description|GL|Currency")
+            gcLedger.DataSource = dtMJTrn
+        End If
+        dtMJTrn.Clear()
+        sJournalID = ""
+
+        ResetLedgerAndLockFundDetail()
+        CmbFundCode.Enabled = True
+        dtpAccDate.Enabled = True
+        CmbFundCode.EditValue = Nothing
+        CmbCurrency.EditValue = Nothing
+        dtpAccDate.DateTime = dtBoBizDate
+        txtReferenceID.Text = ""
+        chkPymtJournal.Checked = False
+
+        grpFund.Enabled = False
+        grpLedger.Enabled = False
+        grpOptional.Enabled = False
+        gcLedger.Enabled = True
+        btnSingleEntry.Enabled = True
+        btnBatchUpload.Enabled = True
+        btnMJournalSave.Enabled = True
+        btnSavePrint.Enabled = True
+        btnPrint.Enabled = False
+        lblErrorFundList.Visible = False
+
+        CalculateChecking()
+    End Sub
+
+    ''' <summary>
+    ''' Totals the debit and credit of all ledger lines. The out-of-balance figure is their
+    ''' difference whichever side is larger, so any difference above 0.005 stops a save.
+    ''' </summary>
+    Private Sub CalculateChecking()
+        Dim dblTotalDebit As Double = 0
+        Dim dblTotalCredit As Double = 0
+        For Each dr As DataRow In dtMJTrn.Rows
+            dblTotalDebit += CDbl(dr("Debit"))
+            dblTotalCredit += CDbl(dr("Credit"))
+        Next
+        calTotalDebit.EditValue = Math.Round(dblTotalDebit, 2, MidpointRounding.AwayFromZero)
+        calTotalCredit.EditValue = Math.Round(dblTotalCredit, 2, MidpointRounding.AwayFromZero)
+        calOutOfBalance.EditValue = Math.Round(Math.Abs(dblTotalDebit - dblTotalCredit), 2, MidpointRounding.AwayFromZero)
+    End Sub
+
+    ''' <summary>
+    ''' Clears the ledger editors for the next line. The fund and accounting date are locked, since
+    ''' every line of the journal shares them; the currency stays open for lines in other currencies.
+    ''' </summary>
+    Private Sub ResetLedgerAndLockFundDetail()
+        sGLCode = ""
+        CmbAccountCode.EditValue = Nothing
+        cmbAssetAccCode.EditValue = Nothing
+        cmbAssetAccCode.Enabled = True
+        CmbLedgerType.SelectedIndex = -1
+        calAmount.EditValue = 0
+        mmDescription.Text = ""
+
+        CmbFundCode.Enabled = False
+        dtpAccDate.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' Sends the ledger lines as one manual journal, pending approval, under the journal ID keyed in
+    ''' or else a new run number; each line's key is the journal ID and its line number. A debit goes
+    ''' as a positive amount and a credit as a negative one; the approval time stays the key-in time
+    ''' until the journal is approved.
+    ''' The saved journal stays on screen, locked, until the screen is reset; v_bPrint prints it.
+    ''' </summary>
+    Private Sub SaveMJTrn(ByVal v_bPrint As Boolean)
+        Dim dtJournal As New PelnoVik.RS_Accounting.DsProGenBo.LorvoVexManualJournalTrnDataTable
+        Dim strJournalID As String = Trim(txtReferenceID.Text)
+        If strJournalID = "" Then
+            strJournalID = PelnoVik.FendarenServices.UtilityService.GetFendarenRunNo("MJ")
+        End If
+        Dim dtKeyIn As Date = PelnoVik.FendarenServices.UtilityService.g_dtSysNow
+
+        For i As Integer = 0 To dtMJTrn.Rows.Count - 1
+            Dim drJournal As DataRow = dtJournal.NewRow
+            drJournal("GLKey") = Strings.Left(strJournalID, 19 - Len("-" & (i + 1).ToString)) & "-" & (i + 1).ToString
+            drJournal("JournalID") = strJournalID
+            drJournal("GLCode") = dtMJTrn.Rows(i)("GLCode")
+            drJournal("qFundCode") = dtMJTrn.Rows(i)("FundCode")
+            drJournal("qCurrencyCode") = dtMJTrn.Rows(i)("Currency")
+            drJournal("AccDate") = dtpAccDate.DateTime.Date
+            drJournal("Description") = dtMJTrn.Rows(i)("Description")
+            drJournal("Amount") = CDec(dtMJTrn.Rows(i)("Debit")) - CDec(dtMJTrn.Rows(i)("Credit"))
+            drJournal("TrialBalanceRef") = ""
+            drJournal("UnitPricingFlag") = 0
+            drJournal("ApprovalStatus") = "P"
+            drJournal("AppDtTime") = dtKeyIn
+            drJournal("AppOrRejBy") = ""
+            drJournal("AutoPostFlag") = 0
+            drJournal("BCC") = ""
+            drJournal("KeyInDate") = dtKeyIn
+            drJournal("KeyInBy") = SecurityManager.CurrentUser.U_ID
+            dtJournal.Rows.Add(drJournal)
+        Next
+        PelnoVik.FendarenServices.AccountingService.UpdateLorvoVexManualJournalTrn(dtJournal)
+
+        sJournalID = strJournalID
+        txtReferenceID.Text = sJournalID
+        grpFund.Enabled = False
+        grpLedger.Enabled = False
+        grpOptional.Enabled = False
+        gcLedger.Enabled = False
+        btnSingleEntry.Enabled = False
+        btnBatchUpload.Enabled = False
+        btnMJournalSave.Enabled = False
+        btnSavePrint.Enabled = False
+        btnPrint.Enabled = True
+        XtraMessageBox.Show(MYLanguage.Str_SuccessfullySaved & vbNewLine & MYLanguage.Lbl_JournalID & " " & sJournalID, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Information)
+
+        If v_bPrint Then
+            btnPrint_Click(btnPrint, EventArgs.Empty)
+        End If
+    End Sub
+
+#End Region
+
 
 End Class
