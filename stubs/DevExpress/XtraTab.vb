@@ -91,6 +91,7 @@ Namespace XtraTab
 
         Private previous As XtraTabPage
         Private updating As Boolean
+        Private initializing As Boolean
 
         Public Sub New()
             TabPages = New XtraTabPageCollection With {.Owner = Me}
@@ -149,16 +150,20 @@ Namespace XtraTab
 
         Private Sub RaiseIfChanged()
             Dim page = SelectedTabPage
-            If page Is previous Then Return
+            If page Is previous OrElse initializing Then Return
             previous = page
             RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(page))
         End Sub
 
+        ''' <summary>Between BeginInit and EndInit (the designer's set-up) no SelectedPageChanged is raised.</summary>
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            initializing = True
             SuspendLayout()
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            initializing = False
+            previous = SelectedTabPage
             ResumeLayout()
         End Sub
     End Class
