@@ -481,8 +481,8 @@ Public Class FormCYDATRAWithdrawalProcess
             If MessageBox.Show("Are you sure to upload final result?", "Are you sure to continue?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
                 ShowWaitForm(True)
                 ' The grid's current table is sent, including any hand-edited charges, together
-                ' with the treasury and client rates. The counter rate is not sent.
-                Call FendarenServices.CapitalService.UploadCYDATRAWithdrawalFinal(dtCapital, ceBankRate.EditValue, ceClientRate.EditValue)
+                ' with the counter, treasury and client rates.
+                Call FendarenServices.CapitalService.UploadCYDATRAWithdrawalFinal(dtCapital, ceCounterRate.EditValue, ceBankRate.EditValue, ceClientRate.EditValue, "", "")
                 ShowWaitForm(False)
                 MessageBox.Show("Done!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' The form closes after a successful upload. An exception leaves it open.
