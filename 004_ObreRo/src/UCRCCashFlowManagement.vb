@@ -277,11 +277,11 @@ Public Class UCRCCashFlowManagement
     End Sub
 
 
-    Private Sub grdCashFlowTrn_InvalidRowException(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs)
+    Private Sub grdCashFlowTrn_InvalidRowException(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs) Handles grdCashFlowTrn.InvalidRowException
         e.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.NoAction
     End Sub
 
-    Private Sub grdCashFlowTrn_ValidatingEditor(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs)
+    Private Sub grdCashFlowTrn_ValidatingEditor(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles grdCashFlowTrn.ValidatingEditor
         Dim view As Views.Grid.GridView = CType(sender, Views.Grid.GridView)
         Try
             view.ClearColumnErrors()
