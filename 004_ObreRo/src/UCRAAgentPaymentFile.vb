@@ -194,7 +194,7 @@ Public Class UCRAAgentPaymentFile
                         newRow1(dtPayment.Columns.Item("qTrnCode")) = dt(i).qTranID
                         newRow1(dtPayment.Columns.Item("VoucherNo")) = dt(i).VoucherNo
 
-                        Dim dtBno As PelnoVik.rs_sdfaccounting.dsCALSAVOAccounting.aaDORDAVIOBankAccountCalsavoSqlDataTable = PelnoVik.FendarenServices.CALSAVOAccoutingService.GetDataByBankAcc(dtAgent(0).BankAccount1)
+                        Dim dtBno As PelnoVik.RS_CALSAVOAccounting.dsCALSAVOAccounting.aaDORDAVIOBankAccountCalsavoSqlDataTable = PelnoVik.FendarenServices.CALSAVOAccoutingService.GetDataByBankAcc(dtAgent(0).BankAccount1)
                         If dtBno.Rows.Count > 0 Then
                             newRow1(dtPayment.Columns.Item("qCPCode")) = dtBno(0).qCPCode
                             newRow1(dtPayment.Columns.Item("BeneficiaryName")) = dtBno(0).BankAccName
@@ -535,10 +535,6 @@ Public Class UCRAAgentPaymentFile
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
-    End Sub
-
-    Private Sub cmbBatchID_ProcessNewValue(sender As Object, e As ProcessNewValueEventArgs) Handles cmbBatchID.ProcessNewValue
-
     End Sub
 
 #End Region
