@@ -1,0 +1,51 @@
+Imports ObreRo
+Imports PelnoVik
+Imports Xunit
+
+''' <summary>
+''' The fund view of one product: picking a fund group lists its holdings with their share of the
+''' group's NAV and their gain, the market value total, and the sectors and asset classes it holds.
+''' </summary>
+Public Class UcRPFundViewTests
+
+    <Fact>
+    Public Sub PickingAFundGroupShowsTheEquityHoldingsWithTheirTotals()
+        Using Server As New TestServer
+            Server.WritePermission("UcRPFundView", "Set_ProductType", "EQT")
+            Server.WriteData("UtilityService", "GetCompanySetting", "False")
+            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-29")
+            Server.WriteData("MelbeVelService", "GetTotalNAVByFundGrpDate", "10000")
+            Server.WriteRows("MelbeVelService", "GetMstFundView", New RS_MelbeVel.DsProEqtFo.pLorvoVexPositionMstHstSelectByFundViewDataTable,
+                "qStockCode=S1;StockName=Stock One;qAssetClass=EQ;MarketValueFC=6000;CostFC=5000;UnGnL=1000;qKLSESector=1;qIntSector=10;Weight=0;FreezeUnit=0;TTrade=0",
+                "qStockCode=S2;StockName=Stock Two;qAssetClass=EQ;MarketValueFC=2000;CostFC=2500;UnGnL=-500;qKLSESector=2;qIntSector=10;Weight=0;FreezeUnit=0;TTrade=0")
+            Server.WriteRows("CALSAVOCommonService", "GetSectorKLSE", New RS_CALSAVOCommon.dsCALSAVOCommon.aaDORDAVIOSectorKLSECalsavoDataTable,
+                "qKLSESector=1;SectorName=Finance", "qKLSESector=2;SectorName=Plantation", "qKLSESector=3;SectorName=Technology")
+            Server.WriteRows("CALSAVOCommonService", "GetInternalSector", New RS_CALSAVOCommon.dsCALSAVOCommon.aaDORDAVIOSectorInternalCalsavoDataTable,
+                "qIntSector=10;SectorName=Domestic", "qIntSector=11;SectorName=Foreign")
+            Server.Start()
+            Dim Screen As UcRPFundView = Server.OpenScreen("UcRPFundView")
+
+            Screen.CmbFundGrpCode.SetMyValue("G1")
+
+            Dim Sent As String = Server.Request("GetMstFundView")
+            Assert.Contains("v_strFundCode = G1", Sent)
+            Assert.Contains("v_sProductType = EQT", Sent)
+            Assert.Contains("v_sIndexBenchmark = FBMSHA", Sent)
+            Assert.Equal("Market Value : EQT", Screen.LblTotalMVLabel.Text)
+            Assert.Equal("10,000.00", Screen.LblPortFolioValue.Text)
+            Assert.Equal("8,000.00", Screen.LblMV.Text)
+            Assert.Equal(2, Screen.GridViewStock.RowCount)
+            Assert.Equal(60.0, Screen.GridViewStock.GetRowCellValue(0, "MVP"))
+            Assert.Equal(20.0, Screen.GridViewStock.GetRowCellValue(0, "UnGnLP"))
+            Assert.Equal(-20.0, Screen.GridViewStock.GetRowCellValue(1, "UnGnLP"))
+            Assert.Equal(2, Screen.GridViewKLSESector.RowCount)
+            Assert.Equal(6000.0, Screen.GridViewKLSESector.GetRowCellValue(0, "Holding"))
+            Assert.Equal(1, Screen.GridViewIntSector.RowCount)
+            Assert.Equal(80.0, Screen.GridViewIntSector.GetRowCellValue(0, "FundP"))
+            Assert.Equal(1, Screen.GridViewAssetClass.RowCount)
+            Assert.Equal("EQ", Screen.GridViewAssetClass.GetRowCellValue(0, "AssetClass"))
+            Assert.Equal(8000.0, Screen.GridViewAssetClass.GetRowCellValue(0, "Holding"))
+        End Using
+    End Sub
+
+End Class
