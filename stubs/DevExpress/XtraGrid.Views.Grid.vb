@@ -1002,7 +1002,7 @@ Namespace XtraGrid.Views.Grid
             Me.Appearance = appearance
         End Sub
 
-        Friend ReadOnly Property RowHandle As Integer
+        Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Column As GridColumn
         Public ReadOnly Property CellValue As Object
         Public ReadOnly Property Appearance As AppearanceObject
