@@ -496,4 +496,133 @@ Partial Public Class UCRPPlacementBatchUpload
         Excel.Columns.AutoFit()
     End Sub
 
+    Private Sub ShowWaitForm(ByVal bCaption As Boolean)
+        Try
+            If bCaption Then
+                ' Any open wait form is closed first, so at most one is shown.
+                DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+                DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(FormProcessing), True, True)
+            Else
+                DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Back office (cases 1 and 2) ticks placements for auto settle. Front office (cases 3 and 4)
+    ''' shows each placement's veto, limits and total, and its fund's cash left, instead.
+    ''' </summary>
+    Private Sub ShowGridViewColumn()
+        Dim bFrontOffice As Boolean = (CasePlacement = 3 Or CasePlacement = 4)
+
+        gcSelection.Visible = Not bFrontOffice
+        If Not bFrontOffice Then gcSelection.VisibleIndex = 0
+        For Each gcFO As DevExpress.XtraGrid.Columns.GridColumn In {gcVeto, gcLimitTenor, gcLimitRuleMax, gcTotal, gcCashLeft}
+            gcFO.Visible = bFrontOffice
+        Next
+        If bFrontOffice Then
+            gcLimitTenor.VisibleIndex = gcTenor.VisibleIndex + 1
+            gcLimitRuleMax.VisibleIndex = gcAmount.VisibleIndex + 1
+            gcTotal.VisibleIndex = gcAdjustment.VisibleIndex + 1
+            gcCashLeft.VisibleIndex = gcTotal.VisibleIndex + 1
+        End If
+    End Sub
+
+    Private Sub gvPlacement_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles gvPlacement.CellValueChanged
+        Try
+            Dim dtItem As DataTable = CType(gcPlacement.DataSource, DataTable)
+            Dim drEdit As DataRow = gvPlacement.GetDataRow(e.RowHandle)
+            If drEdit Is Nothing Then Exit Sub
+
+            Select Case e.Column.FieldName
+                Case "adjustment"
+                    ' The total is the amount plus the adjustment. What the total moves by comes off
+                    ' the cash left of every placement of the same fund and currency.
+                    If IsDBNull(drEdit("adjustment")) Then drEdit("adjustment") = 0
+                    Dim dChange As Double = drEdit("amount") + drEdit("adjustment") - drEdit("total")
+                    drEdit("total") = drEdit("amount") + drEdit("adjustment")
+                    If Not IsDBNull(drEdit("cashleft")) Then
+                        For Each dr As DataRow In dtItem.Rows
+                            If dr("fund") = drEdit("fund") And dr("currency") = drEdit("currency") Then
+                                dr("cashleft") = dr("cashleft") - dChange
+                            End If
+                        Next
+                    End If
+                    gvPlacement.RefreshData()
+                Case "selection"
+                    ' An omnibus group settles as one: its other placements take the same tick.
+                    If CasePlacement = 1 Or CasePlacement = 3 Then
+                        For Each dr As DataRow In dtItem.Rows
+                            If dr("group") = drEdit("group") Then dr("selection") = drEdit("selection")
+                        Next
+                        gvPlacement.RefreshData()
+                    End If
+            End Select
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    Private Sub gvPlacement_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles gvPlacement.CustomDrawCell
+        Try
+            ' Negative amounts are drawn in red.
+            Select Case e.Column.FieldName
+                Case "adjustment", "total", "cashleft"
+                    If Not IsDBNull(e.CellValue) AndAlso e.CellValue IsNot Nothing AndAlso CDbl(e.CellValue) < 0 Then
+                        e.Appearance.ForeColor = Color.Red
+                    End If
+            End Select
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Marks what the upload stops on or asks about: a failed veto, a fund amount above the
+    ''' limit's threshold or rule maximum, a tenor above the tenor limit, and a fund left short of
+    ''' cash. A limit of 0 is no limit, as in the upload.
+    ''' </summary>
+    Private Sub gvPlacement_RowCellStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles gvPlacement.RowCellStyle
+        Try
+            Dim drStyle As DataRow = gvPlacement.GetDataRow(e.RowHandle)
+            If drStyle Is Nothing Then Exit Sub
+
+            Select Case e.Column.FieldName
+                Case "Veto"
+                    If drStyle("Veto").ToString.Contains("False") Then e.Appearance.BackColor = Color.Red
+                Case "amount"
+                    If Not IsDBNull(drStyle("LimitRuleMax")) AndAlso drStyle("LimitRuleMax") <> 0 AndAlso drStyle("fundamount") > drStyle("LimitRuleMax") Then
+                        e.Appearance.BackColor = Color.Orange
+                    ElseIf Not IsDBNull(drStyle("LimitThreshold")) AndAlso drStyle("LimitThreshold") <> 0 AndAlso drStyle("fundamount") > drStyle("LimitThreshold") Then
+                        e.Appearance.BackColor = Color.Yellow
+                    End If
+                Case "tenor"
+                    If Not IsDBNull(drStyle("LimitTenor")) AndAlso drStyle("LimitTenor") <> 0 AndAlso drStyle("tenor") > drStyle("LimitTenor") Then
+                        e.Appearance.BackColor = Color.Orange
+                    End If
+                Case "cashleft"
+                    If Not IsDBNull(drStyle("cashleft")) AndAlso drStyle("cashleft") < 0 Then e.Appearance.BackColor = Color.Red
+            End Select
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    Private Sub gvPlacement_ShowingEditor(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles gvPlacement.ShowingEditor
+        Try
+            ' A group row holds no placement. Auto settle can be ticked only on a placement that is
+            ' due by its cycle's business date: the ones the upload counts as pending.
+            If gvPlacement.IsGroupRow(gvPlacement.FocusedRowHandle) Then
+                e.Cancel = True
+            ElseIf gvPlacement.FocusedColumn Is gcSelection Then
+                Dim drFocused As DataRow = gvPlacement.GetDataRow(gvPlacement.FocusedRowHandle)
+                If drFocused("maturedate") > IIf(drFocused("cycle") = 0, sysBizDatecyc1, sysBizDatecyc2) Then e.Cancel = True
+            End If
+        Catch ex As Exception
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
 End Class
