@@ -27,7 +27,6 @@ Partial Public Class FormFundPrincipal
                     ' so becomes Modified, while the Else branch adds a new row as Added.
                     DTSaveCorporate = FendarenServices.CALSAVOTranService.GetAmlaPrincipalByFundCode(CmbFundCode.EditValue.ToString())
                     If DTSaveCorporate.Rows.Count > 0 Then
-                        DTSaveCorporate(0).qFundCode = CmbFundCode.EditValue.ToString()
                         DTSaveCorporate(0).Principal = TxtCorporatePrincipal.EditValue.ToString
                         DTSaveCorporate(0).PrincipalType = CmbClientType.EditValue.ToString
                         ' A corporate principal has no personal details, so these columns get
@@ -136,7 +135,6 @@ Partial Public Class FormFundPrincipal
                         ' schema. The table gets it only through Rows.Add further down, before
                         ' UpdateAmlaPrincipal is called.
                         Dim tempPrincipal As aaDORDAVIOAmlaPrincipalCalsavoRow = DTSaveCorporate.NewaaDORDAVIOAmlaPrincipalCalsavoRow
-                        tempPrincipal.qFundCode = CmbFundCode.EditValue.ToString()
                         tempPrincipal.Principal = TxtCorporatePrincipal.EditValue.ToString
                         tempPrincipal.PrincipalType = CmbClientType.EditValue.ToString
                         tempPrincipal.Salutation = "N/A"

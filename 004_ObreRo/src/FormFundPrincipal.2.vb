@@ -139,4 +139,178 @@ Partial Public Class FormFundPrincipal
         AddHandler CmbBirthCountry.ProcessNewValue, AddressOf comboControl_ProcessNewValue
         AddHandler CmbBirthTown.ProcessNewValue, AddressOf comboControl_ProcessNewValue
     End Sub
+
+    ''' <summary>
+    ''' The designer leaves each label and group showing its own name: these are their captions.
+    ''' </summary>
+    Private Sub ApplyUIText()
+        Me.Text = "Fund AMLA Principal"
+
+        GroupControlCriteria.Text = "AMLA Criteria"
+        LblFundCode.Text = "Fund Code"
+        LblClientType.Text = "Client Type"
+
+        GroupControlIndividual.Text = "Principal Applicant"
+        LblPrincipal.Text = "Principal Code"
+        LblSalutation.Text = "Salutation"
+        LblSurname.Text = "Surname"
+        LblFirstname.Text = "First Name"
+        LblOthername.Text = "Other Name"
+        LblGender.Text = "Gender"
+        LblMaritalStatus.Text = "Marital Status"
+        LblOtherMaritalStatus.Text = "Other Marital Status"
+        LblDOB.Text = "Date of Birth"
+        LblICPassport.Text = "IC / Passport No."
+        LblRace.Text = "Race"
+        LblOtherRace.Text = "Other Race"
+        LblNationality.Text = "Nationality"
+        LblOtherNationality.Text = "Other Nationality"
+        LblBirthCountry.Text = "Country of Birth"
+        LblBirthTown.Text = "Town of Birth"
+        LblReligion.Text = "Religion"
+        LblOccupation.Text = "Occupation"
+        LblOtherOccupation.Text = "Other Occupation"
+        LblSourceOfIncome.Text = "Source of Income"
+        LblOtherSourceOfIncome.Text = "Other Source of Income"
+        LblAnnualIncome.Text = "Annual Income"
+        LblTel.Text = "Telephone"
+        LblMobile.Text = "Mobile"
+        LblEmail.Text = "Email"
+        LblIncomeTaxNumber.Text = "Income Tax No."
+        LblRisk.Text = "Risk"
+        LblEstimatedNetWorth.Text = "Estimated Net Worth"
+        LblKwspCode.Text = "KWSP Code"
+
+        GroupControlIndividualRelation.Text = "Related Person"
+        LblRelatedName.Text = "Name"
+        LblRelatedRelationship.Text = "Relationship"
+
+        GroupControlMailingAdd.Text = "Mailing Address"
+        LblMailingAddress.Text = "Address"
+        LblMailingPostcode.Text = "Postcode"
+        LblMailingCity.Text = "City"
+        LblMailingState.Text = "State"
+        LblMailingCountry.Text = "Country"
+        GroupControlAdd.Text = "Residential Address"
+        LblAddress.Text = "Address"
+        LblPostcode.Text = "Postcode"
+        LblCity.Text = "City"
+        LblState.Text = "State"
+        LblCountry.Text = "Country"
+
+        GroupControlEmployer.Text = "Employer"
+        LblEmployerName.Text = "Employer Name"
+        LblEmployerNatureOfBusiness.Text = "Nature of Business"
+        LblEmployerBusinessDetails.Text = "Business Details"
+        LblOtherBusinessDetails.Text = "Other Business Details"
+        LblEmployerAddress.Text = "Address"
+        LblEmployerPostcode.Text = "Postcode"
+        LblEmployerCity.Text = "City"
+        LblEmployerState.Text = "State"
+        LblEmployerCountry.Text = "Country"
+        LblEmployerDesignation.Text = "Designation"
+        LblEmployerYearEmployed.Text = "Years Employed"
+        LblEmployerContact.Text = "Contact No."
+        LblEmployerFax.Text = "Fax"
+
+        GroupControlTaxIndividual.Text = "Tax Residency"
+        LblTaxDeclareIndividual.Text = "Tax Declaration"
+
+        GroupControlJointApplicant.Text = "Joint Applicant"
+        LblJointApplicantPrincipal.Text = "Principal Code"
+        LblJointApplicantSalutation.Text = "Salutation"
+        LblJointApplicantSurname.Text = "Surname"
+        LblJointApplicantFirstname.Text = "First Name"
+        LblJointApplicantOthername.Text = "Other Name"
+        LblJointApplicantICPassport.Text = "IC / Passport No."
+        LblJointApplicantDOB.Text = "Date of Birth"
+        LblJointApplicantGender.Text = "Gender"
+        LblJointApplicantRelation.Text = "Relationship"
+        LblJointApplicantOccupation.Text = "Occupation"
+        LblJointApplicantContact.Text = "Contact No."
+        LblJointApplicantEmail.Text = "Email"
+        LblJointApplicantAnnualIncome.Text = "Annual Income"
+        LblJointApplicantSourceOfIncome.Text = "Source of Income"
+        LblOtherJASourceOfIncome.Text = "Other Source of Income"
+        GroupControlJointApplicantMailingAdd.Text = "Mailing Address"
+        LblJointApplicantMailAddress.Text = "Address"
+        LblJointApplicantMailPostcode.Text = "Postcode"
+        LblJointApplicantMailCity.Text = "City"
+        LblJointApplicantMailState.Text = "State"
+        LblJointApplicantMailCountry.Text = "Country"
+        GroupControlJointApplicantAdd.Text = "Residential Address"
+        LblJointApplicantAddress.Text = "Address"
+        LblJointApplicantPostcode.Text = "Postcode"
+        LblJointApplicantCity.Text = "City"
+        LblJointApplicantState.Text = "State"
+        LblJointApplicantCountry.Text = "Country"
+        GroupControlJointApplicantTax.Text = "Joint Applicant Tax Residency"
+        LblTaxDeclareJointApplicant.Text = "Tax Declaration"
+        GroupControlAuthorizedSign.Text = "Authorised Signatory"
+
+        GroupControlCorporate.Text = "Corporate"
+        LblCorporatePrincipal.Text = "Principal Code"
+        LblCorporateName.Text = "Company Name"
+        LblCompanyRegNo.Text = "Company Reg. No."
+        LblNatureOfBusiness.Text = "Nature of Business"
+        LblInceptionDate.Text = "Date of Incorporation"
+        LblStatus.Text = "Status"
+        LblOtherStatus.Text = "Other Status"
+        LblCompSourceOfIncome.Text = "Source of Funds"
+        LblCorporateOthers.Text = "Other Source of Funds"
+        LblEntityType.Text = "Entity Type"
+        LblDepartment.Text = "Department"
+        LblContactPerson1.Text = "Contact Person 1"
+        LblContactPerson2.Text = "Contact Person 2"
+        LblDesignationDepartment2.Text = LblDesignationDepartment1.Text
+        LblCorporateTelephone.Text = "Telephone"
+        LblCorporateEmail.Text = "Email"
+        GroupControlCorporateMailingAdd.Text = "Mailing Address"
+        LblCorporateMailAddress.Text = "Address"
+        LblCorporateMailPostcode.Text = "Postcode"
+        LblCorporateMailCity.Text = "City"
+        LblCorporateMailState.Text = "State"
+        LblCorporateMailCountry.Text = "Country"
+        GroupControlCorporateAdd.Text = "Business Address"
+        LblCorporateAddress.Text = "Address"
+        LblCorporatePostcode.Text = "Postcode"
+        LblCorporateCity.Text = "City"
+        LblCorporateState.Text = "State"
+        LblCorporateCountry.Text = "Country"
+        GroupControlCorporateTax.Text = "Tax Residency"
+        LblTaxDeclareCorporate.Text = "Tax Declaration"
+
+        GCInvestmentDetails.Text = "Investment Details"
+        GCInvestmentAssetClient.Text = "Asset Classes"
+    End Sub
+
+    ''' <summary>
+    ''' The ellipsis button of a lookup loads its list from the service; the drop-down button
+    ''' shows the list loaded last.
+    ''' </summary>
+    Private Sub comboControl_ButtonPressed(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+        Try
+            If e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
+                LoadCMBCtrl(sender)
+                sender.ShowPopup()
+            End If
+        Catch ex As Exception
+            If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Text typed into a lookup that is in none of its rows is the key of a new search.
+    ''' </summary>
+    Private Sub comboControl_ProcessNewValue(sender As Object, e As DevExpress.XtraEditors.Controls.ProcessNewValueEventArgs)
+        Try
+            If sender.Text <> Nothing Then
+                LoadCMBCtrl(sender, sender.Text)
+                sender.ShowPopup()
+            End If
+        Catch ex As Exception
+            If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
+        End Try
+    End Sub
+
 End Class

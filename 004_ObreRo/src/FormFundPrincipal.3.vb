@@ -367,5 +367,46 @@ Partial Public Class FormFundPrincipal
 
 #End Region
 
+    ''' <summary>
+    ''' Puts the wizard in its starting state: the boxes that only another answer opens (an
+    ''' "Others" choice, a related person, a joint applicant, tax residency elsewhere) are closed.
+    ''' With a fund code set, the fund is fixed, and a fund that already has its AMLA principal
+    ''' gets it loaded, as an individual or as a corporate with its control persons.
+    ''' </summary>
+    Private Sub Initialize()
+        ' The related-person choice's items carry no value, so only its index changes.
+        AddHandler RadioGroup1.SelectedIndexChanged, AddressOf RadioGroup1_EditValueChanged
+        AddHandler CmbEmployerBusinessDetails.EditValueChanged, AddressOf cmbBusinessDetails_EditValueChanged
+        AddHandler CmbRelatedRelationship.EditValueChanged, AddressOf cmbRelatedRelationship_EditValueChanged
+
+        For Each Ctrl As Control In New Control() {TxtOtherMaritalStatus, TxtOtherRace, CmbOtherNationality, TxtOtherSourceOfIncome, TxtOtherOccupation, TxtOtherBusinessDetails, TxtOtherRelation, TxtOtherJASourceOfIncome, TxtOtherStatus, TxtCorporateOthers, TxtOthersInvestment}
+            Ctrl.Enabled = False
+            Ctrl.BackColor = Color.LightGray
+        Next
+        TxtRelatedName.Enabled = False
+        CmbRelatedRelationship.Enabled = False
+        GroupControlJointApplicant.Enabled = False
+        GroupControlJointApplicantTax.Enabled = False
+        GridControl1.Enabled = False
+        GridControl2.Enabled = False
+        GridControl3.Enabled = False
+
+        If m_Code <> "" Then
+            CmbFundCode.SetMyValue(m_Code)
+            CmbFundCode.Enabled = False
+            DTAmla = FendarenServices.CALSAVOTranService.GetAmlaPrincipalByFundCode(m_Code)
+            If DTAmla.Rows.Count > 0 Then
+                CmbClientType.EditValue = DTAmla(0).PrincipalType.ToString
+                CmbClientType.Enabled = False
+                Select Case CmbClientType.SelectedIndex
+                    Case 0
+                        LoadIndividual()
+                    Case 1
+                        LoadCorporate()
+                        LoadControlPerson()
+                End Select
+            End If
+        End If
+    End Sub
 
 End Class

@@ -226,7 +226,7 @@ Partial Public Class FormFundPrincipal
                             ' processed last.
                             RadioGrpMode.SelectedIndex = cmbIndex
 
-                            DTIndividualTax = FendarenServices.CALSAVOTranService.GetAmlaTaxPayerByFundAndPrincipal(m_Code, DTIndividual(i).Principal.ToString)
+                            DTIndividualTax = FendarenServices.CALSAVOTranService.GetAmlaTaxPayerByPrincipal(DTIndividual(i).Principal.ToString)
 
                             ' When the principal code is blank, a placeholder tax row is added so
                             ' the user has a row to fill in. That row's Principal comes from
@@ -295,7 +295,7 @@ Partial Public Class FormFundPrincipal
                             ' joint applicant's row has the final say.
                             RadioGrpMode.SelectedIndex = cmbIndex
 
-                            DTJointTax = FendarenServices.CALSAVOTranService.GetAmlaTaxPayerByFundAndPrincipal(m_Code, DTIndividual(i).Principal.ToString)
+                            DTJointTax = FendarenServices.CALSAVOTranService.GetAmlaTaxPayerByPrincipal(DTIndividual(i).Principal.ToString)
                             If DTIndividual(i).Principal.ToString <> "" Then
                                 GridControl3.DataSource = DTJointTax
                                 GridView3.BestFitColumns()
@@ -417,7 +417,7 @@ Partial Public Class FormFundPrincipal
     End Sub
 
     ''' <summary>
-    ''' Appends one blank tax-residency row for the current fund and principal. The grid must
+    ''' Appends one blank tax-residency row for the current principal. The grid must
     ''' already be bound to the principal's tax table, because the row is built from whatever
     ''' DataSource currently holds.
     ''' </summary>
@@ -430,9 +430,8 @@ Partial Public Class FormFundPrincipal
             Dim dRow As DataRow
             dRow = DTIndividualTax.NewRow
 
-            ' CmbFundCode and TxtPrincipal must hold values. If either is Nothing, ToString throws
-            ' and the policy handler decides what happens.
-            dRow("qFundCode") = CmbFundCode.EditValue.ToString
+            ' TxtPrincipal must hold a value. If it is Nothing, ToString throws and the policy
+            ' handler decides what happens.
             dRow("Principal") = TxtPrincipal.EditValue.ToString
             ' New rows default to "N/A" and empty strings rather than DBNull, so later string
             ' comparisons and ToString calls on these columns do not meet nulls.

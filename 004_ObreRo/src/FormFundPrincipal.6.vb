@@ -69,8 +69,7 @@ Partial Public Class FormFundPrincipal
 
 
     ''' <summary>
-    ''' Appends a blank tax-residency row for the joint applicant, prefilled with the current fund.
-    ''' CmbFundCode must have a value, or ToString fails and the policy handles the exception.
+    ''' Appends a blank tax-residency row for the joint applicant.
     ''' </summary>
     Private Sub LoadDataToGridJoint()
         Try
@@ -80,7 +79,6 @@ Partial Public Class FormFundPrincipal
             ' succeed.
             DTJointTax = GridControl3.DataSource
             Dim NewRow As DataRow = DTJointTax.NewRow
-            NewRow("qFundCode") = CmbFundCode.EditValue.ToString
             ' An empty text box stores "" instead of calling ToString on an EditValue that may be
             ' Nothing.
             If TxtJointApplicantPrincipal.Text = "" Then
@@ -177,9 +175,8 @@ Partial Public Class FormFundPrincipal
         Try
             Dim ControlPersonDT As PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOAmlaControlPersonCalsavoDataTable = New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOAmlaControlPersonCalsavoDataTable
 
-            ' Reloads every control person for the current fund and corporate principal. Both
-            ' header values must be set.
-            ControlPersonDT = PelnoVik.FendarenServices.CALSAVOTranService.GetAmlaControlPersonByFundAndPrincipal(CmbFundCode.EditValue.ToString, TxtCorporatePrincipal.EditValue.ToString)
+            ' Reloads every control person of the corporate principal, which must be set.
+            ControlPersonDT = PelnoVik.FendarenServices.CALSAVOTranService.GetAmlaControlPersonByPrincipal(TxtCorporatePrincipal.EditValue.ToString)
 
             ' Clearing the data source first makes the grid rebind to the new table instead of
             ' keeping its old binding.
@@ -226,13 +223,13 @@ Partial Public Class FormFundPrincipal
             Dim CPTable As New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOAmlaControlPersonCalsavoDataTable
             ' The key comes from the focused row's display text. If no row matches, the dialog is
             ' not shown.
-            CPTable = PelnoVik.FendarenServices.CALSAVOTranService.GetAmlaControlPersonByFundAndPrincipalAndControlPerson(GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "qFundCode"), GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "Principal"), GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "ControlPerson"))
+            CPTable = PelnoVik.FendarenServices.CALSAVOTranService.GetAmlaControlPersonByPrincipalAndControlPerson(GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "Principal"), GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "ControlPerson"))
 
             If CPTable.Rows.Count > 0 Then
 
                 ' Lookup-style controls are set through SetMyValue, and plain editors through
                 ' EditValue.
-                FormCP.CmbFundCode.SetMyValue(CPTable(0).qFundCode)
+                FormCP.CmbFundCode.SetMyValue(CmbFundCode.EditValue)
                 FormCP.TxtPrincipal.EditValue = CPTable(0).Principal
                 FormCP.TxtControlPerson.EditValue = CPTable(0).ControlPerson
                 FormCP.CmbSalutation.EditValue = CPTable(0).Salutation
@@ -282,7 +279,7 @@ Partial Public Class FormFundPrincipal
 
                 ' The key values come from the fetched row. They are handed to the dialog after
                 ' its fields are filled.
-                FormCP.SetFundCode(CPTable(0).qFundCode)
+                FormCP.SetFundCode(CmbFundCode.EditValue.ToString)
                 FormCP.SetPrincipal(CPTable(0).Principal)
                 FormCP.SetControlPerson(CPTable(0).ControlPerson)
 
@@ -311,9 +308,9 @@ Partial Public Class FormFundPrincipal
                 If MessageBox.Show(MYLanguage.Str_DeleteRequest + Val + "?", MYLanguage.Str_Delete, _
                    MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                     Dim CPTable As New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOAmlaControlPersonCalsavoDataTable
-                    ' The lookup uses the header's fund and corporate principal, not the focused
-                    ' row's values.
-                    CPTable = PelnoVik.FendarenServices.CALSAVOTranService.GetAmlaControlPersonByFundAndPrincipalAndControlPerson(CmbFundCode.EditValue.ToString, TxtCorporatePrincipal.EditValue.ToString, Val)
+                    ' The lookup uses the header's corporate principal, not the focused row's
+                    ' value.
+                    CPTable = PelnoVik.FendarenServices.CALSAVOTranService.GetAmlaControlPersonByPrincipalAndControlPerson(TxtCorporatePrincipal.EditValue.ToString, Val)
                     If CPTable.Rows.Count > 0 Then
                         CPTable(0).Delete()
                         PelnoVik.FendarenServices.CALSAVOTranService.UpdateAmlaControlPerson(CPTable)

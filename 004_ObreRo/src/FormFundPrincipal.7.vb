@@ -27,8 +27,8 @@ Partial Public Class FormFundPrincipal
             ' The key is built from the grid's display text, not the underlying values. A display
             ' format on these columns would change what is looked up. If no row matches, DT(0)
             ' throws and the dialog is not shown.
-            DT = FendarenServices.CALSAVOTranService.GetAmlaControlPersonByFundAndPrincipalAndControlPerson(GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "qFundCode"), GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "Principal"), GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "ControlPerson"))
-            objfcp.CmbFundCode.SetMyValue(DT(0).qFundCode)
+            DT = FendarenServices.CALSAVOTranService.GetAmlaControlPersonByPrincipalAndControlPerson(GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "Principal"), GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "ControlPerson"))
+            objfcp.CmbFundCode.SetMyValue(CmbFundCode.EditValue)
             objfcp.TxtPrincipal.EditValue = DT(0).Principal
             objfcp.TxtControlPerson.EditValue = DT(0).ControlPerson
             objfcp.CmbSalutation.EditValue = DT(0).Salutation
@@ -78,7 +78,7 @@ Partial Public Class FormFundPrincipal
             Principal = GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "Principal")
             ControlPerson = GridViewDT.GetRowCellDisplayText(GridViewDT.FocusedRowHandle, "ControlPerson")
 
-            objfcp.SetFundCode(DT(0).qFundCode)
+            objfcp.SetFundCode(CmbFundCode.EditValue.ToString)
             objfcp.SetPrincipal(DT(0).Principal)
             objfcp.SetControlPerson(DT(0).ControlPerson)
 
@@ -174,7 +174,7 @@ Partial Public Class FormFundPrincipal
                     ' ControlPerson "N/A" marks tax rows that belong to the corporate holder
                     ' rather than to a control person. LoadDataToGrid writes the same marker, so
                     ' both values must stay in step.
-                    DTCorporateTax = FendarenServices.CALSAVOTranService.GetAmlaTaxPayerByFundAndControlPerson(m_Code, "N/A")
+                    DTCorporateTax = FendarenServices.CALSAVOTranService.GetAmlaTaxPayerByPrincipalAndControlPerson(DTCorporate(0).Principal.ToString, "N/A")
                     ' Both branches bind the same table. A blank row is appended only when the
                     ' principal is empty, and that row then carries an empty Principal taken from
                     ' TxtCorporatePrincipal.
@@ -315,13 +315,11 @@ Partial Public Class FormFundPrincipal
 
 
             ' The grid must already be bound to the typed tax-payer table before this runs,
-            ' otherwise the cast fails. Callers therefore set DataSource first. CmbFundCode must
-            ' also hold a value, or the ToString call throws.
+            ' otherwise the cast fails. Callers therefore set DataSource first.
             DTCorporateTax = CType(GridControl2.DataSource, PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOAmlaTaxPayerCalsavoDataTable)
 
             Dim NewRow As DataRow
             NewRow = DTCorporateTax.NewRow
-            NewRow("qFundCode") = CmbFundCode.EditValue.ToString
             NewRow("Principal") = TxtCorporatePrincipal.EditValue.ToString
             ' Control person "N/A" ties this row to the corporate holder, matching the query that
             ' loads the grid.

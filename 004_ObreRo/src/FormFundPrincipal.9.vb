@@ -62,9 +62,8 @@ Partial Public Class FormFundPrincipal
 
                         'Edit existing amla principal (if no row is returned, a new row is added)
                         ''Save Amla Principal
-                        DTSaveIndividual(0).qFundCode = CmbFundCode.EditValue.ToString
-                        ' The key columns are written back with the same values used for the
-                        ' lookup, so the row keeps its fund and principal.
+                        ' The key column is written back with the same value used for the lookup,
+                        ' so the row keeps its principal.
                         DTSaveIndividual(0).Principal = TxtPrincipal.EditValue.ToString
                         DTSaveIndividual(0).PrincipalType = CmbClientType.EditValue.ToString
                         DTSaveIndividual(0).Salutation = CmbSalutation.Text
@@ -217,7 +216,6 @@ Partial Public Class FormFundPrincipal
                         ' only for existing or only for new profiles.
                         amlaprinNewRow = DTSaveIndividual.NewaaDORDAVIOAmlaPrincipalCalsavoRow
 
-                        amlaprinNewRow.qFundCode = CmbFundCode.EditValue.ToString
                         amlaprinNewRow.Principal = TxtPrincipal.EditValue.ToString
                         amlaprinNewRow.PrincipalType = CmbClientType.EditValue.ToString
                         amlaprinNewRow.Salutation = CmbSalutation.Text
@@ -423,7 +421,6 @@ Partial Public Class FormFundPrincipal
                         DTSaveJointApplicant = CALSAVOTranService.GetAmlaPrincipalByFundCodeAndPrincipal(CmbFundCode.EditValue.ToString, TxtJointApplicantPrincipal.EditValue.ToString)
                         If DTSaveJointApplicant.Rows.Count > 0 Then
 
-                            DTSaveJointApplicant(0).qFundCode = CmbFundCode.EditValue.ToString
                             DTSaveJointApplicant(0).Principal = TxtJointApplicantPrincipal.EditValue.ToString
                             ' The joint row takes the principal's client type; there is no
                             ' separate type for the joint applicant.
@@ -521,7 +518,6 @@ Partial Public Class FormFundPrincipal
                             Dim amlaJointNewRow As RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOAmlaPrincipalCalsavoRow
                             amlaJointNewRow = DTSaveJointApplicant.NewaaDORDAVIOAmlaPrincipalCalsavoRow
 
-                            amlaJointNewRow.qFundCode = CmbFundCode.EditValue.ToString
                             amlaJointNewRow.Principal = TxtJointApplicantPrincipal.EditValue.ToString
                             amlaJointNewRow.PrincipalType = CmbClientType.EditValue.ToString
                             amlaJointNewRow.Salutation = CmbJointApplicantSalutation.EditValue.ToString
@@ -680,7 +676,7 @@ Partial Public Class FormFundPrincipal
                     If DTTagging.Rows.Count > 0 Then
 
                         For i As Integer = 0 To DTTagging.Rows.Count - 1
-                            DTCheckTagging = CALSAVOTranService.GetAmlaTaggingByFundCodeAndPrincipalAndControlPerson(DTTagging(0).qFundCode.ToString, DTTagging(0).Principal.ToString, "N/A")
+                            DTCheckTagging = CALSAVOTranService.GetAmlaTaggingByFundCodeAndPrincipalAndControlPerson(m_Code, DTTagging(0).Principal.ToString, "N/A")
                             ' A tagging row with control person "N/A" is added only when none
                             ' exists yet for this fund and principal, so saving the same profile
                             ' again does not create a second one.
@@ -707,7 +703,7 @@ Partial Public Class FormFundPrincipal
                         If dtJoint.Rows.Count > 0 Then
                             For i As Integer = 0 To dtJoint.Rows.Count - 1
                                 Dim AmlaTaggingJoint As New RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOAmlaTaggingCalsavoDataTable()
-                                AmlaTaggingJoint = CALSAVOTranService.GetAmlaTaggingByFundCodeAndPrincipalAndControlPerson(dtJoint(0).qFundCode.ToString, dtJoint(0).Principal.ToString, "N/A")
+                                AmlaTaggingJoint = CALSAVOTranService.GetAmlaTaggingByFundCodeAndPrincipalAndControlPerson(m_Code, dtJoint(0).Principal.ToString, "N/A")
                                 ' As for the principal, a tagging row is added only when the fund
                                 ' and joint principal have none yet.
                                 If AmlaTaggingJoint.Rows.Count <= 0 Then

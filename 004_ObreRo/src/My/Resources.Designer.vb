@@ -165,6 +165,24 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend ReadOnly Property Fendaren_Edit_S() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Edit_S", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Delete_S() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Delete_S", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property Fendaren_Excel_S() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("Fendaren_Excel_S", resourceCulture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
         Friend ReadOnly Property Fendaren_Reverse() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("Fendaren_Reverse", resourceCulture), System.Drawing.Bitmap)
