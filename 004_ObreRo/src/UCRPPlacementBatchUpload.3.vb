@@ -523,6 +523,7 @@ Partial Public Class UCRPPlacementBatchUpload
             gcFO.Visible = bFrontOffice
         Next
         If bFrontOffice Then
+            gcCashLeft.Caption = "Cash Left"
             gcLimitTenor.VisibleIndex = gcTenor.VisibleIndex + 1
             gcLimitRuleMax.VisibleIndex = gcAmount.VisibleIndex + 1
             gcTotal.VisibleIndex = gcAdjustment.VisibleIndex + 1

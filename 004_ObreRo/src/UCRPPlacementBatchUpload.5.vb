@@ -103,7 +103,7 @@ Partial Public Class UCRPPlacementBatchUpload
     Private Sub CheckAndImportExceltoDT(ByRef dtCol As System.Data.DataTable, ByVal v_iCasePlacement As Integer, ByVal v_ObjSheet As Excel.Worksheet, ByRef bValidate As Boolean)
         Dim sErr As String = ""
         Dim CellText = Function(iRow As Integer, iCol As Integer) Trim("" & v_ObjSheet.Cells(iRow, iCol).Value)
-        Dim CellNumber = Function(iRow As Integer, iCol As Integer) IIf(IsNumeric(v_ObjSheet.Cells(iRow, iCol).Value), CDbl(v_ObjSheet.Cells(iRow, iCol).Value), 0)
+        Dim CellNumber = Function(iRow As Integer, iCol As Integer) If(IsNumeric(v_ObjSheet.Cells(iRow, iCol).Value), CDbl(v_ObjSheet.Cells(iRow, iCol).Value), 0)
 
         ShowWaitForm(True)
         Dim bFrontOffice As Boolean = (v_iCasePlacement = 3 Or v_iCasePlacement = 4)
@@ -171,7 +171,7 @@ Partial Public Class UCRPPlacementBatchUpload
         ' A fund's limits are checked against all it places in the batch.
         Dim dicFundAmount As New Dictionary(Of String, Double)
         For Each dr As DataRow In dtCol.Rows
-            dicFundAmount(dr("fund")) = IIf(dicFundAmount.ContainsKey(dr("fund")), dicFundAmount(dr("fund")), 0) + dr("amount")
+            dicFundAmount(dr("fund")) = If(dicFundAmount.ContainsKey(dr("fund")), dicFundAmount(dr("fund")), 0) + dr("amount")
         Next
         For Each dr As DataRow In dtCol.Rows
             dr("fundamount") = dicFundAmount(dr("fund"))
