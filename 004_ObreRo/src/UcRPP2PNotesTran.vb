@@ -319,7 +319,7 @@ Public Class UcRPP2PNotesTran
 
                     ' Arguments are positional and must stay in the service's order. A yield of 0
                     ' is sent as 1.
-                    PelnoVik.FendarenServices.RadarPortFolioService.AddBNDP2PTrn(cmbFundCode.EditValue, cmbStockCode.EditValue, cmbMasterID.EditValue, TranMethod, dtpAccDate.DateTime, dtpValueDate.DateTime, dtpReversalDate.DateTime, TxtUnit.Text, TxtPrice.Text, IIf(TextYield.Text = 0, 1, TextYield.Text), txtSCNetProceed.Text, TxtExpenses.Text, TxtAmortAccre.Text, txtPreAcq.Text, lstRemarks.Text, dtpMaturityDate.DateTime, txtExchgRate.Text, txtIncome.Text, cmbInvType.EditValue, "", cmbCPCode.EditValue, txtCost.Text, txtGains.Text, txtDailyProfit.Text, dtvaluedate)
+                    PelnoVik.FendarenServices.RadarPortFolioService.AddBNDP2PTrn(cmbFundCode.EditValue, cmbStockCode.EditValue, cmbMasterID.EditValue, TranMethod, dtpAccDate.DateTime, dtpValueDate.DateTime, dtpReversalDate.DateTime, TxtUnit.Text, TxtPrice.Text, IIf(TextYield.EditValue = 0, 1, TextYield.EditValue), txtSCNetProceed.Text, TxtExpenses.Text, TxtAmortAccre.Text, txtPreAcq.Text, lstRemarks.Text, dtpMaturityDate.DateTime, txtExchgRate.Text, txtIncome.Text, cmbInvType.EditValue, "", cmbCPCode.EditValue, txtCost.Text, txtGains.Text, txtDailyProfit.Text, dtvaluedate)
 
                     MsgBox("Done", MsgBoxStyle.Information, "Multipurpose Transaction")
                     ' The form is reset only after a confirmed save. A failed validation or a
