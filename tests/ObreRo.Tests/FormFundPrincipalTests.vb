@@ -1,0 +1,89 @@
+Imports ObreRo
+Imports PelnoVik.RS_CALSAVOTran
+Imports Xunit
+
+''' <summary>
+''' The AMLA principal wizard of a fund whose individual principal the back end holds: loaded when
+''' the wizard opens, walked through page by page, and saved; a required field left empty stops it.
+''' </summary>
+Public Class FormFundPrincipalTests
+    Implements IDisposable
+
+    Private ReadOnly Server As New TestServer
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Server.Dispose()
+    End Sub
+
+    ''' <summary>Opens the wizard of FUND01 from the main window, with its principal P001 loaded.</summary>
+    Private Function OpenWizard() As FormFundPrincipal
+        Server.WritePermission("FormFundPrincipal", "SetFundCode", "FUND01")
+        Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-29")
+        Dim Principal As String = "Principal=P001;PrincipalType=Individual;Rank=1;Salutation=Mr;Surname=Tan;Firstname=Ahmad;Gender=Male;MaritalStatus=Single;" &
+            "DateOfBirth=1985-06-15;ICNumber=850615105555;Race=Malay;Nationality=Malaysia, Bumiputera;Religion=Islam;Occupation=Clerical;" &
+            "SourceOfIncome=Employment;AnnualIncome=RM50,001 to RM100,000;BirthCountry=MY;BirthTown=KL;Tel=0321234567;Email=tan@example.com;" &
+            "EmployerName=Bank;EmployerNatureOfBusiness=Banking;EmployerBusinessDetails=Private;EmployerBusinessAddress=1 Jalan Bank;EmployerPostcode=50450;" &
+            "EmployerCountry=MY;EmployerState=14;EmployerCity=KL;EmployerDesignation=Clerk;EmployerYearEmployed=5;EmployerContact=0320000000;" &
+            "EmployerFax=0320000001;TaxDeclare=Tax resident of Malaysia and do not have tax residency with other countries;RelatedRelationship=Spouse"
+        Server.WriteRows("CALSAVOTranService", "GetAmlaPrincipalByFundCode", New dsCALSAVOTran.aaDORDAVIOAmlaPrincipalCalsavoDataTable, Principal)
+        Server.WriteRows("CALSAVOTranService", "GetAmlaPrincipalByFundCodeAndPrincipal", New dsCALSAVOTran.aaDORDAVIOAmlaPrincipalCalsavoDataTable, Principal)
+        Server.WriteRows("CALSAVOTranService", "GetAddressByFundCodeAndPrincipal", New dsCALSAVOTran.aaDORDAVIOAddressCalsavoDataTable,
+            "qFundCode=FUND01;Principal=P001;Address=2 Jalan Ampang;PostCode=50450;Country=MY;State=14;City=KL;" &
+            "MailingAddress=2 Jalan Ampang;MailingPostCode=50450;MailingCountry=MY;MailingState=14;MailingCity=KL;KWSPCode=K1")
+        Server.WriteRows("CALSAVOTranService", "GetAmlaTaggingByFundCodeAndPrincipalAndControlPerson", New dsCALSAVOTran.aaDORDAVIOAmlaTaggingCalsavoDataTable,
+            "qFundCode=FUND01;Principal=P001;ControlPerson=N/A;Rank=1")
+        Server.WriteRows("CALSAVOTranService", "GetAmlaInvestmentCriteriaByFundCode", New dsCALSAVOTran.aaDORDAVIOAmlaInvestmentCriteriaCalsavoDataTable,
+            "qFundCode=FUND01;InvestmentMandate=Discretionary;InvestmentAmount=250000;CashInvestment=1;OthersInvestment=N/A")
+        Server.Start()
+        Return Server.OpenScreen("FormFundPrincipal")
+    End Function
+
+    Private Shared Sub PressNext(ByVal Wizard As FormFundPrincipal)
+        Button(Wizard, "Next >").PerformClick()
+    End Sub
+
+    Private Shared Function Button(ByVal Wizard As FormFundPrincipal, ByVal Text As String) As Button
+        Return Wizard.WizardControl1.Controls.Cast(Of Control).SelectMany(Function(Bar) Bar.Controls.Cast(Of Control)).OfType(Of Button).First(Function(Pressed) Pressed.Text = Text)
+    End Function
+
+    <Fact>
+    Public Sub TheFundsPrincipalIsLoadedAndSavedThroughTheWizard()
+        Dim Wizard = OpenWizard()
+        Assert.Equal("P001", Wizard.TxtPrincipal.EditValue)
+        Assert.Equal(0, Wizard.CmbClientType.SelectedIndex)
+        Assert.False(Wizard.GroupControlJointApplicant.Enabled)
+
+        Wizard.CmbOccupation.SelectedIndex = 2
+        For Page As Integer = 1 To 6
+            PressNext(Wizard)
+        Next
+        Assert.Same(Wizard.CompletionWizardPage1, Wizard.WizardControl1.SelectedPage)
+
+        Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes), ModalAnswers.Press(DialogResult.OK))
+            Button(Wizard, "Finish").PerformClick()
+            Assert.Equal({"Save: Confirm Save Amla?", "Saved: Amla's Changes Saved."}, Answers.Text)
+        End Using
+        Dim Sent As String = Server.Request("UpdateAmlaPrincipal")
+        Assert.Contains("<Principal>P001</Principal>", Sent)
+        Assert.Contains("<Occupation>Executive</Occupation>", Sent)
+        Assert.Contains("<AuthorizationToSign>Both To Sign</AuthorizationToSign>", Sent)
+        Assert.Contains("<Principal>P001</Principal>", Server.Request("UpdateAddress"))
+        Assert.Contains("<InvestmentMandate>Discretionary</InvestmentMandate>", Server.Request("UpdateAmlaInvestmentCriteria"))
+    End Sub
+
+    <Fact>
+    Public Sub APageWithARequiredFieldLeftEmptyIsRefused()
+        Dim Wizard = OpenWizard()
+        PressNext(Wizard)
+        Assert.Same(Wizard.PgIndividual, Wizard.WizardControl1.SelectedPage)
+
+        Wizard.TxtFirstname.EditValue = ""
+        PressNext(Wizard)
+
+        Assert.Same(Wizard.PgIndividual, Wizard.WizardControl1.SelectedPage)
+        Wizard.TxtFirstname.EditValue = "Ahmad"
+        PressNext(Wizard)
+        Assert.Same(Wizard.PgIndividual2, Wizard.WizardControl1.SelectedPage)
+    End Sub
+
+End Class
