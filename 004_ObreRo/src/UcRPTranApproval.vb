@@ -679,6 +679,8 @@ Public Class UcRPTranApproval
             Select Case CmbCAClass.SelectedIndex
                 Case 0, 3, 4  'BND
                     LoadBNDTrn()
+                Case 1  'CSH
+                    LoadCshTrn()
                 Case 2  'EQT
                     LoadEQTTrn()
                 Case 5  'MJ

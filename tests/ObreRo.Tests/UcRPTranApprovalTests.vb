@@ -1,0 +1,63 @@
+Imports ObreRo
+Imports PelnoVik
+Imports Xunit
+
+''' <summary>
+''' The transaction approval screen, opened from its permission row: an equity deal of another
+''' dealer is approved when it fits in what is left of the user's approval limit and refused when it
+''' does not. Every company setting reads "1": approval and its limit on, one approval a deal.
+''' </summary>
+Public Class UcRPTranApprovalTests
+
+    Private Function OpenScreen(ByVal Server As TestServer, ByVal NetProceed As Double) As UcRPTranApproval
+        Server.WritePermission("UcRPTranApproval")
+        Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")
+        Server.WriteData("UtilityService", "GetCompanySetting", "1")
+        Server.WriteData("UtilityService", "GetDesc", "C01")
+        Server.WriteData("UtilityService", "GetFendarenRunNo", "APR0001")
+        Server.WriteRows("MelbeVelService", "GetFoEqtPositionTrnForTranApproval", New RS_MelbeVel.DsProEqtFo.FoEqtPositionTrnDataTable,
+            "qStkTrnID=EQ0001;qFundCode=F1;qStockCode=S1;TradeDate=2024-03-15;NetProceed=" & NetProceed & ";DealerKeyInBy=DEALER")
+        Server.WriteRows("CALSAVOComplianceService", "Get_Limit_ApprovalLimitByUser_CAClass", New RS_CALSAVOCompliance.dsCALSAVOCompliance._Limit_ApprovalLimitCalsavoDataTable,
+            "qCompanyID=C01;ApprovalLimit=1000")
+        Server.Start()
+        Dim Screen As UcRPTranApproval = Server.OpenScreen("UcRPTranApproval")
+        Screen.CmbCAClass.SelectedIndex = 2
+        Screen.GridViewTran.SelectRow(0)
+        Return Screen
+    End Function
+
+    <Fact>
+    Public Sub DealWithinTheLimitIsApproved()
+        Using Server As New TestServer
+            Dim Screen = OpenScreen(Server, -600)
+            Assert.Equal("400.00", Screen.LblLimit1Amt.Text)
+
+            Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes))
+                Screen.BtnApprove.PerformClick()
+                Assert.Equal("Saved: Successfully saved.", Answers.Text.Last())
+            End Using
+
+            Dim Sent As String = Server.Request("UpdateFoDORDAVIOApprovalTrn")
+            Assert.Contains("<qApprovalID>APR0001</qApprovalID>", Sent)
+            Assert.Contains("<qEventTrxID>EQ0001</qEventTrxID>", Sent)
+            Assert.Contains("<ComplianceAssetClass>EQT</ComplianceAssetClass>", Sent)
+            Assert.Contains("<NetProceed>-600</NetProceed>", Sent)
+            Assert.Contains("<ApprovedBy>TESTER</ApprovedBy>", Sent)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DealAboveTheLimitIsRefused()
+        Using Server As New TestServer
+            Dim Screen = OpenScreen(Server, 1500)
+            Assert.Equal("-500.00", Screen.LblLimit1Amt.Text)
+
+            Using Answers As New ModalAnswers
+                Screen.BtnApprove.PerformClick()
+                Assert.Equal({"Stop: The transaction total is more than your approval limit."}, Answers.Text)
+            End Using
+            Assert.Equal("", Server.Request("UpdateFoDORDAVIOApprovalTrn"))
+        End Using
+    End Sub
+
+End Class
