@@ -311,6 +311,13 @@ Namespace XtraEditors.Repository
         Public Property AutoWidth As Boolean = True
         Public Property PopupFormMinSize As Size
 
+        ''' <summary>The item itself: code that fills a lookup through its Properties fills a grid column's lookup alike.</summary>
+        Public ReadOnly Property Properties As RepositoryItemLookUpEdit
+            Get
+                Return Me
+            End Get
+        End Property
+
         ''' <summary>
         ''' The width that shows a column's caption and the longest text of its field in the rows, with
         ''' a margin.
