@@ -335,8 +335,8 @@ Partial Public Class UcRPTranProcess
         Try
             ' Keeps the Select column editable so managers can be ticked for the external run.
             GvColSelection.OptionsColumn.AllowEdit = True
-            Dim DT As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngCalsavoDataTable
-            Dim DSOutput As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngCalsavoDataTable
+            Dim DT As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngCalsavoDataTable
+            Dim DSOutput As PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngCalsavoDataTable
             DSOutput = FendarenServices.CALSAVOGeneralService.GetaaDORDAVIOManagerCalsavoByIntExt(1)
             DT = DSOutput
 

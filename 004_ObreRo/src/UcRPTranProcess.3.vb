@@ -31,7 +31,7 @@ Partial Public Class UcRPTranProcess
                     bCompleted = False
                     If DTBRndProd(i)("iProcess") = 1 Then
                         Dim ErrString As String = ""
-                        RiskkServices.ProcessingService.TranProcessing(TType2, Cyc, DTBRndProd(i)("Pending"), DTBRndProd(i)("Done"), DTBRndProd(i)("Failed"), ErrString)
+                        FendarenServices.ProcessingService.TranProcessing(TType2, Cyc, DTBRndProd(i)("Pending"), DTBRndProd(i)("Done"), DTBRndProd(i)("Failed"), ErrString)
                         If ErrString.Length > 0 Then
                             ' The error text is split on CR only, so a CRLF pair leaves a stray LF
                             ' at the start of the next piece. That LF is stripped below, and
@@ -98,17 +98,17 @@ Partial Public Class UcRPTranProcess
                     ' each message shows only that category's count.
                     If DTBnd.Rows.Count > 0 Then
                         ErrCount = 0
-                        RiskkServices.TransactionService.BatchTranProcess(DTBnd, ErrCount)
+                        FendarenServices.TransactionService.BatchTranProcess(DTBnd, ErrCount)
                         ListExtUpload.Items.Add(MYLanguage.Str_External + " - BND : " & ErrCount & " " & MYLanguage.Str_TransactionsUploaded)
                     End If
                     If DTCsh.Rows.Count > 0 Then
                         ErrCount = 0
-                        RiskkServices.TransactionService.BatchTranProcess(DTCsh, ErrCount)
+                        FendarenServices.TransactionService.BatchTranProcess(DTCsh, ErrCount)
                         ListExtUpload.Items.Add(MYLanguage.Str_External + " - CSH : " & ErrCount & " " & MYLanguage.Str_TransactionsUploaded)
                     End If
                     If DTEqt.Rows.Count > 0 Then
                         ErrCount = 0
-                        RiskkServices.TransactionService.BatchTranProcess(DTEqt, ErrCount)
+                        FendarenServices.TransactionService.BatchTranProcess(DTEqt, ErrCount)
                         ListExtUpload.Items.Add(MYLanguage.Str_External + " - EQT : " & ErrCount & " " & MYLanguage.Str_TransactionsUploaded)
                     End If
                     ' This is the same table as DTBRnd, re-read after the uploads.

@@ -148,4 +148,64 @@ Partial Public Class UcRPTranProcess
         End Try
     End Function
 
+    ''' <summary>
+    ''' Reads one manager's file into the bond, cash and equity upload tables: the sheet named after
+    ''' each table (BND, CSH, EQT), rows from v_iStartRow down as GetMaxRecord counts them, one
+    ''' column a field in the order of the table's columns. Fund, transaction, stock and cash
+    ''' counterparty codes become this system's codes through the Validate functions ("N/A" where
+    ''' no mapping is found). Each sheet's row count comes back as that product's total; a file
+    ''' that cannot be read is marked "Error" instead of "Yes". A missing sheet counts 0.
+    ''' </summary>
+    Private Sub LoadDataFromExcel(ByVal v_sMngCode As String, ByVal v_sFilePath As String, ByRef r_iBondTotal As Integer, ByRef r_iCashTotal As Integer, ByRef r_iEquityTotal As Integer, ByRef r_sFileExist As String, ByVal v_iStartRow As Integer)
+        Dim objBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Try
+            objBook = GetExcelBook("OPEN", v_sFilePath)
+            For Each DTUpload As DataTable In {DTBnd, DTCsh, DTEqt}
+                Dim iTotal As Integer = 0
+                For iSheet As Integer = 1 To objBook.Sheets.Count
+                    Dim objSheet As Microsoft.Office.Interop.Excel.Worksheet = objBook.Sheets(iSheet)
+                    If UCase(objSheet.Name) = DTUpload.TableName Then
+                        iTotal = GetMaxRecord("EXTERNAL", DTUpload.TableName, objSheet, v_iStartRow)
+                        For iRow As Integer = v_iStartRow To v_iStartRow + iTotal - 1
+                            Dim dr As DataRow = DTUpload.NewRow
+                            ' The last two columns, Select and MngCode, are not in the file.
+                            For iCol As Integer = 0 To DTUpload.Columns.Count - 3
+                                Dim objValue As Object = objSheet.Cells(iRow, iCol + 1).Value
+                                Select Case DTUpload.Columns(iCol).ColumnName
+                                    Case "qFundCode"
+                                        objValue = ValidateFundCode(Trim(objValue & ""))
+                                    Case "qTrnCode"
+                                        objValue = ValidateTranCode(DTUpload.TableName, Trim(objValue & ""))
+                                    Case "qStockCode"
+                                        objValue = ValidateStockCode(DTUpload.TableName, Trim(objValue & ""))
+                                    Case "xCPCode"
+                                        objValue = ValidateCPCode(Trim(objValue & ""))
+                                End Select
+                                If Not IsNothing(objValue) Then dr(iCol) = objValue
+                            Next
+                            dr("Select") = False
+                            dr("MngCode") = v_sMngCode
+                            DTUpload.Rows.Add(dr)
+                        Next
+                    End If
+                Next
+                Select Case DTUpload.TableName
+                    Case "BND"
+                        r_iBondTotal = iTotal
+                    Case "CSH"
+                        r_iCashTotal = iTotal
+                    Case "EQT"
+                        r_iEquityTotal = iTotal
+                End Select
+            Next
+            objBook.Close(False)
+        Catch ex As Exception
+            r_sFileExist = "Error"
+            If Not IsNothing(objBook) Then objBook.Close(False)
+            If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
+                Throw
+            End If
+        End Try
+    End Sub
+
 End Class

@@ -90,7 +90,7 @@ Partial Public Class UcRPTranProcess
 
         Try
 
-            Dim dtMapCashCP As RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable = FendarenServices.CALSAVOGeneralService.GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCode(v_sCPCode)
+            Dim dtMapCashCP As RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable = FendarenServices.CALSAVOGeneralService.GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCode(v_sCPCode)
             If dtMapCashCP.Rows.Count > 0 Then
                 Return dtMapCashCP(0).qCPCode
             Else
@@ -125,7 +125,7 @@ Partial Public Class UcRPTranProcess
 
                 ' Cash reuses the counterparty mapping table and returns its stock code column
                 ' rather than the counterparty code.
-                Dim dtMapCashCP As RS_CALSAVOGeneral.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable = FendarenServices.CALSAVOGeneralService.GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCode(v_sCode)
+                Dim dtMapCashCP As RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable = FendarenServices.CALSAVOGeneralService.GetaaDORDAVIOMngExtMapCashCPPdfByExtMgrCPCode(v_sCode)
                 If dtMapCashCP.Rows.Count > 0 Then
                     Return dtMapCashCP(0).qStockCode
                 Else

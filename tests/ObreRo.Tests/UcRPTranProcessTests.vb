@@ -1,0 +1,45 @@
+Imports System.IO
+Imports ObreRo
+Imports Xunit
+
+''' <summary>
+''' The transaction processing screen, opened from its permission row: an internal run of the
+''' ticked products through ProcessingService.TranProcessing, its counts shown per product.
+''' </summary>
+Public Class UcRPTranProcessTests
+
+    <Fact>
+    Public Sub InternalRunProcessesTheTickedProductsOfTheCycle()
+        Using Server As New TestServer
+            Server.WritePermission("UcRPTranProcess")
+            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")
+            ' Each product's pending transactions, as GetMaxRecord counts them: two.
+            Dim Pending As New DataTable("GeneralLookUp")
+            Pending.Columns.Add("qTrnCode")
+            Pending.Rows.Add("RP")
+            Pending.Rows.Add("RS")
+            Dim Text As New StringWriter
+            Pending.WriteXml(Text, XmlWriteMode.WriteSchema)
+            Server.WriteData("UtilityService", "GetLookUpData", Text.ToString())
+            Server.WriteData("ProcessingService", "TranProcessing.r_iDone", "2")
+            Server.Start()
+            Dim Screen As UcRPTranProcess = Server.OpenScreen("UcRPTranProcess")
+            Screen.CmbIntExt.SelectedIndex = 0
+            Screen.GvTranInt.SetRowCellValue(0, "iProcess", 1)
+
+            Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes))
+                Screen.BtnProcess.PerformClick()
+                Assert.Equal("Completed: Transaction process completed.", Answers.Text.Last())
+            End Using
+
+            Dim Sent As String = Server.Request("TranProcessing")
+            Assert.Contains("v_sProdType = CSH", Sent)
+            Assert.Contains("v_iCycle = 0", Sent)
+            Assert.Equal(1, Server.Journal.Split({"ProcessingService TranProcessing"}, StringSplitOptions.None).Length - 1)
+            Assert.Equal("Cash Upload", Screen.GvTranInt.GetRowCellValue(0, "Item"))
+            Assert.Equal("2", Screen.GvTranInt.GetRowCellValue(0, "Total").ToString())
+            Assert.Equal("2", Screen.GvTranInt.GetRowCellValue(0, "Done").ToString())
+        End Using
+    End Sub
+
+End Class
