@@ -13,16 +13,6 @@ Public Class UCRPPlacementBatchUploadTests
     Private ReadOnly Server As New TestServer
     Private ReadOnly Sheet As String = Path.Combine(Path.GetTempPath(), "Placements." & Guid.NewGuid().ToString("N") & ".xlsx")
 
-    ''' <summary>
-    ''' The screen collects garbage after each Excel object it releases. What earlier tests left
-    ''' (their servers and clients) is finalized here first: finalized in the middle of one of this
-    ''' screen's calls under Mono, it could leave the call waiting for an answer that never comes.
-    ''' </summary>
-    Public Sub New()
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         Server.Dispose()
         File.Delete(Sheet)
