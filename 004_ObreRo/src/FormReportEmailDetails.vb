@@ -26,6 +26,7 @@ Partial Public Class FormReportEmailDetails
 
     Private emailAttachmentPassworPrefix As String
     Private sBody As String
+    Private _reportDocument As ReportDocument
     ''' <summary>
     ''' arrObj holds the report's parameter controls. Each item is read late-bound and must expose
     ''' name and editvalue.
@@ -43,7 +44,7 @@ Partial Public Class FormReportEmailDetails
     Private Sub Init(ByVal arrObj() As Object, ByVal v_sReportName As String)
         Dim v_sCurrentPath As String = ""
         Dim v_EmailSettingID As String
-        Dim v_EmailSetting As PelnoVik.RS_CALSAVOGeneral.dsCALSAVOGeneral._EmailSettingRow
+        Dim v_EmailSetting As PelnoVik.RS_RadarReport.dsCALSAVOGeneral._EmailSettingRow
         Dim v_sCompanyName As String
         Dim dt As PelnoVik.RS_UtilityService.dsCALSAVOGeneral.GeneralLookUpDataTable
         Dim CompanyName As String
