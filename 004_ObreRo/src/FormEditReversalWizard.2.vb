@@ -168,6 +168,10 @@ Partial Public Class FormEditReversalWizard
 
     End Sub
 
+    Private Sub FormEditReversalWizard_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Init()
+    End Sub
+
     ''' <summary>
     ''' Called separately from the constructor, so the date limits and lookups are only loaded when
     ''' the caller asks for them.

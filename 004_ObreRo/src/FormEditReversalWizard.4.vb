@@ -33,11 +33,11 @@ Partial Public Class FormEditReversalWizard
                         ' A Term of 0 takes the discount yield. Any other term takes the coupon
                         ' yield.
                         If dtCALSAVOBond(0).Term = 0 Then
-                            BndYield = GetBndYieldDisc(gv.GetFocusedRowCellValue("ValueDate"), dtCALSAVOBond(0).MaturityDate, dtCALSAVOBond(0).ExcelBasis, gv.GetFocusedRowCellValue("TranPrice"))
+                            BndYield = FendarenServices.WelneRioService.GetShortTermBndYield(gv.GetFocusedRowCellValue("ValueDate"), dtCALSAVOBond(0).MaturityDate, dtCALSAVOBond(0).ExcelBasis, gv.GetFocusedRowCellValue("TranPrice"))
                         Else
                             ' Frequencies above 4 are passed as 2, so 12 becomes 2. Frequencies
                             ' from 1 to 4 pass unchanged.
-                            BndYield = GetBndYield(gv.GetFocusedRowCellValue("ValueDate"), dtCALSAVOBond(0).MaturityDate, IIf(dtCALSAVOBond(0).Frequency > 4, 2, dtCALSAVOBond(0).Frequency), dtCALSAVOBond(0).ExcelBasis, dtCALSAVOBond(0).Coupon, gv.GetFocusedRowCellValue("TranPrice"), True)
+                            BndYield = FendarenServices.WelneRioService.GetBondYield(gv.GetFocusedRowCellValue("ValueDate"), dtCALSAVOBond(0).MaturityDate, IIf(dtCALSAVOBond(0).Frequency > 4, 2, dtCALSAVOBond(0).Frequency), dtCALSAVOBond(0).ExcelBasis, dtCALSAVOBond(0).Coupon, gv.GetFocusedRowCellValue("TranPrice"), True)
                         End If
 
                     End If

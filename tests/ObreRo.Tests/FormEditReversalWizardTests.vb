@@ -1,0 +1,68 @@
+Imports ObreRo
+Imports PelnoVik.RS_WelneRio.DsProGenBo
+Imports Xunit
+
+''' <summary>
+''' The edit/reversal wizard, opened from its permission row: a fund's bond transaction of the
+''' accounting date found, chosen and reversed with its related transactions, the position then
+''' rolled from the earliest trade date.
+''' </summary>
+Public Class FormEditReversalWizardTests
+
+    Private Shared Sub PressNext(ByVal Wizard As FormEditReversalWizard)
+        Dim Buttons As New List(Of Button)
+        Dim Add As Action(Of Control) = Sub(Parent)
+                                            For Each Child As Control In Parent.Controls
+                                                If TypeOf Child Is Button Then Buttons.Add(Child)
+                                                Add(Child)
+                                            Next
+                                        End Sub
+        Add(Wizard.WizardEditReversalTran)
+        Buttons.First(Function(Pressed) Pressed.Text = "Next >").PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub AFundsBondTransactionIsReversedWithItsRelatedTransactions()
+        Using Server As New TestServer
+            Server.WritePermission("FormEditReversalWizard")
+            Server.WriteData("UtilityService", "getRollCheckDate", "2024-03-01")
+            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")
+            Server.WriteRows("WelneRioService", "GetTrnbyFundStockTradeDTProdType", New pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable,
+                "qEventTrxID=B0002;MasterBuyID=B0001;qFundCode=F1;qStockCode=BND1;AccDate=2024-03-12")
+            Dim Related As String = "qFundCode=F1;qStockCode=BND1;MasterBuyID=B0001;qTrnCode=BS;LCD=2024-01-01;NCD=2024-07-01;ExchgRateSF=1;AccDate=2024-03-12;"
+            Server.WriteRows("WelneRioService", "GetTrnbyMstBuyIDAccDate", New LorvoVexPositionTrnDataTable,
+                Related & "qEventTrxID=B0002;TradeDate=2024-03-12",
+                Related & "qEventTrxID=B0003;TradeDate=2024-03-11")
+            Server.Start()
+            Dim Wizard As FormEditReversalWizard = Server.OpenScreen("FormEditReversalWizard")
+            PressNext(Wizard)
+            Assert.Equal("BND", Wizard.CmbProduct.EditValue)
+            Wizard.CmbStep2Action.SelectedIndex = 1
+            Wizard.cmbOptions.SelectedIndex = 0
+            Wizard.CmbStep3Fund.SetMyValue("F1")
+
+            PressNext(Wizard)
+            Assert.Contains("v_sFund = F1", Server.Request("GetTrnbyFundStockTradeDTProdType"))
+            Assert.Same(Wizard.PgTrnSelection, Wizard.WizardEditReversalTran.SelectedPage)
+            Wizard.gvTransaction.FocusedRowHandle = 0
+            PressNext(Wizard)
+            Assert.Contains("v_sMstBuyID = B0001", Server.Request("GetTrnbyMstBuyIDAccDate"))
+            Wizard.rgpSelection.SelectedIndex = 0
+            Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.OK))
+                PressNext(Wizard)
+            End Using
+            Assert.Same(Wizard.PgStatus, Wizard.WizardEditReversalTran.SelectedPage)
+
+            Using New ModalAnswers
+                Wizard.btnRun.PerformClick()
+            End Using
+            Assert.Contains("v_sTranID = B0002", Server.Journal)
+            Assert.Contains("v_sTranID = B0003", Server.Request("TranReverse"))
+            Dim Rolled As String = Server.Request("RollBondService")
+            Assert.Contains("2024-03-11", Rolled)
+            Assert.Contains("B0001", Rolled)
+            Assert.Equal(100.0, Wizard.gvStatus.GetRowCellValue(1, "Status"))
+        End Using
+    End Sub
+
+End Class
