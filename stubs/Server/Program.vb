@@ -19,6 +19,9 @@ Module Program
             End Select
         Next
 
+        ' Mono's pool adds threads slowly, and every listener and every request waits on one: without
+        ' enough at hand a request of a screen that makes many calls waits for minutes.
+        Threading.ThreadPool.SetMinThreads(256, 256)
         Dim Server As New StandInHost(Port, DataFolder, JournalFile)
         Server.Start()
         Console.WriteLine("Stand-in server listening on " & Server.RootAddress)
