@@ -60,6 +60,9 @@ Public Class StandInHost
                 Addresses.Add(Endpoint.Address.Uri.ToString())
             Next
             Host.Description.Behaviors.Find(Of ServiceDebugBehavior)().IncludeExceptionDetailInFaults = True
+            ' A host opened on a thread with windows would otherwise answer through that thread's
+            ' message loop, which waits while the same process's windows call it.
+            Host.Description.Behaviors.Find(Of ServiceBehaviorAttribute)().UseSynchronizationContext = False
             Hosts.Add(Host)
             Host.Open()
         Next
