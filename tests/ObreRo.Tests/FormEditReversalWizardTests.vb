@@ -9,16 +9,6 @@ Imports Xunit
 ''' </summary>
 Public Class FormEditReversalWizardTests
 
-    ''' <summary>
-    ''' What earlier tests left (their servers and clients) is finalized before this test starts: finalized
-    ''' in the middle of one of the screen's calls under Mono, it could leave the call waiting for an
-    ''' answer that never comes.
-    ''' </summary>
-    Public Sub New()
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-    End Sub
-
     Private Shared Sub PressNext(ByVal Wizard As FormEditReversalWizard)
         Dim Buttons As New List(Of Button)
         Dim Add As Action(Of Control) = Sub(Parent)

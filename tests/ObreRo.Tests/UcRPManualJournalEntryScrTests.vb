@@ -11,16 +11,6 @@ Public Class UcRPManualJournalEntryScrTests
 
     Private ReadOnly Server As New TestServer
 
-    ''' <summary>
-    ''' What earlier tests left (their servers and clients) is finalized before this test starts: finalized
-    ''' in the middle of one of the screen's calls under Mono, it could leave the call waiting for an
-    ''' answer that never comes.
-    ''' </summary>
-    Public Sub New()
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         Server.Dispose()
     End Sub

@@ -9,16 +9,6 @@ Imports Xunit
 ''' </summary>
 Public Class UcRPTranApprovalTests
 
-    ''' <summary>
-    ''' What earlier tests left (their servers and clients) is finalized before this test starts: finalized
-    ''' in the middle of one of the screen's calls under Mono, it could leave the call waiting for an
-    ''' answer that never comes.
-    ''' </summary>
-    Public Sub New()
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-    End Sub
-
     Private Function OpenScreen(ByVal Server As TestServer, ByVal NetProceed As Double) As UcRPTranApproval
         Server.WritePermission("UcRPTranApproval")
         Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")

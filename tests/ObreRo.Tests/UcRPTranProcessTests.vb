@@ -8,16 +8,6 @@ Imports Xunit
 ''' </summary>
 Public Class UcRPTranProcessTests
 
-    ''' <summary>
-    ''' What earlier tests left (their servers and clients) is finalized before this test starts: finalized
-    ''' in the middle of one of the screen's calls under Mono, it could leave the call waiting for an
-    ''' answer that never comes.
-    ''' </summary>
-    Public Sub New()
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-    End Sub
-
     <Fact>
     Public Sub InternalRunProcessesTheTickedProductsOfTheCycle()
         Using Server As New TestServer
