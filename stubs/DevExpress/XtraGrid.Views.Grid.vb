@@ -407,6 +407,7 @@ Namespace XtraGrid.Views.Grid
                 layoutSignature = GetLayoutSignature()
                 grid.RowCount = 0
                 grid.Columns.Clear()
+                grid.ScrollToFirstColumn()
                 If ShowsSelector Then
                     grid.Columns.Add(New DataGridViewCheckBoxColumn With {.Tag = SelectorTag, .HeaderText = "", .ReadOnly = True, .Frozen = True, .AutoSizeMode = DataGridViewAutoSizeColumnMode.None,
                         .Width = If(OptionsSelection.CheckBoxSelectorColumnWidth > 0, OptionsSelection.CheckBoxSelectorColumnWidth, 30), .Resizable = DataGridViewTriState.False})
@@ -1043,6 +1044,16 @@ Namespace XtraGrid.Views.Grid
                 Return fOwner
             End Get
         End Property
+
+        ''' <summary>
+        ''' Mono's DataGridView keeps the index of its first scrolled column when its columns are
+        ''' cleared, and its next paint reads that column past the end of the new ones (an
+        ''' unhandled error there ends the application's message loop); the view's columns are
+        ''' rebuilt, so the table scrolls back to the first one.
+        ''' </summary>
+        Friend Sub ScrollToFirstColumn()
+            GetType(DataGridView).GetField("first_col_index", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(Me, 0)
+        End Sub
 
         Private ReadOnly Property View As GridView
             Get
