@@ -19,6 +19,14 @@ Public Module ScreenTestHelpers
         Return String.Join(vbLf, Lines.Skip(Found + 1).TakeWhile(Function(Line) Line.StartsWith(" ") OrElse (Line <> "" AndAlso Not Char.IsDigit(Line(0)))).Select(Function(Line) Line.Trim()))
     End Function
 
+    ''' <summary>Clicks a button, answering the modal windows it opens in turn; returns what they said.</summary>
+    Public Function Click(ByVal Button As Control, ByVal ParamArray Answers() As Action(Of Form)) As List(Of String)
+        Using Answering As New ModalAnswers(Answers)
+            CType(Button, IButtonControl).PerformClick()
+            Return Answering.Text
+        End Using
+    End Function
+
     ''' <summary>
     ''' Writes rows of a typed table as the answer of an operation. Each row is "column=value;…"; the
     ''' columns that may not be empty and are not given get their type's empty value, as a back end's

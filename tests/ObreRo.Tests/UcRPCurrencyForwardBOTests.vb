@@ -30,13 +30,6 @@ Public Class UcRPCurrencyForwardBOTests
         Return Server.OpenScreen("UcRPCurrencyForwardBO")
     End Function
 
-    Private Shared Function Click(ByVal Button As Control, ByVal ParamArray Answers() As Action(Of Form)) As List(Of String)
-        Using Answering As New ModalAnswers(Answers)
-            CType(Button, IButtonControl).PerformClick()
-            Return Answering.Text
-        End Using
-    End Function
-
     ''' <summary>Counterparty CP01, pair USD/MYR hedged in USD, maturity 28 June 2024.</summary>
     Private Shared Sub KeyInDeal(ByVal Screen As UcRPCurrencyForwardBO)
         Screen.cmbFI.EditValue = "CP01"

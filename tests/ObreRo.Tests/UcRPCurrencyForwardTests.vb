@@ -42,13 +42,6 @@ Public Class UcRPCurrencyForwardTests
         Screen.GridView1.SetRowCellValue(0, "DEV_FaceValue", 1000000.0)
     End Sub
 
-    Private Shared Function Click(ByVal Button As Control, ByVal ParamArray Answers() As Action(Of Form)) As List(Of String)
-        Using Answering As New ModalAnswers(Answers)
-            CType(Button, IButtonControl).PerformClick()
-            Return Answering.Text
-        End Using
-    End Function
-
     <Fact>
     Public Sub DealKeyedInIsSavedAsAnOpeningOrder()
         Dim Screen As UcRPCurrencyForward = OpenScreen()
