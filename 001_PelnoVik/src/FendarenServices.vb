@@ -240,14 +240,18 @@ Public Class FendarenServices
 
             ''NOT USING CUSTOM BINDING
             SecurityService = New RS_Security.SecurityServiceClient(httpBinding, New EndpointAddress(BaseWebServiceAddress & "/SecurityService.svc"))
+            SecurityService.Endpoint.Behaviors.Add(New HeaderBehaviorExtension())
 
             Dim plainBinding As New BasicHttpBinding() With {.MaxReceivedMessageSize = 104857600}
 
             CTM_WCFService = New CTM_WCFService.EmailServiceClient(plainBinding, New EndpointAddress(CTMLogifyWebServiceAddress & "/CTM_WCF/EmailService.svc"))
+            CTM_WCFService.Endpoint.Behaviors.Add(New HeaderBehaviorExtension())
 
             LOGIFYService = New LOGIFY.LogifyClient(plainBinding, New EndpointAddress(CTMLogifyWebServiceAddress & "/LOGIFY/Logify.svc"))
+            LOGIFYService.Endpoint.Behaviors.Add(New HeaderBehaviorExtension())
 
             CTM_WCFImportTranService = New CTM_WCFImportTran.ImportTranServiceClient(plainBinding, New EndpointAddress(CTMLogifyWebServiceAddress & "/CTM_WCF/ImportTranService.svc"))
+            CTM_WCFImportTranService.Endpoint.Behaviors.Add(New HeaderBehaviorExtension())
 
         Catch ex As Exception
 

@@ -24,7 +24,15 @@ Public Class Validation
     ''' Asks the service for the company set in ValidationManager.Initialize.
     ''' </summary>
     Public Function GetSetting(ByVal SettingName As String) As String
-        Return GlobalVariable._ValidationService.GetSetting(GlobalVariable.strCompany, SettingName)
+        ' Under Mono the HTTP channel completes part of a call through the caller's synchronization
+        ' context, which on the waiting UI thread would never run: the call goes without it.
+        Dim Caller As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
+        Threading.SynchronizationContext.SetSynchronizationContext(Nothing)
+        Try
+            Return GlobalVariable._ValidationService.GetSetting(GlobalVariable.strCompany, SettingName)
+        Finally
+            Threading.SynchronizationContext.SetSynchronizationContext(Caller)
+        End Try
     End Function
 
 End Class

@@ -13,9 +13,6 @@ Module MainMdl
     ''' </summary>
     Public Sub Main()
         Application.EnableVisualStyles()
-        ' Under Mono each service call holds a pool thread while it waits, and the pool adds threads
-        ' slowly: a screen that makes many calls as it opens would wait minutes for one.
-        Threading.ThreadPool.SetMinThreads(256, 256)
         If New FormLogin().ShowDialog() = DialogResult.OK Then
             Application.Run(My.Forms.FormOnePortFolioMain)
         End If

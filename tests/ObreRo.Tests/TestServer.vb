@@ -106,11 +106,6 @@ Public Class TestServer
         If Host IsNot Nothing Then Host.Dispose()
         SecurityManager.CurrentUser = Nothing
         If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
-        ' What this test leaves (its server, clients and windows) is finalized now: several screens
-        ' collect garbage after releasing Excel objects, and under Mono finalizing these in the middle
-        ' of the next test's call can leave that call waiting for an answer that never comes.
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
     End Sub
 
 End Class
