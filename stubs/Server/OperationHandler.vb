@@ -3,10 +3,11 @@
 ' operation's declared response, its values read from the data folder:
 '   data/<Service>/<Operation>.xml           the result
 '   data/<Service>/<Operation>.<Name>.xml    a ByRef parameter or another member of the response
-' A DataSet or DataTable is read from DataSet XML into the declared (typed) DataSet or table; a
-' string, number, boolean, date or enum from its plain text; any other type from the XML that
-' XmlSerializer writes for it. Without a file the result is empty (an empty string, DataSet, table
-' or array) or the type's default, and a ByRef value comes back as it was sent.
+' A DataSet or DataTable is read from DataSet XML into the declared (typed) DataSet or table, its
+' rows unchanged, as a back end's rows read from its database; a string, number, boolean, date or
+' enum from its plain text; any other type from the XML that XmlSerializer writes for it. Without
+' a file the result is empty (an empty string, DataSet, table or array) or the type's default, and
+' a ByRef value comes back as it was sent.
 Imports System.ComponentModel
 Imports System.Globalization
 Imports System.IO
@@ -198,6 +199,7 @@ Public NotInheritable Class OperationHandler
         If GetType(DataSet).IsAssignableFrom(ValueType) Then
             Dim Data As DataSet = Activator.CreateInstance(ValueType)
             Data.ReadXml(FileName, If(ValueType Is GetType(DataSet), XmlReadMode.Auto, XmlReadMode.IgnoreSchema))
+            Data.AcceptChanges()
             Return Data
         ElseIf GetType(DataTable).IsAssignableFrom(ValueType) Then
             Dim Holder As New DataSet
@@ -214,6 +216,7 @@ Public NotInheritable Class OperationHandler
                 Holder.ReadXml(FileName, XmlReadMode.IgnoreSchema)
             End If
             Holder.Tables.Remove(Table)
+            Table.AcceptChanges()
             Return Table
         ElseIf ValueType Is GetType(String) Then
             Return File.ReadAllText(FileName).TrimEnd(ControlChars.Cr, ControlChars.Lf)

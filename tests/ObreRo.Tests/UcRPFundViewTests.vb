@@ -18,10 +18,11 @@ Public Class UcRPFundViewTests
             Server.WriteRows("MelbeVelService", "GetMstFundView", New RS_MelbeVel.DsProEqtFo.pLorvoVexPositionMstHstSelectByFundViewDataTable,
                 "qStockCode=S1;StockName=Stock One;qAssetClass=EQ;MarketValueFC=6000;CostFC=5000;UnGnL=1000;qKLSESector=1;qIntSector=10;Weight=0;FreezeUnit=0;TTrade=0",
                 "qStockCode=S2;StockName=Stock Two;qAssetClass=EQ;MarketValueFC=2000;CostFC=2500;UnGnL=-500;qKLSESector=2;qIntSector=10;Weight=0;FreezeUnit=0;TTrade=0")
+            ' A sector without holdings before the held ones is left out of its pane.
             Server.WriteRows("CALSAVOCommonService", "GetSectorKLSE", New RS_CALSAVOCommon.dsCALSAVOCommon.aaDORDAVIOSectorKLSECalsavoDataTable,
-                "qKLSESector=1;SectorName=Finance", "qKLSESector=2;SectorName=Plantation", "qKLSESector=3;SectorName=Technology")
+                "qKLSESector=3;SectorName=Technology", "qKLSESector=1;SectorName=Finance", "qKLSESector=2;SectorName=Plantation")
             Server.WriteRows("CALSAVOCommonService", "GetInternalSector", New RS_CALSAVOCommon.dsCALSAVOCommon.aaDORDAVIOSectorInternalCalsavoDataTable,
-                "qIntSector=10;SectorName=Domestic", "qIntSector=11;SectorName=Foreign")
+                "qIntSector=11;SectorName=Foreign", "qIntSector=10;SectorName=Domestic")
             Server.Start()
             Dim Screen As UcRPFundView = Server.OpenScreen("UcRPFundView")
 
