@@ -163,6 +163,11 @@ Partial Public Class UCRPPlacementBatchUpload
                     dr("LimitTenor") = iLimitTenor
                     dr("LimitThreshold") = dLimitThreshold
                     dr("LimitRuleMax") = dLimitRuleMax
+                Else
+                    ' Back office takes no limits: a limit of 0 is no limit, as in the upload.
+                    dr("LimitTenor") = 0
+                    dr("LimitThreshold") = 0
+                    dr("LimitRuleMax") = 0
                 End If
                 dtCol.Rows.Add(dr)
             End If

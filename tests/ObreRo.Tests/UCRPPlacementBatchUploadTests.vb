@@ -4,8 +4,8 @@ Imports ObreRo
 Imports Xunit
 
 ''' <summary>
-''' The placement batch upload in front office, non-omnibus: the sheet read with each placement's
-''' veto and limits, each fund's cash left, an adjustment, and the upload.
+''' The placement batch upload, non-omnibus: in front office the sheet read with each placement's
+''' veto and limits, each fund's cash left, an adjustment, and the upload; in back office the upload.
 ''' </summary>
 Public Class UCRPPlacementBatchUploadTests
     Implements IDisposable
@@ -55,11 +55,11 @@ Public Class UCRPPlacementBatchUploadTests
         Book.Close()
     End Sub
 
-    ''' <summary>Opens the screen, picks front office and non-omnibus, and loads the sheet.</summary>
-    Private Function LoadSheet(ByRef Shown As List(Of String)) As UCRPPlacementBatchUpload
+    ''' <summary>Opens the screen, picks front office (or Office 0, back office) and non-omnibus, and loads the sheet.</summary>
+    Private Function LoadSheet(ByRef Shown As List(Of String), Optional ByVal Office As Integer = 1) As UCRPPlacementBatchUpload
         WriteSheet()
         Dim Screen As UCRPPlacementBatchUpload = Server.OpenScreen("UCRPPlacementBatchUpload")
-        Screen.rgOffice.SelectedIndex = 1
+        Screen.rgOffice.SelectedIndex = Office
         Screen.rgOmnibus.SelectedIndex = 1
         Using Answers As New ModalAnswers(ModalAnswers.PickFile(Sheet), ModalAnswers.Press(DialogResult.OK))
             Screen.btnBatchUpload.PerformClick()
@@ -123,6 +123,20 @@ Public Class UCRPPlacementBatchUploadTests
         Dim Colors = CashLeftColors(Screen)
         Assert.Equal(Color.Red, Colors(-100000.0))
         Assert.NotEqual(Color.Red, Colors(200000.0))
+    End Sub
+
+    <Fact>
+    Public Sub ABackOfficeUploadWithAnUntickedDuePlacementUploads()
+        WriteBackEnd(1000000)
+        ' FUND01's placement matures on the business date, so it is due; it stays unticked.
+        Server.WriteData("UtilityService", "GetBoBizDate", "2024-05-01")
+        Dim Shown As List(Of String) = Nothing
+        Dim Screen = LoadSheet(Shown, 0)
+
+        Dim Said As List(Of String) = Click(Screen.btnUpload, ModalAnswers.Press(DialogResult.Yes), ModalAnswers.Press(DialogResult.OK))
+
+        Assert.Equal({"Are you sure?: Are you sure to continue : " & vbCrLf & "1) 1 placements unchecked for auto settle.", "Done: Placements Upload Done."}, Said)
+        Assert.Contains("casePlacement = 2", Server.Request("UploadAllTypeCashBatchUpload"))
     End Sub
 
     Private Const Data_Validation_Failed As String = "Data Validation Failed"
