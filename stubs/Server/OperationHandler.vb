@@ -4,10 +4,10 @@
 '   data/<Service>/<Operation>.xml           the result
 '   data/<Service>/<Operation>.<Name>.xml    a ByRef parameter or another member of the response
 ' A DataSet or DataTable is read from DataSet XML into the declared (typed) DataSet or table, its
-' rows unchanged, as a back end's rows read from its database; a string, number, boolean, date or
-' enum from its plain text; any other type from the XML that XmlSerializer writes for it. Without
-' a file the result is empty (an empty string, DataSet, table or array) or the type's default, and
-' a ByRef value comes back as it was sent.
+' rows unchanged, as a back end's rows read from its database; a Stream from the file's bytes; a
+' string, number, boolean, date or enum from its plain text; any other type from the XML that
+' XmlSerializer writes for it. Without a file the result is empty (an empty string, DataSet, table
+' or array) or the type's default, and a ByRef value comes back as it was sent.
 Imports System.ComponentModel
 Imports System.Globalization
 Imports System.IO
@@ -218,6 +218,8 @@ Public NotInheritable Class OperationHandler
             Holder.Tables.Remove(Table)
             Table.AcceptChanges()
             Return Table
+        ElseIf ValueType Is GetType(Stream) Then
+            Return New MemoryStream(File.ReadAllBytes(FileName))
         ElseIf ValueType Is GetType(String) Then
             Return File.ReadAllText(FileName).TrimEnd(ControlChars.Cr, ControlChars.Lf)
         ElseIf ValueType.IsValueType Then

@@ -1,3 +1,4 @@
+Imports System.IO
 Imports ObreRo
 Imports PelnoVik
 Imports Xunit
@@ -46,6 +47,34 @@ Public Class UcRPFundViewTests
             Assert.Equal(1, Screen.GridViewAssetClass.RowCount)
             Assert.Equal("EQ", Screen.GridViewAssetClass.GetRowCellValue(0, "AssetClass"))
             Assert.Equal(8000.0, Screen.GridViewAssetClass.GetRowCellValue(0, "Holding"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheExcelExportDownloadsTheTemplateFromTheServerAndFillsIt()
+        Using Server As New TestServer
+            Server.WritePermission("UcRPFundView", "Set_ProductType", "EQT")
+            Server.WriteData("UtilityService", "GetCompanySetting", "False")
+            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-29")
+            Server.WriteData("MelbeVelService", "GetTotalNAVByFundGrpDate", "10000")
+            Server.WriteRows("MelbeVelService", "GetMstFundView", New RS_MelbeVel.DsProEqtFo.pLorvoVexPositionMstHstSelectByFundViewDataTable,
+                "qStockCode=S1;StockName=Stock One;qAssetClass=EQ;MarketValueFC=6000;CostFC=5000;UnGnL=1000;qKLSESector=1;qIntSector=10;Weight=0;FreezeUnit=0;TTrade=0")
+            ' The template in the server's ExcelReport folder, a workbook the export opens.
+            Dim Template As String = Path.Combine(Server.DataFolder, "UtilityService", "DownloadFile.xml")
+            Dim Xl As New Microsoft.Office.Interop.Excel.Application
+            Xl.Workbooks.Add().SaveAs(Template)
+            Server.Start()
+            Dim Screen As UcRPFundView = Server.OpenScreen("UcRPFundView")
+            Screen.CmbFundGrpCode.SetMyValue("G1")
+
+            ' No message: the workbook opened and took every cell the export writes from the grids.
+            Assert.Empty(Click(Screen.BtnExcel))
+
+            Dim Sent As String = Server.Request("DownloadFile")
+            Assert.Contains("DownloadType = ExcelReport", Sent)
+            Assert.Contains("fileName = MelbeVel_FundView.xls", Sent)
+            Dim Downloaded As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "ObreRo", "Report", "MelbeVel_FundView.xls")
+            Assert.Equal(File.ReadAllBytes(Template), File.ReadAllBytes(Downloaded))
         End Using
     End Sub
 
