@@ -423,9 +423,10 @@ Namespace RS_UtilityService
         ''' The download is synchronous too, so the calling thread waits until the whole reply has
         ''' been received or a fault is raised.
         ''' </summary>
+        ' No XmlSerializerFormat here: Mono's XmlSerializer can neither write nor read the reply's Stream
+        ' member, which the default formatter carries.
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IUtilityService/DownloadFile", ReplyAction:="http://tempuri.org/IUtilityService/DownloadFileResponse"),  _
-         System.ServiceModel.FaultContractAttribute(GetType(PelnoVik.RS_UtilityService.ServiceFault), Action:="http://tempuri.org/IUtilityService/DownloadFileServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/FendarenSvc"),  _
-         System.ServiceModel.XmlSerializerFormatAttribute(SupportFaults:=true)>  _
+         System.ServiceModel.FaultContractAttribute(GetType(PelnoVik.RS_UtilityService.ServiceFault), Action:="http://tempuri.org/IUtilityService/DownloadFileServiceFaultFault", Name:="ServiceFault", [Namespace]:="http://schemas.datacontract.org/2004/07/FendarenSvc")>  _
         Function DownloadFile(ByVal request As PelnoVik.RS_UtilityService.DownloadFileRequest) As PelnoVik.RS_UtilityService.DownloadFileResponse
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IUtilityService/GetFundFXSource", ReplyAction:="http://tempuri.org/IUtilityService/GetFundFXSourceResponse"),  _
