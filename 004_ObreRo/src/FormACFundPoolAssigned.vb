@@ -238,10 +238,9 @@ Public Class FormACFundPoolAssigned
 
                 txtPoolIDName.Enabled = False
 
-                ' Columns.Remove throws if the service result lacks either column. Dropping them
-                ' leaves the five columns that NewDataTable also builds.
-                DTPool.Columns.Remove("KeyInBy")
-                DTPool.Columns.Remove("KeyInDate")
+                ' ToTable throws if the service result lacks one of the columns. It keeps the five
+                ' columns that NewDataTable also builds, so an added row needs no fee or key-in value.
+                DTPool = DTPool.DefaultView.ToTable(False, "qPoolID", "PoolIDName", "Pools", "qFundCode", "Description")
 
                 gcPoolAssigned.DataSource = DTPool
 

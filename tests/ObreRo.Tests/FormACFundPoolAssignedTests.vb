@@ -26,6 +26,33 @@ Public Class FormACFundPoolAssignedTests
     End Sub
 
     <Fact>
+    Public Sub FundsAddedToASearchedPoolAreSavedWithItsFunds()
+        Using Server As New TestServer
+            Server.WritePermission("FormACFundPoolAssigned")
+            Server.WriteRows("AssetClassPricingService", "GetPoolIDPools", New PelnoVik.RS_AssetClassPricingService.DsProGenAc.BoAAAACFundPoolAssignedDataTable,
+                "qPoolID=P1;PoolIDName=Equity Pool;Pools=CashPool;qFundCode=F1;Description=Cash")
+            Server.WriteData("AssetClassPricingService", "AssignFundToPool", "true")
+            Server.WriteData("AssetClassPricingService", "AssignFundToPool.r_sMesg", "3 funds assigned")
+            Server.Start()
+            Dim Screen As FormACFundPoolAssigned = Server.OpenScreen("FormACFundPoolAssigned")
+            Screen.cmbPoolID.EditValue = "P1"
+            Screen.btnSearch.PerformClick()
+
+            For Each Code As String In {"F2", "F3"}
+                Screen.cmbFundCode.EditValue = Code
+                Screen.txtPoolDesc.Text = "Fund " & Code
+                Assert.Empty(Click(Screen.btnAdd))
+            Next
+            Assert.Equal(3, Screen.gvPoolAssigned.RowCount)
+
+            Assert.Equal({"Assign Fund to Pool: 3 funds assigned"}, Click(Screen.btnSave, ModalAnswers.Press(DialogResult.OK)))
+            Dim Sent As String = Server.Request("AssignFundToPool")
+            Assert.Contains("<Pools>Pool2</Pools>" & vbLf & "<qFundCode>F2</qFundCode>", Sent)
+            Assert.Contains("<Pools>Pool3</Pools>" & vbLf & "<qFundCode>F3</qFundCode>", Sent)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ANewPoolIDGetsTheFundsAssigned()
         Using Server As New TestServer
             Server.WritePermission("FormACFundPoolAssigned")
