@@ -568,9 +568,9 @@ Partial Public Class UCRPPlacementBatchUpload
 
     Private Sub gvPlacement_CustomDrawCell(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowCellCustomDrawEventArgs) Handles gvPlacement.CustomDrawCell
         Try
-            ' Negative amounts are drawn in red.
+            ' Negative amounts are drawn in red; a negative cash left is marked by RowCellStyle.
             Select Case e.Column.FieldName
-                Case "adjustment", "total", "cashleft"
+                Case "adjustment", "total"
                     If Not IsDBNull(e.CellValue) AndAlso e.CellValue IsNot Nothing AndAlso CDbl(e.CellValue) < 0 Then
                         e.Appearance.ForeColor = Color.Red
                     End If
@@ -582,8 +582,8 @@ Partial Public Class UCRPPlacementBatchUpload
 
     ''' <summary>
     ''' Marks what the upload stops on or asks about: a failed veto, a fund amount above the
-    ''' limit's threshold or rule maximum, a tenor above the tenor limit, and a fund left short of
-    ''' cash. A limit of 0 is no limit, as in the upload.
+    ''' limit's threshold or rule maximum, a tenor above the tenor limit; and a fund left short of
+    ''' cash, which the upload does not check. A limit of 0 is no limit, as in the upload.
     ''' </summary>
     Private Sub gvPlacement_RowCellStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles gvPlacement.RowCellStyle
         Try

@@ -121,8 +121,10 @@ Public Class UCRPPlacementBatchUploadTests
         Assert.Equal(-100000.0, CDbl(Placements.Rows(0)("cashleft")))
         Assert.Equal(200000.0, CDbl(Placements.Rows(1)("cashleft")))
         Dim Colors = CashLeftColors(Screen)
-        Assert.Equal(Color.Red, Colors(-100000.0))
-        Assert.NotEqual(Color.Red, Colors(200000.0))
+        Assert.Equal(Color.Red, Colors(-100000.0)(0))
+        ' Its amount stays readable on the red.
+        Assert.NotEqual(Color.Red, Colors(-100000.0)(1))
+        Assert.NotEqual(Color.Red, Colors(200000.0)(0))
     End Sub
 
     <Fact>
@@ -141,12 +143,12 @@ Public Class UCRPPlacementBatchUploadTests
 
     Private Const Data_Validation_Failed As String = "Data Validation Failed"
 
-    ''' <summary>The back colour that the grid draws each cash-left cell with, by its value.</summary>
-    Private Function CashLeftColors(ByVal Screen As UCRPPlacementBatchUpload) As Dictionary(Of Double, Color)
-        Dim Colors As New Dictionary(Of Double, Color)
+    ''' <summary>The back and text colours that the grid draws each cash-left cell with, by its value.</summary>
+    Private Function CashLeftColors(ByVal Screen As UCRPPlacementBatchUpload) As Dictionary(Of Double, Color())
+        Dim Colors As New Dictionary(Of Double, Color())
         AddHandler Screen.gvPlacement.CustomDrawCell,
             Sub(sender, e)
-                If e.Column.FieldName = "cashleft" Then Colors(CDbl(e.CellValue)) = e.Appearance.BackColor
+                If e.Column.FieldName = "cashleft" Then Colors(CDbl(e.CellValue)) = {e.Appearance.BackColor, e.Appearance.ForeColor}
             End Sub
         Dim Grid As DataGridView = Screen.gcPlacement.Controls.OfType(Of DataGridView)().First()
         Using Drawn As New Bitmap(Grid.Width, Grid.Height)
