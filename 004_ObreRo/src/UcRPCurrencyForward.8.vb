@@ -74,10 +74,10 @@ Partial Public Class UcRPCurrencyForward
                 For i As Integer = 0 To GridView1.RowCount - 1
                     With GridView1
 
-                        NewGrpID = .GetRowCellValue(i, "qGrpID")
+                        NewGrpID = .GetRowCellValue(i, "qGroupID")
 
-                        ' A blank group number draws a new "FWG" number for that row only, so rows
-                        ' without qGrpID each get their own group.
+                        ' A blank group number draws a new "FWG" number for that row only. The
+                        ' imported table has no qGroupID, so each imported row gets its own group.
                         If NewGrpID = "" Then
                             NewGrpID = FendarenServices.UtilityService.GetFendarenRunNo("FWG")
                         End If
