@@ -264,7 +264,6 @@ Partial Public Class UcRUPProcUnitPricing
             Dim intIndexRowHandle As Integer
             Dim datValDate_V1 As String
             Dim tblResult As DataTable
-            Dim intLoopIndexRowHandle As Integer
             Dim datValDate_V2 As String
 
 
@@ -342,14 +341,13 @@ Partial Public Class UcRUPProcUnitPricing
                                 Dim intLoopRow_v1 As Integer = Me.BandedGridView1.RowCount - 1
                                 tblResult_v1 = TryCast(Me.GridMain.DataSource, DataTable)
                                 ' From a ticked row onward, each later data-table row with
-                                ' CloseFlag "T" is ticked too. The outer loop's i is also advanced
-                                ' inside this loop.
-                                While intLoopIndexRowHandle < intLoopRow_v1
+                                ' CloseFlag "T" is ticked too, up to the last row. The outer loop's
+                                ' i is advanced with it, so a ticked last row has no later row.
+                                While i < intLoopRow_v1
                                     i = i + 1
                                     If tblResult_v1.Rows(i).Item("CloseFlag") = "T" Then
                                         tblResult_v1.Rows(i).Item("chkSelect") = True
                                     End If
-                                    intLoopIndexRowHandle = i + 1
                                 End While
 
                                 ' The next pass reads chkSelect through the view, so the table is

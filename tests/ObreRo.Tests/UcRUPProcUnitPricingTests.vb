@@ -91,18 +91,19 @@ Public Class UcRUPProcUnitPricingTests
     <Fact>
     Public Sub ReOpenWithThePermissionReOpensTheTickedFundAfterTheConfirmation()
         Server.WriteData("SettingService", "GetUserItemPermission", "true")
-        Server.WriteData("UnitPricingService", "ReOpenUnitPricing.r_sMesg", "F1 re-opened")
+        Server.WriteData("UnitPricingService", "ReOpenUnitPricing.r_sMesg", "F2 re-opened")
         Dim Board As UcRUPProcUnitPricing = OpenBoard()
-        Board.CmbFundGrp.SetMyValue("F1")
-        Board.BandedGridView1.SetRowCellValue(0, "chkSelect", True)
+        Board.CmbFundGrp.SetMyValue("F2")
+        ' The last row of the list, which has no later row to tick.
+        Board.BandedGridView1.SetRowCellValue(1, "chkSelect", True)
 
         Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes), ModalAnswers.Press(DialogResult.OK))
             Board.btnReOpenUP.PerformClick()
             Assert.Equal(2, Answers.Text.Count)
-            Assert.EndsWith("Confirm Re-Open? " & vbCrLf & "F1 (29-Mar-2024)", Answers.Text(0))
-            Assert.EndsWith("Re-Open" & vbCrLf & "F1 re-opened", Answers.Text(1))
+            Assert.EndsWith("Confirm Re-Open? " & vbCrLf & "F2 (29-Mar-2024)", Answers.Text(0))
+            Assert.EndsWith("Re-Open" & vbCrLf & "F2 re-opened", Answers.Text(1))
         End Using
-        Assert.Contains("v_dtValDate = 29-Mar-2024" & vbLf & "v_sFundList = F1" & vbLf, Server.Request("ReOpenUnitPricing"))
+        Assert.Contains("v_dtValDate = 29-Mar-2024" & vbLf & "v_sFundList = F2" & vbLf, Server.Request("ReOpenUnitPricing"))
     End Sub
 
     <Fact>
