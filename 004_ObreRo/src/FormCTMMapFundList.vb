@@ -28,8 +28,11 @@ Public Class FormCTMMapFundList
 
     Private Sub LoadMapFund()
         dtMapFund = FendarenServices.MatchingEngineService.GetFoCTMMapFundPdf()
-        ' Rows added in the grid take the source type of this list.
+        ' Rows added in the grid take the source type of this list, and a key-in date and user
+        ' (stamped again on save) so that the table takes them.
         dtMapFund.Columns("SourceType").DefaultValue = SourceType
+        dtMapFund.Columns("KeyInDate").DefaultValue = FendarenServices.UtilityService.g_dtSysNow
+        dtMapFund.Columns("KeyInBy").DefaultValue = SecurityManager.CurrentUser.U_ID
         dtMapFund.DefaultView.RowFilter = "SourceType = '" & SourceType & "'"
         GridMap.DataSource = dtMapFund.DefaultView
     End Sub

@@ -28,6 +28,12 @@ Public Class FormZALRORENMapCashCPList
 
     Private Sub LoadMapCashCP()
         dtMapCashCP = FendarenServices.CALSAVOGeneralService.GetaaDORDAVIOMngExtMapCashCPPdf()
+        ' Rows added in the grid take a key-in date and user (stamped again on save) and an empty
+        ' name and ticker, which have no grid column, so that the table takes them.
+        dtMapCashCP.Columns("KeyInDate").DefaultValue = FendarenServices.UtilityService.g_dtSysNow
+        dtMapCashCP.Columns("KeyInBy").DefaultValue = SecurityManager.CurrentUser.U_ID
+        dtMapCashCP.Columns("FullCPName").DefaultValue = ""
+        dtMapCashCP.Columns("BBGTicker").DefaultValue = ""
         GridMap.DataSource = dtMapCashCP
     End Sub
 

@@ -42,4 +42,38 @@ Public Class UcRPTranProcessTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AMappingRowAddedIsSavedWithTheColumnsItsTableRequires()
+        Using Server As New TestServer
+            Server.WritePermission("UcRPTranProcess")
+            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")
+            Server.WriteData("UtilityService", "g_dtSysNow", "2024-03-15T10:00:00")
+            Server.Start()
+            Dim Screen As UcRPTranProcess = Server.OpenScreen("UcRPTranProcess")
+            ' The mapping buttons show for the external managers' run.
+            Screen.CmbIntExt.SelectedIndex = 1
+
+            Dim Said As List(Of String) = Click(Screen.BtnMapCashStockCode,
+                Sub(Dialog)
+                    Dim Map As FormZALRORENMapCashCPList = Dialog
+                    Map.BeginInvoke(Sub()
+                                        Map.BtnAdd.PerformClick()
+                                        Map.GridViewMap.SetFocusedRowCellValue("qExtMgrCPCode", "EXTCP")
+                                        Map.GridViewMap.SetFocusedRowCellValue("qCPCode", "CP1")
+                                        Map.GridViewMap.SetFocusedRowCellValue("qStockCode", "CASH")
+                                        Map.BtnSave.PerformClick()
+                                        Map.Close()
+                                    End Sub)
+                End Sub, ModalAnswers.Press(DialogResult.OK))
+
+            Assert.Equal(2, Said.Count)
+            Assert.EndsWith(": " & MainMdl.MYLanguage.Str_SuccessfullySaved, Said(1))
+            Dim Sent As String = Server.Request("Update_aaDORDAVIOMngExtMapCashCPPdf")
+            For Each Column As String In {"<qStockCode>CASH</qStockCode>", "<qExtMgrCPCode>EXTCP</qExtMgrCPCode>", "<qCPCode>CP1</qCPCode>", "<FullCPName", "<BBGTicker",
+                                          "<KeyInDate>2024-03-15T10:00:00", "<KeyInBy>" & TestServer.UserID & "</KeyInBy>"}
+                Assert.Contains(Column, Sent)
+            Next
+        End Using
+    End Sub
+
 End Class
