@@ -382,13 +382,21 @@ Namespace XtraGrid.Views.Grid
             End If
         End Sub
 
-        ''' <summary>Lays the grid out for this view: its columns when they changed, then its rows and focus.</summary>
+        ''' <summary>
+        ''' Lays the grid out for this view: its columns when they changed, then its rows and focus. A
+        ''' cell's edit that is being posted ends first (the layout follows it); one left open, as a
+        ''' button cell's whose click refilled the grid, is cancelled, since its row may be gone.
+        ''' </summary>
         Friend Sub SyncTable()
             Dim grid = Table
             If grid Is Nothing OrElse IsLoading Then Return
             If grid.IsCurrentCellInEditMode Then
-                grid.BeginInvoke(New MethodInvoker(AddressOf SyncTable))
-                Return
+                If editPosted Then
+                    grid.BeginInvoke(New MethodInvoker(AddressOf SyncTable))
+                    Return
+                End If
+                EditCancelled = True
+                grid.EndEdit()
             End If
             syncingFocus = True
             Try

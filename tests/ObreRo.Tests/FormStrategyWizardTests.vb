@@ -60,6 +60,9 @@ Public Class FormStrategyWizardTests
             End Using
             Assert.Equal("", Server.Request("UpdateStrategyStockCalsavo"))
 
+            ' the refill after the delete lists the stock left, laid out while the button cell is open
+            Server.WriteRows("CALSAVOTranService", "GetStrategyStockByStrategyCode", New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOStrategyStockCalsavoDataTable,
+                "qStrategyCode=GROWTH;qStockCode=1155;StrategyPercentage=40")
             Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes))
                 Delete().PerformClick()
             End Using
@@ -67,6 +70,8 @@ Public Class FormStrategyWizardTests
             Assert.Contains("v_sStrategyCode = GROWTH", Asked)
             Assert.Contains("v_sStockCode = 5347", Asked)
             Assert.NotEqual("", Server.Request("UpdateStrategyStockCalsavo"))
+            Assert.Equal(1, Grid.RowCount)
+            Assert.False(Grid.IsCurrentCellInEditMode)
         End Using
     End Sub
 
