@@ -723,9 +723,8 @@ Namespace XtraEditors
 
         Friend Overrides Sub OnPropertiesChanged()
             If buttonsChanged Then ShowButtons()
-            TextBox.Visible = Properties.TextEditStyle <> TextEditStyles.HideTextEditor
             MyBase.OnPropertiesChanged()
-            If Properties.TextEditStyle = TextEditStyles.DisableTextEditor Then TextBox.ReadOnly = True
+            If Properties.TextEditStyle <> TextEditStyles.Standard Then TextBox.ReadOnly = True
         End Sub
 
         ''' <summary>Puts a plain button at the side for each visible editor button.</summary>
@@ -833,7 +832,8 @@ Namespace XtraEditors
                 Dim content = CreatePopupContent()
                 If content Is Nothing Then Return
                 dropDown = New ToolStripDropDown With {.AutoClose = True, .Padding = Padding.Empty}
-                Dim host As New ToolStripControlHost(content) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False}
+                ' At the top: Mono's host puts a centred control lower than the popup's top, cutting off its last row.
+                Dim host As New ToolStripControlHost(content) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .ControlAlign = ContentAlignment.TopLeft}
                 dropDown.Items.Add(host)
             End If
             Dim contentHost = DirectCast(dropDown.Items(0), ToolStripControlHost)

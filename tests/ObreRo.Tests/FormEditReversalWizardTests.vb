@@ -37,6 +37,15 @@ Public Class FormEditReversalWizardTests
             Dim Wizard As FormEditReversalWizard = Server.OpenScreen("FormEditReversalWizard")
             PressNext(Wizard)
             Assert.Equal("BND", Wizard.CmbProduct.EditValue)
+            ' the product shows though it can't be typed over, and the action's popup shows its last row whole
+            Dim Product As TextBox = Wizard.CmbProduct.Controls.OfType(Of TextBox)().Single()
+            Assert.Equal("BND", Product.Text)
+            Assert.True(Product.Visible AndAlso Product.ReadOnly)
+            Wizard.CmbStep2Action.ShowPopup()
+            Dim Popup As Control = Wizard.CmbStep2Action.PopupWindow
+            Dim Actions As ListView = Popup.Controls.OfType(Of ListView)().Single()
+            Assert.True(Actions.Top + Actions.GetItemRect(Actions.Items.Count - 1).Bottom <= Popup.ClientSize.Height)
+            Popup.Hide()
             Wizard.CmbStep2Action.SelectedIndex = 1
             Wizard.cmbOptions.SelectedIndex = 0
             Wizard.CmbStep3Fund.SetMyValue("F1")
