@@ -184,11 +184,12 @@ Namespace XtraGrid.Views.Base
             RefreshRows()
         End Sub
 
-        ''' <summary>A view with no columns shows every field of its rows.</summary>
+        ''' <summary>A view with no columns shows every field of its rows, a Boolean one as a check box.</summary>
         Private Sub PopulateColumns()
             Dim index = 0
             For Each p As PropertyDescriptor In ListBindingHelper.GetListItemProperties(fList)
-                Columns.Add(New GridColumn With {.FieldName = p.Name, .Caption = p.DisplayName, .Name = "col" & p.Name, .VisibleIndex = index})
+                Columns.Add(New GridColumn With {.FieldName = p.Name, .Caption = p.DisplayName, .Name = "col" & p.Name, .VisibleIndex = index,
+                    .ColumnEdit = If(p.PropertyType Is GetType(Boolean), New RepositoryItemCheckEdit, Nothing)})
                 index += 1
             Next
         End Sub

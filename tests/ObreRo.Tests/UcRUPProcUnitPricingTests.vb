@@ -112,12 +112,14 @@ Public Class UcRUPProcUnitPricingTests
         Dim Board As UcRUPProcUnitPricing = OpenBoard()
 
         Dim Shown As Integer = -1
+        Dim TickColumn As DataGridViewColumn = Nothing
         Using Answers As New ModalAnswers(
             Sub(Dialog)
                 Dim ReOpen As FormReOpenMultiFund = Dialog
                 ' Clicked from the dialog's own loop, so that the boxes it opens get their answers.
                 ReOpen.BeginInvoke(Sub()
                                        Shown = ReOpen.gvReOpen.RowCount
+                                       TickColumn = ReOpen.gcReOpen.Controls.OfType(Of DataGridView)().First().Columns("colchkSelect")
                                        ReOpen.gvReOpen.SetRowCellValue(1, "chkSelect", True)
                                        ReOpen.BtnReOpen.PerformClick()
                                        ReOpen.Close()
@@ -128,6 +130,7 @@ Public Class UcRUPProcUnitPricingTests
         End Using
 
         Assert.Equal(2, Shown)
+        Assert.IsType(Of DataGridViewCheckBoxColumn)(TickColumn)
         Assert.Contains("v_sFundCode = %%" & vbLf & "v_sClosesFlag = T", Server.Request("GetUnitPricingTrnByCompanyByState"))
         Assert.Contains("v_dtValDate = 29-Mar-2024" & vbLf & "v_sFundList = F2" & vbLf, Server.Request("ReOpenUnitPricing"))
     End Sub
