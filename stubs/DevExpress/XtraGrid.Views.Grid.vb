@@ -1201,6 +1201,12 @@ Namespace XtraGrid.Views.Grid
             End Get
         End Property
 
+        ''' <summary>A key that types a character opens the cell's editor, which then takes the character.</summary>
+        Public Overrides Function KeyEntersEditMode(ByVal e As KeyEventArgs) As Boolean
+            Return Not e.Control AndAlso Not e.Alt AndAlso ((e.KeyCode >= Keys.D0 AndAlso e.KeyCode <= Keys.Z) OrElse
+                (e.KeyCode >= Keys.NumPad0 AndAlso e.KeyCode <= Keys.Divide) OrElse (e.KeyCode >= Keys.OemSemicolon AndAlso e.KeyCode <= Keys.OemBackslash))
+        End Function
+
         Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, ByVal initialFormattedValue As Object, ByVal dataGridViewCellStyle As DataGridViewCellStyle)
             MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
             Dim host = TryCast(DataGridView.EditingControl, GridEditorHost)
@@ -1328,6 +1334,17 @@ Namespace XtraGrid.Views.Grid
         Protected Overrides Sub OnGotFocus(ByVal e As EventArgs)
             MyBase.OnGotFocus(e)
             fEditor?.Focus()
+        End Sub
+
+        ''' <summary>The character typed on the cell, which the grid hands to its editing control, goes into the editor's text.</summary>
+        Protected Overrides Sub WndProc(ByRef m As Message)
+            Const WM_CHAR As Integer = &H102
+            Dim textEditor = TryCast(fEditor, TextEdit)
+            If m.Msg = WM_CHAR AndAlso textEditor IsNot Nothing AndAlso Not textEditor.TextBox.ReadOnly Then
+                textEditor.TextBox.SelectedText = ChrW(m.WParam.ToInt32())
+                Return
+            End If
+            MyBase.WndProc(m)
         End Sub
     End Class
 

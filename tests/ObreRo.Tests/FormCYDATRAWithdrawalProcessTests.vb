@@ -146,6 +146,30 @@ Public Class FormCYDATRAWithdrawalProcessTests
     End Sub
 
     <Fact>
+    Public Sub APaymentNumberTypedInTheGridIsUploaded()
+        Server.WriteData("CapitalService", "GetCYDATRAWithdrawalByBatchIDNStatus", Withdrawals(Withdrawal("T1", "PS0001", "PARTIAL", 1000, "A", "7")))
+        Dim Form As FormCYDATRAWithdrawalProcess = OpenBatch(1)
+        Using Answers As New ModalAnswers()
+            Form.XtraTabControl1.SelectedTabPage = Form.XtraTabPage3
+        End Using
+
+        Dim Grid As DataGridView = Form.gcCapital.Controls.OfType(Of DataGridView)().First()
+        Grid.CurrentCell = Grid(Grid.Columns("gvChequeNo").Index, 0)
+        ' each key goes to the grid as the keyboard sends it: the key, then its character
+        Dim WndProc As Reflection.MethodInfo = GetType(DataGridView).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each Typed As Char In "CQ123"
+            WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H100, New IntPtr(AscW(Typed)), IntPtr.Zero)})
+            WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H102, New IntPtr(AscW(Typed)), IntPtr.Zero)})
+        Next
+        Grid.EndEdit()
+        Using Answers As New ModalAnswers(Ok, Ok)
+            Form.btnUploadWithdrawal.PerformClick()
+        End Using
+
+        Assert.Contains("<ChequeNo>CQ123</ChequeNo>", Server.Request("UploadCYDATRAWithdrawalFinal"))
+    End Sub
+
+    <Fact>
     Public Sub TheCheckerApprovesOrRejectsTheRequestsTicked()
         Server.WriteData("CapitalService", "GetCYDATRAWithdrawalByBatchIDNStatus", Withdrawals(
             Withdrawal("T1", "PS0001", "PARTIAL", 10000, "S", "7"), Withdrawal("T2", "PS0002", "PARTIAL", 20000, "S", "7")))
