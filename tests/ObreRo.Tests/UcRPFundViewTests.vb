@@ -9,13 +9,18 @@ Imports Xunit
 ''' </summary>
 Public Class UcRPFundViewTests
 
+    ''' <summary>The equity fund view's entry, the business date and the fund group's NAV of 10000.</summary>
+    Private Shared Sub WriteFundGroup(ByVal Server As TestServer)
+        Server.WritePermission("UcRPFundView", "Set_ProductType", "EQT")
+        Server.WriteData("UtilityService", "GetCompanySetting", "False")
+        Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-29")
+        Server.WriteData("MelbeVelService", "GetTotalNAVByFundGrpDate", "10000")
+    End Sub
+
     <Fact>
     Public Sub PickingAFundGroupShowsTheEquityHoldingsWithTheirTotals()
         Using Server As New TestServer
-            Server.WritePermission("UcRPFundView", "Set_ProductType", "EQT")
-            Server.WriteData("UtilityService", "GetCompanySetting", "False")
-            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-29")
-            Server.WriteData("MelbeVelService", "GetTotalNAVByFundGrpDate", "10000")
+            WriteFundGroup(Server)
             Server.WriteRows("MelbeVelService", "GetMstFundView", New RS_MelbeVel.DsProEqtFo.pLorvoVexPositionMstHstSelectByFundViewDataTable,
                 "qStockCode=S1;StockName=Stock One;qAssetClass=EQ;MarketValueFC=6000;CostFC=5000;UnGnL=1000;qKLSESector=1;qIntSector=10;Weight=0;FreezeUnit=0;TTrade=0",
                 "qStockCode=S2;StockName=Stock Two;qAssetClass=EQ;MarketValueFC=2000;CostFC=2500;UnGnL=-500;qKLSESector=2;qIntSector=10;Weight=0;FreezeUnit=0;TTrade=0")
@@ -53,10 +58,7 @@ Public Class UcRPFundViewTests
     <Fact>
     Public Sub TheExcelExportDownloadsTheTemplateFromTheServerAndFillsIt()
         Using Server As New TestServer
-            Server.WritePermission("UcRPFundView", "Set_ProductType", "EQT")
-            Server.WriteData("UtilityService", "GetCompanySetting", "False")
-            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-29")
-            Server.WriteData("MelbeVelService", "GetTotalNAVByFundGrpDate", "10000")
+            WriteFundGroup(Server)
             Server.WriteRows("MelbeVelService", "GetMstFundView", New RS_MelbeVel.DsProEqtFo.pLorvoVexPositionMstHstSelectByFundViewDataTable,
                 "qStockCode=S1;StockName=Stock One;qAssetClass=EQ;MarketValueFC=6000;CostFC=5000;UnGnL=1000;qKLSESector=1;qIntSector=10;Weight=0;FreezeUnit=0;TTrade=0")
             ' The template in the server's ExcelReport folder, a workbook the export opens.
