@@ -560,8 +560,15 @@ Namespace XtraGrid.Views.Grid
         ''' the row count or the group summaries) running across them, and its selector box.
         ''' </summary>
         Friend Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
-            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            If e.RowIndex < 0 Then Return
             Dim handle = HandleAt(e.RowIndex)
+            If e.ColumnIndex < 0 Then
+                If Not IsDataRow(handle) OrElse GridControl.LevelOf(DataRows(handle)) Is Nothing Then Return
+                e.Paint(e.ClipBounds, DataGridViewPaintParts.Background Or DataGridViewPaintParts.Border)
+                TextRenderer.DrawText(e.Graphics, If(GridControl.IsDetailShown(DataRows(handle)), "[-]", "[+]"), Table.Font, e.CellBounds, SystemColors.ControlText, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+                e.Handled = True
+                Return
+            End If
             Dim group = GetGroup(handle)
             If group Is Nothing Then Return
             Dim grid = Table
@@ -656,6 +663,11 @@ Namespace XtraGrid.Views.Grid
                     If button IsNot Nothing Then editor.PerformButtonClick(button)
                 End If
             End If
+        End Sub
+
+        ''' <summary>A click on the row header of a master row ([+]) shows or hides its child rows.</summary>
+        Friend Sub OnRowHeaderClick(ByVal rowIndex As Integer)
+            If IsDataRow(HandleAt(rowIndex)) Then GridControl.ToggleDetail(DataRows(HandleAt(rowIndex)))
         End Sub
 
         ''' <summary>The space bar toggles a check box cell or the selection of the focused row.</summary>
@@ -1107,6 +1119,13 @@ Namespace XtraGrid.Views.Grid
         Protected Overrides Sub OnCellMouseClick(ByVal e As DataGridViewCellMouseEventArgs)
             MyBase.OnCellMouseClick(e)
             View?.OnCellMouseClick(e)
+        End Sub
+
+        ''' <summary>A click on a row header; Mono's grid raises no RowHeaderMouseClick.</summary>
+        Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            Dim hit = HitTest(e.X, e.Y)
+            If hit.Type = DataGridViewHitTestType.RowHeader AndAlso e.Button = MouseButtons.Left Then View?.OnRowHeaderClick(hit.RowIndex)
         End Sub
 
         Protected Overrides Sub OnColumnHeaderMouseClick(ByVal e As DataGridViewCellMouseEventArgs)

@@ -1,6 +1,7 @@
 ' Stands in for DevExpress WinForms (DevExpress.XtraGrid), which is not to be had here: the grid
 ' control, which shows the rows of its DataSource through its MainView in a plain Windows Forms
-' DataGridView, with the summaries, format rules and levels that its views keep.
+' DataGridView, with the summaries, format rules and levels that its views keep; a master row opens its
+' child rows in its level's view beneath the rows.
 Imports DevExpress.Data
 Imports DevExpress.Utils
 Imports DevExpress.XtraEditors.Repository
@@ -27,6 +28,8 @@ Namespace XtraGrid
         Private fDataSource As Object
         Private fMainView As BaseView
         Private initializing As Boolean
+        Private detail As GridControl
+        Private detailRow As Object
 
         Friend ReadOnly Table As GridTable
         Friend ReadOnly Footer As GridFooter
@@ -59,6 +62,7 @@ Namespace XtraGrid
             End Get
             Set(value As Object)
                 fDataSource = value
+                If detail IsNot Nothing Then detail.Visible = False
                 If Not initializing Then fMainView?.OnDataSourceChanged()
             End Set
         End Property
@@ -95,6 +99,38 @@ Namespace XtraGrid
                 Return TryCast(fMainView, GridView)
             End Get
         End Property
+
+        ''' <summary>The level whose relation gives a row of the data source child rows; Nothing when none does.</summary>
+        Friend Function LevelOf(ByVal row As Object) As GridLevelNode
+            Dim rowView = TryCast(row, DataRowView)
+            If rowView Is Nothing Then Return Nothing
+            Return LevelTree.Nodes.FirstOrDefault(Function(n) n.LevelTemplate IsNot Nothing AndAlso rowView.Row.Table.ChildRelations.Contains(n.RelationName) AndAlso
+                                                      rowView.Row.GetChildRows(n.RelationName).Length > 0)
+        End Function
+
+        Friend Function IsDetailShown(ByVal row As Object) As Boolean
+            Return detail IsNot Nothing AndAlso detail.Visible AndAlso Equals(detailRow, ColumnView.RowKey(row))
+        End Function
+
+        ''' <summary>Shows a master row's child rows through its level's view beneath the rows, or hides them when shown.</summary>
+        Friend Sub ToggleDetail(ByVal row As Object)
+            Dim level = LevelOf(row)
+            If level Is Nothing Then Return
+            If detail Is Nothing Then
+                detail = New GridControl With {.Dock = DockStyle.Bottom, .Visible = False}
+                Controls.Add(detail)
+            End If
+            If IsDetailShown(row) Then
+                detail.Visible = False
+            Else
+                detailRow = ColumnView.RowKey(row)
+                detail.Height = Height \ 2
+                detail.MainView = level.LevelTemplate
+                detail.DataSource = DirectCast(row, DataRowView).CreateChildView(level.RelationName)
+                detail.Visible = True
+            End If
+            Table.Invalidate()
+        End Sub
 
         ''' <summary>Reads the data source's rows again.</summary>
         Public Sub RefreshDataSource()

@@ -9,7 +9,7 @@ Imports Xunit
 ''' </summary>
 Public Class FormEditReversalWizardTests
 
-    Private Shared Sub PressNext(ByVal Wizard As FormEditReversalWizard)
+    Private Shared Sub PressNext(ByVal Wizard As FormEditReversalWizard, Optional ByVal Text As String = "Next >")
         Dim Buttons As New List(Of Button)
         Dim Add As Action(Of Control) = Sub(Parent)
                                             For Each Child As Control In Parent.Controls
@@ -18,7 +18,7 @@ Public Class FormEditReversalWizardTests
                                             Next
                                         End Sub
         Add(Wizard.WizardEditReversalTran)
-        Buttons.First(Function(Pressed) Pressed.Text = "Next >").PerformClick()
+        Buttons.First(Function(Pressed) Pressed.Text = Text).PerformClick()
     End Sub
 
     <Fact>
@@ -71,6 +71,53 @@ Public Class FormEditReversalWizardTests
             Assert.Contains("2024-03-11", Rolled)
             Assert.Contains("B0001", Rolled)
             Assert.Equal(100.0, Wizard.gvStatus.GetRowCellValue(1, "Status"))
+        End Using
+    End Sub
+
+    ''' <summary>A left click on a cell of a grid, as the mouse sends it.</summary>
+    Private Shared Sub ClickCell(ByVal Grid As DataGridView, ByVal Column As Integer, ByVal Row As Integer)
+        Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(Column, Row, False)
+        Dim At As New IntPtr((Cell.Top + Cell.Height \ 2) << 16 Or (Cell.Left + Cell.Width \ 2))
+        Dim WndProc As Reflection.MethodInfo = GetType(DataGridView).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H201, New IntPtr(1), At)})
+        WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H202, IntPtr.Zero, At)})
+    End Sub
+
+    <Fact>
+    Public Sub TheSettlementsTickedInTheTransactionsDetailRowsAreReversed()
+        Using Server As New TestServer
+            Server.WritePermission("FormEditReversalWizard")
+            Server.WriteData("UtilityService", "getRollCheckDate", "2024-03-01")
+            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")
+            Server.WriteRows("WelneRioService", "GetTrnbyFundStockTradeDTProdType", New pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable,
+                "qEventTrxID=B0002;SettleID=S1;qFundCode=F1", "qEventTrxID=B0003;SettleID=S2;qFundCode=F1", "qEventTrxID=B0004;SettleID=S3;qFundCode=F1")
+            Server.WriteRows("WelneRioService", "GetSettlement4Reversal", New LorvoVexSettlementTrnDataTable,
+                "qSettleID=S1;AccDate=2024-03-12", "qSettleID=S2;AccDate=2024-03-13", "qSettleID=S3;AccDate=2024-03-14")
+            Server.Start()
+            Dim Wizard As FormEditReversalWizard = Server.OpenScreen("FormEditReversalWizard")
+            PressNext(Wizard)
+            Wizard.CmbStep2Action.SelectedIndex = 1
+            Wizard.chkSettOnly.Checked = True
+            Wizard.CmbStep3Fund.SetMyValue("F1")
+            PressNext(Wizard)
+
+            ' the first two transactions (below their group row) open their settlements beneath by their [+], and these are ticked there
+            Dim Transactions As DataGridView = Wizard.gcTransaction.Controls.OfType(Of DataGridView)().First()
+            For Row As Integer = 1 To 2
+                ClickCell(Transactions, -1, Row)
+                Dim Settlements As DataGridView = Wizard.gcTransaction.Controls.OfType(Of DevExpress.XtraGrid.GridControl)().Single().Controls.OfType(Of DataGridView)().First()
+                Assert.Equal(1, Settlements.RowCount)
+                ClickCell(Settlements, 0, 0)
+            Next
+            PressNext(Wizard)
+            Assert.Same(Wizard.PgStatus, Wizard.WizardEditReversalTran.SelectedPage)
+            Using New ModalAnswers
+                PressNext(Wizard)
+                PressNext(Wizard, "Finish")
+            End Using
+            Assert.Contains("v_sSettleID = S1", Server.Journal)
+            Assert.Contains("v_sSettleID = S2", Server.Request("SettReverse"))
+            Assert.DoesNotContain("v_sSettleID = S3", Server.Journal)
         End Using
     End Sub
 
