@@ -98,6 +98,14 @@ Public NotInheritable Class OperationHandler
         SyncLock Operations
             Op = Operations(Index)
         End SyncLock
+        ' Mono's listener drops a kept-alive connection after 15 idle seconds, a time fixed in its
+        ' code (HttpListener.TimeoutManager is not implemented), while a client keeps it for reuse
+        ' for 100 s: a call could go out on a connection being closed. Each answer closes its own.
+        If OperationContext.Current IsNot Nothing Then
+            Dim Http As New Channels.HttpResponseMessageProperty
+            Http.Headers.Add("Connection", "close")
+            OperationContext.Current.OutgoingMessageProperties(Channels.HttpResponseMessageProperty.Name) = Http
+        End If
         Return Op.Handler.Answer(Op, Args)
     End Function
 
