@@ -543,14 +543,17 @@ Namespace XtraGrid.Views.Base
         Friend Overridable Sub OnFocusedRowChanged()
         End Sub
 
-        ''' <summary>Sets the focus as the grid's current cell moved, raising FocusedRowChanged.</summary>
+        ''' <summary>
+        ''' Sets the focus as the grid's current cell moved, raising FocusedRowChanged. The row left is
+        ''' posted after the focus moved, so that the refresh its post brings keeps the row moved to.
+        ''' </summary>
         Friend Sub SetFocusFromGrid(ByVal rowHandle As Integer, ByVal column As GridColumn)
             fFocusedColumn = column
             If rowHandle = fFocusedRowHandle Then Return
             Dim old = fFocusedRowHandle
-            PostRow(old)
             fFocusedRowHandle = rowHandle
-            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(old, rowHandle))
+            PostRow(old)
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(old, fFocusedRowHandle))
         End Sub
 
         ''' <summary>

@@ -76,4 +76,48 @@ Public Class UcRPTranProcessTests
         End Using
     End Sub
 
+    ''' <summary>Clicks a cell of the grid and types Typed into it, as Windows sends the mouse and the keys.</summary>
+    Friend Shared Sub Send(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As Integer, ByVal Typed As String)
+        Dim WndProc As Reflection.MethodInfo = GetType(DataGridView).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(Column, Row, False)
+        Dim At As New IntPtr((Cell.Top + Cell.Height \ 2) << 16 Or (Cell.Left + Cell.Width \ 2))
+        WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H201, New IntPtr(1), At)})
+        WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H202, IntPtr.Zero, At)})
+        For Each Key As Char In Typed
+            WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H100, New IntPtr(AscW(Key)), IntPtr.Zero)})
+            WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H102, New IntPtr(AscW(Key)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ARowClickedAfterAnAddedOneTakesTheTyping()
+        Using Server As New TestServer
+            Server.WritePermission("UcRPTranProcess")
+            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")
+            Server.WriteRows("CALSAVOGeneralService", "GetaaDORDAVIOMngExtMapCashCPPdf", New PelnoVik.RS_RadarReport.dsCALSAVOGeneral.aaDORDAVIOMngExtMapCashCPPdfDataTable,
+                             "qExtMgrCPCode=EXT1;qCPCode=CP1;qStockCode=CASH")
+            Server.Start()
+            Dim Screen As UcRPTranProcess = Server.OpenScreen("UcRPTranProcess")
+            Screen.CmbIntExt.SelectedIndex = 1
+
+            Click(Screen.BtnMapCashStockCode,
+                Sub(Dialog)
+                    Dim Map As FormZALRORENMapCashCPList = Dialog
+                    Map.BeginInvoke(Sub()
+                                        Dim Grid As DataGridView = Map.GridMap.Controls.OfType(Of DataGridView)().First()
+                                        Map.BtnAdd.PerformClick()
+                                        Send(Grid, 1, 0, "EXT2") : Send(Grid, 1, 1, "CP2") : Send(Grid, 1, 2, "CASH")
+                                        Send(Grid, 0, 1, "CP9")
+                                        Grid.EndEdit()
+                                        Map.BtnSave.PerformClick()
+                                        Map.Close()
+                                    End Sub)
+                End Sub, ModalAnswers.Press(DialogResult.OK))
+
+            Dim Sent As String = Server.Request("Update_aaDORDAVIOMngExtMapCashCPPdf")
+            Assert.Matches("<qExtMgrCPCode>EXT1</qExtMgrCPCode>\s*<qCPCode>CP9</qCPCode>", Sent)
+            Assert.Matches("<qExtMgrCPCode>EXT2</qExtMgrCPCode>\s*<qCPCode>CP2</qCPCode>", Sent)
+        End Using
+    End Sub
+
 End Class
