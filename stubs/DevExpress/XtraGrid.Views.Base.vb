@@ -225,11 +225,11 @@ Namespace XtraGrid.Views.Base
         ''' <summary>
         ''' Builds the rows to show: the source's rows that pass the filter, sorted by the sorting columns
         ''' (grouping columns first), with a group row before each run of rows that share a group value.
-        ''' The focused row stays on the same data row where it can.
+        ''' The focused row stays on the same data row or group row where it can.
         ''' </summary>
         Friend Sub RefreshRows()
             If IsLoading OrElse updateLevel > 0 Then Return
-            Dim focusedKey = If(fFocusedRowHandle >= 0 AndAlso fFocusedRowHandle < DataRows.Count, RowKey(DataRows(fFocusedRowHandle)), Nothing)
+            Dim focusedKey = If(IsDataRow(fFocusedRowHandle), RowKey(DataRows(fFocusedRowHandle)), GetGroup(fFocusedRowHandle)?.Key)
             Dim oldHandle = fFocusedRowHandle
             DataRows.Clear()
             GroupRows.Clear()
@@ -257,6 +257,8 @@ Namespace XtraGrid.Views.Base
                 For i = 0 To DataRows.Count - 1
                     If Equals(RowKey(DataRows(i)), focusedKey) Then newHandle = i : Exit For
                 Next
+                Dim groupIndex = GroupRows.FindIndex(Function(g) Equals(g.Key, focusedKey))
+                If groupIndex >= 0 Then newHandle = -(groupIndex + 1)
             End If
             If newHandle = InvalidRowHandle AndAlso ShownRows.Count > 0 Then
                 newHandle = If(oldHandle >= 0 AndAlso oldHandle < DataRows.Count, oldHandle, ShownRows(0))

@@ -572,7 +572,8 @@ Namespace XtraGrid.Views.Grid
             Dim group = GetGroup(handle)
             If group Is Nothing Then Return
             Dim grid = Table
-            Using back As New SolidBrush(If(handle = FocusedRowHandle, ControlPaint.LightLight(SystemColors.Highlight), SystemColors.Control))
+            Dim selected = OptionsSelection.MultiSelect AndAlso IsRowSelected(handle)
+            Using back As New SolidBrush(If(selected, SystemColors.Highlight, If(handle = FocusedRowHandle, ControlPaint.LightLight(SystemColors.Highlight), SystemColors.Control)))
                 e.Graphics.FillRectangle(back, e.CellBounds)
             End Using
             e.Graphics.DrawLine(SystemPens.ControlDark, e.CellBounds.Left, e.CellBounds.Bottom - 1, e.CellBounds.Right, e.CellBounds.Bottom - 1)
@@ -582,17 +583,23 @@ Namespace XtraGrid.Views.Grid
                                           If(IsRowSelected(handle), ButtonState.Checked, ButtonState.Flat))
             Else
                 Dim row = grid.GetRowDisplayRectangle(e.RowIndex, False)
-                Dim left = row.Left + If(grid.RowHeadersVisible, grid.RowHeadersWidth, 0) + selectorWidth + group.Level * 16 + 2
+                Dim left = GroupTextLeft(e.RowIndex, group)
                 Dim textBounds As New Rectangle(left, e.CellBounds.Top, Math.Max(0, row.Right - left), e.CellBounds.Height)
                 Dim state = e.Graphics.Save()
                 e.Graphics.SetClip(New Rectangle(Math.Max(e.CellBounds.Left, row.Left + If(grid.RowHeadersVisible, grid.RowHeadersWidth, 0) + selectorWidth), e.CellBounds.Top, e.CellBounds.Width, e.CellBounds.Height), Drawing2D.CombineMode.Intersect)
                 Using bold As New Font(grid.Font, FontStyle.Bold)
-                    e.Graphics.DrawString(GetGroupText(group), bold, SystemBrushes.ControlText, textBounds, New StringFormat(StringFormatFlags.NoWrap) With {.LineAlignment = StringAlignment.Center})
+                    e.Graphics.DrawString(GetGroupText(group), bold, If(selected, SystemBrushes.HighlightText, SystemBrushes.ControlText), textBounds, New StringFormat(StringFormatFlags.NoWrap) With {.LineAlignment = StringAlignment.Center})
                 End Using
                 e.Graphics.Restore(state)
             End If
             e.Handled = True
         End Sub
+
+        ''' <summary>Where a group row's text, its expand mark first, starts: past the row header, the selector and the level's indent.</summary>
+        Private Function GroupTextLeft(ByVal rowIndex As Integer, ByVal group As GroupRowInfo) As Integer
+            Dim grid = Table
+            Return grid.GetRowDisplayRectangle(rowIndex, False).Left + If(grid.RowHeadersVisible, grid.RowHeadersWidth, 0) + If(ShowsSelector, grid.Columns(0).Width, 0) + group.Level * 16 + 2
+        End Function
 
         Private Function GetGroupText(ByVal group As GroupRowInfo) As String
             Dim sign = If(ExpandedGroups.Contains(group.Key), "[-] ", "[+] ")
@@ -619,8 +626,8 @@ Namespace XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>
-        ''' A click on a cell: on a group row it opens or closes the group (or, on its check box, selects
-        ''' it); on the selector it selects the row; with MultiSelect it selects the row (Ctrl adds it);
+        ''' A click on a cell: on a group row's expand mark it opens or closes the group; on the selector
+        ''' it selects the row; with MultiSelect it selects the row, a group row too (Ctrl adds it);
         ''' on a check box it toggles the value; on a button column shown always it presses the button.
         ''' </summary>
         Friend Sub OnCellMouseClick(ByVal e As DataGridViewCellMouseEventArgs)
@@ -632,10 +639,10 @@ Namespace XtraGrid.Views.Grid
                 If IsRowSelected(handle) Then UnselectRow(handle) Else SelectRow(handle)
                 Return
             End If
-            If IsGroupRow(handle) Then
-                Dim group = GetGroup(handle)
-                If Not ExpandedGroups.Remove(group.Key) Then ExpandedGroups.Add(group.Key)
-                RefreshRows()
+            Dim group = GetGroup(handle)
+            If group IsNot Nothing AndAlso e.ColumnIndex >= 0 AndAlso
+               grid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False).Left + e.X < GroupTextLeft(e.RowIndex, group) + TextRenderer.MeasureText("[+]", grid.Font).Width Then
+                ToggleGroup(e.RowIndex)
                 Return
             End If
             If OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect Then
@@ -651,7 +658,7 @@ Namespace XtraGrid.Views.Grid
                 End If
             End If
             Dim column = ColumnAt(e.ColumnIndex)
-            If column Is Nothing Then Return
+            If column Is Nothing OrElse group IsNot Nothing Then Return
             Dim item = GetCellEditor(handle, column)
             If IsCheckEditor(item) Then
                 ToggleCheck(handle, column, item)
@@ -668,6 +675,14 @@ Namespace XtraGrid.Views.Grid
         ''' <summary>A click on the row header of a master row ([+]) shows or hides its child rows.</summary>
         Friend Sub OnRowHeaderClick(ByVal rowIndex As Integer)
             If IsDataRow(HandleAt(rowIndex)) Then GridControl.ToggleDetail(DataRows(HandleAt(rowIndex)))
+        End Sub
+
+        ''' <summary>Opens or closes the group row shown at a row of the grid (a double-click on it, or a click on its expand mark).</summary>
+        Friend Sub ToggleGroup(ByVal rowIndex As Integer)
+            Dim group = GetGroup(HandleAt(rowIndex))
+            If group Is Nothing Then Return
+            If Not ExpandedGroups.Remove(group.Key) Then ExpandedGroups.Add(group.Key)
+            RefreshRows()
         End Sub
 
         ''' <summary>The space bar toggles a check box cell or the selection of the focused row.</summary>
@@ -1196,6 +1211,8 @@ Namespace XtraGrid.Views.Grid
 
         Protected Overrides Sub OnDoubleClick(ByVal e As EventArgs)
             MyBase.OnDoubleClick(e)
+            Dim mouse = TryCast(e, MouseEventArgs)
+            If mouse IsNot Nothing Then View?.ToggleGroup(HitTest(mouse.X, mouse.Y).RowIndex)
             View?.RaiseDoubleClick(e)
             fOwner.RaiseGridDoubleClick(e)
         End Sub

@@ -73,6 +73,26 @@ Public Class UcRUPProcUnitPricingTests
     End Sub
 
     <Fact>
+    Public Sub AGroupRowClickedInAMultiClassModeIsPriced()
+        Server.WriteRows("UnitPricingService", "GetMultiClassUnitPricingTrn", New PelnoVik.RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable,
+            "BaseFundCode=B1;qFundCode=B1;qValDate=2024-03-29;UPMultiClassType=0", "BaseFundCode=B1;qFundCode=B1A;qValDate=2024-03-29;UPMultiClassType=1",
+            "BaseFundCode=B2;qFundCode=B2;qValDate=2024-03-29;UPMultiClassType=0", "BaseFundCode=B2;qFundCode=B2A;qValDate=2024-03-29;UPMultiClassType=1")
+        Server.WriteData("UnitPricingService", "ProcessUnitPricing", "true")
+        Server.Start()
+        Dim Board As UcRUPProcUnitPricing = Server.OpenScreen("UcRUPProcUnitPricing")
+        Board.cboPricingMode.SelectedIndex = 4
+        ' The group row of B2, below the closed group row of B1.
+        UcRPTranProcessTests.Send(Board.GridMain.Controls.OfType(Of DataGridView)().First(), 1, 1, "")
+
+        Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.OK))
+            Board.BtnGenerate.PerformClick()
+            Assert.Equal({"Unit Pricing: Unit Pricing Generated"}, Answers.Text)
+        End Using
+        Assert.Contains("v_sFundList = B2,B2A,B2A", Server.Request("ProcessUnitPricing"))
+        Assert.DoesNotContain("B1", Server.Journal)
+    End Sub
+
+    <Fact>
     Public Sub ReOpenIsRefusedWithoutTheItemPermission()
         Dim Board As UcRUPProcUnitPricing = OpenBoard()
         Board.CmbFundGrp.SetMyValue("F1")
