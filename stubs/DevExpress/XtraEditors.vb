@@ -567,12 +567,16 @@ Namespace XtraEditors
             SetEditValue(ParseText(value), True)
         End Sub
 
-        ''' <summary>The value that typed text stands for: with a numeric mask a number, else the text.</summary>
+        ''' <summary>
+        ''' The value that typed text stands for: with a numeric mask a number (the value so far while the
+        ''' text is not yet one, as a leading minus), else the text.
+        ''' </summary>
         Friend Overridable Function ParseText(ByVal text As String) As Object
             If Properties.Mask.MaskType = Mask.MaskType.Numeric Then
                 If text = "" Then Return Nothing
                 Dim number As Decimal
                 If Decimal.TryParse(text, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, number) Then Return number
+                Return EditValue
             End If
             Return text
         End Function

@@ -11,8 +11,7 @@ Public Class UcRPP2PNotesTranTests
         Server.Dispose()
     End Sub
 
-    <Fact>
-    Public Sub SaveSendsTheNoteWithItsCostNetProceedAndDailyProfit()
+    Private Function OpenScreen() As UcRPP2PNotesTran
         Server.WritePermission("UcRPP2PNotesTran")
         Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-29")
         ' The fund's FX source and the note's coupon.
@@ -21,7 +20,12 @@ Public Class UcRPP2PNotesTranTests
         Server.WriteRows("CALSAVOBondService", "GetBndSecuritysByStockCodeView", New PelnoVik.RS_CALSAVOBond.dsCALSAVOBond.viewaaBNDSecurityCALSAVODataTable,
                          "Coupon=5;LCD=2024-01-15;NCD=2024-07-15")
         Server.Start()
-        Dim Screen As UcRPP2PNotesTran = Server.OpenScreen("UcRPP2PNotesTran")
+        Return Server.OpenScreen("UcRPP2PNotesTran")
+    End Function
+
+    <Fact>
+    Public Sub SaveSendsTheNoteWithItsCostNetProceedAndDailyProfit()
+        Dim Screen = OpenScreen()
 
         Screen.cmbFundCode.SetMyValue("FUND01")
         Screen.cmbStockCode.SetMyValue("P2P01")
@@ -44,6 +48,26 @@ Public Class UcRPP2PNotesTranTests
         Next
         ' The screen starts again for the next note.
         Assert.Equal(0D, CDec(Screen.TxtUnit.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ASaleTypedWithALeadingMinusGetsTheFiguresOfItsNegativeUnit()
+        Dim Screen = OpenScreen()
+        Screen.TxtPrice.Text = "98.5"
+
+        ' the unit is typed over as the keyboard sends it: each key, then its character
+        Dim Unit As TextBox = Screen.TxtUnit.Controls.OfType(Of TextBox)().Single()
+        Unit.SelectAll()
+        Dim WndProc As Reflection.MethodInfo = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each Typed As Char In "-50000"
+            WndProc.Invoke(Unit, {Message.Create(Unit.Handle, &H100, New IntPtr(If(Typed = "-"c, Keys.OemMinus, AscW(Typed))), IntPtr.Zero)})
+            WndProc.Invoke(Unit, {Message.Create(Unit.Handle, &H102, New IntPtr(AscW(Typed)), IntPtr.Zero)})
+        Next
+
+        Assert.Equal(-50000D, Screen.TxtUnit.EditValue)
+        Assert.Equal(-49250D, CDec(Screen.txtCost.Text))
+        Assert.Equal(49250D, CDec(Screen.txtSCNetProceed.Text))
+        Assert.Equal(0D, CDec(Screen.txtDailyProfit.Text))
     End Sub
 
 End Class
