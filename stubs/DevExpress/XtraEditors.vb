@@ -835,7 +835,7 @@ Namespace XtraEditors
             If dropDown Is Nothing OrElse dropDown.IsDisposed Then
                 Dim content = CreatePopupContent()
                 If content Is Nothing Then Return
-                dropDown = New ToolStripDropDown With {.AutoClose = True, .Padding = Padding.Empty}
+                dropDown = New PopupDropDown With {.AutoClose = True, .Padding = Padding.Empty}
                 ' At the top: Mono's host puts a centred control lower than the popup's top, cutting off its last row.
                 Dim host As New ToolStripControlHost(content) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False, .ControlAlign = ContentAlignment.TopLeft}
                 dropDown.Items.Add(host)
@@ -879,6 +879,20 @@ Namespace XtraEditors
             If disposing AndAlso dropDown IsNot Nothing Then dropDown.Dispose()
             MyBase.Dispose(disposing)
         End Sub
+
+        ''' <summary>
+        ''' The popup's window. Mono's drop-down keeps the keyboard when code closes it (a pick), and a
+        ''' click where it lay still counts as on it, so the box clicked there took no typing: a close
+        ''' lets the keyboard go, as a click on its item does.
+        ''' </summary>
+        Private Class PopupDropDown
+            Inherits ToolStripDropDown
+
+            Protected Overrides Sub OnClosed(ByVal e As ToolStripDropDownClosedEventArgs)
+                OnItemClicked(New ToolStripItemClickedEventArgs(Items(0)))
+                MyBase.OnClosed(e)
+            End Sub
+        End Class
     End Class
 
     ''' <summary>A text editor with a list of items to pick from; EditValue is the item (or the typed text).</summary>
@@ -928,37 +942,37 @@ Namespace XtraEditors
             Return True
         End Function
 
-        ''' <summary>The popup lists the items; an item measured at no height is left out.</summary>
+        ''' <summary>
+        ''' The popup lists the items; an item measured at no height is left out. A list box: Mono's list
+        ''' view without a header shows a needless horizontal scroll bar with every vertical one.
+        ''' </summary>
         Friend Overrides Function CreatePopupContent() As Control
-            Dim list As New ListView With {.View = View.Details, .HeaderStyle = ColumnHeaderStyle.None, .FullRowSelect = True, .MultiSelect = False, .HideSelection = False, .BorderStyle = BorderStyle.None}
-            list.Columns.Add("")
-            AddHandler list.ItemActivate, Sub() PickFrom(list)
+            Dim list As New ListBox With {.BorderStyle = BorderStyle.None, .IntegralHeight = False, .FormattingEnabled = True, .BackColor = SystemColors.Window}
+            AddHandler list.Format, Sub(s, e) e.Value = GetDisplayText(e.ListItem)
             AddHandler list.Click, Sub() PickFrom(list)
+            AddHandler list.KeyDown, Sub(s, e) If e.KeyCode = Keys.Enter Then PickFrom(list)
             Return list
         End Function
 
-        Private Sub PickFrom(ByVal list As ListView)
-            If list.SelectedItems.Count > 0 Then AcceptPopupValue(list.SelectedItems(0).Tag)
+        Private Sub PickFrom(ByVal list As ListBox)
+            If list.SelectedIndex >= 0 Then AcceptPopupValue(list.SelectedItem)
         End Sub
 
         Friend Overrides Sub FillPopupContent(ByVal content As Control)
-            Dim list = DirectCast(content, ListView)
+            Dim list = DirectCast(content, ListBox)
             list.BeginUpdate()
             list.Items.Clear()
             Dim selected = SelectedIndex
             Using g = list.CreateGraphics()
                 For i = 0 To Properties.Items.Count - 1
                     If Properties.MeasureItemHeight(g, i, Font.Height) > 0 Then
-                        Dim item = list.Items.Add(GetDisplayText(Properties.Items(i)))
-                        item.Tag = Properties.Items(i)
-                        item.Selected = i = selected
+                        list.Items.Add(Properties.Items(i))
+                        If i = selected Then list.SelectedIndex = list.Items.Count - 1
                     End If
                 Next
             End Using
             list.EndUpdate()
-            Dim rowHeight = Font.Height + 4
-            list.Size = New Size(Math.Max(Width, Properties.PopupWidth), rowHeight * Math.Max(1, Math.Min(list.Items.Count, Properties.DropDownRows)) + 4)
-            list.Columns(0).Width = list.Width - SystemInformation.VerticalScrollBarWidth - 4
+            list.Size = New Size(Math.Max(Width, Properties.PopupWidth), list.ItemHeight * Math.Max(1, Math.Min(list.Items.Count, Properties.DropDownRows)))
         End Sub
     End Class
     ''' <summary>

@@ -43,8 +43,8 @@ Public Class FormEditReversalWizardTests
             Assert.True(Product.Visible AndAlso Product.ReadOnly)
             Wizard.CmbStep2Action.ShowPopup()
             Dim Popup As Control = Wizard.CmbStep2Action.PopupWindow
-            Dim Actions As ListView = Popup.Controls.OfType(Of ListView)().Single()
-            Assert.True(Actions.Top + Actions.GetItemRect(Actions.Items.Count - 1).Bottom <= Popup.ClientSize.Height)
+            Dim Actions As ListBox = Popup.Controls.OfType(Of ListBox)().Single()
+            Assert.True(Actions.Top + Actions.GetItemRectangle(Actions.Items.Count - 1).Bottom <= Popup.ClientSize.Height)
             Popup.Hide()
             Wizard.CmbStep2Action.SelectedIndex = 1
             Wizard.cmbOptions.SelectedIndex = 0
