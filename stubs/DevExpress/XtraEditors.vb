@@ -761,16 +761,22 @@ Namespace XtraEditors
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
-            If Image IsNot Nothing OrElse Glyph = "" Then Return
-            Dim glyphColor = If(Enabled, SystemColors.ControlText, SystemColors.GrayText)
-            If Glyph = "v" Then
-                Dim x = Width \ 2, y = Height \ 2
+            If Image Is Nothing Then DrawFace(e.Graphics, ClientRectangle, Glyph, Nothing, Enabled, Font)
+        End Sub
+
+        ''' <summary>Draws a button's image, or its caption or sign small, in the middle of its bounds.</summary>
+        Friend Shared Sub DrawFace(ByVal g As Graphics, ByVal bounds As Rectangle, ByVal glyph As String, ByVal image As Image, ByVal enabled As Boolean, ByVal font As Font)
+            Dim glyphColor = If(enabled, SystemColors.ControlText, SystemColors.GrayText)
+            Dim x = bounds.Left + bounds.Width \ 2, y = bounds.Top + bounds.Height \ 2
+            If image IsNot Nothing Then
+                g.DrawImage(image, x - image.Width \ 2, y - image.Height \ 2, image.Width, image.Height)
+            ElseIf glyph = "v" Then
                 Using b As New SolidBrush(glyphColor)
-                    e.Graphics.FillPolygon(b, {New Point(x - 4, y - 2), New Point(x + 4, y - 2), New Point(x, y + 2)})
+                    g.FillPolygon(b, {New Point(x - 4, y - 2), New Point(x + 4, y - 2), New Point(x, y + 2)})
                 End Using
-            Else
-                Using glyphFont As New Font(Font.FontFamily, 7.0F), b As New SolidBrush(glyphColor)
-                    e.Graphics.DrawString(Glyph, glyphFont, b, ClientRectangle, New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center})
+            ElseIf glyph <> "" Then
+                Using glyphFont As New Font(font.FontFamily, 7.0F), b As New SolidBrush(glyphColor)
+                    g.DrawString(glyph, glyphFont, b, bounds, New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center})
                 End Using
             End If
         End Sub

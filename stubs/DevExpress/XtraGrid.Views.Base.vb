@@ -351,9 +351,9 @@ Namespace XtraGrid.Views.Base
             Return Nothing
         End Function
 
-        ''' <summary>A field of a row, or the value the view keeps for an unbound column.</summary>
+        ''' <summary>A field of a row, or the value the view keeps for an unbound column (or one that names no field).</summary>
         Friend Function GetValue(ByVal row As Object, ByVal column As GridColumn) As Object
-            If column.IsUnbound Then
+            If column.IsUnbound OrElse column.FieldName = "" Then
                 Dim values As Dictionary(Of GridColumn, Object) = Nothing
                 Dim value As Object = Nothing
                 If unboundValues.TryGetValue(RowKey(row), values) AndAlso values.TryGetValue(column, value) Then Return value

@@ -628,7 +628,8 @@ Namespace XtraGrid.Views.Grid
         ''' <summary>
         ''' A click on a cell: on a group row's expand mark it opens or closes the group; on the selector
         ''' it selects the row; with MultiSelect it selects the row, a group row too (Ctrl adds it);
-        ''' on a check box it toggles the value; on a button column shown always it presses the button.
+        ''' on a check box it toggles the value; on a button column shown always it presses the button
+        ''' under the mouse once the grid's click is done, as its handler may refill the grid.
         ''' </summary>
         Friend Sub OnCellMouseClick(ByVal e As DataGridViewCellMouseEventArgs)
             If e.RowIndex < 0 OrElse e.Button <> MouseButtons.Left Then Return
@@ -662,12 +663,12 @@ Namespace XtraGrid.Views.Grid
             Dim item = GetCellEditor(handle, column)
             If IsCheckEditor(item) Then
                 ToggleCheck(handle, column, item)
-            ElseIf TypeOf item Is RepositoryItemButtonEdit AndAlso Not TypeOf item Is XtraEditors.Properties.PopupBaseProperties AndAlso
-                   column.ShowButtonMode = ShowButtonModeEnum.ShowAlways AndAlso DirectCast(item, RepositoryItemButtonEdit).Buttons.Count > 0 Then
-                If CanEdit(handle, column, item) AndAlso RaiseShowingEditor() Then
+            Else
+                Dim cell = grid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
+                Dim pressed = GetCellButtons(e.RowIndex, e.ColumnIndex, New Rectangle(0, 0, cell.Width - 1, cell.Height - 1)).FirstOrDefault(Function(b) b.Item2.Contains(e.Location))
+                If pressed IsNot Nothing AndAlso CanEdit(handle, column, item) AndAlso RaiseShowingEditor() Then
                     Dim editor = DirectCast(GetInPlaceEditor(item), ButtonEdit)
-                    Dim button = DirectCast(item, RepositoryItemButtonEdit).Buttons.FirstOrDefault(Function(b) b.Visible)
-                    If button IsNot Nothing Then editor.PerformButtonClick(button)
+                    grid.BeginInvoke(New MethodInvoker(Sub() editor.PerformButtonClick(pressed.Item1)))
                 End If
             End If
         End Sub
@@ -684,6 +685,27 @@ Namespace XtraGrid.Views.Grid
             If Not ExpandedGroups.Remove(group.Key) Then ExpandedGroups.Add(group.Key)
             RefreshRows()
         End Sub
+
+        ''' <summary>
+        ''' The buttons that a cell of a button editor's column shown always draws, with their bounds in
+        ''' the cell's: the left ones from its left, the others at its right, in their order.
+        ''' </summary>
+        Friend Function GetCellButtons(ByVal rowIndex As Integer, ByVal columnIndex As Integer, ByVal bounds As Rectangle) As List(Of Tuple(Of EditorButton, Rectangle))
+            Dim shown As New List(Of Tuple(Of EditorButton, Rectangle))
+            Dim handle = HandleAt(rowIndex)
+            Dim column = ColumnAt(columnIndex)
+            If column Is Nothing OrElse Not IsDataRow(handle) OrElse column.ShowButtonMode <> ShowButtonModeEnum.ShowAlways Then Return shown
+            Dim item = TryCast(GetCellEditor(handle, column), RepositoryItemButtonEdit)
+            If item Is Nothing OrElse TypeOf item Is XtraEditors.Properties.PopupBaseProperties Then Return shown
+            Dim buttons = item.Buttons.Where(Function(b) b.Visible).ToList()
+            Dim width = Function(b As EditorButton) If(b.Width > 0, b.Width, 18)
+            Dim left = bounds.Left, right = bounds.Right - buttons.Where(Function(b) Not b.IsLeft).Sum(width)
+            For Each b In buttons
+                shown.Add(Tuple.Create(b, New Rectangle(If(b.IsLeft, left, right), bounds.Top, width(b), bounds.Height)))
+                If b.IsLeft Then left += width(b) Else right += width(b)
+            Next
+            Return shown
+        End Function
 
         ''' <summary>The space bar toggles a check box cell or the selection of the focused row.</summary>
         Friend Function OnGridKeyDown(ByVal e As KeyEventArgs) As Boolean
@@ -836,6 +858,7 @@ Namespace XtraGrid.Views.Grid
             Dim key = Tuple.Create(RowKey(DataRows(editHandle)), editColumn)
             If Not e.Valid Then
                 cellErrors(key) = If(e.ErrorText <> "", e.ErrorText, "Invalid value")
+                editHost.ShowError(cellErrors(key))
                 Table?.Invalidate()
                 Return False
             End If
@@ -856,6 +879,7 @@ Namespace XtraGrid.Views.Grid
         Friend Sub OnCellEndEdit()
             If editHost Is Nothing Then Return
             PostEditor()
+            If EditCancelled AndAlso IsDataRow(editHandle) Then cellErrors.Remove(Tuple.Create(RowKey(DataRows(editHandle)), editColumn))
             editHost.Detach()
             editHost.Visible = False
             editHost = Nothing
@@ -1116,11 +1140,6 @@ Namespace XtraGrid.Views.Grid
             If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then View?.OnCellFormatting(e)
         End Sub
 
-        Protected Overrides Sub OnCellErrorTextNeeded(ByVal e As DataGridViewCellErrorTextNeededEventArgs)
-            MyBase.OnCellErrorTextNeeded(e)
-            If View IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then e.ErrorText = View.GetCellErrorText(e.RowIndex, e.ColumnIndex)
-        End Sub
-
         Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
             MyBase.OnCellPainting(e)
             View?.OnCellPainting(e)
@@ -1186,9 +1205,11 @@ Namespace XtraGrid.Views.Grid
             e.ThrowException = False
         End Sub
 
+        ''' <summary>Escape cancels the cell's edit and ends it here, as Mono's own cancel leaves the editor shown over the cell.</summary>
         Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
-            If keyData = Keys.Escape AndAlso IsCurrentCellInEditMode AndAlso View IsNot Nothing Then View.EditCancelled = True
-            Return MyBase.ProcessDialogKey(keyData)
+            If keyData <> Keys.Escape OrElse Not IsCurrentCellInEditMode OrElse View Is Nothing Then Return MyBase.ProcessDialogKey(keyData)
+            View.EditCancelled = True
+            Return EndEdit()
         End Function
 
         Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
@@ -1219,8 +1240,8 @@ Namespace XtraGrid.Views.Grid
     End Class
 
     ''' <summary>
-    ''' A cell of the grid drawn as text (the view's display text) whose editor is the part-1 editor of
-    ''' its repository item, held by a GridEditorHost.
+    ''' A cell of the grid drawn as text (the view's display text), beside the buttons that it shows
+    ''' always, whose editor is the part-1 editor of its repository item, held by a GridEditorHost.
     ''' </summary>
     Friend Class GridTableCell
         Inherits DataGridViewCell
@@ -1250,6 +1271,11 @@ Namespace XtraGrid.Views.Grid
             If host IsNot Nothing AndAlso grid IsNot Nothing Then grid.Owner.ShownView?.InitializeEditor(host)
         End Sub
 
+        ''' <summary>The reason the view keeps for a value of the cell that it refused.</summary>
+        Protected Overrides Function GetErrorText(ByVal rowIndex As Integer) As String
+            Return If(TryCast(DataGridView, GridTable)?.Owner.ShownView?.GetCellErrorText(rowIndex, ColumnIndex), "")
+        End Function
+
         ''' <summary>The grid does not parse the text: the view posts the editor's value itself.</summary>
         Public Overrides Function ParseFormattedValue(ByVal formattedValue As Object, ByVal cellStyle As DataGridViewCellStyle,
                                                      ByVal formattedValueTypeConverter As TypeConverter, ByVal valueTypeConverter As TypeConverter) As Object
@@ -1267,10 +1293,15 @@ Namespace XtraGrid.Views.Grid
             End If
             If (paintParts And DataGridViewPaintParts.Border) <> 0 Then PaintBorder(graphics, clipBounds, cellBounds, cellStyle, advancedBorderStyle)
             Dim textBounds As New Rectangle(cellBounds.Left + 2, cellBounds.Top, cellBounds.Width - 5, cellBounds.Height - 1)
+            Dim view = TryCast(DataGridView, GridTable)?.Owner.ShownView
+            For Each b In If(view?.GetCellButtons(rowIndex, ColumnIndex, New Rectangle(cellBounds.Location, cellBounds.Size - New Size(1, 1))), New List(Of Tuple(Of EditorButton, Rectangle)))
+                ControlPaint.DrawButton(graphics, b.Item2, If(b.Item1.Enabled, ButtonState.Normal, ButtonState.Inactive))
+                EditorButtonControl.DrawFace(graphics, b.Item2, b.Item1.GetDisplayText(), b.Item1.ImageOptions.Image, b.Item1.Enabled, cellStyle.Font)
+                textBounds = If(b.Item1.IsLeft, Rectangle.FromLTRB(b.Item2.Right + 2, textBounds.Top, textBounds.Right, textBounds.Bottom),
+                                Rectangle.FromLTRB(textBounds.Left, textBounds.Top, Math.Min(textBounds.Right, b.Item2.Left - 2), textBounds.Bottom))
+            Next
             If errorText <> "" Then
-                Dim mark As New Rectangle(cellBounds.Left + 2, cellBounds.Top + (cellBounds.Height - 10) \ 2, 10, 10)
-                graphics.FillEllipse(Brushes.Red, mark)
-                TextRenderer.DrawText(graphics, "!", Control.DefaultFont, mark, Color.White, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+                PaintErrorMark(graphics, textBounds)
                 textBounds = New Rectangle(textBounds.Left + 12, textBounds.Top, textBounds.Width - 12, textBounds.Height)
             End If
             If (paintParts And DataGridViewPaintParts.ContentForeground) <> 0 Then
@@ -1282,6 +1313,13 @@ Namespace XtraGrid.Views.Grid
                 TextRenderer.DrawText(graphics, Convert.ToString(formattedValue), cellStyle.Font, textBounds, If(selected, cellStyle.SelectionForeColor, cellStyle.ForeColor), flags)
             End If
         End Sub
+
+        ''' <summary>The mark of a refused value: a red dot with "!", at the left of the bounds.</summary>
+        Friend Shared Sub PaintErrorMark(ByVal graphics As Graphics, ByVal bounds As Rectangle)
+            Dim mark As New Rectangle(bounds.Left, bounds.Top + (bounds.Height - 10) \ 2, 10, 10)
+            graphics.FillEllipse(Brushes.Red, mark)
+            TextRenderer.DrawText(graphics, "!", Control.DefaultFont, mark, Color.White, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Sub
     End Class
 
     ''' <summary>The grid's editing control: it holds the part-1 editor of the cell being edited.</summary>
@@ -1290,6 +1328,7 @@ Namespace XtraGrid.Views.Grid
         Implements IDataGridViewEditingControl
 
         Private fEditor As BaseEdit
+        Private ReadOnly errorTip As New ToolTip With {.ShowAlways = True}
 
         Friend ReadOnly Property Editor As BaseEdit
             Get
@@ -1303,6 +1342,7 @@ Namespace XtraGrid.Views.Grid
             editor.Dock = DockStyle.Fill
             Controls.Add(editor)
             editor.EditValue = value
+            ShowError("")
             EditingControlValueChanged = False
             AddHandler editor.EditValueChanged, AddressOf Editor_EditValueChanged
         End Sub
@@ -1312,6 +1352,18 @@ Namespace XtraGrid.Views.Grid
             RemoveHandler fEditor.EditValueChanged, AddressOf Editor_EditValueChanged
             Controls.Remove(fEditor)
             fEditor = Nothing
+        End Sub
+
+        ''' <summary>Shows why the cell's value was refused: the cell's mark left of the editor, the text its tooltip.</summary>
+        Friend Sub ShowError(ByVal text As String)
+            Padding = New Padding(If(text = "", 0, 14), 0, 0, 0)
+            errorTip.SetToolTip(Me, text)
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Padding.Left > 0 Then GridTableCell.PaintErrorMark(e.Graphics, New Rectangle(2, 0, 10, Height))
         End Sub
 
         Private Sub Editor_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)

@@ -75,6 +75,31 @@ Public Class FormStrategyWizardTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AClickOnTheLastRowsDeleteButtonDeletesItsStock()
+        Using Server As New TestServer
+            WriteStocks(Server)
+            Server.WriteRows("CALSAVOTranService", "GetStrategyStockByStrategyCodeStockCode", New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOStrategyStockCalsavoDataTable,
+                "qStrategyCode=GROWTH;qStockCode=5347;StrategyPercentage=35")
+            Server.WritePermission("FormStrategyWizard", "", "GROWTH|Growth")
+            Server.Start()
+            Dim Screen As FormStrategyWizard = Server.OpenScreen("FormStrategyWizard")
+            Dim Grid As DataGridView = Screen.GridStrategy.Controls.OfType(Of DataGridView)().First()
+            Assert.Equal("", Grid(2, 1).FormattedValue)
+            Server.WriteRows("CALSAVOTranService", "GetStrategyStockByStrategyCode", New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOStrategyStockCalsavoDataTable,
+                "qStrategyCode=GROWTH;qStockCode=1155;StrategyPercentage=40")
+
+            ' the buttons stand at the cell's left, Edit then Delete
+            Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(2, 1, False)
+            Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes))
+                ClickAt(Grid, New Drawing.Point(Cell.Left + 27, Cell.Top + Cell.Height \ 2))
+                Assert.Equal({"Delete: Are you sure you want to delete ?"}, Answers.Text)
+            End Using
+            Assert.Contains("v_sStockCode = 5347", Server.Request("GetStrategyStockByStrategyCodeStockCode"))
+            Assert.Equal(1, Grid.RowCount)
+        End Using
+    End Sub
+
     Private Shared Function Descendants(ByVal Parent As Control) As IEnumerable(Of Control)
         Return Parent.Controls.Cast(Of Control)().SelectMany(Function(Child) {Child}.Concat(Descendants(Child)))
     End Function

@@ -27,6 +27,15 @@ Public Module ScreenTestHelpers
         End Using
     End Function
 
+    ''' <summary>Clicks the left mouse button at a point of a control, as the mouse does: the button's down and up messages.</summary>
+    Public Sub ClickAt(ByVal Target As Control, ByVal At As Drawing.Point)
+        Dim WndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each Msg As Integer In {&H201, &H202}
+            WndProc.Invoke(Target, {Message.Create(Target.Handle, Msg, New IntPtr(If(Msg = &H201, 1, 0)), New IntPtr(At.Y << 16 Or At.X))})
+        Next
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>
     ''' Writes rows of a typed table as the answer of an operation. Each row is "column=value;…"; the
     ''' columns that may not be empty and are not given get their type's empty value, as a back end's

@@ -106,7 +106,14 @@ Public Class UCRCCashFlowManagementTests
         Assert.False(TypeIntoCell(Screen, 0, 2, "2"))
 
         Assert.Equal(0, Screen.grdCashFlowTrn.GetRowCellValue(0, "SettlementLegFlag"))
-        Screen.grdTrn.Controls.OfType(Of DataGridView)().First().CancelEdit()
+        Dim Grid As DataGridView = Screen.grdTrn.Controls.OfType(Of DataGridView)().First()
+        Assert.Equal(Screen.strMsgSettlementLegError, Grid.CurrentCell.ErrorText)
+        ' Escape takes the editor and the reason away; a good value typed then is taken
+        Assert.True(Grid.EditingControl.PreProcessMessage(Message.Create(Grid.EditingControl.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)))
+        Assert.False(Grid.EditingControl.Visible)
+        Assert.Equal("", Grid.CurrentCell.ErrorText)
+        Assert.True(TypeIntoCell(Screen, 0, 2, "1"))
+        Assert.Equal(1, Screen.grdCashFlowTrn.GetRowCellValue(0, "SettlementLegFlag"))
     End Sub
 
     <Fact>
