@@ -155,12 +155,7 @@ Public Class FormCYDATRAWithdrawalProcessTests
 
         Dim Grid As DataGridView = Form.gcCapital.Controls.OfType(Of DataGridView)().First()
         Grid.CurrentCell = Grid(Grid.Columns("gvChequeNo").Index, 0)
-        ' each key goes to the grid as the keyboard sends it: the key, then its character
-        Dim WndProc As Reflection.MethodInfo = GetType(DataGridView).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each Typed As Char In "CQ123"
-            WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H100, New IntPtr(AscW(Typed)), IntPtr.Zero)})
-            WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H102, New IntPtr(AscW(Typed)), IntPtr.Zero)})
-        Next
+        TypeInto(Grid, "CQ123")
         Grid.EndEdit()
         Using Answers As New ModalAnswers(Ok, Ok)
             Form.btnUploadWithdrawal.PerformClick()

@@ -36,6 +36,22 @@ Public Module ScreenTestHelpers
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Types into a control as the keyboard sends it: each key, then its character.</summary>
+    Public Sub TypeInto(ByVal Target As Control, ByVal Typed As String)
+        Dim WndProc As MethodInfo = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        For Each Key As Char In Typed
+            WndProc.Invoke(Target, {Message.Create(Target.Handle, &H100, New IntPtr(If(Key = "-"c, Keys.OemMinus, AscW(Key))), IntPtr.Zero)})
+            WndProc.Invoke(Target, {Message.Create(Target.Handle, &H102, New IntPtr(AscW(Key)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    ''' <summary>Clicks the middle of a grid's cell and types Typed into it.</summary>
+    Public Sub ClickCellAndType(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As Integer, ByVal Typed As String)
+        Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(Column, Row, False)
+        ClickAt(Grid, New Drawing.Point(Cell.Left + Cell.Width \ 2, Cell.Top + Cell.Height \ 2))
+        TypeInto(Grid, Typed)
+    End Sub
+
     ''' <summary>
     ''' Writes rows of a typed table as the answer of an operation. Each row is "column=value;…"; the
     ''' columns that may not be empty and are not given get their type's empty value, as a back end's

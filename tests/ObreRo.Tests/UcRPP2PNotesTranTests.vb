@@ -55,14 +55,10 @@ Public Class UcRPP2PNotesTranTests
         Dim Screen = OpenScreen()
         Screen.TxtPrice.Text = "98.5"
 
-        ' the unit is typed over as the keyboard sends it: each key, then its character
+        ' the unit is typed over as the keyboard sends it
         Dim Unit As TextBox = Screen.TxtUnit.Controls.OfType(Of TextBox)().Single()
         Unit.SelectAll()
-        Dim WndProc As Reflection.MethodInfo = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        For Each Typed As Char In "-50000"
-            WndProc.Invoke(Unit, {Message.Create(Unit.Handle, &H100, New IntPtr(If(Typed = "-"c, Keys.OemMinus, AscW(Typed))), IntPtr.Zero)})
-            WndProc.Invoke(Unit, {Message.Create(Unit.Handle, &H102, New IntPtr(AscW(Typed)), IntPtr.Zero)})
-        Next
+        TypeInto(Unit, "-50000")
 
         Assert.Equal(-50000D, Screen.TxtUnit.EditValue)
         Assert.Equal(-49250D, CDec(Screen.txtCost.Text))

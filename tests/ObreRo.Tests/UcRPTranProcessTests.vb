@@ -76,19 +76,6 @@ Public Class UcRPTranProcessTests
         End Using
     End Sub
 
-    ''' <summary>Clicks a cell of the grid and types Typed into it, as Windows sends the mouse and the keys.</summary>
-    Friend Shared Sub Send(ByVal Grid As DataGridView, ByVal Row As Integer, ByVal Column As Integer, ByVal Typed As String)
-        Dim WndProc As Reflection.MethodInfo = GetType(DataGridView).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(Column, Row, False)
-        Dim At As New IntPtr((Cell.Top + Cell.Height \ 2) << 16 Or (Cell.Left + Cell.Width \ 2))
-        WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H201, New IntPtr(1), At)})
-        WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H202, IntPtr.Zero, At)})
-        For Each Key As Char In Typed
-            WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H100, New IntPtr(AscW(Key)), IntPtr.Zero)})
-            WndProc.Invoke(Grid, {Message.Create(Grid.Handle, &H102, New IntPtr(AscW(Key)), IntPtr.Zero)})
-        Next
-    End Sub
-
     <Fact>
     Public Sub ARowClickedAfterAnAddedOneTakesTheTyping()
         Using Server As New TestServer
@@ -106,8 +93,8 @@ Public Class UcRPTranProcessTests
                     Map.BeginInvoke(Sub()
                                         Dim Grid As DataGridView = Map.GridMap.Controls.OfType(Of DataGridView)().First()
                                         Map.BtnAdd.PerformClick()
-                                        Send(Grid, 1, 0, "EXT2") : Send(Grid, 1, 1, "CP2") : Send(Grid, 1, 2, "CASH")
-                                        Send(Grid, 0, 1, "CP9")
+                                        ClickCellAndType(Grid, 1, 0, "EXT2") : ClickCellAndType(Grid, 1, 1, "CP2") : ClickCellAndType(Grid, 1, 2, "CASH")
+                                        ClickCellAndType(Grid, 0, 1, "CP9")
                                         Grid.EndEdit()
                                         Map.BtnSave.PerformClick()
                                         Map.Close()

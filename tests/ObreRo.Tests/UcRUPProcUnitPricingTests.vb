@@ -82,7 +82,7 @@ Public Class UcRUPProcUnitPricingTests
         Dim Board As UcRUPProcUnitPricing = Server.OpenScreen("UcRUPProcUnitPricing")
         Board.cboPricingMode.SelectedIndex = 4
         ' The group row of B2, below the closed group row of B1.
-        UcRPTranProcessTests.Send(Board.GridMain.Controls.OfType(Of DataGridView)().First(), 1, 1, "")
+        ClickCellAndType(Board.GridMain.Controls.OfType(Of DataGridView)().First(), 1, 1, "")
 
         Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.OK))
             Board.BtnGenerate.PerformClick()
