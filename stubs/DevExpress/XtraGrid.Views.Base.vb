@@ -98,6 +98,8 @@ Namespace XtraGrid.Views.Base
         Friend Const InvalidRowHandle As Integer = Integer.MinValue
 
         Private fList As IList
+        Private booleanFields As New HashSet(Of String)
+        Private Shared ReadOnly BooleanEditor As New RepositoryItemCheckEdit
         Private fFilter As String = ""
         Private fFocusedRowHandle As Integer = InvalidRowHandle
         Private fFocusedColumn As GridColumn
@@ -179,6 +181,8 @@ Namespace XtraGrid.Views.Base
                 unboundValues.Clear()
                 SelectedKeys.Clear()
                 ExpandedGroups.Clear()
+                booleanFields = New HashSet(Of String)(ListBindingHelper.GetListItemProperties(fList).Cast(Of PropertyDescriptor)().
+                    Where(Function(p) p.PropertyType Is GetType(Boolean)).Select(Function(p) p.Name), StringComparer.OrdinalIgnoreCase)
                 If fList IsNot Nothing AndAlso Columns.Count = 0 Then PopulateColumns()
             End If
             RefreshRows()
@@ -188,8 +192,7 @@ Namespace XtraGrid.Views.Base
         Private Sub PopulateColumns()
             Dim index = 0
             For Each p As PropertyDescriptor In ListBindingHelper.GetListItemProperties(fList)
-                Columns.Add(New GridColumn With {.FieldName = p.Name, .Caption = p.DisplayName, .Name = "col" & p.Name, .VisibleIndex = index,
-                    .ColumnEdit = If(p.PropertyType Is GetType(Boolean), New RepositoryItemCheckEdit, Nothing)})
+                Columns.Add(New GridColumn With {.FieldName = p.Name, .Caption = p.DisplayName, .Name = "col" & p.Name, .VisibleIndex = index})
                 index += 1
             Next
         End Sub
@@ -408,7 +411,12 @@ Namespace XtraGrid.Views.Base
 
         ''' <summary>The editor of a cell: the column's, unless a handler of the grid view gives another.</summary>
         Friend Overridable Function GetCellEditor(ByVal rowHandle As Integer, ByVal column As GridColumn) As RepositoryItem
-            Return column.ColumnEdit
+            Return GetColumnEditor(column)
+        End Function
+
+        ''' <summary>The column's editor; a column of a Boolean field that sets none has a check box.</summary>
+        Friend Function GetColumnEditor(ByVal column As GridColumn) As RepositoryItem
+            Return If(column.ColumnEdit, If(booleanFields.Contains(column.FieldName), BooleanEditor, Nothing))
         End Function
 
 #End Region

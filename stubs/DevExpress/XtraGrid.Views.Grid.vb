@@ -258,7 +258,7 @@ Namespace XtraGrid.Views.Grid
 #Region "Cells: editors, text, appearance"
 
         Friend Overrides Function GetCellEditor(ByVal rowHandle As Integer, ByVal column As GridColumn) As RepositoryItem
-            Dim e As New CustomRowCellEditEventArgs(rowHandle, column, column.ColumnEdit)
+            Dim e As New CustomRowCellEditEventArgs(rowHandle, column, GetColumnEditor(column))
             RaiseEvent CustomRowCellEdit(Me, e)
             Return e.RepositoryItem
         End Function
@@ -422,7 +422,7 @@ Namespace XtraGrid.Views.Grid
                 End If
                 For Each column In ShownColumns()
                     Dim gridColumn As DataGridViewColumn
-                    If IsCheckEditor(column.ColumnEdit) Then
+                    If IsCheckEditor(GetColumnEditor(column)) Then
                         gridColumn = New DataGridViewCheckBoxColumn With {.ReadOnly = True}
                     Else
                         gridColumn = New DataGridViewColumn(New GridTableCell)

@@ -70,7 +70,8 @@ Public Class UCRCCashFlowManagementTests
     Public Sub SaveSendsTheSettlementLegOfEachTickedRow()
         Dim Screen As UCRCCashFlowManagement = OpenScreen()
         Assert.True(TypeIntoCell(Screen, 1, 2, "1"))
-        Screen.grdCashFlowTrn.SetRowCellValue(1, "Selection", True)
+        ' the row is ticked by a click on its Select check box
+        ClickCellAndType(Screen.grdTrn.Controls.OfType(Of DataGridView)().First(), 1, 0, "")
 
         Dim Shown As List(Of String)
         Using Answers As New ModalAnswers(Yes)
