@@ -731,14 +731,14 @@ Namespace XtraEditors
             If Properties.TextEditStyle <> TextEditStyles.Standard Then TextBox.ReadOnly = True
         End Sub
 
-        ''' <summary>Puts a plain button at the side for each visible editor button.</summary>
+        ''' <summary>Puts a plain button at the side for each visible editor button; a popup editor that sets none has its Combo button.</summary>
         Private Sub ShowButtons()
             buttonsChanged = False
             For Each old In buttonBar.Controls.Cast(Of Control)().Concat(leftButtonBar.Controls.Cast(Of Control)()).ToList()
                 old.Dispose()
             Next
             Dim buttonHeight = Math.Max(TextBox.Height, 18)
-            For Each editorButton In Properties.Buttons
+            For Each editorButton In If(Properties.Buttons.Count = 0 AndAlso TypeOf Properties Is XtraEditors.Properties.PopupBaseProperties, {New EditorButton(ButtonPredefines.Combo)}, Properties.Buttons.ToArray())
                 If Not editorButton.Visible Then Continue For
                 Dim b As New EditorButtonControl With {
                     .Glyph = editorButton.GetDisplayText(), .Image = editorButton.ImageOptions.Image,

@@ -211,6 +211,29 @@ Public Class FormCYDATRAWithdrawalProcessTests
     End Sub
 
     <Fact>
+    Public Sub APaymentModePickedFromTheCellsListIsUpdated()
+        Dim Form As FormCYDATRAWithdrawalProcess = OpenBatch(4)
+        Dim Grid As DataGridView = Form.gcCapital.Controls.OfType(Of DataGridView)().First()
+        Grid.CurrentCell = Grid(Grid.Columns("gvPaymentMode").Index, 0)
+        Grid.BeginEdit(True)
+        Dim Editor As DevExpress.XtraEditors.LookUpEdit = Grid.EditingControl.Controls(0)
+
+        ' the cell's lookup, made in code with no buttons set, opens its list by its drop-down button
+        Editor.Controls.OfType(Of FlowLayoutPanel)().SelectMany(Function(Bar) Bar.Controls.OfType(Of Button)()).Single().PerformClick()
+        Dim List As ListView = CType(CType(Editor.PopupWindow, ToolStripDropDown).Items(0), ToolStripControlHost).Control
+        Dim Picked As Drawing.Rectangle = List.Items(3).Bounds
+        ' Mono's list view takes the mouse in the control of its rows
+        Dim Rows As Control = GetType(ListView).GetField("item_control", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(List)
+        ClickAt(Rows, New Drawing.Point(Picked.Left + 5, Picked.Top + Picked.Height \ 2))
+        Grid.EndEdit()
+        Using Answers As New ModalAnswers()
+            Form.btnUpdate.PerformClick()
+        End Using
+
+        Assert.Contains("<PaymentMode>Telegraphic transfers</PaymentMode>", Server.Request("UpdateReportDate"))
+    End Sub
+
+    <Fact>
     Public Sub PrintReportWritesTheBatchWithItsTotals()
         Dim Form As FormCYDATRAWithdrawalProcess = OpenBatch(1)
         Dim FileName As String = Path.Combine(Server.DataFolder, "Batch7.xls")
