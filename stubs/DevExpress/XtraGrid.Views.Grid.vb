@@ -1155,6 +1155,12 @@ Namespace XtraGrid.Views.Grid
             View?.OnCellMouseClick(e)
         End Sub
 
+        ''' <summary>A click takes the keyboard: Mono's grid left it where it was (on a button pressed before), and the cell clicked took no typing.</summary>
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            If Not ContainsFocus Then Focus()
+            MyBase.OnMouseDown(e)
+        End Sub
+
         ''' <summary>A click on a row header; Mono's grid raises no RowHeaderMouseClick.</summary>
         Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
             MyBase.OnMouseClick(e)

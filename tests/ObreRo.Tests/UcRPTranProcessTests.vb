@@ -107,4 +107,40 @@ Public Class UcRPTranProcessTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AMappingChangedAfterADeleteIsSaved()
+        Using Server As New TestServer
+            Server.WritePermission("UcRPTranProcess")
+            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")
+            Server.WriteRows("MatchingEngineService", "GetFoCTMMapFundPdf", New PelnoVik.RS_MatchingEngine.DsProGenFo.FoCTMMapFundPdfDataTable,
+                             "SourceType=ZALROREN;qExtCode=XF1;qLocalCode=F1", "SourceType=ZALROREN;qExtCode=XF2;qLocalCode=F2")
+            Server.Start()
+            Dim Screen As UcRPTranProcess = Server.OpenScreen("UcRPTranProcess")
+            Screen.CmbIntExt.SelectedIndex = 1
+
+            Click(Screen.BtnMapFundCode,
+                Sub(Dialog)
+                    Dim Map As FormCTMMapFundList = Dialog
+                    Map.BeginInvoke(Sub()
+                                        Dim Grid As DataGridView = Map.GridMap.Controls.OfType(Of DataGridView)().First()
+                                        ClickCellAndType(Grid, 1, 0, "")
+                                        Map.BtnDelete.Focus()
+                                        Map.BtnDelete.PerformClick()
+                                        ' the click on XF1's fund code takes the keyboard from the Delete button
+                                        Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(1, 0, False)
+                                        ClickAt(Grid, New Drawing.Point(Cell.Left + 5, Cell.Top + 5))
+                                        TypeInto(If(Grid.ContainsFocus, Grid, Map.BtnDelete), "F9")
+                                        Grid.EndEdit()
+                                        Map.BtnSave.PerformClick()
+                                        Map.Close()
+                                    End Sub)
+                End Sub, ModalAnswers.Press(DialogResult.Yes), ModalAnswers.Press(DialogResult.OK))
+
+            Dim Sent As String = Server.Request("UpdateFoCTMMapFundPdf")
+            Assert.Contains("<qExtCode>XF1</qExtCode>", Sent)
+            Assert.Contains("<qLocalCode>F9</qLocalCode>", Sent)
+            Assert.DoesNotContain("XF2", Sent)
+        End Using
+    End Sub
+
 End Class
