@@ -265,7 +265,9 @@ Public NotInheritable Class OperationHandler
         If TypeOf Value Is DataSet Then Return CType(Value, DataSet).GetXml()
         Using Writer As New StringWriter(CultureInfo.InvariantCulture)
             If TypeOf Value Is DataTable Then
-                CType(Value, DataTable).WriteXml(Writer)
+                ' A deleted row is in a diffgram only (its before image), as the client sends it.
+                Dim Table As DataTable = Value
+                Table.WriteXml(Writer, If(Table.GetChanges(DataRowState.Deleted) Is Nothing, XmlWriteMode.IgnoreSchema, XmlWriteMode.DiffGram))
             ElseIf TypeOf Value Is Date Then
                 Return CDate(Value).ToString("s", CultureInfo.InvariantCulture)
             ElseIf TypeOf Value Is IFormattable Then

@@ -139,7 +139,11 @@ Public Class UcRPTranProcessTests
             Dim Sent As String = Server.Request("UpdateFoCTMMapFundPdf")
             Assert.Contains("<qExtCode>XF1</qExtCode>", Sent)
             Assert.Contains("<qLocalCode>F9</qLocalCode>", Sent)
-            Assert.DoesNotContain("XF2", Sent)
+            ' the deleted mapping goes as deleted: in the diffgram's before images only
+            Dim Before As Integer = Sent.IndexOf("<diffgr:before>")
+            Assert.True(Before > 0)
+            Assert.DoesNotContain("XF2", Sent.Substring(0, Before))
+            Assert.Contains("<qExtCode>XF2</qExtCode>", Sent.Substring(Before))
         End Using
     End Sub
 
