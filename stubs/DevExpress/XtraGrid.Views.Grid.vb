@@ -691,9 +691,11 @@ Namespace XtraGrid.Views.Grid
         ''' the cell's: the left ones from its left, the others at its right, in their order.
         ''' </summary>
         Friend Function GetCellButtons(ByVal rowIndex As Integer, ByVal columnIndex As Integer, ByVal bounds As Rectangle) As List(Of Tuple(Of EditorButton, Rectangle))
+            Return GetCellButtons(HandleAt(rowIndex), ColumnAt(columnIndex), bounds)
+        End Function
+
+        Private Function GetCellButtons(ByVal handle As Integer, ByVal column As GridColumn, ByVal bounds As Rectangle) As List(Of Tuple(Of EditorButton, Rectangle))
             Dim shown As New List(Of Tuple(Of EditorButton, Rectangle))
-            Dim handle = HandleAt(rowIndex)
-            Dim column = ColumnAt(columnIndex)
             If column Is Nothing OrElse Not IsDataRow(handle) OrElse column.ShowButtonMode <> ShowButtonModeEnum.ShowAlways Then Return shown
             Dim item = TryCast(GetCellEditor(handle, column), RepositoryItemButtonEdit)
             If item Is Nothing OrElse TypeOf item Is XtraEditors.Properties.PopupBaseProperties Then Return shown
@@ -767,14 +769,15 @@ Namespace XtraGrid.Views.Grid
             GridControl.Footer.Invalidate()
         End Sub
 
-        ''' <summary>Sizes each shown column to its caption and the longest text of its cells.</summary>
+        ''' <summary>Sizes each shown column to its caption and the longest text of its cells, with the buttons that they show.</summary>
         Public Sub BestFitColumns()
             Dim grid = Table
             Dim font = If(grid Is Nothing, Control.DefaultFont, grid.Font)
             For Each column In ShownColumns()
                 Dim widest = TextRenderer.MeasureText(column.GetCaption(), If(column.AppearanceHeader.Font, font)).Width + 20
                 For handle = 0 To DataRows.Count - 1
-                    widest = Math.Max(widest, TextRenderer.MeasureText(GetDisplayText(DataRows(handle), column, handle), If(column.AppearanceCell.Font, font)).Width + 10)
+                    widest = Math.Max(widest, TextRenderer.MeasureText(GetDisplayText(DataRows(handle), column, handle), If(column.AppearanceCell.Font, font)).Width + 10 +
+                                      GetCellButtons(handle, column, Rectangle.Empty).Sum(Function(b) b.Item2.Width))
                 Next
                 Dim allRows = Enumerable.Range(0, DataRows.Count)
                 For Each summary In column.Summary

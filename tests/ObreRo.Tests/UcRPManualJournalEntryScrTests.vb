@@ -81,6 +81,26 @@ Public Class UcRPManualJournalEntryScrTests
     End Sub
 
     <Fact>
+    Public Sub ALedgerLineIsDeletedByAClickOnItsDeleteButton()
+        Dim Screen = OpenScreen()
+        Screen.btnSingleEntry.PerformClick()
+        Screen.CmbFundCode.SetMyValue("F1")
+        AddLedger(Screen, "400100", 0, 100D)
+        AddLedger(Screen, "200100", 1, 100D)
+        Dim Grid As DataGridView = Screen.gcLedger.Controls.OfType(Of DataGridView)().First()
+
+        ' the row's buttons stand at the right of its last cell, Edit then Delete, within the grid
+        Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(Grid.ColumnCount - 1, 1, True)
+        Assert.True(Cell.Width >= 40)
+        Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes))
+            ClickAt(Grid, New Drawing.Point(Cell.Right - 10, Cell.Top + Cell.Height \ 2))
+            Assert.Equal({"Delete: Are you sure you want to delete this ledger entry?"}, Answers.Text)
+        End Using
+        Assert.Equal(1, Screen.GridView.RowCount)
+        Assert.Equal(100D, Screen.calOutOfBalance.Value)
+    End Sub
+
+    <Fact>
     Public Sub BatchUploadLoadsTheSheetsLedgerLines()
         Dim Screen = OpenScreen()
         Dim FileName As String = Path.Combine(Server.DataFolder, "journal.xlsx")
