@@ -980,14 +980,14 @@ Namespace XtraGrid.Views.Grid
             End Using
         End Sub
 
-        ''' <summary>Shows a print preview of the shown columns and rows, page after page.</summary>
+        ''' <summary>Shows a print preview of the shown columns and rows, page after page, with or without a printer.</summary>
         Public Sub ShowPrintPreview()
             Dim columns = ShownColumns()
             Dim lines = GetShownTexts().ToList()
             Dim nextLine = 0
             Dim document As New Printing.PrintDocument With {.DocumentName = Name}
             AddHandler document.BeginPrint, Sub() nextLine = 0
-            AddHandler document.PrintPage,
+            Dim printPage As Printing.PrintPageEventHandler =
                 Sub(sender, e)
                     Dim font = If(Table?.Font, Control.DefaultFont)
                     Dim lineHeight = font.Height + 4
@@ -1013,7 +1013,31 @@ Namespace XtraGrid.Views.Grid
                     End While
                     e.HasMorePages = nextLine < lines.Count
                 End Sub
-            Using preview As New PrintPreviewDialog With {.Document = document, .Width = 900, .Height = 700}
+            AddHandler document.PrintPage, printPage
+            If Printing.PrinterSettings.InstalledPrinters.Count > 0 Then
+                Using preview As New PrintPreviewDialog With {.Document = document, .Width = 900, .Height = 700}
+                    preview.ShowDialog(GridControl)
+                End Using
+                Return
+            End If
+            ' With no printer to lay the pages out for (Mono's preview then shows none), they are
+            ' drawn on images of a letter page, at the hundredths of an inch that printing uses.
+            Using preview As New Form With {.Text = "Print Preview", .Width = 900, .Height = 700, .AutoScroll = True, .StartPosition = FormStartPosition.CenterParent},
+                  close As New Button With {.Text = "Close", .DialogResult = DialogResult.Cancel, .Location = New Point(10, 10)}
+                preview.Controls.Add(close)
+                preview.CancelButton = close
+                Dim more As Boolean, top = close.Bottom + 10
+                Do
+                    Dim page As New Bitmap(850, 1100)
+                    Using g = Graphics.FromImage(page)
+                        g.Clear(Color.White)
+                        Dim args As New Printing.PrintPageEventArgs(g, New Rectangle(100, 100, 650, 900), New Rectangle(0, 0, 850, 1100), Nothing)
+                        printPage(document, args)
+                        more = args.HasMorePages
+                    End Using
+                    preview.Controls.Add(New PictureBox With {.Image = page, .Size = page.Size, .Location = New Point(10, top)})
+                    top += page.Height + 10
+                Loop While more
                 preview.ShowDialog(GridControl)
             End Using
         End Sub

@@ -50,4 +50,24 @@ Public Class UcAuditLogCALSAVOTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PreviewShowsTheLoadedLogOnAPage()
+        Using Server As New TestServer
+            Server.WritePermission("UcAuditLogCALSAVO")
+            Server.WriteRows("SettingService", "GetaaDORDAVIOAuditLogByDateRange", New PelnoVik.RS_Setting.dsCALSAVOGeneral.aaDORDAVIOAuditLogDataTable,
+                "A_ID=7;ActionDate=2024-03-02T10:00:00;ActionType=UPDATE;TableName=aaFund;UserID=ALICE")
+            Server.Start()
+            Dim Screen As UcAuditLogCALSAVO = Server.OpenScreen("UcAuditLogCALSAVO")
+            Screen.BtnLoad.PerformClick()
+
+            ' this machine has no printer: the preview still shows the page, and no error
+            Dim Pages As New List(Of PictureBox)
+            Assert.Equal({"Print Preview"}, Click(Screen.BtnPrintPreview, Sub(Preview)
+                                                                               Pages.AddRange(Preview.Controls.OfType(Of PictureBox)())
+                                                                               CType(Preview.CancelButton, Button).PerformClick()
+                                                                           End Sub))
+            Assert.Equal(1, Pages.Count)
+        End Using
+    End Sub
+
 End Class
