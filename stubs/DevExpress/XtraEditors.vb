@@ -783,8 +783,9 @@ Namespace XtraEditors
     End Class
 
     ''' <summary>
-    ''' A button editor with a popup below it: the Combo (or DropDown) button, F4 and Alt+Down open
-    ''' it, and a click on the text opens it where ShowDropDown says so and the text is not editable.
+    ''' A button editor with a popup below it: the Combo (or DropDown) button (without one, the first
+    ''' button, whatever its kind), F4 and Alt+Down open it, and a click on the text opens it where
+    ''' ShowDropDown says so and the text is not editable.
     ''' </summary>
     Public Class PopupBaseEdit
         Inherits ButtonEdit
@@ -867,13 +868,18 @@ Namespace XtraEditors
             TextBox.Focus()
         End Sub
 
+        ''' <summary>The button that opens the popup: a Combo or DropDown one, else the first, whatever its kind.</summary>
+        Private Function PopupButton() As EditorButton
+            Return If(Properties.Buttons.FirstOrDefault(Function(b) b.OpensPopup), Properties.Buttons.FirstOrDefault())
+        End Function
+
         Friend Overrides Sub OnButtonPressedDefault(ByVal button As EditorButton)
-            If button.OpensPopup AndAlso Not IsPopupOpen Then ShowPopup()
+            If (button.OpensPopup OrElse button Is PopupButton()) AndAlso Not IsPopupOpen Then ShowPopup()
         End Sub
 
         Private Sub PopupKeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
             If e.KeyCode = Keys.F4 OrElse (e.Alt AndAlso e.KeyCode = Keys.Down) Then
-                Dim combo = Properties.Buttons.FirstOrDefault(Function(b) b.OpensPopup)
+                Dim combo = PopupButton()
                 If combo IsNot Nothing Then PerformButtonClick(combo) Else ShowPopup()
                 e.Handled = True
             ElseIf e.KeyCode = Keys.Escape Then

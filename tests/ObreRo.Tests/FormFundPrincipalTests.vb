@@ -72,6 +72,19 @@ Public Class FormFundPrincipalTests
     End Sub
 
     <Fact>
+    Public Sub AChoiceWhoseOnlyButtonIsNoDropDownOneOpensItsListByIt()
+        Dim Wizard = OpenWizard()
+        PressNext(Wizard)
+        ' the designer gives Gender one button, of the Clear kind: a click on it opens the list
+        Dim GenderButton As Button = Wizard.CmbGender.Controls.Cast(Of Control).SelectMany(Function(Bar) Bar.Controls.Cast(Of Control)).OfType(Of Button).Single()
+        ClickAt(GenderButton, New Drawing.Point(GenderButton.Width \ 2, GenderButton.Height \ 2))
+        Dim Genders As ListBox = Wizard.CmbGender.PopupWindow.Controls.OfType(Of ListBox)().Single()
+        Dim Female As Drawing.Rectangle = Genders.GetItemRectangle(1)
+        ClickAt(Genders, New Drawing.Point(Female.Left + 5, Female.Top + Female.Height \ 2))
+        Assert.Equal("Female", Wizard.CmbGender.EditValue)
+    End Sub
+
+    <Fact>
     Public Sub APageWithARequiredFieldLeftEmptyIsRefused()
         Dim Wizard = OpenWizard()
         PressNext(Wizard)
