@@ -73,6 +73,8 @@ Partial Public Class UcRUPProcUnitPricing
                 sShrF = "0"
             End If
 
+            ' Each multi-class mode below groups gvMultiClass by its own one column.
+            Me.gvMultiClass.ClearGrouping()
             ' Each case number is an item index in cboPricingMode, so reordering its items changes
             ' which query runs here and which binding runs at the second Select.
             Select Case cboPricingMode.SelectedIndex

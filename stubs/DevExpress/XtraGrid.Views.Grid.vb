@@ -181,6 +181,11 @@ Namespace XtraGrid.Views.Grid
             Return group.Children(childIndex)
         End Function
 
+        ''' <summary>Ungroups the rows; the columns that grouped them still sort them.</summary>
+        Public Sub ClearGrouping()
+            GroupCount = 0
+        End Sub
+
         ''' <summary>Opens every group row to show its rows.</summary>
         Public Sub ExpandAllGroups()
             For Each g In GroupRows

@@ -93,6 +93,27 @@ Public Class UcRUPProcUnitPricingTests
     End Sub
 
     <Fact>
+    Public Sub AfterTheModeIsSwitchedTheMultiClassGridGroupsByOneColumn()
+        Server.WriteRows("UnitPricingService", "GetMultiClassUnitPricingTrn", New PelnoVik.RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable,
+            "BaseFundCode=B1;qFundCode=B1A;qValDate=2024-03-28;UPMultiClassType=4", "BaseFundCode=B1;qFundCode=B1A;qValDate=2024-03-29;UPMultiClassType=4",
+            "BaseFundCode=B2;qFundCode=B2A;qValDate=2024-03-29;UPMultiClassType=4")
+        Server.WriteData("UnitPricingService", "ProcessUnitPricing", "true")
+        Server.Start()
+        Dim Board As UcRUPProcUnitPricing = Server.OpenScreen("UcRUPProcUnitPricing")
+        Board.cboPricingMode.SelectedIndex = 6
+        Board.cboPricingMode.SelectedIndex = 7
+        ' The group row of 29 March, below the open group row of 28 March and its one fund.
+        ClickCellAndType(Board.GridMain.Controls.OfType(Of DataGridView)().First(), 2, 1, "")
+
+        Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.OK))
+            Board.BtnGenerate.PerformClick()
+            Assert.Equal({"Unit Pricing: Unit Pricing Generated"}, Answers.Text)
+        End Using
+        Assert.Equal(1, Board.gvMultiClass.GroupCount)
+        Assert.Contains("v_sFundList = B1A,B2A" & vbLf & "v_dtStartDate = 29-Mar-2024,29-Mar-2024" & vbLf, Server.Request("ProcessUnitPricing"))
+    End Sub
+
+    <Fact>
     Public Sub ReOpenIsRefusedWithoutTheItemPermission()
         Dim Board As UcRUPProcUnitPricing = OpenBoard()
         Board.CmbFundGrp.SetMyValue("F1")
