@@ -59,13 +59,13 @@ Partial Public Class UCRPIPAMWithdrawalProcess
             Dim dtTab As RS_CapitalService.DsProCshFo.TmpCYDATRAWithdrawalProcessDataTable
             gcCapital.DataSource = Nothing
             dtTab = FendarenServices.CapitalService.GetCYDATRAWithdrawalByBatchIDNStatus(qBatchID, v_sStatus)
-            ' With no rows, the grid stays cleared from the line above, and the input controls and
-            ' column layout are left as they were.
+            CreateTemporaryTable()
+            ' With no rows, the grid stays cleared from the line above with an empty table behind
+            ' it, and the input controls and column layout are left as they were.
             If dtTab.Rows.Count > 0 Then
 
                 gcCapital.DataSource = Nothing
 
-                CreateTemporaryTable()
                 For x = 0 To dtTab.Rows.Count - 1
                     Dim dr As DataRow = dtCapital.NewRow
                     dr(dtCapital.Columns("Select")) = False

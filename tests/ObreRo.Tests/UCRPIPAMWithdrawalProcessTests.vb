@@ -227,6 +227,25 @@ Public Class UCRPIPAMWithdrawalProcessTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyReloadLeavesNoEarlierRequestsToApproveAgain()
+        Dim Screen As UCRPIPAMWithdrawalProcess = OpenScreen()
+        Using Answers As New ModalAnswers()
+            Screen.XtraTabControl1.SelectedTabPage = Screen.XtraTabPage5
+        End Using
+        Screen.gvCapital.SetRowCellValue(0, "Select", True)
+        Server.WriteData("CapitalService", "GetCYDATRAWithdrawalByBatchIDNStatus", FormCYDATRAWithdrawalProcessTests.Withdrawals())
+        Using Answers As New ModalAnswers(Ok, Ok)
+            Screen.btnSave.PerformClick()
+        End Using
+        Assert.Equal(0, Screen.gvCapital.RowCount)
+
+        Using Answers As New ModalAnswers(Ok, Ok)
+            Screen.btnSave.PerformClick()
+        End Using
+        Assert.DoesNotContain("<qTempTrnID>T1</qTempTrnID>", Server.Request("WithdrawalRequestApproveReject"))
+    End Sub
+
+    <Fact>
     Public Sub BatchConfirmationPutsTheTickedRequestsIntoTheNextBatch()
         Server.WriteData("CapitalService", "GetCYDATRAWithdrawalByBatchIDNStatus", FormCYDATRAWithdrawalProcessTests.Withdrawals(
             FormCYDATRAWithdrawalProcessTests.Withdrawal("T1", "PS0001", "PARTIAL", 10000, "S")))
