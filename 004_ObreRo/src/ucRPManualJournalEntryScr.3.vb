@@ -214,9 +214,7 @@ Partial Public Class UcRPManualJournalEntryScr
             If e.Button.Index = 1 Then
                 'delete row
                 If XtraMessageBox.Show(MYLanguage.Str_DeleteLedgerEntry, MYLanguage.Stt_Delete, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-                    ' The grid row handle is used as the index into dtMJTrn. This only matches
-                    ' while the grid shows the rows in table order.
-                    dtMJTrn(GridView.FocusedRowHandle).Delete()
+                    GridView.GetDataRow(GridView.FocusedRowHandle).Delete()
                     CalculateChecking()
                 End If
 
@@ -227,25 +225,25 @@ Partial Public Class UcRPManualJournalEntryScr
                 If GridView.GetRowCellDisplayText(GridView.FocusedRowHandle, "FundCode") <> String.Empty Then
                     ' A row can only be edited while the currency editor shows that row's
                     ' currency.
-                    If dtMJTrn(GridView.FocusedRowHandle)("Currency") = CmbCurrency.EditValue Then
+                    If GridView.GetDataRow(GridView.FocusedRowHandle)("Currency") = CmbCurrency.EditValue Then
                         'load row for edit
-                        CmbAccountCode.SetMyValue(dtMJTrn(GridView.FocusedRowHandle)("GL"))
-                        cmbAssetAccCode.SetMyValue(dtMJTrn(GridView.FocusedRowHandle)("AssetAccCode"))
-                        mmDescription.Text = dtMJTrn(GridView.FocusedRowHandle)("Description")
+                        CmbAccountCode.SetMyValue(GridView.GetDataRow(GridView.FocusedRowHandle)("GL"))
+                        cmbAssetAccCode.SetMyValue(GridView.GetDataRow(GridView.FocusedRowHandle)("AssetAccCode"))
+                        mmDescription.Text = GridView.GetDataRow(GridView.FocusedRowHandle)("Description")
                         ' Only a positive debit loads as a debit. A row with zero on both sides
                         ' reloads as a credit.
-                        If dtMJTrn(GridView.FocusedRowHandle)("Debit") > 0 Then
+                        If GridView.GetDataRow(GridView.FocusedRowHandle)("Debit") > 0 Then
                             CmbLedgerType.SelectedIndex = 0
-                            calAmount.Value = dtMJTrn(GridView.FocusedRowHandle)("Debit")
+                            calAmount.Value = GridView.GetDataRow(GridView.FocusedRowHandle)("Debit")
                         Else
                             CmbLedgerType.SelectedIndex = 1
-                            calAmount.Value = dtMJTrn(GridView.FocusedRowHandle)("Credit")
+                            calAmount.Value = GridView.GetDataRow(GridView.FocusedRowHandle)("Credit")
                         End If
                         ' Conversion rows keep their exact GLCode through an edit, using the
                         ' 999999 branch of the add. Other rows clear sGLCode so their GLCode is
                         ' rebuilt from the editors.
-                        If dtMJTrn(GridView.FocusedRowHandle)("GL") = "999999" Then
-                            sGLCode = dtMJTrn(GridView.FocusedRowHandle)("GLCode")
+                        If GridView.GetDataRow(GridView.FocusedRowHandle)("GL") = "999999" Then
+                            sGLCode = GridView.GetDataRow(GridView.FocusedRowHandle)("GLCode")
                         Else
                             sGLCode = ""
                         End If
@@ -253,7 +251,7 @@ Partial Public Class UcRPManualJournalEntryScr
 
                         ' Editing means removing the row and loading it into the editors. The line
                         ' is gone until it is added again.
-                        dtMJTrn(GridView.FocusedRowHandle).Delete()
+                        GridView.GetDataRow(GridView.FocusedRowHandle).Delete()
                         CalculateChecking()
 
                         CmbAccountCode.Focus()

@@ -101,6 +101,23 @@ Public Class UcRPManualJournalEntryScrTests
     End Sub
 
     <Fact>
+    Public Sub DeleteInASortedGridDeletesTheLineClicked()
+        Dim Screen = OpenScreen()
+        Screen.btnSingleEntry.PerformClick()
+        Screen.CmbFundCode.SetMyValue("F1")
+        AddLedger(Screen, "400100", 0, 50D)
+        AddLedger(Screen, "400100", 0, 70D)
+        Screen.gvColDebit.SortOrder = DevExpress.Data.ColumnSortOrder.Descending
+        Dim Grid As DataGridView = Screen.gcLedger.Controls.OfType(Of DataGridView)().First()
+
+        Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(Grid.ColumnCount - 1, 0, True)
+        Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes))
+            ClickAt(Grid, New Drawing.Point(Cell.Right - 10, Cell.Top + Cell.Height \ 2))
+        End Using
+        Assert.Equal(50D, Screen.calTotalDebit.Value)
+    End Sub
+
+    <Fact>
     Public Sub BatchUploadLoadsTheSheetsLedgerLines()
         Dim Screen = OpenScreen()
         Dim FileName As String = Path.Combine(Server.DataFolder, "journal.xlsx")
