@@ -105,6 +105,7 @@ Partial Public Class FormFundPrincipal
 
                         i = 0
                         bIndividual = True
+                        bCorporate = False
                         LoadIndividualTax()
                     End If
 
@@ -149,6 +150,7 @@ Partial Public Class FormFundPrincipal
                     If dvpCorporate.Validate Then
                         i = 0
                         bCorporate = True
+                        bIndividual = False
                         LoadCorporateTax()
                     End If
 
@@ -186,8 +188,8 @@ Partial Public Class FormFundPrincipal
 
             ElseIf DirectCast(e, WizardPageEventArgs).Page.Name = "PgInvestmentCriteria" Then
 
-                ' Corporate is checked first, so if both flags were set this session, Back goes to
-                ' index 6.
+                ' Only the path whose first page passed last has its flag set, so Back returns to
+                ' that path's last page.
                 If bCorporate Then
                     WizardControl1.SelectedPageIndex = 6
                 ElseIf bIndividual Then

@@ -71,6 +71,40 @@ Public Class FormFundPrincipalTests
         Assert.Contains("<InvestmentMandate>Discretionary</InvestmentMandate>", Server.Request("UpdateAmlaInvestmentCriteria"))
     End Sub
 
+    ''' <summary>Gives each named editor of the wizard a value.</summary>
+    Private Shared Sub Fill(ByVal Wizard As FormFundPrincipal, ByVal Names As String)
+        For Each Name As String In Names.Split(" "c)
+            CType(Wizard.Controls.Find(Name, True).Single(), DevExpress.XtraEditors.BaseEdit).EditValue = If(Name.StartsWith("dt"), CObj(New Date(2001, 1, 1)), "1")
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub BackFromTheInvestmentPageGoesToTheClientTypeChosenLast()
+        Server.WritePermission("FormFundPrincipal", "SetFundCode", "FUND02")
+        Server.Start()
+        Dim Wizard As FormFundPrincipal = Server.OpenScreen("FormFundPrincipal")
+        ' a corporate principal begun, then an individual one chosen instead
+        Wizard.CmbClientType.SelectedIndex = 1
+        PressNext(Wizard)
+        Fill(Wizard, "TxtCorporatePrincipal TxtCorporateName TxtCompanyRegNo TxtNatureOfBusiness dtInceptionDate CmbCorpStatus CmbCorpIncomeSource CmbEntityType TxtContactPerson1 TxtDesignationCP1 TxtCorporateTelephone TxtCorporateEmail")
+        PressNext(Wizard)
+        Assert.Equal("PgCorporate2", Wizard.WizardControl1.SelectedPage.Name)
+        Button(Wizard, "< Back").PerformClick()
+        Button(Wizard, "< Back").PerformClick()
+        Wizard.CmbClientType.SelectedIndex = 0
+        PressNext(Wizard)
+        Fill(Wizard, "TxtPrincipal TxtFirstname TxtICPassport CmbGender CmbMaritalStatus CmbRace CMBNationality CmbReligion CmbBirthCountry CmbOccupation cmbSourceIncome CmbAnnualIncome TxtAddress TxtPostcode CmbCountry CmbState CmbCity TxtMailingAddress TxtMailingPostcode CMBMailCountry CmbMailState CmbMailCity")
+        PressNext(Wizard)
+        Fill(Wizard, "TxtEmployerName TxtEmployerNatureOfBusiness TxtEmployerAddress TxtEmployerPostcode TxtEmployerDesignation TxtEmployerYearEmployed TxtEmployerContact CmbEmployerBusinessDetails CmbEmployerCountry CmbEmployerState CmbEmployerCity CmbTaxDeclare")
+        For Page As Integer = 1 To 3
+            PressNext(Wizard)
+        Next
+        Assert.Equal("PgInvestmentCriteria", Wizard.WizardControl1.SelectedPage.Name)
+
+        Button(Wizard, "< Back").PerformClick()
+        Assert.Equal("PgIndividual4", Wizard.WizardControl1.SelectedPage.Name)
+    End Sub
+
     <Fact>
     Public Sub AChoiceWhoseOnlyButtonIsNoDropDownOneOpensItsListByIt()
         Dim Wizard = OpenWizard()
