@@ -161,8 +161,8 @@ Public Class FormCYDATRAWithdrawalProcess
 
             Dim dr As DataRow
 
+            CreateTemporaryTable()
             If dtCapitalTemp.Rows.Count > 0 Then
-                CreateTemporaryTable()
                 For i As Integer = 0 To dtCapitalTemp.Rows.Count - 1
                     dr = dtCapital.NewRow
                     dr(dtCapital.Columns("Select")) = False

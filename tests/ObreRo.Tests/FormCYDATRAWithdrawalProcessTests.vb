@@ -194,6 +194,23 @@ Public Class FormCYDATRAWithdrawalProcessTests
     End Sub
 
     <Fact>
+    Public Sub ARejectAfterTheLastRequestWasApprovedSendsNoneOfThem()
+        Server.WriteData("CapitalService", "GetCYDATRAWithdrawalByBatchIDNStatus", Withdrawals(Withdrawal("T1", "PS0001", "PARTIAL", 10000, "S", "7")))
+        Dim Form As FormCYDATRAWithdrawalProcess = OpenBatch(2)
+        Form.gvCapital.SetRowCellValue(0, "Select", True)
+        Server.WriteData("CapitalService", "GetCYDATRAWithdrawalByBatchIDNStatus", Withdrawals())
+        Using Answers As New ModalAnswers(Ok, Ok, Ok)
+            Form.btnApprove.PerformClick()
+        End Using
+        Assert.Equal(0, Form.gvCapital.RowCount)
+
+        Using Answers As New ModalAnswers(Ok, Ok, Ok)
+            Form.btnReject.PerformClick()
+        End Using
+        Assert.DoesNotContain("<qTempTrnID>T1</qTempTrnID>", Server.Request("WithdrawalApproveReject"))
+    End Sub
+
+    <Fact>
     Public Sub EditModeUpdatesThePaymentDetailsTyped()
         Dim Form As FormCYDATRAWithdrawalProcess = OpenBatch(4)
         Assert.Equal("CQ-T2", Form.gvCapital.GetRowCellValue(1, "ChequeNo"))
