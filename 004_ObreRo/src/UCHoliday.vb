@@ -470,6 +470,7 @@ Public Class UCHoliday
                             ' The Tag changes only after the service call returns, so a
                             ' FaultException from it leaves the cell as it was.
                             Pic.Tag = CInt(Pic.Tag) + 1
+                            Pic.ToolTip = frm.Description
                         End If
 
                     End If
@@ -484,6 +485,7 @@ Public Class UCHoliday
                         If Not frm.Description = "" Then
                             CALSAVOCommonService.AddCommonHoliday(CmbCountryID.EditValue, dtPick, frm.Description)
                             Pic.Tag = CInt(Pic.Tag) + HolidayType.CommonHoliday
+                            Pic.ToolTip = frm.Description
                         End If
 
                     End If

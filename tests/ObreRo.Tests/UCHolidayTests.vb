@@ -81,6 +81,29 @@ Public Class UCHolidayTests
     End Sub
 
     <Fact>
+    Public Sub ARightClickOnAHolidayJustAddedShowsItsDescription()
+        Using Server As New TestServer
+            Dim Screen As UCHoliday = OpenLoaded(Server)
+            Screen.BtnCommon.Checked = True
+            Using Answers As New ModalAnswers(Sub(Dialog)
+                                                   CType(Dialog, FormHolidayInfo).TxtDescription.Text = "Labour Day"
+                                                   CType(Dialog, FormHolidayInfo).BtnOK.PerformClick()
+                                               End Sub)
+                Click(Screen, Day(Screen, 5, 1))
+            End Using
+
+            Dim Shown As String = Nothing
+            Using Answers As New ModalAnswers(Sub(Dialog)
+                                                   Shown = CType(Dialog, FormHolidayInfo).TxtDescription.Text
+                                                   Dialog.DialogResult = DialogResult.Cancel
+                                               End Sub)
+                Screen.Pic_MouseClick(Day(Screen, 5, 1), New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+            End Using
+            Assert.Equal("Labour Day", Shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ACancelledDescriptionAddsNothing()
         Using Server As New TestServer
             Dim Screen As UCHoliday = OpenLoaded(Server)
