@@ -177,8 +177,9 @@ Public Class FormACFundPoolAssigned
             Dim ServReturnMsg As String = ""
 
             ' AcceptChanges marks every row Unchanged, so the service gets the whole table with no
-            ' Added or Modified row states to tell new rows from loaded ones.
-            DTPool = gcPoolAssigned.DataSource
+            ' Added or Modified row states to tell new rows from loaded ones. A grid left unbound by a
+            ' reset holds no rows.
+            DTPool = If(gcPoolAssigned.DataSource, NewDataTable())
             DTPool.AcceptChanges()
 
             If DTPool.Rows.Count > 0 Then

@@ -110,4 +110,21 @@ Public Class FormACFundPoolAssignedTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AfterASaveAnotherSaveSaysThereIsNothingToSave()
+        Using Server As New TestServer
+            Server.WritePermission("FormACFundPoolAssigned")
+            Server.WriteRows("AssetClassPricingService", "GetPoolIDPools", New PelnoVik.RS_AssetClassPricingService.DsProGenAc.BoAAAACFundPoolAssignedDataTable,
+                "qPoolID=P1;PoolIDName=Equity Pool;Pools=CashPool;qFundCode=F1;Description=Cash")
+            Server.WriteData("AssetClassPricingService", "AssignFundToPool", "true")
+            Server.Start()
+            Dim Screen As FormACFundPoolAssigned = Server.OpenScreen("FormACFundPoolAssigned")
+            Screen.cmbPoolID.EditValue = "P1"
+            Screen.btnSearch.PerformClick()
+            Click(Screen.btnSave, ModalAnswers.Press(DialogResult.OK))
+
+            Assert.Equal({"Assign Fund to Pool: " & MainMdl.MYLanguage.Str_NoDataToSave}, Click(Screen.btnSave, ModalAnswers.Press(DialogResult.OK)))
+        End Using
+    End Sub
+
 End Class
