@@ -1012,12 +1012,13 @@ Namespace XtraEditors
             End Get
         End Property
 
-        ''' <summary>Text set by code: the row that shows it becomes the value, else the text waits to be committed.</summary>
+        ''' <summary>Text set by code: the row that shows it becomes the value, no text no value, else the text waits to be committed.</summary>
         Friend Overrides Sub SetText(ByVal value As String)
             Dim index = Properties.FindRowIndexByText(value)
             If index >= 0 Then
                 EditValue = Properties.GetKeyValue(Properties.GetRows()(index))
             Else
+                If value = "" Then EditValue = Nothing
                 ShowText(value)
             End If
         End Sub

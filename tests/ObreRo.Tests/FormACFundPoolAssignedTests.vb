@@ -127,4 +127,24 @@ Public Class FormACFundPoolAssignedTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AFundAddedEmptiesTheFundCodeSoTheNextNeedsOne()
+        Using Server As New TestServer
+            Server.WritePermission("FormACFundPoolAssigned")
+            Server.WriteRows("AssetClassPricingService", "GetPoolIDPools", New PelnoVik.RS_AssetClassPricingService.DsProGenAc.BoAAAACFundPoolAssignedDataTable,
+                "qPoolID=P1;PoolIDName=Equity Pool;Pools=CashPool;qFundCode=F1;Description=Cash")
+            Server.Start()
+            Dim Screen As FormACFundPoolAssigned = Server.OpenScreen("FormACFundPoolAssigned")
+            Screen.cmbPoolID.EditValue = "P1"
+            Screen.btnSearch.PerformClick()
+            Screen.cmbFundCode.EditValue = "F2"
+            Screen.txtPoolDesc.Text = "Second"
+            Assert.Empty(Click(Screen.btnAdd))
+
+            Screen.txtPoolDesc.Text = "Third"
+            Assert.Equal({"Error: " & MainMdl.MYLanguage.Str_ValidateFail}, Click(Screen.btnAdd, ModalAnswers.Press(DialogResult.OK)))
+            Assert.Equal(2, Screen.gvPoolAssigned.RowCount)
+        End Using
+    End Sub
+
 End Class
