@@ -535,7 +535,8 @@ Public Class UcRPTranApproval
     End Function
     ''' <summary>
     ''' Must run whenever the class changes. The MJ branch relabels mapped columns and hides
-    ''' remarks, and the Else branch restores every caption and column after leaving MJ.
+    ''' remarks, and the Else branch restores every caption and column after leaving MJ, the order
+    ''' unit and price only where deals are approved by order (TranApprovalType ORDER).
     ''' </summary>
     Private Sub SetColumn()
         Try
@@ -557,8 +558,8 @@ Public Class UcRPTranApproval
                         GvColTrnCode.Visible = True
                         GvColStockCode.Caption = MYLanguage.Col_StockCode
                         GvColStockName.Caption = MYLanguage.Col_StockName
-                        GvColOrderQty.Visible = True
-                        GvColOrderPrice.Visible = True
+                        GvColOrderQty.Visible = FendarenServices.UtilityService.GetCompanySetting("TranApprovalType") = "ORDER"
+                        GvColOrderPrice.Visible = GvColOrderQty.Visible
                         GvColProceed.Caption = MYLanguage.Col_NetProceed
                         GvColCPCode.Visible = True
                         GvColRemark.Visible = True

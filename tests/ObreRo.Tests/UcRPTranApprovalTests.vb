@@ -60,4 +60,17 @@ Public Class UcRPTranApprovalTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub OrderUnitAndPriceStayHiddenWhereDealsAreNotApprovedByOrder()
+        Using Server As New TestServer
+            ' TranApprovalType answers "1", not ORDER; the category picked and left again keeps them hidden.
+            Dim Screen = OpenScreen(Server, -600)
+            Assert.False(Screen.GvColOrderQty.Visible)
+            Screen.CmbCAClass.SelectedIndex = 5
+            Screen.CmbCAClass.SelectedIndex = 2
+            Assert.False(Screen.GvColOrderQty.Visible)
+            Assert.False(Screen.GvColOrderPrice.Visible)
+        End Using
+    End Sub
+
 End Class
