@@ -168,6 +168,7 @@ Partial Public Class UcRPCurrencyForward
             ' A Nothing result leaves the screen as it was.
             If DTGrid Is Nothing Then
                 Me.Cursor = Cursors.Default
+                bLoad = False
                 Exit Sub
             Else
                 Me.Cursor = Cursors.Default

@@ -74,6 +74,17 @@ Public Class UcRPCurrencyForwardTests
         Assert.Equal("", Server.Request("UpdateFoCurOrdTrn"))
     End Sub
 
+    <Fact>
+    Public Sub DealKeyedInAfterTheHoldingsWereClosedUnpickedGetsItsValuationCode()
+        Dim Screen As UcRPCurrencyForward = OpenScreen()
+        Click(Screen.btnListHolding, Sub(Holdings) Holdings.Close())
+        KeyInDeal(Screen, "FUND01")
+
+        Assert.Equal("DCF*USD*MYR*CP01*29032024", Screen.txtValCode.Text)
+        Click(Screen.btnSave)
+        Assert.Contains("<ValCode>DCF*USD*MYR*CP01*29032024</ValCode>", Server.Request("UpdateFoCurOrdTrn"))
+    End Sub
+
     ''' <summary>
     ''' A workbook as the import reads it: headers on row 2, one deal a row from row 3, columns in
     ''' the order of the grid's import columns.
