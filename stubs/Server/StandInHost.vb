@@ -56,7 +56,7 @@ Public Class StandInHost
             Dim Host As New ServiceHost(ServiceType)
             For Each Endpoint As ServiceEndpoint In Group
                 ' The binding's scheme can be empty under Mono, so the addresses are given whole.
-                Host.AddServiceEndpoint(Endpoint.Contract.ContractType, Endpoint.Binding, Endpoint.Address.Uri, If(Group.Count() > 1, Group.Key.Folder, Endpoint.Address.Uri))
+                Host.AddServiceEndpoint(Endpoint.Contract.ContractType, Endpoint.Binding, Endpoint.Address.Uri, If(Group.Count() > 1, Group.Key.Folder, Endpoint.Address.Uri)).Behaviors.Add(New EmptyDiffgramInspector)
                 Addresses.Add(Endpoint.Address.Uri.ToString())
             Next
             Host.Description.Behaviors.Find(Of ServiceDebugBehavior)().IncludeExceptionDetailInFaults = True
