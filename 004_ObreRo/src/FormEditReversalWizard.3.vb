@@ -112,8 +112,9 @@ Partial Public Class FormEditReversalWizard
 
                     ' ToTable copies only the rows that pass the RowFilter set when leaving for
                     ' PgStatus: all rows, or those with Selection = True. This replaces the Clone
-                    ' above.
+                    ' above. The related list, seen again on Back, then shows all its rows.
                     dtFromList = DTRelatedTrn.DefaultView.ToTable
+                    DTRelatedTrn.DefaultView.RowFilter = ""
 
                     Dim dtColStatus As New Data.DataColumn("Status", GetType(Double))
 
@@ -310,10 +311,11 @@ Partial Public Class FormEditReversalWizard
                             DTRelatedTrn.DefaultView.RowFilter = "Selection = True"
 
                         End If
-                        ' Cancel keeps the wizard on the current page and nothing is processed.
+                        ' Cancel keeps the wizard on the current page, every related transaction
+                        ' listed again, and nothing is processed.
                         If MsgBox(sConfirmtn, MsgBoxStyle.OkCancel, MYLanguage.Str_Confirmation) = MsgBoxResult.Cancel Then
 
-
+                            DTRelatedTrn.DefaultView.RowFilter = ""
                             e.Cancel = True
                             Exit Sub
 

@@ -74,6 +74,40 @@ Public Class FormEditReversalWizardTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheRelatedListShowsAllItsRowsAgainAfterTheSelectedOnlyConfirmationIsRefused()
+        Using Server As New TestServer
+            Server.WritePermission("FormEditReversalWizard")
+            Server.WriteData("UtilityService", "getRollCheckDate", "2024-03-01")
+            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")
+            Server.WriteRows("WelneRioService", "GetTrnbyFundStockTradeDTProdType", New pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable,
+                "qEventTrxID=B0002;MasterBuyID=B0001;qFundCode=F1;qStockCode=BND1;AccDate=2024-03-12")
+            Dim Related As String = "qFundCode=F1;qStockCode=BND1;MasterBuyID=B0001;qTrnCode=BS;LCD=2024-01-01;NCD=2024-07-01;AccDate=2024-03-12;"
+            Server.WriteRows("WelneRioService", "GetTrnbyMstBuyIDAccDate", New LorvoVexPositionTrnDataTable, Related & "qEventTrxID=B0002", Related & "qEventTrxID=B0003")
+            Server.Start()
+            Dim Wizard As FormEditReversalWizard = Server.OpenScreen("FormEditReversalWizard")
+            PressNext(Wizard)
+            Wizard.CmbStep2Action.SelectedIndex = 1
+            Wizard.cmbOptions.SelectedIndex = 0
+            Wizard.CmbStep3Fund.SetMyValue("F1")
+            PressNext(Wizard)
+            Wizard.gvTransaction.FocusedRowHandle = 0
+            PressNext(Wizard)
+            ' only the chosen B0002 is ticked; the confirmation of it alone is refused, then given and left by Back
+            Wizard.rgpSelection.SelectedIndex = 1
+            Using New ModalAnswers(ModalAnswers.Press(DialogResult.Cancel))
+                PressNext(Wizard)
+            End Using
+            Assert.Equal(2, Wizard.gvRelatedTrnEdit.RowCount)
+            Using New ModalAnswers(ModalAnswers.Press(DialogResult.OK))
+                PressNext(Wizard)
+            End Using
+            Assert.Equal(1, Wizard.gvStatus.RowCount)
+            PressNext(Wizard, "< Back")
+            Assert.Equal(2, Wizard.gvRelatedTrnEdit.RowCount)
+        End Using
+    End Sub
+
     ''' <summary>A left click on a cell of a grid, as the mouse sends it.</summary>
     Private Shared Sub ClickCell(ByVal Grid As DataGridView, ByVal Column As Integer, ByVal Row As Integer)
         Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(Column, Row, False)
