@@ -261,9 +261,9 @@ Partial Public Class UcRPCurrencyForward
                 LoadCMB(sender)
                 sender.ShowPopup()
             Else
-                ' The glyph button opens currency pair maintenance only for cmbCurrPair. The list
+                ' The plus button opens currency pair maintenance only for cmbCurrPair. The list
                 ' is not refreshed after the dialog closes until the drop-down button is pressed.
-                If e.Button.Kind = ButtonPredefines.Glyph Then
+                If e.Button.Kind = ButtonPredefines.Plus Then
                     Select Case UCase(sender.Name)
                         Case "CMBCURRPAIR"
                             Dim frm As New FormCurrencyPairCalsavo

@@ -85,6 +85,15 @@ Public Class UcRPCurrencyForwardTests
         Assert.Contains("<ValCode>DCF*USD*MYR*CP01*29032024</ValCode>", Server.Request("UpdateFoCurOrdTrn"))
     End Sub
 
+    <Fact>
+    Public Sub ThePlusButtonOfTheCurrencyPairOpensTheNewPairDialog()
+        Dim Screen As UcRPCurrencyForward = OpenScreen()
+        Dim Plus As Button = Screen.cmbCurrPair.Controls.Cast(Of Control).SelectMany(Function(Bar) Bar.Controls.Cast(Of Control)).OfType(Of Button).
+            Single(Function(Pressed) CType(Pressed.Tag, DevExpress.XtraEditors.Controls.EditorButton).Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Plus)
+
+        Assert.Equal({"New Currency Pair"}, Click(Plus))
+    End Sub
+
     ''' <summary>
     ''' A workbook as the import reads it: headers on row 2, one deal a row from row 3, columns in
     ''' the order of the grid's import columns.
