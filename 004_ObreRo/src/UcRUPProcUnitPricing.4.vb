@@ -33,7 +33,7 @@ Partial Public Class UcRUPProcUnitPricing
         Dim datValDate As Date
         Dim datLastValDate As Date
 
-        If View.FocusedColumn.Name = "chkSelected" Then Exit Sub
+        If View.FocusedColumn.Name = "chkSelect" Then Exit Sub
 
         ' A row with a null qValDate has no valuation date to pass to the dialog, so nothing
         ' opens.

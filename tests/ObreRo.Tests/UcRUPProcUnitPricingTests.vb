@@ -52,6 +52,19 @@ Public Class UcRUPProcUnitPricingTests
     End Sub
 
     <Fact>
+    Public Sub ADoubleClickOnTheTickBoxOpensNoRecord()
+        Dim Board As UcRUPProcUnitPricing = OpenBoard()
+        Board.BandedGridView1.FocusedColumn = Board.chkSelect
+
+        Using Answers As New ModalAnswers
+            Dim Grid As DataGridView = Board.GridMain.Controls.OfType(Of DataGridView)().First()
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {EventArgs.Empty})
+            Assert.Empty(Answers.Text)
+        End Using
+        Assert.Equal("", Server.Request("GetUnitPricingTrnByDateByFund"))
+    End Sub
+
+    <Fact>
     Public Sub CloseFundClosesTheTickedFundsAndSortsTheReplies()
         Server.WriteData("ProcessingService", "CloseUnitPricing.v_sMsg", "F1 Fund Closed,F2 has unposted journals")
         Dim Board As UcRUPProcUnitPricing = OpenBoard()
