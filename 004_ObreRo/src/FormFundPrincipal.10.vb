@@ -218,6 +218,7 @@ Partial Public Class FormFundPrincipal
 
                         ' The row is added to the table fetched on the line above, which held no
                         ' rows, so the principal table is sent with this single new row.
+                        FillColumnsTheWizardDoesNotAsk(tempPrincipal)
                         DTSaveCorporate.Rows.Add(tempPrincipal)
 
                         FendarenServices.CALSAVOTranService.UpdateAmlaPrincipal(DTSaveCorporate)
@@ -471,4 +472,42 @@ Partial Public Class FormFundPrincipal
             End If
         End Try
     End Function
+
+    ''' <summary>
+    ''' Gives a new principal row the columns that the wizard doesn't ask for and that the table
+    ''' holds non-null: "N/A" (or "N" where two letters are the most), the fixed date, no flag,
+    ''' a zero count, and the login's company.
+    ''' </summary>
+    Private Sub FillColumnsTheWizardDoesNotAsk(ByVal NewPrincipal As aaDORDAVIOAmlaPrincipalCalsavoRow)
+        NewPrincipal.SecondIdentifierID = "N/A"
+        NewPrincipal.SecondIdentifierMaturityDT = "1-Jan-1990"
+        NewPrincipal.ClientStatus = "N"
+        NewPrincipal.AutoEmail = 0
+        NewPrincipal.EPFIslamic = False
+        NewPrincipal.EPFIslamicEffectiveDate = "1-Jan-1990"
+        NewPrincipal.RelatedOrNot = False
+        NewPrincipal.TContactPerson = "N/A"
+        NewPrincipal.TDesignation = "N/A"
+        NewPrincipal.TICNumber = "N/A"
+        NewPrincipal.TTel = "N/A"
+        NewPrincipal.TMobile = "N/A"
+        NewPrincipal.TEmail = "N/A"
+        NewPrincipal.TSecContactPerson = "N/A"
+        NewPrincipal.TSecDesignation = "N/A"
+        NewPrincipal.TSecICNumber = "N/A"
+        NewPrincipal.TSecTel = "N/A"
+        NewPrincipal.TSecMobile = "N/A"
+        NewPrincipal.TSecEmail = "N/A"
+        NewPrincipal.qCompanyID = g_CurrentCompanyID
+        NewPrincipal.CoolingCount = 0
+        NewPrincipal.DomesticBorrow = "N/A"
+        NewPrincipal.SourceOfFund = "N/A"
+        NewPrincipal.AuthorizedCapital = "N/A"
+        NewPrincipal.PaidUpCapital = "N/A"
+        NewPrincipal.MResidenceType = "N/A"
+        NewPrincipal.NoOfDependent = "N/A"
+        NewPrincipal.EducationLevel = "N/A"
+        NewPrincipal.IsVulnerable = False
+        NewPrincipal.ClientTier = "N/A"
+    End Sub
 End Class

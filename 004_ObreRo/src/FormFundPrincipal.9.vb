@@ -330,6 +330,7 @@ Partial Public Class FormFundPrincipal
 
                         amlaprinNewRow.CorporateTel = "N/A"
                         amlaprinNewRow.CorporateEmail = "N/A"
+                        FillColumnsTheWizardDoesNotAsk(amlaprinNewRow)
                         ' Rows.Add marks the row as added; without it the table sent to the
                         ' service holds no row.
                         DTSaveIndividual.Rows.Add(amlaprinNewRow)
@@ -599,6 +600,7 @@ Partial Public Class FormFundPrincipal
                             amlaJointNewRow.CorporateTel = "N/A"
                             amlaJointNewRow.CorporateEmail = "N/A"
 
+                            FillColumnsTheWizardDoesNotAsk(amlaJointNewRow)
                             DTSaveJointApplicant.Rows.Add(amlaJointNewRow)
                             CALSAVOTranService.UpdateAmlaPrincipal(DTSaveJointApplicant)
 

@@ -5,6 +5,7 @@ Imports Xunit
 ''' <summary>
 ''' The AMLA principal wizard of a fund whose individual principal the back end holds: loaded when
 ''' the wizard opens, walked through page by page, and saved; a required field left empty stops it.
+''' A fund with no principal yet gets a new one.
 ''' </summary>
 Public Class FormFundPrincipalTests
     Implements IDisposable
@@ -103,6 +104,32 @@ Public Class FormFundPrincipalTests
 
         Button(Wizard, "< Back").PerformClick()
         Assert.Equal("PgIndividual4", Wizard.WizardControl1.SelectedPage.Name)
+    End Sub
+
+    <Fact>
+    Public Sub ANewIndividualPrincipalIsAdded()
+        Server.WritePermission("FormFundPrincipal", "SetFundCode", "FUND02")
+        Server.Start()
+        Dim Wizard As FormFundPrincipal = Server.OpenScreen("FormFundPrincipal")
+        Wizard.CmbClientType.SelectedIndex = 0
+        PressNext(Wizard)
+        Fill(Wizard, "TxtPrincipal TxtSurname TxtFirstname TxtICPassport dtDOB CmbGender CmbMaritalStatus CmbRace CMBNationality CmbReligion CmbBirthCountry CmbBirthTown CmbOccupation cmbSourceIncome CmbAnnualIncome TxtAddress TxtPostcode CmbCountry CmbState CmbCity TxtMailingAddress TxtMailingPostcode CMBMailCountry CmbMailState CmbMailCity TxtKwspCode")
+        Wizard.TxtPrincipal.EditValue = "P002"
+        PressNext(Wizard)
+        Fill(Wizard, "TxtEmployerName TxtEmployerNatureOfBusiness TxtEmployerAddress TxtEmployerPostcode TxtEmployerDesignation TxtEmployerYearEmployed TxtEmployerContact TxtEmployerFax CmbEmployerBusinessDetails CmbEmployerCountry CmbEmployerState CmbEmployerCity CmbTaxDeclare CmbEstimatedNetWorth")
+        For Page As Integer = 1 To 3
+            PressNext(Wizard)
+        Next
+        Fill(Wizard, "TxtInitialInvesmentAmt")
+        Wizard.RadioGroup2.SelectedIndex = 0
+        PressNext(Wizard)
+        Assert.Same(Wizard.CompletionWizardPage1, Wizard.WizardControl1.SelectedPage)
+
+        Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes), ModalAnswers.Press(DialogResult.OK))
+            Button(Wizard, "Finish").PerformClick()
+            Assert.Equal({"Save: Confirm Save Amla?", "Added: New AMLA Added."}, Answers.Text)
+        End Using
+        Assert.Contains("<Principal>P002</Principal>", Server.Request("UpdateAmlaPrincipal"))
     End Sub
 
     <Fact>
