@@ -689,6 +689,8 @@ Partial Public Class FormFundPrincipal
                                 aaaaamlataggingsdfrow.Principal = DTTagging(i).Principal.ToString
                                 aaaaamlataggingsdfrow.ControlPerson = "N/A"
                                 aaaaamlataggingsdfrow.Rank = DTTagging(i).Rank.ToString
+                                aaaaamlataggingsdfrow.BeneficialFlag = 0
+                                aaaaamlataggingsdfrow.Relationship = "N/A"
                                 DTAmlaTagging.Rows.Add(aaaaamlataggingsdfrow)
                                 CALSAVOTranService.UpdateAmlaTagging(DTAmlaTagging)
                             End If
@@ -715,6 +717,8 @@ Partial Public Class FormFundPrincipal
                                     AmlaTaggingJointNewRow.Principal = dtJoint(i).Principal.ToString
                                     AmlaTaggingJointNewRow.ControlPerson = "N/A"
                                     AmlaTaggingJointNewRow.Rank = dtJoint(i).Rank.ToString
+                                    AmlaTaggingJointNewRow.BeneficialFlag = 0
+                                    AmlaTaggingJointNewRow.Relationship = "N/A"
                                     DTAmlaTaggingJoint.Rows.Add(AmlaTaggingJointNewRow)
                                     CALSAVOTranService.UpdateAmlaTagging(DTAmlaTaggingJoint)
                                 End If

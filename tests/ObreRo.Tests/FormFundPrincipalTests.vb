@@ -31,8 +31,6 @@ Public Class FormFundPrincipalTests
         Server.WriteRows("CALSAVOTranService", "GetAddressByFundCodeAndPrincipal", New dsCALSAVOTran.aaDORDAVIOAddressCalsavoDataTable,
             "qFundCode=FUND01;Principal=P001;Address=2 Jalan Ampang;PostCode=50450;Country=MY;State=14;City=KL;" &
             "MailingAddress=2 Jalan Ampang;MailingPostCode=50450;MailingCountry=MY;MailingState=14;MailingCity=KL;KWSPCode=K1")
-        Server.WriteRows("CALSAVOTranService", "GetAmlaTaggingByFundCodeAndPrincipalAndControlPerson", New dsCALSAVOTran.aaDORDAVIOAmlaTaggingCalsavoDataTable,
-            "qFundCode=FUND01;Principal=P001;ControlPerson=N/A;Rank=1")
         Server.WriteRows("CALSAVOTranService", "GetAmlaInvestmentCriteriaByFundCode", New dsCALSAVOTran.aaDORDAVIOAmlaInvestmentCriteriaCalsavoDataTable,
             "qFundCode=FUND01;InvestmentMandate=Discretionary;InvestmentAmount=250000;CashInvestment=1;OthersInvestment=N/A")
         Server.Start()
@@ -69,6 +67,8 @@ Public Class FormFundPrincipalTests
         Assert.Contains("<Occupation>Executive</Occupation>", Sent)
         Assert.Contains("<AuthorizationToSign>Both To Sign</AuthorizationToSign>", Sent)
         Assert.Contains("<Principal>P001</Principal>", Server.Request("UpdateAddress"))
+        ' the principal had no tagging row yet: one is added for it
+        Assert.Contains("<ControlPerson>N/A</ControlPerson>", Server.Request("UpdateAmlaTagging"))
         Assert.Contains("<InvestmentMandate>Discretionary</InvestmentMandate>", Server.Request("UpdateAmlaInvestmentCriteria"))
     End Sub
 
