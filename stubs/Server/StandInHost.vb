@@ -72,6 +72,13 @@ Public Class StandInHost
         For Each Host As ServiceHost In Hosts
             If Host.State = CommunicationState.Opened Then Host.Close() Else Host.Abort()
         Next
+        ' Mono's HTTP channel keeps the listener table of every host it served, closed or not, and with
+        ' it the host and its services: the tables of these hosts go, so that a process that starts one
+        ' server after another (the tests) does not keep them all.
+        Dim Tables As IList = GetType(ServiceHost).Assembly.GetType("System.ServiceModel.Channels.Http.HttpListenerManagerTable").GetField("instances", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        For Each Table As Object In Tables.Cast(Of Object)().ToList()
+            If Hosts.Contains(Table.GetType().GetProperty("ServiceHostKey").GetValue(Table, Nothing)) Then Tables.Remove(Table)
+        Next
         Hosts.Clear()
     End Sub
 
