@@ -26,6 +26,7 @@ Public Class TestServer
     Private MainWindow As FormOnePortFolioMain
 
     Public Sub New()
+        HangReport.TestStarted()
         SecurityManager.CurrentUser = Nothing
         WriteData("SecurityService", "Authentication", "Authorized")
         WriteData("SecurityService", "Authentication.r_tblUser",
