@@ -6,9 +6,9 @@ Imports System.Threading
 ''' <summary>
 ''' When one test's server has stood 4 minutes (dotnet test stops a test host after 5 without an
 ''' end, see .ci/run), writes to standard error, which dotnet test prints when it stops the host:
-''' the windows open, and the stacks of the threads that run the program's or the tests' code and of
-''' the finalizer. Mono writes its thread dump (on SIGQUIT) to standard output, which dotnet test
-''' does not print, so standard output goes to a file while it is written.
+''' the windows open, and the stacks of the finalizer and of the threads that run the program's,
+''' the stand-in server's or the tests' code. Mono writes its thread dump (on SIGQUIT) to standard
+''' output, which dotnet test does not print, so standard output goes to a file while it is written.
 ''' </summary>
 Friend Module HangReport
 
@@ -44,9 +44,14 @@ Friend Module HangReport
             Thread.Sleep(5000)
             dup2(Out, 1)
         End Using
-        Console.Error.WriteLine("Hang report. Windows open: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(Window) Window.GetType().Name & " '" & Window.Text & "'")))
+        Try
+            Console.Error.WriteLine("Hang report. Windows open: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(Window) Window.GetType().Name & " '" & Window.Text & "'")))
+        Catch Failed As Exception
+            Console.Error.WriteLine("Hang report. Windows open: " & Failed.Message)
+        End Try
         For Each Stack As String In Regex.Replace(File.ReadAllText(DumpFile), " \[0x[0-9a-f]+\] in <[0-9a-f]+>:0", "").Split({vbLf & """"}, StringSplitOptions.None)
-            If (Stack.Contains("ObreRo") AndAlso Not Stack.Contains("HangReport")) OrElse Stack.StartsWith("Finalizer") Then
+            If (Stack.Contains("ObreRo") AndAlso Not Stack.Contains("HangReport")) OrElse Stack.Contains("StandInServer") OrElse
+                Stack.StartsWith("Finalizer") Then
                 Console.Error.WriteLine("""" & String.Join(vbLf, Stack.Split(vbLf).Take(40)))
             End If
         Next
