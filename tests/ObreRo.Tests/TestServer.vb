@@ -27,6 +27,9 @@ Public Class TestServer
 
     Public Sub New()
         HangReport.TestStarted()
+        ' Mono's file dialogs open in the folder they were last closed in, saved in the user's home by earlier runs
+        ' too, and refuse every file while it and the desktop are gone: the tests' open in the test host's folder.
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, {"FileDialog", "LastFolder", Environment.CurrentDirectory})
         SecurityManager.CurrentUser = Nothing
         WriteData("SecurityService", "Authentication", "Authorized")
         WriteData("SecurityService", "Authentication.r_tblUser",
