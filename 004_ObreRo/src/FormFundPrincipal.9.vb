@@ -219,8 +219,8 @@ Partial Public Class FormFundPrincipal
                         amlaprinNewRow.Principal = TxtPrincipal.EditValue.ToString
                         amlaprinNewRow.PrincipalType = CmbClientType.EditValue.ToString
                         amlaprinNewRow.Salutation = CmbSalutation.Text
-                        amlaprinNewRow.Surname = IIf(TxtSurname.EditValue Is Nothing, "", TxtSurname.EditValue.ToString)
-                        amlaprinNewRow.Firstname = IIf(TxtFirstname.EditValue Is Nothing, "", TxtFirstname.EditValue.ToString)
+                        amlaprinNewRow.Surname = If(TxtSurname.EditValue Is Nothing, "", TxtSurname.EditValue.ToString)
+                        amlaprinNewRow.Firstname = If(TxtFirstname.EditValue Is Nothing, "", TxtFirstname.EditValue.ToString)
                         amlaprinNewRow.Othername = If(TxtOthername.EditValue Is Nothing, "", TxtOthername.EditValue.ToString)
                         amlaprinNewRow.Gender = CmbGender.EditValue.ToString
 
@@ -269,9 +269,9 @@ Partial Public Class FormFundPrincipal
                         amlaprinNewRow.Address = TxtAddress.EditValue.ToString
                         amlaprinNewRow.PostCode = Trim(TxtPostcode.EditValue.ToString)
                         amlaprinNewRow.Country = CmbCountry.EditValue.ToString
-                        amlaprinNewRow.State = IIf(CmbState.EditValue Is Nothing, "", CmbState.EditValue.ToString)
-                        amlaprinNewRow.City = IIf(CmbCity.EditValue Is Nothing, "", CmbCity.EditValue.ToString)
-                        amlaprinNewRow.MailingAddress = IIf(TxtMailingAddress.EditValue Is Nothing, "", TxtMailingAddress.EditValue.ToString)
+                        amlaprinNewRow.State = If(CmbState.EditValue Is Nothing, "", CmbState.EditValue.ToString)
+                        amlaprinNewRow.City = If(CmbCity.EditValue Is Nothing, "", CmbCity.EditValue.ToString)
+                        amlaprinNewRow.MailingAddress = If(TxtMailingAddress.EditValue Is Nothing, "", TxtMailingAddress.EditValue.ToString)
                         amlaprinNewRow.MailingPostCode = Trim(TxtMailingPostcode.EditValue.ToString)
                         amlaprinNewRow.MailingCountry = CMBMailCountry.EditValue.ToString
                         amlaprinNewRow.MailingState = CmbMailState.EditValue.ToString
@@ -290,7 +290,7 @@ Partial Public Class FormFundPrincipal
                         amlaprinNewRow.LastKeyInBy = SecurityManager.CurrentUser.U_ID
                         amlaprinNewRow.Risk = CmbRisk.Text
                         amlaprinNewRow.RelevantLegalName = "N/A"
-                        amlaprinNewRow.BirthTown = IIf(CmbBirthTown.EditValue Is Nothing, "", CmbBirthTown.EditValue.ToString)
+                        amlaprinNewRow.BirthTown = If(CmbBirthTown.EditValue Is Nothing, "", CmbBirthTown.EditValue.ToString)
                         amlaprinNewRow.BirthCountry = CmbBirthCountry.EditValue.ToString
                         amlaprinNewRow.EmployerName = TxtEmployerName.EditValue.ToString
                         amlaprinNewRow.EmployerNatureOfBusiness = TxtEmployerNatureOfBusiness.EditValue.ToString
@@ -372,7 +372,7 @@ Partial Public Class FormFundPrincipal
                         ' replacing whatever was stored.
                         DTAddress(0).Fax = ""
                         DTAddress(0).IC = TxtICPassport.EditValue.ToString
-                        DTAddress(0).KWSPCode = IIf(TxtKwspCode.EditValue Is Nothing, "", TxtKwspCode.EditValue.ToString)
+                        DTAddress(0).KWSPCode = If(TxtKwspCode.EditValue Is Nothing, "", TxtKwspCode.EditValue.ToString)
                         DTAddress(0).HiddenName1 = ""
                         DTAddress(0).HiddenName2 = ""
                         DTAddress(0).HiddenAdd1 = ""

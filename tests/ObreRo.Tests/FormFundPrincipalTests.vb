@@ -113,7 +113,7 @@ Public Class FormFundPrincipalTests
         Dim Wizard As FormFundPrincipal = Server.OpenScreen("FormFundPrincipal")
         Wizard.CmbClientType.SelectedIndex = 0
         PressNext(Wizard)
-        Fill(Wizard, "TxtPrincipal TxtSurname TxtFirstname TxtICPassport dtDOB CmbGender CmbMaritalStatus CmbRace CMBNationality CmbReligion CmbBirthCountry CmbBirthTown CmbOccupation cmbSourceIncome CmbAnnualIncome TxtAddress TxtPostcode CmbCountry CmbState CmbCity TxtMailingAddress TxtMailingPostcode CMBMailCountry CmbMailState CmbMailCity TxtKwspCode")
+        Fill(Wizard, "TxtPrincipal TxtFirstname TxtICPassport dtDOB CmbGender CmbMaritalStatus CmbRace CMBNationality CmbReligion CmbBirthCountry CmbOccupation cmbSourceIncome CmbAnnualIncome TxtAddress TxtPostcode CmbCountry CmbState CmbCity TxtMailingAddress TxtMailingPostcode CMBMailCountry CmbMailState CmbMailCity TxtKwspCode")
         Wizard.TxtPrincipal.EditValue = "P002"
         PressNext(Wizard)
         Fill(Wizard, "TxtEmployerName TxtEmployerNatureOfBusiness TxtEmployerAddress TxtEmployerPostcode TxtEmployerDesignation TxtEmployerYearEmployed TxtEmployerContact TxtEmployerFax CmbEmployerBusinessDetails CmbEmployerCountry CmbEmployerState CmbEmployerCity CmbTaxDeclare CmbEstimatedNetWorth")
@@ -129,7 +129,9 @@ Public Class FormFundPrincipalTests
             Button(Wizard, "Finish").PerformClick()
             Assert.Equal({"Save: Confirm Save Amla?", "Added: New AMLA Added."}, Answers.Text)
         End Using
-        Assert.Contains("<Principal>P002</Principal>", Server.Request("UpdateAmlaPrincipal"))
+        Dim Sent As String = Server.Request("UpdateAmlaPrincipal")
+        Assert.Contains("<Principal>P002</Principal>", Sent)
+        Assert.Contains("<Surname />", Sent)
     End Sub
 
     <Fact>
