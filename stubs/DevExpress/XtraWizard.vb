@@ -263,7 +263,8 @@ Namespace XtraWizard
     ''' Shows one page at a time, with its title above and the buttons below. Next raises NextClick,
     ''' then (unless handled) asks the page's PageValidating handlers, then SelectedPageChanging (which
     ''' may cancel), shows the next page and raises SelectedPageChanged; Back does the same backwards.
-    ''' Finish raises FinishClick and, unless it is cancelled, closes the form; Cancel closes the form.
+    ''' Finish raises FinishClick and, unless it is cancelled, closes the form when that form is shown
+    ''' modally (a form that is not modal closes itself); Cancel closes the form.
     ''' </summary>
     Public Class WizardControl
         Inherits Control
@@ -445,7 +446,7 @@ Namespace XtraWizard
         Private Sub OnFinish()
             Dim e As New CancelEventArgs
             RaiseEvent FinishClick(Me, e)
-            If Not e.Cancel Then FindForm()?.Close()
+            If Not e.Cancel AndAlso FindForm()?.Modal Then FindForm().Close()
         End Sub
 
         Private Sub OnCancel()

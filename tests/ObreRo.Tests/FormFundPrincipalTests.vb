@@ -72,6 +72,22 @@ Public Class FormFundPrincipalTests
         Assert.Contains("<InvestmentMandate>Discretionary</InvestmentMandate>", Server.Request("UpdateAmlaInvestmentCriteria"))
     End Sub
 
+    <Fact>
+    Public Sub FinishAnsweredNoKeepsTheWizardOpenWithNothingSent()
+        Dim Wizard = OpenWizard()
+        For Page As Integer = 1 To 6
+            PressNext(Wizard)
+        Next
+
+        Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.No))
+            Button(Wizard, "Finish").PerformClick()
+            Assert.Equal({"Save: Confirm Save Amla?"}, Answers.Text)
+        End Using
+        Assert.True(Wizard.Visible)
+        Assert.Same(Wizard.CompletionWizardPage1, Wizard.WizardControl1.SelectedPage)
+        Assert.DoesNotContain("UpdateAmlaPrincipal", Server.Journal)
+    End Sub
+
     ''' <summary>Gives each named editor of the wizard a value.</summary>
     Private Shared Sub Fill(ByVal Wizard As FormFundPrincipal, ByVal Names As String)
         For Each Name As String In Names.Split(" "c)
