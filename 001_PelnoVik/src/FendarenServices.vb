@@ -263,7 +263,7 @@ Public Class FendarenServices
 
     Private Shared Sub AddBehaviour(ByRef EP As System.ServiceModel.Description.ServiceEndpoint)
         Try
-            EP.Behaviors.RemoveAt(1)
+            EP.Behaviors.Remove(Of ClientCredentials)()
         Catch ex As Exception
             Try
                 EP.Behaviors.RemoveAt(0)
