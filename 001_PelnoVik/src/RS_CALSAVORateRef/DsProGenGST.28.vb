@@ -606,8 +606,8 @@ Namespace RS_CALSAVORateRef
             End Property
             
             ''' <summary>
-            ''' The only getter with a null branch. It tests the cell for Nothing and returns a zero
-            ''' TimeSpan in that case, so a cell left as Nothing reads back the same as a time of
+            ''' The only getter with a null branch. It tests the cell for Nothing or DBNull and returns
+            ''' a zero TimeSpan in that case, so an unset cell reads back the same as a time of
             ''' exactly 00:00:00.
             ''' </summary>
             <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -615,7 +615,7 @@ Namespace RS_CALSAVORateRef
             Public Property EInvoiceTime() As TimeSpan
                 Get
                     Dim value As Object = Me(Me.tableTmpEInvoiceHst.EInvoiceTimeColumn)
-                    If (value Is Nothing) Then
+                    If (value Is Nothing OrElse value Is DBNull.Value) Then
                         ' New TimeSpan() is TimeSpan.Zero: 0 ticks, shown as 00:00:00.
                         Return New TimeSpan()
                     Else
