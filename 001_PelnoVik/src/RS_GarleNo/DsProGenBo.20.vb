@@ -308,7 +308,7 @@ Namespace RS_GarleNo
                     Try 
                         Dim schema As Xml.Schema.XmlSchema = Nothing
                         dsSchema.Write(s1)
-                        Dim schemas As Xml.Schema.XmlSchemaObjectEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Dim schemas As System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
                         Do While schemas.MoveNext
                             schema = CType(schemas.Current,Xml.Schema.XmlSchema)
                             ' s2 is reused for every candidate schema. Clearing it keeps the
