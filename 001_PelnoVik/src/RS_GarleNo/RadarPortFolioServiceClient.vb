@@ -643,7 +643,7 @@ Namespace RS_GarleNo
         ''' Passes the Date straight to the channel. This operation has no request or response
         ''' message type, so there is nothing to build and nothing to unpack.
         ''' </summary>
-        Public Sub GenCSVRamEcl(ByVal GenDate As Date)
+        Public Sub GenCSVRamEcl(ByVal GenDate As Date) Implements RS_GarleNo.IRadarPortFolioService.GenCSVRamEcl
             MyBase.Channel.GenCSVRamEcl(GenDate)
         End Sub
         
@@ -739,7 +739,7 @@ Namespace RS_GarleNo
         ''' <summary>
         ''' Like GenCSVRamEcl, this sends the Date straight to the channel with no message wrapper.
         ''' </summary>
-        Public Sub UpdateMstFromSPPIHst(ByVal v_dtDate As Date)
+        Public Sub UpdateMstFromSPPIHst(ByVal v_dtDate As Date) Implements RS_GarleNo.IRadarPortFolioService.UpdateMstFromSPPIHst
             MyBase.Channel.UpdateMstFromSPPIHst(v_dtDate)
         End Sub
         
