@@ -61,7 +61,7 @@ Namespace RS_RadarPortFolio
                         dsSchema.Write(s1)
                         ' Several schemas can share one target namespace, so every one of them is
                         ' serialised and compared against this data set's own schema.
-                        Dim schemas As Xml.Schema.XmlSchemaObjectEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Dim schemas As Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
                         Do While schemas.MoveNext
                             schema = CType(schemas.Current,Xml.Schema.XmlSchema)
                             ' s2 is reused for every candidate schema, so it is truncated first.
@@ -503,7 +503,7 @@ Namespace RS_RadarPortFolio
                     Try 
                         Dim schema As Xml.Schema.XmlSchema = Nothing
                         dsSchema.Write(s1)
-                        Dim schemas As Xml.Schema.XmlSchemaObjectEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                        Dim schemas As Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
                         Do While schemas.MoveNext
                             schema = CType(schemas.Current,Xml.Schema.XmlSchema)
                             ' Truncated before each candidate is written, so bytes from an
