@@ -192,8 +192,8 @@ Public Class Class_ZH_CN
 	Public Stt_Approved As String = "Approved Approval"
 	Public Stc_Approved As String = "Click to View Approved Approval"
 
-	Public Stt_Pending As String = "Rejected Approval"
-	Public Stc_Pending As String = "Click to View Rejected Approval"
+	Public Stt_Pending As String = "Pending Approval"
+	Public Stc_Pending As String = "Click to View Pending Approval"
 
 	Public Stt_Rejected As String = "Rejected Approval"
 	Public Stc_Rejected As String = "Click to View Rejected Approval"
