@@ -24,6 +24,7 @@ Public Class AutoWizard
                 dt = PelnoVik.FendarenServices.AutoWizardService.GetFieldByAutoWizardID(AutoWizardID)
                 frm.Init(dt1, dt, UserID, "")
                 frm.ShowDialog()
+                frm.Dispose()
             End If
 
         Catch ex As Exception
