@@ -8,10 +8,11 @@ Public Class ClsSmtpMail
     ''' rethrown, the function ends without a Return and yields False, the Boolean default.
     ''' </summary>
     Public Shared Function SendSmtpMail(ByVal v_sEmailAddresses As String, ByVal v_sSubject As String, ByVal v_sBody As String) As Boolean
+        Dim oMailClient As Mail.SmtpClient = Nothing
+        Dim oMailMessage As Mail.MailMessage = Nothing
         Try
 
-            Dim oMailClient As New Mail.SmtpClient()
-            Dim oMailMessage As New Mail.MailMessage()
+            oMailClient = New Mail.SmtpClient()
             Dim v_strHost As String
             Dim v_Port As Integer
             Dim v_strUserName As String
@@ -23,6 +24,7 @@ Public Class ClsSmtpMail
             v_strHost = PelnoVik.FendarenServices.UtilityService.GetCompanySetting("EmailHost")
 
             Dim v_sMsgBodyPlainTxt As String = PopulateBody(v_sBody, "DEFAULT")
+            If v_sMsgBodyPlainTxt Is Nothing Then Return False
             Dim v_sMsgBodyHTML As String = "<br>" & v_sMsgBodyPlainTxt & "<br><br>"
             v_sMsgBodyPlainTxt = v_sMsgBodyPlainTxt & "<br><br>"
 
@@ -53,9 +55,13 @@ Public Class ClsSmtpMail
             Return True
 
         Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
+        Finally
+            If oMailMessage IsNot Nothing Then oMailMessage.Dispose()
+            If oMailClient IsNot Nothing Then oMailClient.Dispose()
         End Try
     End Function
 
@@ -64,7 +70,7 @@ Public Class ClsSmtpMail
     ''' started from its own folder. {year} becomes the four-digit current year.
     ''' </summary>
     Private Shared Function PopulateBody(ByVal v_sDescription As String, ByVal v_sTemplate As String) As String
-        Dim reader As StreamReader
+        Dim reader As StreamReader = Nothing
         Try
             Dim v_sBody As String = String.Empty
             If v_sTemplate = "DEFAULT" Then
@@ -82,6 +88,8 @@ Public Class ClsSmtpMail
             If (ExceptionPolicy.HandleException(ex, "PresentationPolicy")) Then
                 Throw
             End If
+        Finally
+            If reader IsNot Nothing Then reader.Dispose()
         End Try
     End Function
 
