@@ -409,12 +409,12 @@ Partial Class FormCYDATRAWithdrawalProcess
         Me.teFRXGain.Properties.Appearance.Options.UseBackColor = True
         Me.teFRXGain.Properties.Appearance.Options.UseTextOptions = True
         Me.teFRXGain.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.teFRXGain.Properties.DisplayFormat.FormatString = "d"
-        Me.teFRXGain.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.teFRXGain.Properties.EditFormat.FormatString = "d"
-        Me.teFRXGain.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.teFRXGain.Properties.Mask.EditMask = "d"
-        Me.teFRXGain.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.DateTime
+        Me.teFRXGain.Properties.DisplayFormat.FormatString = "N2"
+        Me.teFRXGain.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.teFRXGain.Properties.EditFormat.FormatString = "N2"
+        Me.teFRXGain.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.teFRXGain.Properties.Mask.EditMask = "n2"
+        Me.teFRXGain.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
         Me.teFRXGain.Size = New System.Drawing.Size(139, 20)
         Me.teFRXGain.TabIndex = 83
         '
