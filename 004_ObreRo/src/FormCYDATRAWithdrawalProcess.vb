@@ -308,6 +308,7 @@ Public Class FormCYDATRAWithdrawalProcess
             ShowWaitForm(False)
 
         Catch ex As Exception
+            ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -466,6 +467,7 @@ Public Class FormCYDATRAWithdrawalProcess
 
 
         Catch ex As Exception
+            ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -489,6 +491,7 @@ Public Class FormCYDATRAWithdrawalProcess
                 Me.Close()
             End If
         Catch ex As Exception
+            ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -507,8 +510,7 @@ Public Class FormCYDATRAWithdrawalProcess
     End Sub
 
     Private Sub btnReport_Click(sender As Object, e As EventArgs) Handles btnReport.Click
-        Dim xlCompApp As Excel.Application
-        xlCompApp = New Excel.Application
+        Dim xlCompApp As Excel.Application = Nothing
 
         If dtCapital.Rows.Count > 0 Then
 
@@ -521,6 +523,7 @@ Public Class FormCYDATRAWithdrawalProcess
 
                     If saveFileDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                         i_sCurrVal = saveFileDialog.FileName
+                        xlCompApp = New Excel.Application
                         Dim DsExcel As DataSet = New DataSet
                         Dim TableExcel As DataTable = New DataTable
                         Dim DTTotal As DataTable = New DataTable
@@ -619,6 +622,10 @@ Public Class FormCYDATRAWithdrawalProcess
                 End Using
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+                If xlCompApp IsNot Nothing Then
+                    xlCompApp.DisplayAlerts = False
+                    xlCompApp.Quit()
+                End If
                 releaseObject(xlCompApp)
             End Try
         Else
