@@ -293,7 +293,7 @@ Partial Public Class FormEditReversalWizard
                 For i As Integer = 0 To dtStts.Rows.Count - 1
                     ' Each row must carry qSettleID and RevDate. The reversal date comes per row
                     ' from the status grid, not from dtpTradeDate.
-                    RadarPortFolioService.SettReverse(dtStts(i)("qSettleID"), Nothing, dtStts(i)("RevDate"), "")
+                    RadarPortFolioService.SettReverse(dtStts.Rows(i)("qSettleID"), Nothing, dtStts.Rows(i)("RevDate"), "")
                 Next
                 MsgBox(MYLanguage.Str_SettReverseDone, MsgBoxStyle.Information, MYLanguage.Str_Done)
             End If
