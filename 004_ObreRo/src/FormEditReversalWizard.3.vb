@@ -122,8 +122,8 @@ Partial Public Class FormEditReversalWizard
 
                     For i As Integer = 0 To dtFromList.Rows.Count - 1
                         ' Each row starts with status 0 and a reversal date equal to its AccDate.
-                        dtFromList(i)("Status") = 0
-                        dtFromList(i)("RevDate") = dtFromList(i)("AccDate")
+                        dtFromList.Rows(i)("Status") = 0
+                        dtFromList.Rows(i)("RevDate") = dtFromList.Rows(i)("AccDate")
                     Next i
 
                     gcStatus.DataSource = dtFromList
@@ -279,7 +279,7 @@ Partial Public Class FormEditReversalWizard
                             ' The reversal date defaults to the accounting date; the user can
                             ' change it on this page.
                             For i As Integer = 0 To dtTemp.Rows.Count - 1
-                                dtTemp(i)("RevDate") = dtTemp(i)("AccDate")
+                                dtTemp.Rows(i)("RevDate") = dtTemp.Rows(i)("AccDate")
                             Next i
                             gcStatus.DataSource = dtTemp
                             gvSettStatus.BestFitColumns()
