@@ -39,9 +39,8 @@ Partial Public Class FormEditReversalWizard
                             ' from 1 to 4 pass unchanged.
                             BndYield = FendarenServices.WelneRioService.GetBondYield(gv.GetFocusedRowCellValue("ValueDate"), dtCALSAVOBond(0).MaturityDate, IIf(dtCALSAVOBond(0).Frequency > 4, 2, dtCALSAVOBond(0).Frequency), dtCALSAVOBond(0).ExcelBasis, dtCALSAVOBond(0).Coupon, gv.GetFocusedRowCellValue("TranPrice"), True)
                         End If
-
+                        gv.SetFocusedRowCellValue(gccYield, Math.Round(BndYield, 8))
                     End If
-                    gv.SetFocusedRowCellValue(gccYield, Math.Round(BndYield, 8))
                     ' Cost is face times price over 100. For example, 500,000 at 98.5 gives
                     ' 492500.00.
                     gv.SetFocusedRowCellValue(gccCostSC, Math.Round((gv.GetFocusedRowCellValue("UnitFaceValue") * gv.GetFocusedRowCellValue("TranPrice")) / 100, 2))
