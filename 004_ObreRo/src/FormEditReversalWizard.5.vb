@@ -25,7 +25,7 @@ Partial Public Class FormEditReversalWizard
                 ' After the first reversal the wizard cannot step back, because the reversals
                 ' already sent cannot be undone from here.
                 PgStatus.AllowBack = False
-                Dim rRow As DataRow = dt(intCnt)
+                Dim rRow As DataRow = dt.Rows(intCnt)
                 PelnoVik.FendarenServices.RadarPortFolioService.TranReverse(rRow.Item("qEventTrxID"), rRow.Item("RevDate"), Date.MinValue)
                 gvStatus.SetRowCellValue(intCnt, "Status", 50)
 
