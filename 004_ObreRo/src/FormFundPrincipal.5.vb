@@ -228,10 +228,10 @@ Partial Public Class FormFundPrincipal
 
                             DTIndividualTax = FendarenServices.CALSAVOTranService.GetAmlaTaxPayerByPrincipal(DTIndividual(i).Principal.ToString)
 
-                            ' When the principal code is blank, a placeholder tax row is added so
+                            ' When no tax rows are stored, a placeholder tax row is added so
                             ' the user has a row to fill in. That row's Principal comes from
                             ' TxtPrincipal, which was already set above.
-                            If DTIndividual(i).Principal.ToString <> "" Then
+                            If DTIndividualTax.Rows.Count > 0 Then
                                 GridControl1.DataSource = DTIndividualTax
                                 GridView1.BestFitColumns()
                                 GridControl1.Focus()
