@@ -6,9 +6,9 @@ Partial Public Class FormFundPrincipal
 
     Private Sub GridView1_CustomRowCellEdit(sender As Object, e As DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs) Handles GridView1.CustomRowCellEdit
         Try
-            ' Only the cell whose row handle equals the focused row's data-source index gets the
+            ' Only the cell whose row handle equals the focused row handle gets the
             ' lookup editor. Other rows keep the column's default editor.
-            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView1.GetFocusedDataSourceRowIndex Then
+            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView1.FocusedRowHandle Then
 
                 ' This event fires each time the grid asks for a cell's editor, so the country
                 ' list is fetched from the service on every such call.
@@ -20,7 +20,7 @@ Partial Public Class FormFundPrincipal
                 GridControl1.RepositoryItems.Add(cmbCountryIDIndividual)
                 e.RepositoryItem = cmbCountryIDIndividual
             End If
-            If e.Column.FieldName = "Reason" And e.RowHandle = GridView1.GetFocusedDataSourceRowIndex Then
+            If e.Column.FieldName = "Reason" And e.RowHandle = GridView1.FocusedRowHandle Then
 
                 Dim dataTable = New DataTable()
                 dataTable.TableName = "dtTransfer"
@@ -140,7 +140,7 @@ Partial Public Class FormFundPrincipal
 
     Private Sub GridView3_CustomRowCellEdit(sender As Object, e As DevExpress.XtraGrid.Views.Grid.CustomRowCellEditEventArgs) Handles GridView3.CustomRowCellEdit
         Try
-            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView3.GetFocusedDataSourceRowIndex Then
+            If e.Column.FieldName = "qCountryID" And e.RowHandle = GridView3.FocusedRowHandle Then
 
                 cmbCountryIDJoint.DataSource = PelnoVik.FendarenServices.UtilityService.GetLookUpData("qCountryID|CountryName", "aaDORDAVIOCountryCalsavo", Nothing, Nothing, Nothing, Nothing)
                 cmbCountryIDJoint.DisplayMember = "qCountryID"
@@ -148,7 +148,7 @@ Partial Public Class FormFundPrincipal
                 GridControl3.RepositoryItems.Add(cmbCountryIDJoint)
                 e.RepositoryItem = cmbCountryIDJoint
             End If
-            If e.Column.FieldName = "Reason" And e.RowHandle = GridView3.GetFocusedDataSourceRowIndex Then
+            If e.Column.FieldName = "Reason" And e.RowHandle = GridView3.FocusedRowHandle Then
 
                 Dim dataTable = New DataTable()
                 dataTable.TableName = "dtTransfer"
@@ -200,6 +200,7 @@ Partial Public Class FormFundPrincipal
             FormCP.SetFundCode(CmbFundCode.EditValue.ToString)
             FormCP.SetPrincipal(TxtCorporatePrincipal.EditValue.ToString)
             FormCP.ShowDialog()
+            FormCP.Dispose()
             LoadControlPerson()
 
         Catch ex As Exception
@@ -284,7 +285,9 @@ Partial Public Class FormFundPrincipal
                 FormCP.SetControlPerson(CPTable(0).ControlPerson)
 
                 FormCP.ShowDialog()
+                LoadControlPerson()
             End If
+            FormCP.Dispose()
 
         Catch ex As Exception
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
@@ -329,14 +332,16 @@ Partial Public Class FormFundPrincipal
                     End If
 
                     Dim TaxPayerTable As New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOAmlaTaxPayerCalsavoDataTable
-                    ' Tax payer rows are matched by control person code alone, with no fund or
-                    ' principal filter.
+                    ' Tax payer rows are fetched by control person code alone, and only those of
+                    ' the corporate principal are deleted.
                     TaxPayerTable = PelnoVik.FendarenServices.CALSAVOTranService.GetAmlaTaxPayerByControlPerson(Val)
-                    ' Only the first matching row is deleted in each table, and each table is
+                    ' Only the first matching row is deleted in the other tables, and each table is
                     ' saved by its own service call. If a later call fails, the earlier deletes
                     ' stay saved.
                     If TaxPayerTable.Rows.Count > 0 Then
-                        TaxPayerTable(0).Delete()
+                        For Each TaxRow As DataRow In TaxPayerTable.Select()
+                            If TaxRow("Principal").ToString = TxtCorporatePrincipal.EditValue.ToString Then TaxRow.Delete()
+                        Next
                         PelnoVik.FendarenServices.CALSAVOTranService.UpdateAmlaTaxPayer(TaxPayerTable)
                     End If
 
