@@ -22,7 +22,7 @@ Partial Public Class FormFundPrincipal
     ''' </summary>
     Private Sub GridEmailAlertList_DoubleClick(sender As Object, e As EventArgs) Handles GridControlPerson.DoubleClick
         Try
-            Dim objfcp As New FormFundControlPerson
+            Using objfcp As New FormFundControlPerson
             Dim DT As New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOAmlaControlPersonCalsavoDataTable
             ' The key is built from the grid's display text, not the underlying values. A display
             ' format on these columns would change what is looked up. If no row matches, DT(0)
@@ -84,6 +84,8 @@ Partial Public Class FormFundPrincipal
 
             ' ShowDialog blocks this handler until the dialog is closed.
             objfcp.ShowDialog()
+            LoadControlPerson()
+            End Using
         Catch ex As Exception
             ' The policy decides whether the exception is rethrown. When it returns False, the
             ' exception is absorbed and the dialog stays closed.
@@ -371,7 +373,7 @@ Partial Public Class FormFundPrincipal
         Try
             ' The custom editor is attached only to the focused row's cell. The country list is
             ' fetched from the service each time this event fires for that cell.
-            If e.Column.FieldName = "qCountryID" And e.RowHandle = Me.GridView2.GetFocusedDataSourceRowIndex Then
+            If e.Column.FieldName = "qCountryID" And e.RowHandle = Me.GridView2.FocusedRowHandle Then
                 cmbCountryIDCP.DataSource = FendarenServices.UtilityService.GetLookUpData("qCountryID|CountryName", "aaDORDAVIOCountryCalsavo", Nothing, Nothing, Nothing, Nothing)
                 cmbCountryIDCP.DisplayMember = "qCountryID"
                 cmbCountryIDCP.ValueMember = "qCountryID"
@@ -379,7 +381,7 @@ Partial Public Class FormFundPrincipal
                 e.RepositoryItem = cmbCountryIDCP
             End If
 
-            If e.Column.FieldName = "Reason" And e.RowHandle = Me.GridView2.GetFocusedDataSourceRowIndex Then
+            If e.Column.FieldName = "Reason" And e.RowHandle = Me.GridView2.FocusedRowHandle Then
                 Dim dtDep As New DataTable
                 dtDep.TableName = "dtTransfer"
                 dtDep.Columns.Add("Reason")
