@@ -141,9 +141,9 @@ Public Class FormRPSettForexTran
 
     Private Sub gcForexTrnView_CellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles gcForexTrnView.CellValueChanged
         Try
-            If e.Column.Name = "SettCurrency" Then
+            If e.Column.Name = "gccSettCurrency" Then
                 If IsNumeric(gcForexTrnView.GetFocusedRowCellValue("ExchangeRate")) Then
-                    gcForexTrnView.SetFocusedRowCellValue("ExchangeRate", FendarenServices.UtilityService.GetExchangeRate(gcForexTrnView.GetFocusedRowCellValue("PayDate"), gcForexTrnView.GetFocusedRowCellValue("SettCurrency"), gcForexTrnView.GetFocusedRowCellValue("SettCurrency"), 1, "T", 2, "", "", 1))
+                    gcForexTrnView.SetFocusedRowCellValue("ExchangeRate", FendarenServices.UtilityService.GetExchangeRate(gcForexTrnView.GetFocusedRowCellValue("PayDate"), gcForexTrnView.GetFocusedRowCellValue("SettCurrency"), gcForexTrnView.GetFocusedRowCellValue("StockCurrency"), 1, "T", 2, "", "", 1))
                     gcForexTrnView.SetFocusedRowCellValue("SettleAmt", Math.Round(gcForexTrnView.GetFocusedRowCellValue("SCNetProceed2") / gcForexTrnView.GetFocusedRowCellValue("ExchangeRate"), 2, MidpointRounding.AwayFromZero))
                 Else
                     gcForexTrnView.SetFocusedRowCellValue("ExchangeRate", 0)
