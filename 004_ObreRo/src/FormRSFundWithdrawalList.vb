@@ -65,9 +65,8 @@ Public Class FormRSFundWithdrawalList
             If GridViewMain.FocusedRowHandle >= 0 Then
                 sResultFundCode = GridViewMain.GetRowCellDisplayText(GridViewMain.FocusedRowHandle, "qFundCode")
                 sResultType = GridViewMain.GetRowCellDisplayText(GridViewMain.FocusedRowHandle, "Type")
-                ' The amount is read back from the text shown with the "{0:n}" format, so changing
-                ' that column format changes what is parsed here.
-                dResultAmount = GridViewMain.GetRowCellDisplayText(GridViewMain.FocusedRowHandle, "GrossProceed")
+                ' The amount is read from the underlying cell value, not the text shown with the "{0:n}" format.
+                dResultAmount = CDbl(GridViewMain.GetRowCellValue(GridViewMain.FocusedRowHandle, "GrossProceed"))
 
                 ' "YES" must match the value the green format rule tests on this column.
                 If GridViewMain.GetRowCellDisplayText(GridViewMain.FocusedRowHandle, "Generated") = "YES" Then
@@ -75,8 +74,11 @@ Public Class FormRSFundWithdrawalList
                     If DevExpress.XtraEditors.XtraMessageBox.Show("Withdrawal Orders for Fund: " & sResultFundCode & " has been generated, do you want to overwrite it?" & vbNewLine &
                                                                   "This will reset all allocation details.", "Record Exist Detected", MessageBoxButtons.YesNo, MessageBoxIcon.Question) =
                                                                   Windows.Forms.DialogResult.No Then
-                        ' Declining leaves the form open, but the result fields already hold this
-                        ' row, so GetResult returns it even without a confirmed pick.
+                        ' Declining leaves the form open and clears the result fields, so GetResult
+                        ' returns nothing until a row is confirmed.
+                        sResultFundCode = ""
+                        sResultType = ""
+                        dResultAmount = 0.0
                         bClose = True
                         Exit Sub
                     Else
