@@ -408,7 +408,7 @@ Partial Class FormStockWizard
         Me.cmbDerMultipleContract.TabIndex = 8
         ConditionValidationRule160.ConditionOperator = DevExpress.XtraEditors.DXErrorProvider.ConditionOperator.IsNotBlank
         ConditionValidationRule160.ErrorText = "This value is not valid"
-        Me.dvpDerOP.SetValidationRule(Me.cmbDerMultipleContract, ConditionValidationRule160)
+        Me.dvpDerFA.SetValidationRule(Me.cmbDerMultipleContract, ConditionValidationRule160)
         Me.dtpDerFAMaturityDate.EditValue = Nothing
         Me.dtpDerFAMaturityDate.Location = New System.Drawing.Point(153, 29)
         Me.dtpDerFAMaturityDate.Name = "dtpDerFAMaturityDate"
