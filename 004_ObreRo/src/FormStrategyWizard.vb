@@ -42,6 +42,7 @@ Public Class FormStrategyWizard
             If e.Button.Index = 0 Then
                 Dim Form As New FormStrategyPercent(GridView.GetFocusedRowCellValue("qStrategyCode").ToString, GridView.GetFocusedRowCellValue("qStockCode").ToString)
                 Form.ShowDialog()
+                Form.Dispose()
                 ' The grid is refilled after the dialog closes whatever its result, so the cash
                 ' balance stays current.
                 FillGrid()
@@ -90,6 +91,7 @@ Public Class FormStrategyWizard
         Try
             Dim Form As New FormStrategyPercent(lblCode.Text, "")
             Form.ShowDialog()
+            Form.Dispose()
             FillGrid()
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
@@ -100,13 +102,13 @@ Public Class FormStrategyWizard
 
     Private Function CalCashBal() As Double
         Try
-            Dim dValue As Integer = 100
+            Dim dValue As Decimal = 100
 
             For i As Integer = 0 To DT.Rows.Count - 1
-                ' CInt rounds each stored percentage to a whole number before subtracting, so the
-                ' result is an integer. For example, rows of 40 and 35 give 100 - 40 - 35 = 25. It
+                ' CDec keeps any fractional part of each stored percentage when subtracting. For
+                ' example, rows of 40 and 35 give 100 - 40 - 35 = 25. It
                 ' goes negative when the rows total more than 100.
-                dValue -= CInt(DT(i)("StrategyPercentage"))
+                dValue -= CDec(DT(i)("StrategyPercentage"))
             Next
 
             CalCashBal = dValue
