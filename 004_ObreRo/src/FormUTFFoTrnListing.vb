@@ -290,12 +290,14 @@ Public Class FormUTFFoTrnListing
     ''' the loops.
     ''' </summary>
     Private Sub gvUTFFO_SelectionChanged(sender As Object, e As DevExpress.Data.SelectionChangedEventArgs) Handles gvUTFFO.SelectionChanged
+        Dim bOwnGuard As Boolean = False
         Try
             Dim intI As Integer
             Dim sUTFOrderID As String
             sUTFOrderID = gvUTFFO.GetFocusedRowCellValue(gccUTFOrderID)
             If sUTFOrderID IsNot Nothing And bSelect = True Then
                 bSelect = False
+                bOwnGuard = True
                 If gvUTFFO.IsRowSelected(gvUTFFO.FocusedRowHandle) Then
                     For intI = 0 To gvUTFFO.RowCount - 1
                         If gvUTFFO.GetRowCellValue(intI, gccUTFOrderID) = sUTFOrderID Then
@@ -316,7 +318,9 @@ Public Class FormUTFFoTrnListing
             End If
         Finally
             ' Reset here so an exception inside the loops cannot leave the handler switched off.
-            bSelect = True
+            If bOwnGuard Then
+                bSelect = True
+            End If
         End Try
 
     End Sub
