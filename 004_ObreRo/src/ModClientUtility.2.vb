@@ -43,7 +43,7 @@ Partial Module ModClientUtility
                 If Len(ov_sStrCol) = 0 Then ov_sStrCol = "qCPCode|CPName"
                 If Len(ov_sStrColName) = 0 Then ov_sStrColName = "Broker Code|Broker Name"
                 If Len(ov_sStrColWidth) = 0 Then ov_sStrColWidth = "100|250"
-                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " (qCPType=1 OR qCPType = 3) " & IIf(Not IsNothing(v_sCriteria), "And " & v_sCriteria, ""))
+                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " (qCPType=1 OR qCPType = 3) " & IIf(Len(v_sCriteria) > 0, "And " & v_sCriteria, ""))
                 SetCMB(v_ObjCtrl, dtDataSource, ov_sStrCol, ov_sStrColName, ov_sStrColWidth, ov_iValueCol, ov_iDisplayCol)
 
             Case "COUNTERPARTYSDF_FULL"
@@ -58,56 +58,56 @@ Partial Module ModClientUtility
                 If Len(ov_sStrCol) = 0 Then ov_sStrCol = "qCPCode|CPName"
                 If Len(ov_sStrColName) = 0 Then ov_sStrColName = "Broker Code|Name"
                 If Len(ov_sStrColWidth) = 0 Then ov_sStrColWidth = "100|250"
-                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=1 " & IIf(Not IsNothing(v_sCriteria), "And " & v_sCriteria, ""))
+                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=1 " & IIf(Len(v_sCriteria) > 0, "And " & v_sCriteria, ""))
                 SetCMB(v_ObjCtrl, dtDataSource, ov_sStrCol, ov_sStrColName, ov_sStrColWidth, ov_iValueCol, ov_iDisplayCol)
 
             Case "CP_FI"
                 If Len(ov_sStrCol) = 0 Then ov_sStrCol = "qCPCode|CPName"
                 If Len(ov_sStrColName) = 0 Then ov_sStrColName = "Financial Institution|Name"
                 If Len(ov_sStrColWidth) = 0 Then ov_sStrColWidth = "100|250"
-                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=2 " & IIf(Not IsNothing(v_sCriteria), "And " & v_sCriteria, ""))
+                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=2 " & IIf(Len(v_sCriteria) > 0, "And " & v_sCriteria, ""))
                 SetCMB(v_ObjCtrl, dtDataSource, ov_sStrCol, ov_sStrColName, ov_sStrColWidth, ov_iValueCol, ov_iDisplayCol)
 
             Case "CP_BROKER_FI"
                 If Len(ov_sStrCol) = 0 Then ov_sStrCol = "qCPCode|CPName"
                 If Len(ov_sStrColName) = 0 Then ov_sStrColName = "CP Code|Name"
                 If Len(ov_sStrColWidth) = 0 Then ov_sStrColWidth = "100|250"
-                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=3 " & IIf(Not IsNothing(v_sCriteria), "And " & v_sCriteria, ""))
+                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=3 " & IIf(Len(v_sCriteria) > 0, "And " & v_sCriteria, ""))
                 SetCMB(v_ObjCtrl, dtDataSource, ov_sStrCol, ov_sStrColName, ov_sStrColWidth, ov_iValueCol, ov_iDisplayCol)
 
             Case "CP_CUSTODIAN_TRUSTEE"
                 If Len(ov_sStrCol) = 0 Then ov_sStrCol = "qCPCode|CPName"
                 If Len(ov_sStrColName) = 0 Then ov_sStrColName = "CP Code|Name"
                 If Len(ov_sStrColWidth) = 0 Then ov_sStrColWidth = "100|250"
-                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=4 " & IIf(Not IsNothing(v_sCriteria), "And " & v_sCriteria, ""))
+                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=4 " & IIf(Len(v_sCriteria) > 0, "And " & v_sCriteria, ""))
                 SetCMB(v_ObjCtrl, dtDataSource, ov_sStrCol, ov_sStrColName, ov_sStrColWidth, ov_iValueCol, ov_iDisplayCol)
 
             Case "CP_TENANT"
                 If Len(ov_sStrCol) = 0 Then ov_sStrCol = "qCPCode|CPName"
                 If Len(ov_sStrColName) = 0 Then ov_sStrColName = "Tenant Code|Name"
                 If Len(ov_sStrColWidth) = 0 Then ov_sStrColWidth = "100|250"
-                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=6 " & IIf(Not IsNothing(v_sCriteria), "And " & v_sCriteria, ""))
+                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=6 " & IIf(Len(v_sCriteria) > 0, "And " & v_sCriteria, ""))
                 SetCMB(v_ObjCtrl, dtDataSource, ov_sStrCol, ov_sStrColName, ov_sStrColWidth, ov_iValueCol, ov_iDisplayCol)
 
             Case "CP_VALUER"
                 If Len(ov_sStrCol) = 0 Then ov_sStrCol = "qCPCode|CPName"
                 If Len(ov_sStrColName) = 0 Then ov_sStrColName = "Valuer Code|Name"
                 If Len(ov_sStrColWidth) = 0 Then ov_sStrColWidth = "100|250"
-                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=7 " & IIf(Not IsNothing(v_sCriteria), "And " & v_sCriteria, ""))
+                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=7 " & IIf(Len(v_sCriteria) > 0, "And " & v_sCriteria, ""))
                 SetCMB(v_ObjCtrl, dtDataSource, ov_sStrCol, ov_sStrColName, ov_sStrColWidth, ov_iValueCol, ov_iDisplayCol)
 
             Case "CP_CLA", "SBLCOUNTERPARTYSDF"
                 If Len(ov_sStrCol) = 0 Then ov_sStrCol = "qCPCode|CPName"
                 If Len(ov_sStrColName) = 0 Then ov_sStrColName = "CLA Code|Name"
                 If Len(ov_sStrColWidth) = 0 Then ov_sStrColWidth = "100|250"
-                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=5 " & IIf(Not IsNothing(v_sCriteria), "And " & v_sCriteria, ""))
+                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=5 " & IIf(Len(v_sCriteria) > 0, "And " & v_sCriteria, ""))
                 SetCMB(v_ObjCtrl, dtDataSource, ov_sStrCol, ov_sStrColName, ov_sStrColWidth, ov_iValueCol, ov_iDisplayCol)
 
             Case "CUSTODIANSDF", "COUNTERPARTYSDF"
                 If Len(ov_sStrCol) = 0 Then ov_sStrCol = "qCPCode|CPName"
                 If Len(ov_sStrColName) = 0 Then ov_sStrColName = "Custodian Code|Custodian Name"
                 If Len(ov_sStrColWidth) = 0 Then ov_sStrColWidth = "100|250"
-                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=4 " & IIf(Not IsNothing(v_sCriteria), "And " & v_sCriteria, ""))
+                dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "aaDORDAVIOCounterPartyCalsavo", v_sKey, " qCPType=4 " & IIf(Len(v_sCriteria) > 0, "And " & v_sCriteria, ""))
                 SetCMB(v_ObjCtrl, dtDataSource, ov_sStrCol, ov_sStrColName, ov_sStrColWidth, ov_iValueCol, ov_iDisplayCol)
 
             Case "CURRENCYSDF"
@@ -670,7 +670,7 @@ Partial Module ModClientUtility
                 dtDataSource = FendarenServices.UtilityService.GetLookUpData(ov_sStrCol, "BoAAAGLChartCalsavo", v_sKey, " BlockFlag = 0 ")
                 SetCMB(v_ObjCtrl, dtDataSource, ov_sStrCol, ov_sStrColName, ov_sStrColWidth, ov_iValueCol, ov_iDisplayCol)
 
-            Case "CycleSeq"
+            Case "CYCLESEQ"
                 If Len(ov_sStrCol) = 0 Then ov_sStrCol = "qCycle|Description"
                 If Len(ov_sStrColName) = 0 Then ov_sStrColName = "Cycle | Description"
                 If Len(ov_sStrColWidth) = 0 Then ov_sStrColWidth = "50|100"
