@@ -139,7 +139,7 @@ Partial Module ModClientUtility
                     End If
                 Else
                     If i = v_DT.Rows.Count - 1 Then
-                        v_sReturn = ov_sMark & ov_sMark
+                        v_sReturn = If(v_sReturn = "", ov_sMark & ov_sMark, v_sReturn.Substring(0, v_sReturn.Length - 1))
                     End If
                 End If
             Next
@@ -207,8 +207,8 @@ Partial Module ModClientUtility
 
             Dim a() = FendarenServices.RadarReportService.GetConnectionInfo
             For i As Integer = 0 To a.Length - 1
-                ' Each entry is read as key=value, and the value is the text after the last "=".
-                v_sValue = Trim(a(i).Substring(a(i).LastIndexOf("="c) + 1))
+                ' Each entry is read as key=value, and the value is the text after the first "=".
+                v_sValue = Trim(a(i).Substring(a(i).IndexOf("="c) + 1))
                 If a(i) Like "Data Source*" Then v_sDatasoure = v_sValue
                 If a(i) Like "Initial Catalog*" Then v_sDatabase = v_sValue
                 If a(i) Like "User ID*" Then v_suserid = v_sValue
