@@ -157,9 +157,13 @@ Partial Module ModClientUtility
         Dim idx As Integer
         Dim buf(3) As Byte
 
-        ' The generated length equals PasswordMinLength. The characters come only from the digit
-        ' and letter pools, so the result never contains a special character.
-        For i As Integer = 1 To FendarenServices.UtilityService.GetCompanySetting("PasswordMinLength")
+        ' Each character class first receives its configured minimum count. The digit and letter
+        ' pools then fill the rest up to PasswordMinLength, and the characters are shuffled.
+        AppendRandomChars(sb, r, "0123456789", FendarenServices.UtilityService.GetCompanySetting("PasswordMinNumeric"))
+        AppendRandomChars(sb, r, "abcdefghijklmnopqrstuvwxyz", FendarenServices.UtilityService.GetCompanySetting("PasswordMinLowercase"))
+        AppendRandomChars(sb, r, "ABCDEFGHIJKLMNOPQRSTUVWXYZ", FendarenServices.UtilityService.GetCompanySetting("PasswordMinUppercase"))
+        AppendRandomChars(sb, r, "!@#$%^&*", FendarenServices.UtilityService.GetCompanySetting("PasswordMinSpecial"))
+        For i As Integer = sb.Length + 1 To FendarenServices.UtilityService.GetCompanySetting("PasswordMinLength")
             r.GetBytes(buf)
             ' Four random bytes are read as a UInt32 and reduced modulo the 62-character pool. For
             ' example, 1000 Mod 62 = 8, which selects alphas(8) = 48 + 8, the character "8".
@@ -167,9 +171,29 @@ Partial Module ModClientUtility
             sb.Append(Chr(alphas.Item(idx)))
         Next
 
-        Return sb.ToString
+        Dim chars() As Char = sb.ToString.ToCharArray
+        For i As Integer = chars.Length - 1 To 1 Step -1
+            Dim j As Integer = GetRandomIndex(r, i + 1)
+            Dim c As Char = chars(i)
+            chars(i) = chars(j)
+            chars(j) = c
+        Next
+
+        Return New String(chars)
 
     End Function
+
+    Private Function GetRandomIndex(ByVal r As System.Security.Cryptography.RNGCryptoServiceProvider, ByVal iCount As Integer) As Integer
+        Dim buf(3) As Byte
+        r.GetBytes(buf)
+        Return CInt(BitConverter.ToUInt32(buf, 0) Mod CUInt(iCount))
+    End Function
+
+    Private Sub AppendRandomChars(ByVal sb As StringBuilder, ByVal r As System.Security.Cryptography.RNGCryptoServiceProvider, ByVal sPool As String, ByVal iCount As Integer)
+        For i As Integer = 1 To iCount
+            sb.Append(sPool(GetRandomIndex(r, sPool.Length)))
+        Next
+    End Sub
 
     Private Function ValidatePasswordRepeatedChar(ByVal v_sPassword As String) As Boolean
         Dim iUniqueCharLength As Integer
@@ -403,7 +427,9 @@ Partial Module ModClientUtility
         Try
             ' Save a chart in an image of the specified format to a MemoryStream.
             Chart.ExportToImage(ms, Format)
-            ImageData = Image.FromStream(ms)
+            Using tmpImage As Image = Image.FromStream(ms)
+                ImageData = New Bitmap(tmpImage)
+            End Using
         Finally
             ms.Dispose()
         End Try
@@ -424,7 +450,7 @@ Partial Module ModClientUtility
             Dim sPath As String
             sPath = getLocalReportDirectory()
 
-            Dim IoStream As Stream = FendarenServices.UtilityService.DownloadFile("ExcelReport", v_sFile)
+            Using IoStream As Stream = FendarenServices.UtilityService.DownloadFile("ExcelReport", v_sFile)
 
             If File.Exists(Path.Combine(sPath, v_sFile)) Then
                 ' The read-only attribute is cleared first because File.Delete fails on read-only
@@ -448,6 +474,7 @@ Partial Module ModClientUtility
                     End If
                 End While
                 fileStream.Close()
+            End Using
             End Using
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw

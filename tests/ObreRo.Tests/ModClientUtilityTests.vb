@@ -77,12 +77,15 @@ Public Class ModClientUtilityTests
     End Sub
 
     <Fact>
-    Public Sub GeneratePasswordHasTheMinimumLengthOfLettersAndDigits()
-        StartWithPasswordSettings("12")
+    Public Sub GeneratePasswordHasTheMinimumCountOfEachKindOfCharacter()
+        StartWithPasswordSettings("2")
 
         Dim Password As String = ModClientUtility.GeneratePassword()
 
-        Assert.Matches("^[0-9A-Za-z]{12}$", Password)
+        Assert.Equal(8, Password.Length)
+        For Each Kind As String In {"[0-9]", "[a-z]", "[A-Z]", "[!@#$%^&*]"}
+            Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(Password, Kind).Count)
+        Next
     End Sub
 
 End Class
