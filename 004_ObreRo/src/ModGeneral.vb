@@ -30,6 +30,10 @@ Module ModGeneral
                     End If
 
                 ElseIf v_sMode.ToUpper = "W" Then
+                    If Not System.IO.File.Exists(sFile) Then
+                        r_sErrMsg = "The file does not exist in the prescribed directory." & ControlChars.NewLine & ControlChars.NewLine & sFile
+                        Return False
+                    End If
                     If FileInUse(sFile, r_sErrMsg) Then
                         Return False
                     Else
