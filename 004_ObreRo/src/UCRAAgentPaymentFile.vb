@@ -265,7 +265,9 @@ Public Class UCRAAgentPaymentFile
         If MessageBox.Show("Are you sure to batch all to batch " & iBatch, MYLanguage.Str_AreYouSure, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             ShowWaitForm(True)
             If PelnoVik.FendarenServices.QUAMEFENService.UploadAgentPaymentFileBatch(iBatch.ToString(), dtPayment) = False Then
+                ShowWaitForm(False)
                 MessageBox.Show("Batch " & iBatch & " failed.", MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
             ShowWaitForm(False)
             MessageBox.Show("Batch " & iBatch & " done!", MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -392,7 +394,7 @@ Public Class UCRAAgentPaymentFile
                                 Next
                             Next
                             If Not filename Is Nothing AndAlso filename.Trim() <> "" Then
-                                oBook.SaveAs(filename)
+                                oBook.SaveAs(filename, Excel.XlFileFormat.xlWorkbookNormal)
                             End If
 
                             oExcel.Visible = True
