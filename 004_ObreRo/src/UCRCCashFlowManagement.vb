@@ -272,6 +272,7 @@ Public Class UCRCCashFlowManagement
                 grdTrn.DataSource = Nothing
             End If
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
     End Sub
