@@ -37,6 +37,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
     Private Sub btnGenFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenFile.Click
         ' Created outside Try so the Catch can still release it.
         Dim Excel As New Microsoft.Office.Interop.Excel.Application
+        Dim wbObj As Microsoft.Office.Interop.Excel.Workbook = Nothing
         Try
             Dim filname As String = Nothing
             Using frmSave As New SaveFileDialog()
@@ -52,7 +53,6 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                     Dim dtFeeGenApp As New DataTable
 
                     Dim oMissing As Object = System.Reflection.Missing.Value
-                    Dim wbObj As Microsoft.Office.Interop.Excel.Workbook
 
 
                     Excel.SheetsInNewWorkbook = 1
@@ -100,10 +100,16 @@ Partial Public Class UCRPIPAMWithdrawalProcess
 
                     MessageBox.Show("Your File is successfully saved in " & filname)
 
+                Else
+                    Excel.Quit()
+                    ReleaseObject(Excel)
                 End If
             End Using
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+            If wbObj IsNot Nothing Then ReleaseObject(wbObj)
+            Excel.DisplayAlerts = False
+            Excel.Quit()
             ReleaseObject(Excel)
         End Try
     End Sub
@@ -275,6 +281,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                 End If
             End If
         Catch ex As Exception
+            ShowWaitForm(False)
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
 
