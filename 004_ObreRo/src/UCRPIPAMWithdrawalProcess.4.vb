@@ -10,7 +10,8 @@ Partial Public Class UCRPIPAMWithdrawalProcess
     Private Sub btnBatchUpload_Click(sender As System.Object, e As System.EventArgs) Handles btnBatchUpload.Click
 
 
-        Dim objExcel As New Microsoft.Office.Interop.Excel.Application
+        Dim objExcel As Microsoft.Office.Interop.Excel.Application = Nothing
+        Dim intStartRows As Integer = dtCapital.Rows.Count
         Try
 
             ShowWaitForm(True)
@@ -33,7 +34,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                 Dim intMaxRow As Integer
                 ' The upper bound is the count of non-blank cells in column B, row 1 included, not
                 ' the last used row.
-                intMaxRow = GetMaxRecord(ExcelWorkSheet)
+                intMaxRow = GetMaxRecord(ExcelWorkSheet, objExcel)
                 ' Row 1 is never read; data starts at row 2.
                 For intRows = 2 To intMaxRow
 
@@ -54,8 +55,9 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                        ExcelWorkSheet.Range("D" & intRows).Value = vbNullString Then
                         ShowWaitForm(False)
                         MessageBox.Show("Column A-L: Empty value found at Row " + intRows.ToString() + ". " + vbCrLf + "Please check again.", "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        ' Each failed check stops the loop, but rows already added to dtCapital
-                        ' stay, and the grid is still rebound below with those rows.
+                        ' Each failed check stops the loop and removes the rows this upload already
+                        ' added to dtCapital before the grid is rebound below.
+                        RemoveUploadedRows(intStartRows)
                         Exit For
                     End If
 
@@ -65,6 +67,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                     If FundName = "0" Then
                         ShowWaitForm(False)
                         MessageBox.Show("Invalid Fund Code at Row " + intRows.ToString() + " - " + FundCode, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        RemoveUploadedRows(intStartRows)
                         Exit For
                     End If
                     newRow("qFundCode") = FundCode
@@ -78,6 +81,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                     If Not IsNumeric(Amount) Then
                         ShowWaitForm(False)
                         MessageBox.Show("Invalid Amount at Row " + intRows.ToString() + " - " + Amount, "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        RemoveUploadedRows(intStartRows)
                         Exit For
                     End If
                     ' Stored as text with two decimals, for example "1234.5" becomes "1234.50".
@@ -88,6 +92,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                     If Not ([Type] = "FULL" Or [Type] = "PARTIAL") Then
                         ShowWaitForm(False)
                         MessageBox.Show("Invalid Type (FULL or PARTIAL) at Row " + intRows.ToString() + " - " + [Type], "Upload Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        RemoveUploadedRows(intStartRows)
                         Exit For
                     End If
                     newRow("Type") = [Type]
@@ -120,6 +125,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                 releaseObject(ExcelWorkSheet)
                 releaseObject(ExcelWorkBook)
                 releaseObject(objExcel)
+                objExcel = Nothing
 
                 gcCapital.DataSource = dtCapital
                 gvCapital.BestFitColumns()
@@ -131,12 +137,15 @@ Partial Public Class UCRPIPAMWithdrawalProcess
             ShowWaitForm(False)
         Catch ex As Exception
             ShowWaitForm(False)
+            RemoveUploadedRows(intStartRows)
             ' When the policy asks for a rethrow, the Excel cleanup below is skipped.
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
 
-            objExcel.Workbooks.Close()
-            objExcel.Quit()
-            releaseObject(objExcel)
+            If objExcel IsNot Nothing Then
+                objExcel.Workbooks.Close()
+                objExcel.Quit()
+                releaseObject(objExcel)
+            End If
         End Try
 
     End Sub
@@ -200,16 +209,21 @@ Partial Public Class UCRPIPAMWithdrawalProcess
 
     End Sub
 
-    Private Function GetMaxRecord(ByVal v_ObjSheet As Microsoft.Office.Interop.Excel.Worksheet) As Integer
-        Dim objXL As New Microsoft.Office.Interop.Excel.Application
+    Private Function GetMaxRecord(ByVal v_ObjSheet As Microsoft.Office.Interop.Excel.Worksheet, ByVal v_ObjXL As Microsoft.Office.Interop.Excel.Application) As Integer
         Dim intValue As Integer
         Try
-            intValue = objXL.WorksheetFunction.CountA(v_ObjSheet.Range("B:B"))
+            intValue = v_ObjXL.WorksheetFunction.CountA(v_ObjSheet.Range("B:B"))
         Catch ex As Exception
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
         Return intValue
     End Function
+
+    Private Sub RemoveUploadedRows(ByVal v_StartCount As Integer)
+        While dtCapital.Rows.Count > v_StartCount
+            dtCapital.Rows.RemoveAt(dtCapital.Rows.Count - 1)
+        End While
+    End Sub
 
     Private Sub LoadcmbcmbBatchCol()
         Try
