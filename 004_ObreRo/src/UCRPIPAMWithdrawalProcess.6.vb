@@ -75,6 +75,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
             Dim thisApplication As New Microsoft.Office.Interop.Excel.Application
 
             Dim dsp As TmpCYDATRAWithdrawalProcessDataTable
+            Dim newWorkbook As Workbook = Nothing
 
             ' This uses status "T", the same status the print grid loads, so the workbook holds
             ' the rows the user saw for this batch.
@@ -94,7 +95,6 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                             Dim dtWithdraw As New System.Data.DataTable
 
                             Dim dt As New System.Data.DataTable
-                            Dim newWorkbook As Workbook
                             Dim misValue As Object = Missing.Value
 
                             With thisApplication
@@ -149,8 +149,6 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                                         Else
                                             row.Item("StockSoldOffDate") = dsp(i).ProcessDate
                                         End If
-
-                                        row.Item("StockSoldOffDate") = dsp(i).ProcessDate
 
                                         row.Item("RequestAmount") = dsp(i).GrossProceed
                                         sumReqAmount += row.Item("RequestAmount")
@@ -275,14 +273,24 @@ Partial Public Class UCRPIPAMWithdrawalProcess
 
                             MessageBox.Show("Report is successfully saved in " + strPathFile, MYLanguage.Str_Done, MessageBoxButtons.OK, MessageBoxIcon.Information)
 
+                        Else
+                            thisApplication.Quit()
+                            releaseObject(thisApplication)
                         End If
                     End Using
 
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
+                    thisApplication.DisplayAlerts = False
+                    thisApplication.Quit()
+                    If newWorkbook IsNot Nothing Then
+                        releaseObject(newWorkbook)
+                    End If
                     releaseObject(thisApplication)
                 End Try
             Else
+                thisApplication.Quit()
+                releaseObject(thisApplication)
                 MessageBox.Show("No related batch data.", MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
