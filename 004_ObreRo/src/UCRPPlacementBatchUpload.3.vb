@@ -221,13 +221,13 @@ Partial Public Class UCRPPlacementBatchUpload
                             Exit Sub
                         End If
 
-                        ' Builds the breach records only after the user confirms. The breach
-                        ' tables filled here are saved only for cases 3 and 4, further down. The
+                        ' Builds the breach records only after the user confirms, and only for
+                        ' cases 3 and 4, whose breach tables are saved further down. The
                         ' counters are raised again here, but afterwards they are only compared
                         ' with zero.
                         For Each dr As DataRow In dtItem.Rows
 
-                            If CBool(FendarenServices.UtilityService.GetDesc("SkipLimitCheck", "aaDORDAVIOFundCalsavo", "qFundCode", dr.Item("fund"), "")) = False Then
+                            If (CasePlacement = 3 Or CasePlacement = 4) AndAlso CBool(FendarenServices.UtilityService.GetDesc("SkipLimitCheck", "aaDORDAVIOFundCalsavo", "qFundCode", dr.Item("fund"), "")) = False Then
 
                                 Dim BrhID As String = ""
                                 Dim BreachFlag As Boolean = False
