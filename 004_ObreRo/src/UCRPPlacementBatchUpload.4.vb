@@ -21,7 +21,7 @@ Partial Public Class UCRPPlacementBatchUpload
             ' Excel cells are 1-based while DataTable columns are 0-based, hence v_iStartCol + i.
             v_Obj.Cells(v_iHeaderRow, v_iStartCol + i).Value = v_DT.Columns(i).ColumnName
 
-            strThisCol = GetCharCol(i + 1, v_Obj)
+            strThisCol = GetCharCol(v_iStartCol + i, v_Obj)
 
             'CRA-175
             Select Case UCase(v_DT.Columns(i).DataType.Name)
@@ -92,9 +92,8 @@ Partial Public Class UCRPPlacementBatchUpload
 
     Private Sub BatchUploadBOOmnibus()
 
-        ' Created up front so the Catch and the final release always have an instance to quit and
-        ' release.
-        Dim oExcel As New Microsoft.Office.Interop.Excel.Application
+        ' Started only once a file is chosen, and Nothing again once the Try has released it.
+        Dim oExcel As Microsoft.Office.Interop.Excel.Application = Nothing
 
         Try
             Dim wb As Microsoft.Office.Interop.Excel.Workbook
@@ -133,6 +132,7 @@ Partial Public Class UCRPPlacementBatchUpload
                 releaseObject(ws)
                 releaseObject(wb)
                 releaseObject(oExcel)
+                oExcel = Nothing
 
                 ' When validation fails the grid keeps its previous contents.
                 If bValidate = True Then
@@ -163,9 +163,11 @@ Partial Public Class UCRPPlacementBatchUpload
             Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy")
             ' On any failure every open workbook is closed and Excel quit, so a bad file does not
             ' leave a hidden Excel process running.
-            oExcel.Workbooks.Close()
-            oExcel.Quit()
-            releaseObject(oExcel)
+            If oExcel IsNot Nothing Then
+                oExcel.Workbooks.Close()
+                oExcel.Quit()
+                releaseObject(oExcel)
+            End If
         End Try
 
         releaseObject(oExcel)
@@ -174,7 +176,7 @@ Partial Public Class UCRPPlacementBatchUpload
 
     Private Sub BatchUploadBONonOmnibus()
 
-        Dim oExcel As New Microsoft.Office.Interop.Excel.Application
+        Dim oExcel As Microsoft.Office.Interop.Excel.Application = Nothing
 
         Try
             Dim wb As Microsoft.Office.Interop.Excel.Workbook
@@ -207,6 +209,7 @@ Partial Public Class UCRPPlacementBatchUpload
                 releaseObject(ws)
                 releaseObject(wb)
                 releaseObject(oExcel)
+                oExcel = Nothing
 
                 If bValidate = True Then
                     gcPlacement.DataSource = dt
@@ -232,9 +235,11 @@ Partial Public Class UCRPPlacementBatchUpload
         Catch ex As Exception
             ShowWaitForm(False)
             Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy")
-            oExcel.Workbooks.Close()
-            oExcel.Quit()
-            releaseObject(oExcel)
+            If oExcel IsNot Nothing Then
+                oExcel.Workbooks.Close()
+                oExcel.Quit()
+                releaseObject(oExcel)
+            End If
         End Try
 
         releaseObject(oExcel)
@@ -243,7 +248,7 @@ Partial Public Class UCRPPlacementBatchUpload
 
     Private Sub BatchUploadFOOmnibus()
 
-        Dim oExcel As New Microsoft.Office.Interop.Excel.Application
+        Dim oExcel As Microsoft.Office.Interop.Excel.Application = Nothing
 
         Try
 
@@ -283,6 +288,7 @@ Partial Public Class UCRPPlacementBatchUpload
                 releaseObject(ws)
                 releaseObject(wb)
                 releaseObject(oExcel)
+                oExcel = Nothing
 
                 If bValidate = True Then
                     ' Front-office uploads get a second check against available cash. It runs only
@@ -311,9 +317,11 @@ Partial Public Class UCRPPlacementBatchUpload
         Catch ex As Exception
             ShowWaitForm(False)
             Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy")
-            oExcel.Workbooks.Close()
-            oExcel.Quit()
-            releaseObject(oExcel)
+            If oExcel IsNot Nothing Then
+                oExcel.Workbooks.Close()
+                oExcel.Quit()
+                releaseObject(oExcel)
+            End If
         End Try
 
         releaseObject(oExcel)
@@ -323,7 +331,7 @@ Partial Public Class UCRPPlacementBatchUpload
 
     Private Sub BatchUploadFONonOmnibus()
 
-        Dim oExcel As New Microsoft.Office.Interop.Excel.Application
+        Dim oExcel As Microsoft.Office.Interop.Excel.Application = Nothing
 
         Try
 
@@ -361,6 +369,7 @@ Partial Public Class UCRPPlacementBatchUpload
                 releaseObject(ws)
                 releaseObject(wb)
                 releaseObject(oExcel)
+                oExcel = Nothing
 
                 If bValidate = True Then
                     CheckCashAvailableFO(dt, bValidate)
@@ -387,9 +396,11 @@ Partial Public Class UCRPPlacementBatchUpload
         Catch ex As Exception
             ShowWaitForm(False)
             Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy")
-            oExcel.Workbooks.Close()
-            oExcel.Quit()
-            releaseObject(oExcel)
+            If oExcel IsNot Nothing Then
+                oExcel.Workbooks.Close()
+                oExcel.Quit()
+                releaseObject(oExcel)
+            End If
         End Try
 
         releaseObject(oExcel)
