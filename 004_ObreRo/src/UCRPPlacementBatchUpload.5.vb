@@ -29,7 +29,12 @@ Partial Public Class UCRPPlacementBatchUpload
             ' CountA counts every non-empty cell in column B, whatever its row. Blank cells
             ' between filled rows are skipped, so a gap makes the result smaller than the last
             ' filled row number.
-            Return CInt(xlApp.WorksheetFunction.CountA(xlWorkSheet1.Range("B:B")))
+            Try
+                Return CInt(xlApp.WorksheetFunction.CountA(xlWorkSheet1.Range("B:B")))
+            Finally
+                xlApp.Quit()
+                releaseObject(xlApp)
+            End Try
 
         Catch ex As Exception
 
