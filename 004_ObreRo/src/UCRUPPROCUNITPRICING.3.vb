@@ -42,12 +42,14 @@ Partial Public Class UcRUPProcUnitPricing
                 ' selected in bulk.
                 bSelect = False
                 For intCnt = 0 To gvMultiClass.RowCount - 1
+                    bSelect = False
                     If CheckAll.EditValue = True Then
                         gvMultiClass.SelectRow(intCnt)
                     Else
                         gvMultiClass.UnselectRow(intCnt)
                     End If
                 Next
+                bSelect = True
             Case Else
                 If CheckAll.EditValue = True Then
                     For intCnt = 0 To BandedGridView1.RowCount - 1
@@ -391,6 +393,7 @@ Partial Public Class UcRUPProcUnitPricing
 
                         cListFund = ""
                         cListValDate = ""
+                        bStartNew = False
 
                         ' Only selected group rows are priced. Selected data rows that are not
                         ' group rows are skipped.
@@ -530,15 +533,21 @@ Partial Public Class UcRUPProcUnitPricing
                             If Trim(cListFund) = "" Then
                                 cListFund = BandedGridView1.GetRowCellValue(nRow, "qFundCode").ToString
                                 If Not IsDBNull(BandedGridView1.GetRowCellValue(nRow, "qValDate")) Then
-                                    ' Only the first selected row's date is checked for DBNull. It
-                                    ' decides whether the date list starts empty.
+                                    ' A date is added only when the row has one. The list stays
+                                    ' empty while no dated row has been seen.
                                     cListValDate = Format(BandedGridView1.GetRowCellValue(nRow, "qValDate"), "d-MMM-yyyy")
                                 End If
                             Else
                                 cListFund = cListFund & "," & BandedGridView1.GetRowCellValue(nRow, "qFundCode").ToString
-                                ' Later rows always add a comma. Once the list has started, it is
-                                ' never empty again.
-                                cListValDate = cListValDate & "," & Format(BandedGridView1.GetRowCellValue(nRow, "qValDate"), "d-MMM-yyyy")
+                                ' Later rows add a date only when they have one, with a comma only
+                                ' once the list has started.
+                                If Not IsDBNull(BandedGridView1.GetRowCellValue(nRow, "qValDate")) Then
+                                    If Trim(cListValDate) = "" Then
+                                        cListValDate = Format(BandedGridView1.GetRowCellValue(nRow, "qValDate"), "d-MMM-yyyy")
+                                    Else
+                                        cListValDate = cListValDate & "," & Format(BandedGridView1.GetRowCellValue(nRow, "qValDate"), "d-MMM-yyyy")
+                                    End If
+                                End If
                             End If
                         End If
                     Next nRow
