@@ -266,10 +266,11 @@ Partial Public Class UcRPCurrencyForward
                 If e.Button.Kind = ButtonPredefines.Plus Then
                     Select Case UCase(sender.Name)
                         Case "CMBCURRPAIR"
-                            Dim frm As New FormCurrencyPairCalsavo
-                            With frm
-                                .ShowDialog()
-                            End With
+                            Using frm As New FormCurrencyPairCalsavo
+                                With frm
+                                    .ShowDialog()
+                                End With
+                            End Using
                     End Select
                 End If
             End If
