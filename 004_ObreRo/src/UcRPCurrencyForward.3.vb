@@ -238,7 +238,9 @@ Partial Public Class UcRPCurrencyForward
                                             cSettleRate = .GetRowCellValue(i, "DEV_ForwardPointClient") + (1 / sender.Value)
                                             fretValue = UtilityService.CurrencyRound((cSettleRate - (1 / .GetRowCellValue(i, "fRefPrice"))) * .GetRowCellValue(i, "DEV_FaceValue"), cmbSettledCurr.EditValue)
                                             cWSRate = CalcFwdPointBnk.Value + (1 / sender.Value)
-                                            dSettledAmt = UtilityService.CurrencyRound((cWSRate - (1 / CalcListWSPrice.Value)) * CalcTotalAmt.Value, cmbSettledCurr.EditValue)
+                                            If CalcListWSPrice.Value <> 0 Then
+                                                dSettledAmt = UtilityService.CurrencyRound((cWSRate - (1 / CalcListWSPrice.Value)) * CalcTotalAmt.Value, cmbSettledCurr.EditValue)
+                                            End If
                                         End If
 
                                         .SetRowCellValue(i, "SettledAmt", fretValue)
@@ -381,7 +383,7 @@ Partial Public Class UcRPCurrencyForward
 
         fretVal = 0
         For i As Integer = 0 To DT.Rows.Count - 1
-            fretVal = fretVal + DT(i).Item("DEV_FaceValue")
+            fretVal = fretVal + DT.Rows(i).Item("DEV_FaceValue")
         Next
 
         Return (fretVal)
