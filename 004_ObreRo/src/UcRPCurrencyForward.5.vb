@@ -80,7 +80,7 @@ Partial Public Class UcRPCurrencyForward
                                 dblCalcFwdPrice = view.GetRowCellValue(e.RowHandle, "DEV_ForwardPointClient") + (1 / CalcExRateBnk.Value)
                                 dblDevSettledAmtClnt = FendarenServices.UtilityService.CurrencyRound(((dblCalcFwdPrice - (1 / view.GetRowCellValue(e.RowHandle, "fRefPrice"))) * e.Value), cmbSettledCurr.EditValue)
                                 dblCalcSettledAmt = CalcFwdPointBnk.Value + (1 / CalcExRateBnk.Value)
-                                dblSettledAmt = FendarenServices.UtilityService.CurrencyRound(Convert.ToDouble((dblCalcSettledAmt - (1 / CalcListWSPrice.Value)) * CalcTotalAmt.Value), cmbSettledCurr.EditValue)
+                                If CalcListWSPrice.Value <> 0 Then dblSettledAmt = FendarenServices.UtilityService.CurrencyRound(Convert.ToDouble((dblCalcSettledAmt - (1 / CalcListWSPrice.Value)) * CalcTotalAmt.Value), cmbSettledCurr.EditValue)
                             End If
                             view.SetRowCellValue(e.RowHandle, "SettledAmt", dblDevSettledAmtClnt)
 
@@ -284,6 +284,21 @@ Partial Public Class UcRPCurrencyForward
                 Throw
             End If
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fills the shared hedge/settled dropdown with the two currencies of the focused row's pair.
+    ''' </summary>
+    Private Sub GridView1_ShowingCurrencyEditor(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles GridView1.ShowingEditor
+        Dim view As GridView = sender
+        If bExcel AndAlso (view.FocusedColumn Is GvHedgeCurr OrElse view.FocusedColumn Is GvSettledCurr) Then
+            Dim sPair As String = Convert.ToString(view.GetFocusedRowCellValue("CurrencyPair"))
+            riCurrencyPair.Items.Clear()
+            If sPair <> "" Then
+                Dim sCurrencyPair As String = UtilityService.GetDesc("qCurrencyPair", "aaDORDAVIOCurrencyPairCalsavo", "qCurrencyPair", sPair, "")
+                riCurrencyPair.Items.AddRange(New String() {ClassCommonLib.GetParam(sCurrencyPair, "/", 1).ToString, ClassCommonLib.GetParam(sCurrencyPair, "/", 2).ToString})
+            End If
+        End If
     End Sub
 #End Region 'Grid Events
 
