@@ -266,11 +266,11 @@ Partial Public Class UcRPCurrencyForward
                             StrTrnCode = "WC"
                         End If
                         SaveToFOTable(StrTrnCode)
+                        dtpTradeDate.Focus()
                     Else
                         MessageBox.Show(strMsg, MainMdl.MYLanguage.Hdr_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
                         CalcTotalAmt.Focus()
                     End If
-                    dtpTradeDate.Focus()
                 Else
                     MessageBox.Show(strMsgDataValidationFail, strMsgHdrDataValidationFail, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
