@@ -262,6 +262,7 @@ error_exit:
             ValidateFWDEntry = False
 
         Catch ex As Exception
+            ValidateFWDEntry = False
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
 
@@ -380,6 +381,7 @@ error_exit:
             ValidateFWDExcelEntry = False
 
         Catch ex As Exception
+            ValidateFWDExcelEntry = False
             If Microsoft.Practices.EnterpriseLibrary.ExceptionHandling.ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then Throw
         End Try
 
