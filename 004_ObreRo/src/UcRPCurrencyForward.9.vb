@@ -157,14 +157,15 @@ Partial Public Class UcRPCurrencyForward
             Dim v_sStockCode As String = ""
 
             bLoad = True
-            Dim frmListHolding As New FormCurrencyFwdHolding
+            Using frmListHolding As New FormCurrencyFwdHolding
 
-            Me.Cursor = Cursors.WaitCursor
-            frmListHolding.Initialize(True)
-            frmListHolding.ShowDialog()
+                Me.Cursor = Cursors.WaitCursor
+                frmListHolding.Initialize(True)
+                frmListHolding.ShowDialog()
 
-            DTGrid = New System.Data.DataTable
-            DTGrid = frmListHolding.ReturnSelectedTran()
+                DTGrid = New System.Data.DataTable
+                DTGrid = frmListHolding.ReturnSelectedTran()
+            End Using
             ' A Nothing result leaves the screen as it was.
             If DTGrid Is Nothing Then
                 Me.Cursor = Cursors.Default
