@@ -255,8 +255,9 @@ Partial Public Class UcRPCurrencyForwardBO
                 ' currency-pair lookup opens a dialog, and the dialog is modal.
                 Select Case UCase(sender.name)
                     Case "CMBCURRPAIR"
-                        Dim NewCurrencyPair As New FormCurrencyPairCalsavo
-                        NewCurrencyPair.ShowDialog()
+                        Using NewCurrencyPair As New FormCurrencyPairCalsavo
+                            NewCurrencyPair.ShowDialog()
+                        End Using
                 End Select
             End If
         Catch ex As Exception
