@@ -107,7 +107,7 @@ Partial Public Class UcRPCurrencyForwardBO
                             ' before currency rounding.
                             CRefPrice = Math.Round(CalcFwdPtClient.Value + CalcExRateClient.Value, 8, MidpointRounding.AwayFromZero)
                             dblSettledAmt = FendarenServices.UtilityService.CurrencyRound((CRefPrice - CalcListRefPrice.Value) * CalcFaceValue.Value, cmbSettledCurr.EditValue)
-                        Else
+                        ElseIf CalcListRefPrice.Value <> 0 Then
                             ' Inverted quote: rate 1.25 becomes 0.8, and adding points 0.002 gives
                             ' 0.802. Against list price 1.25 (0.8) and face 1,000,000 this also
                             ' gives 2,000. Unlike the direct branch, the price is not rounded to 8
@@ -143,7 +143,7 @@ Partial Public Class UcRPCurrencyForwardBO
                         If CType(cmbHedgeCurr, TextEdit).Text = strDIFC Then
                             BRefPrice = Math.Round(CalcFwdPointBnk.Value + CalcExRateBnk.Value, 8, MidpointRounding.AwayFromZero)
                             dblCloseRefSettleAmt = FendarenServices.UtilityService.CurrencyRound((BRefPrice - CalcListWSPrice.Value) * sender.Value, cmbSettledCurr.EditValue)
-                        Else
+                        ElseIf CalcListWSPrice.Value <> 0 Then
                             BRefPrice = (CalcFwdPointBnk.Value + (1 / CalcExRateBnk.Value))
                             dblCloseRefSettleAmt = FendarenServices.UtilityService.CurrencyRound((BRefPrice - (1 / CalcListWSPrice.Value)) * sender.Value, cmbSettledCurr.EditValue)
 
@@ -156,7 +156,7 @@ Partial Public Class UcRPCurrencyForwardBO
                         If CType(cmbHedgeCurr, TextEdit).Text = strDIFC Then
                             CRefPrice = Math.Round(CalcFwdPtClient.Value + CalcExRateClient.Value, 8, MidpointRounding.AwayFromZero)
                             dblSettledAmt = FendarenServices.UtilityService.CurrencyRound((CRefPrice - CalcListRefPrice.Value) * sender.Value, cmbSettledCurr.EditValue)
-                        Else
+                        ElseIf CalcListRefPrice.Value <> 0 Then
                             CRefPrice = (CalcFwdPtClient.Value + (1 / CalcExRateClient.Value))
                             dblSettledAmt = FendarenServices.UtilityService.CurrencyRound((CRefPrice - (1 / CalcListRefPrice.Value)) * sender.Value, cmbSettledCurr.EditValue)
                         End If
@@ -186,9 +186,9 @@ Partial Public Class UcRPCurrencyForwardBO
                             dblSettledAmt = FendarenServices.UtilityService.CurrencyRound((CRefPrice - CalcListRefPrice.Value) * CalcFaceValue.Value, cmbSettledCurr.EditValue)
                         Else
                             BRefPrice = CalcFwdPointBnk.Value + (1 / sender.Value)
-                            dblCloseRefSettleAmt = FendarenServices.UtilityService.CurrencyRound((BRefPrice - (1 / CalcListWSPrice.Value)) * CalcFaceValue.Value, cmbSettledCurr.EditValue)
+                            If CalcListWSPrice.Value <> 0 Then dblCloseRefSettleAmt = FendarenServices.UtilityService.CurrencyRound((BRefPrice - (1 / CalcListWSPrice.Value)) * CalcFaceValue.Value, cmbSettledCurr.EditValue)
                             CRefPrice = CalcFwdPtClient.Value + (1 / CalcExRateClient.Value)
-                            dblSettledAmt = FendarenServices.UtilityService.CurrencyRound((CRefPrice - (1 / CalcListRefPrice.Value)) * CalcFaceValue.Value, cmbSettledCurr.EditValue)
+                            If CalcListRefPrice.Value <> 0 Then dblSettledAmt = FendarenServices.UtilityService.CurrencyRound((CRefPrice - (1 / CalcListRefPrice.Value)) * CalcFaceValue.Value, cmbSettledCurr.EditValue)
                         End If
                         CalcSettledAmt.Value = CDec(dblSettledAmt)
                         CalcSettleBnkAmt.Value = CDec(dblCloseRefSettleAmt)
