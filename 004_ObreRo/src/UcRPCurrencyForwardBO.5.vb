@@ -155,6 +155,7 @@ Partial Public Class UcRPCurrencyForwardBO
             ofrm.ShowDialog()
 
             Me.DTGrid = ofrm.ReturnSelectedTran()
+            ofrm.Dispose()
 
             ' No selection, or an empty one, from the listing leaves the screen as it was.
             If Me.DTGrid Is Nothing Then
