@@ -990,7 +990,7 @@ Partial Class UcRPCurrencyForwardBO
         Me.rgOpenClose.Properties.Appearance.BackColor = System.Drawing.Color.LightGoldenrodYellow
         Me.rgOpenClose.Properties.Appearance.Options.UseBackColor = True
         Me.rgOpenClose.Properties.Columns = 2
-        Me.rgOpenClose.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Open"), New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Close")})
+        Me.rgOpenClose.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(False, "Open"), New DevExpress.XtraEditors.Controls.RadioGroupItem(True, "Close")})
         Me.rgOpenClose.Size = New System.Drawing.Size(615, 64)
         Me.rgOpenClose.TabIndex = 1
         '
