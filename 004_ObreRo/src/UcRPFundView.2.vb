@@ -102,10 +102,10 @@ Partial Public Class UcRPFundView
                             dAvgCost = FendarenServices.MelbeVelService.GetAvgCostFCEQT_ByDateFundGrpStock(FendarenServices.UtilityService.GetBoBizDate(0, -1), CmbFundGrpCode.Text, row_MstFundView.qStockCode)
                             row_MstFundView.MarketValueFC = (CType(dtTrans(i).OrderMV, Double) / dtTrans(i).ExchgRateSF) * -1
                             row_MstFundView.CostFC = CType(row_MstFundView.UnitFaceValue, Double) * dAvgCost
-                            row_MstFundView.CostSC = CType(row_MstFundView.CostFC, Double) / dtTrans(i).ExchgRateSF
+                            row_MstFundView.CostSC = CType(row_MstFundView.CostFC, Double) * dtTrans(i).ExchgRateSF
 
                             row_MstFundView.AvgCost = dAvgCost
-                            row_MstFundView.AvgCostSC = dAvgCost / dtTrans(i).ExchgRateSF
+                            row_MstFundView.AvgCostSC = dAvgCost * dtTrans(i).ExchgRateSF
 
                         Else
 
@@ -116,7 +116,7 @@ Partial Public Class UcRPFundView
                             row_MstFundView.CostFC = Math.Round(CType(row_MstFundView.UnitFaceValue, Double) * row_MstFundView.Price / dtTrans(i).ExchgRateSF, 2)
                             ' CostFC is divided by ExchgRateSF, while CostSC keeps units ×
                             ' price unconverted. In the SS branch above, CostSC is instead
-                            ' CostFC divided by the rate.
+                            ' CostFC multiplied by the rate.
                             row_MstFundView.CostSC = Math.Round(CType(row_MstFundView.UnitFaceValue, Double) * row_MstFundView.Price, 2)
 
                             ' The units cancel, so AvgCost is Price / ExchgRateSF and
@@ -194,7 +194,7 @@ Partial Public Class UcRPFundView
                         row_MstFundView.AccruedInterest = CType(dtTrans(i).AccInt, Double) / dtTrans(i).ExchgRateSF
 
                         'Avg Cost
-                        row_MstFundView.AvgCost = CType(dtTrans(i).Cost / dtTrans(i).ExchgRateSF, Double)
+                        row_MstFundView.AvgCost = CType(IIf(dtTrans(i).FaceValue = 0, 0, CType(dtTrans(i).Cost, Double) / dtTrans(i).ExchgRateSF / CType(dtTrans(i).FaceValue, Double)), Double)
                         row_MstFundView.AvgCostSC = row_MstFundView.AvgCost
 
                         row_MstFundView.qKLSESector = dtTrans(i).qKLSESector
