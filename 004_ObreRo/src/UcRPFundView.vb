@@ -218,9 +218,10 @@ Partial Public Class UcRPFundView
     Private Sub GcAssetClass_Click(sender As Object, e As EventArgs) Handles GridAssetClass.Click
         Try
             Dim SelectedRow As DataRow = GridViewAssetClass.GetDataRow(GridViewAssetClass.FocusedRowHandle)
-            ' The click is ignored only when the stock, bond and derivative tables are all empty;
+            ' The click is ignored when the stock, bond and derivative tables are all empty;
             ' cash rows are not checked here.
             If DTMstFundView.Rows.Count = 0 And DTBndMstFundView.Rows.Count = 0 And DTDevMstFundView.Rows.Count = 0 Then Exit Sub
+            If SelectedRow Is Nothing Then Exit Sub
 
             ' Column 1 of the asset class row holds the class code compared against qAssetClass.
             CellValueAsset = (CType(SelectedRow, DataRow)).Item(1).ToString
@@ -263,6 +264,7 @@ Partial Public Class UcRPFundView
             Dim SelectedRow As DataRow = GridViewKLSESector.GetDataRow(GridViewKLSESector.FocusedRowHandle)
             ' Unlike the asset class click, only the stock and bond tables are checked here.
             If DTMstFundView.Rows.Count = 0 And DTBndMstFundView.Rows.Count = 0 Then Exit Sub
+            If SelectedRow Is Nothing Then Exit Sub
 
             Dim CellValueSector As String = (CType(SelectedRow, DataRow)).Item(0).ToString
 
@@ -284,6 +286,7 @@ Partial Public Class UcRPFundView
         Try
             Dim SelectedRow As DataRow = GridViewIntSector.GetDataRow(GridViewIntSector.FocusedRowHandle)
             If DTMstFundView.Rows.Count = 0 And DTBndMstFundView.Rows.Count = 0 Then Exit Sub
+            If SelectedRow Is Nothing Then Exit Sub
 
             Dim CellValueSector As String = (CType(SelectedRow, DataRow)).Item(0).ToString
 
