@@ -248,8 +248,9 @@ Partial Public Class UcRPManualJournalEntryScr
     ''' </summary>
     Private Sub CmbAccountCode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbAccountCode.EditValueChanged, CmbAccountCode.TextChanged
         Try
-            ' If the account text is empty, the asset account type is left as it is.
-            If CmbAccountCode.Text <> "" Then
+            ' If no account value is chosen, or the text no longer matches it, the asset account
+            ' type is left as it is.
+            If CStr(Me.CmbAccountCode.EditValue) <> "" AndAlso CmbAccountCode.Text = CStr(Me.CmbAccountCode.EditValue) Then
                 ' Accounts starting with "5", or exactly "999999", force the asset account type to
                 ' "000". The editor is enabled while the value is set and then disabled, which
                 ' locks it.
