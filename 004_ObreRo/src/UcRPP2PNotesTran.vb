@@ -191,6 +191,7 @@ Public Class UcRPP2PNotesTran
                     ' The history date follows the same 01-JAN-3000 rule, but here it is compared
                     ' with dtCycleDate rather than dtBizDate. Quotes in the fund and stock codes
                     ' are doubled before they go into the filter.
+                    GetCloseCycle()
                     ModClientUtility.QuickCMBLoad("MASTERID", v_ObjCtrl, v_skey, "HistoryDate ='" & IIf(FendarenServices.UtilityService.GetWorkDay(dtpAccDate.DateTime, 0, "MY") = dtCycleDate, CDate("01-JAN-3000"), FendarenServices.UtilityService.GetWorkDay(dtpAccDate.DateTime, 0, "MY")) & _
                                                      "' AND qFundCode ='" & Replace("" & cmbFundCode.EditValue, "'", "''") & "' AND qStockCode ='" & Replace("" & cmbStockCode.EditValue, "'", "''") & "'", _
                                                      "qMasterID|PurchaseDate|UnitFaceValue", "Master ID|Purchase Date|Unit", "250|100|100", 0, 0)
