@@ -114,7 +114,7 @@ Public Class UcRPTranApproval
             For Each _i As Integer In selectedRows
                 ' One row keyed in by the current user aborts the whole batch before anything is
                 ' saved. Dealers cannot approve their own trades.
-                If GridViewTran.GetRowCellValue(_i, "DealerKeyInBy").ToString = SecurityManager.CurrentUser.U_ID Then
+                If _i > -1 AndAlso GridViewTran.GetRowCellValue(_i, "DealerKeyInBy").ToString = SecurityManager.CurrentUser.U_ID Then
                     MessageBox.Show("Dealer ID must be different with Approver ID", MYLanguage.Str_Stop, MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Sub
                 End If
@@ -176,7 +176,7 @@ Public Class UcRPTranApproval
                     For Each _nRows As Integer In selectedRows
                         ' A row is refused if this user already approved it or the tier count is
                         ' already met.
-                        If CBool(GridViewTran.GetRowCellValue(_nRows, "Approved")) Or Not CBool(GridViewTran.GetRowCellValue(_nRows, "AppCountRequired")) Then
+                        If _nRows > -1 AndAlso (CBool(GridViewTran.GetRowCellValue(_nRows, "Approved")) Or Not CBool(GridViewTran.GetRowCellValue(_nRows, "AppCountRequired"))) Then
                             MessageBox.Show(MYLanguage.Str_SelectionContainsApprovedTrade, MYLanguage.Str_InvalidSelection, MessageBoxButtons.OK, MessageBoxIcon.Error)
                             Exit Sub
                         End If
@@ -453,7 +453,8 @@ Public Class UcRPTranApproval
                         nApprovalTierTotal = 0
                     End If
                     _row("AppStatus") = nCountAppTrnID.ToString & " | " & nApprovalTierTotal.ToString
-                    ' This runs last, so it replaces the Approved value set above. AppStatus reads
+                    ' This runs last; a met tier marks the row approved, otherwise the per-user
+                    ' value set above stays. AppStatus reads
                     ' like "1 | 2" for one approval recorded out of two. With TranApproval off the
                     ' tier is 0, so every row counts as fully approved.
                     If nCountAppTrnID >= nApprovalTierTotal Then
@@ -461,7 +462,6 @@ Public Class UcRPTranApproval
                         _row("Approved") = True
                     Else
                         _row("AppCountRequired") = True
-                        _row("Approved") = False
                     End If
 
 
@@ -519,7 +519,6 @@ Public Class UcRPTranApproval
                         _row("Approved") = True
                     Else
                         _row("AppCountRequired") = True
-                        _row("Approved") = False
                     End If
                 Next
             End If
@@ -660,7 +659,6 @@ Public Class UcRPTranApproval
                         _row("Approved") = True
                     Else
                         _row("AppCountRequired") = True
-                        _row("Approved") = False
                     End If
                 Next
             End If
@@ -706,7 +704,7 @@ Public Class UcRPTranApproval
             Dim selectedRows As Integer() = GridViewTran.GetSelectedRows()
             If selectedRows.Count > 0 Then
                 For Each _nrows As Integer In selectedRows
-                    If GridViewTran.GetRowCellValue(_nrows, "CompanyID").ToString = v_sCompanyID Then
+                    If _nrows > -1 AndAlso GridViewTran.GetRowCellValue(_nrows, "CompanyID").ToString = v_sCompanyID Then
                         ' Abs makes buys and sells both use up the limit. For example, -200,000
                         ' and 300,000 checked count as 500,000.
                         nTotal += Math.Abs(CDbl(GridViewTran.GetRowCellValue(_nrows, "Proceed")))
