@@ -437,7 +437,7 @@ Partial Public Class UcRPTranProcess
                     ' Counts trades already posted on the business date for this manager's active
                     ' funds. Bond uses BP/BS, cash uses RP and equity uses SP/SS, so Done can be
                     ' compared with the matching Total from the spreadsheet.
-                    DTCount = FendarenServices.UtilityService.GetLookUpData("count(*) as countNum", "aaDORDAVIOMngCalsavo as M inner join aaDORDAVIOFundCalsavo as F on M.qManagerCode = F.qManagerCode and F.Inactive = 0 inner join LorvoVexPositionTrn as T on F.qFundCode = T.qFundCode and T.TradeDate = '" & DtBizDate.DateTime.Date & "' and T.qTrnCode in ('BP','BS')", Nothing, " M.qManagerCode = '" & Replace(DT(iRow).qManagerCode, "'", "''") & "'", Nothing, Nothing)
+                    DTCount = FendarenServices.UtilityService.GetLookUpData("count(*) as countNum", "aaDORDAVIOMngCalsavo as M inner join aaDORDAVIOFundCalsavo as F on M.qManagerCode = F.qManagerCode and F.Inactive = 0 inner join LorvoVexPositionTrn as T on F.qFundCode = T.qFundCode and T.TradeDate = '" & DtBizDate.DateTime.Date.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' and T.qTrnCode in ('BP','BS')", Nothing, " M.qManagerCode = '" & Replace(DT(iRow).qManagerCode, "'", "''") & "'", Nothing, Nothing)
 
                     ' count(*) always returns exactly one row, so index 0 exists even when nothing
                     ' is posted.
@@ -448,7 +448,7 @@ Partial Public Class UcRPTranProcess
                     Dim DTCount As New PelnoVik.RS_UtilityService.dsCALSAVOGeneral.GeneralLookUpDataTable
                     DTCount = QuickDTColumn(DTCount, "countNum")
 
-                    DTCount = FendarenServices.UtilityService.GetLookUpData("count(*) as countNum", "aaDORDAVIOMngCalsavo as M inner join aaDORDAVIOFundCalsavo as F on M.qManagerCode = F.qManagerCode and F.Inactive = 0 inner join LorvoVexPositionTrn as T on F.qFundCode = T.qFundCode and T.TradeDate = '" & DtBizDate.DateTime.Date & "' and T.qTrnCode in ('RP')", Nothing, " M.qManagerCode = '" & Replace(DT(iRow).qManagerCode, "'", "''") & "'", Nothing, Nothing)
+                    DTCount = FendarenServices.UtilityService.GetLookUpData("count(*) as countNum", "aaDORDAVIOMngCalsavo as M inner join aaDORDAVIOFundCalsavo as F on M.qManagerCode = F.qManagerCode and F.Inactive = 0 inner join LorvoVexPositionTrn as T on F.qFundCode = T.qFundCode and T.TradeDate = '" & DtBizDate.DateTime.Date.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' and T.qTrnCode in ('RP')", Nothing, " M.qManagerCode = '" & Replace(DT(iRow).qManagerCode, "'", "''") & "'", Nothing, Nothing)
 
                     DT(iRow).Item("CashDone") = DTCount(0)("countNum")
                 End If
@@ -457,7 +457,7 @@ Partial Public Class UcRPTranProcess
                     Dim DTCount As New PelnoVik.RS_UtilityService.dsCALSAVOGeneral.GeneralLookUpDataTable
                     DTCount = QuickDTColumn(DTCount, "countNum")
 
-                    DTCount = FendarenServices.UtilityService.GetLookUpData("count(*) as countNum", "aaDORDAVIOMngCalsavo as M inner join aaDORDAVIOFundCalsavo as F on M.qManagerCode = F.qManagerCode and F.Inactive = 0 inner join LorvoVexPositionTrn as T on F.qFundCode = T.qFundCode and T.TradeDate = '" & DtBizDate.DateTime.Date & "' and T.qTrnCode in ('SP','SS')", Nothing, " M.qManagerCode = '" & Replace(DT(iRow).qManagerCode, "'", "''") & "'", Nothing, Nothing)
+                    DTCount = FendarenServices.UtilityService.GetLookUpData("count(*) as countNum", "aaDORDAVIOMngCalsavo as M inner join aaDORDAVIOFundCalsavo as F on M.qManagerCode = F.qManagerCode and F.Inactive = 0 inner join LorvoVexPositionTrn as T on F.qFundCode = T.qFundCode and T.TradeDate = '" & DtBizDate.DateTime.Date.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' and T.qTrnCode in ('SP','SS')", Nothing, " M.qManagerCode = '" & Replace(DT(iRow).qManagerCode, "'", "''") & "'", Nothing, Nothing)
 
                     DT(iRow).Item("EquityDone") = DTCount(0)("countNum")
                 End If
