@@ -51,6 +51,7 @@ Partial Public Class UcRUPProcUnitPricing
                 Dim UCPopUpMsgOpenState As New FormUnitPricingMultiOpenState(dtblCountOpenStateUP)
                 ' ShowDialog blocks, so loading goes on only after the user closes the popup.
                 UCPopUpMsgOpenState.ShowDialog()
+                UCPopUpMsgOpenState.Dispose()
             End If
 
             Dim dtblFund As New RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectByCompanyByStateDataTable
@@ -245,6 +246,8 @@ Partial Public Class UcRUPProcUnitPricing
             ' Every row starts at 0% progress.
             dcProgressCol.DefaultValue = 0
 
+            Dim iPrevFocusedRowHandle As Integer = Me.BandedGridView1.FocusedRowHandle
+
             ' Binds the table that the first Select filled for the same mode. Any other table is
             ' still empty at this point.
             Select Case cboPricingMode.SelectedIndex
@@ -362,10 +365,10 @@ Partial Public Class UcRUPProcUnitPricing
                     GridMain.DataSource = dtblFund
             End Select
 
-            ' The focused row handle is read after rebinding and written back. Any error from this
+            ' The focused row handle read before rebinding is written back. Any error from this
             ' is swallowed, so restoring focus can never stop the grid from loading.
             Dim iBandedGridViewRowIndex As Integer
-            iBandedGridViewRowIndex = Me.BandedGridView1.FocusedRowHandle
+            iBandedGridViewRowIndex = iPrevFocusedRowHandle
 
             If iBandedGridViewRowIndex >= 0 Then
                 Try
@@ -609,7 +612,7 @@ Partial Public Class UcRUPProcUnitPricing
 
 
         Private Sub OnItemsChanged(ByVal sender As Object, ByVal e As System.ComponentModel.CollectionChangeEventArgs)
-            Dim edit As ComboBoxEdit = TryCast(sender, ComboBoxEdit)
+            Dim edit As ComboBoxEdit = comboBox
             If edit IsNot Nothing Then
                 Dim count As Integer = edit.Properties.Items.Count
                 If count = 0 Then
@@ -679,6 +682,7 @@ Partial Public Class UcRUPProcUnitPricing
 
 
         Public Sub Clear()
+            If comboBox IsNot Nothing Then ClearPopup()
             contentList.Clear()
         End Sub
 
@@ -698,6 +702,7 @@ Partial Public Class UcRUPProcUnitPricing
         End Property
 
         Public Sub Remove(ByVal value As Integer)
+            If comboBox IsNot Nothing Then ClearPopup()
             contentList.Remove(value)
         End Sub
     End Class
