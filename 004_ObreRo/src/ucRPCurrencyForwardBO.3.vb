@@ -362,6 +362,7 @@ Partial Public Class UcRPCurrencyForwardBO
             SaveForwardDeal = False
 
         Catch ex As Exception
+            SaveForwardDeal = False
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -403,6 +404,7 @@ Pass:
 Err:        ValidateFWDEntry = False
 Pass:
         Catch ex As Exception
+            ValidateFWDEntry = False
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
@@ -537,6 +539,7 @@ Pass:
             UpdateFWDDeal = False
 
         Catch ex As Exception
+            UpdateFWDDeal = False
             If ExceptionPolicy.HandleException(ex, "PresentationPolicy") Then
                 Throw
             End If
