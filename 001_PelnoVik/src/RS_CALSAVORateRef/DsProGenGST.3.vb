@@ -224,7 +224,7 @@ Partial Public Class DsProGenGST
                 Try 
                     Dim schema As Xml.Schema.XmlSchema = Nothing
                     dsSchema.Write(s1)
-                    Dim schemas As Xml.Schema.XmlSchemaObjectEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Dim schemas As System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
                     Do While schemas.MoveNext
                         schema = CType(schemas.Current,Xml.Schema.XmlSchema)
                         ' One buffer is reused for every candidate, so it is cleared each time to

@@ -211,7 +211,7 @@ Partial Public Class dsCALSAVOCommon
                 Try 
                     Dim schema As Xml.Schema.XmlSchema = Nothing
                     dsSchema.Write(s1)
-                    Dim schemas As Xml.Schema.XmlSchemaObjectEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Dim schemas As System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
                     Do While schemas.MoveNext
                         schema = CType(schemas.Current,Xml.Schema.XmlSchema)
                         ' The buffer is truncated before each candidate, so leftover bytes from a
