@@ -411,7 +411,7 @@ Partial Public Class FormReportEmailDetails
                     ' Each non-empty segment must be key=value; one without "=" makes astrArgs(1)
                     ' throw. Keys are matched without regard to case, and unlisted keys are
                     ' ignored.
-                    astrArgs = Split(ar(x), "=")
+                    astrArgs = Split(ar(x), "=", 2)
                     v_key = astrArgs(0)
                     v_value = astrArgs(1)
                     Select Case UCase(v_key)
@@ -578,7 +578,7 @@ Partial Public Class FormReportEmailDetails
                             ar = PelnoVik.FendarenServices.RadarReportService.GetConnectionInfo()
                             For x = 0 To ar.Length - 1
                                 If Len(ar(x)) > 0 Then
-                                    astrArgs = Split(ar(x), "=")
+                                    astrArgs = Split(ar(x), "=", 2)
                                     v_key = astrArgs(0)
                                     v_value = astrArgs(1)
                                     Select Case UCase(v_key)
