@@ -37,6 +37,22 @@ Public Class ModClientUtilityTests
         Assert.Equal("US Dollar", Lookup.Text)
     End Sub
 
+    <Fact>
+    Public Sub ViewReportLogsOnWithAPasswordThatHoldsAnEqualsSign()
+        Server.WriteData("RadarReportService", "GetConnectionInfo",
+            <ArrayOfString><string>Data Source=DBHOST</string><string>User ID=rpt</string><string>Password=pw=1</string></ArrayOfString>.ToString())
+        Server.Start()
+        Dim Report As String = Path.Combine(Server.DataFolder, "Orders.rpt")
+        File.WriteAllText(Report, <NewDataSet><Orders><OrderNo>UT001</OrderNo></Orders></NewDataSet>.ToString())
+
+        Using Host As New Panel
+            ModClientUtility.ViewReport("", Report, Host.Controls)
+
+            Dim Viewer As Object = Host.Controls("CrystalReportViewer")
+            Assert.Equal("pw=1", Viewer.ReportSource.Database.Tables(0).LogOnInfo.ConnectionInfo.Password)
+        End Using
+    End Sub
+
     ' The server answers every GetCompanySetting with the one value of its data file, so each test
     ' sets all the password rules (minimum length and counts, repeats allowed, history barred) at once.
     Private Sub StartWithPasswordSettings(ByVal Value As String)
