@@ -86,6 +86,20 @@ Public Class UcRPCurrencyForwardBOTests
     End Sub
 
     <Fact>
+    Public Sub InvertedDealKeyedInBeforeItsReferencePriceIsSettledOnceThePriceComes()
+        Dim Screen As UcRPCurrencyForwardBO = OpenScreen()
+        Screen.cmbFI.EditValue = "CP01"
+        Screen.cmbCurrPair.EditValue = "USD/MYR"
+        Screen.cmbHedgeCurr.EditValue = "MYR"
+        Screen.CalcExRateClient.EditValue = 4D
+        Screen.CalcFaceValue.EditValue = 1000000D
+        Screen.CalcListRefPrice.EditValue = 5D
+
+        ' Hedged in the pair's second currency, both prices are inverted: (1/4 - 1/5) x 1,000,000.
+        Assert.Contains("v_dAmount = 50000" & Environment.NewLine, Server.Journal)
+    End Sub
+
+    <Fact>
     Public Sub DealLoadedFromTheListingIsReversed()
         Server.WriteRows("RadarPortFolioService", "GetFWDTrnListing", New PelnoVik.RS_JALVIVIK.DsProGenBo.pvLorvoVexPositionTrnGetFWDTrnListDataTable,
             "qTrnCode=WO;qMasterID=M0001;qEventTrxID=E0001;qFundCode=FUND01;qCPCode=CP01;qStockCode=DCF*USD*MYR*CP01;UnitFaceValue=1000000;" &
