@@ -86,6 +86,22 @@ Public Class UcRPCurrencyForwardTests
     End Sub
 
     <Fact>
+    Public Sub WholesaleRowHedgedInTheSecondCurrencyIsSettledBeforeTheWholesalePriceIsEntered()
+        Server.WriteData("UtilityService", "GetCompanySetting", "1")
+        Dim Screen As UcRPCurrencyForward = OpenScreen()
+        Screen.cmbFI.EditValue = "CP01"
+        Screen.cmbCurrPair.EditValue = "USD/MYR"
+        Screen.cmbHedgeCurr.EditValue = "MYR"
+        Screen.CalcExRateBnk.Value = 4D
+        Screen.GridView1.SetRowCellValue(0, "qFundCode", "FUND01")
+        Screen.GridView1.SetRowCellValue(0, "fRefPrice", 5D)
+        Screen.GridView1.SetRowCellValue(0, "DEV_FaceValue", 1000000.0)
+
+        ' Hedged in the pair's second currency, both prices are inverted: (1/4 - 1/5) x 1,000,000.
+        Assert.Contains("v_dAmount = 50000" & Environment.NewLine, Server.Journal)
+    End Sub
+
+    <Fact>
     Public Sub ThePlusButtonOfTheCurrencyPairOpensTheNewPairDialog()
         Dim Screen As UcRPCurrencyForward = OpenScreen()
         Dim Plus As Button = Screen.cmbCurrPair.Controls.Cast(Of Control).SelectMany(Function(Bar) Bar.Controls.Cast(Of Control)).OfType(Of Button).
