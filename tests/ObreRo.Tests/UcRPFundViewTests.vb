@@ -56,6 +56,26 @@ Public Class UcRPFundViewTests
     End Sub
 
     <Fact>
+    Public Sub APendingShortSaleShowsItsStockCurrencyCostAtTheRate()
+        Using Server As New TestServer
+            WriteFundGroup(Server)
+            ' 1,000 units sold short at a rate of 4, the stock's average cost 2.50 in fund currency.
+            Server.WriteRows("MelbeVelService", "GetFoTransByFundGrp", New RS_MelbeVel.DsProEqtFo.FoEqtPositionTrn_FundViewByFundGrpDataTable,
+                "qStockCode=S1;StockName=Stock One;qAssetClass=EQ;qTrnCode=SS;OrderQty=1000;OrderPrice=16;OrderMV=16000;AlloQty=0;AlloPrice=0;ExchgRateSF=4;qKLSESector=1;qIntSector=10;SectorName=Finance;StockCurrency=USD;Weight=0")
+            Server.WriteData("MelbeVelService", "GetAvgCostFCEQT_ByDateFundGrpStock", "2.5")
+            Server.Start()
+            Dim Screen As UcRPFundView = Server.OpenScreen("UcRPFundView")
+
+            Screen.CmbFundGrpCode.SetMyValue("G1")
+
+            Assert.Equal(1, Screen.GridViewStock.RowCount)
+            Assert.Equal(-2500.0, Screen.GridViewStock.GetRowCellValue(0, "CostFC"))
+            Assert.Equal(-10000.0, Screen.GridViewStock.GetRowCellValue(0, "CostSC"))
+            Assert.Equal(10.0, Screen.GridViewStock.GetRowCellValue(0, "AvgCostSC"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheExcelExportDownloadsTheTemplateFromTheServerAndFillsIt()
         Using Server As New TestServer
             WriteFundGroup(Server)

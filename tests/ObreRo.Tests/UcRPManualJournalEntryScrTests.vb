@@ -65,6 +65,22 @@ Public Class UcRPManualJournalEntryScrTests
     End Sub
 
     <Fact>
+    Public Sub AnAccountTypedBeforeOneIsChosenLeavesTheAssetAccountOpen()
+        Dim Screen = OpenScreen()
+        Screen.btnSingleEntry.PerformClick()
+        Screen.CmbFundCode.SetMyValue("F1")
+
+        TypeInto(Screen.CmbAccountCode.Controls.OfType(Of TextBox)().Single(), "5001")
+        Assert.Equal("5001", Screen.CmbAccountCode.Text)
+        Assert.True(Screen.cmbAssetAccCode.Enabled)
+
+        ' The account chosen then locks the asset account of a "5" account at "000".
+        Screen.CmbAccountCode.SetMyValue("500100")
+        Assert.Equal("000", Screen.cmbAssetAccCode.EditValue)
+        Assert.False(Screen.cmbAssetAccCode.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub JournalWithMoreCreditThanDebitIsRefused()
         Dim Screen = OpenScreen()
         Screen.btnSingleEntry.PerformClick()

@@ -9,10 +9,10 @@ Imports Xunit
 ''' </summary>
 Public Class UcRPTranApprovalTests
 
-    Private Function OpenScreen(ByVal Server As TestServer, ByVal NetProceed As Double) As UcRPTranApproval
+    Private Function OpenScreen(ByVal Server As TestServer, ByVal NetProceed As Double, Optional ByVal Setting As String = "1") As UcRPTranApproval
         Server.WritePermission("UcRPTranApproval")
         Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")
-        Server.WriteData("UtilityService", "GetCompanySetting", "1")
+        Server.WriteData("UtilityService", "GetCompanySetting", Setting)
         Server.WriteData("UtilityService", "GetDesc", "C01")
         Server.WriteData("UtilityService", "GetFendarenRunNo", "APR0001")
         Server.WriteRows("MelbeVelService", "GetFoEqtPositionTrnForTranApproval", New RS_MelbeVel.DsProEqtFo.FoEqtPositionTrnDataTable,
@@ -55,6 +55,28 @@ Public Class UcRPTranApprovalTests
             Using Answers As New ModalAnswers
                 Screen.BtnApprove.PerformClick()
                 Assert.Equal({"Stop: The transaction total is more than your approval limit."}, Answers.Text)
+            End Using
+            Assert.Equal("", Server.Request("UpdateFoDORDAVIOApprovalTrn"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADealTheUserApprovedIsRefusedWhileItWaitsForTheSecondApproval()
+        Using Server As New TestServer
+            ' Two approvals a deal; the one recorded is this user's.
+            Server.WriteData("CALSAVOComplianceService", "GetFoDORDAVIOApprovalTrnCountByEventTrxIDApprovedBy", "1")
+            Server.WriteData("CALSAVOComplianceService", "GetFoDORDAVIOApprovalTrnCountByID", "1")
+            Server.WriteRows("CALSAVOComplianceService", "GetFoDORDAVIOApprovalTrnByEventTrxIDApprovedBy", New RS_CALSAVOCompliance.DsProRskMo.FoDORDAVIOApprovalTrnDataTable,
+                "qEventTrxID=EQ0001;NetProceed=-600;Remark=First")
+            Dim Screen = OpenScreen(Server, -600, "2")
+            ' The filter that hides approved deals is cleared, as the filter panel lets the user do.
+            Screen.GridViewTran.ActiveFilterString = ""
+            Assert.Equal("1 | 2", Screen.GridViewTran.GetRowCellValue(0, "AppStatus"))
+            Screen.GridViewTran.SelectRow(0)
+
+            Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes))
+                Screen.BtnApprove.PerformClick()
+                Assert.Equal({"Invalid Selection: The selection contains a trade that is already approved."}, Answers.Text)
             End Using
             Assert.Equal("", Server.Request("UpdateFoDORDAVIOApprovalTrn"))
         End Using
