@@ -108,6 +108,35 @@ Public Class FormEditReversalWizardTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AFaceValueEditedOnTheRelatedListKeepsTheTransactionsYield()
+        Using Server As New TestServer
+            Server.WritePermission("FormEditReversalWizard")
+            Server.WriteData("UtilityService", "getRollCheckDate", "2024-03-01")
+            Server.WriteData("UtilityService", "GetBoBizDate", "2024-03-15")
+            Server.WriteRows("WelneRioService", "GetTrnbyFundStockTradeDTProdType", New pvLorvoVexPositionTrnSelectbyFundStockTradeDTProdTypeTrnModeParcelIDDataTable,
+                "qEventTrxID=B0002;MasterBuyID=B0001;qFundCode=F1;qStockCode=BND1;AccDate=2024-03-12")
+            Server.WriteRows("WelneRioService", "GetTrnbyMstBuyIDAccDate", New LorvoVexPositionTrnDataTable,
+                "qFundCode=F1;qStockCode=BND1;MasterBuyID=B0001;qTrnCode=BB;LCD=2024-01-01;NCD=2024-07-01;AccDate=2024-03-12;qEventTrxID=B0002;UnitFaceValue=500000;TranPrice=98.5;TranYTM=4.25")
+            Server.Start()
+            Dim Wizard As FormEditReversalWizard = Server.OpenScreen("FormEditReversalWizard")
+            PressNext(Wizard)
+            Wizard.CmbStep2Action.SelectedIndex = 0
+            Wizard.cmbOptions.SelectedIndex = 0
+            Wizard.CmbStep3Fund.SetMyValue("F1")
+            PressNext(Wizard)
+            Wizard.gvTransaction.FocusedRowHandle = 0
+            PressNext(Wizard)
+            Assert.Same(Wizard.PgRelatedTrn, Wizard.WizardEditReversalTran.SelectedPage)
+
+            ' a new face value recomputes the cost at the same price; the yield stays as it was
+            Wizard.gvRelatedTrnEdit.FocusedRowHandle = 0
+            Wizard.gvRelatedTrnEdit.SetFocusedRowCellValue("UnitFaceValue", 600000D)
+            Assert.Equal(591000D, CDec(Wizard.gvRelatedTrnEdit.GetFocusedRowCellValue("CostSC")))
+            Assert.Equal(4.25D, CDec(Wizard.gvRelatedTrnEdit.GetFocusedRowCellValue("TranYTM")))
+        End Using
+    End Sub
+
     ''' <summary>A left click on a cell of a grid, as the mouse sends it.</summary>
     Private Shared Sub ClickCell(ByVal Grid As DataGridView, ByVal Column As Integer, ByVal Row As Integer)
         Dim Cell As Drawing.Rectangle = Grid.GetCellDisplayRectangle(Column, Row, False)
