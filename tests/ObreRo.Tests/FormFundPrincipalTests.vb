@@ -164,6 +164,35 @@ Public Class FormFundPrincipalTests
     End Sub
 
     <Fact>
+    Public Sub DeletingAControlPersonDeletesAllTheirTaxRowsOfThePrincipal()
+        Server.WritePermission("FormFundPrincipal", "SetFundCode", "FUND03")
+        Server.WriteRows("CALSAVOTranService", "GetAmlaPrincipalByFundCode", New dsCALSAVOTran.aaDORDAVIOAmlaPrincipalCalsavoDataTable,
+            "Principal=C001;PrincipalType=Corporate;CorporateName=Acme;ComRegNo=123-A;NatureOfBusiness=Trading;InceptionDate=2001-01-01;CorporateStatus=Incorporated Outside Malaysia;" &
+            "CorporateIncomeSource=Fund raising exercise such as rights issue;EntityType=Company;Department=Finance;TaxDeclare=Tax resident of Malaysia and do not have tax residency with other countries;" &
+            "ContactPerson1=Lim;ContactPerson2=Tan;DesignationCP1=CFO;DesignationCP2=CEO;CorporateTel=0321234567;CorporateEmail=acme@example.com")
+        Server.WriteRows("CALSAVOTranService", "GetAddressByFundCodeAndPrincipal", New dsCALSAVOTran.aaDORDAVIOAddressCalsavoDataTable,
+            "qFundCode=FUND03;Principal=C001;Address=1 Jalan Ampang;PostCode=50450;Country=MY;State=14;City=KL;MailingAddress=1 Jalan Ampang;MailingPostCode=50450;MailingCountry=MY;MailingState=14;MailingCity=KL")
+        Dim Person As String = "Principal=C001;ControlPerson=CP01;Surname=Lim;Firstname=Wei"
+        Server.WriteRows("CALSAVOTranService", "GetAmlaControlPersonByPrincipal", New dsCALSAVOTran.aaDORDAVIOAmlaControlPersonCalsavoDataTable, Person)
+        Server.WriteRows("CALSAVOTranService", "GetAmlaControlPersonByPrincipalAndControlPerson", New dsCALSAVOTran.aaDORDAVIOAmlaControlPersonCalsavoDataTable, Person)
+        ' CP01 is tax resident in two countries under C001; another principal has a person of the same code
+        Server.WriteRows("CALSAVOTranService", "GetAmlaTaxPayerByControlPerson", New dsCALSAVOTran.aaDORDAVIOAmlaTaxPayerCalsavoDataTable,
+            "Principal=C001;ControlPerson=CP01;qCountryID=SG;TIN=S1", "Principal=C001;ControlPerson=CP01;qCountryID=US;TIN=U1", "Principal=C002;ControlPerson=CP01;qCountryID=GB;TIN=G1")
+        Server.Start()
+        Dim Wizard As FormFundPrincipal = Server.OpenScreen("FormFundPrincipal")
+        Assert.Equal(1, Wizard.GridViewDT.RowCount)
+
+        Using New ModalAnswers(ModalAnswers.Press(DialogResult.Yes))
+            Wizard.btnDeleteDTAlert.PerformClick()
+        End Using
+        Dim Sent As String = Server.Request("UpdateAmlaTaxPayer")
+        Dim Deleted As String = Sent.Substring(Sent.IndexOf("<diffgr:before>"))
+        Assert.Contains("<qCountryID>SG</qCountryID>", Deleted)
+        Assert.Contains("<qCountryID>US</qCountryID>", Deleted)
+        Assert.DoesNotContain("<Principal>C002</Principal>", Deleted)
+    End Sub
+
+    <Fact>
     Public Sub APageWithARequiredFieldLeftEmptyIsRefused()
         Dim Wizard = OpenWizard()
         PressNext(Wizard)
