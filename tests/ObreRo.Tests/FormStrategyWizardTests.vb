@@ -40,6 +40,18 @@ Public Class FormStrategyWizardTests
     End Sub
 
     <Fact>
+    Public Sub TheCashBalanceKeepsTheFractionsOfThePercentages()
+        Using Server As New TestServer
+            Server.WriteRows("CALSAVOTranService", "GetStrategyStockByStrategyCode", New PelnoVik.RS_CALSAVOTran.dsCALSAVOTran.aaDORDAVIOStrategyStockCalsavoDataTable,
+                "qStrategyCode=EVEN;qStockCode=1155;StrategyPercentage=33.33", "qStrategyCode=EVEN;qStockCode=5347;StrategyPercentage=33.33", "qStrategyCode=EVEN;qStockCode=1023;StrategyPercentage=33.34")
+            Server.WritePermission("FormStrategyWizard", "", "EVEN|Even")
+            Server.Start()
+            Dim Screen As FormStrategyWizard = Server.OpenScreen("FormStrategyWizard")
+            Assert.Equal("Cash Balance: 0%", Screen.LblCashBalance.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheRowsDeleteButtonDeletesItsStockAfterAYes()
         Using Server As New TestServer
             WriteStocks(Server)
