@@ -130,7 +130,7 @@ Public Class FormCYDATRAWithdrawalProcessTests
         Assert.Equal(3773.83D, CDec(Form.gvCapital.GetRowCellValue(0, "NetAmountMYR")))
         Assert.Equal(700D, CDec(Form.gvCapital.GetRowCellValue(2, "GrossAmount")))
         Assert.Equal(689D, CDec(Form.gvCapital.GetRowCellValue(2, "Amount")))
-        Assert.Equal("1010.1", Form.teFRXGain.Text)
+        Assert.Equal("1,010.10", Form.teFRXGain.Text)
 
         Dim Shown As List(Of String)
         Using Answers As New ModalAnswers(Ok, Ok, Ok)

@@ -154,7 +154,7 @@ Public Class UCRPIPAMWithdrawalProcessTests
     End Sub
 
     <Fact>
-    Public Sub BatchUploadReadsTheWorkbookUpToTheFirstBadRow()
+    Public Sub BatchUploadAddsTheWorkbooksRowsOnlyWhenNoRowIsBad()
         Dim FileName As String = Path.Combine(Server.DataFolder, "Requests.xlsx")
         Dim Book As Excel.Workbook = New Excel.Application().Workbooks.Add()
         Dim Sheet As Excel.Worksheet = Book.Sheets(1)
@@ -175,7 +175,16 @@ Public Class UCRPIPAMWithdrawalProcessTests
         End Using
 
         Assert.Equal("Upload Failed: Invalid Type (FULL or PARTIAL) at Row 4 - HALF", Shown(1))
-        Assert.Equal({"PS0001", "PS0002", "PS0003", "PS0004"}, Column(Screen, "qFundCode"))
+        Assert.Equal({"PS0001", "PS0002"}, Column(Screen, "qFundCode"))
+
+        Book = New Excel.Application().Workbooks.Open(FileName)
+        Book.Sheets("WITHDRAWAL").Range("D4").Value = "FULL"
+        Book.Close(True)
+        Using Answers As New ModalAnswers(ModalAnswers.PickFile(FileName))
+            Screen.btnBatchUpload.PerformClick()
+        End Using
+
+        Assert.Equal({"PS0001", "PS0002", "PS0003", "PS0004", "PS0005"}, Column(Screen, "qFundCode"))
         Assert.Equal("PARTIAL", Screen.gvCapital.GetRowCellValue(2, "Type"))
         Assert.Equal(5000D, CDec(Screen.gvCapital.GetRowCellValue(2, "Amount")))
         Assert.Equal("Pending", Screen.gvCapital.GetRowCellValue(3, "Status"))
