@@ -50,4 +50,18 @@ Public Class FormRSFundWithdrawalListTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AGeneratedWithdrawalDeclinedIsNotReturned()
+        Using Server As New TestServer
+            Dim Screen As FormRSFundWithdrawalList = Open(Server)
+            Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.No))
+                DoubleClick(Screen, 1)
+            End Using
+            Screen.Close()
+            Dim FundCode As String = "", Type As String = "", Amount As Double
+            Screen.GetResult(FundCode, Type, Amount)
+            Assert.Equal(("", "", 0.0), (FundCode, Type, Amount))
+        End Using
+    End Sub
+
 End Class

@@ -71,6 +71,18 @@ Public Class UCRAAgentPaymentFileTests
     End Sub
 
     <Fact>
+    Public Sub ABatchTheServerRefusesIsReportedFailedOnly()
+        Dim Screen As UCRAAgentPaymentFile = OpenScreen()
+        Server.WriteData("UtilityService", "GetDesc", "6")
+        Server.WriteData("QUAMEFENService", "UploadAgentPaymentFileBatch", "false")
+
+        Using Answers As New ModalAnswers(Yes, Ok, Ok)
+            Screen.btnBatchUpload.PerformClick()
+            Assert.Equal({"Are you sure?: Are you sure to batch all to batch 7", "Error: Batch 7 failed."}, Answers.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GenerateWritesTheBanksFileOfTheBatchAndMarksItsRows()
         ' the header and detail queries of the setting; both find this row
         Server.WriteRows("RadarReportService", "GetProcSetting", New PelnoVik.RS_RadarReport.dsClReportWizard.aaDORDAVIORptUserRptProcSettingDataTable,
