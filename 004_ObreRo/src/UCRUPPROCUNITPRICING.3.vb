@@ -39,8 +39,7 @@ Partial Public Class UcRUPProcUnitPricing
         Select Case cboPricingMode.SelectedIndex
             Case 4, 5, 6, 7
                 ' Stops the SelectionChanged handler from toggling the focused row while rows are
-                ' selected in bulk.
-                bSelect = False
+                ' selected in bulk; its Finally sets the flag back after each row.
                 For intCnt = 0 To gvMultiClass.RowCount - 1
                     bSelect = False
                     If CheckAll.EditValue = True Then

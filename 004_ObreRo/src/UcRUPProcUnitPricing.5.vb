@@ -246,7 +246,7 @@ Partial Public Class UcRUPProcUnitPricing
             ' Every row starts at 0% progress.
             dcProgressCol.DefaultValue = 0
 
-            Dim iPrevFocusedRowHandle As Integer = Me.BandedGridView1.FocusedRowHandle
+            Dim iBandedGridViewRowIndex As Integer = Me.BandedGridView1.FocusedRowHandle
 
             ' Binds the table that the first Select filled for the same mode. Any other table is
             ' still empty at this point.
@@ -367,8 +367,6 @@ Partial Public Class UcRUPProcUnitPricing
 
             ' The focused row handle read before rebinding is written back. Any error from this
             ' is swallowed, so restoring focus can never stop the grid from loading.
-            Dim iBandedGridViewRowIndex As Integer
-            iBandedGridViewRowIndex = iPrevFocusedRowHandle
 
             If iBandedGridViewRowIndex >= 0 Then
                 Try
