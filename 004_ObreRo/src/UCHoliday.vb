@@ -429,7 +429,7 @@ Public Class UCHoliday
     End Sub
 #End Region
 
-    Private Sub CmbState_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbState.EditValueChanged
+    Private Sub CmbState_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmbState.EditValueChanged, CmbCountryID.EditValueChanged
         PnlDay.Enabled = False
     End Sub
 
@@ -444,9 +444,9 @@ Public Class UCHoliday
             ' and Substring(6, 2) is "15".
             Dim iMonth As Integer = Pic.Name.Substring(pos1, (pos2 - pos1) - 1) '' Lay Month
             Dim iDay As Integer = Pic.Name.Substring(pos2, Len(Pic.Name) - pos2) '' Lay Ngay
-            ' The year is read at click time. Changing NumYear or the state disables PnlDay, so a
-            ' click only reaches here after Load has rebuilt the grid for the chosen year and
-            ' state.
+            ' The year is read at click time. Changing NumYear, the country or the state disables
+            ' PnlDay, so a click only reaches here after Load has rebuilt the grid for the chosen
+            ' year, country and state.
             Dim dtPick As New Date(Convert.ToInt32(NumYear.Value), iMonth, iDay)
             Dim frm As FormHolidayInfo
 

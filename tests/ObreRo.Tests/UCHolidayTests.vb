@@ -116,4 +116,14 @@ Public Class UCHolidayTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnotherCountryChosenAfterLoadLocksTheDaysUntilTheNextLoad()
+        Using Server As New TestServer
+            Dim Screen As UCHoliday = OpenLoaded(Server)
+            Assert.True(Screen.PnlDay.Enabled)
+            Screen.CmbCountryID.EditValue = "SG"
+            Assert.False(Screen.PnlDay.Enabled)
+        End Using
+    End Sub
+
 End Class
