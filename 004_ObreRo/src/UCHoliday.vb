@@ -130,6 +130,12 @@ Public Class UCHoliday
             Me.Cursor = Cursors.WaitCursor
             '' Load and init Grid
 
+            ' Clear only removes the cells and labels, so the old ones are disposed first.
+            For Each Pnl As Control In New Control() {PnlDay, PnlLeft, PnlTop}
+                For iCtl As Integer = Pnl.Controls.Count - 1 To 0 Step -1
+                    Pnl.Controls(iCtl).Dispose()
+                Next
+            Next
             PnlDay.Controls.Clear()
             PnlLeft.Controls.Clear()
             PnlTop.Controls.Clear()

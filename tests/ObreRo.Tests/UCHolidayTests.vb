@@ -126,4 +126,15 @@ Public Class UCHolidayTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ALoadAgainDisposesTheDaysItReplaces()
+        Using Server As New TestServer
+            Dim Screen As UCHoliday = OpenLoaded(Server)
+            Dim Old As DevExpress.XtraEditors.PictureEdit = Day(Screen, 3, 15)
+            Screen.BtnLoad.PerformClick()
+            Assert.True(Old.IsDisposed)
+            Assert.Equal(UCHoliday.HolidayType.PublicHoliday, CType(Day(Screen, 3, 15).Tag, UCHoliday.HolidayType))
+        End Using
+    End Sub
+
 End Class
