@@ -266,7 +266,9 @@ Partial Public Class UcRPCurrencyForward
                                             fretValue = UtilityService.CurrencyRound((cSettleRate - CalcCloseRefPrice.Value) * .GetRowCellValue(i, "DEV_FaceValue"), cmbSettledCurr.EditValue)
                                         Else
                                             cSettleRate = CalcFwdPointBnk.Value + (1 / CalcExRateBnk.Value)
-                                            fretValue = UtilityService.CurrencyRound((cSettleRate - (1 / CalcCloseRefPrice.Value)) * .GetRowCellValue(i, "DEV_FaceValue"), cmbSettledCurr.EditValue)
+                                            If CalcCloseRefPrice.Value <> 0 Then
+                                                fretValue = UtilityService.CurrencyRound((cSettleRate - (1 / CalcCloseRefPrice.Value)) * .GetRowCellValue(i, "DEV_FaceValue"), cmbSettledCurr.EditValue)
+                                            End If
                                         End If
                                         .SetRowCellValue(i, "SettledAmt", fretValue)
                                     End If

@@ -103,7 +103,7 @@ Partial Public Class UcRPCurrencyForward
                                 dblDevSettledAmtClnt = FendarenServices.UtilityService.CurrencyRound(((dblCalcFwdPrice - CalcCloseRefPrice.Value) * e.Value), cmbSettledCurr.EditValue)
                             Else 'currency pair
                                 dblCalcFwdPrice = CalcFwdPointBnk.Value + (1 / CalcExRateBnk.Value)
-                                dblDevSettledAmtClnt = FendarenServices.UtilityService.CurrencyRound(((dblCalcFwdPrice - (1 / CalcCloseRefPrice.Value)) * e.Value), cmbSettledCurr.EditValue)
+                                If CalcCloseRefPrice.Value <> 0 Then dblDevSettledAmtClnt = FendarenServices.UtilityService.CurrencyRound(((dblCalcFwdPrice - (1 / CalcCloseRefPrice.Value)) * e.Value), cmbSettledCurr.EditValue)
                             End If
                             view.SetRowCellValue(e.RowHandle, "SettledAmt", dblDevSettledAmtClnt)
                         End If

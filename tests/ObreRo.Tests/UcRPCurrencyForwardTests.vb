@@ -102,6 +102,19 @@ Public Class UcRPCurrencyForwardTests
     End Sub
 
     <Fact>
+    Public Sub RowHedgedInTheSecondCurrencyIsSettledAtNilBeforeTheCloseReferencePriceIsEntered()
+        Dim Screen As UcRPCurrencyForward = OpenScreen()
+        Screen.cmbFI.EditValue = "CP01"
+        Screen.cmbCurrPair.EditValue = "USD/MYR"
+        Screen.cmbHedgeCurr.EditValue = "MYR"
+        Screen.CalcExRateBnk.Value = 4D
+        Screen.GridView1.SetRowCellValue(0, "qFundCode", "FUND01")
+        Screen.GridView1.SetRowCellValue(0, "DEV_FaceValue", 1000000.0)
+
+        Assert.Equal(0.0, Screen.GridView1.GetRowCellValue(0, "SettledAmt"))
+    End Sub
+
+    <Fact>
     Public Sub ThePlusButtonOfTheCurrencyPairOpensTheNewPairDialog()
         Dim Screen As UcRPCurrencyForward = OpenScreen()
         Dim Plus As Button = Screen.cmbCurrPair.Controls.Cast(Of Control).SelectMany(Function(Bar) Bar.Controls.Cast(Of Control)).OfType(Of Button).
