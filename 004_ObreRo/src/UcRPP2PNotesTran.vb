@@ -461,9 +461,9 @@ Public Class UcRPP2PNotesTran
                     Dim startdate As Date = bnd(0).LCD
                     Dim enddate As Date = bnd(0).NCD
                     cpn = FendarenServices.UtilityService.GetDesc("Coupon", "aaBndSecurityPdf", "qBndlink", cmbStockCode.Text, "")
-                    ' Daily profit = unit * Coupon / 365, rounded to 2 places. Example: unit
-                    ' 100,000 with a stored Coupon of 5 gives 1,369.86.
-                    txtDailyProfit.Text = Math.Round((CDec(TxtUnit.Text) * cpn) / 365, 2, MidpointRounding.AwayFromZero)
+                    ' Daily profit = unit * Coupon % / 365, rounded to 2 places. Example: unit
+                    ' 100,000 with a stored Coupon of 5 (%) gives 13.70.
+                    txtDailyProfit.Text = Math.Round((CDec(TxtUnit.Text) * cpn / 100) / 365, 2, MidpointRounding.AwayFromZero)
 
                 Else
                     txtDailyProfit.Text = 0

@@ -36,14 +36,14 @@ Public Class UcRPP2PNotesTranTests
 
         Assert.Equal(98500D, CDec(Screen.txtCost.Text))
         Assert.Equal(-98525D, CDec(Screen.txtSCNetProceed.Text))
-        Assert.Equal(1369.86D, CDec(Screen.txtDailyProfit.Text))
+        Assert.Equal(13.7D, CDec(Screen.txtDailyProfit.Text))
 
         Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.OK), ModalAnswers.Press(DialogResult.OK))
             Screen.BtnSave.PerformClick()
             Assert.Equal({"Confirm Saving: Would you like to continue save?", "Multipurpose Transaction: Done"}, Answers.Text)
         End Using
         Dim Sent As String = Server.Request("AddBNDP2PTrn")
-        For Each Value In {"v_sFund = FUND01", "v_sStock = P2P01", "v_dUnit = 100000", "v_dAmount = -98525", "v_dCost = 98500", "v_dDailyProfit = 1369.86", "v_sCPCode = CP01", "v_dtLCD = 2024-01-15T00:00:00"}
+        For Each Value In {"v_sFund = FUND01", "v_sStock = P2P01", "v_dUnit = 100000", "v_dAmount = -98525", "v_dCost = 98500", "v_dDailyProfit = 13.7", "v_sCPCode = CP01", "v_dtLCD = 2024-01-15T00:00:00"}
             Assert.Contains(Value, Sent)
         Next
         ' The screen starts again for the next note.
