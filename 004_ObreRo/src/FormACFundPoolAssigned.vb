@@ -185,12 +185,16 @@ Public Class FormACFundPoolAssigned
             If DTPool.Rows.Count > 0 Then
                 If FendarenServices.AssetClassPricingService.AssignFundToPool(DTPool, ServReturnMsg) Then
                     MessageBox.Show(ServReturnMsg, MYLanguage.Hdr_AssignFundToPool, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Else
+                    ' A refused save keeps the form and its rows, so they can be saved again.
+                    MessageBox.Show(ServReturnMsg, MYLanguage.Str_Error, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
                 End If
             Else
                 MessageBox.Show(MYLanguage.Str_NoDataToSave, MYLanguage.Hdr_AssignFundToPool, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
 
-            ' The form resets whether the service call succeeded or failed.
+            ' The form resets after a successful save or when there was nothing to save.
             Initialize()
             cmbPoolID.Text = ""
         Catch ex As Exception

@@ -128,6 +128,27 @@ Public Class FormACFundPoolAssignedTests
     End Sub
 
     <Fact>
+    Public Sub ARefusedSaveShowsWhyAndKeepsTheRows()
+        Using Server As New TestServer
+            Server.WritePermission("FormACFundPoolAssigned")
+            Server.WriteRows("AssetClassPricingService", "GetPoolIDPools", New PelnoVik.RS_AssetClassPricingService.DsProGenAc.BoAAAACFundPoolAssignedDataTable,
+                "qPoolID=P1;PoolIDName=Equity Pool;Pools=CashPool;qFundCode=F1;Description=Cash")
+            Server.WriteData("AssetClassPricingService", "AssignFundToPool", "false")
+            Server.WriteData("AssetClassPricingService", "AssignFundToPool.r_sMesg", "F2 is in another pool")
+            Server.Start()
+            Dim Screen As FormACFundPoolAssigned = Server.OpenScreen("FormACFundPoolAssigned")
+            Screen.cmbPoolID.EditValue = "P1"
+            Screen.btnSearch.PerformClick()
+            Screen.cmbFundCode.EditValue = "F2"
+            Screen.txtPoolDesc.Text = "Second"
+            Assert.Empty(Click(Screen.btnAdd))
+
+            Assert.Equal({"Error: F2 is in another pool"}, Click(Screen.btnSave, ModalAnswers.Press(DialogResult.OK)))
+            Assert.Equal(2, Screen.gvPoolAssigned.RowCount)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AFundAddedEmptiesTheFundCodeSoTheNextNeedsOne()
         Using Server As New TestServer
             Server.WritePermission("FormACFundPoolAssigned")
