@@ -220,9 +220,9 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                 Exit Sub
             End If
 
-            ' The action depends on the button caption: "Reject" sends the whole table to the
-            ' server, and any other caption deletes the selected rows.
-            If btnRemove.Text = "Reject" Then
+            ' The action depends on the button caption: the Reject caption sends the whole table to
+            ' the server, and any other caption deletes the selected rows.
+            If btnRemove.Text = MainMdl.MYLanguage.Btn_Reject Then
 
                 If System.Windows.Forms.MessageBox.Show("Are you sure to REJECT selected request?" + vbCrLf + "All fees will be deleted and rejection cannot reverse.", "Are you sure to continue?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.OK Then
                     ShowWaitForm(True)

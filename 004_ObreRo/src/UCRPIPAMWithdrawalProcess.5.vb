@@ -31,8 +31,8 @@ Partial Public Class UCRPIPAMWithdrawalProcess
         XtraTabControl1.SelectedTabPage = XtraTabPage5
         LoadGrid("N/A", "W")
 
-        ' The captions come from MYLanguage, while btnSave_Click compares them with fixed English
-        ' text.
+        ' The captions come from MYLanguage, and btnSave_Click and btnRemove_Click compare them with
+        ' the same MYLanguage text.
         btnSave.Text = MYLanguage.Btn_Approve
         btnSave.SuperTip = GetSuperTips(MYLanguage.Stt_Approve, MYLanguage.Stc_ApproveTransaction)
 
@@ -387,9 +387,9 @@ Partial Public Class UCRPIPAMWithdrawalProcess
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
-            ' The branch is picked by the button caption. The captions set on the button must
-            ' match these literals exactly, or the batch-confirmation branch runs.
-            If btnSave.Text = "Save" Then
+            ' The branch is picked by the button caption, compared with the MYLanguage text it was
+            ' set from. Any other caption runs the batch-confirmation branch.
+            If btnSave.Text = MYLanguage.Btn_Save Then
                 Dim lCount As Integer = 0
                 For x As Integer = 0 To dtCapital.Rows.Count - 1
                     ' A Pending row is cancelled when the fund already has a request in status S
@@ -435,7 +435,7 @@ Partial Public Class UCRPIPAMWithdrawalProcess
                     MessageBox.Show(lResult.ToString + " " + MYLanguage.Str_RecordSaved, MYLanguage.Str_Saved, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
                 End If
-            ElseIf btnSave.Text = "Approve" Then
+            ElseIf btnSave.Text = MYLanguage.Btn_Approve Then
                 If MessageBox.Show("Are you sure to APPROVE selected request?", "Are you sure to continue?", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
                     ShowWaitForm(True)
                     ' "P" is the status LoadGrid shows as "Waiting Stock Sold Off". The whole
