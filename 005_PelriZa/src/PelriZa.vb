@@ -91,10 +91,10 @@ Public Class Utils
         Try
             Dim BeginIndex, EndIndex As Integer
             ' InStr gives 1-based positions, or 0 when a tag is absent; Substring counts from 0.
-            ' Both searches start at the beginning, so EndTag matches its first occurrence even
-            ' before BeginTag.
+            ' EndTag is searched after BeginTag, so an earlier EndTag, or the same text as
+            ' BeginTag, does not end the content.
             BeginIndex = InStr(1, MainStr, BeginTag, CompareMethod.Binary)
-            EndIndex = InStr(1, MainStr, EndTag, CompareMethod.Binary)
+            EndIndex = InStr(BeginIndex + Len(BeginTag), MainStr, EndTag, CompareMethod.Binary)
             Return Trim(MainStr.Substring(BeginIndex - 1 + Len(BeginTag), EndIndex - BeginIndex - Len(BeginTag)))
         Catch ex As Exception
             ' Any failure, such as a negative length or a Nothing MainStr, returns an empty

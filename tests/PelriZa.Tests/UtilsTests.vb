@@ -13,4 +13,9 @@ Public Class UtilsTests
         Assert.Equal("", Utils.GetTagContent("<b>xyz", "<b>", "</b>"))
     End Sub
 
+    <Fact>
+    Public Sub GetTagContentWithTheSameBeginAndEndTagReturnsTheTextBetweenThem()
+        Assert.Equal("abc", Utils.GetTagContent("say 'abc' now", "'", "'"))
+    End Sub
+
 End Class
