@@ -91,9 +91,9 @@ Partial Module ModClientUtility
         Dim dbInitialValue As Double = 0
         Dim iIntialValue As Integer
         ' Only CUST uses sGroup. For 4 decimals, 10^4 = 10000, Mid drops the leading 1 to give
-        ' ".0000". At the default of 2, sGroup stays empty and CUST shows whole numbers. Above 9
+        ' ".0000". At 0 decimals, sGroup stays empty and CUST shows whole numbers. Above 9
         ' decimals, the Integer conversion overflows.
-        If v_iNoDec <> 2 Then
+        If v_iNoDec <> 0 Then
             dbInitialValue = Math.Pow(10, v_iNoDec)
             If dbInitialValue > 1 Then
                 Dim sDecSymbol As String = "."

@@ -104,4 +104,9 @@ Public Class ModClientUtilityTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub GetFormatStringGivesTheCustomFormatTwoDecimalsByDefault()
+        Assert.Equal("##,###,##0.00;(##,###,##0.00)", ModClientUtility.GetFormatString("CUST"))
+    End Sub
+
 End Class
