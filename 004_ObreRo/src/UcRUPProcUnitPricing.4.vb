@@ -50,9 +50,10 @@ Partial Public Class UcRUPProcUnitPricing
 
             strFundCode = View.GetFocusedRowCellValue("qFundCode")
             datValDate = View.GetFocusedRowCellValue("qValDate")
-            datLastValDate = View.GetFocusedRowCellValue("LastValDate")
+            datLastValDate = If(IsDBNull(View.GetFocusedRowCellValue("LastValDate")), datValDate, View.GetFocusedRowCellValue("LastValDate"))
 
-            ' .Date drops any time part from both dates passed to the dialog.
+            ' .Date drops any time part from both dates passed to the dialog. A fund with no last
+            ' valuation date passes its valuation date twice, so the dialog shows that one row.
             Dim FormUnitPricingRec As New FormUnitPricingRec(strFundCode, datValDate.Date, datLastValDate.Date)
             FormUnitPricingRec.ShowDialog()
         End If

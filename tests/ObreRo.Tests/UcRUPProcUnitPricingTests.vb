@@ -65,6 +65,22 @@ Public Class UcRUPProcUnitPricingTests
     End Sub
 
     <Fact>
+    Public Sub ADoubleClickOnAFundWithNoLastDateOpensItsRecord()
+        Dim First As XElement = Fund("F1", 1000)
+        First.Element("LastValDate").Remove()
+        Server.WriteData("UnitPricingService", "GetUnitPricingTrnByCompanyByState", New XElement("DocumentElement", First).ToString())
+        Dim Board As UcRUPProcUnitPricing = OpenBoard()
+        Board.BandedGridView1.FocusedColumn = Board.qFundCode
+
+        Using Answers As New ModalAnswers
+            Dim Grid As DataGridView = Board.GridMain.Controls.OfType(Of DataGridView)().First()
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Grid, {EventArgs.Empty})
+            Assert.Equal({"Unit Pricing Record - F1 (29-Mar-2024)"}, Answers.Text)
+        End Using
+        Assert.Contains("v_sFundCode = F1" & vbLf & "v_dtValDate = 2024-03-29T00:00:00", Server.Request("GetUnitPricingTrnByDateByFund"))
+    End Sub
+
+    <Fact>
     Public Sub CloseFundClosesTheTickedFundsAndSortsTheReplies()
         Server.WriteData("ProcessingService", "CloseUnitPricing.v_sMsg", "F1 Fund Closed,F2 has unposted journals")
         Dim Board As UcRUPProcUnitPricing = OpenBoard()
