@@ -227,7 +227,7 @@ Partial Public Class UcRUPProcUnitPricing
 
             tmpApp.Visible = True
         Catch ex As Exception
-            MsgBox(ex)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
