@@ -286,10 +286,10 @@ Partial Public Class UcRUPProcUnitPricing
                         Dim strRowHandlesList() As Integer = Me.gvMultiClass.GetSelectedRows
 
                         For ISelected = 0 To strRowHandlesList.Count - 1
-                            ' Only handles above zero are taken, which skips group rows because
+                            ' Only handles from zero up are taken, which skips group rows because
                             ' their handles are negative. The first handle that qualifies sets the
                             ' base date; if none qualifies, handle 0 is used.
-                            If CInt(strRowHandlesList(ISelected).ToString) > 0 Then
+                            If CInt(strRowHandlesList(ISelected).ToString) >= 0 Then
                                 intIndexRowHandle = CInt(strRowHandlesList(ISelected).ToString)
                                 Exit For
                             End If

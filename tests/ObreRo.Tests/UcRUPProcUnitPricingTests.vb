@@ -177,6 +177,25 @@ Public Class UcRUPProcUnitPricingTests
     End Sub
 
     <Fact>
+    Public Sub ReOpenInAMultiClassModeStartsFromTheDayOfTheFirstSelectedRow()
+        Server.WriteRows("UnitPricingService", "GetMultiClassUnitPricingTrn", New PelnoVik.RS_JALVIVIK.DsProGenUp.pBoAAAUPricingTrnSelectMultiClassUPDataTable,
+            "BaseFundCode=B1;qFundCode=B1;qValDate=2024-03-28;CloseFlag=T", "BaseFundCode=B2;qFundCode=B2;qValDate=2024-03-29;CloseFlag=T")
+        Server.WriteData("SettingService", "GetUserItemPermission", "true")
+        Server.Start()
+        Dim Board As UcRUPProcUnitPricing = Server.OpenScreen("UcRUPProcUnitPricing")
+        Board.cboPricingMode.SelectedIndex = 5
+        Board.CmbFundGrp.SetMyValue("B1")
+        Board.gvMultiClass.SelectRow(0)
+        Board.gvMultiClass.SelectRow(1)
+
+        Using Answers As New ModalAnswers(ModalAnswers.Press(DialogResult.Yes), ModalAnswers.Press(DialogResult.OK))
+            Board.btnReOpenUP.PerformClick()
+            Assert.EndsWith("Confirm Re-Open? " & vbCrLf & "B1 (28-Mar-2024)" & vbCrLf & "B2 (29-Mar-2024)", Answers.Text(0))
+        End Using
+        Assert.Contains("v_dtValDate = 28-Mar-2024,29-Mar-2024" & vbLf & "v_sFundList = B1,B2" & vbLf, Server.Request("ReOpenUnitPricing"))
+    End Sub
+
+    <Fact>
     Public Sub ReOpenWithNoFundChosenReOpensTheFundsTickedInTheDialog()
         Server.WriteData("SettingService", "GetUserItemPermission", "true")
         Dim Board As UcRUPProcUnitPricing = OpenBoard()
